@@ -1,0 +1,3 @@
+Public Class frmAddressBookTree
+
+End Class

@@ -1,0 +1,54 @@
+Partial Class frmPayHist
+	Inherits DevExpress.XtraBars.Ribbon.RibbonForm
+
+    Friend WithEvents pnlBody As Panel
+	Friend WithEvents RibbonControl1 As DevExpress.XtraBars.Ribbon.RibbonControl
+    Friend WithEvents rpgPayItemHistory As DevExpress.XtraBars.Ribbon.RibbonPage
+    Friend WithEvents pgrPayItemHistory As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents RibbonStatusBar1 As DevExpress.XtraBars.Ribbon.RibbonStatusBar
+    Friend WithEvents RibbonPage2 As DevExpress.XtraBars.Ribbon.RibbonPage
+    Friend WithEvents btnFillBidResults As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnPayItemShowAll As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents grcPayItemHist As DevExpress.XtraGrid.GridControl
+    Friend WithEvents dgvPayItemHist As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents colCmoPayNo As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colCmoPayCl As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colCmoPayClId As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colCmoPayDe As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colCmoPayQt As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colCmoPayUm As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colCmoPayUp As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colCmoPayCostUp As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents btnClearBidResults As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnAssignClientLibrary As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents colCmoPayLibId As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents btnAssignPayLibrary As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents dgvBidResults As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents colPrjBidRes_Items_AddCoCn As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colPrjBidRes_Items_Bid As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colPrjBidRes_Items_Extension As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colPrjBidRes_Items_No As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents RepositoryItemCheckEdit1 As DevExpress.XtraEditors.Repository.RepositoryItemCheckEdit
+    Friend WithEvents btnLibrary As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents pgrPayItems As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents btnProject As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnClient As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnSelectCells As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents pgrEditing As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents btnFindReplace As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnUpdateCells As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents colCmoPayId As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents btnOk1 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents bbtnCancel As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents pgrDialog As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents btnSendToLibrary As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents colPrjMaId As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents popPayHistory As DevExpress.XtraBars.PopupMenu
+    Friend WithEvents RepositoryItemRibbonSearchEdit1 As DevExpress.XtraBars.Ribbon.Internal.RepositoryItemRibbonSearchEdit
+    Friend WithEvents rpgLayouts As DevExpress.XtraBars.Ribbon.RibbonPage
+    Friend WithEvents pgrLayouts As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents btnResetLayout As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnAssignTrade As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnOpenProject As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnRefresh As DevExpress.XtraBars.BarButtonItem
+End Class

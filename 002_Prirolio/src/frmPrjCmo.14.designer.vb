@@ -1,0 +1,63 @@
+Partial Class frmPrjCmo
+    Inherits DevExpress.XtraBars.Ribbon.RibbonForm
+
+    Friend WithEvents colCmoCosAccId As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents dgvCmoResMa As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents sqlPrjCmo As DevExpress.DataAccess.Sql.SqlDataSource
+
+    Friend WithEvents colCmoResMaId As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colCmoResLiId As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colCmoCosMaId_Res As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colCmoResMaCosLib As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colPrjMaId_Res As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colCorMaId_Res As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colCmoPayId_Res As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colCmoPaySt_Res As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colCmoPayFactor As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colCmoResRate As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colCmoResManHr As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colCmoResQty As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colCmoResUm As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colCmoResQtyBilled As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colCmoResTotal As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colRfqMaId_Res As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colQteAward_Resource As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colCmoResMaCl As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colAlvariaCrBy_Res As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colAlvariaCrByDa_Res As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colAlvariaMoBy_Res As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colAlvariaMoByDa_Res As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colCmoResMaTy As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colCmoResMaNotes As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colCmoResLiEqpOwnCost As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colCmoResLiEqpFuelType As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colCmoResLiEqpFuelCons As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colCmoResLiEqpRepCost As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colCmoResLiEqpMaintCost As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colCmoResLiEqpWearCost As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colCmoCosAccId_Res As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents btnRowDelete As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents RibbonPage1 As DevExpress.XtraBars.Ribbon.RibbonPage
+    Friend WithEvents RepositoryItemMemoEdit1 As DevExpress.XtraEditors.Repository.RepositoryItemMemoEdit
+    Friend WithEvents btnRptPrintGrid As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents RibbonPageGroup2 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents RepositoryItemComboBox2 As DevExpress.XtraEditors.Repository.RepositoryItemComboBox
+    Friend WithEvents beiDevGridLayouts As DevExpress.XtraBars.BarEditItem
+    Friend WithEvents btnDevGridSaveNewLayout As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents popPayItems As DevExpress.XtraBars.PopupMenu
+    Friend WithEvents RepositoryItemLookUpEdit1 As DevExpress.XtraEditors.Repository.RepositoryItemLookUpEdit
+    Friend WithEvents popCostItems As DevExpress.XtraBars.PopupMenu
+    Friend WithEvents popResources As DevExpress.XtraBars.PopupMenu
+    Friend WithEvents BarSubItem2 As DevExpress.XtraBars.BarSubItem
+    Friend WithEvents btnRptPayItemCost As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents rpgRptProject As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents btnPayItemRenumber As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents DocumentGroup1 As DevExpress.XtraBars.Docking2010.Views.Tabbed.DocumentGroup
+    Friend WithEvents Document2 As DevExpress.XtraBars.Docking2010.Views.Tabbed.Document
+    Friend WithEvents Document3 As DevExpress.XtraBars.Docking2010.Views.Tabbed.Document
+    Friend WithEvents Document4 As DevExpress.XtraBars.Docking2010.Views.Tabbed.Document
+    Friend WithEvents Document1 As DevExpress.XtraBars.Docking2010.Views.Tabbed.Document
+    Friend WithEvents rpgCostModel As DevExpress.XtraBars.Ribbon.RibbonPage
+    Friend WithEvents colWorkHoursPerQty As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GridColumn4 As DevExpress.XtraGrid.Columns.GridColumn
+End Class

@@ -1,0 +1,50 @@
+Partial Class frmPrjCmo
+    Inherits DevExpress.XtraBars.Ribbon.RibbonForm
+
+    Friend WithEvents npgPhases As DevExpress.XtraBars.Navigation.NavigationPage
+    Friend WithEvents btnEmail As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnFolders As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnWorkOrders As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnQuoteDelete As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnLibrayPricing As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents colPrjPhId_Qte As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colCorMaId_Qte As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents btnRefreshLayoutCmo As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnAccountCodes As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents pgrProject As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents btnOpenProposals As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents colCmoResSequence As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colRfqMaCnStatus As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents btnNewResourceQuote As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnNewPayCostQuote As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnNewPayCostMatQuote As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnAddQuoteItems As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnUploadQuote As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnViewQuote As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnUpdateCostItemQty As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents colCmoResLiEqpFuelConsTotal As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents btnPayItemResHours As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents colCmoCosPriceUp As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colCmoCosPriceTot As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colCmoCosMarkUp As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colTdeId_Cos As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents btnResourceAnalysis As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents colCmoPayRentWeekQty As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colCmoPayRentWeekTotal As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colCmoPayRentMonthQty As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colCmoPayRentMonthTotal As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colQteTdeId_Res As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colQteTdeId_Pay As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents btnAssignTrades As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarDockingMenuItem1 As DevExpress.XtraBars.BarDockingMenuItem
+    Friend WithEvents BarSubItem1 As DevExpress.XtraBars.BarSubItem
+    Friend WithEvents btnGroupByPhase As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnGroupByTrade As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents dgvCostItemTakeoffItems As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents colTakItId As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colCmoCosMaId_Tak As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colTakItDesc As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colTakItQ1 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colTakItQ2 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colTakItQ3 As DevExpress.XtraGrid.Columns.GridColumn
+End Class

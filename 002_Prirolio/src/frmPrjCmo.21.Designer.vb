@@ -1,0 +1,55 @@
+Partial Class frmPrjCmo
+    Inherits DevExpress.XtraBars.Ribbon.RibbonForm
+
+    Friend WithEvents colTakItQ4 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colTakItQ5 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colTakItQ6 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colTakItTotal As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colTakItUm As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colTakItPlan As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colTakItSheet As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colTakItDetail As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colTakItNotes As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents btnSyncTakeoffQty As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnCopyFromLibrary As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnSyncPrjLibrary As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents colCmoPayFiscal As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents btnFindReplace As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents colQteItemType As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents btnRefresh As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnUnAwardQuotes As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarButtonGroup2 As DevExpress.XtraBars.BarButtonGroup
+    Friend WithEvents bgpLayoutOptions As DevExpress.XtraBars.BarButtonGroup
+    Friend WithEvents mnuLayoutOptions As DevExpress.XtraBars.BarSubItem
+    Friend WithEvents btnUploadAndAssignDoc As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnAssociatedDocuments As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents pgrDocuments As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents btnCameraImage As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents rpgDocuments As DevExpress.XtraBars.Ribbon.RibbonPage
+    Friend WithEvents btnQuotesFolder As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents bsiCostAccounts As DevExpress.XtraBars.BarSubItem
+    Friend WithEvents btnHideAssignedCostAccounts As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnMorePayItemTools As DevExpress.XtraBars.BarSubItem
+    Friend WithEvents btnCalcProjectAddCalcs As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnAssignSoftCost As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents beiCostSource As DevExpress.XtraBars.BarEditItem
+    Friend WithEvents RepositoryItemGridLookUpEdit1 As DevExpress.XtraEditors.Repository.RepositoryItemGridLookUpEdit
+    Friend WithEvents RepositoryItemTextEdit1 As DevExpress.XtraEditors.Repository.RepositoryItemTextEdit
+    Friend WithEvents btnSetPhase As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnClearPhase As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents mnuExcelImport As DevExpress.XtraBars.BarSubItem
+    Friend WithEvents bsiAssign As DevExpress.XtraBars.BarSubItem
+    Friend WithEvents rpgSoftCosts As DevExpress.XtraBars.Ribbon.RibbonPage
+    Friend WithEvents pgrSoftCosts As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents npgSoftCosts As DevExpress.XtraBars.Navigation.NavigationPage
+    Friend WithEvents btnDeleteSoftCost As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnDetailZoom As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnDetailExpand As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents bsiCostItemTools As DevExpress.XtraBars.BarSubItem
+    Friend WithEvents RepositoryItemRibbonSearchEdit1 As DevExpress.XtraBars.Ribbon.Internal.RepositoryItemRibbonSearchEdit
+    Friend WithEvents btnPayItemImportTools As DevExpress.XtraBars.BarSubItem
+    Friend WithEvents bsiPayItemPricing As DevExpress.XtraBars.BarSubItem
+    Friend WithEvents bsiResourceTools As DevExpress.XtraBars.BarSubItem
+    Friend WithEvents btnEditEquipRate As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents colSoftCosts As DevExpress.XtraGrid.Columns.GridColumn
+End Class

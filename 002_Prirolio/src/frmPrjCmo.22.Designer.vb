@@ -1,0 +1,56 @@
+Partial Class frmPrjCmo
+    Inherits DevExpress.XtraBars.Ribbon.RibbonForm
+
+    Friend WithEvents bsiSynResources As DevExpress.XtraBars.BarSubItem
+    Friend WithEvents btnSyncLabor As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnSyncOpEqp As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnSyncMiscEquip As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnSyncMaterials As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnSyncSubs As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnSyncOther As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarButtonItem5 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnImportSoftCost As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnAddPayItem As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents dgvPayItemTasks As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents colCmoCosMaId_Iss As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colCmoPayMaId_Iss As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colCmoResMaId_Iss As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colCorMaId_Iss As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colIssMaCa As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colIssMaDaCom As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colIssMaDaDue As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colIssMaDe As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colIssMaDwgId As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colIssMaId As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colIssMaImage As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colIssMaNo As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colIssMaRef As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colIssMaRes As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colIssMaStId As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colIssMaTyId As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colmtg_agenda_Id_Iss As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colmtg_ma_Id_Iss As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colPrjMaId_Iss As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colPrjPhId_Iss As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colAlvariaCrBy_Iss As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colAlvariaCrByDa_Iss As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colAlvariaMoBy_Iss As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colAlvariaMoByDa_Iss As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colTdeMaId_Iss As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colasset_ma_Id_Iss As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colIssMaPriority As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents btnPayItemTasks As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnChangeQtyRatio As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnImportCostItemsExcel As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnImportCostItemsExcelWithCost As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents menImport As DevExpress.XtraBars.BarSubItem
+    Friend WithEvents btnSyncCostItem As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnLibTakeoffImport As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnTakeoffInPs As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnChangeCostSource As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnExcelTakeoffTemplate As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents colLeadEstimator As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colCmoPayCostLab_Cost As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colCmoPayCostEqp_Cost As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colCmoPayCostMat_Cost As DevExpress.XtraGrid.Columns.GridColumn
+End Class

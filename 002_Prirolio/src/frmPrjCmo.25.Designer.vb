@@ -1,0 +1,61 @@
+Partial Class frmPrjCmo
+    Inherits DevExpress.XtraBars.Ribbon.RibbonForm
+
+    Friend WithEvents BarButtonItem7 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents colPayItemScope As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents memDropDown As DevExpress.XtraEditors.Repository.RepositoryItemMemoExEdit
+    Friend WithEvents btnEditPayItem As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnEditCostItem As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnPayItemTakeoff As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnCostItemTakeoff As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnUploadPayItemDoc As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnUploadPayItemCameraImage As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents colParentQtyRatio As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents btnPrjManagement As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnCostTypes As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents chtCostType As DevExpress.XtraCharts.ChartControl
+    Friend WithEvents BarSubItem3 As DevExpress.XtraBars.BarSubItem
+    Friend WithEvents BarSubItem4 As DevExpress.XtraBars.BarSubItem
+    Friend WithEvents colCostAccount_Cos As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colCostAccount_Res As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colCostAccount_Pay As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents BarDockControl3 As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents BarDockControl1 As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents BarDockControl2 As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents BarDockControl4 As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents btnSaveAndClose As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents RepositoryItemCalcEdit2 As DevExpress.XtraEditors.Repository.RepositoryItemCalcEdit
+    Friend WithEvents colPrjPhQtyUm As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colCostUnit As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colPriceUnit As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents btnPayItemHistory As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents colPlanswiftPath As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents TabPane1 As DevExpress.XtraBars.Navigation.TabPane
+    Friend WithEvents tabLegacyQuotes As DevExpress.XtraBars.Navigation.TabNavigationPage
+    Friend WithEvents tabQuoteRequests As DevExpress.XtraBars.Navigation.TabNavigationPage
+    Friend WithEvents grcQuoteRequests As DevExpress.XtraGrid.GridControl
+    Friend WithEvents dgvQuoteRequests As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents RepositoryItemMemoEdit2 As DevExpress.XtraEditors.Repository.RepositoryItemMemoEdit
+    Friend WithEvents btnOpenQuoteRequest As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnUpdateCostDBWorkTasks As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents RibbonPageGroup5 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents btnPrjTasks As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnSyncPlanswiftQtys As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents colWorkMinutesPerQty As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents btnCopyToExcel As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents colChildQtyRatio As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colAllocatedOhCost As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents txtCurrency As DevExpress.XtraEditors.Repository.RepositoryItemTextEdit
+    Friend WithEvents colAllocatedTotalCost As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colAllocatedUnitCost As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colMarkupUnitAmount As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colMarkupTotalAmount As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colRouteMiles As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colRouteDurationMinutes As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colExpirationDate As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents dedDateOnly As DevExpress.XtraEditors.Repository.RepositoryItemDateEdit
+    Friend WithEvents bsiResourcePricing As DevExpress.XtraBars.BarSubItem
+    Friend WithEvents colCmoPayCostLabUp As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colCmoPayCostEqpUp As DevExpress.XtraGrid.Columns.GridColumn
+
+End Class

@@ -1,0 +1,56 @@
+Partial Class frmProposals
+    Inherits DevExpress.XtraBars.Ribbon.RibbonForm
+
+    Friend WithEvents RibbonControl As DevExpress.XtraBars.Ribbon.RibbonControl
+    Friend WithEvents rpgHome As DevExpress.XtraBars.Ribbon.RibbonPage
+    Friend WithEvents pgrProposal As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents RibbonStatusBar As DevExpress.XtraBars.Ribbon.RibbonStatusBar
+    Friend WithEvents grcPrjScopes As DevExpress.XtraGrid.GridControl
+    Friend WithEvents dgvPrjScopes As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents colPrjProScopeDe As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents RepositoryItemMemoEdit3 As DevExpress.XtraEditors.Repository.RepositoryItemMemoEdit
+    Friend WithEvents colPrjProScopeId As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colAlvariaCrBy As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colAlvariaCrByDa As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colAlvariaMoBy As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colAlvariaMoByDa As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colPrjProScopeStdId As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colPrjMaId As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colPrjProScopeType As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colPrjProScopeSupplied As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents RepositoryItemCheckEdit2 As DevExpress.XtraEditors.Repository.RepositoryItemCheckEdit
+    Friend WithEvents colPrjProScopeInstalled As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colPrjProScopeExcluded As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents grcProposals As DevExpress.XtraGrid.GridControl
+    Friend WithEvents dgvProposals As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents colPrjProCnId As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colAddCoCnId As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colPrjProCnNo As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colAlvariaCrByProposal As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colAlvariaCrByDaProposal As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colAlvariaMoByProposal As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colAlvariaMoByDaProposal As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colPrjMaId1 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colprjProDe As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colprjProDa As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colprjProSubBy As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colPrjProStId As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colTotalPrice As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colPrjProRevNotes As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colPrjProUnitPrices As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents RepositoryItemCheckEdit1 As DevExpress.XtraEditors.Repository.RepositoryItemCheckEdit
+    Friend WithEvents colPrjProHideTotals As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents btnAddProposal As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents popProposals As DevExpress.XtraBars.PopupMenu
+    Friend WithEvents btnPreviewProposal As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnSendProposal As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnSendEmail As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnDeleteProposal As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnCalcProposal As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnNewCondition As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnNewExclusion As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents colPrjProCostPrices As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents btnScopeGroups As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents pgrScopes As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents colPrjProScopeNu As DevExpress.XtraGrid.Columns.GridColumn
+End Class

@@ -1,0 +1,56 @@
+Partial Class frmProposals
+    Inherits DevExpress.XtraBars.Ribbon.RibbonForm
+
+    Friend WithEvents btnImportScopes As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnProposalFolder As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents RepositoryItemRichTextEdit1 As DevExpress.XtraEditors.Repository.RepositoryItemRichTextEdit
+    Friend WithEvents popScopes As DevExpress.XtraBars.PopupMenu
+    Friend WithEvents pgrReports As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents colPrjProScopeImage As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents btnUploadScopeImage As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnDeleteScope As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnViewImage As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnPasteImage As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents colProposalExpiration As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents btnSaveAndClose As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents RibbonPageGroup1 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents XtraTabControl1 As DevExpress.XtraTab.XtraTabControl
+    Friend WithEvents tpgProposalItems As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents tpgScopes As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents grcProposalItems As DevExpress.XtraGrid.GridControl
+    Friend WithEvents dgvProposalItems As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents btnAddAllPayItems As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnSelectPayItems As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents pgrProposalItems As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents colAllPayItems As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colCmoPayNo As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colCmoPayDe As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colCmoPayQt As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colCmoPayUm As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colCmoPayUnitBal As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colCmoPayUp As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colItemPrice As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colItemTotal As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colItemMargin As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colCmoPayCostMargin As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents txeCurrency As DevExpress.XtraEditors.Repository.RepositoryItemTextEdit
+    Friend WithEvents tedCurrency As DevExpress.XtraEditors.Repository.RepositoryItemTextEdit
+    Friend WithEvents colTotalCost As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colMargin As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents tedPercentage As DevExpress.XtraEditors.Repository.RepositoryItemTextEdit
+    Friend WithEvents btnRefresh As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents colItemQty As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents txeQty As DevExpress.XtraEditors.Repository.RepositoryItemTextEdit
+    Friend WithEvents colCmoPayCostUp As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colAllocatedUnit As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colMarkupUnit As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents txePercent As DevExpress.XtraEditors.Repository.RepositoryItemTextEdit
+    Friend WithEvents btnDeleteProposalItem As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnSaveAndSubmit As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnCall As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents tpgHistory As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents btnEditProject As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents colCustomerPO As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents btnAssignCustomerPO As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnRemoveImage As DevExpress.XtraBars.BarButtonItem
+End Class

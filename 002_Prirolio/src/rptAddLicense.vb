@@ -1,0 +1,6 @@
+''' <summary>
+''' Detail labels share the header's column positions and widths, keeping columns aligned.
+''' </summary>
+Public Class rptAddLicense
+
+End Class

@@ -1,0 +1,5 @@
+''' <summary>
+''' Bands, labels and hidden rptPrj and rptStatus parameters are built in InitializeComponent.
+''' </summary>
+Public Class rptBluLog
+End Class

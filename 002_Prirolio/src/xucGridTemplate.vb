@@ -1,0 +1,6 @@
+''' <summary>
+''' Grid, query and column setup all happens in InitializeComponent.
+''' </summary>
+Public Class xucGridTemplate
+
+End Class
