@@ -6,7 +6,7 @@ Imports MySqlConnector
 Imports System.Data
 Imports System.Reflection
 
-Module modLibraries
+Public Module modLibraries
 
     Public dsLibrary As New DataSet
     Public dsPriroLioGlobal As New DataSet

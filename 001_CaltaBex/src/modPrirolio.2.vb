@@ -8,7 +8,7 @@ Imports System.Globalization
 Imports System.IO
 Imports System.Net.Http
 Imports System.Windows.Forms
-Module modPrirolio
+Public Module modPrirolio
 
 #Region "Schemas"
     Public csPrirolio As String

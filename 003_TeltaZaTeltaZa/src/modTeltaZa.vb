@@ -270,6 +270,14 @@ Public Module modTeltaZa
             ' browser rather than being run as a program file.
             Process.Start(New ProcessStartInfo(targetUri) With {.UseShellExecute = True})
             Return True
+        Catch When Environment.OSVersion.Platform = PlatformID.Unix
+            ' Mono's shell start never reaches the desktop's handler, so the URI goes to xdg-open itself.
+            Try
+                Process.Start("xdg-open", """" & targetUri & """")
+                Return True
+            Catch
+                Return False
+            End Try
         Catch
             Return False
         End Try
