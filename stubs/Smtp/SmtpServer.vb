@@ -1,19 +1,24 @@
 ' Stand-in for an SMTP mail server (the program's outgoing mail host), for runs and tests on 127.0.0.1.
-' Speaks EHLO/HELO, AUTH PLAIN and LOGIN, MAIL, RCPT, DATA, RSET, NOOP and QUIT, and stores each accepted
-' message as a .eml file in its outbox folder, preceded by X-Envelope-From/X-Envelope-To/X-Auth-User lines.
-' Usage: SmtpStandIn.exe [port] [outbox folder]
+' Speaks EHLO/HELO, STARTTLS (when given a certificate), AUTH PLAIN and LOGIN, MAIL, RCPT, DATA, RSET, NOOP and QUIT,
+' and stores each accepted message as a .eml file in its outbox folder, preceded by X-Envelope-From/X-Envelope-To,
+' X-Auth-User and X-Tls lines.
+' Usage: SmtpStandIn.exe [port] [outbox folder] [certificate .pfx with its private key]
 Imports System.IO
 Imports System.Net
+Imports System.Net.Security
 Imports System.Net.Sockets
+Imports System.Security.Cryptography.X509Certificates
 Imports System.Text
 Imports System.Threading
 
 Public Class SmtpServer
     Private ReadOnly listener As TcpListener
     Private ReadOnly outbox As String
+    Private ReadOnly certificate As X509Certificate2
     Private count As Integer
 
-    Public Sub New(port As Integer, outboxFolder As String)
+    Public Sub New(port As Integer, outboxFolder As String, Optional certificate As X509Certificate2 = Nothing)
+        Me.certificate = certificate
         outbox = outboxFolder
         Directory.CreateDirectory(outbox)
         listener = New TcpListener(IPAddress.Loopback, port)
@@ -47,13 +52,13 @@ Public Class SmtpServer
         End Try
     End Sub
 
-    Protected Overridable Sub Serve(client As TcpClient)
+    Private Sub Serve(client As TcpClient)
         Using client
             Dim stream As Stream = client.GetStream()
             Dim reader As New StreamReader(stream, New UTF8Encoding(False))
             Dim writer As New StreamWriter(stream, New UTF8Encoding(False)) With {.NewLine = vbCrLf, .AutoFlush = True}
             writer.WriteLine("220 localhost SMTP stand-in ready")
-            Dim from As String = "", authUser As String = ""
+            Dim from As String = "", authUser As String = "", tls As Boolean = False
             Dim rcpts As New List(Of String)
             Do
                 Dim line = reader.ReadLine()
@@ -62,10 +67,19 @@ Public Class SmtpServer
                 Select Case verb
                     Case "EHLO"
                         writer.WriteLine("250-localhost")
+                        If certificate IsNot Nothing AndAlso Not tls Then writer.WriteLine("250-STARTTLS")
                         writer.WriteLine("250-AUTH PLAIN LOGIN")
                         writer.WriteLine("250 8BITMIME")
                     Case "HELO", "NOOP"
                         writer.WriteLine("250 OK")
+                    Case "STARTTLS"
+                        If certificate Is Nothing OrElse tls Then writer.WriteLine("502 Command not implemented") : Continue Do
+                        writer.WriteLine("220 Ready to start TLS")
+                        Dim ssl As New SslStream(stream)
+                        ssl.AuthenticateAsServer(certificate)
+                        stream = ssl : tls = True
+                        reader = New StreamReader(stream, New UTF8Encoding(False))
+                        writer = New StreamWriter(stream, New UTF8Encoding(False)) With {.NewLine = vbCrLf, .AutoFlush = True}
                     Case "AUTH"
                         authUser = Authenticate(line, reader, writer)
                     Case "MAIL"
@@ -81,6 +95,7 @@ Public Class SmtpServer
                         sb.AppendLine("X-Envelope-From: " & from)
                         sb.AppendLine("X-Envelope-To: " & String.Join(", ", rcpts))
                         If authUser <> "" Then sb.AppendLine("X-Auth-User: " & authUser)
+                        If tls Then sb.AppendLine("X-Tls: yes")
                         Do
                             Dim l = reader.ReadLine()
                             If l Is Nothing OrElse l = "." Then Exit Do
@@ -133,7 +148,8 @@ Public Class SmtpServer
     End Function
 
     Public Shared Sub Main(args As String())
-        Dim server As New SmtpServer(If(args.Length > 0, CInt(args(0)), 2525), If(args.Length > 1, args(1), "outbox"))
+        Dim server As New SmtpServer(If(args.Length > 0, CInt(args(0)), 2525), If(args.Length > 1, args(1), "outbox"),
+                                     If(args.Length > 2, New X509Certificate2(args(2)), Nothing))
         server.Start()
         Console.WriteLine($"SMTP stand-in on 127.0.0.1:{server.Port}")
         Thread.Sleep(Timeout.Infinite)
