@@ -1,0 +1,32 @@
+-- Prirolio operations database (csPrirolioOperations): frmSubmitIssue reads issma here.
+CREATE TABLE IF NOT EXISTS `issma` (
+  `IssMaId` INT NOT NULL AUTO_INCREMENT,
+  `CmoPayMaId` INT NULL,
+  `CorMaId` INT NULL,
+  `IssMaDaDue` DATETIME NULL,
+  `IssMaDe` TEXT NULL,
+  `IssMaImage` LONGBLOB NULL,
+  `IssMaRes` INT NULL,
+  `IssMaStId` INT NULL,
+  `IssMaTyId` INT NULL,
+  `PrjMaId` INT NULL,
+  `AlvariaCrBy` INT NULL,
+  `AlvariaCrByDa` DATETIME NULL,
+  `AlvariaMoBy` INT NULL,
+  `AlvariaMoByDa` DATETIME NULL,
+  `asset_ma_id` INT NULL,
+  `CmoCosMaId` INT NULL,
+  `CmoResMaId` INT NULL,
+  `IssMaCa` VARCHAR(255) NULL,
+  `IssMaDaCom` DATETIME NULL,
+  `IssMaDwgId` INT NULL,
+  `IssMaNo` VARCHAR(100) NULL,
+  `IssMaPriority` INT NULL,
+  `IssMaRef` VARCHAR(255) NULL,
+  `mtg_agenda_Id` INT NULL,
+  `mtg_ma_Id` INT NULL,
+  `PrjPhId` INT NULL,
+  `TdeMaId` INT NULL,
+  PRIMARY KEY (`IssMaId`)
+);
+

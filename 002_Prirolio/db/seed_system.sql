@@ -1,0 +1,8 @@
+-- Seed for a run (system database): one login, one instance, the login's access to it.
+-- Login: prirolio / demo (the login form's own defaults). Passwords are compared as stored (plain text) by frmMaster.4.vb.
+-- MinimumVersion is the build's own version (1.0.0), the licence runs to 2099: both checks stay in force and pass.
+INSERT INTO `User` (UserId, UserPw, UserStatus, UserDefInstance) VALUES ('prirolio', 'demo', 100, 'prirolio_demo');
+INSERT INTO Instance (InstanceId, InstanceDesc, InstanceServer, InstancePort, InstanceDbUser, InstanceDbPw, MinimumVersion, LicenseExpiration, DatabaseLastUpdateId)
+VALUES ('prirolio_demo', 'Prirolio Demo Company', '127.0.0.1', 3306, 'prirolio', 'prirolio-db', '1.0.0', '2099-12-31', 0);
+INSERT INTO userinstance (UserId, InstanceId, CompanyId) VALUES ('prirolio', 'prirolio_demo', 1);
+INSERT INTO seiexceptionsstatus (AlvariaExceptionsStatusId, AlvariaExceptionsStatusDesc) VALUES (1, 'New'), (2, 'Reviewed'), (3, 'Closed');
