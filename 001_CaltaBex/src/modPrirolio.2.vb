@@ -397,7 +397,7 @@ Public Module modPrirolio
         Return ""
     End Function
 
-    Private Function GeocodeToLatLng(addressOrPlace As String,
+    Public Function GeocodeToLatLng(addressOrPlace As String,
                                  apiKey As String,
                                  ByRef errorMessage As String) As String
         Try
@@ -536,7 +536,7 @@ Public Module modPrirolio
 
             If String.IsNullOrWhiteSpace(query) Then Return ""
 
-            Dim parts = query.Split("&"c, StringSplitOptions.None)
+            Dim parts = query.Split({"&"c}, StringSplitOptions.None)
 
             For Each part In parts
                 Dim pair = part.Split(New Char() {"="c}, 2)

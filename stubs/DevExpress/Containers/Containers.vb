@@ -1,0 +1,340 @@
+' Stand-in for DevExpress (XtraForm, XtraUserControl, SimpleButton, LabelControl, PanelControl, GroupControl,
+' SplitContainerControl, ... and look-and-feel values): only what the project's files use.
+Imports System.ComponentModel
+Imports System.Drawing
+Imports DevExpress.Utils
+
+Namespace DevExpress.LookAndFeel
+    ' Skin choices are kept values only.
+    Public Class UserLookAndFeel
+        Public Shared ReadOnly Property [Default] As New UserLookAndFeel()
+        Public Property SkinName As String = "Basic"
+        Public Property UseDefaultLookAndFeel As Boolean = True
+        Public Property Style As Integer
+        Public Property ActiveSkinName As String = "Basic"
+        Public Property ActiveSvgPaletteName As String = ""
+        Public Sub SetSkinStyle(skinName As String, Optional paletteName As String = "")
+            ActiveSkinName = If(skinName, "") : SkinName = ActiveSkinName : ActiveSvgPaletteName = If(paletteName, "")
+        End Sub
+    End Class
+End Namespace
+
+Namespace DevExpress.Skins
+    Public Class SkinPaddingEdges
+        Public Property Left As Integer
+        Public Property Right As Integer
+        Public Property Top As Integer
+        Public Property Bottom As Integer
+    End Class
+End Namespace
+
+Namespace DevExpress.XtraEditors
+    Public Class FormIconOptions
+        Public Property Image As Image
+        Public Property Icon As Icon
+        Public Property SvgImage As Svg.SvgImage
+    End Class
+
+    Public Class XtraForm
+        Inherits Form
+        Public ReadOnly Property IconOptions As New FormIconOptions()
+        Public ReadOnly Property LookAndFeel As New LookAndFeel.UserLookAndFeel()
+        Public ReadOnly Property Appearance As New AppearanceObject()
+        Public Property AllowFormGlass As DefaultBoolean
+        Public Property FormBorderEffect As Integer
+        Public Property ShowMdiChildCaptionInParentTitle As Boolean
+        Protected Overrides Sub OnLoad(e As EventArgs)
+            If IconOptions.Icon IsNot Nothing Then
+                Icon = IconOptions.Icon
+            ElseIf TypeOf IconOptions.Image Is Bitmap Then
+                Try
+                    Icon = Icon.FromHandle(DirectCast(IconOptions.Image, Bitmap).GetHicon())
+                Catch ex As Exception
+                End Try
+            End If
+            MyBase.OnLoad(e)
+        End Sub
+    End Class
+
+    Public Class XtraUserControl
+        Inherits UserControl
+        Public ReadOnly Property LookAndFeel As New LookAndFeel.UserLookAndFeel()
+        Public ReadOnly Property Appearance As New AppearanceObject()
+    End Class
+
+    Public Class XtraScrollableControl
+        Inherits ScrollableControl
+        Public Sub New()
+            AutoScroll = True
+        End Sub
+        Public ReadOnly Property LookAndFeel As New LookAndFeel.UserLookAndFeel()
+        Public ReadOnly Property Appearance As New AppearanceObject()
+    End Class
+
+    ' Kept appearance shared by editors that name it.
+    Public Class StyleController
+        Inherits Component
+        Implements ISupportInitialize
+        Public Sub New()
+        End Sub
+        Public Sub New(container As IContainer)
+            container?.Add(Me)
+        End Sub
+        Public ReadOnly Property Appearance As New AppearanceObject()
+        Public ReadOnly Property AppearanceFocused As New AppearanceObject()
+        Public ReadOnly Property AppearanceDisabled As New AppearanceObject()
+        Public ReadOnly Property AppearanceReadOnly As New AppearanceObject()
+        Public ReadOnly Property AppearanceDropDown As New AppearanceObject()
+        Public ReadOnly Property LookAndFeel As New LookAndFeel.UserLookAndFeel()
+        Public Property BorderStyle As XtraEditors.Controls.BorderStyles
+        Public Sub BeginInit() Implements ISupportInitialize.BeginInit
+        End Sub
+        Public Sub EndInit() Implements ISupportInitialize.EndInit
+        End Sub
+    End Class
+
+    Public Class SimpleButtonImageOptions
+        Inherits ImageOptions
+    End Class
+
+    Public Class SimpleButton
+        Inherits Button
+        Public ReadOnly Property ImageOptions As New SimpleButtonImageOptions()
+        Public ReadOnly Property Appearance As New AppearanceObject()
+        Public ReadOnly Property AppearanceHovered As New AppearanceObject()
+        Public ReadOnly Property AppearancePressed As New AppearanceObject()
+        Public ReadOnly Property LookAndFeel As New LookAndFeel.UserLookAndFeel()
+        Public Property ToolTip As String = ""
+        Public Property SuperTip As SuperToolTip
+        Public Property AllowFocus As Boolean = True
+        Public Property PaintStyle As Integer
+        Public Property ButtonStyle As Integer
+        Public Property StyleController As Object
+        Public Sub New()
+            AddHandler ImageOptions.Changed, Sub(s, e) ShowImage()
+        End Sub
+        Private Sub ShowImage()
+            Image = ImageOptions.Image
+            If Image IsNot Nothing Then
+                TextImageRelation = TextImageRelation.ImageBeforeText
+                If ImageOptions.Location = ImageLocation.TopCenter Then TextImageRelation = TextImageRelation.ImageAboveText
+            End If
+        End Sub
+        Protected Overrides Sub OnCreateControl()
+            MyBase.OnCreateControl()
+            Appearance.ApplyTo(Me)
+            If Not AllowFocus Then SetStyle(ControlStyles.Selectable, False)
+        End Sub
+    End Class
+
+    Public Class LabelControl
+        Inherits Label
+        Public ReadOnly Property Appearance As New AppearanceObject()
+        Public ReadOnly Property LookAndFeel As New LookAndFeel.UserLookAndFeel()
+        Public Property AllowHtmlString As Boolean
+        Public Property LineVisible As Boolean
+        Public Property ShowLineShadow As Boolean
+        Private _mode As LabelAutoSizeMode
+        Public Sub New()
+            AutoSize = True
+        End Sub
+        Public Property AutoSizeMode As LabelAutoSizeMode
+            Get
+                Return _mode
+            End Get
+            Set(value As LabelAutoSizeMode)
+                _mode = value
+                AutoSize = value = LabelAutoSizeMode.Default OrElse value = LabelAutoSizeMode.Horizontal
+            End Set
+        End Property
+        Protected Overrides Sub OnCreateControl()
+            MyBase.OnCreateControl()
+            Appearance.ApplyTo(Me)
+            Dim h = Appearance.TextOptions.HAlignment, v = Appearance.TextOptions.VAlignment
+            Dim col = If(h = HorzAlignment.Center, 1, If(h = HorzAlignment.Far, 2, 0))
+            Dim row = If(v = VertAlignment.Center, 1, If(v = VertAlignment.Bottom, 2, 0))
+            TextAlign = {ContentAlignment.TopLeft, ContentAlignment.TopCenter, ContentAlignment.TopRight,
+                         ContentAlignment.MiddleLeft, ContentAlignment.MiddleCenter, ContentAlignment.MiddleRight,
+                         ContentAlignment.BottomLeft, ContentAlignment.BottomCenter, ContentAlignment.BottomRight}(row * 3 + col)
+        End Sub
+    End Class
+
+    Public Class PanelControl
+        Inherits Panel
+        Implements ISupportInitialize
+        Public ReadOnly Property Appearance As New AppearanceObject()
+        Public ReadOnly Property LookAndFeel As New LookAndFeel.UserLookAndFeel()
+        Private _border As XtraEditors.Controls.BorderStyles
+        Public Shadows Property BorderStyle As XtraEditors.Controls.BorderStyles
+            Get
+                Return _border
+            End Get
+            Set(value As XtraEditors.Controls.BorderStyles)
+                _border = value
+                MyBase.BorderStyle = If(value = XtraEditors.Controls.BorderStyles.NoBorder, Windows.Forms.BorderStyle.None, Windows.Forms.BorderStyle.FixedSingle)
+            End Set
+        End Property
+        Public Sub New()
+            MyBase.BorderStyle = Windows.Forms.BorderStyle.FixedSingle
+        End Sub
+        Protected Overrides Sub OnCreateControl()
+            MyBase.OnCreateControl()
+            If Not Appearance.BackColor.IsEmpty Then BackColor = Appearance.BackColor
+        End Sub
+        Public Sub BeginInit() Implements ISupportInitialize.BeginInit
+        End Sub
+        Public Sub EndInit() Implements ISupportInitialize.EndInit
+        End Sub
+    End Class
+
+    Public Class GroupControl
+        Inherits GroupBox
+        Implements ISupportInitialize
+        Public ReadOnly Property Appearance As New AppearanceObject()
+        Public ReadOnly Property AppearanceCaption As New AppearanceObject()
+        Public ReadOnly Property LookAndFeel As New LookAndFeel.UserLookAndFeel()
+        Public Property ShowCaption As Boolean = True
+        Public Property CaptionLocation As Locations
+        Public Sub BeginInit() Implements ISupportInitialize.BeginInit
+        End Sub
+        Public Sub EndInit() Implements ISupportInitialize.EndInit
+        End Sub
+    End Class
+
+    Public Class SidePanel
+        Inherits Panel
+        Public Property AllowResize As Boolean = True
+    End Class
+
+    Public Class SplitGroupPanel
+        Inherits Panel
+        Implements ISupportInitialize
+        Public Property ShowCaption As Boolean
+        Public ReadOnly Property Appearance As New AppearanceObject()
+        Public Sub BeginInit() Implements ISupportInitialize.BeginInit
+        End Sub
+        Public Sub EndInit() Implements ISupportInitialize.EndInit
+        End Sub
+    End Class
+
+    Public Enum SplitFixedPanel
+        None = 0
+        Panel1 = 1
+        Panel2 = 2
+    End Enum
+
+    ' Two panels and a movable splitter; Horizontal = side by side. SplitterPosition is the fixed panel's size.
+    Public Class SplitContainerControl
+        Inherits Panel
+        Implements ISupportInitialize
+        Public ReadOnly Property Panel1 As New SplitGroupPanel()
+        Public ReadOnly Property Panel2 As New SplitGroupPanel()
+        Private ReadOnly _splitter As New Splitter()
+        Private _horizontal As Boolean = True
+        Private _fixed As SplitFixedPanel = SplitFixedPanel.Panel1
+        Private _visibility As SplitPanelVisibility
+        Private _position As Integer = 100
+        Public Property ShowSplitGlyph As DefaultBoolean
+        Public Property IsSplitterFixed As Boolean
+        Public Event SplitterPositionChanged As EventHandler
+        Public Event SplitterMoved As EventHandler
+        Public Sub New()
+            Controls.Add(Panel1)
+            Controls.Add(_splitter)
+            Controls.Add(Panel2)
+            AddHandler _splitter.SplitterMoved, Sub(s, e)
+                                                    _position = FixedSize()
+                                                    RaiseEvent SplitterMoved(Me, EventArgs.Empty)
+                                                    RaiseEvent SplitterPositionChanged(Me, EventArgs.Empty)
+                                                End Sub
+            Arrange()
+        End Sub
+        Public Property Horizontal As Boolean
+            Get
+                Return _horizontal
+            End Get
+            Set(value As Boolean)
+                _horizontal = value : Arrange()
+            End Set
+        End Property
+        Public Property FixedPanel As SplitFixedPanel
+            Get
+                Return _fixed
+            End Get
+            Set(value As SplitFixedPanel)
+                _fixed = value : Arrange()
+            End Set
+        End Property
+        Public Property PanelVisibility As SplitPanelVisibility
+            Get
+                Return _visibility
+            End Get
+            Set(value As SplitPanelVisibility)
+                _visibility = value : Arrange()
+            End Set
+        End Property
+        Public Property Collapsed As Boolean
+            Get
+                Return _visibility <> SplitPanelVisibility.Both
+            End Get
+            Set(value As Boolean)
+                PanelVisibility = If(value, If(_fixed = SplitFixedPanel.Panel2, SplitPanelVisibility.Panel1, SplitPanelVisibility.Panel2), SplitPanelVisibility.Both)
+            End Set
+        End Property
+        Public Property SplitterPosition As Integer
+            Get
+                Return _position
+            End Get
+            Set(value As Integer)
+                _position = Math.Max(0, value) : Arrange()
+                RaiseEvent SplitterPositionChanged(Me, EventArgs.Empty)
+            End Set
+        End Property
+        Private ReadOnly Property FixedPart As SplitGroupPanel
+            Get
+                Return If(_fixed = SplitFixedPanel.Panel2, Panel2, Panel1)
+            End Get
+        End Property
+        Private Function FixedSize() As Integer
+            Return If(_horizontal, FixedPart.Width, FixedPart.Height)
+        End Function
+        Private Sub Arrange()
+            SuspendLayout()
+            Dim fixedP = FixedPart, other = If(fixedP Is Panel1, Panel2, Panel1)
+            Dim edge As DockStyle
+            If _horizontal Then
+                edge = If(fixedP Is Panel1, DockStyle.Left, DockStyle.Right)
+                fixedP.Width = _position
+            Else
+                edge = If(fixedP Is Panel1, DockStyle.Top, DockStyle.Bottom)
+                fixedP.Height = _position
+            End If
+            other.Dock = DockStyle.Fill
+            fixedP.Dock = edge
+            _splitter.Dock = edge
+            ' WinForms docks from the last child to the first: fixed panel, splitter, then the filling panel.
+            Controls.SetChildIndex(other, 0)
+            Controls.SetChildIndex(_splitter, 1)
+            Controls.SetChildIndex(fixedP, 2)
+            _splitter.Enabled = Not IsSplitterFixed
+            Panel1.Visible = _visibility <> SplitPanelVisibility.Panel2
+            Panel2.Visible = _visibility <> SplitPanelVisibility.Panel1
+            _splitter.Visible = _visibility = SplitPanelVisibility.Both
+            If Not Panel1.Visible Then Panel2.Dock = DockStyle.Fill
+            If Not Panel2.Visible Then Panel1.Dock = DockStyle.Fill
+            ResumeLayout()
+        End Sub
+        Public Sub BeginInit() Implements ISupportInitialize.BeginInit
+        End Sub
+        Public Sub EndInit() Implements ISupportInitialize.EndInit
+            Arrange()
+        End Sub
+    End Class
+End Namespace
+
+Namespace DevExpress.XtraEditors
+    Public Class ListBoxControl
+        Inherits ListBox
+        Public ReadOnly Property Appearance As New AppearanceObject()
+    End Class
+End Namespace

@@ -1,0 +1,1571 @@
+' Stand-in for DevExpress (DevExpress.XtraGrid.Views.Base: BaseView, ColumnView): only what the project's files use.
+' One data core for every grid view: the rows of the data source in view order (filtered, sorted), shown and
+' edited in a DataGridView; row handles are indexes into that order.
+Imports System.ComponentModel
+Imports System.IO
+Imports System.Text.RegularExpressions
+Imports System.Xml.Linq
+Imports DevExpress.Data
+Imports DevExpress.Utils
+Imports DevExpress.XtraEditors.Repository
+Imports DevExpress.XtraGrid.Columns
+
+Namespace DevExpress.XtraGrid.Views.Base
+    Public Enum ShowButtonModeEnum
+        [Default] = 0
+        ShowAlways = 1
+        ShowForFocusedRow = 2
+        ShowForFocusedCell = 3
+        ShowOnlyInEditor = 4
+    End Enum
+    Public Enum ShowFilterPanelMode
+        [Default] = 0
+        ShowAlways = 1
+        Never = 2
+    End Enum
+
+    Public MustInherit Class BaseView
+        Inherits Component
+        Implements ISupportInitialize
+        Friend _grid As GridControl
+        Friend InitCount As Integer
+        Friend UpdateCount As Integer
+        Public Property Name As String = ""
+        Public Property Tag As Object
+        Public Property ViewCaption As String = ""
+        Public Property ViewCaptionHeight As Integer = -1
+        Public Property ParentView As BaseView
+        Public Property SourceRowHandle As Integer = GridControl.InvalidRowHandle
+        Public Event KeyDown As KeyEventHandler
+        Public Event KeyUp As KeyEventHandler
+        Public Event KeyPress As KeyPressEventHandler
+        Public Event GotFocus As EventHandler
+        Public Event LostFocus As EventHandler
+        Public Event MouseEnter As EventHandler
+        Public Event MouseLeave As EventHandler
+        Public Event Click As EventHandler
+        Public Event DoubleClick As EventHandler
+        Public Event MouseDown As MouseEventHandler
+        Public Event MouseUp As MouseEventHandler
+        Public Event Layout As EventHandler
+        Public Event LayoutUpgrade(sender As Object, e As DevExpress.Utils.LayoutUpgradeEventArgs)
+        Public Event PrintInitialize(sender As Object, e As PrintInitializeEventArgs)
+
+        Public Property GridControl As GridControl
+            Get
+                Return _grid
+            End Get
+            Set(value As GridControl)
+                _grid = value
+            End Set
+        End Property
+        Public ReadOnly Property IsDetailView As Boolean
+            Get
+                Return ParentView IsNot Nothing
+            End Get
+        End Property
+        Public ReadOnly Property IsFocusedView As Boolean
+            Get
+                Return _grid IsNot Nothing AndAlso _grid.FocusedView Is Me
+            End Get
+        End Property
+        Public Overridable Sub BeginUpdate()
+            UpdateCount += 1
+        End Sub
+        Public Overridable Sub EndUpdate()
+            UpdateCount = Math.Max(0, UpdateCount - 1)
+            If UpdateCount = 0 Then LayoutChanged()
+        End Sub
+        Public Sub BeginDataUpdate()
+            BeginUpdate()
+        End Sub
+        Public Sub EndDataUpdate()
+            EndUpdate()
+            RefreshData()
+        End Sub
+        Public Overridable Sub LayoutChanged()
+        End Sub
+        Public Overridable Function CloseEditor() As Boolean
+            Return True
+        End Function
+        Public Overridable Function UpdateCurrentRow() As Boolean
+            Return True
+        End Function
+        ' The relation name of the level this view shows (detail views).
+        Public ReadOnly Property LevelName As String
+            Get
+                If _grid Is Nothing Then Return ""
+                Dim n = _grid.LevelTree.Nodes.FirstOrDefault(Function(x) x.LevelTemplate Is Me)
+                Return If(n Is Nothing, "", n.RelationName)
+            End Get
+        End Property
+        Public Property PaintStyleName As String = ""
+        Public Overridable Sub RefreshData()
+        End Sub
+        Public Sub Invalidate()
+            LayoutChanged()
+        End Sub
+        Public Sub BeginInit() Implements ISupportInitialize.BeginInit
+            InitCount += 1
+        End Sub
+        Public Sub EndInit() Implements ISupportInitialize.EndInit
+            InitCount = Math.Max(0, InitCount - 1)
+            If InitCount = 0 Then OnEndInit()
+        End Sub
+        Protected Overridable Sub OnEndInit()
+        End Sub
+
+        ' Layouts: the columns (visible, order, width, caption, sort, group, filter) and the view filter as XML.
+        Friend MustOverride Function SaveLayout() As XElement
+        Friend MustOverride Sub RestoreLayout(layout As XElement)
+        Public Sub SaveLayoutToXml(xmlFile As String)
+            SaveLayout().Save(xmlFile)
+        End Sub
+        Public Sub SaveLayoutToXml(xmlFile As String, options As Object)
+            SaveLayoutToXml(xmlFile)
+        End Sub
+        Public Sub RestoreLayoutFromXml(xmlFile As String)
+            If File.Exists(xmlFile) Then RestoreLayout(XElement.Load(xmlFile))
+        End Sub
+        Public Sub RestoreLayoutFromXml(xmlFile As String, options As Object)
+            RestoreLayoutFromXml(xmlFile)
+        End Sub
+        Public Sub SaveLayoutToStream(stream As Stream)
+            SaveLayout().Save(stream)
+        End Sub
+        Public Sub SaveLayoutToStream(stream As Stream, options As Object)
+            SaveLayoutToStream(stream)
+        End Sub
+        Public Sub RestoreLayoutFromStream(stream As Stream)
+            If stream Is Nothing OrElse (stream.CanSeek AndAlso stream.Position >= stream.Length) Then Return
+            RestoreLayout(XElement.Load(stream))
+        End Sub
+        Public Sub RestoreLayoutFromStream(stream As Stream, options As Object)
+            RestoreLayoutFromStream(stream)
+        End Sub
+        Public Sub SaveLayoutToRegistry(path As String)
+            Using key = Microsoft.Win32.Registry.CurrentUser.CreateSubKey(RegistryPath(path))
+                key.SetValue("Layout", SaveLayout().ToString())
+            End Using
+        End Sub
+        Public Sub RestoreLayoutFromRegistry(path As String)
+            Using key = Microsoft.Win32.Registry.CurrentUser.OpenSubKey(RegistryPath(path))
+                Dim s = TryCast(key?.GetValue("Layout"), String)
+                If Not String.IsNullOrEmpty(s) Then RestoreLayout(XElement.Parse(s))
+            End Using
+        End Sub
+        Private Shared Function RegistryPath(path As String) As String
+            Return Regex.Replace(path, "^(HKEY_CURRENT_USER|HKCU)\\", "", RegexOptions.IgnoreCase)
+        End Function
+
+        ' Exports and printing: the view's visible rows and columns.
+        Public MustOverride Sub ExportToXlsx(filePath As String)
+        Public Sub ExportToXlsx(filePath As String, options As Object)
+            ExportToXlsx(filePath)
+        End Sub
+        Public MustOverride Sub ExportToCsv(filePath As String)
+        Public MustOverride Sub ShowPrintPreview()
+        Public Sub ShowRibbonPrintPreview()
+            ShowPrintPreview()
+        End Sub
+        Public MustOverride Sub Print()
+
+        Protected Sub RaiseKeyDown(e As KeyEventArgs)
+            RaiseEvent KeyDown(Me, e)
+        End Sub
+        Protected Sub RaiseKeyUp(e As KeyEventArgs)
+            RaiseEvent KeyUp(Me, e)
+        End Sub
+        Protected Sub RaiseKeyPress(e As KeyPressEventArgs)
+            RaiseEvent KeyPress(Me, e)
+        End Sub
+        Protected Sub RaiseGotFocus()
+            RaiseEvent GotFocus(Me, EventArgs.Empty)
+        End Sub
+        Protected Sub RaiseLostFocus()
+            RaiseEvent LostFocus(Me, EventArgs.Empty)
+        End Sub
+        Protected Sub RaiseMouseEnter()
+            RaiseEvent MouseEnter(Me, EventArgs.Empty)
+        End Sub
+        Protected Sub RaiseMouseLeave()
+            RaiseEvent MouseLeave(Me, EventArgs.Empty)
+        End Sub
+        Protected Sub RaiseClick(e As EventArgs)
+            RaiseEvent Click(Me, e)
+        End Sub
+        Protected Sub RaiseDoubleClick(e As EventArgs)
+            RaiseEvent DoubleClick(Me, e)
+        End Sub
+        Protected Sub RaiseMouseDown(e As MouseEventArgs)
+            RaiseEvent MouseDown(Me, e)
+        End Sub
+        Protected Sub RaiseMouseUp(e As MouseEventArgs)
+            RaiseEvent MouseUp(Me, e)
+        End Sub
+        Protected Sub RaisePrintInitialize()
+            RaiseEvent PrintInitialize(Me, New PrintInitializeEventArgs())
+        End Sub
+        Protected Sub RaiseLayoutUpgrade(previousVersion As String)
+            RaiseEvent LayoutUpgrade(Me, New DevExpress.Utils.LayoutUpgradeEventArgs(previousVersion))
+        End Sub
+        Protected Sub RaiseLayout()
+            RaiseEvent Layout(Me, EventArgs.Empty)
+        End Sub
+    End Class
+
+    Public Class ColumnView
+        Inherits BaseView
+        Private _list As IList = New ArrayList()
+        Private _srcList As IList
+        Private _ownsList As Boolean, _childSource As Boolean
+        Private _source As Object, _hasOwnSource As Boolean
+        Private _baseFilter As String = ""
+        Private _filter As String = ""
+        Private _findText As String = ""
+        Private _focused As Integer = GridControl.InvalidRowHandle
+        Private _focusedColumn As GridColumn
+        Private _dirty As Boolean
+        Private _sortLock As Integer
+        Private _editOldValue As Object
+        Private ReadOnly _unbound As New Dictionary(Of Object, Dictionary(Of String, Object))
+        Friend _dgv As DataGridView
+        Private _host As Panel, _footer As Label, _find As TextBox, _sync As Boolean
+        Public ReadOnly Property Columns As GridColumnCollection
+        Public ReadOnly Property SortInfo As GridColumnSortInfoCollection
+        Public ReadOnly Property GroupSummary As GridGroupSummaryItemCollection
+        Public ReadOnly Property FormatRules As New GridFormatRuleCollection()
+        Public ReadOnly Property ActiveFilter As ViewFilter
+        Public ReadOnly Property Appearance As New ViewAppearances()
+        Public ReadOnly Property AppearancePrint As New ViewAppearances()
+        Public ReadOnly Property OptionsBehavior As New ViewOptionsBehavior()
+        Public ReadOnly Property OptionsView As New ViewOptionsView()
+        Public ReadOnly Property OptionsSelection As New ViewOptionsSelection()
+        Public ReadOnly Property OptionsCustomization As New ViewOptionsCustomization()
+        Public ReadOnly Property OptionsFilter As New ViewOptionsFilter()
+        Public ReadOnly Property OptionsFind As New ViewOptionsFind()
+        Public ReadOnly Property OptionsLayout As New ViewOptionsLayout()
+        Public ReadOnly Property OptionsMenu As New ViewOptionsMenu()
+        Public ReadOnly Property OptionsDetail As New ViewOptionsDetail()
+        Public ReadOnly Property OptionsEditForm As New ViewOptionsEditForm()
+        Public ReadOnly Property OptionsNavigation As New ViewOptionsNavigation()
+        Public ReadOnly Property OptionsClipboard As New ViewOptionsClipboard()
+        Public ReadOnly Property OptionsPrint As New ViewOptionsPrint()
+        Public ReadOnly Property OptionsImageLoad As New ViewOptionsView()
+        Public Property FilterPanelText As String = ""
+
+        Public Event FocusedRowChanged(sender As Object, e As FocusedRowChangedEventArgs)
+        Public Event FocusedColumnChanged(sender As Object, e As FocusedColumnChangedEventArgs)
+        Public Event CellValueChanged(sender As Object, e As CellValueChangedEventArgs)
+        Public Event CellValueChanging(sender As Object, e As CellValueChangedEventArgs)
+        Public Event InitNewRow(sender As Object, e As DevExpress.XtraGrid.Views.Grid.InitNewRowEventArgs)
+        Public Event ValidateRow(sender As Object, e As ValidateRowEventArgs)
+        Public Event InvalidRowException(sender As Object, e As InvalidRowExceptionEventArgs)
+        Public Event BeforeLeaveRow(sender As Object, e As RowAllowEventArgs)
+        Public Event RowUpdated(sender As Object, e As RowObjectEventArgs)
+        Public Event RowDeleting(sender As Object, e As RowDeletingEventArgs)
+        Public Event RowDeleted(sender As Object, e As RowDeletedEventArgs)
+        Public Event SelectionChanged(sender As Object, e As SelectionChangedEventArgs)
+        Public Event ShowingEditor(sender As Object, e As CancelEventArgs)
+        Public Event ShownEditor As EventHandler
+        Public Event HiddenEditor As EventHandler
+        Public Event ValidatingEditor(sender As Object, e As DevExpress.XtraEditors.Controls.BaseContainerValidateEditorEventArgs)
+        Public Event InvalidValueException(sender As Object, e As DevExpress.XtraEditors.Controls.InvalidValueExceptionEventArgs)
+        Public Event CustomUnboundColumnData(sender As Object, e As CustomColumnDataEventArgs)
+        Public Event CustomColumnDisplayText(sender As Object, e As CustomColumnDisplayTextEventArgs)
+        Public Event CustomRowFilter(sender As Object, e As RowFilterEventArgs)
+        Public Event ColumnFilterChanged As EventHandler
+        Public Event EndSorting As EventHandler
+        Public Event DataSourceChanged As EventHandler
+        Public Event CustomSummaryCalculate(sender As Object, e As CustomSummaryEventArgs)
+        Public Event CustomColumnSort(sender As Object, e As CustomColumnSortEventArgs)
+        Public Event CustomDrawCell(sender As Object, e As RowCellCustomDrawEventArgs)
+
+        Public Sub New()
+            Columns = New GridColumnCollection(Me)
+            SortInfo = New GridColumnSortInfoCollection(Me)
+            GroupSummary = New GridGroupSummaryItemCollection(Me)
+            ActiveFilter = New ViewFilter(Me)
+        End Sub
+
+        ' ---- data ----
+        Public Property DataSource As Object
+            Get
+                If _hasOwnSource Then Return _source
+                If _grid IsNot Nothing AndAlso _grid.MainView Is Me Then Return _grid.DataSource
+                Return _source
+            End Get
+            Set(value As Object)
+                _source = value : _hasOwnSource = True : _childSource = False : RefreshAll()
+            End Set
+        End Property
+        Friend Sub SetDetailSource(child As DataView, parent As BaseView, parentHandle As Integer)
+            _source = child : _hasOwnSource = True : _childSource = True
+            ParentView = parent : SourceRowHandle = parentHandle
+            RefreshAll()
+        End Sub
+        Private ReadOnly Property Initializing As Boolean
+            Get
+                Return InitCount > 0 OrElse (_grid IsNot Nothing AndAlso _grid.Initializing)
+            End Get
+        End Property
+        Protected Overrides Sub OnEndInit()
+            RefreshAll()
+        End Sub
+
+        ' Takes the data source anew: the list in view order, the columns (made when none exist), the grid.
+        Friend Sub RefreshAll()
+            If Initializing Then Return
+            Dim keep = GetRow(_focused)
+            Dim src As Object = Nothing, member As String = ""
+            If _hasOwnSource Then
+                src = _source
+            ElseIf _grid IsNot Nothing AndAlso _grid.MainView Is Me Then
+                src = _grid.DataSource : member = _grid.DataMember
+            End If
+            Dim lst As IList = Nothing
+            If src IsNot Nothing Then
+                Try
+                    lst = TryCast(ListBindingHelper.GetList(src, member), IList)
+                Catch ex As ArgumentException
+                End Try
+            End If
+            If TypeOf _list Is IBindingList Then RemoveHandler DirectCast(_list, IBindingList).ListChanged, AddressOf OnListChanged
+            _srcList = lst
+            _baseFilter = ""
+            _ownsList = False
+            If TypeOf lst Is DataView AndAlso Not _childSource Then
+                Dim sv = DirectCast(lst, DataView)
+                _baseFilter = sv.RowFilter
+                _list = New DataView(sv.Table) : _ownsList = True
+            ElseIf lst IsNot Nothing Then
+                _list = lst : _ownsList = TypeOf lst Is DataView
+            Else
+                _list = New ArrayList()
+            End If
+            If TypeOf _list Is IBindingList Then AddHandler DirectCast(_list, IBindingList).ListChanged, AddressOf OnListChanged
+            If Columns.Count = 0 AndAlso lst IsNot Nothing Then PopulateColumns()
+            ApplyFilterAndSort()
+            SyncGrid()
+            Dim h = If(keep Is Nothing, -1, IndexOfItem(keep))
+            If h < 0 Then h = If(_focused >= 0 AndAlso _focused < RowCount, _focused, 0)
+            MoveFocus(If(RowCount = 0, GridControl.InvalidRowHandle, h), True, False)
+            RaiseEvent DataSourceChanged(Me, EventArgs.Empty)
+        End Sub
+        Private Sub OnListChanged(sender As Object, e As ListChangedEventArgs)
+            If e.ListChangedType = ListChangedType.PropertyDescriptorAdded OrElse e.ListChangedType = ListChangedType.PropertyDescriptorDeleted Then
+                If _dgv IsNot Nothing Then SyncColumns()
+            End If
+            If _focused <> GridControl.InvalidRowHandle AndAlso _focused >= _list.Count Then MoveFocus(If(_list.Count = 0, GridControl.InvalidRowHandle, _list.Count - 1), True, False)
+            If _focused = GridControl.InvalidRowHandle AndAlso _list.Count > 0 Then MoveFocus(0, True, False)
+            UpdateFooter()
+        End Sub
+        Public Sub PopulateColumns()
+            BeginUpdate()
+            Columns.Clear()
+            Dim i = 0
+            For Each pd As PropertyDescriptor In ListBindingHelper.GetListItemProperties(_list)
+                If GetType(IList).IsAssignableFrom(pd.PropertyType) Then Continue For
+                Dim c As New GridColumn() With {.FieldName = pd.Name, .Name = "col" & pd.Name}
+                Columns.Add(c)
+                c.VisibleIndex = i : i += 1
+            Next
+            UpdateCount -= 1
+        End Sub
+        Public Overrides Sub RefreshData()
+            If UpdateCount > 0 Then Return
+            ApplyFilterAndSort()
+            _dgv?.Refresh()
+            UpdateFooter()
+        End Sub
+        Public Sub RefreshRow(rowHandle As Integer)
+            If _dgv IsNot Nothing AndAlso rowHandle >= 0 AndAlso rowHandle < _dgv.RowCount Then _dgv.InvalidateRow(rowHandle)
+        End Sub
+        Public Sub BeginSort()
+            _sortLock += 1
+        End Sub
+        Public Sub EndSort()
+            _sortLock = Math.Max(0, _sortLock - 1)
+            If _sortLock = 0 Then OnColumnChanged(True) : RaiseEvent EndSorting(Me, EventArgs.Empty)
+        End Sub
+        Public Overrides Sub LayoutChanged()
+            If Initializing OrElse UpdateCount > 0 Then Return
+            ApplyFilterAndSort()
+            SyncGrid()
+        End Sub
+        Friend Sub OnColumnChanged(dataRelated As Boolean)
+            If Initializing OrElse UpdateCount > 0 OrElse _sortLock > 0 Then Return
+            If dataRelated Then ApplyFilterAndSort()
+            If _dgv IsNot Nothing Then SyncColumns()
+        End Sub
+
+        ' The view's own DataView gets the filters (data source's, view's, columns', find panel's) and the sort.
+        Private Sub ApplyFilterAndSort()
+            Dim dv = TryCast(_list, DataView)
+            If dv Is Nothing OrElse Not _ownsList Then Return
+            Dim keep = GetRow(_focused)
+            Dim parts As New List(Of String)
+            If Not String.IsNullOrEmpty(_baseFilter) AndAlso Not _childSource Then parts.Add(_baseFilter)
+            If _filter <> "" AndAlso ActiveFilter.Enabled Then parts.Add(CriteriaToRowFilter(_filter))
+            For Each c In Columns
+                If c.FilterInfo.FilterString <> "" Then parts.Add(CriteriaToRowFilter(c.FilterInfo.FilterString))
+            Next
+            If _findText <> "" Then
+                Dim t = _findText.Replace("'", "''").Replace("[", "").Replace("]", "").Replace("*", "").Replace("%", "")
+                Dim ors = Columns.Where(Function(c) c.Visible AndAlso dv.Table.Columns.Contains(c.FieldName)).Select(Function(c) "CONVERT([" & c.FieldName & "], 'System.String') LIKE '%" & t & "%'").ToList()
+                If ors.Count > 0 Then parts.Add(String.Join(" OR ", ors))
+            End If
+            Dim f = String.Join(" AND ", parts.Select(Function(p) "(" & p & ")"))
+            Try
+                If dv.RowFilter <> f Then dv.RowFilter = f
+            Catch ex As Exception When TypeOf ex Is EvaluateException OrElse TypeOf ex Is SyntaxErrorException
+                dv.RowFilter = If(_childSource, "", _baseFilter)
+            End Try
+            Dim s = SortString(dv.Table)
+            If dv.Sort <> s Then dv.Sort = s
+            Dim h = If(keep Is Nothing, -1, IndexOfItem(keep))
+            If h >= 0 AndAlso h <> _focused Then MoveFocus(h, True, False)
+            UpdateFooter()
+        End Sub
+        Private Function SortString(table As DataTable) As String
+            Dim bound = Columns.Where(Function(c) table.Columns.Contains(c.FieldName)).ToList()
+            Dim keys = bound.Where(Function(c) c.GroupIndex >= 0).OrderBy(Function(c) c.GroupIndex).
+                Concat(bound.Where(Function(c) c.GroupIndex < 0 AndAlso c.SortOrder <> ColumnSortOrder.None).OrderBy(Function(c) c.SortIndex))
+            Return String.Join(", ", keys.Select(Function(c) "[" & c.FieldName & "]" & If(c.SortOrder = ColumnSortOrder.Descending, " DESC", " ASC")))
+        End Function
+        ' Criteria text (DevExpress filter syntax) to DataView row filter syntax, for the forms the project writes.
+        Friend Shared Function CriteriaToRowFilter(criteria As String) As String
+            Dim s = criteria
+            s = Regex.Replace(s, "Contains\(\s*(\[[^\]]+\])\s*,\s*'((?:[^']|'')*)'\s*\)", "$1 LIKE '%$2%'", RegexOptions.IgnoreCase)
+            s = Regex.Replace(s, "StartsWith\(\s*(\[[^\]]+\])\s*,\s*'((?:[^']|'')*)'\s*\)", "$1 LIKE '$2%'", RegexOptions.IgnoreCase)
+            s = Regex.Replace(s, "EndsWith\(\s*(\[[^\]]+\])\s*,\s*'((?:[^']|'')*)'\s*\)", "$1 LIKE '%$2'", RegexOptions.IgnoreCase)
+            s = Regex.Replace(s, "IsNullOrEmpty\(\s*(\[[^\]]+\])\s*\)", "($1 IS NULL OR CONVERT($1, 'System.String') = '')", RegexOptions.IgnoreCase)
+            s = Regex.Replace(s, "IsNull\(\s*(\[[^\]]+\])\s*\)", "$1 IS NULL", RegexOptions.IgnoreCase)
+            s = Regex.Replace(s, "(\[[^\]]+\])\s+Between\s*\(\s*([^,]+),\s*([^)]+)\)", "($1 >= $2 AND $1 <= $3)", RegexOptions.IgnoreCase)
+            s = Regex.Replace(s, "#(\d{4}-\d{2}-\d{2})[^#]*#", "#$1#")
+            s = s.Replace("==", "=")
+            Return s
+        End Function
+
+        Public Property ActiveFilterString As String
+            Get
+                Return _filter
+            End Get
+            Set(value As String)
+                _filter = If(value, "")
+                ApplyFilterAndSort()
+                RaiseEvent ColumnFilterChanged(Me, EventArgs.Empty)
+            End Set
+        End Property
+        Public ReadOnly Property ActiveFilterEnabled As Boolean
+            Get
+                Return ActiveFilter.Enabled
+            End Get
+        End Property
+        Public Sub ClearColumnsFilter()
+            BeginUpdate()
+            For Each c In Columns
+                c.FilterInfo = Nothing
+            Next
+            _filter = ""
+            UpdateCount -= 1
+            ApplyFilterAndSort()
+        End Sub
+        Public Sub ApplyFindFilter(text As String)
+            _findText = If(text, "")
+            If _find IsNot Nothing AndAlso _find.Text <> _findText Then _find.Text = _findText
+            ApplyFilterAndSort()
+        End Sub
+        Public Sub ClearFindFilter()
+            ApplyFindFilter("")
+        End Sub
+        Public Sub ShowFindPanel()
+            OptionsFind.AlwaysVisible = True
+            If _find IsNot Nothing Then _find.Visible = True : _find.Focus()
+        End Sub
+        Public Sub HideFindPanel()
+            OptionsFind.AlwaysVisible = False
+            ClearFindFilter()
+            If _find IsNot Nothing Then _find.Visible = False
+        End Sub
+        Public ReadOnly Property FindFilterText As String
+            Get
+                Return _findText
+            End Get
+        End Property
+        Public Sub ClearSorting()
+            SortInfo.Clear()
+        End Sub
+        Public Sub ClearGrouping()
+            BeginSort()
+            For Each c In Columns
+                c.GroupIndex = -1
+            Next
+            EndSort()
+        End Sub
+
+        ' ---- rows ----
+        Private Function PendingNewIndex() As Integer
+            If _list.Count > 0 Then
+                Dim drv = TryCast(_list(_list.Count - 1), DataRowView)
+                If drv IsNot Nothing AndAlso drv.IsNew Then Return _list.Count - 1
+            End If
+            Return -1
+        End Function
+        Public ReadOnly Property RowCount As Integer
+            Get
+                Return If(PendingNewIndex() >= 0, _list.Count - 1, _list.Count)
+            End Get
+        End Property
+        Public ReadOnly Property DataRowCount As Integer
+            Get
+                Return RowCount
+            End Get
+        End Property
+        Public Function GetRow(rowHandle As Integer) As Object
+            If rowHandle >= 0 AndAlso rowHandle < _list.Count Then Return _list(rowHandle)
+            If rowHandle = GridControl.NewItemRowHandle Then
+                Dim i = PendingNewIndex()
+                If i >= 0 Then Return _list(i)
+            End If
+            Return Nothing
+        End Function
+        Public Function GetDataRow(rowHandle As Integer) As DataRow
+            Dim r = GetRow(rowHandle)
+            If TypeOf r Is DataRowView Then Return DirectCast(r, DataRowView).Row
+            Return TryCast(r, DataRow)
+        End Function
+        Public Function GetFocusedRow() As Object
+            Return GetRow(_focused)
+        End Function
+        Public Function GetFocusedDataRow() As DataRow
+            Return GetDataRow(_focused)
+        End Function
+        Private Function IndexOfItem(item As Object) As Integer
+            Dim row = If(TypeOf item Is DataRowView, DirectCast(item, DataRowView).Row, Nothing)
+            For i = 0 To _list.Count - 1
+                Dim o = _list(i)
+                If o Is item OrElse (row IsNot Nothing AndAlso TypeOf o Is DataRowView AndAlso DirectCast(o, DataRowView).Row Is row) Then Return i
+            Next
+            Return -1
+        End Function
+        Public Function GetRowHandle(dataSourceIndex As Integer) As Integer
+            If _srcList Is Nothing OrElse dataSourceIndex < 0 OrElse dataSourceIndex >= _srcList.Count Then Return GridControl.InvalidRowHandle
+            Dim h = IndexOfItem(_srcList(dataSourceIndex))
+            Return If(h < 0, GridControl.InvalidRowHandle, h)
+        End Function
+        Public Function GetDataSourceRowIndex(rowHandle As Integer) As Integer
+            Dim item = GetRow(rowHandle)
+            If item Is Nothing OrElse _srcList Is Nothing Then Return -1
+            If _srcList Is _list Then Return rowHandle
+            Dim row = If(TypeOf item Is DataRowView, DirectCast(item, DataRowView).Row, Nothing)
+            For i = 0 To _srcList.Count - 1
+                Dim o = _srcList(i)
+                If o Is item OrElse (row IsNot Nothing AndAlso TypeOf o Is DataRowView AndAlso DirectCast(o, DataRowView).Row Is row) Then Return i
+            Next
+            Return -1
+        End Function
+        Public Function GetVisibleRowHandle(rowVisibleIndex As Integer) As Integer
+            Return If(rowVisibleIndex >= 0 AndAlso rowVisibleIndex < RowCount, rowVisibleIndex, GridControl.InvalidRowHandle)
+        End Function
+        Public Function GetVisibleIndex(rowHandle As Integer) As Integer
+            Return If(IsValidRowHandle(rowHandle), rowHandle, -1)
+        End Function
+        Public Function IsValidRowHandle(rowHandle As Integer) As Boolean
+            Return GetRow(rowHandle) IsNot Nothing
+        End Function
+        Public Function IsDataRow(rowHandle As Integer) As Boolean
+            Return rowHandle >= 0 AndAlso rowHandle < RowCount
+        End Function
+        Public Function IsNewItemRow(rowHandle As Integer) As Boolean
+            If rowHandle = GridControl.NewItemRowHandle Then Return True
+            Return rowHandle >= 0 AndAlso rowHandle = PendingNewIndex()
+        End Function
+        Public ReadOnly Property IsLastVisibleRow As Boolean
+            Get
+                Return _focused >= 0 AndAlso _focused = RowCount - 1
+            End Get
+        End Property
+        Public Function IsFirstRow(rowHandle As Integer) As Boolean
+            Return rowHandle = 0
+        End Function
+        Public Function IsFilterRow(rowHandle As Integer) As Boolean
+            Return rowHandle = GridControl.AutoFilterRowHandle
+        End Function
+
+        Friend Function FieldType(fieldName As String) As Type
+            Dim pd = ListBindingHelper.GetListItemProperties(_list).Find(If(fieldName, ""), True)
+            Return pd?.PropertyType
+        End Function
+        Friend Function IsHostAt(screenPoint As Point) As Boolean
+            Return _host IsNot Nothing AndAlso _host.Visible AndAlso _host.RectangleToScreen(_host.ClientRectangle).Contains(screenPoint)
+        End Function
+        ' Detail rows of a master row (the data controller's GetDetailList).
+        Public ReadOnly Property DataController As DevExpress.Data.DataController
+            Get
+                Return New ViewDataController(Me)
+            End Get
+        End Property
+        Private Class ViewDataController
+            Inherits DevExpress.Data.DataController
+            Private ReadOnly _view As ColumnView
+            Public Sub New(view As ColumnView)
+                _view = view
+            End Sub
+            Public Overrides Function GetDetailList(controllerRow As Integer, relationIndex As Integer) As IList
+                Dim drv = TryCast(_view.GetRow(controllerRow), DataRowView)
+                If drv Is Nothing OrElse relationIndex < 0 OrElse relationIndex >= drv.Row.Table.ChildRelations.Count Then Return Nothing
+                Return drv.CreateChildView(drv.Row.Table.ChildRelations(relationIndex))
+            End Function
+        End Class
+
+        ' ---- values ----
+        Friend Function ValueOf(item As Object, fieldName As String) As Object
+            If item Is Nothing OrElse String.IsNullOrEmpty(fieldName) Then Return Nothing
+            Dim drv = TryCast(item, DataRowView)
+            If drv IsNot Nothing Then
+                If drv.Row.Table.Columns.Contains(fieldName) Then
+                    If drv.Row.RowState = DataRowState.Deleted Then Return drv.Row(fieldName, DataRowVersion.Original)
+                    Return drv(fieldName)
+                End If
+            ElseIf TypeOf item Is DataRow Then
+                If DirectCast(item, DataRow).Table.Columns.Contains(fieldName) Then Return DirectCast(item, DataRow)(fieldName)
+            Else
+                Dim pd = TypeDescriptor.GetProperties(item).Find(fieldName, True)
+                If pd IsNot Nothing Then Return pd.GetValue(item)
+            End If
+            Return UnboundValue(item, fieldName)
+        End Function
+        Private Function UnboundKey(item As Object) As Object
+            Return If(TypeOf item Is DataRowView, DirectCast(item, DataRowView).Row, item)
+        End Function
+        Private Function UnboundValue(item As Object, fieldName As String) As Object
+            Dim d As Dictionary(Of String, Object) = Nothing, v As Object = Nothing
+            If _unbound.TryGetValue(UnboundKey(item), d) Then d.TryGetValue(fieldName, v)
+            Dim col = Columns.ColumnByFieldName(fieldName)
+            If col IsNot Nothing Then
+                Dim e As New CustomColumnDataEventArgs(col, IndexOfItem(item), item, v, True)
+                RaiseEvent CustomUnboundColumnData(Me, e)
+                v = e.Value
+            End If
+            Return v
+        End Function
+        Friend Sub StoreValue(item As Object, fieldName As String, value As Object)
+            If item Is Nothing OrElse String.IsNullOrEmpty(fieldName) Then Return
+            Dim drv = TryCast(item, DataRowView)
+            Dim row = If(drv IsNot Nothing, drv.Row, TryCast(item, DataRow))
+            If row IsNot Nothing AndAlso row.Table.Columns.Contains(fieldName) Then
+                Dim dc = row.Table.Columns(fieldName)
+                Dim v = value
+                If v Is Nothing OrElse (TypeOf v Is String AndAlso CStr(v) = "" AndAlso dc.DataType IsNot GetType(String)) Then
+                    v = DBNull.Value
+                ElseIf Not TypeOf v Is DBNull AndAlso Not dc.DataType.IsInstanceOfType(v) Then
+                    v = Convert.ChangeType(v, dc.DataType, Globalization.CultureInfo.CurrentCulture)
+                End If
+                If drv IsNot Nothing Then
+                    Dim editing = drv.IsEdit OrElse drv.IsNew
+                    drv(fieldName) = v
+                    If Not editing Then drv.EndEdit()
+                Else
+                    row(fieldName) = v
+                End If
+                Return
+            End If
+            Dim pd = If(row Is Nothing, TypeDescriptor.GetProperties(item).Find(fieldName, True), Nothing)
+            If pd IsNot Nothing AndAlso Not pd.IsReadOnly Then
+                pd.SetValue(item, value)
+                Return
+            End If
+            Dim d As Dictionary(Of String, Object) = Nothing
+            If Not _unbound.TryGetValue(UnboundKey(item), d) Then d = New Dictionary(Of String, Object) : _unbound(UnboundKey(item)) = d
+            d(fieldName) = value
+            Dim col = Columns.ColumnByFieldName(fieldName)
+            If col IsNot Nothing Then RaiseEvent CustomUnboundColumnData(Me, New CustomColumnDataEventArgs(col, IndexOfItem(item), item, value, False))
+        End Sub
+        Public Function GetRowCellValue(rowHandle As Integer, fieldName As String) As Object
+            Return ValueOf(GetRow(rowHandle), fieldName)
+        End Function
+        Public Function GetRowCellValue(rowHandle As Integer, column As GridColumn) As Object
+            If column Is Nothing Then Return Nothing
+            Return ValueOf(GetRow(rowHandle), column.FieldName)
+        End Function
+        Public Function GetFocusedRowCellValue(fieldName As String) As Object
+            Return GetRowCellValue(_focused, fieldName)
+        End Function
+        Public Function GetFocusedRowCellValue(column As GridColumn) As Object
+            Return GetRowCellValue(_focused, column)
+        End Function
+        Public Function GetFocusedValue() As Object
+            If _dgv IsNot Nothing AndAlso _dgv.IsCurrentCellInEditMode AndAlso _dgv.EditingControl IsNot Nothing Then Return _dgv.CurrentCell.EditedFormattedValue
+            Return GetRowCellValue(_focused, FocusedColumn)
+        End Function
+        Public Function GetListSourceRowCellValue(listSourceRowIndex As Integer, fieldName As String) As Object
+            If _srcList Is Nothing OrElse listSourceRowIndex < 0 OrElse listSourceRowIndex >= _srcList.Count Then Return Nothing
+            Return ValueOf(_srcList(listSourceRowIndex), fieldName)
+        End Function
+        Public Function GetListSourceRowCellValue(listSourceRowIndex As Integer, column As GridColumn) As Object
+            Return GetListSourceRowCellValue(listSourceRowIndex, column?.FieldName)
+        End Function
+        Public Function GetRowCellDisplayText(rowHandle As Integer, column As GridColumn) As String
+            If column Is Nothing Then Return ""
+            Return DisplayText(rowHandle, column, GetRowCellValue(rowHandle, column))
+        End Function
+        Public Function GetRowCellDisplayText(rowHandle As Integer, fieldName As String) As String
+            Dim c = Columns.ColumnByFieldName(fieldName)
+            If c Is Nothing Then Return Convert.ToString(GetRowCellValue(rowHandle, fieldName))
+            Return GetRowCellDisplayText(rowHandle, c)
+        End Function
+        Public Function GetFocusedRowCellDisplayText(column As GridColumn) As String
+            Return GetRowCellDisplayText(_focused, column)
+        End Function
+        Public Function GetFocusedRowCellDisplayText(fieldName As String) As String
+            Return GetRowCellDisplayText(_focused, fieldName)
+        End Function
+        Public Function GetFocusedDisplayText() As String
+            Return GetRowCellDisplayText(_focused, FocusedColumn)
+        End Function
+        ' Text of a cell: the column's editor (lookups give the display member), its format, then CustomColumnDisplayText.
+        Friend Function DisplayText(rowHandle As Integer, column As GridColumn, value As Object) As String
+            Dim t As String
+            If column.ColumnEdit IsNot Nothing Then
+                t = column.ColumnEdit.GetDisplayText(value)
+            ElseIf column.DisplayFormat.FormatType <> FormatType.None OrElse column.DisplayFormat.FormatString <> "" Then
+                t = column.DisplayFormat.GetDisplayText(value)
+            Else
+                t = If(value Is Nothing OrElse TypeOf value Is DBNull, "", value.ToString())
+            End If
+            Dim e As New CustomColumnDisplayTextEventArgs(column, value, t, GetDataSourceRowIndex(rowHandle))
+            RaiseEvent CustomColumnDisplayText(Me, e)
+            Return e.DisplayText
+        End Function
+        Public Sub SetRowCellValue(rowHandle As Integer, column As GridColumn, value As Object)
+            If column Is Nothing Then Return
+            Dim item = GetRow(rowHandle)
+            If item Is Nothing Then Return
+            Dim old = ValueOf(item, column.FieldName)
+            StoreValue(item, column.FieldName, value)
+            If IsNewItemRow(rowHandle) OrElse TypeOf item Is DataRowView AndAlso DirectCast(item, DataRowView).IsEdit Then _dirty = True
+            RefreshRow(rowHandle)
+            RaiseEvent CellValueChanged(Me, New CellValueChangedEventArgs(rowHandle, column, value, old))
+        End Sub
+        Public Sub SetRowCellValue(rowHandle As Integer, fieldName As String, value As Object)
+            Dim c = Columns.ColumnByFieldName(fieldName)
+            If c IsNot Nothing Then
+                SetRowCellValue(rowHandle, c, value)
+            Else
+                StoreValue(GetRow(rowHandle), fieldName, value)
+                RefreshRow(rowHandle)
+            End If
+        End Sub
+        Public Sub SetFocusedRowCellValue(column As GridColumn, value As Object)
+            SetRowCellValue(_focused, column, value)
+        End Sub
+        Public Sub SetFocusedRowCellValue(fieldName As String, value As Object)
+            SetRowCellValue(_focused, fieldName, value)
+        End Sub
+        Public Sub SetFocusedValue(value As Object)
+            SetRowCellValue(_focused, FocusedColumn, value)
+        End Sub
+
+        ' ---- focus ----
+        Public Property FocusedRowHandle As Integer
+            Get
+                Return _focused
+            End Get
+            Set(value As Integer)
+                If value <> GridControl.InvalidRowHandle AndAlso GetRow(value) Is Nothing Then
+                    If value = GridControl.NewItemRowHandle OrElse RowCount = 0 Then Return
+                    value = Math.Max(0, Math.Min(value, RowCount - 1))
+                End If
+                MoveFocus(value, True, True)
+            End Set
+        End Property
+        Public Property FocusedColumn As GridColumn
+            Get
+                Return If(_focusedColumn, VisibleColumnsOrdered().FirstOrDefault())
+            End Get
+            Set(value As GridColumn)
+                If value Is _focusedColumn Then Return
+                Dim old = _focusedColumn
+                _focusedColumn = value
+                If _dgv IsNot Nothing AndAlso value IsNot Nothing AndAlso _focused >= 0 AndAlso _focused < _dgv.RowCount AndAlso _dgv.Columns.Contains(DgvName(value)) Then
+                    _sync = True
+                    Try
+                        _dgv.CurrentCell = _dgv.Rows(_focused).Cells(DgvName(value))
+                    Catch ex As InvalidOperationException
+                    End Try
+                    _sync = False
+                End If
+                RaiseEvent FocusedColumnChanged(Me, New FocusedColumnChangedEventArgs(old, value))
+            End Set
+        End Property
+        ' Moves the focus; leaving a row that was edited validates and posts it (ValidateRow, RowUpdated).
+        Private Sub MoveFocus(handle As Integer, moveGrid As Boolean, commit As Boolean)
+            If handle = _focused Then Return
+            Dim old = _focused
+            If commit AndAlso Not CommitRow(old) Then Return
+            If old <> _focused Then old = _focused
+            Dim target = GetRow(handle)
+            If commit AndAlso target IsNot Nothing Then
+                Dim h = IndexOfItem(target)
+                If h >= 0 Then handle = h
+            End If
+            _focused = handle
+            If moveGrid Then MoveGridToFocus()
+            RaiseEvent FocusedRowChanged(Me, New FocusedRowChangedEventArgs(old, handle))
+            _grid?.ShowDetail(Me)
+        End Sub
+        Private Sub MoveGridToFocus()
+            If _dgv Is Nothing OrElse _focused < 0 OrElse _focused >= _dgv.RowCount Then Return
+            Dim colName = If(_dgv.CurrentCell IsNot Nothing, _dgv.Columns(_dgv.CurrentCell.ColumnIndex).Name, Nothing)
+            Dim col = If(colName IsNot Nothing AndAlso _dgv.Columns.Contains(colName), _dgv.Columns(colName), _dgv.Columns.GetFirstColumn(DataGridViewElementStates.Visible))
+            If col Is Nothing Then Return
+            _sync = True
+            Try
+                _dgv.CurrentCell = _dgv.Rows(_focused).Cells(col.Index)
+            Catch ex As InvalidOperationException
+            End Try
+            _sync = False
+        End Sub
+        Public Sub MoveFirst()
+            FocusedRowHandle = 0
+        End Sub
+        Public Sub MoveLast()
+            FocusedRowHandle = RowCount - 1
+        End Sub
+        Public Sub MoveNext()
+            If _focused < RowCount - 1 Then FocusedRowHandle = _focused + 1
+        End Sub
+        Public Sub MovePrev()
+            If _focused > 0 Then FocusedRowHandle = _focused - 1
+        End Sub
+        Public Sub MoveBy(delta As Integer)
+            FocusedRowHandle = _focused + delta
+        End Sub
+        Public Sub Focus()
+            _dgv?.Focus()
+        End Sub
+        Public Property TopRowIndex As Integer
+            Get
+                Return If(_dgv Is Nothing, 0, Math.Max(0, _dgv.FirstDisplayedScrollingRowIndex))
+            End Get
+            Set(value As Integer)
+                MakeRowVisible(value)
+            End Set
+        End Property
+        Public Sub MakeRowVisible(rowHandle As Integer)
+            If _dgv IsNot Nothing AndAlso rowHandle >= 0 AndAlso rowHandle < _dgv.RowCount Then
+                Try
+                    _dgv.FirstDisplayedScrollingRowIndex = rowHandle
+                Catch ex As InvalidOperationException
+                End Try
+            End If
+        End Sub
+        Public Function LocateByValue(fieldName As String, value As Object) As Integer
+            For i = 0 To RowCount - 1
+                If Equals(GetRowCellValue(i, fieldName), value) OrElse Convert.ToString(GetRowCellValue(i, fieldName)) = Convert.ToString(value) Then Return i
+            Next
+            Return GridControl.InvalidRowHandle
+        End Function
+        Public Function LocateByValue(startRowHandle As Integer, column As GridColumn, value As Object) As Integer
+            Dim h = LocateByValue(column.FieldName, value)
+            Return If(h >= startRowHandle, h, GridControl.InvalidRowHandle)
+        End Function
+
+        ' ---- editing ----
+        Private Function EditableRow(rowHandle As Integer) As DataRowView
+            Return TryCast(GetRow(rowHandle), DataRowView)
+        End Function
+        ' Validates and posts a row that was edited or added; False when ValidateRow refused it.
+        Private Function CommitRow(rowHandle As Integer) As Boolean
+            Dim drv = EditableRow(rowHandle)
+            If drv Is Nothing Then Return True
+            If Not (_dirty OrElse drv.IsNew OrElse drv.IsEdit) Then Return True
+            If Not ValidateRowAt(rowHandle, drv) Then Return False
+            If drv.IsNew OrElse drv.IsEdit Then drv.EndEdit()
+            _dirty = False
+            RaiseEvent RowUpdated(Me, New RowObjectEventArgs(IndexOfItem(drv), drv))
+            UpdateFooter()
+            Return True
+        End Function
+        Private Function ValidateRowAt(rowHandle As Integer, row As Object) As Boolean
+            Dim leave As New RowAllowEventArgs(rowHandle, True)
+            RaiseEvent BeforeLeaveRow(Me, leave)
+            If Not leave.Allow Then Return False
+            Dim e As New ValidateRowEventArgs(rowHandle, row)
+            RaiseEvent ValidateRow(Me, e)
+            If e.Valid Then Return True
+            Dim ex As New InvalidRowExceptionEventArgs(rowHandle, row, e.ErrorText)
+            RaiseEvent InvalidRowException(Me, ex)
+            Select Case ex.ExceptionMode
+                Case DevExpress.XtraEditors.Controls.ExceptionMode.DisplayError
+                    MessageBox.Show(If(String.IsNullOrEmpty(ex.ErrorText), "Invalid row.", ex.ErrorText), ex.WindowCaption, MessageBoxButtons.OK, MessageBoxIcon.Warning)
+                Case DevExpress.XtraEditors.Controls.ExceptionMode.Ignore
+                    CancelUpdateCurrentRow()
+                    Return True
+                Case DevExpress.XtraEditors.Controls.ExceptionMode.ThrowException
+                    Throw New InvalidOperationException(ex.ErrorText)
+            End Select
+            Return False
+        End Function
+        Public Overrides Function UpdateCurrentRow() As Boolean
+            CloseEditor()
+            Return CommitRow(_focused)
+        End Function
+        Public Sub CancelUpdateCurrentRow()
+            If _dgv IsNot Nothing AndAlso _dgv.IsCurrentCellInEditMode Then _dgv.CancelEdit()
+            Dim drv = EditableRow(_focused)
+            If drv IsNot Nothing AndAlso (drv.IsNew OrElse drv.IsEdit) Then drv.CancelEdit()
+            _dirty = False
+            If _focused >= _list.Count Then MoveFocus(If(_list.Count = 0, GridControl.InvalidRowHandle, _list.Count - 1), True, False)
+        End Sub
+        Public Function PostEditor() As Boolean
+            If _dgv IsNot Nothing AndAlso _dgv.IsCurrentCellInEditMode Then Return _dgv.CommitEdit(DataGridViewDataErrorContexts.Commit)
+            Return True
+        End Function
+        Public Overrides Function CloseEditor() As Boolean
+            If _dgv IsNot Nothing AndAlso _dgv.IsCurrentCellInEditMode Then
+                PostEditor()
+                Return _dgv.EndEdit()
+            End If
+            Return True
+        End Function
+        Public Sub HideEditor()
+            If _dgv IsNot Nothing AndAlso _dgv.IsCurrentCellInEditMode Then _dgv.CancelEdit() : _dgv.EndEdit()
+        End Sub
+        Public Sub ShowEditor()
+            If _dgv IsNot Nothing AndAlso _dgv.CurrentCell IsNot Nothing Then _dgv.BeginEdit(True)
+        End Sub
+        Public ReadOnly Property IsEditing As Boolean
+            Get
+                Return _dgv IsNot Nothing AndAlso _dgv.IsCurrentCellInEditMode
+            End Get
+        End Property
+        Public ReadOnly Property EditingValue As Object
+            Get
+                Return If(IsEditing, _dgv.CurrentCell.EditedFormattedValue, Nothing)
+            End Get
+        End Property
+        Public Property ActiveEditor As DevExpress.XtraEditors.BaseEdit
+        Public Sub AddNewRow()
+            CloseEditor()
+            If Not CommitRow(_focused) Then Return
+            Dim bl = TryCast(_list, IBindingList)
+            If bl Is Nothing OrElse Not bl.AllowNew Then Return
+            Dim item = bl.AddNew()
+            Dim h = IndexOfItem(item)
+            _dirty = True
+            RaiseEvent InitNewRow(Me, New DevExpress.XtraGrid.Views.Grid.InitNewRowEventArgs(h))
+            MoveFocus(h, True, False)
+            RefreshRow(h)
+        End Sub
+        Public Sub DeleteRow(rowHandle As Integer)
+            Dim item = GetRow(rowHandle)
+            If item Is Nothing Then Return
+            Dim e As New RowDeletingEventArgs(rowHandle, item)
+            RaiseEvent RowDeleting(Me, e)
+            If e.Cancel Then Return
+            If TypeOf item Is DataRowView Then
+                DirectCast(item, DataRowView).Delete()
+            ElseIf Not _list.IsFixedSize Then
+                _list.Remove(item)
+            End If
+            If rowHandle = _focused Then _dirty = False
+            RaiseEvent RowDeleted(Me, New RowDeletedEventArgs(rowHandle, item))
+            If _focused >= RowCount Then MoveFocus(If(RowCount = 0, GridControl.InvalidRowHandle, RowCount - 1), True, False)
+            UpdateFooter()
+        End Sub
+        Public Sub DeleteSelectedRows()
+            Dim items = GetSelectedRows().Select(Function(h) GetRow(h)).Where(Function(o) o IsNot Nothing).ToList()
+            For Each item In items
+                Dim h = IndexOfItem(item)
+                If h >= 0 Then DeleteRow(h)
+            Next
+        End Sub
+
+        Public Sub SetColumnError(column As GridColumn, errorText As String)
+            If _dgv Is Nothing OrElse FocusedRowHandle < 0 OrElse FocusedRowHandle >= _dgv.RowCount Then Return
+            Dim dc = _dgv.Columns.Cast(Of DataGridViewColumn).FirstOrDefault(Function(x) x.Tag Is column)
+            If column Is Nothing Then
+                _dgv.Rows(FocusedRowHandle).ErrorText = errorText
+            ElseIf dc IsNot Nothing Then
+                _dgv.Rows(FocusedRowHandle).Cells(dc.Index).ErrorText = errorText
+            End If
+        End Sub
+        Public Sub ClearColumnErrors()
+            If _dgv Is Nothing OrElse FocusedRowHandle < 0 OrElse FocusedRowHandle >= _dgv.RowCount Then Return
+            _dgv.Rows(FocusedRowHandle).ErrorText = ""
+            For Each c As DataGridViewCell In _dgv.Rows(FocusedRowHandle).Cells
+                c.ErrorText = ""
+            Next
+        End Sub
+        ' ---- selection ----
+        Public Function GetSelectedRows() As Integer()
+            If OptionsSelection.MultiSelect AndAlso _dgv IsNot Nothing AndAlso _dgv.RowCount > 0 Then
+                Dim s As New SortedSet(Of Integer)
+                For Each r As DataGridViewRow In _dgv.SelectedRows
+                    If r.Index < RowCount Then s.Add(r.Index)
+                Next
+                For Each c As DataGridViewCell In _dgv.SelectedCells
+                    If c.RowIndex < RowCount Then s.Add(c.RowIndex)
+                Next
+                If s.Count > 0 Then Return s.ToArray()
+            End If
+            Return If(_focused >= 0 AndAlso _focused < _list.Count, New Integer() {_focused}, New Integer() {})
+        End Function
+        Public ReadOnly Property SelectedRowsCount As Integer
+            Get
+                Return GetSelectedRows().Length
+            End Get
+        End Property
+        Public Function IsRowSelected(rowHandle As Integer) As Boolean
+            Return GetSelectedRows().Contains(rowHandle)
+        End Function
+        Public Sub SelectAll()
+            _dgv?.SelectAll()
+        End Sub
+        Public Sub ClearSelection()
+            _dgv?.ClearSelection()
+        End Sub
+        Public Sub SelectRow(rowHandle As Integer)
+            If _dgv IsNot Nothing AndAlso rowHandle >= 0 AndAlso rowHandle < _dgv.RowCount Then _dgv.Rows(rowHandle).Selected = True
+        End Sub
+        Public Sub UnselectRow(rowHandle As Integer)
+            If _dgv IsNot Nothing AndAlso rowHandle >= 0 AndAlso rowHandle < _dgv.RowCount Then _dgv.Rows(rowHandle).Selected = False
+        End Sub
+
+        ' ---- summaries ----
+        Friend Function ComputeSummary(kind As SummaryItemType, fieldName As String, rowHandles As IEnumerable(Of Integer), Optional item As GridSummaryItem = Nothing) As Object
+            If kind = SummaryItemType.Custom Then
+                Dim e As New CustomSummaryEventArgs(item, GridControl.InvalidRowHandle, CustomSummaryProcess.Start, Nothing, Nothing)
+                RaiseEvent CustomSummaryCalculate(Me, e)
+                Dim total = e.TotalValue
+                For Each h In rowHandles
+                    e = New CustomSummaryEventArgs(item, h, CustomSummaryProcess.Calculate, GetRowCellValue(h, fieldName), total)
+                    RaiseEvent CustomSummaryCalculate(Me, e)
+                    total = e.TotalValue
+                Next
+                e = New CustomSummaryEventArgs(item, GridControl.InvalidRowHandle, CustomSummaryProcess.Finalize, Nothing, total)
+                RaiseEvent CustomSummaryCalculate(Me, e)
+                Return e.TotalValue
+            End If
+            Dim vals = rowHandles.Select(Function(h) GetRowCellValue(h, fieldName)).ToList()
+            Dim nums = vals.Where(Function(v) v IsNot Nothing AndAlso Not TypeOf v Is DBNull AndAlso IsNumeric(v)).Select(Function(v) CDec(v)).ToList()
+            Select Case kind
+                Case SummaryItemType.Sum : Return nums.Sum()
+                Case SummaryItemType.Average : Return If(nums.Count = 0, 0D, nums.Average())
+                Case SummaryItemType.Count : Return vals.Count
+                Case SummaryItemType.Min : Return If(nums.Count = 0, Nothing, CObj(nums.Min()))
+                Case SummaryItemType.Max : Return If(nums.Count = 0, Nothing, CObj(nums.Max()))
+            End Select
+            Return Nothing
+        End Function
+        Private Sub UpdateFooter()
+            If _footer Is Nothing Then Return
+            Dim parts As New List(Of String)
+            For Each c In VisibleColumnsOrdered()
+                For Each s In c.Summary
+                    If s.SummaryType <> SummaryItemType.None Then parts.Add(c.GetCaption() & ": " & s.GetDisplayText())
+                Next
+            Next
+            _footer.Text = String.Join("     ", parts)
+            _footer.Visible = OptionsView.ShowFooter AndAlso parts.Count > 0
+        End Sub
+
+        ' ---- the grid on screen ----
+        Public ReadOnly Property VisibleColumns As List(Of GridColumn)
+            Get
+                Return VisibleColumnsOrdered()
+            End Get
+        End Property
+        Friend Function VisibleColumnsOrdered() As List(Of GridColumn)
+            Return Columns.Where(Function(c) c.Visible).OrderBy(Function(c) c.VisibleIndex).ToList()
+        End Function
+        Public Function GetVisibleColumn(visibleIndex As Integer) As GridColumn
+            Dim v = VisibleColumnsOrdered()
+            Return If(visibleIndex >= 0 AndAlso visibleIndex < v.Count, v(visibleIndex), Nothing)
+        End Function
+        Private Function DgvName(c As GridColumn) As String
+            Return "c" & Columns.IndexOf(c).ToString()
+        End Function
+        Private Function ColumnOf(dgvColumnIndex As Integer) As GridColumn
+            If _dgv Is Nothing OrElse dgvColumnIndex < 0 OrElse dgvColumnIndex >= _dgv.Columns.Count Then Return Nothing
+            Return TryCast(_dgv.Columns(dgvColumnIndex).Tag, GridColumn)
+        End Function
+        Private Function HandleOf(dgvRowIndex As Integer) As Integer
+            If _dgv Is Nothing OrElse dgvRowIndex < 0 OrElse dgvRowIndex >= _dgv.RowCount Then Return GridControl.InvalidRowHandle
+            If _dgv.Rows(dgvRowIndex).IsNewRow AndAlso dgvRowIndex >= _list.Count Then Return GridControl.NewItemRowHandle
+            Return dgvRowIndex
+        End Function
+        Friend ReadOnly Property Host As Panel
+            Get
+                If _host Is Nothing Then BuildHost()
+                Return _host
+            End Get
+        End Property
+        Private Sub BuildHost()
+            _host = New Panel With {.Dock = DockStyle.Fill}
+            _dgv = New DataGridView With {.Dock = DockStyle.Fill, .AutoGenerateColumns = False, .BackgroundColor = SystemColors.Window,
+                .RowHeadersWidth = 24, .AllowUserToResizeRows = False, .EditMode = DataGridViewEditMode.EditOnKeystrokeOrF2}
+            _footer = New Label With {.Dock = DockStyle.Bottom, .Height = 20, .Visible = False, .TextAlign = ContentAlignment.MiddleRight}
+            _find = New TextBox With {.Dock = DockStyle.Top, .Visible = False}
+            _host.Controls.Add(_dgv)
+            _host.Controls.Add(_footer)
+            _host.Controls.Add(_find)
+            AddHandler _find.TextChanged, Sub() ApplyFindFilter(_find.Text)
+            AddHandler _dgv.CurrentCellChanged, AddressOf Dgv_CurrentCellChanged
+            AddHandler _dgv.CellBeginEdit, AddressOf Dgv_CellBeginEdit
+            AddHandler _dgv.EditingControlShowing, AddressOf Dgv_EditingControlShowing
+            AddHandler _dgv.CellEndEdit, Sub() RaiseEvent HiddenEditor(Me, EventArgs.Empty)
+            AddHandler _dgv.CurrentCellDirtyStateChanged, AddressOf Dgv_DirtyStateChanged
+            AddHandler _dgv.CellValidating, AddressOf Dgv_CellValidating
+            AddHandler _dgv.CellValueChanged, AddressOf Dgv_CellValueChanged
+            AddHandler _dgv.CellFormatting, AddressOf Dgv_CellFormatting
+            AddHandler _dgv.CellParsing, AddressOf Dgv_CellParsing
+            AddHandler _dgv.RowValidating, AddressOf Dgv_RowValidating
+            AddHandler _dgv.DefaultValuesNeeded, AddressOf Dgv_DefaultValuesNeeded
+            AddHandler _dgv.UserDeletingRow, AddressOf Dgv_UserDeletingRow
+            AddHandler _dgv.ColumnHeaderMouseClick, AddressOf Dgv_HeaderClick
+            AddHandler _dgv.ColumnWidthChanged, Sub(s, e) If Not _sync AndAlso TypeOf e.Column.Tag Is GridColumn Then DirectCast(e.Column.Tag, GridColumn).Width = e.Column.Width
+            AddHandler _dgv.ColumnDisplayIndexChanged, AddressOf Dgv_ColumnMoved
+            AddHandler _dgv.SelectionChanged, Sub() RaiseEvent SelectionChanged(Me, New SelectionChangedEventArgs(CollectionChangeAction.Refresh, _focused))
+            AddHandler _dgv.DataError, Sub(s, e) e.ThrowException = False
+            AddHandler _dgv.KeyDown, AddressOf Dgv_KeyDown
+            AddHandler _dgv.KeyUp, Sub(s, e) RaiseKeyUp(e)
+            AddHandler _dgv.KeyPress, Sub(s, e) RaiseKeyPress(e)
+            AddHandler _dgv.GotFocus, Sub()
+                                          If _grid IsNot Nothing Then _grid.FocusedView = Me
+                                          RaiseGotFocus()
+                                      End Sub
+            AddHandler _dgv.LostFocus, Sub() RaiseLostFocus()
+            AddHandler _dgv.MouseEnter, Sub() RaiseMouseEnter()
+            AddHandler _dgv.MouseLeave, Sub() RaiseMouseLeave()
+            AddHandler _dgv.MouseDown, Sub(s, e) RaiseMouseDown(ToGrid(e))
+            AddHandler _dgv.MouseUp, AddressOf Dgv_MouseUp
+            AddHandler _dgv.MouseWheel, Sub(s, e) _grid?.OnGridMouseWheel(e)
+            AddHandler _dgv.CellMouseClick, AddressOf Dgv_CellMouseClick
+            AddHandler _dgv.CellMouseDoubleClick, AddressOf Dgv_CellMouseDoubleClick
+            AddHandler _dgv.Click, Sub(s, e)
+                                       RaiseClick(e)
+                                       _grid?.OnGridClick(e)
+                                   End Sub
+            AddHandler _dgv.DoubleClick, Sub(s, e) If _dgv.HitTest(_dgv.PointToClient(Control.MousePosition).X, _dgv.PointToClient(Control.MousePosition).Y).RowIndex < 0 Then RaiseDoubleClick(e)
+            AddHandler _dgv.Layout, Sub() RaiseLayout()
+            SyncGrid()
+        End Sub
+        ' Puts columns, options and rows on the DataGridView.
+        Friend Sub SyncGrid()
+            If _dgv Is Nothing Then Return
+            _sync = True
+            Try
+                SyncColumns()
+                If _dgv.DataSource IsNot _list Then _dgv.DataSource = _list
+                ApplyOptions()
+            Finally
+                _sync = False
+            End Try
+            MoveGridToFocus()
+            UpdateFooter()
+        End Sub
+        Friend Overridable Sub ApplyOptions()
+            If _dgv Is Nothing Then Return
+            Dim editable = OptionsBehavior.Editable AndAlso Not OptionsBehavior.ReadOnly
+            Dim newRow = editable AndAlso OptionsBehavior.AllowAddRows <> DefaultBoolean.False AndAlso OptionsView.NewItemRowPosition <> DevExpress.XtraGrid.Views.Grid.NewItemRowPosition.None
+            If _dgv.AllowUserToAddRows <> newRow Then _dgv.AllowUserToAddRows = newRow
+            _dgv.AllowUserToDeleteRows = editable AndAlso OptionsBehavior.AllowDeleteRows <> DefaultBoolean.False
+            _dgv.AllowUserToOrderColumns = OptionsCustomization.AllowColumnMoving
+            _dgv.AllowUserToResizeColumns = OptionsCustomization.AllowColumnResizing
+            _dgv.MultiSelect = OptionsSelection.MultiSelect
+            Dim fullRow = Not editable OrElse (OptionsSelection.MultiSelect AndAlso OptionsSelection.MultiSelectMode <> DevExpress.XtraGrid.Views.Grid.GridMultiSelectMode.CellSelect)
+            Dim mode = If(fullRow, DataGridViewSelectionMode.FullRowSelect, DataGridViewSelectionMode.RowHeaderSelect)
+            If _dgv.SelectionMode <> mode Then _dgv.SelectionMode = mode
+            _dgv.ColumnHeadersVisible = OptionsView.ShowColumnHeaders
+            _dgv.RowHeadersVisible = OptionsView.ShowIndicator
+            _dgv.AutoSizeColumnsMode = If(OptionsView.ColumnAutoWidth, DataGridViewAutoSizeColumnsMode.Fill, DataGridViewAutoSizeColumnsMode.None)
+            _dgv.AutoSizeRowsMode = If(OptionsView.RowAutoHeight, DataGridViewAutoSizeRowsMode.AllCells, DataGridViewAutoSizeRowsMode.None)
+            _dgv.DefaultCellStyle.WrapMode = If(OptionsView.RowAutoHeight, DataGridViewTriState.True, DataGridViewTriState.NotSet)
+            If Appearance.Row.Options.UseFont Then _dgv.DefaultCellStyle.Font = Appearance.Row.Font
+            If Appearance.HeaderPanel.Options.UseFont Then _dgv.ColumnHeadersDefaultCellStyle.Font = Appearance.HeaderPanel.Font
+            If _find IsNot Nothing Then _find.Visible = OptionsFind.AlwaysVisible
+        End Sub
+        Private Sub SyncColumns()
+            If _dgv Is Nothing Then Return
+            Dim was = _sync
+            _sync = True
+            Try
+                Dim table = If(TypeOf _list Is DataView, DirectCast(_list, DataView).Table, Nothing)
+                Dim props = ListBindingHelper.GetListItemProperties(_list)
+                Dim wanted = VisibleColumnsOrdered()
+                Dim same = _dgv.Columns.Count = wanted.Count AndAlso Enumerable.Range(0, wanted.Count).All(Function(i) _dgv.Columns(i).Tag Is wanted(i) AndAlso SameKind(_dgv.Columns(i), wanted(i)))
+                If Not same Then
+                    _dgv.Columns.Clear()
+                    For Each c In wanted
+                        _dgv.Columns.Add(MakeColumn(c))
+                    Next
+                End If
+                For Each c In wanted
+                    Dim dc = _dgv.Columns(DgvName(c))
+                    Dim bound = props.Find(c.FieldName, True) IsNot Nothing
+                    dc.DataPropertyName = If(bound, c.FieldName, "")
+                    dc.HeaderText = c.GetCaption()
+                    dc.ToolTipText = c.ToolTip
+                    If dc.Width <> c.Width AndAlso c.Width > 0 Then dc.Width = c.Width
+                    dc.MinimumWidth = Math.Max(2, Math.Min(c.MinWidth, Math.Max(2, c.Width)))
+                    dc.ReadOnly = Not c.OptionsColumn.AllowEdit OrElse c.OptionsColumn.ReadOnly OrElse (bound AndAlso props.Find(c.FieldName, True).IsReadOnly AndAlso table Is Nothing)
+                    dc.Frozen = c.Fixed = FixedStyle.Left
+                    dc.SortMode = If(c.OptionsColumn.AllowSort = DefaultBoolean.False OrElse Not OptionsCustomization.AllowSort, DataGridViewColumnSortMode.NotSortable, DataGridViewColumnSortMode.Programmatic)
+                    dc.HeaderCell.SortGlyphDirection = If(c.SortOrder = ColumnSortOrder.Ascending, SortOrder.Ascending, If(c.SortOrder = ColumnSortOrder.Descending, SortOrder.Descending, SortOrder.None))
+                    dc.DefaultCellStyle.Alignment = Align(c.AppearanceCell.TextOptions.HAlignment)
+                    If c.AppearanceCell.Options.UseFont Then dc.DefaultCellStyle.Font = c.AppearanceCell.Font
+                    If Not c.AppearanceCell.BackColor.IsEmpty Then dc.DefaultCellStyle.BackColor = c.AppearanceCell.BackColor
+                    If Not c.AppearanceCell.ForeColor.IsEmpty Then dc.DefaultCellStyle.ForeColor = c.AppearanceCell.ForeColor
+                    If c.AppearanceHeader.TextOptions.WordWrap = WordWrap.Wrap Then dc.HeaderCell.Style.WrapMode = DataGridViewTriState.True
+                    dc.HeaderCell.Style.Alignment = Align(c.AppearanceHeader.TextOptions.HAlignment)
+                Next
+            Finally
+                _sync = was
+            End Try
+        End Sub
+        Private Shared Function Align(a As HorzAlignment) As DataGridViewContentAlignment
+            Select Case a
+                Case HorzAlignment.Center : Return DataGridViewContentAlignment.MiddleCenter
+                Case HorzAlignment.Far : Return DataGridViewContentAlignment.MiddleRight
+                Case HorzAlignment.Near : Return DataGridViewContentAlignment.MiddleLeft
+            End Select
+            Return DataGridViewContentAlignment.NotSet
+        End Function
+        Private Function SameKind(dc As DataGridViewColumn, c As GridColumn) As Boolean
+            Return TypeOf dc Is DataGridViewCheckBoxColumn = TypeOf c.ColumnEdit Is RepositoryItemCheckEdit
+        End Function
+        Private Function MakeColumn(c As GridColumn) As DataGridViewColumn
+            Dim dc As DataGridViewColumn
+            Dim chk = TryCast(c.ColumnEdit, RepositoryItemCheckEdit)
+            If chk IsNot Nothing Then
+                dc = New DataGridViewCheckBoxColumn With {.TrueValue = chk.ValueChecked, .FalseValue = chk.ValueUnchecked}
+            Else
+                dc = New DataGridViewTextBoxColumn()
+            End If
+            dc.Name = DgvName(c)
+            dc.Tag = c
+            Return dc
+        End Function
+
+        Private Sub Dgv_CurrentCellChanged(sender As Object, e As EventArgs)
+            If _sync OrElse _dgv.CurrentCell Is Nothing Then Return
+            Dim col = ColumnOf(_dgv.CurrentCell.ColumnIndex)
+            If col IsNot _focusedColumn Then
+                Dim old = _focusedColumn
+                _focusedColumn = col
+                RaiseEvent FocusedColumnChanged(Me, New FocusedColumnChangedEventArgs(old, col))
+            End If
+            Dim h = HandleOf(_dgv.CurrentCell.RowIndex)
+            If h <> _focused Then MoveFocus(h, False, True)
+        End Sub
+        Private Function CanEdit(rowHandle As Integer, col As GridColumn) As Boolean
+            If Not OptionsBehavior.Editable OrElse OptionsBehavior.ReadOnly Then Return False
+            If col Is Nothing OrElse Not col.OptionsColumn.AllowEdit OrElse col.OptionsColumn.ReadOnly Then Return False
+            Return True
+        End Function
+        Private Sub Dgv_CellBeginEdit(sender As Object, e As DataGridViewCellCancelEventArgs)
+            Dim col = ColumnOf(e.ColumnIndex)
+            If Not CanEdit(HandleOf(e.RowIndex), col) Then e.Cancel = True : Return
+            Dim ce As New CancelEventArgs()
+            RaiseEvent ShowingEditor(Me, ce)
+            e.Cancel = ce.Cancel
+            _editOldValue = GetRowCellValue(HandleOf(e.RowIndex), col)
+        End Sub
+        Private Sub Dgv_EditingControlShowing(sender As Object, e As DataGridViewEditingControlShowingEventArgs)
+            Dim tb = TryCast(e.Control, TextBox)
+            If tb IsNot Nothing Then
+                RemoveHandler tb.TextChanged, AddressOf Editor_TextChanged
+                AddHandler tb.TextChanged, AddressOf Editor_TextChanged
+            End If
+            RaiseEvent ShownEditor(Me, EventArgs.Empty)
+        End Sub
+        Private Sub Editor_TextChanged(sender As Object, e As EventArgs)
+            If _dgv.CurrentCell Is Nothing OrElse Not _dgv.IsCurrentCellInEditMode Then Return
+            RaiseEvent CellValueChanging(Me, New CellValueChangedEventArgs(HandleOf(_dgv.CurrentCell.RowIndex), ColumnOf(_dgv.CurrentCell.ColumnIndex), DirectCast(sender, Control).Text, _editOldValue))
+        End Sub
+        Private Sub Dgv_DirtyStateChanged(sender As Object, e As EventArgs)
+            ' Check boxes post at once, as the grid's check editor does.
+            If _dgv.IsCurrentCellDirty AndAlso TypeOf _dgv.CurrentCell Is DataGridViewCheckBoxCell Then
+                RaiseEvent CellValueChanging(Me, New CellValueChangedEventArgs(HandleOf(_dgv.CurrentCell.RowIndex), ColumnOf(_dgv.CurrentCell.ColumnIndex), _dgv.CurrentCell.EditedFormattedValue, _editOldValue))
+                _dgv.CommitEdit(DataGridViewDataErrorContexts.Commit)
+            End If
+        End Sub
+        Private Sub Dgv_CellValidating(sender As Object, e As DataGridViewCellValidatingEventArgs)
+            If _sync OrElse Not _dgv.IsCurrentCellInEditMode Then Return
+            Dim v As New DevExpress.XtraEditors.Controls.BaseContainerValidateEditorEventArgs(e.FormattedValue)
+            RaiseEvent ValidatingEditor(Me, v)
+            If v.Valid Then Return
+            Dim ie As New DevExpress.XtraEditors.Controls.InvalidValueExceptionEventArgs(v.ErrorText, v.Value)
+            RaiseEvent InvalidValueException(Me, ie)
+            If ie.ExceptionMode = DevExpress.XtraEditors.Controls.ExceptionMode.DisplayError Then MessageBox.Show(If(String.IsNullOrEmpty(ie.ErrorText), "Invalid value.", ie.ErrorText), ie.WindowCaption)
+            If ie.ExceptionMode = DevExpress.XtraEditors.Controls.ExceptionMode.Ignore Then _dgv.CancelEdit() Else e.Cancel = True
+        End Sub
+        Private Sub Dgv_CellParsing(sender As Object, e As DataGridViewCellParsingEventArgs)
+            If TypeOf e.Value Is String AndAlso CStr(e.Value) = "" AndAlso e.DesiredType IsNot GetType(String) Then e.Value = DBNull.Value : e.ParsingApplied = True
+        End Sub
+        Private Sub Dgv_CellValueChanged(sender As Object, e As DataGridViewCellEventArgs)
+            If _sync OrElse e.RowIndex < 0 Then Return
+            Dim col = ColumnOf(e.ColumnIndex)
+            If col Is Nothing Then Return
+            Dim h = HandleOf(e.RowIndex)
+            Dim dc = _dgv.Columns(e.ColumnIndex)
+            Dim value = _dgv.Rows(e.RowIndex).Cells(e.ColumnIndex).Value
+            If dc.DataPropertyName = "" Then StoreValue(GetRow(h), col.FieldName, value)
+            _dirty = True
+            RaiseEvent CellValueChanged(Me, New CellValueChangedEventArgs(h, col, value, _editOldValue))
+        End Sub
+        Private Sub Dgv_CellFormatting(sender As Object, e As DataGridViewCellFormattingEventArgs)
+            If e.RowIndex < 0 OrElse e.RowIndex >= _list.Count Then Return
+            Dim col = ColumnOf(e.ColumnIndex)
+            If col Is Nothing Then Return
+            Dim dc = _dgv.Columns(e.ColumnIndex)
+            Dim value = If(dc.DataPropertyName = "", GetRowCellValue(e.RowIndex, col), e.Value)
+            If Not TypeOf dc Is DataGridViewCheckBoxColumn Then
+                Dim cd As New RowCellCustomDrawEventArgs(e.RowIndex, col, value, DisplayText(e.RowIndex, col, value))
+                RaiseEvent CustomDrawCell(Me, cd)
+                e.Value = cd.DisplayText
+                e.FormattingApplied = True
+            ElseIf dc.DataPropertyName = "" Then
+                e.Value = value
+            End If
+            Dim row As New AppearanceObject()
+            RaiseRowStyle(e.RowIndex, row)
+            Dim cell As New AppearanceObject()
+            RaiseRowCellStyle(e.RowIndex, col, value, cell)
+            For Each a In {row, cell}
+                If Not a.BackColor.IsEmpty Then e.CellStyle.BackColor = a.BackColor
+                If Not a.ForeColor.IsEmpty Then e.CellStyle.ForeColor = a.ForeColor
+                If a.Options.UseFont Then e.CellStyle.Font = a.Font
+                If a.FontStyleDelta <> FontStyle.Regular Then e.CellStyle.Font = New Font(If(e.CellStyle.Font, _dgv.Font), a.FontStyleDelta)
+            Next
+        End Sub
+        Friend Overridable Sub RaiseRowStyle(rowHandle As Integer, appearance As AppearanceObject)
+        End Sub
+        Friend Overridable Sub RaiseRowCellStyle(rowHandle As Integer, column As GridColumn, value As Object, appearance As AppearanceObject)
+        End Sub
+        Private Sub Dgv_RowValidating(sender As Object, e As DataGridViewCellCancelEventArgs)
+            If _sync Then Return
+            Dim h = HandleOf(e.RowIndex)
+            If h < 0 Then Return
+            Dim drv = EditableRow(h)
+            If drv Is Nothing OrElse Not (_dirty OrElse drv.IsEdit OrElse drv.IsNew) Then Return
+            If drv.IsNew AndAlso Not _dirty Then Return
+            _dgv.EndEdit()
+            If Not CommitRow(h) Then e.Cancel = True
+        End Sub
+        Private Sub Dgv_DefaultValuesNeeded(sender As Object, e As DataGridViewRowEventArgs)
+            Dim h = If(e.Row.Index < _list.Count, e.Row.Index, GridControl.NewItemRowHandle)
+            RaiseEvent InitNewRow(Me, New DevExpress.XtraGrid.Views.Grid.InitNewRowEventArgs(h))
+            _dgv.InvalidateRow(e.Row.Index)
+        End Sub
+        Private Sub Dgv_UserDeletingRow(sender As Object, e As DataGridViewRowCancelEventArgs)
+            e.Cancel = True
+            DeleteRow(HandleOf(e.Row.Index))
+        End Sub
+        Private Sub Dgv_HeaderClick(sender As Object, e As DataGridViewCellMouseEventArgs)
+            If e.Button <> MouseButtons.Left Then Return
+            Dim col = ColumnOf(e.ColumnIndex)
+            If col Is Nothing OrElse _dgv.Columns(e.ColumnIndex).SortMode = DataGridViewColumnSortMode.NotSortable Then Return
+            Dim order = If(col.SortOrder = ColumnSortOrder.Ascending, ColumnSortOrder.Descending, ColumnSortOrder.Ascending)
+            BeginSort()
+            If (Control.ModifierKeys And Keys.Control) = 0 Then SortInfo.Clear()
+            col.SortOrder = order
+            EndSort()
+        End Sub
+        Private Sub Dgv_ColumnMoved(sender As Object, e As DataGridViewColumnEventArgs)
+            If _sync Then Return
+            BeginUpdate()
+            For Each dc As DataGridViewColumn In _dgv.Columns
+                If TypeOf dc.Tag Is GridColumn Then DirectCast(dc.Tag, GridColumn).VisibleIndex = dc.DisplayIndex
+            Next
+            UpdateCount -= 1
+        End Sub
+        Private Sub Dgv_KeyDown(sender As Object, e As KeyEventArgs)
+            _grid?.OnProcessGridKey(e)
+            If Not e.Handled Then RaiseKeyDown(e)
+            If Not e.Handled AndAlso e.KeyCode = Keys.Delete AndAlso Not _dgv.IsCurrentCellInEditMode AndAlso _dgv.AllowUserToDeleteRows AndAlso e.Modifiers = Keys.Control Then
+                DeleteSelectedRows() : e.Handled = True
+            End If
+        End Sub
+        Private Sub Dgv_CellMouseClick(sender As Object, e As DataGridViewCellMouseEventArgs)
+            If e.RowIndex >= 0 Then OnRowClick(HandleOf(e.RowIndex), e)
+        End Sub
+        Private Sub Dgv_CellMouseDoubleClick(sender As Object, e As DataGridViewCellMouseEventArgs)
+            If e.RowIndex >= 0 Then RaiseDoubleClick(New MouseEventArgs(e.Button, 2, e.X, e.Y, 0))
+        End Sub
+        Private Function ToGrid(e As MouseEventArgs) As MouseEventArgs
+            If _grid Is Nothing Then Return e
+            Dim p = _grid.PointToClient(_dgv.PointToScreen(e.Location))
+            Return New MouseEventArgs(e.Button, e.Clicks, p.X, p.Y, e.Delta)
+        End Function
+        Private Sub Dgv_MouseUp(sender As Object, e As MouseEventArgs)
+            RaiseMouseUp(ToGrid(e))
+            If e.Button = MouseButtons.Right Then
+                Dim hit = _dgv.HitTest(e.X, e.Y)
+                If hit.RowIndex >= 0 AndAlso hit.RowIndex <> _focused AndAlso hit.ColumnIndex >= 0 Then
+                    Try
+                        _dgv.CurrentCell = _dgv.Rows(hit.RowIndex).Cells(hit.ColumnIndex)
+                    Catch ex As InvalidOperationException
+                    End Try
+                End If
+                OnContextMenu(hit, e.Location)
+            End If
+        End Sub
+        Friend Overridable Sub OnRowClick(rowHandle As Integer, e As MouseEventArgs)
+        End Sub
+        Friend Overridable Sub OnContextMenu(hit As DataGridView.HitTestInfo, location As Point)
+        End Sub
+        ' Hit test in GridControl client coordinates.
+        Friend Function HitTest(pt As Point) As DataGridView.HitTestInfo
+            If _dgv Is Nothing OrElse _grid Is Nothing Then Return DataGridView.HitTestInfo.Nowhere
+            Dim p = _dgv.PointToClient(_grid.PointToScreen(pt))
+            Return _dgv.HitTest(p.X, p.Y)
+        End Function
+        Friend Function HandleAt(hit As DataGridView.HitTestInfo) As Integer
+            Return HandleOf(hit.RowIndex)
+        End Function
+        Friend Function ColumnAt(hit As DataGridView.HitTestInfo) As GridColumn
+            Return ColumnOf(hit.ColumnIndex)
+        End Function
+        Public Sub BestFitColumns()
+            _dgv?.AutoResizeColumns(DataGridViewAutoSizeColumnsMode.AllCells)
+        End Sub
+
+        ' ---- layouts ----
+        Friend Overrides Function SaveLayout() As XElement
+            Dim x As New XElement("XtraSerializer", New XAttribute("version", "1.0"), New XAttribute("application", "View"),
+                New XAttribute("LayoutVersion", OptionsLayout.LayoutVersion), New XElement("ActiveFilterString", _filter))
+            For Each c In Columns
+                x.Add(New XElement("Column", New XAttribute("Name", c.Name), New XAttribute("FieldName", c.FieldName),
+                    New XAttribute("Caption", c.Caption), New XAttribute("Visible", c.Visible), New XAttribute("VisibleIndex", c.VisibleIndex),
+                    New XAttribute("Width", c.Width), New XAttribute("SortOrder", c.SortOrder.ToString()), New XAttribute("SortIndex", c.SortIndex),
+                    New XAttribute("GroupIndex", c.GroupIndex), New XAttribute("Filter", c.FilterInfo.FilterString)))
+            Next
+            Return x
+        End Function
+        Friend Overrides Sub RestoreLayout(layout As XElement)
+            BeginUpdate()
+            For Each e In layout.Elements("Column")
+                Dim c = If(Columns.ColumnByName(CStr(e.Attribute("Name"))), Columns.ColumnByFieldName(CStr(e.Attribute("FieldName"))))
+                If c Is Nothing OrElse (CStr(e.Attribute("Name")) = "" AndAlso CStr(e.Attribute("FieldName")) = "") Then Continue For
+                c.Caption = CStr(e.Attribute("Caption"))
+                c.VisibleIndex = CInt(e.Attribute("VisibleIndex"))
+                c.Visible = CBool(e.Attribute("Visible"))
+                c.Width = CInt(e.Attribute("Width"))
+                c.SortOrder = CType([Enum].Parse(GetType(ColumnSortOrder), CStr(e.Attribute("SortOrder"))), ColumnSortOrder)
+                c.SortIndex = CInt(e.Attribute("SortIndex"))
+                c.GroupIndex = CInt(e.Attribute("GroupIndex"))
+                c.FilterInfo = New ColumnFilterInfo(CStr(e.Attribute("Filter")))
+            Next
+            _filter = If(CStr(layout.Element("ActiveFilterString")), "")
+            EndUpdate()
+            Dim version = If(CStr(layout.Attribute("LayoutVersion")), "")
+            If version <> OptionsLayout.LayoutVersion Then RaiseLayoutUpgrade(version)
+        End Sub
+
+        ' ---- exports and printing: the visible rows and columns ----
+        Friend Function ExportTable() As List(Of String())
+            Dim cols = VisibleColumnsOrdered()
+            Dim rows As New List(Of String()) From {cols.Select(Function(c) c.GetCaption()).ToArray()}
+            For h = 0 To RowCount - 1
+                Dim hh = h
+                rows.Add(cols.Select(Function(c) GetRowCellDisplayText(hh, c)).ToArray())
+            Next
+            Return rows
+        End Function
+        Public Overrides Sub ExportToXlsx(filePath As String)
+            Dim cols = VisibleColumnsOrdered()
+            Using wb As New ClosedXML.Excel.XLWorkbook()
+                Dim ws = wb.Worksheets.Add(If(String.IsNullOrEmpty(ViewCaption), "Sheet1", Left(Regex.Replace(ViewCaption, "[\\/\?\*\[\]:]", ""), 31)))
+                For i = 0 To cols.Count - 1
+                    ws.Cell(1, i + 1).Value = cols(i).GetCaption()
+                    ws.Cell(1, i + 1).Style.Font.Bold = True
+                Next
+                For h = 0 To RowCount - 1
+                    For i = 0 To cols.Count - 1
+                        Dim v = GetRowCellValue(h, cols(i))
+                        Dim cell = ws.Cell(h + 2, i + 1)
+                        If cols(i).ColumnEdit IsNot Nothing AndAlso Not TypeOf cols(i).ColumnEdit Is RepositoryItemCheckEdit Then v = DisplayText(h, cols(i), v)
+                        If v Is Nothing OrElse TypeOf v Is DBNull Then Continue For
+                        If TypeOf v Is DateTime Then
+                            cell.Value = CDate(v)
+                        ElseIf TypeOf v Is Boolean Then
+                            cell.Value = CBool(v)
+                        ElseIf TypeOf v Is String Then
+                            cell.Value = CStr(v)
+                        ElseIf IsNumeric(v) Then
+                            cell.Value = CDbl(v)
+                        Else
+                            cell.Value = v.ToString()
+                        End If
+                    Next
+                Next
+                ws.Columns().AdjustToContents()
+                wb.SaveAs(filePath)
+            End Using
+        End Sub
+        Public Overrides Sub ExportToCsv(filePath As String)
+            File.WriteAllLines(filePath, ExportTable().Select(Function(r) String.Join(",", r.Select(Function(s) """" & s.Replace("""", """""") & """"))))
+        End Sub
+        Private Function PrintDocument() As Printing.PrintDocument
+            Dim rows = ExportTable()
+            Dim doc As New Printing.PrintDocument With {.DocumentName = If(ViewCaption <> "", ViewCaption, Name)}
+            Dim index = 0
+            AddHandler doc.BeginPrint, Sub() index = 0
+            AddHandler doc.PrintPage, Sub(s, e)
+                                          Dim f = SystemFonts.DefaultFont
+                                          Dim bounds = e.MarginBounds
+                                          Dim w = CSng(bounds.Width) / Math.Max(1, rows(0).Length)
+                                          Dim lh = f.GetHeight(e.Graphics) + 2
+                                          Dim y = CSng(bounds.Top)
+                                          Using bold As New Font(f, FontStyle.Bold)
+                                              For i = 0 To rows(0).Length - 1
+                                                  e.Graphics.DrawString(rows(0)(i), bold, Brushes.Black, New RectangleF(bounds.Left + i * w, y, w, lh))
+                                              Next
+                                          End Using
+                                          y += lh
+                                          If index = 0 Then index = 1
+                                          While index < rows.Count AndAlso y + lh <= bounds.Bottom
+                                              For i = 0 To rows(index).Length - 1
+                                                  e.Graphics.DrawString(rows(index)(i), f, Brushes.Black, New RectangleF(bounds.Left + i * w, y, w, lh))
+                                              Next
+                                              y += lh : index += 1
+                                          End While
+                                          e.HasMorePages = index < rows.Count
+                                      End Sub
+            Return doc
+        End Function
+        Public Overrides Sub ShowPrintPreview()
+            RaisePrintInitialize()
+            Using dlg As New PrintPreviewDialog With {.Document = PrintDocument(), .Width = 900, .Height = 700}
+                dlg.ShowDialog()
+            End Using
+        End Sub
+        Public Overrides Sub Print()
+            RaisePrintInitialize()
+            PrintDocument().Print()
+        End Sub
+    End Class
+
+    Public Class ViewFilter
+        Private ReadOnly _view As ColumnView
+        Public Property Enabled As Boolean = True
+        Public Sub New(view As ColumnView)
+            _view = view
+        End Sub
+        Public Sub Clear()
+            _view.ClearColumnsFilter()
+        End Sub
+        Public ReadOnly Property IsEmpty As Boolean
+            Get
+                Return _view.ActiveFilterString = "" AndAlso _view.Columns.All(Function(c) c.FilterInfo.FilterString = "")
+            End Get
+        End Property
+        Public Sub Add(column As GridColumn, filter As ColumnFilterInfo)
+            If column IsNot Nothing Then column.FilterInfo = filter
+        End Sub
+    End Class
+End Namespace

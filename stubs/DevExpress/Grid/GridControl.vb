@@ -1,0 +1,391 @@
+' Stand-in for DevExpress (DevExpress.XtraGrid: GridControl, levels, summaries, format rules): only what the project's files use.
+Imports System.Collections.ObjectModel
+Imports System.ComponentModel
+Imports DevExpress.Data
+Imports DevExpress.XtraGrid.Columns
+Imports DevExpress.XtraGrid.Views.Base
+
+Namespace DevExpress.XtraGrid
+    Public Enum ColumnSortMode
+        [Default] = 0
+        Value = 1
+        DisplayText = 2
+        Custom = 3
+    End Enum
+    Public Enum ColumnFilterMode
+        Value = 0
+        DisplayText = 1
+    End Enum
+    Public Enum ColumnGroupInterval
+        [Default] = 0
+        Value = 1
+        [Date] = 2
+        DateMonth = 3
+        DateYear = 4
+        Alphabetical = 5
+        DisplayText = 6
+    End Enum
+
+    ' Shows its MainView (the view's rows in a DataGridView); a first level's template view shows the
+    ' focused row's detail rows below it.
+    Public Class GridControl
+        Inherits UserControl
+        Implements ISupportInitialize
+        Public Const InvalidRowHandle As Integer = -2147483648
+        Public Const NewItemRowHandle As Integer = -2147483647
+        Public Const AutoFilterRowHandle As Integer = -2147483646
+        Private _dataSource As Object, _dataMember As String = "", _mainView As BaseView, _focusedView As BaseView
+        Friend Initializing As Boolean
+        Private ReadOnly _split As New SplitContainer With {.Dock = DockStyle.Fill, .Orientation = Orientation.Horizontal, .Panel2Collapsed = True}
+        Private ReadOnly _registered As New HashSet(Of BaseView)
+        Public ReadOnly Property ViewCollection As New GridViewCollection(Me)
+        Public ReadOnly Property LevelTree As New GridLevelNode()
+        Public ReadOnly Property RepositoryItems As New DevExpress.XtraEditors.Repository.RepositoryItemCollection()
+        Public ReadOnly Property ExternalRepository As Object = Nothing
+        Public ReadOnly Property EmbeddedNavigator As New ControlNavigatorSettings()
+        Public Property MenuManager As Object
+        Public Property UseEmbeddedNavigator As Boolean
+        Public Property ShowOnlyPredefinedDetails As Boolean
+        Public Event FocusedViewChanged(sender As Object, e As ViewFocusEventArgs)
+        Public Event ProcessGridKey As KeyEventHandler
+        Public Event ViewRegistered(sender As Object, e As ViewOperationEventArgs)
+
+        Public Sub New()
+            Controls.Add(_split)
+            _split.SplitterDistance = 1
+        End Sub
+        Public Property DataSource As Object
+            Get
+                Return _dataSource
+            End Get
+            Set(value As Object)
+                _dataSource = value
+                If TypeOf _mainView Is ColumnView Then DirectCast(_mainView, ColumnView).RefreshAll()
+            End Set
+        End Property
+        Public Property DataMember As String
+            Get
+                Return _dataMember
+            End Get
+            Set(value As String)
+                _dataMember = If(value, "")
+                If TypeOf _mainView Is ColumnView Then DirectCast(_mainView, ColumnView).RefreshAll()
+            End Set
+        End Property
+        Public Property MainView As BaseView
+            Get
+                Return _mainView
+            End Get
+            Set(value As BaseView)
+                If value Is _mainView Then Return
+                _mainView = value
+                _split.Panel1.Controls.Clear()
+                If value Is Nothing Then Return
+                If Not ViewCollection.Contains(value) Then ViewCollection.Add(value)
+                value.GridControl = Me
+                If TypeOf value Is ColumnView Then
+                    Dim cv = DirectCast(value, ColumnView)
+                    _split.Panel1.Controls.Add(cv.Host)
+                    cv.RefreshAll()
+                End If
+                _focusedView = value
+            End Set
+        End Property
+        Public Property DefaultView As BaseView
+            Get
+                Return _mainView
+            End Get
+            Set(value As BaseView)
+                MainView = value
+            End Set
+        End Property
+        Public Property FocusedView As BaseView
+            Get
+                Return If(_focusedView, _mainView)
+            End Get
+            Set(value As BaseView)
+                If value Is _focusedView Then Return
+                Dim old = _focusedView
+                _focusedView = value
+                RaiseEvent FocusedViewChanged(Me, New ViewFocusEventArgs(old, value))
+            End Set
+        End Property
+        Public ReadOnly Property Views As GridViewCollection
+            Get
+                Return ViewCollection
+            End Get
+        End Property
+
+        ' The main view's focused row changed: show its detail rows (first relation of the level tree).
+        Friend Sub ShowDetail(master As ColumnView)
+            If master IsNot _mainView OrElse LevelTree.Nodes.Count = 0 Then Return
+            Dim node = LevelTree.Nodes(0)
+            Dim detail = TryCast(node.LevelTemplate, ColumnView)
+            If detail Is Nothing Then Return
+            Dim drv = TryCast(master.GetRow(master.FocusedRowHandle), DataRowView)
+            Dim child As DataView = Nothing
+            If drv IsNot Nothing AndAlso drv.Row.RowState <> DataRowState.Detached AndAlso drv.Row.RowState <> DataRowState.Deleted Then
+                Dim relName = node.RelationName
+                If Not drv.Row.Table.ChildRelations.Contains(relName) AndAlso drv.Row.Table.ChildRelations.Count > 0 Then relName = drv.Row.Table.ChildRelations(0).RelationName
+                If drv.Row.Table.ChildRelations.Contains(relName) Then child = drv.CreateChildView(relName)
+            End If
+            detail.GridControl = Me
+            detail.SetDetailSource(child, master, master.FocusedRowHandle)
+            If child Is Nothing Then
+                _split.Panel2Collapsed = True
+                Return
+            End If
+            If Not _split.Panel2.Controls.Contains(detail.Host) Then
+                _split.Panel2.Controls.Clear()
+                _split.Panel2.Controls.Add(detail.Host)
+            End If
+            If _split.Panel2Collapsed Then
+                _split.Panel2Collapsed = False
+                Try
+                    _split.SplitterDistance = Math.Max(1, _split.Height * 3 \ 5)
+                Catch ex As InvalidOperationException
+                End Try
+            End If
+            If _registered.Add(detail) Then RaiseEvent ViewRegistered(Me, New ViewOperationEventArgs(detail))
+        End Sub
+        Friend Sub OnProcessGridKey(e As KeyEventArgs)
+            RaiseEvent ProcessGridKey(Me, e)
+        End Sub
+        Friend Sub OnGridClick(e As EventArgs)
+            OnClick(e)
+        End Sub
+        Friend Sub OnGridMouseWheel(e As MouseEventArgs)
+            OnMouseWheel(e)
+        End Sub
+
+        Public ReadOnly Property IsPrintingAvailable As Boolean
+            Get
+                Return True
+            End Get
+        End Property
+        ' The view under a point of the grid (client coordinates): the detail view when the point is on it.
+        Public Function GetViewAt(pt As Point) As BaseView
+            For Each v In ViewCollection.OfType(Of ColumnView)()
+                If v.IsHostAt(PointToScreen(pt)) Then Return v
+            Next
+            Return _mainView
+        End Function
+        Public Sub RefreshDataSource()
+            If TypeOf _mainView Is ColumnView Then DirectCast(_mainView, ColumnView).RefreshData()
+        End Sub
+        Public Sub ForceInitialize()
+            If TypeOf _mainView Is ColumnView Then DirectCast(_mainView, ColumnView).RefreshAll()
+        End Sub
+        Public Sub BeginUpdate()
+            _mainView?.BeginUpdate()
+        End Sub
+        Public Sub EndUpdate()
+            _mainView?.EndUpdate()
+        End Sub
+        Public Sub ShowPrintPreview()
+            _mainView?.ShowPrintPreview()
+        End Sub
+        Public Sub ShowRibbonPrintPreview()
+            _mainView?.ShowPrintPreview()
+        End Sub
+        Public Sub Print()
+            _mainView?.Print()
+        End Sub
+        Public Sub ExportToXlsx(filePath As String)
+            _mainView?.ExportToXlsx(filePath)
+        End Sub
+        Public Sub ExportToCsv(filePath As String)
+            _mainView?.ExportToCsv(filePath)
+        End Sub
+
+        Public Sub BeginInit() Implements ISupportInitialize.BeginInit
+            Initializing = True
+        End Sub
+        Public Sub EndInit() Implements ISupportInitialize.EndInit
+            Initializing = False
+            If TypeOf _mainView Is ColumnView Then DirectCast(_mainView, ColumnView).RefreshAll()
+        End Sub
+    End Class
+
+    ' Layout options for RestoreLayoutFromXml and the like: kept values.
+    Public Class OptionsLayoutGrid
+        Public ReadOnly Property Columns As New DevExpress.XtraGrid.Views.Base.ViewOptionsLayoutColumns()
+        Public Property StoreAllOptions As Boolean
+        Public Property StoreAppearance As Boolean
+    End Class
+
+    Public Class ControlNavigatorSettings
+        Public Property Margin As Padding
+        Public Property Enabled As Boolean = True
+        Public Property TextStringFormat As String = ""
+    End Class
+
+    Public Class GridViewCollection
+        Inherits Collection(Of BaseView)
+        Private ReadOnly _grid As GridControl
+        Public Sub New(grid As GridControl)
+            _grid = grid
+        End Sub
+        Public Sub AddRange(views As BaseView())
+            For Each v In views
+                If Not Contains(v) Then Add(v)
+            Next
+        End Sub
+        Protected Overrides Sub InsertItem(index As Integer, item As BaseView)
+            MyBase.InsertItem(index, item)
+            If item.GridControl Is Nothing Then item.GridControl = _grid
+        End Sub
+    End Class
+
+    ' One level of the grid's master-detail tree: the relation and the view that shows its rows.
+    Public Class GridLevelNode
+        Public Property RelationName As String = ""
+        Public Property LevelTemplate As BaseView
+        Public ReadOnly Property Nodes As New GridLevelNodeCollection()
+    End Class
+    Public Class GridLevelNodeCollection
+        Inherits Collection(Of GridLevelNode)
+        Public Sub AddRange(nodes As GridLevelNode())
+            For Each n In nodes
+                Add(n)
+            Next
+        End Sub
+    End Class
+
+    Public Class ViewFocusEventArgs
+        Inherits EventArgs
+        Public ReadOnly Property PreviousView As BaseView
+        Public ReadOnly Property View As BaseView
+        Public Sub New(previousView As BaseView, view As BaseView)
+            Me.PreviousView = previousView : Me.View = view
+        End Sub
+    End Class
+    Public Class ViewOperationEventArgs
+        Inherits EventArgs
+        Public ReadOnly Property View As BaseView
+        Public Sub New(view As BaseView)
+            Me.View = view
+        End Sub
+    End Class
+
+    ' A summary computed from the view's rows (or group rows) on request.
+    Public Class GridSummaryItem
+        Friend Owner As GridColumn
+        Friend OwnerView As ColumnView
+        Public Property SummaryType As SummaryItemType = SummaryItemType.None
+        Public Property FieldName As String = ""
+        Public Property DisplayFormat As String = ""
+        Public Property Tag As Object
+        Public Sub New()
+        End Sub
+        Public Sub New(summaryType As SummaryItemType, fieldName As String, displayFormat As String)
+            Me.SummaryType = summaryType : Me.FieldName = If(fieldName, "") : Me.DisplayFormat = If(displayFormat, "")
+        End Sub
+        Public ReadOnly Property SummaryValue As Object
+            Get
+                Dim v = If(OwnerView, Owner?.View)
+                If v Is Nothing Then Return Nothing
+                Return v.ComputeSummary(SummaryType, If(FieldName <> "", FieldName, Owner?.FieldName), Enumerable.Range(0, v.DataRowCount), Me)
+            End Get
+        End Property
+        Public Function GetDisplayText() As String
+            Return FormatValue(SummaryValue)
+        End Function
+        Friend Function FormatValue(value As Object) As String
+            If SummaryType = SummaryItemType.None Then Return ""
+            Dim f = DisplayFormat
+            If f = "" Then f = If(SummaryType = SummaryItemType.Count, "Count={0}", SummaryType.ToString() & "={0}")
+            Try
+                Return String.Format(If(f.Contains("{"), f, "{0:" & f & "}"), value)
+            Catch ex As FormatException
+                Return Convert.ToString(value)
+            End Try
+        End Function
+    End Class
+    Public Class GridColumnSummaryItem
+        Inherits GridSummaryItem
+        Public Sub New()
+        End Sub
+        Public Sub New(summaryType As SummaryItemType, fieldName As String, displayFormat As String)
+            MyBase.New(summaryType, fieldName, displayFormat)
+        End Sub
+    End Class
+    Public Class GridGroupSummaryItem
+        Inherits GridSummaryItem
+        Public Property ShowInGroupColumnFooter As GridColumn
+        Public Sub New()
+        End Sub
+        Public Sub New(summaryType As SummaryItemType, fieldName As String, showInGroupColumnFooter As GridColumn, displayFormat As String)
+            MyBase.New(summaryType, fieldName, displayFormat)
+            Me.ShowInGroupColumnFooter = showInGroupColumnFooter
+        End Sub
+    End Class
+    Public Class GridColumnSummaryItemCollection
+        Inherits Collection(Of GridColumnSummaryItem)
+        Private ReadOnly _owner As GridColumn
+        Public Sub New(owner As GridColumn)
+            _owner = owner
+        End Sub
+        Public Sub AddRange(items As GridSummaryItem())
+            For Each i In items
+                Dim ci = TryCast(i, GridColumnSummaryItem)
+                If ci Is Nothing Then ci = New GridColumnSummaryItem(i.SummaryType, i.FieldName, i.DisplayFormat)
+                Add(ci)
+            Next
+        End Sub
+        Protected Overrides Sub InsertItem(index As Integer, item As GridColumnSummaryItem)
+            item.Owner = _owner
+            MyBase.InsertItem(index, item)
+        End Sub
+    End Class
+    Public Class GridGroupSummaryItemCollection
+        Inherits Collection(Of GridGroupSummaryItem)
+        Private ReadOnly _view As ColumnView
+        Public Sub New(view As ColumnView)
+            _view = view
+        End Sub
+        Public Sub AddRange(items As GridSummaryItem())
+            For Each i In items
+                Dim gi = TryCast(i, GridGroupSummaryItem)
+                If gi Is Nothing Then gi = New GridGroupSummaryItem(i.SummaryType, i.FieldName, Nothing, i.DisplayFormat)
+                Add(gi)
+            Next
+        End Sub
+        Protected Overrides Sub InsertItem(index As Integer, item As GridGroupSummaryItem)
+            item.OwnerView = _view
+            MyBase.InsertItem(index, item)
+        End Sub
+    End Class
+
+    ' Conditional formatting rules are kept; the view applies a rule's appearance to the rows it fits.
+    Public Class GridFormatRule
+        Public Property Name As String = ""
+        Public Property Column As GridColumn
+        Public Property ColumnApplyTo As GridColumn
+        Public Property ApplyToRow As Boolean
+        Public Property Enabled As Boolean = True
+        Public Property Rule As Object
+        Public Property Tag As Object
+    End Class
+    Public Class GridFormatRuleCollection
+        Inherits Collection(Of GridFormatRule)
+        Public Sub New()
+        End Sub
+        Public Sub New(view As ColumnView)
+        End Sub
+        Public Sub AddRange(rules As GridFormatRule())
+            For Each r In rules
+                Add(r)
+            Next
+        End Sub
+    End Class
+End Namespace
+
+Namespace DevExpress.XtraGrid.EditForm
+    Public Enum EditFormColumnCaptionLocation
+        [Default] = 0
+        Near = 1
+        Far = 2
+        Top = 3
+    End Enum
+End Namespace
