@@ -13,8 +13,8 @@ Public Module modPrirolio
 #Region "Schemas"
     Public csPrirolio As String
     Public csPrirolioMySqlAdmin As String
-    Public csPrirolioOperations As String = "Server=db.example;Port=3306;Database=mydatabase;Uid=myusername;Pwd=mypassword;" & vbCrLf
-    Public csPrirolioSystem As String = "Server=db.example;Port=3306;Database=mydatabase;Uid=myusername;Pwd=mypassword;" & vbCrLf
+    Public csPrirolioOperations As String = If(Configuration.ConfigurationManager.AppSettings("csPrirolioOperations"), "Server=db.example;Port=3306;Database=mydatabase;Uid=myusername;Pwd=mypassword;" & vbCrLf)
+    Public csPrirolioSystem As String = If(Configuration.ConfigurationManager.AppSettings("csPrirolioSystem"), "Server=db.example;Port=3306;Database=mydatabase;Uid=myusername;Pwd=mypassword;" & vbCrLf)
     Public csPrirolioGlobal As String
 #End Region
 

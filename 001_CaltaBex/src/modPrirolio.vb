@@ -118,7 +118,7 @@ Public Class clsCostModel
                 dbConnection.Open()
                 ' The CALL text uses named placeholders, and the values are bound by the
                 ' AddWithValue lines that follow.
-                Dim dbCmd As New MySqlCommand("CALL Prirolio_CostItemTakeoff(@p_ItemId,@p_LibraryItem,@p_ProjectId,@p_ChangeOrderId,@p_NewQuantity,@p_UserId)", dbConnection)
+                Dim dbCmd As New MySqlCommand("CALL Prirolio_CostItemTakeoff(@p_ItemId,@p_LibraryItem,@p_ProjectId,@p_ChangeOrderId,@p_NewQuantity,@p_UserId,@p_NewCmoCosMaId)", dbConnection)
                 dbCmd.Parameters.AddWithValue("@p_ItemId", ItemId)
                 dbCmd.Parameters.AddWithValue("@p_LibraryItem", LibraryItem)
                 dbCmd.Parameters.AddWithValue("@p_ProjectId", ProjectId)

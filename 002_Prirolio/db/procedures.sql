@@ -4,9 +4,9 @@
 --
 -- The rules are the program's own (ClsPrjCmo, CostModel, clsProjectSoftCost, frmEditCostItem, frmPrjCmo.*):
 --  resource types: 100 labour, 200 equipment, 210 rented equipment, 300 material, 400 subcontract, 500 other.
---  A production-based resource (ProductionBased 1; when NULL, types 100/200/210) is a crew count priced per task hour:
---    total = qty x rate x task hours, labour man-hours = qty x task hours. Other resources: total = qty x rate,
---    and their qty follows the task quantity (qty = task qty x ParentQtyRatio).
+--  A production-based resource (ProductionBased non-zero: 1, or -1 where the program writes True; when NULL, types
+--    100/200/210) is a crew count priced per task hour: total = qty x rate x task hours, labour man-hours = qty x task
+--    hours. Other resources: total = qty x rate, and their qty follows the task quantity (qty = task qty x ParentQtyRatio).
 --  Task hours = qty / production rate (CmoCosQtyHr), days = hours / shift hours (8 when unset), qty per day = qty / days.
 --  Cost source (CmoCosSource, CmoPayCostSource): 1 detail (resources), 2 plug (unit plug costs x qty), 3 quote.
 --  Task total CmoCosTot = direct cost (DirectCostTotal) + soft costs; unit values = total / qty.
@@ -29,15 +29,15 @@ BEGIN
   SELECT IFNULL(CmoCosMaQ1, 0), IFNULL(CmoCosMaHr, 0) INTO v_q1, v_hr FROM cmocosma WHERE CmoCosMaId = p_CostItemId;
 
   UPDATE cmoresma SET
-    CmoResManHr = IF(CmoResMaTy = 100 AND IFNULL(ProductionBased, CmoResMaTy IN (100, 200, 210)) = 1, IFNULL(CmoResQty, 0) * v_hr, 0),
-    CmoResTotal = IFNULL(CmoResQty, 0) * IFNULL(CmoResRate, 0) * IF(IFNULL(ProductionBased, CmoResMaTy IN (100, 200, 210)) = 1, v_hr, 1),
+    CmoResManHr = IF(CmoResMaTy = 100 AND IFNULL(ProductionBased, CmoResMaTy IN (100, 200, 210)) <> 0, IFNULL(CmoResQty, 0) * v_hr, 0),
+    CmoResTotal = IFNULL(CmoResQty, 0) * IFNULL(CmoResRate, 0) * IF(IFNULL(ProductionBased, CmoResMaTy IN (100, 200, 210)) <> 0, v_hr, 1),
     CmoResLiEqpFuelConsTotal = IF(CmoResMaTy IN (200, 210), IFNULL(CmoResLiEqpFuelCons, 0) * IFNULL(CmoResQty, 0) * v_hr, 0)
   WHERE CmoCosMaId = p_CostItemId;
 
   SELECT IFNULL(SUM(IF(CmoResMaTy = 100, CmoResTotal, 0)), 0), IFNULL(SUM(IF(CmoResMaTy IN (200, 210), CmoResTotal, 0)), 0),
          IFNULL(SUM(IF(CmoResMaTy = 300, CmoResTotal, 0)), 0), IFNULL(SUM(IF(CmoResMaTy = 400, CmoResTotal, 0)), 0),
          IFNULL(SUM(IF(CmoResMaTy IN (100, 200, 210, 300, 400), 0, CmoResTotal)), 0), IFNULL(SUM(CmoResManHr), 0),
-         IFNULL(SUM(IF(CmoResMaTy IN (200, 210) AND IFNULL(ProductionBased, 1) = 1, IFNULL(CmoResQty, 0) * v_hr, 0)), 0)
+         IFNULL(SUM(IF(CmoResMaTy IN (200, 210) AND IFNULL(ProductionBased, 1) <> 0, IFNULL(CmoResQty, 0) * v_hr, 0)), 0)
     INTO v_lab, v_eqp, v_mat, v_sub, v_oth, v_labhr, v_eqphr
   FROM cmoresma WHERE CmoCosMaId = p_CostItemId;
 
@@ -139,6 +139,20 @@ CREATE OR REPLACE PROCEDURE Prirolio_CalcProjectTotals(IN p_ProjectId INT)
 BEGIN
   DECLARE v_dir, v_dlab, v_deqp, v_dmat, v_dsub, v_doth, v_dhr, v_oh, v_olab, v_oeqp, v_omat, v_osub, v_ooth, v_ohr, v_price, v_soft,
           v_chg, v_billed, v_ret DECIMAL(20,8) DEFAULT 0;
+  -- change orders first: the project's change order price is their approved totals
+  UPDATE corma w
+    LEFT JOIN (SELECT CorMaId, SUM(CmoPayTot) price, SUM(IF(IFNULL(CmoPayType, 2) <> 3, CmoPayCostTot, 0)) dir,
+        SUM(IF(CmoPayType = 3, CmoPayCostTot, 0)) oh, SUM(CmoPayCostLab) lab, SUM(CmoPayCostEqp) eqp, SUM(CmoPayCostMat) mat,
+        SUM(CmoPayCostSub) sub, SUM(CmoPayCostOth) oth, SUM(CmoPayCostLabHr) hr
+      FROM cmopayma WHERE PrjMaId = p_ProjectId AND CorMaId <> 0 AND IFNULL(CmoPaySt, 1) <> 3 GROUP BY CorMaId) s ON s.CorMaId = w.CorMaId
+  SET w.CorMaTotal = IFNULL(s.price, 0), w.PrjMaContPrice = IFNULL(s.price, 0),
+      w.PrjMaDirCost = IFNULL(s.dir, 0), w.PrjMaOhCost = IFNULL(s.oh, 0), w.PrjMaTotCost = IFNULL(s.dir, 0) + IFNULL(s.oh, 0),
+      w.PrjMaDirCostLab = IFNULL(s.lab, 0), w.PrjMaDirCostEqp = IFNULL(s.eqp, 0), w.PrjMaDirCostMat = IFNULL(s.mat, 0),
+      w.PrjMaDirCostSub = IFNULL(s.sub, 0), w.PrjMaDirCostOth = IFNULL(s.oth, 0), w.PrjMaDirCostLabHr = IFNULL(s.hr, 0),
+      w.PrjMaEstFee = IFNULL(s.price, 0) - IFNULL(s.dir, 0) - IFNULL(s.oh, 0),
+      w.PrjMaEstMargin = IFNULL((IFNULL(s.price, 0) - IFNULL(s.dir, 0) - IFNULL(s.oh, 0)) / NULLIF(s.price, 0) * 100, 0)
+  WHERE w.PrjMaId = p_ProjectId;
+
   SELECT IFNULL(SUM(IF(IFNULL(CmoPayType, 1) <> 3, CmoPayCostTot, 0)), 0), IFNULL(SUM(IF(IFNULL(CmoPayType, 1) <> 3, CmoPayCostLab, 0)), 0),
          IFNULL(SUM(IF(IFNULL(CmoPayType, 1) <> 3, CmoPayCostEqp, 0)), 0), IFNULL(SUM(IF(IFNULL(CmoPayType, 1) <> 3, CmoPayCostMat, 0)), 0),
          IFNULL(SUM(IF(IFNULL(CmoPayType, 1) <> 3, CmoPayCostSub, 0)), 0), IFNULL(SUM(IF(IFNULL(CmoPayType, 1) <> 3, CmoPayCostOth, 0)), 0),
@@ -172,19 +186,6 @@ BEGIN
     PrjMaContBilled = v_billed, PrjMaRetTotal = v_ret,
     PrjMaContRem = PrjMaContPrice - v_billed
   WHERE PrjMaId = p_ProjectId;
-
-  UPDATE corma w
-    LEFT JOIN (SELECT CorMaId, SUM(CmoPayTot) price, SUM(IF(IFNULL(CmoPayType, 2) <> 3, CmoPayCostTot, 0)) dir,
-        SUM(IF(CmoPayType = 3, CmoPayCostTot, 0)) oh, SUM(CmoPayCostLab) lab, SUM(CmoPayCostEqp) eqp, SUM(CmoPayCostMat) mat,
-        SUM(CmoPayCostSub) sub, SUM(CmoPayCostOth) oth, SUM(CmoPayCostLabHr) hr
-      FROM cmopayma WHERE PrjMaId = p_ProjectId AND CorMaId <> 0 AND IFNULL(CmoPaySt, 1) <> 3 GROUP BY CorMaId) s ON s.CorMaId = w.CorMaId
-  SET w.CorMaTotal = IFNULL(s.price, 0), w.PrjMaContPrice = IFNULL(s.price, 0),
-      w.PrjMaDirCost = IFNULL(s.dir, 0), w.PrjMaOhCost = IFNULL(s.oh, 0), w.PrjMaTotCost = IFNULL(s.dir, 0) + IFNULL(s.oh, 0),
-      w.PrjMaDirCostLab = IFNULL(s.lab, 0), w.PrjMaDirCostEqp = IFNULL(s.eqp, 0), w.PrjMaDirCostMat = IFNULL(s.mat, 0),
-      w.PrjMaDirCostSub = IFNULL(s.sub, 0), w.PrjMaDirCostOth = IFNULL(s.oth, 0), w.PrjMaDirCostLabHr = IFNULL(s.hr, 0),
-      w.PrjMaEstFee = IFNULL(s.price, 0) - IFNULL(s.dir, 0) - IFNULL(s.oh, 0),
-      w.PrjMaEstMargin = IFNULL((IFNULL(s.price, 0) - IFNULL(s.dir, 0) - IFNULL(s.oh, 0)) / NULLIF(s.price, 0) * 100, 0)
-  WHERE w.PrjMaId = p_ProjectId;
 END$$
 
 -- ---------------------------------------------------------------------------------------------------------------
@@ -385,9 +386,9 @@ BEGIN
     CmoResSequence, CmoResMaNotes, Notes, AlvariaCrBy, AlvariaCrByDa, AlvariaMoBy, AlvariaMoByDa)
   SELECT c.CmoCosMaId, c.CmoPayId, c.PrjMaId, c.CorMaId, c.CmoPaySt, c.CmoCosAccId, c.PrjPhaId, l.CmoResLiUi, l.CmoResLiTy, l.CmoResLiUm,
     l.CmoResLiBr, IFNULL(l.ProductionBased, l.CmoResLiTy IN (100, 200, 210)),
-    IF(IFNULL(l.ProductionBased, l.CmoResLiTy IN (100, 200, 210)) = 1, IFNULL(w.ResourceQty, 1),
+    IF(IFNULL(l.ProductionBased, l.CmoResLiTy IN (100, 200, 210)) <> 0, IFNULL(w.ResourceQty, 1),
        IFNULL(c.CmoCosMaQ1, 0) * IFNULL(w.ResourceQty, IFNULL(w.ParentQtyRatio, 1))),
-    IF(IFNULL(l.ProductionBased, l.CmoResLiTy IN (100, 200, 210)) = 1, NULL, IFNULL(w.ResourceQty, IFNULL(w.ParentQtyRatio, 1))),
+    IF(IFNULL(l.ProductionBased, l.CmoResLiTy IN (100, 200, 210)) <> 0, NULL, IFNULL(w.ResourceQty, IFNULL(w.ParentQtyRatio, 1))),
     1, 0, 0, 0, 0,
     l.CmoResLiEqpFuelCons, l.CmoResLiEqpFuelType, l.CmoResLiEqpMaintCost, l.CmoResLiEqpOwnCost, l.CmoResLiEqpRepCost, l.CmoResLiEqpWearCost,
     l.CmoResLiSequence, l.CmoResLiNotes, w.Notes, p_UserId, NOW(), p_UserId, NOW()
@@ -455,7 +456,7 @@ BEGIN
   DROP TEMPORARY TABLE IF EXISTS tmp_copy_res;
   CREATE TEMPORARY TABLE tmp_copy_res AS SELECT * FROM cmoresma WHERE CmoCosMaId = p_SourceId;
   UPDATE tmp_copy_res SET CmoResMaId = 0, CmoCosMaId = p_NewId, CmoPayId = p_TargetPayItemId, PrjMaId = v_prj, CorMaId = v_co, CmoPaySt = v_st,
-    CmoResQty = IF(IFNULL(ProductionBased, CmoResMaTy IN (100, 200, 210)) = 1, CmoResQty, IFNULL(CmoResQty, 0) * p_QtyFactor),
+    CmoResQty = IF(IFNULL(ProductionBased, CmoResMaTy IN (100, 200, 210)) <> 0, CmoResQty, IFNULL(CmoResQty, 0) * p_QtyFactor),
     CmoCosAccId = IF(v_prj = v_srcprj, CmoCosAccId, NULL), PrjPhId = IF(v_prj = v_srcprj, PrjPhId, NULL),
     CmoResQtyBilled = 0, QteAward = NULL, RfqMaCnId = NULL, RfqMaId = NULL,
     AlvariaCrBy = p_UserId, AlvariaCrByDa = NOW(), AlvariaMoBy = p_UserId, AlvariaMoByDa = NOW();
@@ -491,7 +492,7 @@ BEGIN
   DELETE FROM worktask_resources WHERE WorkTaskId = p_LibId;
   INSERT INTO worktask_resources (WorkTaskId, ResourceId, ResourceQty, ParentQtyRatio, Notes)
   SELECT p_LibId, CmoResLiId,
-    IF(IFNULL(ProductionBased, CmoResMaTy IN (100, 200, 210)) = 1, CmoResQty, IFNULL(ParentQtyRatio, IFNULL(CmoResQty / NULLIF(v_q1, 0), 0))),
+    IF(IFNULL(ProductionBased, CmoResMaTy IN (100, 200, 210)) <> 0, CmoResQty, IFNULL(ParentQtyRatio, IFNULL(CmoResQty / NULLIF(v_q1, 0), 0))),
     IFNULL(ParentQtyRatio, IFNULL(CmoResQty / NULLIF(v_q1, 0), 0)), Notes
   FROM cmoresma WHERE CmoCosMaId = p_ItemId AND CmoResLiId IS NOT NULL;
 END$$
@@ -596,8 +597,8 @@ BEGIN
 END$$
 
 -- SP Prirolio_CostItemTakeoff(@PayItemId, @CostItemLibId, @ProjectId, @ChangeOrderId, @NewQuantity, @UserId, OUT @NewCmoCosMaId)
--- (diaWorkTaskTakeoff.vb): a cost database work task as a task of the pay item, at the take-off quantity (the pay
--- item's quantity when 0). modPrirolio.vb's 6-argument CALL must pass a 7th, output argument (see the report).
+-- (diaWorkTaskTakeoff.vb; modPrirolio.vb's CALL passes a user variable for the OUT argument): a cost database work task
+-- as a task of the pay item, at the take-off quantity (the pay item's quantity when 0).
 CREATE OR REPLACE PROCEDURE Prirolio_CostItemTakeoff(IN PayItemId INT, IN CostItemLibId INT, IN ProjectId INT, IN ChangeOrderId INT,
   IN NewQuantity DECIMAL(20,8), IN UserId INT, OUT NewCmoCosMaId INT)
 BEGIN
@@ -629,8 +630,8 @@ BEGIN
     CmoResSequence, CmoResMaNotes, AlvariaCrBy, AlvariaCrByDa, AlvariaMoBy, AlvariaMoByDa)
   SELECT c.CmoCosMaId, c.CmoPayId, c.PrjMaId, c.CorMaId, c.CmoPaySt, c.CmoCosAccId, c.PrjPhaId, l.CmoResLiUi, l.CmoResLiTy, l.CmoResLiUm,
     l.CmoResLiBr, IFNULL(l.ProductionBased, l.CmoResLiTy IN (100, 200, 210)),
-    IF(IFNULL(l.ProductionBased, l.CmoResLiTy IN (100, 200, 210)) = 1, IFNULL(p_ProductionQty, 1), IFNULL(c.CmoCosMaQ1, 0) * IFNULL(p_ProductionQty, 1)),
-    IF(IFNULL(l.ProductionBased, l.CmoResLiTy IN (100, 200, 210)) = 1, NULL, IFNULL(p_ProductionQty, 1)),
+    IF(IFNULL(l.ProductionBased, l.CmoResLiTy IN (100, 200, 210)) <> 0, IFNULL(p_ProductionQty, 1), IFNULL(c.CmoCosMaQ1, 0) * IFNULL(p_ProductionQty, 1)),
+    IF(IFNULL(l.ProductionBased, l.CmoResLiTy IN (100, 200, 210)) <> 0, NULL, IFNULL(p_ProductionQty, 1)),
     1, 0, 0, 0, 0,
     l.CmoResLiEqpFuelCons, l.CmoResLiEqpFuelType, l.CmoResLiEqpMaintCost, l.CmoResLiEqpOwnCost, l.CmoResLiEqpRepCost, l.CmoResLiEqpWearCost,
     l.CmoResLiSequence, l.CmoResLiNotes, p_UserId, NOW(), p_UserId, NOW()
@@ -838,6 +839,15 @@ BEGIN
   DECLARE v_done INT DEFAULT 0;
   DECLARE cur CURSOR FOR SELECT DISTINCT IFNULL(CorMaId, 0) FROM cmopayma WHERE PrjMaId = p_ProjectId;
   DECLARE CONTINUE HANDLER FOR NOT FOUND SET v_done = 1;
+
+  -- the costs the soft costs rest on are brought up to date first (the soft-cost screen calls this alone)
+  OPEN cur;
+  c: LOOP
+    FETCH cur INTO v_co;
+    IF v_done THEN LEAVE c; END IF;
+    CALL Prirolio_CalcProjectDetails(p_ProjectId, v_co, '%'); SET v_done = 0;
+  END LOOP;
+  CLOSE cur;
 
   DELETE i FROM projectsoftcostitems i LEFT JOIN cmocosma c ON c.CmoCosMaId = i.PayItemId
   WHERE i.ProjectId = p_ProjectId AND i.ProjectSoftCostItemType = 2 AND c.CmoCosMaId IS NULL;

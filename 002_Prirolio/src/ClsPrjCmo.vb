@@ -6,7 +6,7 @@ Imports DevExpress.XtraEditors.Repository
 Imports DevExpress.XtraGrid.Views.Base
 Imports DevExpress.XtraGrid.Views.Grid
 Imports MySqlConnector
-Imports Prirolio.CaltaBex
+Imports CaltaBex
 ''' <summary>
 ''' Holds one project's or change order's cost model in DS_Prj: pay items, work tasks (cost items),
 ''' resources, takeoff items, phases, fuel rates and the RFQ and quote tables, plus the adapters
@@ -1852,5 +1852,37 @@ Public Class ClsPrjCmo
             End Select
         Catch ex As Exception
         End Try
+    End Sub
+
+    ''' <summary>
+    ''' An empty cost model, for callers that only need the class, not a project's tables.
+    ''' </summary>
+    Public Sub New()
+    End Sub
+
+    ' frmPrjCmo's RFQ and quote grids save their table as soon as a row is committed or deleted.
+    Public Sub dgvRfqMa_RowUpdated(sender As Object, e As RowObjectEventArgs)
+        UpdateRfq()
+    End Sub
+    Public Sub dgvRfqMaCn_RowUpdated(sender As Object, e As RowObjectEventArgs)
+        UpdateRfqCn()
+    End Sub
+    Public Sub dgvRfqMaAtt_RowUpdated(sender As Object, e As RowObjectEventArgs)
+        UpdateRfqAttachments()
+    End Sub
+    Public Sub dgvRfqMaAtt_RowDeleted(sender As Object, e As RowDeletedEventArgs)
+        UpdateRfqAttachments()
+    End Sub
+    Public Sub dgvRfqTdeSel_RowUpdated(sender As Object, e As RowObjectEventArgs)
+        UpdateRfqTrades()
+    End Sub
+    Public Sub dgvQteMa_RowUpdated(sender As Object, e As RowObjectEventArgs)
+        UpdateResourceQuotes()
+    End Sub
+    Public Sub dgvQteMa_RowDeleted(sender As Object, e As RowDeletedEventArgs)
+        UpdateResourceQuotes()
+    End Sub
+    Public Sub dgvQteMaPay_RowUpdated(sender As Object, e As RowObjectEventArgs)
+        UpdatePayCostQuotes()
     End Sub
 End Class

@@ -93,12 +93,12 @@ Partial Public Class frmMaster
     ''' A BarEditItem keeps its value in EditValue as an Object, so readers must allow for Nothing
     ''' before treating it as a date.
     ''' </summary>
-    Private WithEvents btnClockInTime As DevExpress.XtraBars.BarEditItem
+    Friend WithEvents btnClockInTime As DevExpress.XtraBars.BarEditItem
     Private WithEvents RepositoryItemDateEdit1 As DevExpress.XtraEditors.Repository.RepositoryItemDateEdit
-    Private WithEvents btnClockIn As DevExpress.XtraBars.BarButtonItem
-    Private WithEvents txtClockInProject As DevExpress.XtraBars.BarStaticItem
-    Private WithEvents txtClockInAccount As DevExpress.XtraBars.BarButtonItem
-    Private WithEvents pgrClockInInfo As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents btnClockIn As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents txtClockInProject As DevExpress.XtraBars.BarStaticItem
+    Friend WithEvents txtClockInAccount As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents pgrClockInInfo As DevExpress.XtraBars.Ribbon.RibbonPageGroup
     Private WithEvents btnHome As DevExpress.XtraBars.BarButtonItem
     Private WithEvents btnViewLogs As DevExpress.XtraBars.BarButtonItem
     Private WithEvents RibbonPageGroup1 As DevExpress.XtraBars.Ribbon.RibbonPageGroup

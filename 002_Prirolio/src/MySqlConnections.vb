@@ -138,7 +138,7 @@ Module MySqlConnections
     ''' Only the value is sent as a parameter. Table and field go into the SQL text as given, so
     ''' they must be valid identifiers.
     ''' </summary>
-    Public Function GetRecordCountByValue(table As String, field As String, value) As Object
+    Public Function GetRecordCountByValue(table As String, field As String, value As Object) As Object
         Dim recordCount As Integer
         Using dc As New MySqlConnection(csPrirolio)
             dc.Open()

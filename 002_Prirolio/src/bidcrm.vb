@@ -298,7 +298,7 @@ Module bidcrm
     Public Sub SetupPrjConnection(Optional ByVal Admin As Boolean = False)
         If Admin Then
             CompanyDbUser = "prirolio"
-            CompanyDbUserPw = "<admin-db-password>"
+            CompanyDbUserPw = Configuration.ConfigurationManager.AppSettings("AdminDbPassword")
         Else
             CompanyDbUser = drInstance("InstanceDbUser")
             CompanyDbUserPw = drInstance("InstanceDbPw")

@@ -46,4 +46,15 @@ Module devart_mysql
             ta.FillSchema(dt, SchemaType.Source)
         End If
     End Sub
+
+    ''' <summary>
+    ''' LoadData for a table whose primary key is keyColumns (several columns, as in LoadDataMulKeys).
+    ''' The DataTable is named after the table that follows FROM in sql.
+    ''' </summary>
+    Public Sub LoadData(ByRef DS As DataSet, ByRef DT As DataTable, ByRef TA As MySqlDataAdapter, ByVal sql As String, ByVal keyColumns() As String)
+        Dim table As String = System.Text.RegularExpressions.Regex.Match(sql, "\bFROM\s+`?(\w+)", System.Text.RegularExpressions.RegexOptions.IgnoreCase).Groups(1).Value
+        LoadData(DS, DT, TA, sql, table)
+        Dim dtKeys As DataTable = DT
+        DT.PrimaryKey = keyColumns.Select(Function(column) dtKeys.Columns(column)).ToArray()
+    End Sub
 End Module

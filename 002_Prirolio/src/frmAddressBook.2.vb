@@ -211,7 +211,7 @@ Partial Public Class frmAddressBook
         rptContacts.hdrCompany.GroupFields.Add(cHdr1)
 
         rptContacts.hdrCompany.BackColor = Color.LightGray
-        rptContacts.rptAlvariaSysHdr.ReportSource = GetPrirolioHeaderReport()
+        rptContacts.rptCydeTroHdr.ReportSource = GetPrirolioHeaderReport()
 
 
         With rptContacts

@@ -106,4 +106,43 @@ Public Class frmBluestake
         rptBluestakeLog.ShowPreviewDialog()
     End Sub
 
+
+    ''' <summary>
+    ''' Loads the dig notices (bluma) of the status picked in the nav bar, only PrjMaId's in
+    ''' "Project" mode, with their damage incidents (bludam) as the blumabludam detail. Grid edits
+    ''' and deletes are saved at once.
+    ''' </summary>
+    Private Sub frmBluestake_Load(sender As Object, e As EventArgs)
+        Dim prjFilter As String = If(formType = "Project", " WHERE BluMaId IN (SELECT BluMaId FROM bluma WHERE PrjMaId = @PrjMaId)", "")
+        sqlBluMa = "SELECT * FROM bluma WHERE BluMaStatus LIKE @StatusId" & If(formType = "Project", " AND PrjMaId = @PrjMaId", "")
+        sqlBluDam = "SELECT * FROM bludam" & prjFilter
+        ParSetup(parStatus, "@StatusId", MySqlDbType.VarChar, curStatusId)
+        ' The schema is read without the filters, whose parameters are added to the commands below.
+        LoadData(ds_blu, dt_bluma, ta_bluma, "SELECT * FROM bluma", "bluma", False)
+        LoadData(ds_blu, dt_bludam, ta_bludam, "SELECT * FROM bludam", "bludam", False)
+        ta_bluma.SelectCommand.CommandText = sqlBluMa
+        ta_bludam.SelectCommand.CommandText = sqlBluDam
+        ta_bluma.SelectCommand.Parameters.Add(parStatus)
+        If formType = "Project" Then
+            ta_bluma.SelectCommand.Parameters.AddWithValue("@PrjMaId", PrjMaId)
+            ta_bludam.SelectCommand.Parameters.AddWithValue("@PrjMaId", PrjMaId)
+            dt_bluma.Columns("PrjMaId").DefaultValue = PrjMaId
+        End If
+        dt_bluma.Columns("BluMaStatus").DefaultValue = curStatusId
+        DefALVARIAValues(dt_bluma)
+        DefALVARIAValues(dt_bludam)
+        ds_blu.Relations.Add("blumabludam", dt_bluma.Columns("BluMaId"), dt_bludam.Columns("BluMaId"), False)
+        FillDatatable(dt_bluma, ta_bluma, False)
+        FillDatatable(dt_bludam, ta_bludam, False)
+        grcPrjBluestake.DataSource = ds_blu
+
+        SetupBluestakeStatus()
+        colBluMaStatus.ColumnEdit = rilBluStatus
+        SetupNavBar(nbcStatus, dt_blustatus, "EntityItemId", "EntityItemDesc", curStatusId)
+        AddHandler nbcStatus.LinkClicked, AddressOf NavLinkClick
+        AddHandler dgvPrjBluestake.RowUpdated, Sub() UpdatePrjBluestakes()
+        AddHandler dgvPrjBluestake.RowDeleted, Sub() UpdatePrjBluestakes()
+        AddHandler dgvBluDam.RowUpdated, Sub() UpdatePrjBluestakes()
+        AddHandler dgvBluDam.RowDeleted, Sub() UpdatePrjBluestakes()
+    End Sub
 End Class

@@ -80,7 +80,7 @@ Public Class frmCostAccLibrary
         Dim gv = dgvCostAccLib
         Dim selectedRows = gv.GetSelectedRows
 
-        For Each focus In selectedRows
+        For Each focus As Integer In selectedRows
 
             Dim R As DataRow
             R = gv.GetDataRow(focus)

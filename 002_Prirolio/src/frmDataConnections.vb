@@ -43,7 +43,7 @@ Public Class frmDataConnections
             ' Only the exact text "Windows Auth" selects ixverented security; any other value uses
             ' the stored User and Password.
             If objSelDataRow("AuthenticationMode") = "Windows Auth" Then
-                builder.IxverentedSecurity = True
+                builder.IntegratedSecurity = True
             Else
                 builder.UserID = objSelDataRow("User")
                 builder.Password = objSelDataRow("Password")

@@ -133,7 +133,7 @@ Public Class frmDisOrd
             btn.FlatStyle = FlatStyle.Flat
             btn.BackColor = btnPrjStBackColor
             If defOrderStatus = btn.Tag Then
-                btn.BackColor = Drawing.Color.LightSteelBlue
+                btn.BackColor = System.Drawing.Color.LightSteelBlue
                 lastBtn = btn
             End If
             AddHandler btn.Click, AddressOf ClickButton
@@ -146,7 +146,7 @@ Public Class frmDisOrd
     Sub ClickButton(sender As Object, e As EventArgs) Handles MyBase.Click
         lastBtn.BackColor = btnPrjStBackColor
         Dim btn As Button = sender
-        btn.BackColor = Drawing.Color.LightSteelBlue
+        btn.BackColor = System.Drawing.Color.LightSteelBlue
         defOrderStatus = btn.Tag
     End Sub
     Private Sub FormatGridview()
@@ -221,7 +221,7 @@ Public Class frmDisOrd
         Dim popx As Integer = Cursor.Position.X
         Dim popy As Integer = Cursor.Position.Y
         If e.Button = MouseButtons.Right Then
-            cmnRightClick.Show(New Drawing.Point(popx, popy))
+            cmnRightClick.Show(New System.Drawing.Point(popx, popy))
         End If
     End Sub
     Private Sub PrintPOToolStripMenuItem_Click(sender As Object, e As EventArgs)

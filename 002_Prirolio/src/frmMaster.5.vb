@@ -86,7 +86,7 @@ Partial Public Class frmMaster
         Else
             Dim dd As New frmCmoPayLib
             ' The flag is set before OpenForm, so it is in place when the library form opens.
-            dd.jbaPayItems = True
+            dd.dorneniaPayItems = True
             bidcrm.OpenForm(dd, e.Item.Caption)
         End If
     End Sub

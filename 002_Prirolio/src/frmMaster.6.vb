@@ -372,29 +372,31 @@ Partial Public Class frmMaster
                 .UseShellExecute = False
             }
 
-            ' ArgumentList passes each value as a separate argument, so a site URL or folder path
+            ' Each value is passed as a separate, quoted argument, so a site URL or folder path
             ' that contains spaces needs no quoting.
-            startInfo.ArgumentList.Add("-NoProfile")
-            startInfo.ArgumentList.Add("-ExecutionPolicy")
-            startInfo.ArgumentList.Add("Bypass")
-            startInfo.ArgumentList.Add("-File")
-            startInfo.ArgumentList.Add(scriptPath)
-            startInfo.ArgumentList.Add("-SiteUrl")
-            startInfo.ArgumentList.Add(siteUrl)
-            startInfo.ArgumentList.Add("-LocalFolderPath")
-            startInfo.ArgumentList.Add(sourceFolder)
-            startInfo.ArgumentList.Add("-DocumentLibrary")
-            startInfo.ArgumentList.Add(libraryName)
+            Dim argumentList As New List(Of String)
+            argumentList.Add("-NoProfile")
+            argumentList.Add("-ExecutionPolicy")
+            argumentList.Add("Bypass")
+            argumentList.Add("-File")
+            argumentList.Add(scriptPath)
+            argumentList.Add("-SiteUrl")
+            argumentList.Add(siteUrl)
+            argumentList.Add("-LocalFolderPath")
+            argumentList.Add(sourceFolder)
+            argumentList.Add("-DocumentLibrary")
+            argumentList.Add(libraryName)
 
             ' A blank or cancelled target folder leaves out both the switch and its value instead
             ' of passing an empty string.
             If Not String.IsNullOrWhiteSpace(targetFolder) Then
-                startInfo.ArgumentList.Add("-TargetFolder")
-                startInfo.ArgumentList.Add(targetFolder)
+                argumentList.Add("-TargetFolder")
+                argumentList.Add(targetFolder)
             End If
 
             ' Process.Start does not wait for the script. The message only means PowerShell
             ' launched; upload success or failure is never reported back here.
+            startInfo.Arguments = String.Join(" ", argumentList.Select(Function(a) """" & a.Replace("""", "\""") & """"))
             Process.Start(startInfo)
             XtraMessageBox.Show("SharePoint upload started in PowerShell.", "SharePoint Upload", MessageBoxButtons.OK, MessageBoxIcon.Information)
         Catch ex As Exception

@@ -6,7 +6,6 @@ Imports CaltaBex
 Partial Public Class frmPayHist
     Inherits DevExpress.XtraBars.Ribbon.RibbonForm
 
-    Dim diaType = "None"
     Dim clientCode As String = ""
     Dim parBidResItems_CmoPayId As New MySqlParameter
 #Region "Form Load"

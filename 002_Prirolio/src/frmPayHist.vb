@@ -41,7 +41,7 @@ Partial Public Class frmPayHist
     ''' `diaType = ""` is True when it was never assigned. Calling a member such as diaType.Length
     ''' would throw instead.
     ''' </summary>
-    Public diaType As String
+    Public diaType As String = "None"
 
     ''' <summary>
     ''' If the caller never assigns this, it reads as 0. Any branch that keys on fillType therefore

@@ -117,13 +117,13 @@ Public Class frmPlanswift
                 Else
                     trId = drTrade(0)("TdeId")
                 End If
-                drNew = DT_CmoPayMa.NewRow
+                drNew = clsEstLibCostModel.DT_CmoPayMa.NewRow
                 drNew("CmoPayDe") = task
                 drNew("CmoPayUm") = uM
                 drNew("TdeId") = trId
                 drNew("CmoPayPlanswiftFormula") = formula
-                drNew("PrjMaId") = curProject
-                DT_CmoPayMa.Rows.Add(drNew)
+                drNew("PrjMaId") = clsEstLibCostModel.curProject
+                clsEstLibCostModel.DT_CmoPayMa.Rows.Add(drNew)
                 ' Saving after each row keeps earlier items stored if a later one fails.
                 UpdatePayLibrary()
             Next

@@ -288,7 +288,7 @@ Partial Public Class frmPrjCmo
 
         ' The old and new cell values are logged for every path except the UM mismatch exit.
         AddEventHistory("Work Task Update", dr("CmoCosMaDe") & " " & e.Column.Caption & " Updated", "Work Task", cmoCosMaId, curProject, e.OldValue, e.Value)
-        CalcPrjMaster()
+        clsCostModel.CalcPrjMaster()
         StopWaitForm()
 
     End Sub
@@ -319,13 +319,13 @@ Partial Public Class frmPrjCmo
         Else
             gv.UpdateCurrentRow()
 
-            UpdateResources()
+            clsCostModel.UpdateResources()
 
             ' Resources are saved first, and then the change is applied through the cost model
             ' from this row and the event arguments.
             CostModel.UpdateResourceFromGrid(dr, e)
 
-            CalcPrjMaster()
+            clsCostModel.CalcPrjMaster()
             StopWaitForm()
 
         End If
@@ -414,18 +414,18 @@ Partial Public Class frmPrjCmo
             Select Case dgv.Name
                 Case dgvCmoPayMa.Name
                     ' need to update resources for no items left
-                    UpdateResources()
-                    UpdateCostItems()
-                    UpdatePayItems()
+                    clsCostModel.UpdateResources()
+                    clsCostModel.UpdateCostItems()
+                    clsCostModel.UpdatePayItems()
                 Case dgvCmoCosMa.Name
                     ' need to update resources for no items left
-                    UpdateResources()
-                    UpdateCostItems()
+                    clsCostModel.UpdateResources()
+                    clsCostModel.UpdateCostItems()
                 Case dgvCmoResMa.Name
-                    UpdateResources()
+                    clsCostModel.UpdateResources()
             End Select
-            CalcPrjMaster()
-            FillCostTables()
+            clsCostModel.CalcPrjMaster()
+            clsCostModel.FillCostTables()
             StopWaitForm()
 
         End If
@@ -434,19 +434,19 @@ Partial Public Class frmPrjCmo
 
     Private Sub dgvCmoPayMa_RowUpdated(sender As Object, e As RowObjectEventArgs) Handles dgvCmoPayMa.RowUpdated
 
-        UpdatePayItems()
+        clsCostModel.UpdatePayItems()
 
     End Sub
 
     Private Sub dgvCmoResMa_RowUpdated(sender As Object, e As RowObjectEventArgs) Handles dgvCmoResMa.RowUpdated
 
-        UpdateResources()
+        clsCostModel.UpdateResources()
 
     End Sub
 
     Private Sub dgvCmoCosMa_RowUpdated(sender As Object, e As RowObjectEventArgs) Handles dgvCmoCosMa.RowUpdated
 
-        UpdateCostItems()
+        clsCostModel.UpdateCostItems()
 
     End Sub
 
@@ -675,18 +675,18 @@ Partial Public Class frmPrjCmo
         Select Case dgv.Name
             Case "dgvCmoPayMa"
                 PayItemStatus(3, dgv)
-                UpdatePayItems()
-                UpdateCostItems()
-                UpdateResources()
+                clsCostModel.UpdatePayItems()
+                clsCostModel.UpdateCostItems()
+                clsCostModel.UpdateResources()
             Case "dgvCmoCosMa"
                 CostItemStatus(3, dgv)
-                UpdateCostItems()
-                UpdateResources()
+                clsCostModel.UpdateCostItems()
+                clsCostModel.UpdateResources()
             Case "dgvCmoResMa"
                 ResourceStatus(3, dgv)
-                UpdateResources()
+                clsCostModel.UpdateResources()
         End Select
-        CalcPrjMaster()
+        clsCostModel.CalcPrjMaster()
 
     End Sub
 

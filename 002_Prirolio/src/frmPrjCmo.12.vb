@@ -103,7 +103,7 @@ Partial Public Class frmPrjCmo
 
         ' Bold if unit price is locked
         If GetInt(dr, "CmoPayUpLock") = 1 Then _
-            e.Appearance.FontStyleDelta = e.Appearance.FontStyleDelta Or Drawing.FontStyle.Bold
+            e.Appearance.FontStyleDelta = e.Appearance.FontStyleDelta Or System.Drawing.FontStyle.Bold
 
         ' Unit price / balance logic
         Dim csPayUp As Decimal = GetDecimal(dr, "CmoPayUp")

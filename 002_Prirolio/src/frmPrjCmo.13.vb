@@ -329,7 +329,7 @@ Partial Public Class frmPrjCmo
         Dim report As New rptPrjRfq
         ' Stops the DevExpress viewer from prompting for parameters, since they are set in code.
         report.RequestParameters = False
-        report.rptCydeTroHdr.ReportSource = GetPrirolioHeaderReport()
+        report.rptAlvariaSysHdr.ReportSource = GetPrirolioHeaderReport()
         report.rptPrjHdr.ReportSource = PrjHdrReport(clsCostModel.curProject)
 
         report.lblRfqDesc.Text = dr_RfqMa("RfqMaDe")

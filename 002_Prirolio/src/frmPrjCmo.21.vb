@@ -11,11 +11,6 @@ Partial Public Class frmPrjCmo
 
 #Region "Declarations"
 
-    Private Enum FormatKind
-        None = 0
-        Row = 1
-        ParentCostRow = 2
-    End Enum
 
 #End Region
 

@@ -10,8 +10,8 @@ Partial Public Class frmPrjCmo
     Sub RunCostAccountBudget()
         Dim rptCostAccount As New rptPrjPhBudget
 
-        rptCostAccount.lblPrjInfo.Text = clsCostModel.GetPrjNuDesc(clsCostModel.DR_PrjInfo)
-        rptCostAccount.rptAlvariaSysHdr.ReportSource = GetPrirolioHeaderReport()
+        rptCostAccount.lblPrjInfo.Text = CaltaBex.clsCostModel.GetPrjNuDesc(clsCostModel.DR_PrjInfo)
+        rptCostAccount.rptCydeTroHdr.ReportSource = GetPrirolioHeaderReport()
         rptCostAccount.DataSource = clsCostModel.dtCmoCosAcc
 
         rptCostAccount.lblPhaseCode.DataBindings.Add("Text", clsCostModel.dtCmoCosAcc, "CmoCosAccCode")
@@ -231,7 +231,7 @@ Partial Public Class frmPrjCmo
                 If rowPayItem IsNot Nothing Then
                     rowPayItem.Item("CmoPayQt") = Quant
                     clsCostModel.UpdatePayItems()
-                    clsCostModel.ExecutePayQtyUpdate(PayItemId)
+                    CaltaBex.clsCostModel.ExecutePayQtyUpdate(PayItemId)
                 End If
             End If
 
@@ -286,7 +286,7 @@ Partial Public Class frmPrjCmo
                     If rowCostItem IsNot Nothing Then
                         rowCostItem.Item("CmoCosMaQ1") = Quant
                         clsCostModel.UpdateCostItems()
-                        clsCostModel.ExecuteCostQtyChange(costItemId)
+                        CaltaBex.clsCostModel.ExecuteCostQtyChange(costItemId)
                     End If
                 End If
             End If

@@ -9,6 +9,7 @@ Imports CaltaBex
 
 Partial Public Class frmPrjCmo
     Inherits DevExpress.XtraBars.Ribbon.RibbonForm
+    Private components As System.ComponentModel.IContainer
 
     Friend WithEvents colCmoPayCostMatUp As DevExpress.XtraGrid.Columns.GridColumn
     Friend WithEvents colCmoPayCostSubUp As DevExpress.XtraGrid.Columns.GridColumn
@@ -85,6 +86,8 @@ Partial Public Class frmPrjCmo
     Private HideAssignedCostAccounts As Boolean = False
     Private syncing As Boolean = False
     Private dtQuoteRequest As New DataTable
+    Private taQuoteRequest As New MySqlDataAdapter
+    Private sqlQuoteRequest As String
     ''' <summary>
     ''' Binds the form to one project, cost model type and work order. In the code shown, curProject
     ''' and woId are assigned only here, and the costModelType default of 1 is always replaced by

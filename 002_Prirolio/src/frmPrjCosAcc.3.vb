@@ -290,4 +290,16 @@ Partial Public Class frmPrjCosAcc
         RefreshCostAccountTables()
     End Sub
 
+
+    ''' <summary>
+    ''' Loads the project's cost accounts with their pay items, work tasks and estimated and actual
+    ''' resources as detail levels, the charts, and the account grid's stored layout, whose id the
+    ''' closing save writes back.
+    ''' </summary>
+    Private Sub frmPrjCosAcc_Load(sender As Object, e As EventArgs) Handles Me.Load
+        LoadPrjCostAcc()
+        grcAccountCodes.DataSource = dtCostAccounts
+        LoadCharts()
+        SystemGridLayout(dgvAccountCodes, LayoutId)
+    End Sub
 End Class

@@ -90,7 +90,7 @@ Partial Class frmPrjCosAcc
         Me.colCmoPayId = New DevExpress.XtraGrid.Columns.GridColumn()
         Me.colCmoPayClId = New DevExpress.XtraGrid.Columns.GridColumn()
         Me.colCmoPayLibId = New DevExpress.XtraGrid.Columns.GridColumn()
-        Me.colCmoPayLibDORNENIA = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.colCmoPayLibJBA = New DevExpress.XtraGrid.Columns.GridColumn()
         Me.colCmoPayCl = New DevExpress.XtraGrid.Columns.GridColumn()
         Me.colCmoPayDe = New DevExpress.XtraGrid.Columns.GridColumn()
         Me.colCmoPayQt = New DevExpress.XtraGrid.Columns.GridColumn()
@@ -883,7 +883,7 @@ Partial Class frmPrjCosAcc
         Me.dgvPayItems.Appearance.HeaderPanel.Options.UseFont = True
         Me.dgvPayItems.Appearance.Row.Font = New System.Drawing.Font("Tahoma", 10.0!)
         Me.dgvPayItems.Appearance.Row.Options.UseFont = True
-        Me.dgvPayItems.Columns.AddRange(New DevExpress.XtraGrid.Columns.GridColumn() {Me.colCmoPayCostPlugLabUp, Me.colCmoPayCostPlugLabTot, Me.colCmoPayCostPlugEqpUp, Me.colCmoPayCostPlugEqpTot, Me.colCmoPayCostPlugMatUp, Me.colCmoPayCostPlugMatTot, Me.colCmoPayCostPlugSubUp, Me.colCmoPayCostPlugSubTot, Me.colCmoPayCostPlugOthUp, Me.colCmoPayCostPlugOthTot, Me.colCmoPayCostQuoteMatUp, Me.colCmoPayCostQuoteMatTot, Me.colCmoPayCostQuoteSubUp, Me.colCmoPayCostQuoteSubTot, Me.colCmoPayNo, Me.colCmoPayId, Me.colCmoPayClId, Me.colCmoPayLibId, Me.colCmoPayLibDORNENIA, Me.colCmoPayCl, Me.colCmoPayDe, Me.colCmoPayQt, Me.colCmoPayTakTot, Me.colCmoPayUm, Me.colCmoPayUp, Me.colCmoPayTot, Me.colCmoPayNotes, Me.colCmoPaySchStartDate, Me.colCmoPaySchEndDate, Me.colCmoPayActStartDate, Me.colCmoPayActEndDate, Me.colCmoPayPerComplete, Me.colCmoPayCostUp, Me.colCmoPayCostTot, Me.colCmoPayDetailUp, Me.colCmoPayDetailTot, Me.colCmoPayCostQuoteUp, Me.colCmoPayCostQuote, Me.colCmoPayCostSource, Me.colCmoPayCostPlugUp, Me.colCmoPayCostPlug, Me.colCmoPayCostLab, Me.colCmoPayCostLabHr, Me.colCmoPayCostMat, Me.colCmoPayCostEqp, Me.colCmoPayCostEqpHr, Me.colCmoPayCostSub, Me.colCmoPayCostOth, Me.colCmoRetPer, Me.colCmoRetTot, Me.colCmoPayRvwStatus, Me.colCmoPaySt, Me.colCmoPaySu, Me.colCmoPaySuId, Me.GridColumn1, Me.colCorMaId, Me.colAssetMaId, Me.tlcTradeId, Me.colPaySub, Me.colRfqCnId_CmoPay, Me.GridColumn2, Me.GridColumn3, Me.GridColumn4, Me.GridColumn5, Me.colCmoPayType, Me.colCmoPayCopyId, Me.colCmoPayUnitBal, Me.colCmoPayCostMargin, Me.colCmoPayQtyBilled, Me.colCmoPayQtyRem, Me.colCmoPayPrevBilled, Me.colCmoPayTotBilled, Me.colCmoPayTotRem, Me.colCmoPayTotBilledStoredMat, Me.colCmoPayRetTot, Me.colCmoPayUpLock, Me.colCmoCosAccId_Desc, Me.GridColumn6, Me.colRfqMaId_CmoPay, Me.colCmoPayExcTot})
+        Me.dgvPayItems.Columns.AddRange(New DevExpress.XtraGrid.Columns.GridColumn() {Me.colCmoPayCostPlugLabUp, Me.colCmoPayCostPlugLabTot, Me.colCmoPayCostPlugEqpUp, Me.colCmoPayCostPlugEqpTot, Me.colCmoPayCostPlugMatUp, Me.colCmoPayCostPlugMatTot, Me.colCmoPayCostPlugSubUp, Me.colCmoPayCostPlugSubTot, Me.colCmoPayCostPlugOthUp, Me.colCmoPayCostPlugOthTot, Me.colCmoPayCostQuoteMatUp, Me.colCmoPayCostQuoteMatTot, Me.colCmoPayCostQuoteSubUp, Me.colCmoPayCostQuoteSubTot, Me.colCmoPayNo, Me.colCmoPayId, Me.colCmoPayClId, Me.colCmoPayLibId, Me.colCmoPayLibJBA, Me.colCmoPayCl, Me.colCmoPayDe, Me.colCmoPayQt, Me.colCmoPayTakTot, Me.colCmoPayUm, Me.colCmoPayUp, Me.colCmoPayTot, Me.colCmoPayNotes, Me.colCmoPaySchStartDate, Me.colCmoPaySchEndDate, Me.colCmoPayActStartDate, Me.colCmoPayActEndDate, Me.colCmoPayPerComplete, Me.colCmoPayCostUp, Me.colCmoPayCostTot, Me.colCmoPayDetailUp, Me.colCmoPayDetailTot, Me.colCmoPayCostQuoteUp, Me.colCmoPayCostQuote, Me.colCmoPayCostSource, Me.colCmoPayCostPlugUp, Me.colCmoPayCostPlug, Me.colCmoPayCostLab, Me.colCmoPayCostLabHr, Me.colCmoPayCostMat, Me.colCmoPayCostEqp, Me.colCmoPayCostEqpHr, Me.colCmoPayCostSub, Me.colCmoPayCostOth, Me.colCmoRetPer, Me.colCmoRetTot, Me.colCmoPayRvwStatus, Me.colCmoPaySt, Me.colCmoPaySu, Me.colCmoPaySuId, Me.GridColumn1, Me.colCorMaId, Me.colAssetMaId, Me.tlcTradeId, Me.colPaySub, Me.colRfqCnId_CmoPay, Me.GridColumn2, Me.GridColumn3, Me.GridColumn4, Me.GridColumn5, Me.colCmoPayType, Me.colCmoPayCopyId, Me.colCmoPayUnitBal, Me.colCmoPayCostMargin, Me.colCmoPayQtyBilled, Me.colCmoPayQtyRem, Me.colCmoPayPrevBilled, Me.colCmoPayTotBilled, Me.colCmoPayTotRem, Me.colCmoPayTotBilledStoredMat, Me.colCmoPayRetTot, Me.colCmoPayUpLock, Me.colCmoCosAccId_Desc, Me.GridColumn6, Me.colRfqMaId_CmoPay, Me.colCmoPayExcTot})
         Me.dgvPayItems.DetailHeight = 1500
         GridFormatRule1.Column = Me.colCmoPayUp
         GridFormatRule1.ColumnApplyTo = Me.colCmoPayUp
@@ -1067,9 +1067,9 @@ Partial Class frmPrjCosAcc
         '
         'colCmoPayLibDORNENIA
         '
-        Me.colCmoPayLibDORNENIA.Caption = "DORNENIA Pay Library"
-        Me.colCmoPayLibDORNENIA.FieldName = "CmoPayLibDORNENIA"
-        Me.colCmoPayLibDORNENIA.Name = "colCmoPayLibDORNENIA"
+        Me.colCmoPayLibJBA.Caption = "DORNENIA Pay Library"
+        Me.colCmoPayLibJBA.FieldName = "CmoPayLibDORNENIA"
+        Me.colCmoPayLibJBA.Name = "colCmoPayLibDORNENIA"
         '
         'colCmoPayCl
         '

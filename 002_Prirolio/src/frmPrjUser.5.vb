@@ -277,7 +277,7 @@ Partial Public Class frmPrjUser
     End Sub
     Private Sub RunBidResultsReport(preview As Boolean)
         Dim rpt As New rptPrjBidRes
-        Dim rptAlvariaHdr As rptPrirolio = GetPrirolioHeaderReport()
+        Dim rptAlvariaHdr As rptPrirolioHeader = GetPrirolioHeaderReport()
         rpt.rptAlvariaSysHdr.ReportSource = rptAlvariaHdr
 
         Dim rptPrjHdr As rptPrjHdr = rpt.rptPrjHdr.ReportSource
@@ -318,7 +318,7 @@ Partial Public Class frmPrjUser
         rptHdr = PrjHdrReport(prjNumber)
         rptInfo.rptPrjHdr.ReportSource = rptHdr
 
-        Dim rptAlvariaHdr As rptPrirolio = GetPrirolioHeaderReport()
+        Dim rptAlvariaHdr As rptPrirolioHeader = GetPrirolioHeaderReport()
         rptInfo.rptAlvariaSysHdr.ReportSource = rptAlvariaHdr
 
         rptInfo.Watermark.Image = imgWatermark

@@ -264,7 +264,7 @@ Partial Public Class frmProposals
         ' The sync runs only when proposal item pricing is enabled. Otherwise this button does
         ' nothing beyond posting pending edits.
         If ProposalItemPricing Then  'Proposal Item Pricing is enabled so run proposal items
-            clsCostModel.ExecuteSyncProposalItems(prjNu)
+            CaltaBex.clsCostModel.ExecuteSyncProposalItems(prjNu)
             FillDatatable(dtProposalItems, taProposalItems, True)  'fill Proposal Items in case we are going to preview the report
         End If
     End Sub
@@ -314,7 +314,7 @@ Partial Public Class frmProposals
     ''' </summary>
     Private Sub dgvProposalItems_RowUpdated(sender As Object, e As DevExpress.XtraGrid.Views.Base.RowObjectEventArgs) Handles dgvProposalItems.RowUpdated
         UpdateProposalItems()
-        clsCostModel.ExecuteSyncProposalItems(prjNu)
+        CaltaBex.clsCostModel.ExecuteSyncProposalItems(prjNu)
         FillDatatable(dtProposalItems, taProposalItems, False)
         FillDatatable(DT_PrjProCn, TA_PrjProCn, False)
     End Sub
@@ -332,7 +332,7 @@ Partial Public Class frmProposals
             Return
         End If
         If ProposalItemPricing Then  'Proposal Item Pricing is enabled so run proposal items
-            clsCostModel.ExecuteSyncProposalItems(prjNu)
+            CaltaBex.clsCostModel.ExecuteSyncProposalItems(prjNu)
             FillDatatable(dtProposalItems, taProposalItems, False)
         End If
         FillDatatable(DT_PrjProCn, TA_PrjProCn, False)
@@ -341,7 +341,7 @@ Partial Public Class frmProposals
 
     Private Sub btnRefresh_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnRefresh.ItemClick
         If ProposalItemPricing Then  'Proposal Item Pricing is enabled so run proposal items
-            clsCostModel.ExecuteSyncProposalItems(prjNu)
+            CaltaBex.clsCostModel.ExecuteSyncProposalItems(prjNu)
             FillDatatable(dtProposalItems, taProposalItems, True)
         End If
         FillDatatable(DT_PrjProCn, TA_PrjProCn, True)
@@ -451,7 +451,7 @@ Partial Public Class frmProposals
         UpdateDatatable(dt, ta, "")
 
         Dim clsCostModel As New ClsPrjCmo
-        clsCostModel.ExecuteSyncProposalItems(prjNu)
+        CaltaBex.clsCostModel.ExecuteSyncProposalItems(prjNu)
         ' This is the form's proposal item table. The dialog's table of the same name only exists
         ' inside the Using block.
         FillDatatable(dtProposalItems, taProposalItems, False)
@@ -463,7 +463,7 @@ Partial Public Class frmProposals
     ''' </summary>
     Private Sub dgvProposalItems_RowDeleted(sender As Object, e As DevExpress.Data.RowDeletedEventArgs) Handles dgvProposalItems.RowDeleted
         UpdateProposalItems()
-        clsCostModel.ExecuteSyncProposalItems(prjNu)
+        CaltaBex.clsCostModel.ExecuteSyncProposalItems(prjNu)
         FillDatatable(dtProposalItems, taProposalItems, False)
         FillDatatable(DT_PrjProCn, TA_PrjProCn, False)
     End Sub

@@ -422,4 +422,49 @@ Public Class frmTasks
         End Using
         RefreshTasks()
     End Sub
+
+    ''' <summary>
+    ''' Loads the tasks (issma) of projectId ("%" for every project) in the status curStatusId,
+    ''' narrowed to woId for a work order and to PayItem for a pay item, with each task's comments
+    ''' (issitem) as the issma_issitem detail, filled on expand. NavLinkClick and RefreshTasks
+    ''' refill with these parameters; grid edits and deletes are saved at once.
+    ''' </summary>
+    Private Sub LoadPrjTasks()
+        sqlIssMaPar = " WHERE PrjMaId LIKE @PrjMaId AND IssMaStId LIKE @IssMaSt AND IFNULL(CmoPayMaId, '') LIKE @PayItem" & If(frmType = "Work Order", " AND CorMaId = @CorMaId", "")
+        sqlIssMaActive = "SELECT * FROM issma" & sqlIssMaPar
+        sqlIssItemPar = " WHERE IssMaId = @IssMaId"
+        sqlIssItemActive = "SELECT * FROM issitem" & sqlIssItemPar
+        ParSetup(parPrjMaId_Issue, "@PrjMaId", MySqlDbType.VarChar, projectId)
+        ParSetup(parIssMaSt, "@IssMaSt", MySqlDbType.VarChar, curStatusId)
+        ParSetup(parCorMaId_Issue, "@CorMaId", MySqlDbType.Int32, woId)
+        ParSetup(parIssMaId, "@IssMaId", MySqlDbType.Int32, 0)
+        ' The schemas are read without the filters, whose parameters are added to the commands.
+        LoadData(dsTasks, dtTasks, taTasks, "SELECT * FROM issma", "issma", False)
+        taTasks.SelectCommand.CommandText = sqlIssMaActive
+        With taTasks.SelectCommand.Parameters
+            .Add(parPrjMaId_Issue)
+            .Add(parIssMaSt)
+            .Add(parCorMaId_Issue)
+            .AddWithValue("@PayItem", PayItem)
+        End With
+        LoadData(dsTasks, DT_IssItem, TA_IssItem, "SELECT * FROM issitem", "issitem", False)
+        TA_IssItem.SelectCommand.CommandText = sqlIssItemActive
+        TA_IssItem.SelectCommand.Parameters.Add(parIssMaId)
+        With dtTasks.Columns
+            If projectId <> "%" Then .Item("PrjMaId").DefaultValue = projectId
+            .Item("CorMaId").DefaultValue = woId
+            .Item("IssMaStId").DefaultValue = curStatusId
+            .Item("IssMaRes").DefaultValue = curUser
+        End With
+        dsTasks.Relations.Add("issma_issitem", dtTasks.Columns("IssMaId"), DT_IssItem.Columns("IssMaId"), False)
+        modPrirolio.FillDatatable(dtTasks, taTasks, False)
+        grcPrjTasks.DataSource = dsTasks
+
+        SetupNavBar(nbcStatus, dtTasksStatus, "EntityItemId", "EntityItemDesc", curStatusId)
+        AddHandler nbcStatus.LinkClicked, AddressOf NavLinkClick
+        AddHandler dgvIssMa.RowUpdated, Sub() UpdateTasks()
+        AddHandler dgvIssMa.RowDeleted, Sub() UpdateTasks()
+        AddHandler dgvIssItem.RowUpdated, Sub() UpdateTasks()
+        AddHandler dgvIssItem.RowDeleted, Sub() UpdateTasks()
+    End Sub
 End Class

@@ -1,6 +1,6 @@
 Imports System.ComponentModel
 Imports System.Data.SqlClient
-Imports Prirolio.CaltaBex.modPrirolio
+Imports CaltaBex.modPrirolio
 Public Class frmTdeSetup
     Public FindFilter As String = ""
     Public formType As String = "None"

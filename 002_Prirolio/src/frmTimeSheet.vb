@@ -889,4 +889,55 @@ ValidDate:
         frmReportViewer.Show()
 
     End Sub
+
+    ''' <summary>
+    ''' Loads the timesheets of the status picked in the nav bar (StatusId first), every user's for
+    ''' "Admin" and the user's own otherwise, with each sheet's entries (resourceactual) as the
+    ''' Timesheet_Actual detail, filled on expand. Grid edits and deletes are saved at once.
+    ''' </summary>
+    Private Sub frmTimeSheet_Load(sender As Object, e As EventArgs)
+        curStatusId = StatusId
+        ParSetup(parTimesheetStatus, "@Status", MySqlConnector.MySqlDbType.VarChar, curStatusId)
+        ParSetup(parTimesheetResp, "@Resp", MySqlConnector.MySqlDbType.VarChar, If(FormType = "Admin", "%", curUser))
+        ParSetup(parTimesheetLabActual, "@TimeSheetId", MySqlConnector.MySqlDbType.Int32, 0)
+        ' The schemas are read without the filters, whose parameters are added to the commands.
+        LoadData(dsTimesheet, dtTimesheet, taTimesheet, "SELECT * FROM timesheet", "Query", False)
+        taTimesheet.SelectCommand.CommandText = "SELECT * FROM timesheet WHERE TimeSheetStatus LIKE @Status AND TimeSheetResp LIKE @Resp ORDER BY TimeSheetDate DESC"
+        taTimesheet.SelectCommand.Parameters.Add(parTimesheetStatus)
+        taTimesheet.SelectCommand.Parameters.Add(parTimesheetResp)
+        LoadData(dsTimesheet, dtActual, taActual, "SELECT *, GetProjectNoDesc(Project) 'ProjectNoDesc', GetCostAccount(CostAccount) 'CostAccountDesc' FROM resourceactual", "resourceactual", False)
+        taActual.SelectCommand.CommandText &= " WHERE TimeSheetId=@TimeSheetId"
+        taActual.SelectCommand.Parameters.Add(parTimesheetLabActual)
+        dtTimesheet.Columns("TimeSheetResp").DefaultValue = curUser
+        dtTimesheet.Columns("TimeSheetStatus").DefaultValue = 10
+        DefALVARIAValues(dtTimesheet)
+        DefALVARIAValues(dtActual)
+        dsTimesheet.Relations.Add("Timesheet_Actual", dtTimesheet.Columns("TimeSheetId"), dtActual.Columns("TimeSheetId"), False)
+        FillTimesheets()
+        grcTimeSheet.DataSource = dsTimesheet
+
+        SetupTImePeriod()
+        SetupDropDownEmployee()
+        SetupPrjCostAccounts()
+        colResourceSheetResponsibility.ColumnEdit = rilEmployees
+        colTimeSheetAppBy.ColumnEdit = rilEmployees
+        Dim dtStatus As New DataTable
+        dtStatus.Columns.Add("StatusId")
+        dtStatus.Columns.Add("StatusDesc")
+        dtStatus.Rows.Add("10", "Draft")
+        dtStatus.Rows.Add("20", "Submitted")
+        dtStatus.Rows.Add("30", "Approved")
+        SetupNavBar(nbcStatus, dtStatus, "StatusId", "StatusDesc", curStatusId)
+        AddHandler nbcStatus.LinkClicked, AddressOf NavLinkClick
+        pgrStatus.Visible = (curStatusId = "10" OrElse curStatusId = "20")
+
+        ' Kept so Reset Layout can restore the designer layout of the entries grid.
+        strLayoutDefault = New IO.MemoryStream()
+        dgvActual.SaveLayoutToStream(strLayoutDefault)
+        strLayoutDefault.Seek(0, IO.SeekOrigin.Begin)
+        AddHandler dgvTimeSheet.RowUpdated, Sub() UpdateTimesheet()
+        AddHandler dgvTimeSheet.RowDeleted, Sub() UpdateTimesheet()
+        AddHandler dgvActual.RowUpdated, Sub() UpdateActual()
+        AddHandler dgvActual.RowDeleted, Sub() UpdateActual()
+    End Sub
 End Class

@@ -2,7 +2,7 @@ Imports DevExpress.XtraEditors
 Imports CaltaBex
 
 Public Class frmWhsReceiving
-    Public storeMaster As frmWhsStores
+    Public storeMaster As frmWhsMaster
     Dim ds_WhsReceiving As New DataSet
     Dim dt_ordma As New DataTable
     Dim ta_ordma As New MySqlConnector.MySqlDataAdapter

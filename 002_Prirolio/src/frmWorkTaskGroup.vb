@@ -406,4 +406,17 @@ JOIN cmocoslib wt ON wt.CmoCosLibId=wgt.WorkTaskId"
         FillWorkTaskGroups()
 
     End Sub
+
+    ''' <summary>
+    ''' Shows the groups with their tasks as the "worktasks" detail and applies the group grid's
+    ''' stored layout, whose id the closing save writes back.
+    ''' </summary>
+    Private Sub frmWorkTaskGroup_Load(sender As Object, e As EventArgs)
+        FillWorkTaskGroups()
+        dsWorkTaskGroup.Tables.Add(dtWorkTaskGroup)
+        dsWorkTaskGroup.Tables.Add(dtWorkTaskGroupTasks)
+        dsWorkTaskGroup.Relations.Add("worktasks", dtWorkTaskGroup.Columns("Id"), dtWorkTaskGroupTasks.Columns("WorkTaskGroupId"), False)
+        grcWorkTaskGroup.DataSource = dtWorkTaskGroup
+        SystemGridLayout(dgvWorkTaskGroup, GridId)
+    End Sub
 End Class

@@ -82,7 +82,7 @@ Module modAdmin
     Public Class EmailAttachment
         Public Property FileName As String
         Public Property ContentType As String
-        Public Property Content As IO.Stream
+        Public Property Content As System.IO.Stream
     End Class
 
     ''' <summary>
@@ -93,14 +93,14 @@ Module modAdmin
         Dim lst As New List(Of EmailAttachment)
         For Each p In filePaths
             ' Fails on the first missing path, so no list is returned.
-            If Not IO.File.Exists(p) Then
-                Throw New IO.FileNotFoundException(String.Format("Attachment not found: {0}", p))
+            If Not System.IO.File.Exists(p) Then
+                Throw New System.IO.FileNotFoundException(String.Format("Attachment not found: {0}", p))
             End If
 
             lst.Add(New EmailAttachment With {
-                .FileName = IO.Path.GetFileName(p),
+                .FileName = System.IO.Path.GetFileName(p),
                 .ContentType = MimeTypes.GetMimeType(p), ' detect from filename
-                .Content = IO.File.OpenRead(p)
+                .Content = System.IO.File.OpenRead(p)
             })
         Next
         Return lst

@@ -32,7 +32,9 @@ Module modMicrosoftGraphEmail
     End Function
 
     Private Function CreateRandomUrlToken() As String
-        Return Base64UrlEncode(System.Security.Cryptography.RandomNumberGenerator.GetBytes(32))
+        Dim bytes(31) As Byte
+        System.Security.Cryptography.RandomNumberGenerator.Create().GetBytes(bytes)
+        Return Base64UrlEncode(bytes)
     End Function
 
     ''' <summary>
@@ -49,7 +51,7 @@ Module modMicrosoftGraphEmail
         MsGraphCodeVerifier = CreateRandomUrlToken()
         ' The challenge is the SHA-256 of the verifier text, matching "S256" below. The verifier
         ' is base64url, so reading it as ASCII loses nothing.
-        Dim codeChallenge = Base64UrlEncode(System.Security.Cryptography.SHA256.HashData(Text.Encoding.ASCII.GetBytes(MsGraphCodeVerifier)))
+        Dim codeChallenge = Base64UrlEncode(System.Security.Cryptography.SHA256.Create().ComputeHash(Text.Encoding.ASCII.GetBytes(MsGraphCodeVerifier)))
         
         ' Build query parameters with proper encoding
         Dim parameters = New Dictionary(Of String, String) From {

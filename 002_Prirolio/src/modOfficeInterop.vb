@@ -212,7 +212,7 @@ Module modOfficeInterop
             Dim officeVersion = Environment.ExpandEnvironmentVariables("%ProgramFiles%\WindowsApps")
             If System.IO.Directory.Exists(officeVersion) Then
                 Dim dirs = System.IO.Directory.GetDirectories(officeVersion, "Microsoft.OutlookForWindows_*")
-                For Each dir In dirs
+                For Each dir As String In dirs
                     Dim olkExe = System.IO.Path.Combine(dir, "olk.exe")
                     If System.IO.File.Exists(olkExe) Then
                         Return True

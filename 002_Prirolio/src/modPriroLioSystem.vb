@@ -26,7 +26,7 @@ Module modPriroLioSystem
     Sub SetupInstance()
 
         'Check for Updates
-        Dim uc As New CaltaBex.UpdateChecker
+        Dim uc As New UpdateChecker
         uc.CheckForUpdates()
 
         'Gets instance

@@ -1,6 +1,6 @@
 Imports DevExpress.XtraReports.UI
 Imports MySqlConnector
-Imports Prirolio.CaltaBex.modPrirolio
+Imports CaltaBex.modPrirolio
 Module modPurchasing
     Public ds_Purchasing As New DataSet
     Public DT_DrpResourcesPrj As New DataTable

@@ -2,7 +2,7 @@ Imports DevExpress.XtraEditors
 Imports DevExpress.XtraGrid.Columns
 Imports DevExpress.XtraGrid.Views.Base
 Imports MySqlConnector
-Imports Prirolio.CaltaBex.modPrirolio
+Imports CaltaBex.modPrirolio
 Module modScheduling
     Public dtEmpPayRates As New DataTable
     Public taEmpPayRates As New MySqlDataAdapter

@@ -24,6 +24,7 @@ Module modUsers
     Public curUserFullName As String
     Public curUserEmail As String
     Public emailApplication As Integer
+    Public curCorId As Integer
     Public UserAdmin As Boolean = True
     Public UserProjectLayout As Integer = 0
     Public UserCostModelLayout As Integer = 0

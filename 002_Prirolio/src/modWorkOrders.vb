@@ -75,7 +75,7 @@ Module modWorkOrders
         Else
             ' Only the first row of the view is read. It is expected to hold the project's whole
             ' approved total.
-            approvedChanges = tblApprovedChanges(0).Item("ApprovedWOTotal")
+            approvedChanges = tblApprovedChanges.Rows(0).Item("ApprovedWOTotal")
         End If
         Dim prjOrigPrice As Decimal
         If IsDBNull(drProject.Item("PrjMaContPriceOriginal")) Then
@@ -116,7 +116,7 @@ Module modWorkOrders
             Dim taskSql As String = "SELECT * FROM vwtasksummary WHERE CorMaId=" & corId
             LoadDataSimple(tblTasks, adTasks, taskSql, "TaskSummary")
             rptTasks.DataSource = tblTasks
-            report.rptCydeTroHdr.ReportSource = GetPrirolioHeaderReport()
+            report.rptAlvariaSysHdr.ReportSource = GetPrirolioHeaderReport()
             report.rptPrjHdr.ReportSource = PrjHdrReport(drWorkOrder.Item("PrjMaId"))
             PreviewReport(report)
         End If
@@ -228,7 +228,7 @@ Module modWorkOrders
         With report
             Dim rptHdr As rptPrjHdr = DirectCast(.rptPrjHdr.ReportSource, rptPrjHdr)
             .rptPrjHdr.ReportSource = PrjHdrReport(prjNu)
-            .rptCydeTroHdr.ReportSource = GetPrirolioHeaderReport()
+            .rptAlvariaSysHdr.ReportSource = GetPrirolioHeaderReport()
             Dim tblCorLog As New DataTable
             Dim adCorLog As New MySqlDataAdapter
             ' Only work orders with the given status and an actual end date on or after the given

@@ -32,7 +32,7 @@ Public Class xucDocuments
         openFileDialog.Multiselect = False
         ' On cancel, newRow is never added to the table, so nothing is saved.
         If openFileDialog.ShowDialog() <> DialogResult.OK Then Exit Sub
-        newRow.Item("DocMaBlob") = modGeneral.UploadImage(openFileDialog.FileName)
+        newRow.Item("DocMaBlob") = StandardModule.UploadImage(openFileDialog.FileName)
         newRow.Item("DocMaDe") = openFileDialog.SafeFileName
         newRow.Item("DocMaDa") = Now 'Now is a default function in MySql but it did not store in this instance.
         newRow.Item("DocMaId") = MySqlConnections.GetMaxValue("docmaster", "DocMaId", 10000)
@@ -47,7 +47,7 @@ Public Class xucDocuments
                               "docmaster.DocMaId,docmaster.DocMaDe,docmaster.DocMaLoc,docmaster.DocMaDa,docmaster.DocMaTyId,docmaster.AddCoCnId,docmaster.DocMaNo,docmaster.PrjMaId,docmaster.DocMaHy,docmaster.AlvariaCrBy,docmaster.AlvariaCrByDa,docmaster.AlvariaMoBy,docmaster.AlvariaMoByDa,docmaster.BluMaId,docmaster.RfiMaId,docmaster.SubMaId,docmaster.CorMaId,docmaster.OrdMaId,docmaster.OrdItemId,docmaster.PrjProId,docmaster.asset_ma_Id " &
                               "FROM docmaster WHERE PrjMaId =" & prjNu
         devart_mysql.LoadData(ds_docma, dt_docma, ta_docma, sqlQuery, "docmaster", True)
-        modGeneral.DefALVARIAValues(dt_docma)
+        StandardModule.DefALVARIAValues(dt_docma)
         With dt_docma
             ' New rows from the grid or the add methods get linked to this project without setting
             ' PrjMaId themselves.
@@ -69,6 +69,6 @@ Public Class xucDocuments
         ' An empty grid has no focused row, so nothing opens.
         If rView Is Nothing Then Exit Sub
         Dim docNu As Integer = rView.Item("DocMaId")
-        modGeneral.OpenDoc(docNu, False)
+        StandardModule.OpenDoc(docNu, False)
     End Sub
 End Class

@@ -3,7 +3,7 @@ Imports DevExpress.Utils
 Imports DevExpress.XtraEditors
 Imports DevExpress.XtraGrid.Views.Base
 Imports DevExpress.XtraGrid.Views.Grid
-Imports Prirolio.CaltaBex.modPrirolio
+Imports CaltaBex.modPrirolio
 Imports DevExpress.XtraEditors.Repository
 
 
@@ -163,7 +163,7 @@ Partial Public Class xucInvoice
         UpdateDatatable(dt_ariitems, ta_ariitems, "")
         Using MySqlPrirolioConnection = New MySqlConnection(csPrirolio)
             MySqlPrirolioConnection.Open()
-            Dim cmd As New MySqlCommand("CALL Prirolio_CalcPayItem(" & prjNu.ToString & ")", MySqlPrirolioConnection)
+            Dim cmd As New MySqlCommand("CALL Prirolio_CalcProjectBilling(" & prjNu.ToString & ")", MySqlPrirolioConnection)
             cmd.ExecuteNonQuery()
         End Using
     End Sub

@@ -7,7 +7,7 @@ Imports DevExpress.Data
 Imports DevExpress.XtraGrid.Views.Grid
 Imports DevExpress.XtraGrid.Views.Grid.ViewInfo
 Imports Prirolio.modBilling
-Imports Prirolio.CaltaBex.modPrirolio
+Imports CaltaBex.modPrirolio
 Imports System.Windows.Forms
 Imports MySqlConnector
 

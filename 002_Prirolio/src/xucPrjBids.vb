@@ -203,7 +203,8 @@ BidResultItemPerMax = calc.PerFromMax
 
             Dim cmd1 As New MySqlConnector.MySqlCommand(strSQL, conn)
 
-            Dim cmd2 As New MySqlConnector.MySqlCommand("CALL Prirolio_CalcBidResultMetrics(" & prjNu & ")", conn)
+            Dim cmd2 As New MySqlConnector.MySqlCommand("CALL Prirolio_CalcBidResultMetrics((SELECT MIN(PrjBidResId) FROM prjbidres WHERE PrjMaId=@prjNu))", conn)
+            cmd2.Parameters.AddWithValue("@prjNu", prjNu)
 
             ' The order matters: the first update writes the pay item average, minimum and
             ' maximum, and the second divides each bid by those values. Run the other way round,

@@ -389,4 +389,32 @@ Public Class xucRFI
         UpdateRfi()
     End Sub
 
+
+    ''' <summary>
+    ''' Loads the RFIs (rfimaster) of the status picked in the nav bar, only PrjMaId's in "Project"
+    ''' mode, and shows the focused RFI's description and response. Grid edits and deletes are
+    ''' saved at once.
+    ''' </summary>
+    Private Sub xucRFI_Load(sender As Object, e As EventArgs)
+        ParSetup(parStatus, "@StatusId", MySqlDbType.VarChar, curStatusId)
+        LoadData(DS_PrjRfi, DT_Rfi, TA_Rfi, "SELECT * FROM rfimaster", "rfimaster", False)
+        TA_Rfi.SelectCommand.CommandText = "SELECT * FROM rfimaster WHERE RfimaStId LIKE @StatusId" & If(formType = "Project", " AND PrjMaId = @PrjMaId", "")
+        TA_Rfi.SelectCommand.Parameters.Add(parStatus)
+        If formType = "Project" Then
+            TA_Rfi.SelectCommand.Parameters.AddWithValue("@PrjMaId", PrjMaId)
+            DT_Rfi.Columns("PrjMaId").DefaultValue = PrjMaId
+        End If
+        DT_Rfi.Columns("RfimaStId").DefaultValue = curStatusId
+        DefALVARIAValues(DT_Rfi)
+        FillDatatable(DT_Rfi, TA_Rfi, False)
+        grcPrjRfi.DataSource = DS_PrjRfi
+
+        SetupEntity(5, DT_RfiSt, TA_RfiSt, rilRfiSt, "")
+        colRfimaStId.ColumnEdit = rilRfiSt
+        SetupNavBar(nbcStatus, DT_RfiSt, "EntityItemId", "EntityItemDesc", curStatusId)
+        AddHandler nbcStatus.LinkClicked, AddressOf NavLinkClick
+        AddHandler dgvPrjRfi.RowUpdated, Sub() UpdateRfi()
+        AddHandler dgvPrjRfi.RowDeleted, Sub() UpdateRfi()
+        FillMemoEdits()
+    End Sub
 End Class

@@ -178,3 +178,19 @@ Namespace My
 		End Property
 	End Class
 End Namespace
+
+Namespace My
+
+    <Global.Microsoft.VisualBasic.HideModuleNameAttribute(),
+     Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),
+     Global.System.Runtime.CompilerServices.CompilerGeneratedAttribute()>
+    Friend Module MySettingsProperty
+
+        <Global.System.ComponentModel.Design.HelpKeywordAttribute("My.Settings")>
+        Friend ReadOnly Property Settings() As Global.Prirolio.My.MySettings
+            Get
+                Return Global.Prirolio.My.MySettings.Default
+            End Get
+        End Property
+    End Module
+End Namespace

@@ -93,7 +93,6 @@ Namespace DevExpress.XtraBars
     Public Class BarItem
         Inherits Component
         Public Event ItemClick As ItemClickEventHandler
-        Public Event ItemDoubleClick As ItemClickEventHandler
         Friend Owner As BarManager
         Private _caption As String = ""
         Private _visibility As BarItemVisibility
@@ -150,16 +149,12 @@ Namespace DevExpress.XtraBars
         Public Property Id As Integer
         Public Property Name As String = ""
         Public Property Hint As String = ""
-        Public Property Description As String = ""
         Public Property SuperTip As DevExpress.Utils.SuperToolTip
         Public Property Alignment As BarItemLinkAlignment
         Public Property PaintStyle As BarItemPaintStyle
         Public Property MergeOrder As Integer
-        Public Property MergeType As BarMenuMerge
         Public Property ItemShortcut As BarShortcut
         Public Property CategoryGuid As Guid
-        Public Property Width As Integer
-        Public Property Size As Size
         Public ReadOnly Property ImageOptions As New DevExpress.Utils.ImageOptions()
         Public ReadOnly Property ItemAppearance As New BarItemAppearances()
         Public Property Manager As BarManager
@@ -170,23 +165,7 @@ Namespace DevExpress.XtraBars
                 Owner = value
             End Set
         End Property
-        Public ReadOnly Property Links As New List(Of BarItemLink)
-        Public Property Glyph As Image
-            Get
-                Return ImageOptions.Image
-            End Get
-            Set(value As Image)
-                ImageOptions.Image = value
-            End Set
-        End Property
-        Public Property LargeGlyph As Image
-            Get
-                Return ImageOptions.LargeImage
-            End Get
-            Set(value As Image)
-                ImageOptions.LargeImage = value
-            End Set
-        End Property
+        Friend ReadOnly Property Links As New List(Of BarItemLink)
         Friend ReadOnly Property Shown As Boolean
             Get
                 Return _visibility = BarItemVisibility.Always OrElse _visibility = BarItemVisibility.OnlyInRuntime
@@ -202,12 +181,6 @@ Namespace DevExpress.XtraBars
             RaiseEvent ItemClick(sender, e)
             If Owner IsNot Nothing Then Owner.RaiseItemClick(e)
         End Sub
-        Friend Sub OnDoubleClick(link As BarItemLink)
-            RaiseEvent ItemDoubleClick(If(CObj(Owner), Me), New ItemClickEventArgs(Me, link))
-        End Sub
-        Public Sub Refresh()
-            Touch()
-        End Sub
         Protected Overrides Sub Dispose(disposing As Boolean)
             If disposing AndAlso Owner IsNot Nothing Then Owner.Items.Remove(Me)
             MyBase.Dispose(disposing)
@@ -216,7 +189,6 @@ Namespace DevExpress.XtraBars
 
     Public Class BarButtonItem
         Inherits BarItem
-        Public Event DownChanged As ItemClickEventHandler
         Private _down As Boolean
         Public Sub New()
         End Sub
@@ -228,8 +200,6 @@ Namespace DevExpress.XtraBars
         Public Property AllowAllUp As Boolean
         Public Property GroupIndex As Integer
         Public Property ActAsDropDown As Boolean
-        Public Property DropDownEnabled As Boolean = True
-        Public Property DropDownControl As Object
         Public Property CloseSubMenuOnClickMode As DevExpress.Utils.DefaultBoolean
         Public Property Down As Boolean
             Get
@@ -238,7 +208,6 @@ Namespace DevExpress.XtraBars
             Set(value As Boolean)
                 If _down = value Then Return
                 _down = value
-                RaiseEvent DownChanged(If(CObj(Owner), Me), New ItemClickEventArgs(Me, Nothing))
                 Touch()
             End Set
         End Property
@@ -253,7 +222,6 @@ Namespace DevExpress.XtraBars
 
     Public Class BarCheckItem
         Inherits BarItem
-        Public Event CheckedChanged As ItemClickEventHandler
         Private _checked As Boolean
         Public Property CheckBoxVisibility As CheckBoxVisibility
         Public Property GroupIndex As Integer
@@ -264,7 +232,6 @@ Namespace DevExpress.XtraBars
             Set(value As Boolean)
                 If _checked = value Then Return
                 _checked = value
-                RaiseEvent CheckedChanged(If(CObj(Owner), Me), New ItemClickEventArgs(Me, Nothing))
                 Touch()
             End Set
         End Property
@@ -277,19 +244,8 @@ Namespace DevExpress.XtraBars
 
     Public Class BarStaticItem
         Inherits BarItem
-        Public Property AllowHtmlText As DevExpress.Utils.DefaultBoolean
-        Public Property TextAlignment As StringAlignment
-        Public Property AutoSize As BarStaticItemSize
     End Class
-    Public Enum BarStaticItemSize
-        None
-        Content
-        Spring
-    End Enum
 
-    Public Class BarHeaderItem
-        Inherits BarItem
-    End Class
 
     Public Class BarEditItem
         Inherits BarItem
@@ -315,28 +271,15 @@ Namespace DevExpress.XtraBars
     ' Items that hold links of their own (sub menus, button groups).
     Public Class BarLinkContainerItem
         Inherits BarItem
-        Public Event Popup As EventHandler
         Public ReadOnly Property ItemLinks As BarItemLinkCollection
         Public ReadOnly Property LinksPersistInfo As LinksInfo
         Public Sub New()
             ItemLinks = New BarItemLinkCollection()
             LinksPersistInfo = New LinksInfo(ItemLinks)
         End Sub
-        Public Sub AddItem(item As BarItem)
-            ItemLinks.Add(item)
-        End Sub
-        Public Sub AddItems(items As BarItem())
-            For Each i In items
-                ItemLinks.Add(i)
-            Next
-        End Sub
-        Friend Sub OnPopup()
-            RaiseEvent Popup(Me, EventArgs.Empty)
-        End Sub
     End Class
     Public Class BarSubItem
         Inherits BarLinkContainerItem
-        Public Property MenuDrawMode As Integer
     End Class
     Public Class BarButtonGroup
         Inherits BarLinkContainerItem
@@ -360,11 +303,7 @@ Namespace DevExpress.XtraBars
     End Class
     Public Class RibbonGalleryBarItem
         Inherits BarItem
-        Public Event GalleryItemClick As GalleryItemClickEventHandler
-        Public ReadOnly Property Gallery As New RibbonGallery(Me)
-        Friend Sub RaiseGalleryItemClick(item As GalleryItem)
-            RaiseEvent GalleryItemClick(Me, New GalleryItemClickEventArgs(item))
-        End Sub
+        Public ReadOnly Property Gallery As New RibbonGallery()
     End Class
 
     Public Class BarItemLink
@@ -397,8 +336,6 @@ Namespace DevExpress.XtraBars
                 Return Item.Caption
             End Get
         End Property
-        Public Property UserCaption As String
-        Public Property Data As Object
         Friend ReadOnly Property Shown As Boolean
             Get
                 Return _visible AndAlso Item.Shown
@@ -416,11 +353,6 @@ Namespace DevExpress.XtraBars
         Public Overloads Function Add(item As BarItem, beginGroup As Boolean) As BarItemLink
             Dim l = Add(item)
             l.BeginGroup = beginGroup
-            Return l
-        End Function
-        Public Overloads Function Insert(index As Integer, item As BarItem) As BarItemLink
-            Dim l As New BarItemLink(item)
-            Insert(index, l)
             Return l
         End Function
         Public Sub AddRange(items As BarItem())
@@ -452,12 +384,6 @@ Namespace DevExpress.XtraBars
         End Sub
     End Class
 
-    Public Enum BarLinkUserDefines
-        None = 0
-        Caption = 1
-        PaintStyle = 2
-        Width = 4
-    End Enum
 
     ' What the designers write for a bar's or menu's links; added to the owner's ItemLinks.
     Public Class LinkPersistInfo
@@ -467,17 +393,6 @@ Namespace DevExpress.XtraBars
             Me.Item = item
         End Sub
         Public Sub New(item As BarItem, beginGroup As Boolean)
-            Me.Item = item
-            Me.BeginGroup = beginGroup
-        End Sub
-        Public Sub New(userDefine As BarLinkUserDefines, item As BarItem, paintStyle As BarItemPaintStyle)
-            Me.Item = item
-        End Sub
-        Public Sub New(userDefine As BarLinkUserDefines, item As BarItem, caption As String, beginGroup As Boolean)
-            Me.Item = item
-            Me.BeginGroup = beginGroup
-        End Sub
-        Public Sub New(userDefine As BarLinkUserDefines, item As BarItem, caption As String, beginGroup As Boolean, visible As Boolean, userWidth As Integer, userPaintStyle As BarItemPaintStyle)
             Me.Item = item
             Me.BeginGroup = beginGroup
         End Sub
@@ -512,11 +427,6 @@ Namespace DevExpress.XtraBars
         End Sub
         Public Function CreateButton(caption As String) As BarButtonItem
             Dim b As New BarButtonItem() With {.Caption = caption}
-            Add(b)
-            Return b
-        End Function
-        Public Function CreateSplitter() As BarItem
-            Dim b As New BarStaticItem()
             Add(b)
             Return b
         End Function

@@ -44,14 +44,7 @@ Namespace DevExpress.XtraBars
         Public ReadOnly Property RepositoryItems As New RepositoryItemList()
         Public Property MaxItemId As Integer
         Public Property StatusBar As Bar
-        Public Property MainMenu As Bar
-        Public Property AllowCustomization As Boolean = True
         Public Property AllowQuickCustomization As Boolean = True
-        Public Property AllowShowToolbarsPopup As Boolean = True
-        Public Property ShowFullMenus As Boolean
-        Public Property Images As Object
-        Public Property LargeImages As Object
-        Public Property Controller As Object
         Public Property DockManager As DevExpress.XtraBars.Docking.DockManager
         Public Property Form As Control
             Get
@@ -68,11 +61,6 @@ Namespace DevExpress.XtraBars
         End Function
         Friend Sub RaiseItemClick(e As ItemClickEventArgs)
             RaiseEvent ItemClick(Me, e)
-        End Sub
-        Public Sub BeginUpdate()
-        End Sub
-        Public Sub EndUpdate()
-            Touch()
         End Sub
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
         End Sub
@@ -117,13 +105,6 @@ Namespace DevExpress.XtraBars
         Public Property AllowQuickCustomization As Boolean = True
         Public Property DrawDragBorder As Boolean = True
         Public Property UseWholeRow As Boolean
-        Public Property MultiLine As Boolean
-        Public Property DrawBorder As Boolean = True
-        Public Property AllowRename As Boolean
-        Public Property DisableClose As Boolean
-        Public Property DisableCustomization As Boolean
-        Public Property RotateWhenVertical As Boolean
-        Public Property AutoPopupMode As Integer
     End Class
 
     Public Class Bar
@@ -132,12 +113,6 @@ Namespace DevExpress.XtraBars
         Public Sub New()
             ItemLinks = New BarItemLinkCollection()
             LinksPersistInfo = New LinksInfo(ItemLinks)
-        End Sub
-        Public Sub New(manager As BarManager, name As String)
-            Me.New()
-            BarName = name
-            Text = name
-            If manager IsNot Nothing Then manager.Bars.Add(Me)
         End Sub
         Public Property Manager As BarManager
         Public ReadOnly Property ItemLinks As BarItemLinkCollection
@@ -148,8 +123,6 @@ Namespace DevExpress.XtraBars
         Public Property DockCol As Integer
         Public Property DockRow As Integer
         Public Property CanDockStyle As BarCanDockStyle = BarCanDockStyle.All
-        Public Property FloatLocation As Point
-        Public Property Offset As Integer
         Public Property StandaloneBarDockControl As StandaloneBarDockControl
         Public Property DockStyle As BarDockStyle
             Get
@@ -169,12 +142,6 @@ Namespace DevExpress.XtraBars
                 Touch()
             End Set
         End Property
-        Public Sub AddItem(item As BarItem)
-            ItemLinks.Add(item)
-        End Sub
-        Public Sub AddItems(items As BarItem())
-            ItemLinks.AddRange(items)
-        End Sub
     End Class
 
     ' Shows the manager's bars docked on its side as ToolStrips.
@@ -249,7 +216,6 @@ Namespace DevExpress.XtraBars
 
     Public Class StandaloneBarDockControl
         Inherits BarDockControl
-        Public Property AutoSize As Boolean
         Protected Overrides Function ShowsBar(b As Bar) As Boolean
             Return b.StandaloneBarDockControl Is Me
         End Function
@@ -257,8 +223,7 @@ Namespace DevExpress.XtraBars
 
     Public Class PopupMenu
         Inherits Component
-        Public Event Popup As EventHandler
-        Public Event CloseUp As EventHandler
+        Implements ISupportInitialize
         Private _menu As ContextMenuStrip
         Public Sub New()
             ItemLinks = New BarItemLinkCollection()
@@ -277,39 +242,21 @@ Namespace DevExpress.XtraBars
         Public Property Manager As BarManager
         Public Property Ribbon As DevExpress.XtraBars.Ribbon.RibbonControl
         Public Property Name As String = ""
-        Public Property MenuCaption As String = ""
-        Public Property ShowCaption As Boolean
-        Public Property MenuDrawMode As Integer
-        Public ReadOnly Property Opened As Boolean
-            Get
-                Return _menu IsNot Nothing AndAlso _menu.Visible
-            End Get
-        End Property
         Public Sub AddItem(item As BarItem)
             ItemLinks.Add(item)
         End Sub
-        Public Sub AddItems(items As BarItem())
-            ItemLinks.AddRange(items)
-        End Sub
-        Public Sub ClearLinks()
-            ItemLinks.Clear()
-        End Sub
         ' pt is in screen coordinates.
         Public Sub ShowPopup(pt As Point)
-            RaiseEvent Popup(Me, EventArgs.Empty)
             HidePopup()
             _menu = New ContextMenuStrip()
-            If ShowCaption AndAlso MenuCaption <> "" Then
-                _menu.Items.Add(New ToolStripLabel(MenuCaption) With {.Font = New Font(_menu.Font, FontStyle.Bold)})
-            End If
             BarsUI.FillMenu(_menu.Items, ItemLinks)
-            AddHandler _menu.Closed, Sub() RaiseEvent CloseUp(Me, EventArgs.Empty)
             _menu.Show(pt)
         End Sub
-        Public Sub ShowPopup(manager As BarManager, pt As Point)
-            ShowPopup(pt)
+        Public Sub BeginInit() Implements ISupportInitialize.BeginInit
         End Sub
-        Public Sub HidePopup()
+        Public Sub EndInit() Implements ISupportInitialize.EndInit
+        End Sub
+        Private Sub HidePopup()
             If _menu IsNot Nothing Then
                 _menu.Close()
                 _menu.Dispose()
@@ -333,13 +280,25 @@ Namespace DevExpress.XtraBars
         End Function
 
         ' Toolbar and ribbon buttons for a list of links; large = ribbon Large style allowed.
-        Friend Sub FillToolStrip(items As ToolStripItemCollection, links As IEnumerable(Of BarItemLink), inRibbon As Boolean)
+        Friend Sub FillToolStrip(items As ToolStripItemCollection, links As IEnumerable(Of BarItemLink), inRibbon As Boolean, Optional allRight As Boolean = False)
+            ' A tool strip lays right-aligned items out from the right edge, so they go in last and reversed.
+            Dim right As New List(Of ToolStripItem)
             For Each l In links.ToList()
                 If Not l.Shown Then Continue For
-                If l.BeginGroup AndAlso items.Count > 0 Then items.Add(New ToolStripSeparator())
+                Dim isRight = allRight OrElse l.Item.Alignment = BarItemLinkAlignment.Right
+                If l.BeginGroup AndAlso items.Count > 0 AndAlso Not isRight Then items.Add(New ToolStripSeparator())
                 For Each t In ToolItems(l, inRibbon)
-                    items.Add(t)
+                    If isRight Then
+                        t.Alignment = ToolStripItemAlignment.Right
+                        right.Add(t)
+                    Else
+                        items.Add(t)
+                    End If
                 Next
+            Next
+            right.Reverse()
+            For Each t In right
+                items.Add(t)
             Next
         End Sub
 
@@ -391,19 +350,15 @@ Namespace DevExpress.XtraBars
                 AddHandler tb.KeyDown, Sub(s, e) If e.KeyCode = Keys.Enter Then commit()
                 result.Add(tb)
                 Return result
-            ElseIf TypeOf item Is BarStaticItem OrElse TypeOf item Is BarHeaderItem Then
+            ElseIf TypeOf item Is BarStaticItem Then
                 t = New ToolStripLabel(item.Caption)
-                If TypeOf item Is BarHeaderItem Then t.Font = New Font(t.Font, FontStyle.Bold)
             ElseIf TypeOf item Is RibbonGalleryBarItem Then
                 Dim gi = DirectCast(item, RibbonGalleryBarItem)
                 Dim dd As New ToolStripDropDownButton(item.Caption)
                 For Each g In gi.Gallery.Groups
                     If g.Caption <> "" Then dd.DropDownItems.Add(New ToolStripLabel(g.Caption) With {.Font = New Font(dd.Font, FontStyle.Bold)})
                     For Each x In g.Items.Where(Function(i) i.Visible)
-                        Dim gx = x
-                        Dim mi As New ToolStripMenuItem(x.Caption) With {.Image = x.ImageOptions.Image, .ToolTipText = x.Hint, .Checked = x.Checked}
-                        AddHandler mi.Click, Sub() gi.RaiseGalleryItemClick(gx)
-                        dd.DropDownItems.Add(mi)
+                        dd.DropDownItems.Add(New ToolStripMenuItem(x.Caption) With {.Image = x.ImageOptions.Image, .ToolTipText = x.Hint, .Checked = x.Checked})
                     Next
                 Next
                 t = dd
@@ -411,28 +366,15 @@ Namespace DevExpress.XtraBars
                 Dim dd As New ToolStripDropDownButton(item.Caption)
                 FillMenu(dd.DropDownItems, DirectCast(item, BarLinkContainerItem).ItemLinks)
                 AddHandler dd.DropDownOpening, Sub()
-                                                   DirectCast(item, BarLinkContainerItem).OnPopup()
                                                    dd.DropDownItems.Clear()
                                                    FillMenu(dd.DropDownItems, DirectCast(item, BarLinkContainerItem).ItemLinks)
                                                End Sub
                 t = dd
-            ElseIf TypeOf item Is BarButtonItem AndAlso DirectCast(item, BarButtonItem).ButtonStyle = BarButtonStyle.DropDown AndAlso DirectCast(item, BarButtonItem).DropDownControl IsNot Nothing Then
-                Dim bi = DirectCast(item, BarButtonItem)
-                Dim sb As New ToolStripSplitButton(item.Caption)
-                Dim pm = TryCast(bi.DropDownControl, PopupMenu)
-                If pm IsNot Nothing Then FillMenu(sb.DropDownItems, pm.ItemLinks)
-                If bi.ActAsDropDown Then
-                    AddHandler sb.ButtonClick, Sub() sb.ShowDropDown()
-                Else
-                    AddHandler sb.ButtonClick, Sub() item.OnClick(l)
-                End If
-                t = sb
             Else
                 Dim b As New ToolStripButton(item.Caption)
                 If TypeOf item Is BarCheckItem Then b.Checked = DirectCast(item, BarCheckItem).Checked
                 If TypeOf item Is BarButtonItem Then b.Checked = DirectCast(item, BarButtonItem).Down
                 AddHandler b.Click, Sub() item.OnClick(l)
-                AddHandler b.DoubleClick, Sub() item.OnDoubleClick(l)
                 t = b
             End If
             t.Image = ItemImage(item, large)
@@ -448,7 +390,6 @@ Namespace DevExpress.XtraBars
             If tipText <> "" Then t.ToolTipText = tipText
             t.Enabled = item.Enabled
             t.Tag = l
-            If item.Alignment = BarItemLinkAlignment.Right Then t.Alignment = ToolStripItemAlignment.Right
             If item.ItemAppearance.Normal.Options.UseFont AndAlso item.ItemAppearance.Normal.Font IsNot Nothing Then t.Font = item.ItemAppearance.Normal.Font
             result.Add(t)
             Return result
@@ -478,22 +419,15 @@ Namespace DevExpress.XtraBars
                     Dim sub1 = DirectCast(item, BarLinkContainerItem)
                     FillMenu(mi.DropDownItems, sub1.ItemLinks)
                     AddHandler mi.DropDownOpening, Sub()
-                                                       sub1.OnPopup()
                                                        mi.DropDownItems.Clear()
                                                        FillMenu(mi.DropDownItems, sub1.ItemLinks)
                                                    End Sub
-                ElseIf TypeOf item Is BarStaticItem OrElse TypeOf item Is BarHeaderItem Then
-                    If TypeOf item Is BarHeaderItem Then mi.Font = New Font(mi.Font, FontStyle.Bold)
+                ElseIf TypeOf item Is BarStaticItem Then
                 ElseIf TypeOf item Is BarEditItem Then
                     mi.Text = item.Caption & " " & EditText(DirectCast(item, BarEditItem))
                 Else
                     If TypeOf item Is BarCheckItem Then mi.Checked = DirectCast(item, BarCheckItem).Checked
-                    If TypeOf item Is BarButtonItem Then
-                        Dim bi = DirectCast(item, BarButtonItem)
-                        mi.Checked = bi.Down
-                        Dim pm = TryCast(bi.DropDownControl, PopupMenu)
-                        If pm IsNot Nothing Then FillMenu(mi.DropDownItems, pm.ItemLinks)
-                    End If
+                    If TypeOf item Is BarButtonItem Then mi.Checked = DirectCast(item, BarButtonItem).Down
                     AddHandler mi.Click, Sub() item.OnClick(l)
                 End If
                 items.Add(mi)

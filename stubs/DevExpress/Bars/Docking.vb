@@ -29,9 +29,14 @@ Namespace DevExpress.XtraBars.Docking
 
     Public Class DockPanelCollection
         Inherits List(Of DockPanel)
+        Private ReadOnly _manager As DockManager
+        Friend Sub New(manager As DockManager)
+            _manager = manager
+        End Sub
         Public Overloads Sub AddRange(panels As DockPanel())
             For Each p In panels
                 Add(p)
+                p.Manager = _manager
                 p.Visibility = DockVisibility.Hidden
             Next
         End Sub
@@ -41,27 +46,18 @@ Namespace DevExpress.XtraBars.Docking
         Inherits Component
         Implements ISupportInitialize
         Public Event Expanded As DockPanelEventHandler
-        Public Sub New()
-        End Sub
         Public Sub New(container As IContainer)
+            Me.New()
             If container IsNot Nothing Then container.Add(Me)
         End Sub
         Public Property Form As Control
         Public Property MenuManager As Object
         Public Property AutoHideSpeed As Integer
         Public ReadOnly Property TopZIndexControls As New Specialized.StringCollection()
-        Public ReadOnly Property HiddenPanels As New DockPanelCollection()
-        Public ReadOnly Property Panels As New List(Of DockPanel)
-        Public Function AddPanel(dock As DockingStyle) As DockPanel
-            Dim p As New DockPanel() With {.Dock = dock}
-            Panels.Add(p)
-            If Form IsNot Nothing Then
-                Form.Controls.Add(p)
-                Dim client = Form.Controls.OfType(Of MdiClient)().FirstOrDefault()
-                If client IsNot Nothing Then client.BringToFront()
-            End If
-            Return p
-        End Function
+        Public ReadOnly Property HiddenPanels As DockPanelCollection
+        Public Sub New()
+            HiddenPanels = New DockPanelCollection(Me)
+        End Sub
         Friend Sub RaiseExpanded(p As DockPanel)
             RaiseEvent Expanded(Me, New DockPanelEventArgs(p))
         End Sub
@@ -74,8 +70,6 @@ Namespace DevExpress.XtraBars.Docking
     Public Class DockPanelOptions
         Public Property ShowCloseButton As Boolean = True
         Public Property ShowAutoHideButton As Boolean = True
-        Public Property ShowMaximizeButton As Boolean = True
-        Public Property AllowFloating As Boolean = True
     End Class
 
     Public Class DockPanel
@@ -83,6 +77,7 @@ Namespace DevExpress.XtraBars.Docking
         Private ReadOnly _caption As New Label() With {.Dock = DockStyle.Top, .Height = 22, .TextAlign = ContentAlignment.MiddleLeft, .BackColor = SystemColors.ActiveCaption, .ForeColor = SystemColors.ActiveCaptionText}
         Private _dock As DockingStyle
         Private _visibility As DockVisibility
+        Friend Manager As DockManager
         Public Sub New()
             Controls.Add(_caption)
             AddHandler _caption.DoubleClick, Sub() Visibility = DockVisibility.Hidden
@@ -91,8 +86,26 @@ Namespace DevExpress.XtraBars.Docking
         Public ReadOnly Property CustomHeaderButtons As New Navigation.ButtonCollection()
         Public Property ID As Guid
         Public Property FloatSize As Size
-        Public Property FloatLocation As Point
+        Private _originalSize As Size
+        ' The docked width or height.
         Public Property OriginalSize As Size
+            Get
+                Return _originalSize
+            End Get
+            Set(value As Size)
+                _originalSize = value
+                ApplySize()
+            End Set
+        End Property
+        Protected Overrides Sub OnLayout(e As LayoutEventArgs)
+            ApplySize()
+            MyBase.OnLayout(e)
+        End Sub
+        Private Sub ApplySize()
+            If _originalSize.IsEmpty Then Return
+            If (_dock = DockingStyle.Left OrElse _dock = DockingStyle.Right) AndAlso Width <> _originalSize.Width Then Width = _originalSize.Width
+            If (_dock = DockingStyle.Top OrElse _dock = DockingStyle.Bottom) AndAlso Height <> _originalSize.Height Then Height = _originalSize.Height
+        End Sub
         Public Property SavedDock As DockingStyle
         Public Property SavedIndex As Integer
         Public Property Tabbed As Boolean
@@ -114,6 +127,14 @@ Namespace DevExpress.XtraBars.Docking
             Set(value As DockVisibility)
                 _visibility = value
                 Visible = value <> DockVisibility.Hidden
+                ' A hidden panel of the manager is docked on its form when first shown.
+                If Visible AndAlso Parent Is Nothing AndAlso Manager?.Form IsNot Nothing Then
+                    Manager.Form.Controls.Add(Me)
+                    For Each c In Manager.Form.Controls.Cast(Of Control)().Where(Function(x) x.Dock = DockStyle.Fill OrElse TypeOf x Is MdiClient).ToList()
+                        c.BringToFront()
+                    Next
+                End If
+                If Visible AndAlso Manager IsNot Nothing Then Manager.RaiseExpanded(Me)
             End Set
         End Property
         Public Overrides Property Text As String
@@ -125,13 +146,7 @@ Namespace DevExpress.XtraBars.Docking
                 _caption.Text = value
             End Set
         End Property
-        Public Overloads Sub Show()
-            Visibility = DockVisibility.Visible
-        End Sub
         Public Overloads Sub Hide()
-            Visibility = DockVisibility.Hidden
-        End Sub
-        Public Sub Close()
             Visibility = DockVisibility.Hidden
         End Sub
         Protected Overrides Sub OnControlAdded(e As ControlEventArgs)

@@ -19,9 +19,6 @@ Namespace DevExpress.XtraBars.Docking2010
         End Sub
         Public ReadOnly Property ViewCollection As New BaseViewCollection()
         Public Property RibbonAndBarsMergeStyle As RibbonAndBarsMergeStyle
-        Public Property MenuManager As Object
-        Public Property ContainerControl As Control
-        Public Property ShowThumbnailsInTaskBar As DevExpress.Utils.DefaultBoolean
         Public Property View As BaseView
             Get
                 Return _view
@@ -125,9 +122,6 @@ Namespace DevExpress.XtraBars.Docking2010.Views
             End Set
         End Property
         Public Property AllowFloat As DevExpress.Utils.DefaultBoolean
-        Public Property AllowActivate As DevExpress.Utils.DefaultBoolean
-        Public Property AllowPin As DevExpress.Utils.DefaultBoolean
-        Public Property AllowDock As DevExpress.Utils.DefaultBoolean
     End Class
 
     Public Class BaseDocument
@@ -150,20 +144,9 @@ Namespace DevExpress.XtraBars.Docking2010.Views
         Public Property ControlTypeName As String
         Public Property FloatLocation As Point?
         Public Property FloatSize As Size?
-        Public Property ImageOptions As New DevExpress.Utils.ImageOptions()
         Public ReadOnly Property Form As Form
             Get
                 Return Host
-            End Get
-        End Property
-        Public ReadOnly Property IsFloating As Boolean
-            Get
-                Return False
-            End Get
-        End Property
-        Public ReadOnly Property IsActive As Boolean
-            Get
-                Return View IsNot Nothing AndAlso View.ActiveDocument Is Me
             End Get
         End Property
         Public Property Caption As String
@@ -184,9 +167,6 @@ Namespace DevExpress.XtraBars.Docking2010.Views
 
     Public Class DocumentCollection
         Inherits Collection(Of BaseDocument)
-        Public Function FindFirst(predicate As Func(Of BaseDocument, Boolean)) As BaseDocument
-            Return Me.FirstOrDefault(predicate)
-        End Function
     End Class
 
     Public Class BaseViewController
@@ -204,20 +184,12 @@ Namespace DevExpress.XtraBars.Docking2010.Views
             document.Host.Close()
             Return Not View.Documents.Contains(document)
         End Function
-        Public Sub CloseAll()
-            For Each d In View.Documents.ToList()
-                Close(d)
-            Next
-        End Sub
     End Class
 
     Public Class BaseView
         Inherits Component
         Implements ISupportInitialize
         Public Event DocumentActivated As DocumentEventHandler
-        Public Event DocumentDeactivated As DocumentEventHandler
-        Public Event DocumentAdded As DocumentEventHandler
-        Public Event DocumentRemoved As DocumentEventHandler
         Public Event DocumentClosing As DocumentCancelEventHandler
         Public Event DocumentClosed As DocumentEventHandler
         Public Event BeginFloating As DocumentCancelEventHandler
@@ -282,7 +254,6 @@ Namespace DevExpress.XtraBars.Docking2010.Views
                     _updating = False
                 End Try
             End If
-            RaiseEvent DocumentAdded(Me, New DocumentEventArgs(doc))
             UpdateTabs()
             ActivateDocument(control)
             Return doc
@@ -394,10 +365,8 @@ Namespace DevExpress.XtraBars.Docking2010.Views
 
         Private Sub OnActivated(doc As BaseDocument)
             If _active Is doc Then Return
-            Dim old = _active
             _active = doc
             UpdateTabs()
-            If old IsNot Nothing Then RaiseEvent DocumentDeactivated(Me, New DocumentEventArgs(old))
             MergeRibbon(doc)
             Dim e As New DocumentEventArgs(doc)
             Manager?.RaiseDocumentActivate(e)
@@ -430,7 +399,6 @@ Namespace DevExpress.XtraBars.Docking2010.Views
             End If
             UpdateTabs()
             RaiseEvent DocumentClosed(Me, New DocumentEventArgs(doc))
-            RaiseEvent DocumentRemoved(Me, New DocumentEventArgs(doc))
             Dim nextForm = Manager?.MdiParent?.ActiveMdiChild
             If nextForm IsNot Nothing AndAlso nextForm IsNot doc.Host Then OnMdiChildActivate()
         End Sub
@@ -438,10 +406,6 @@ Namespace DevExpress.XtraBars.Docking2010.Views
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
         End Sub
         Public Sub EndInit() Implements ISupportInitialize.EndInit
-        End Sub
-        Public Sub BeginUpdate()
-        End Sub
-        Public Sub EndUpdate()
         End Sub
     End Class
 End Namespace
@@ -506,8 +470,6 @@ Namespace DevExpress.XtraBars.Docking2010.Views.Tabbed
         Public ReadOnly Property HeaderActive As New DevExpress.Utils.AppearanceObject()
         Public ReadOnly Property HeaderHotTracked As New DevExpress.Utils.AppearanceObject()
         Public ReadOnly Property HeaderSelected As New DevExpress.Utils.AppearanceObject()
-        Public ReadOnly Property HeaderDisabled As New DevExpress.Utils.AppearanceObject()
-        Public ReadOnly Property PageClient As New DevExpress.Utils.AppearanceObject()
     End Class
 
     Public Class TabbedView

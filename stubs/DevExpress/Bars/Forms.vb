@@ -16,25 +16,15 @@ Namespace DevExpress.XtraBars.ToolbarForm
         End Sub
     End Class
 
-    ' The form's title bar items: shown as a strip at the top of the form.
+    ' The form's title bar: the form keeps its own caption, and no title items are used.
     Public Class ToolbarFormControl
         Inherits Control
         Implements ISupportInitialize
-        Private ReadOnly _strip As New ToolStrip() With {.Dock = DockStyle.Fill, .GripStyle = ToolStripGripStyle.Hidden}
         Public Sub New()
-            Dock = DockStyle.Top
-            TabStop = False
-            Controls.Add(_strip)
-            Height = _strip.PreferredSize.Height
+            Visible = False
         End Sub
         Public Property Manager As BarManager
         Public Property ToolbarForm As ToolbarForm
-        Public ReadOnly Property TitleItemLinks As New BarItemLinkCollection()
-        Protected Overrides Sub OnHandleCreated(e As EventArgs)
-            MyBase.OnHandleCreated(e)
-            BarsUI.FillToolStrip(_strip.Items, TitleItemLinks, False)
-            Visible = _strip.Items.Count > 0
-        End Sub
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
         End Sub
         Public Sub EndInit() Implements ISupportInitialize.EndInit

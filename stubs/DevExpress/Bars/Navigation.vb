@@ -9,9 +9,7 @@ Namespace DevExpress.XtraBars.Navigation
     Public Class SelectedPageChangedEventArgs
         Inherits EventArgs
         Public ReadOnly Property Page As NavigationPageBase
-        Public ReadOnly Property OldPage As NavigationPageBase
         Public Sub New(oldPage As NavigationPageBase, page As NavigationPageBase)
-            Me.OldPage = oldPage
             Me.Page = page
         End Sub
     End Class
@@ -44,8 +42,6 @@ Namespace DevExpress.XtraBars.Navigation
         Public ReadOnly Property Appearance As New DevExpress.Utils.AppearanceObject()
         Public ReadOnly Property CustomHeaderButtons As New ButtonCollection()
         Public Property ToolTip As String = ""
-        Public Property BackgroundPadding As Padding
-        Public Property Properties As Object
         Public Property Caption As String
             Get
                 Return _caption
@@ -114,18 +110,16 @@ Namespace DevExpress.XtraBars.Navigation
     Public Class NavigationPageProperties
         Public ReadOnly Property AppearanceCaption As New DevExpress.Utils.AppearanceObject()
         Public Property AllowCustomHeaderButtonsGlyphSkinning As Boolean
-        Public Property ShowCollapseButton As Boolean = True
         Public Property ShowExpandButton As Boolean = True
-        Public Property ShowMode As Integer
     End Class
     Public Class TransitionAnimationProperties
         Public Property FrameInterval As Integer
-        Public Property FrameCount As Integer
     End Class
 
     ' Shows the selected page; subclasses with page buttons put them in a strip.
     Public Class NavigationHost
         Inherits Panel
+        Implements ISupportInitialize
         Public Event SelectedPageChanged As SelectedPageChangedEventHandler
         Public Event SelectedPageChanging As SelectedPageChangingEventHandler
         Private _selected As NavigationPageBase
@@ -143,7 +137,6 @@ Namespace DevExpress.XtraBars.Navigation
         Public ReadOnly Property AppearanceButton As New NavigationButtonAppearances()
         Public ReadOnly Property PageProperties As New NavigationPageProperties()
         Public ReadOnly Property TransitionAnimationProperties As New TransitionAnimationProperties()
-        Public Property AllowTransitionAnimation As DevExpress.Utils.DefaultBoolean
         Public Property RegularSize As Size
         Public Property SelectedPage As NavigationPageBase
             Get
@@ -160,14 +153,10 @@ Namespace DevExpress.XtraBars.Navigation
                 RaiseEvent SelectedPageChanged(Me, New SelectedPageChangedEventArgs(old, value))
             End Set
         End Property
-        Public Property SelectedPageIndex As Integer
-            Get
-                Return Pages.IndexOf(_selected)
-            End Get
-            Set(value As Integer)
-                SelectedPage = If(value >= 0 AndAlso value < Pages.Count, Pages(value), Nothing)
-            End Set
-        End Property
+        Public Sub BeginInit() Implements ISupportInitialize.BeginInit
+        End Sub
+        Public Sub EndInit() Implements ISupportInitialize.EndInit
+        End Sub
         Friend Sub OnPageAdded(p As NavigationPageBase)
             p.Owner = Me
             If Not Controls.Contains(p) Then Controls.Add(p)

@@ -119,8 +119,6 @@ Namespace DevExpress.XtraBars.Ribbon
         Public Property AllowTextClipping As Boolean = True
         Public Property ShowCaptionButton As Boolean = True
         Public Property ItemsLayout As RibbonPageGroupItemsLayout
-        Public Property Alignment As Integer
-        Public ReadOnly Property ImageOptions As New DevExpress.Utils.ImageOptions()
         Public Property Text As String
             Get
                 Return _text
@@ -162,12 +160,6 @@ Namespace DevExpress.XtraBars.Ribbon
                 Return If(Me.FirstOrDefault(Function(g) g.Name = name), Me.FirstOrDefault(Function(g) g.Text = name))
             End Get
         End Property
-        Public Function GetGroupByName(name As String) As RibbonPageGroup
-            Return Me.FirstOrDefault(Function(g) g.Name = name)
-        End Function
-        Public Function GetGroupByText(text As String) As RibbonPageGroup
-            Return Me.FirstOrDefault(Function(g) g.Text = text)
-        End Function
         Protected Overrides Sub InsertItem(index As Integer, g As RibbonPageGroup)
             MyBase.InsertItem(index, g)
             g.Page = _page
@@ -196,11 +188,9 @@ Namespace DevExpress.XtraBars.Ribbon
         End Sub
         Public ReadOnly Property Groups As RibbonPageGroupCollection
         Public Property Ribbon As RibbonControl
-        Public Property Category As RibbonPageCategory
         Public Property Name As String = ""
         Public Property Tag As Object
         Public Property MergeOrder As Integer
-        Public ReadOnly Property ImageOptions As New DevExpress.Utils.ImageOptions()
         Public ReadOnly Property ReduceOperations As New List(Of ReduceOperation)
         Public Property Text As String
             Get
@@ -225,10 +215,8 @@ Namespace DevExpress.XtraBars.Ribbon
     Public Class RibbonPageCollection
         Inherits Collection(Of RibbonPage)
         Private ReadOnly _ribbon As RibbonControl
-        Private ReadOnly _category As RibbonPageCategory
-        Friend Sub New(ribbon As RibbonControl, category As RibbonPageCategory)
+        Friend Sub New(ribbon As RibbonControl)
             _ribbon = ribbon
-            _category = category
         End Sub
         Public Sub AddRange(pages As RibbonPage())
             For Each p In pages
@@ -240,13 +228,9 @@ Namespace DevExpress.XtraBars.Ribbon
                 Return If(Me.FirstOrDefault(Function(p) p.Text = text), Me.FirstOrDefault(Function(p) p.Name = text))
             End Get
         End Property
-        Public Function GetPageByText(text As String) As RibbonPage
-            Return Me.FirstOrDefault(Function(p) p.Text = text)
-        End Function
         Protected Overrides Sub InsertItem(index As Integer, p As RibbonPage)
             MyBase.InsertItem(index, p)
             If _ribbon IsNot Nothing Then p.Ribbon = _ribbon
-            If _category IsNot Nothing Then p.Category = _category
             Touch()
         End Sub
         Protected Overrides Sub RemoveItem(index As Integer)
@@ -263,20 +247,13 @@ Namespace DevExpress.XtraBars.Ribbon
         Inherits Component
         Private _visible As Boolean = True
         Public Sub New()
-            Pages = New RibbonPageCollection(Nothing, Me)
-        End Sub
-        Public Sub New(text As String, color As Color)
-            Me.New()
-            Me.Text = text
-            Me.Color = color
+            Pages = New RibbonPageCollection(Nothing)
         End Sub
         Public ReadOnly Property Pages As RibbonPageCollection
         Public Property Name As String = ""
         Public Property Text As String = ""
         Public Property Color As Color
-        Public Property Tag As Object
         Public Property Ribbon As RibbonControl
-        Public ReadOnly Property Appearance As New DevExpress.Utils.AppearanceObject()
         Public Property Visible As Boolean
             Get
                 Return _visible
@@ -332,10 +309,13 @@ Namespace DevExpress.XtraBars.Ribbon
         Public Event ItemClick As ItemClickEventHandler
         Public Event ToolbarLocationChanged As EventHandler
         Private ReadOnly _headers As New ToolStrip() With {.Dock = DockStyle.Top, .GripStyle = ToolStripGripStyle.Hidden, .CanOverflow = True}
-        Private ReadOnly _body As New ToolStrip() With {.Dock = DockStyle.Top, .GripStyle = ToolStripGripStyle.Hidden, .CanOverflow = True}
+        Private ReadOnly _body As New ToolStrip() With {.Dock = DockStyle.Top, .GripStyle = ToolStripGripStyle.Hidden, .LayoutStyle = ToolStripLayoutStyle.Flow}
+        Private _headersShown As Boolean
+        Private _bodyShown As Boolean
         Private ReadOnly _merged As New List(Of RibbonControl)
         Private _mergeOwner As RibbonControl
-        Private _visibleBeforeMerge As Boolean = True
+        Private _wantVisible As Boolean = True
+        Private _hiding As Boolean
         Private _selected As RibbonPage
         Private _dirty As Boolean = True
         Private _toolbarLocation As RibbonQuickAccessToolbarLocation
@@ -343,15 +323,19 @@ Namespace DevExpress.XtraBars.Ribbon
 
         Public Sub New()
             Manager = New RibbonBarManager(Me)
-            Pages = New RibbonPageCollection(Me, Nothing)
+            Pages = New RibbonPageCollection(Me)
             PageCategories = New RibbonPageCategoryCollection(Me)
             AddHandler Manager.ItemClick, Sub(s, e) RaiseEvent ItemClick(s, e)
             ExpandCollapseItem = New BarButtonItem() With {.Visibility = BarItemVisibility.Never}
             Dock = DockStyle.Top
             TabStop = False
+            _headers.TabStop = True
+            _body.TabStop = True
             _body.Font = New Font(_body.Font.FontFamily, 9.0F)
             Controls.Add(_body)
             Controls.Add(_headers)
+            AddHandler _body.SizeChanged, Sub() FitHeight()
+            AddHandler _headers.SizeChanged, Sub() FitHeight()
             Height = 80
         End Sub
 
@@ -394,10 +378,8 @@ Namespace DevExpress.XtraBars.Ribbon
         End Property
         Public Property StatusBar As RibbonStatusBar
         Public Property ApplicationIcon As Image
-        Public Property ApplicationButtonText As String
         Public Property AllowCustomization As Boolean
         Public Property AllowMinimizeRibbon As Boolean = True
-        Public Property AllowKeyTips As Boolean = True
         Public Property AutoUpdateMergedRibbons As DevExpress.Utils.DefaultBoolean
         Public Property MdiMergeStyle As RibbonMdiMergeStyle
         Public Property RibbonStyle As RibbonControlStyle
@@ -411,7 +393,6 @@ Namespace DevExpress.XtraBars.Ribbon
         Public Property ShowPageHeadersInFormCaption As DevExpress.Utils.DefaultBoolean
         Public Property ShowQatLocationSelector As Boolean = True
         Public Property ShowToolbarCustomizeItem As Boolean = True
-        Public Property ShowSearchItem As Boolean
         Public Property Minimized As Boolean
         Public Property ShowPageHeadersMode As ShowPageHeadersMode
             Get
@@ -436,16 +417,6 @@ Namespace DevExpress.XtraBars.Ribbon
         Public ReadOnly Property MergeOwner As RibbonControl
             Get
                 Return _mergeOwner
-            End Get
-        End Property
-        Public ReadOnly Property MergedRibbon As RibbonControl
-            Get
-                Return _merged.LastOrDefault()
-            End Get
-        End Property
-        Public ReadOnly Property MergedPages As List(Of RibbonPage)
-            Get
-                Return _merged.SelectMany(Function(m) m.AllPages()).ToList()
             End Get
         End Property
 
@@ -475,12 +446,18 @@ Namespace DevExpress.XtraBars.Ribbon
             If child._mergeOwner IsNot Nothing Then child._mergeOwner.UnMergeRibbon(child)
             _merged.Add(child)
             child._mergeOwner = Me
-            child._visibleBeforeMerge = child.Visible
+            child._hiding = True
             child.Visible = False
+            child._hiding = False
             Dim e As New RibbonMergeEventArgs(Me, child)
             RaiseEvent Merge(Me, e)
             child.RaiseMerge(e)
             Schedule()
+        End Sub
+        ' Remembers the visibility code asks for, apart from the hiding while merged.
+        Protected Overrides Sub SetVisibleCore(value As Boolean)
+            If Not _hiding Then _wantVisible = value
+            MyBase.SetVisibleCore(value)
         End Sub
         Private Sub RaiseMerge(e As RibbonMergeEventArgs)
             RaiseEvent Merge(Me, e)
@@ -493,7 +470,7 @@ Namespace DevExpress.XtraBars.Ribbon
         Private Sub UnMergeRibbon(child As RibbonControl)
             _merged.Remove(child)
             child._mergeOwner = Nothing
-            If Not child.IsDisposed AndAlso Not child.Disposing Then child.Visible = child._visibleBeforeMerge
+            If Not child.IsDisposed AndAlso Not child.Disposing Then child.Visible = child._wantVisible
             If _selected IsNot Nothing AndAlso child.AllPages().Contains(_selected) Then _selected = Nothing
             Dim e As New RibbonMergeEventArgs(Me, child)
             RaiseEvent UnMerge(Me, e)
@@ -512,9 +489,6 @@ Namespace DevExpress.XtraBars.Ribbon
         End Sub
         Public Sub EndInit() Implements ISupportInitialize.EndInit
             Touch()
-        End Sub
-        Public Sub ForceInitialize()
-            Rebuild()
         End Sub
 
         ' One shown page: pages of this ribbon and merged ribbons with the same caption share it.
@@ -609,35 +583,45 @@ Namespace DevExpress.XtraBars.Ribbon
                 AddHandler b.Click, Sub() SelectedPage = page
                 _headers.Items.Add(b)
             Next
-            BarsUI.FillToolStrip(_headers.Items, PageHeaderItemLinks.Concat(CaptionBarItemLinks).Concat(AllMerged().SelectMany(Function(m) m.PageHeaderItemLinks.Concat(m.CaptionBarItemLinks))), False)
-            For Each t As ToolStripItem In _headers.Items
-                If TypeOf t.Tag Is BarItemLink Then t.Alignment = ToolStripItemAlignment.Right
-            Next
+            BarsUI.FillToolStrip(_headers.Items, PageHeaderItemLinks.Concat(CaptionBarItemLinks).Concat(AllMerged().SelectMany(Function(m) m.PageHeaderItemLinks.Concat(m.CaptionBarItemLinks))), False, True)
             If sel IsNot Nothing Then
                 For Each g In sel.Groups
                     If Not g.Visible OrElse Not g.ItemLinks.Any(Function(l) l.Shown) Then Continue For
                     If _body.Items.Count > 0 Then _body.Items.Add(New ToolStripSeparator())
+                    If g.State = RibbonPageGroupState.Collapsed Then
+                        ' A collapsed group is one button that drops down its items.
+                        Dim dd As New ToolStripDropDownButton(g.Text)
+                        BarsUI.FillMenu(dd.DropDownItems, g.ItemLinks)
+                        _body.Items.Add(dd)
+                        Continue For
+                    End If
                     If g.Text <> "" Then _body.Items.Add(New ToolStripLabel(g.Text & ":") With {.ForeColor = SystemColors.GrayText})
                     BarsUI.FillToolStrip(_body.Items, g.ItemLinks, True)
                 Next
             End If
-            _headers.Visible = _showHeaders <> ShowPageHeadersMode.Hide AndAlso
+            _headersShown = _showHeaders <> ShowPageHeadersMode.Hide AndAlso
                 (_headers.Items.Count > 0) AndAlso Not (_showHeaders = ShowPageHeadersMode.ShowOnMultiplePages AndAlso vs.Count < 2)
-            _body.Visible = _body.Items.Count > 0
+            _bodyShown = _body.Items.Count > 0
+            _headers.Visible = _headersShown
+            _body.Visible = _bodyShown
             ResumeLayout(True)
-            Height = If(_headers.Visible, _headers.PreferredSize.Height, 0) + If(_body.Visible, _body.PreferredSize.Height, 0)
+            FitHeight()
+        End Sub
+        Private Sub FitHeight()
+            Height = If(_headersShown, _headers.Height, 0) + If(_bodyShown, _body.Height, 0)
         End Sub
     End Class
 
     Public Class RibbonStatusBar
         Inherits Control
-        Private ReadOnly _strip As New StatusStrip() With {.Dock = DockStyle.Fill, .SizingGrip = False, .ShowItemToolTips = True}
+        Private ReadOnly _strip As New StatusStrip() With {.Dock = DockStyle.Top, .SizingGrip = False, .ShowItemToolTips = True}
         Private _dirty As Boolean = True
         Public Sub New()
             Dock = DockStyle.Bottom
             TabStop = False
             Controls.Add(_strip)
-            Height = _strip.PreferredSize.Height
+            AddHandler _strip.SizeChanged, Sub() Height = _strip.Height
+            Height = _strip.Height
         End Sub
         Public ReadOnly Property ItemLinks As New BarItemLinkCollection()
         Public Property Ribbon As RibbonControl
@@ -662,7 +646,7 @@ Namespace DevExpress.XtraBars.Ribbon
                 t.Dispose()
             Next
             BarsUI.FillToolStrip(_strip.Items, ItemLinks, False)
-            Height = _strip.PreferredSize.Height
+            Height = _strip.Height
         End Sub
     End Class
 
@@ -671,7 +655,6 @@ Namespace DevExpress.XtraBars.Ribbon
         Private _ribbon As RibbonControl
         Public Property StatusBar As RibbonStatusBar
         Public Property AllowFormGlass As DevExpress.Utils.DefaultBoolean
-        Public Property RibbonVisibility As RibbonVisibility
         Public Property Ribbon As RibbonControl
             Get
                 Return _ribbon
@@ -681,11 +664,6 @@ Namespace DevExpress.XtraBars.Ribbon
             End Set
         End Property
     End Class
-    Public Enum RibbonVisibility
-        Auto
-        Visible
-        Hidden
-    End Enum
 
     Public Class RibbonMiniToolbar
         Inherits Component
@@ -705,7 +683,6 @@ Namespace DevExpress.XtraBars.Ribbon
     ' Galleries: kept items; a RibbonGalleryBarItem shows its gallery as a drop-down of items.
     Public Class GalleryItem
         Public Property Caption As String = ""
-        Public Property Description As String = ""
         Public Property Hint As String = ""
         Public Property Tag As Object
         Public Property Value As Object
@@ -723,7 +700,6 @@ Namespace DevExpress.XtraBars.Ribbon
     End Class
     Public Class GalleryItemGroup
         Public Property Caption As String = ""
-        Public Property Visible As Boolean = True
         Public ReadOnly Property Items As New GalleryItemCollection()
     End Class
     Public Class GalleryItemGroupCollection
@@ -735,11 +711,8 @@ Namespace DevExpress.XtraBars.Ribbon
         End Sub
     End Class
     Public Class RibbonGallery
-        Public Sub New(owner As BarItem)
-        End Sub
         Public ReadOnly Property Groups As New GalleryItemGroupCollection()
         Public Property ItemCheckMode As Gallery.ItemCheckMode
-        Public Property ShowItemText As Boolean
         Public Property ColumnCount As Integer
         Public Property RowCount As Integer
         Public Property ImageSize As Size
@@ -748,14 +721,6 @@ Namespace DevExpress.XtraBars.Ribbon
         Public Property ItemImageLayout As Object
         Public Property ItemImageLocation As Object
         Public Property ItemImagePadding As Object
-    End Class
-    Public Delegate Sub GalleryItemClickEventHandler(sender As Object, e As GalleryItemClickEventArgs)
-    Public Class GalleryItemClickEventArgs
-        Inherits EventArgs
-        Public ReadOnly Property Item As GalleryItem
-        Public Sub New(item As GalleryItem)
-            Me.Item = item
-        End Sub
     End Class
 End Namespace
 

@@ -41,8 +41,6 @@ Namespace DevExpress.XtraEditors
         Public ReadOnly Property LookAndFeel As New LookAndFeel.UserLookAndFeel()
         Public ReadOnly Property Appearance As New AppearanceObject()
         Public Property AllowFormGlass As DefaultBoolean
-        Public Property FormBorderEffect As Integer
-        Public Property ShowMdiChildCaptionInParentTitle As Boolean
         Protected Overrides Sub OnLoad(e As EventArgs)
             If IconOptions.Icon IsNot Nothing Then
                 Icon = IconOptions.Icon
@@ -101,8 +99,6 @@ Namespace DevExpress.XtraEditors
         Inherits Button
         Public ReadOnly Property ImageOptions As New SimpleButtonImageOptions()
         Public ReadOnly Property Appearance As New AppearanceObject()
-        Public ReadOnly Property AppearanceHovered As New AppearanceObject()
-        Public ReadOnly Property AppearancePressed As New AppearanceObject()
         Public ReadOnly Property LookAndFeel As New LookAndFeel.UserLookAndFeel()
         Public Property ToolTip As String = ""
         Public Property SuperTip As SuperToolTip
@@ -131,9 +127,6 @@ Namespace DevExpress.XtraEditors
         Inherits Label
         Public ReadOnly Property Appearance As New AppearanceObject()
         Public ReadOnly Property LookAndFeel As New LookAndFeel.UserLookAndFeel()
-        Public Property AllowHtmlString As Boolean
-        Public Property LineVisible As Boolean
-        Public Property ShowLineShadow As Boolean
         Private _mode As LabelAutoSizeMode
         Public Sub New()
             AutoSize = True
@@ -235,18 +228,11 @@ Namespace DevExpress.XtraEditors
         Private _visibility As SplitPanelVisibility
         Private _position As Integer = 100
         Public Property ShowSplitGlyph As DefaultBoolean
-        Public Property IsSplitterFixed As Boolean
-        Public Event SplitterPositionChanged As EventHandler
-        Public Event SplitterMoved As EventHandler
         Public Sub New()
             Controls.Add(Panel1)
             Controls.Add(_splitter)
             Controls.Add(Panel2)
-            AddHandler _splitter.SplitterMoved, Sub(s, e)
-                                                    _position = FixedSize()
-                                                    RaiseEvent SplitterMoved(Me, EventArgs.Empty)
-                                                    RaiseEvent SplitterPositionChanged(Me, EventArgs.Empty)
-                                                End Sub
+            AddHandler _splitter.SplitterMoved, Sub(s, e) _position = FixedSize()
             Arrange()
         End Sub
         Public Property Horizontal As Boolean
@@ -255,14 +241,6 @@ Namespace DevExpress.XtraEditors
             End Get
             Set(value As Boolean)
                 _horizontal = value : Arrange()
-            End Set
-        End Property
-        Public Property FixedPanel As SplitFixedPanel
-            Get
-                Return _fixed
-            End Get
-            Set(value As SplitFixedPanel)
-                _fixed = value : Arrange()
             End Set
         End Property
         Public Property PanelVisibility As SplitPanelVisibility
@@ -287,7 +265,6 @@ Namespace DevExpress.XtraEditors
             End Get
             Set(value As Integer)
                 _position = Math.Max(0, value) : Arrange()
-                RaiseEvent SplitterPositionChanged(Me, EventArgs.Empty)
             End Set
         End Property
         Private ReadOnly Property FixedPart As SplitGroupPanel
@@ -316,7 +293,6 @@ Namespace DevExpress.XtraEditors
             Controls.SetChildIndex(other, 0)
             Controls.SetChildIndex(_splitter, 1)
             Controls.SetChildIndex(fixedP, 2)
-            _splitter.Enabled = Not IsSplitterFixed
             Panel1.Visible = _visibility <> SplitPanelVisibility.Panel2
             Panel2.Visible = _visibility <> SplitPanelVisibility.Panel1
             _splitter.Visible = _visibility = SplitPanelVisibility.Both

@@ -8,7 +8,6 @@ Namespace DevExpress.XtraEditors
         Private Sub New()
         End Sub
         Public Shared Property SmartTextWrap As Boolean
-        Public Shared Property AllowHtmlText As Boolean
         Public Shared Function Show(text As String, Optional caption As String = "", Optional buttons As MessageBoxButtons = MessageBoxButtons.OK,
                                     Optional icon As MessageBoxIcon = MessageBoxIcon.None, Optional defaultButton As MessageBoxDefaultButton = MessageBoxDefaultButton.Button1) As DialogResult
             Return MessageBox.Show(text, caption, buttons, icon, defaultButton)
@@ -77,11 +76,6 @@ Namespace DevExpress.XtraEditors
                 Dialog.FileName = value
             End Set
         End Property
-        Public ReadOnly Property FileNames As String()
-            Get
-                Return Dialog.FileNames
-            End Get
-        End Property
         Public ReadOnly Property SafeFileName As String
             Get
                 Return IO.Path.GetFileName(Dialog.FileName)
@@ -143,14 +137,6 @@ Namespace DevExpress.XtraEditors
                 Dialog.AddExtension = value
             End Set
         End Property
-        Public Property CheckFileExists As Boolean
-            Get
-                Return Dialog.CheckFileExists
-            End Get
-            Set(value As Boolean)
-                Dialog.CheckFileExists = value
-            End Set
-        End Property
         Public Function ShowDialog(Optional owner As IWin32Window = Nothing) As DialogResult
             Return If(owner Is Nothing, Dialog.ShowDialog(), Dialog.ShowDialog(owner))
         End Function
@@ -195,14 +181,6 @@ Namespace DevExpress.XtraEditors
             Get
                 Return _d
             End Get
-        End Property
-        Public Property OverwritePrompt As Boolean
-            Get
-                Return _d.OverwritePrompt
-            End Get
-            Set(value As Boolean)
-                _d.OverwritePrompt = value
-            End Set
         End Property
     End Class
 

@@ -101,14 +101,6 @@ Namespace DevExpress.XtraLayout
         Inherits BaseLayoutItem
         Public ReadOnly Property TabPages As New LayoutItemCollection()
         Public Property SelectedTabPage As LayoutControlGroup
-        Public Property SelectedTabPageIndex As Integer
-            Get
-                Return TabPages.IndexOf(SelectedTabPage)
-            End Get
-            Set(value As Integer)
-                SelectedTabPage = TryCast(TabPages(value), LayoutControlGroup)
-            End Set
-        End Property
         Friend Overrides Function AllControls() As IEnumerable(Of Control)
             Return TabPages.SelectMany(Function(i) i.AllControls()).ToList()
         End Function

@@ -39,7 +39,6 @@ End Namespace
 Namespace DevExpress.XtraEditors.Controls
     Public Class CalendarControl
         Inherits MonthCalendar
-        Public Event DateTimeChanged As EventHandler
         Public ReadOnly Property CalendarTimeProperties As New Repository.RepositoryItemTimeEdit()
         Public Property CalendarView As Repository.CalendarView
         Public Property ShowTodayButton As Boolean = True
@@ -62,10 +61,6 @@ Namespace DevExpress.XtraEditors.Controls
                 If TypeOf value Is Date Then SetDate(CDate(value))
             End Set
         End Property
-        Protected Overrides Sub OnDateChanged(e As DateRangeEventArgs)
-            MyBase.OnDateChanged(e)
-            RaiseEvent DateTimeChanged(Me, EventArgs.Empty)
-        End Sub
     End Class
 End Namespace
 
@@ -287,8 +282,6 @@ Namespace DevExpress.XtraWaitForm
         Public Property AutoWidth As Boolean
         Public Property AutoHeight As Boolean
         Public Property ImageHorzOffset As Integer
-        Public Property ShowCaption As Boolean = True
-        Public Property ShowDescription As Boolean = True
         Public Sub New()
             Controls.Add(_bar) : Controls.Add(_description) : Controls.Add(_caption)
         End Sub
@@ -318,7 +311,7 @@ Namespace DevExpress.XtraWaitForm
     Public Class WaitForm
         Inherits XtraEditors.XtraForm
         Public Sub New()
-            FormBorderStyle = FormBorderStyle.FixedSingle : ControlBox = False : ShowInTaskbar = False : TopMost = True
+            FormBorderStyle = FormBorderStyle.None : ShowInTaskbar = False
         End Sub
         Public Overridable Sub SetCaption(caption As String)
         End Sub
@@ -380,7 +373,7 @@ Namespace DevExpress.XtraSplashScreen
         Public Shared Sub ShowFluentSplashScreen(options As FluentSplashScreenOptions)
             If [Default].IsSplashFormVisible Then Return
             Dim f As New Form With {.FormBorderStyle = FormBorderStyle.None, .Size = New Size(480, 260), .BackColor = Color.FromArgb(45, 45, 48),
-                                    .ForeColor = Color.White, .ShowInTaskbar = False, .TopMost = True, .StartPosition = FormStartPosition.CenterScreen}
+                                    .ForeColor = Color.White, .ShowInTaskbar = False, .StartPosition = FormStartPosition.CenterScreen}
             If options.LogoImageOptions.Image IsNot Nothing Then f.Controls.Add(New PictureBox With {.Image = options.LogoImageOptions.Image, .SizeMode = PictureBoxSizeMode.Zoom, .Bounds = New Rectangle(20, 20, 75, 75)})
             f.Controls.Add(New Label With {.Text = options.Title, .Font = New Font(f.Font.FontFamily, 18), .Bounds = New Rectangle(110, 25, 350, 36)})
             f.Controls.Add(New Label With {.Text = options.Subtitle, .Bounds = New Rectangle(110, 65, 350, 24)})

@@ -34,7 +34,6 @@ Namespace DevExpress.XtraTab
         Public Property PageVisible As Boolean = True
         Public ReadOnly Property Appearance As New AppearanceObject()
         Public ReadOnly Property ImageOptions As New ImageOptions()
-        Public Property Tooltip As String = ""
     End Class
 
     ' A TabControl; a middle click or double click on a closable header raises CloseButtonClick.
@@ -62,17 +61,15 @@ Namespace DevExpress.XtraTab
                 Return TryCast(SelectedTab, XtraTabPage)
             End Get
             Set(value As XtraTabPage)
-                SelectedTab = value
+                ' The designer may select a page before adding it: select it once it is added.
+                If value IsNot Nothing AndAlso Not TabPages.Contains(value) Then _pending = value Else SelectedTab = value
             End Set
         End Property
-        Public Property SelectedTabPageIndex As Integer
-            Get
-                Return SelectedIndex
-            End Get
-            Set(value As Integer)
-                SelectedIndex = value
-            End Set
-        End Property
+        Private _pending As XtraTabPage
+        Protected Overrides Sub OnControlAdded(e As ControlEventArgs)
+            MyBase.OnControlAdded(e)
+            If e.Control Is _pending Then SelectedTab = _pending : _pending = Nothing
+        End Sub
         Protected Overrides Sub OnSelectedIndexChanged(e As EventArgs)
             MyBase.OnSelectedIndexChanged(e)
             Dim page = SelectedTabPage
@@ -229,8 +226,6 @@ Namespace DevExpress.XtraNavBar
         Inherits NavElement
         Private _expanded As Boolean
         Public ReadOnly Property ItemLinks As NavLinkCollection
-        Public Property GroupStyle As Integer
-        Public Property GroupCaptionUseImage As Integer
         Public Sub New()
             ItemLinks = New NavLinkCollection(Me)
         End Sub
@@ -439,11 +434,6 @@ Namespace DevExpress.XtraWizard
 
     Public Class BaseWizardPage
         Inherits Panel
-        Public Property DescriptionText As String = ""
-        Public Property AllowNext As Boolean = True
-        Public Property AllowBack As Boolean = True
-        Public Property AllowCancel As Boolean = True
-        Public Property AllowFinish As Boolean = True
         Public Sub New()
             Dock = DockStyle.Fill
             Visible = False
@@ -454,13 +444,9 @@ Namespace DevExpress.XtraWizard
     End Class
     Public Class WelcomeWizardPage
         Inherits BaseWizardPage
-        Public Property IntroductionText As String = ""
-        Public Property ProceedText As String = ""
     End Class
     Public Class CompletionWizardPage
         Inherits BaseWizardPage
-        Public Property FinishText As String = ""
-        Public Property ProceedText As String = ""
     End Class
 
     Public Class WizardPageChangedEventArgs
@@ -510,27 +496,18 @@ Namespace DevExpress.XtraWizard
         Public Event SelectedPageChanged As WizardPageChangedEventHandler
         Public Event FinishClick As CancelEventHandler
         Public Event CancelClick As CancelEventHandler
-        Public Event NextClick As EventHandler
-        Public Event PrevClick As EventHandler
         Public ReadOnly Property Pages As WizardPageCollection
         Public Property WizardStyle As WizardStyle
-        Public Property NextText As String = "&Next >"
-        Public Property PreviousText As String = "< &Back"
-        Public Property FinishText As String = "&Finish"
-        Public Property CancelText As String = "Cancel"
         Private ReadOnly _bar As New FlowLayoutPanel With {.Dock = DockStyle.Bottom, .Height = 40, .FlowDirection = FlowDirection.RightToLeft, .Padding = New Padding(6)}
-        Private ReadOnly _back As New Button With {.AutoSize = True}
+        Private ReadOnly _back As New Button With {.AutoSize = True, .Text = "< &Back"}
         Private ReadOnly _next As New Button With {.AutoSize = True}
-        Private ReadOnly _cancel As New Button With {.AutoSize = True}
+        Private ReadOnly _cancel As New Button With {.AutoSize = True, .Text = "Cancel"}
         Private _page As BaseWizardPage
         Public Sub New()
             Pages = New WizardPageCollection(Me)
             _bar.Controls.AddRange(New Control() {_cancel, _next, _back})
             Controls.Add(_bar)
-            AddHandler _back.Click, Sub(s, e)
-                                        RaiseEvent PrevClick(Me, EventArgs.Empty)
-                                        SetPreviousPage()
-                                    End Sub
+            AddHandler _back.Click, Sub(s, e) SetPreviousPage()
             AddHandler _next.Click, Sub(s, e) OnNext()
             AddHandler _cancel.Click, Sub(s, e)
                                           Dim c As New CancelEventArgs()
@@ -552,7 +529,6 @@ Namespace DevExpress.XtraWizard
                     If f IsNot Nothing AndAlso f.Modal Then f.DialogResult = DialogResult.OK Else f?.Close()
                 End If
             Else
-                RaiseEvent NextClick(Me, EventArgs.Empty)
                 SetNextPage()
             End If
         End Sub
@@ -562,14 +538,6 @@ Namespace DevExpress.XtraWizard
             End Get
             Set(value As BaseWizardPage)
                 MoveTo(value, If(_page Is Nothing OrElse Pages.IndexOf(value) >= Pages.IndexOf(_page), Direction.Forward, Direction.Backward))
-            End Set
-        End Property
-        Public Property SelectedPageIndex As Integer
-            Get
-                Return Pages.IndexOf(_page)
-            End Get
-            Set(value As Integer)
-                If value >= 0 AndAlso value < Pages.Count Then SelectedPage = Pages(value)
             End Set
         End Property
         Private Sub MoveTo(page As BaseWizardPage, dir As Direction)
@@ -590,12 +558,8 @@ Namespace DevExpress.XtraWizard
             RaiseEvent SelectedPageChanged(Me, New WizardPageChangedEventArgs(prev, page, dir))
         End Sub
         Private Sub UpdateButtons()
-            Dim i = Pages.IndexOf(_page)
-            _back.Text = PreviousText : _cancel.Text = CancelText
-            _next.Text = If(IsLast, FinishText, NextText)
-            _back.Enabled = i > 0 AndAlso _page.AllowBack
-            _next.Enabled = _page Is Nothing OrElse If(IsLast, _page.AllowFinish, _page.AllowNext)
-            _cancel.Enabled = _page Is Nothing OrElse _page.AllowCancel
+            _next.Text = If(IsLast, "&Finish", "&Next >")
+            _back.Enabled = Pages.IndexOf(_page) > 0
         End Sub
         Public Sub SetNextPage()
             Dim i = Pages.IndexOf(_page)

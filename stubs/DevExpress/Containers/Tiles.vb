@@ -68,8 +68,6 @@ Namespace DevExpress.XtraEditors
         Inherits FormatConditionRuleBase
         Public Property Condition As FormatCondition
         Public Property Expression As String = ""
-        Public Property Value1 As Object
-        Public Property Value2 As Object
     End Class
     Public Class FormatConditionRuleExpression
         Inherits FormatConditionRuleBase
@@ -77,15 +75,11 @@ Namespace DevExpress.XtraEditors
     End Class
     Public Class FormatConditionRule3ColorScale
         Inherits FormatConditionRuleBase
-        Public Property MinimumType As FormatConditionValueType
-        Public Property MaximumType As FormatConditionValueType
         Public Property MiddleType As FormatConditionValueType
+        Public Property Middle As Decimal
         Public Property MinimumColor As Color
         Public Property MiddleColor As Color
         Public Property MaximumColor As Color
-        Public Property Minimum As Decimal
-        Public Property Middle As Decimal
-        Public Property Maximum As Decimal
     End Class
 
     Public Class TileItemElementImageOptions
@@ -129,7 +123,6 @@ Namespace DevExpress.XtraEditors
     Public Class TileItem
         Inherits Component
         Public Event ItemClick As TileItemClickEventHandler
-        Public Event RightItemClick As TileItemClickEventHandler
         Public ReadOnly Property Elements As New TileItemElementCollection()
         Public ReadOnly Property AppearanceItem As New TileItemAppearances()
         Public Property Name As String = ""
@@ -212,7 +205,6 @@ Namespace DevExpress.XtraEditors
         Public Event ItemClick As TileItemClickEventHandler
         Public ReadOnly Property Groups As TileGroupCollection
         Public ReadOnly Property AppearanceItem As New TileItemAppearances()
-        Public ReadOnly Property AppearanceGroupText As New AppearanceObject()
         Public Property AllowDrag As Boolean
         Public Property AllowDragTilesBetweenGroups As Boolean
         Public Property ColumnCount As Integer

@@ -88,22 +88,10 @@ Namespace DevExpress.XtraEditors.Controls
         NoAction = 2
         Ignore = 3
     End Enum
-    Public Enum SearchMode
-        OnlyInPopup = 0
-        AutoComplete = 1
-        AutoFilter = 2
-        AutoSearch = 3
-    End Enum
     Public Enum BestFitMode
         None = 0
         BestFit = 1
         BestFitResizePopup = 2
-    End Enum
-    Public Enum PopupCloseMode
-        Normal = 0
-        Cancel = 1
-        Immediate = 2
-        ButtonClick = 3
     End Enum
 
     Public Class EditorButtonImageOptions
@@ -116,7 +104,6 @@ Namespace DevExpress.XtraEditors.Controls
         Public Property Width As Integer = -1
         Public Property Enabled As Boolean = True
         Public Property Visible As Boolean = True
-        Public Property IsLeft As Boolean
         Public Property Tag As Object
         Public Property ToolTip As String = ""
         Public Property Shortcut As KeyShortcut
@@ -133,7 +120,7 @@ Namespace DevExpress.XtraEditors.Controls
                        imageOptions As EditorButtonImageOptions, shortcut As KeyShortcut, appearance As AppearanceObject, appearanceHovered As AppearanceObject,
                        appearancePressed As AppearanceObject, appearanceDisabled As AppearanceObject, toolTip As String, tag As Object,
                        superTip As SuperToolTip, toolTipAnchor As ToolTipAnchor)
-            Me.Kind = kind : Me.Caption = caption : Me.Width = width : Me.Enabled = enabled : Me.Visible = visible : Me.IsLeft = isLeft
+            Me.Kind = kind : Me.Caption = caption : Me.Width = width : Me.Enabled = enabled : Me.Visible = visible
             Me.ImageOptions = If(imageOptions, New EditorButtonImageOptions()) : Me.Shortcut = shortcut
             Me.Appearance = If(appearance, New AppearanceObject()) : Me.ToolTip = toolTip : Me.Tag = tag
         End Sub
@@ -183,37 +170,6 @@ Namespace DevExpress.XtraEditors.Controls
         End Sub
     End Class
     Public Delegate Sub ButtonPressedEventHandler(sender As Object, e As ButtonPressedEventArgs)
-
-    Public Class ChangingEventArgs
-        Inherits CancelEventArgs
-        Public ReadOnly Property OldValue As Object
-        Public Property NewValue As Object
-        Public Sub New(oldValue As Object, newValue As Object)
-            Me.OldValue = oldValue : Me.NewValue = newValue
-        End Sub
-    End Class
-    Public Delegate Sub ChangingEventHandler(sender As Object, e As ChangingEventArgs)
-
-    Public Class CloseUpEventArgs
-        Inherits EventArgs
-        Public Property Value As Object
-        Public Property AcceptValue As Boolean = True
-        Public ReadOnly Property CloseMode As PopupCloseMode
-        Public Sub New(value As Object, Optional acceptValue As Boolean = True, Optional closeMode As PopupCloseMode = PopupCloseMode.Normal)
-            Me.Value = value : Me.AcceptValue = acceptValue : Me.CloseMode = closeMode
-        End Sub
-    End Class
-    Public Delegate Sub CloseUpEventHandler(sender As Object, e As CloseUpEventArgs)
-
-    Public Class OpenLinkEventArgs
-        Inherits EventArgs
-        Public Property EditValue As Object
-        Public Property Handled As Boolean
-        Public Sub New(editValue As Object)
-            Me.EditValue = editValue
-        End Sub
-    End Class
-    Public Delegate Sub OpenLinkEventHandler(sender As Object, e As OpenLinkEventArgs)
 
     ' Grid/editor validation: the handler may change Value, clear Valid and set ErrorText.
     Public Class BaseContainerValidateEditorEventArgs

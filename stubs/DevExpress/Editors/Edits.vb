@@ -13,7 +13,6 @@ Namespace DevExpress.XtraEditors
         Public Property MenuManager As Object
         Public Property ToolTip As String = ""
         Public Property SuperTip As Utils.SuperToolTip
-        Public Property ToolTipTitle As String = ""
     End Class
 
     <DefaultBindingProperty("EditValue"), DefaultEvent("EditValueChanged")>
@@ -22,8 +21,6 @@ Namespace DevExpress.XtraEditors
         Implements ISupportInitialize
 
         Public Event EditValueChanged As EventHandler
-        Public Event EditValueChanging As ChangingEventHandler
-        Public Event Modified As EventHandler
 
         Protected ReadOnly _props As RepositoryItem
         Protected Inner As Control
@@ -72,9 +69,6 @@ Namespace DevExpress.XtraEditors
             End Set
         End Property
         Public Property OldEditValue As Object
-        Public Property IsModified As Boolean
-        Public Property ErrorText As String = ""
-        Public Property EnterMoveNextControl As Boolean
         Public Property [ReadOnly] As Boolean
             Get
                 Return _props.ReadOnly
@@ -84,26 +78,15 @@ Namespace DevExpress.XtraEditors
             End Set
         End Property
 
-        ' Sets the value; fromUser = False when the inner control already shows it.
+        ' Sets the value; updateDisplay = False when the inner control already shows it (the user typed it).
         Protected Sub SetEditValue(value As Object, updateDisplay As Boolean)
             If SameValue(_value, value) Then
                 If updateDisplay Then RefreshDisplay()
                 Return
             End If
-            Dim e As New ChangingEventArgs(_value, value)
-            RaiseEvent EditValueChanging(Me, e)
-            _props.RaiseEditValueChanging(Me, e)
-            If e.Cancel Then
-                RefreshDisplay()
-                Return
-            End If
             OldEditValue = _value
-            _value = e.NewValue
-            If updateDisplay OrElse e.NewValue IsNot value Then RefreshDisplay()
-            If Not updateDisplay Then
-                IsModified = True
-                RaiseEvent Modified(Me, EventArgs.Empty)
-            End If
+            _value = value
+            If updateDisplay Then RefreshDisplay()
             OnEditValueChanged()
         End Sub
         Private Shared Function SameValue(a As Object, b As Object) As Boolean
@@ -161,20 +144,7 @@ Namespace DevExpress.XtraEditors
             MyBase.OnGotFocus(e)
             If Inner IsNot Nothing AndAlso Inner.CanFocus Then Inner.Focus()
         End Sub
-        Protected Overrides Sub OnKeyDown(e As KeyEventArgs)
-            MyBase.OnKeyDown(e)
-            If EnterMoveNextControl AndAlso e.KeyCode = Keys.Enter AndAlso Not e.Handled Then
-                Parent?.SelectNextControl(Me, True, True, True, True)
-            End If
-        End Sub
 
-        Public Function DoValidate() As Boolean
-            Dim e As New CancelEventArgs()
-            OnValidating(e)
-            _props.RaiseValidating(Me, e)
-            If Not e.Cancel Then OnValidated(EventArgs.Empty)
-            Return Not e.Cancel
-        End Function
         Protected Overrides Sub OnValidating(e As CancelEventArgs)
             MyBase.OnValidating(e)
             If Not e.Cancel Then _props.RaiseValidating(Me, e)
@@ -220,12 +190,13 @@ Namespace DevExpress.XtraEditors
         Protected Overrides Function CreateInner() As Control
             Dim tb As New TextBox With {.BorderStyle = BorderStyle.FixedSingle}
             AddHandler tb.TextChanged, Sub(s, e) If Not Updating Then SetEditValue(ParseText(tb.Text), False)
-            AddHandler tb.Leave, Sub(s, e) RefreshDisplay()
+            AddHandler tb.LostFocus, Sub(s, e) RefreshDisplay()
             Return tb
         End Function
         ' The edit value for a typed text: a number when the editor holds numbers, a date for dates.
         Protected Overridable Function ParseText(text As String) As Object
             Dim old = EditValue
+            If text = "" AndAlso (old Is Nothing OrElse TypeOf old Is DBNull) Then Return old
             Dim p = Properties
             Dim numeric = p.NumericValues OrElse p.DisplayFormat.FormatType = Utils.FormatType.Numeric OrElse
                 (old IsNot Nothing AndAlso IsNumberType(old.GetType()))
@@ -253,7 +224,7 @@ Namespace DevExpress.XtraEditors
         Protected Overrides Sub UpdateDisplay()
             If Box Is Nothing Then Return
             Box.Text = If(Box.Focused AndAlso Properties.EditFormat.FormatString <> "",
-                          Properties.EditFormat.GetDisplayText(EditValue), DisplayText)
+                          Properties.EditFormat.GetDisplayText(EditValue), Properties.GetDisplayText(EditValue))
         End Sub
         Public Overrides ReadOnly Property DisplayText As String
             Get
@@ -266,10 +237,9 @@ Namespace DevExpress.XtraEditors
             If Box Is Nothing Then Return
             Dim p = Properties
             Box.ReadOnly = p.ReadOnly
-            If p.PasswordChar <> Nothing Then Box.PasswordChar = p.PasswordChar
+            Box.PasswordChar = p.PasswordChar
             Box.UseSystemPasswordChar = p.UseSystemPasswordChar
             If p.MaxLength > 0 Then Box.MaxLength = p.MaxLength
-            Box.CharacterCasing = p.CharacterCasing
             Select Case p.Appearance.TextOptions.HAlignment
                 Case Utils.HorzAlignment.Center : Box.TextAlign = HorizontalAlignment.Center
                 Case Utils.HorzAlignment.Far : Box.TextAlign = HorizontalAlignment.Right
@@ -284,22 +254,6 @@ Namespace DevExpress.XtraEditors
             End Get
             Set(value As Integer)
                 If Box IsNot Nothing Then Box.SelectionStart = value
-            End Set
-        End Property
-        Public Property SelectionLength As Integer
-            Get
-                Return If(Box Is Nothing, 0, Box.SelectionLength)
-            End Get
-            Set(value As Integer)
-                If Box IsNot Nothing Then Box.SelectionLength = value
-            End Set
-        End Property
-        Public Property SelectedText As String
-            Get
-                Return If(Box Is Nothing, "", Box.SelectedText)
-            End Get
-            Set(value As String)
-                If Box IsNot Nothing Then Box.SelectedText = value
             End Set
         End Property
     End Class
@@ -325,7 +279,7 @@ Namespace DevExpress.XtraEditors
         Protected Overrides Sub ApplyProperties()
             MyBase.ApplyProperties()
             If Box Is Nothing Then Return
-            Box.WordWrap = Properties.WordWrap : Box.ScrollBars = Properties.ScrollBars : Box.AcceptsTab = Properties.AcceptsTab
+            Box.WordWrap = Properties.WordWrap : Box.ScrollBars = Properties.ScrollBars
         End Sub
     End Class
 
@@ -333,7 +287,6 @@ Namespace DevExpress.XtraEditors
     Public Class ButtonEdit
         Inherits TextEdit
         Public Event ButtonClick As ButtonPressedEventHandler
-        Public Event ButtonPressed As ButtonPressedEventHandler
         Private ReadOnly _buttons As New FlowLayoutPanel With {.Dock = DockStyle.Right, .AutoSize = True, .WrapContents = False, .Margin = Padding.Empty, .Padding = Padding.Empty}
         Public Sub New()
             Controls.Add(_buttons)
@@ -360,14 +313,16 @@ Namespace DevExpress.XtraEditors
                 Dim eb = b
                 Dim btn As New Button With {.Text = b.GetText(), .Image = b.ImageOptions.Image, .Enabled = b.Enabled, .Margin = Padding.Empty,
                     .AutoSize = True, .AutoSizeMode = AutoSizeMode.GrowAndShrink, .MinimumSize = New Size(22, 0), .FlatStyle = FlatStyle.System}
-                AddHandler btn.Click, Sub(s, e) PerformClick(eb)
+                AddHandler btn.Click, Sub(s, e) OnEditorButtonClick(eb)
                 _buttons.Controls.Add(btn)
             Next
             _buttons.Visible = _buttons.Controls.Count > 0
         End Sub
+        Protected Overridable Sub OnEditorButtonClick(button As EditorButton)
+            PerformClick(button)
+        End Sub
         Public Sub PerformClick(button As EditorButton)
             Dim e As New ButtonPressedEventArgs(button)
-            RaiseEvent ButtonPressed(Me, e)
             RaiseEvent ButtonClick(Me, e)
             Properties.RaiseButtonClick(Me, e)
         End Sub
@@ -384,8 +339,6 @@ Namespace DevExpress.XtraEditors
     Public Class PopupBaseEdit
         Inherits ButtonEdit
         Public Event Popup As EventHandler
-        Public Event CloseUp As CloseUpEventHandler
-        Public Event QueryPopUp As CancelEventHandler
         Protected Overrides Function CreateRepositoryItem() As RepositoryItem
             Return New RepositoryItemPopupBase()
         End Function
@@ -397,22 +350,11 @@ Namespace DevExpress.XtraEditors
         Protected Overrides Function ShowsButton(b As EditorButton) As Boolean
             Return b.Visible AndAlso b.Kind <> ButtonPredefines.Combo AndAlso b.Kind <> ButtonPredefines.DropDown
         End Function
-        ' Raises QueryPopUp/Popup; False when a handler cancels.
-        Protected Function OnOpening() As Boolean
-            Dim e As New CancelEventArgs()
-            RaiseEvent QueryPopUp(Me, e)
-            If e.Cancel OrElse Not Properties.RaiseQueryPopUp(Me) Then Return False
+        Protected Sub OnOpening()
+            Properties.RaisePopup(Me)
             RaiseEvent Popup(Me, EventArgs.Empty)
-            Return True
-        End Function
-        Protected Sub OnClosed(value As Object)
-            Dim e As New CloseUpEventArgs(value)
-            RaiseEvent CloseUp(Me, e)
-            Properties.RaiseCloseUp(Me, e)
         End Sub
         Public Overridable Sub ShowPopup()
-        End Sub
-        Public Overridable Sub ClosePopup()
         End Sub
     End Class
 
@@ -427,6 +369,28 @@ Namespace DevExpress.XtraEditors
                 Return DirectCast(_props, RepositoryItemMemoExEdit)
             End Get
         End Property
+        Protected Overrides Function ShowsButton(b As EditorButton) As Boolean
+            Return b.Visible
+        End Function
+        Protected Overrides Sub OnEditorButtonClick(button As EditorButton)
+            If button.Kind = ButtonPredefines.Combo OrElse button.Kind = ButtonPredefines.DropDown Then ShowPopup() Else MyBase.OnEditorButtonClick(button)
+        End Sub
+        Public Overrides Sub ShowPopup()
+            OnOpening()
+            Using f As New Form With {.Text = "", .FormBorderStyle = FormBorderStyle.SizableToolWindow, .StartPosition = FormStartPosition.Manual,
+                                      .Size = New Size(Math.Max(Width, 300), 200), .ShowInTaskbar = False}
+                f.Location = PointToScreen(New Point(0, Height))
+                Dim tb As New TextBox With {.Multiline = True, .AcceptsReturn = True, .ScrollBars = ScrollBars.Vertical, .Dock = DockStyle.Fill,
+                                            .WordWrap = Properties.WordWrap, .ReadOnly = Properties.ReadOnly, .Text = If(EditValue, "").ToString()}
+                Dim bar As New FlowLayoutPanel With {.Dock = DockStyle.Bottom, .Height = 32, .FlowDirection = FlowDirection.RightToLeft}
+                Dim ok As New Button With {.Text = "OK", .DialogResult = DialogResult.OK}, cancel As New Button With {.Text = "Cancel", .DialogResult = DialogResult.Cancel}
+                bar.Controls.AddRange(New Control() {cancel, ok})
+                f.Controls.Add(tb) : f.Controls.Add(bar)
+                f.CancelButton = cancel
+                Dim accepted = f.ShowDialog(FindForm()) = DialogResult.OK AndAlso Not Properties.ReadOnly
+                If accepted Then SetEditValue(tb.Text, False) : RefreshDisplay()
+            End Using
+        End Sub
     End Class
 
     Public Class CalcEdit
@@ -474,7 +438,6 @@ Namespace DevExpress.XtraEditors
             Dim p As New DateTimePicker With {.ShowCheckBox = True, .Checked = False, .Format = DateTimePickerFormat.Short}
             AddHandler p.ValueChanged, Sub(s, e) If Not Updating Then SetEditValue(If(p.Checked, CObj(PickedValue(p.Value)), Nothing), False)
             AddHandler p.DropDown, Sub(s, e) OnOpening()
-            AddHandler p.CloseUp, Sub(s, e) OnClosed(EditValue)
             Return p
         End Function
         Protected Overridable Function PickedValue(v As Date) As Date
@@ -500,7 +463,7 @@ Namespace DevExpress.XtraEditors
         Protected Overrides Sub ApplyProperties()
             MyBase.ApplyProperties()
             Picker.Enabled = Not Properties.ReadOnly
-            Dim f = If(Properties.DisplayFormat.FormatString, "")
+            Dim f = If(Properties.Mask.EditMask <> "", Properties.Mask.EditMask, If(Properties.DisplayFormat.FormatString, ""))
             If f <> "" AndAlso f <> "d" Then
                 Picker.Format = DateTimePickerFormat.Custom
                 Picker.CustomFormat = If(f.Length = 1, Nothing, f)
@@ -607,7 +570,6 @@ Namespace DevExpress.XtraEditors
     Public Class ComboBoxEdit
         Inherits PopupBaseEdit
         Public Event SelectedIndexChanged As EventHandler
-        Public Event SelectedValueChanged As EventHandler
         Protected Overrides Function CreateRepositoryItem() As RepositoryItem
             Return New RepositoryItemComboBox()
         End Function
@@ -622,14 +584,14 @@ Namespace DevExpress.XtraEditors
             End Get
         End Property
         Public Sub New()
-            AddHandler Properties.Items.CollectionChanged, Sub(s, e) FillItems()
+            Dim p = TryCast(_props, RepositoryItemComboBox)
+            If p IsNot Nothing Then AddHandler p.Items.CollectionChanged, Sub(s, e) FillItems()
         End Sub
         Protected Overrides Function CreateInner() As Control
             Dim cb As New ComboBox With {.DropDownStyle = ComboBoxStyle.DropDown, .IntegralHeight = False}
             AddHandler cb.SelectedIndexChanged, Sub(s, e) OnComboSelected()
             AddHandler cb.TextChanged, Sub(s, e) If Not Updating AndAlso cb.DropDownStyle = ComboBoxStyle.DropDown AndAlso cb.SelectedIndex < 0 Then SetEditValue(cb.Text, False)
             AddHandler cb.DropDown, Sub(s, e) OnOpening()
-            AddHandler cb.DropDownClosed, Sub(s, e) OnClosed(EditValue)
             Return cb
         End Function
         Protected Overridable Sub FillItems()
@@ -649,7 +611,6 @@ Namespace DevExpress.XtraEditors
             Dim i = Combo.SelectedIndex
             SetEditValue(If(i < 0, Nothing, Combo.Items(i)), False)
             RaiseEvent SelectedIndexChanged(Me, EventArgs.Empty)
-            RaiseEvent SelectedValueChanged(Me, EventArgs.Empty)
         End Sub
         Protected Overrides Sub UpdateDisplay()
             Dim idx = -1
@@ -661,8 +622,9 @@ Namespace DevExpress.XtraEditors
         End Sub
         Protected Overrides Sub ApplyProperties()
             MyBase.ApplyProperties()
-            Combo.DropDownStyle = If(Properties.TextEditStyle = TextEditStyles.Standard, ComboBoxStyle.DropDown, ComboBoxStyle.DropDownList)
-            Combo.Enabled = Not Properties.ReadOnly
+            Dim p = DirectCast(_props, RepositoryItemButtonEdit)
+            Combo.DropDownStyle = If(p.TextEditStyle = TextEditStyles.Standard, ComboBoxStyle.DropDown, ComboBoxStyle.DropDownList)
+            Combo.Enabled = Not p.ReadOnly
         End Sub
         Public Property SelectedIndex As Integer
             Get
@@ -682,9 +644,6 @@ Namespace DevExpress.XtraEditors
         End Property
         Public Overrides Sub ShowPopup()
             Combo.DroppedDown = True
-        End Sub
-        Public Overrides Sub ClosePopup()
-            Combo.DroppedDown = False
         End Sub
     End Class
 
@@ -737,10 +696,17 @@ Namespace DevExpress.XtraEditors
             Dim en = TryCast(Combo.SelectedItem, Entry)
             SetEditValue(If(en Is Nothing, Nothing, en.Value), False)
         End Sub
+        Private _filling As Boolean
         Protected Overrides Sub UpdateDisplay()
             Dim idx = FindEntry()
-            If idx < 0 AndAlso EditValue IsNot Nothing AndAlso Not TypeOf EditValue Is DBNull AndAlso Combo.Items.Count <= 1 Then
-                FillItems()
+            If idx < 0 AndAlso Not _filling AndAlso EditValue IsNot Nothing AndAlso Not TypeOf EditValue Is DBNull Then
+                ' The value may be new in the data source: list it again once.
+                _filling = True
+                Try
+                    FillItems()
+                Finally
+                    _filling = False
+                End Try
                 Return
             End If
             Combo.SelectedIndex = idx
@@ -765,20 +731,6 @@ Namespace DevExpress.XtraEditors
         Public Function GetSelectedDataRow() As Object
             Return Properties.FindItem(EditValue)
         End Function
-        Public Function GetColumnValue(fieldName As String) As Object
-            Return Repository.RepositoryItemLookUpEditBase.GetMember(GetSelectedDataRow(), fieldName)
-        End Function
-        Public Property ItemIndex As Integer
-            Get
-                Dim list = Properties.GetItems()
-                Dim row = GetSelectedDataRow()
-                Return If(row Is Nothing, -1, list.IndexOf(row))
-            End Get
-            Set(value As Integer)
-                Dim list = Properties.GetItems()
-                EditValue = If(value < 0 OrElse value >= list.Count, Nothing, Properties.GetItemValue(list(value)))
-            End Set
-        End Property
     End Class
 
     Public Class LookUpEdit

@@ -27,18 +27,24 @@ Namespace DevExpress.XtraEditors.Repository
         Implements ISupportInitialize
 
         Public Event EditValueChanged As EventHandler
-        Public Event EditValueChanging As ChangingEventHandler
         Public Event Validating As CancelEventHandler
         Public Event ButtonClick As ButtonPressedEventHandler
-        Public Event ButtonPressed As ButtonPressedEventHandler
-        Public Event CheckedChanged As EventHandler
         Public Event Changed As EventHandler
         Public Event Click As EventHandler
 
         Public Property Name As String = ""
         Public Property Tag As Object
         Public Property AutoHeight As Boolean = True
+        Private _readOnly As Boolean
         Public Property [ReadOnly] As Boolean
+            Get
+                Return _readOnly
+            End Get
+            Set(value As Boolean)
+                If _readOnly = value Then Return
+                _readOnly = value : OnChanged()
+            End Set
+        End Property
         Public Property AllowFocused As Boolean = True
         Public Property NullText As String = ""
         Public Property BorderStyle As BorderStyles
@@ -75,27 +81,23 @@ Namespace DevExpress.XtraEditors.Repository
             OnChanged()
         End Sub
         Protected Sub OnChanged()
+            OnChangedCore()
             RaiseEvent Changed(Me, EventArgs.Empty)
+        End Sub
+        Protected Overridable Sub OnChangedCore()
         End Sub
 
         Public Sub RaiseEditValueChanged(sender As Object, e As EventArgs)
             RaiseEvent EditValueChanged(sender, e)
         End Sub
-        Public Sub RaiseEditValueChanging(sender As Object, e As ChangingEventArgs)
-            RaiseEvent EditValueChanging(sender, e)
-        End Sub
         Public Sub RaiseValidating(sender As Object, e As CancelEventArgs)
             RaiseEvent Validating(sender, e)
         End Sub
         Public Sub RaiseButtonClick(sender As Object, e As ButtonPressedEventArgs)
-            RaiseEvent ButtonPressed(sender, e)
             RaiseEvent ButtonClick(sender, e)
         End Sub
         Public Sub RaiseClick(sender As Object, e As EventArgs)
             RaiseEvent Click(sender, e)
-        End Sub
-        Public Sub RaiseCheckedChanged(sender As Object, e As EventArgs)
-            RaiseEvent CheckedChanged(sender, e)
         End Sub
     End Class
 
@@ -120,12 +122,18 @@ Namespace DevExpress.XtraEditors.Repository
         Inherits RepositoryItem
         Public ReadOnly Property Mask As New MaskProperties()
         Public ReadOnly Property MaskSettings As New MaskSettings()
+        Private _passwordChar As Char
         Public Property PasswordChar As Char
+            Get
+                Return _passwordChar
+            End Get
+            Set(value As Char)
+                _passwordChar = value : OnChanged()
+            End Set
+        End Property
         Public Property UseSystemPasswordChar As Boolean
         Public Property MaxLength As Integer
-        Public Property CharacterCasing As CharacterCasing
         Public Property NullValuePrompt As String = ""
-        Public Property NullValuePromptShowForEmptyValue As Boolean
         Public Property ValidateOnEnterKey As Boolean
         ' True when the value the editor holds is a number (numeric mask or number format).
         Public ReadOnly Property NumericValues As Boolean
@@ -149,28 +157,18 @@ Namespace DevExpress.XtraEditors.Repository
         Inherits RepositoryItemButtonEdit
         Public Event Popup As EventHandler
         Public Event BeforePopup As EventHandler
-        Public Event CloseUp As CloseUpEventHandler
-        Public Event QueryPopUp As CancelEventHandler
         Public Property PopupFormMinSize As Size
         Public Property PopupFormSize As Size
         Public Property PopupWidthMode As PopupWidthMode
-        Public Property ShowPopupShadow As Boolean = True
         Public Property AllowDropDownWhenReadOnly As DefaultBoolean
         Public Property ShowCloseButton As Boolean
         Public ReadOnly Property AppearanceDropDown As New AppearanceObject()
-        Public Property ImmediatePopup As Boolean
         Public Sub New()
             Buttons(0).Kind = ButtonPredefines.Combo
         End Sub
-        Public Function RaiseQueryPopUp(sender As Object) As Boolean
-            Dim e As New CancelEventArgs()
+        Public Sub RaisePopup(sender As Object)
             RaiseEvent BeforePopup(sender, EventArgs.Empty)
-            RaiseEvent QueryPopUp(sender, e)
-            If Not e.Cancel Then RaiseEvent Popup(sender, EventArgs.Empty)
-            Return Not e.Cancel
-        End Function
-        Public Sub RaiseCloseUp(sender As Object, e As CloseUpEventArgs)
-            RaiseEvent CloseUp(sender, e)
+            RaiseEvent Popup(sender, EventArgs.Empty)
         End Sub
     End Class
 
@@ -204,16 +202,28 @@ Namespace DevExpress.XtraEditors.Repository
                 _dm = If(value, "") : OnChanged()
             End Set
         End Property
-        Public Property TextEditStyleLookup As Integer
-        Public Property SearchMode As SearchMode
         Public Property BestFitMode As BestFitMode
-        Public Property AutoComplete As Boolean = True
 
         ' The data source's rows as items (DataRowView for tables).
         Public Function GetItems() As IList
             If _ds Is Nothing Then Return New Object() {}
-            Return ListBindingHelper.GetList(_ds, "")
+            Dim list = ListBindingHelper.GetList(_ds, "")
+            Dim bl = TryCast(list, IBindingList)
+            If bl IsNot _hooked Then
+                If _hooked IsNot Nothing Then RemoveHandler _hooked.ListChanged, AddressOf OnListChanged
+                _hooked = bl : _index = Nothing
+                If bl IsNot Nothing Then AddHandler bl.ListChanged, AddressOf OnListChanged
+            End If
+            Return list
         End Function
+        Private _hooked As IBindingList
+        Private _index As Dictionary(Of String, Object)
+        Private Sub OnListChanged(sender As Object, e As ListChangedEventArgs)
+            _index = Nothing
+        End Sub
+        Protected Overrides Sub OnChangedCore()
+            _index = Nothing
+        End Sub
         Public Shared Function GetMember(item As Object, member As String) As Object
             If item Is Nothing Then Return Nothing
             If member = "" Then Return item
@@ -228,14 +238,32 @@ Namespace DevExpress.XtraEditors.Repository
             Dim v = GetMember(item, If(_dm = "", _vm, _dm))
             Return If(v Is Nothing OrElse TypeOf v Is DBNull, "", v.ToString())
         End Function
+        ' Numbers of any type with the same value share a key.
+        Private Shared Function KeyOf(v As Object) As String
+            If TypeOf v Is String Then Return "s" & CStr(v)
+            If Microsoft.VisualBasic.IsNumeric(v) Then
+                Try
+                    Return "n" & CDec(v).ToString(Globalization.CultureInfo.InvariantCulture)
+                Catch ex As OverflowException
+                End Try
+            End If
+            Return "s" & v.ToString()
+        End Function
         Public Function FindItem(value As Object) As Object
             If value Is Nothing OrElse TypeOf value Is DBNull Then Return Nothing
             Dim list = GetItems()
-            If list Is Nothing Then Return Nothing
-            For Each item In list
-                If ValuesEqual(GetItemValue(item), value) Then Return item
-            Next
-            Return Nothing
+            If _index Is Nothing Then
+                _index = New Dictionary(Of String, Object)
+                For Each item In list
+                    Dim v = GetItemValue(item)
+                    If v Is Nothing OrElse TypeOf v Is DBNull Then Continue For
+                    Dim k = KeyOf(v)
+                    If Not _index.ContainsKey(k) Then _index(k) = item
+                Next
+            End If
+            Dim found As Object = Nothing
+            _index.TryGetValue(KeyOf(value), found)
+            Return found
         End Function
         Public Shared Function ValuesEqual(a As Object, b As Object) As Boolean
             If a Is Nothing OrElse TypeOf a Is DBNull Then Return b Is Nothing OrElse TypeOf b Is DBNull
@@ -247,20 +275,9 @@ Namespace DevExpress.XtraEditors.Repository
             End Try
             Return String.Equals(a.ToString(), b.ToString(), StringComparison.Ordinal)
         End Function
-        Public Function GetDataSourceRowByKeyValue(value As Object) As Object
-            Dim item = FindItem(value)
-            If TypeOf item Is DataRowView Then Return DirectCast(item, DataRowView).Row
-            Return item
-        End Function
         Public Function GetDisplayValueByKeyValue(value As Object) As Object
             Dim item = FindItem(value)
             Return If(item Is Nothing, Nothing, GetMember(item, _dm))
-        End Function
-        Public Function GetKeyValueByDisplayText(text As String) As Object
-            For Each item In GetItems()
-                If GetItemText(item) = text Then Return GetItemValue(item)
-            Next
-            Return Nothing
         End Function
         Public Overrides Function GetDisplayText(value As Object) As String
             If value Is Nothing OrElse TypeOf value Is DBNull Then Return NullText
@@ -280,10 +297,6 @@ Namespace DevExpress.XtraEditors.Repository
     Public Class RepositoryItemLookUpEdit
         Inherits RepositoryItemLookUpEditBase
         Public ReadOnly Property Columns As New LookUpColumnInfoCollection()
-        Public Property ShowHeader As Boolean = True
-        Public Property ShowFooter As Boolean = True
-        Public Property DropDownRows As Integer = 7
-        Public Property ShowLines As Boolean = True
         Public Sub PopulateColumns()
             Columns.Clear()
             Dim list = GetItems()
@@ -322,8 +335,6 @@ Namespace DevExpress.XtraEditors.Repository
     Public Class RepositoryItemComboBox
         Inherits RepositoryItemPopupBase
         Public ReadOnly Property Items As New ComboBoxItemCollection()
-        Public Property Sorted As Boolean
-        Public Property DropDownRows As Integer = 7
     End Class
 
     Public Class RepositoryItemDateEdit
@@ -331,7 +342,6 @@ Namespace DevExpress.XtraEditors.Repository
         Public ReadOnly Property CalendarTimeProperties As New RepositoryItemTimeEdit()
         Public Property CalendarView As CalendarView
         Public Property VistaDisplayMode As DefaultBoolean
-        Public Property VistaEditTime As DefaultBoolean
         Public Property CalendarTimeEditing As DefaultBoolean
         Public Property MinValue As Date
         Public Property MaxValue As Date
@@ -370,14 +380,10 @@ Namespace DevExpress.XtraEditors.Repository
         Inherits RepositoryItemTextEdit
         Public Property WordWrap As Boolean = True
         Public Property ScrollBars As ScrollBars = ScrollBars.Vertical
-        Public Property LinesCount As Integer
-        Public Property AcceptsTab As Boolean
-        Public Property AcceptsReturn As Boolean = True
     End Class
 
     Public Class RepositoryItemMemoExEdit
         Inherits RepositoryItemPopupBase
-        Public Property ShowIcon As Boolean = True
         Public Property WordWrap As Boolean = True
         Public Property ScrollBars As ScrollBars = ScrollBars.Vertical
     End Class
@@ -388,32 +394,6 @@ Namespace DevExpress.XtraEditors.Repository
         Public Property ValueChecked As Object = True
         Public Property ValueUnchecked As Object = False
         Public Property ValueGrayed As Object
-        Public Property AllowGrayed As Boolean
-        Public Property CheckStyle As Integer
-        Public Property NullStyle As Integer
-        Public Property GlyphAlignment As HorzAlignment
-        ' Checked state for an edit value: Checked, Unchecked or Indeterminate.
-        Public Function GetCheckState(value As Object) As CheckState
-            If RepositoryItemLookUpEditBase.ValuesEqual(value, ValueChecked) Then Return CheckState.Checked
-            If RepositoryItemLookUpEditBase.ValuesEqual(value, ValueUnchecked) Then Return CheckState.Unchecked
-            If value IsNot Nothing AndAlso Not TypeOf value Is DBNull Then
-                Try
-                    Return If(CBool(value), CheckState.Checked, CheckState.Unchecked)
-                Catch ex As Exception
-                End Try
-            End If
-            Return If(AllowGrayed, CheckState.Indeterminate, CheckState.Unchecked)
-        End Function
-        Public Function GetValue(state As CheckState) As Object
-            Select Case state
-                Case CheckState.Checked : Return ValueChecked
-                Case CheckState.Indeterminate : Return ValueGrayed
-                Case Else : Return ValueUnchecked
-            End Select
-        End Function
-        Public Overrides Function GetDisplayText(value As Object) As String
-            Return If(GetCheckState(value) = CheckState.Checked, "Checked", "Unchecked")
-        End Function
     End Class
 
     Public Class RepositoryItemPictureEdit
@@ -422,8 +402,6 @@ Namespace DevExpress.XtraEditors.Repository
         Public Property ShowCameraMenuItem As CameraMenuItemVisibility
         Public Property ShowZoomSubMenu As DefaultBoolean
         Public Property ShowEditMenuItem As DefaultBoolean
-        Public Property ShowMenu As Boolean = True
-        Public Property PictureStoreMode As Integer
         Public Property CustomHeight As Integer
     End Class
 
@@ -434,12 +412,8 @@ Namespace DevExpress.XtraEditors.Repository
 
     Public Class RepositoryItemHyperLinkEdit
         Inherits RepositoryItemButtonEdit
-        Public Event OpenLink As OpenLinkEventHandler
         Public Property SingleClick As Boolean
         Public Property Caption As String = ""
-        Public Sub RaiseOpenLink(sender As Object, e As OpenLinkEventArgs)
-            RaiseEvent OpenLink(sender, e)
-        End Sub
     End Class
 
     Public Class RepositoryItemRadioGroup

@@ -37,12 +37,10 @@ Namespace DevExpress.XtraGrid.Views.Base
         Public Property ParentView As BaseView
         Public Property SourceRowHandle As Integer = GridControl.InvalidRowHandle
         Public Event KeyDown As KeyEventHandler
-        Public Event KeyUp As KeyEventHandler
         Public Event KeyPress As KeyPressEventHandler
         Public Event GotFocus As EventHandler
         Public Event LostFocus As EventHandler
         Public Event MouseEnter As EventHandler
-        Public Event MouseLeave As EventHandler
         Public Event Click As EventHandler
         Public Event DoubleClick As EventHandler
         Public Event MouseDown As MouseEventHandler
@@ -64,11 +62,6 @@ Namespace DevExpress.XtraGrid.Views.Base
                 Return ParentView IsNot Nothing
             End Get
         End Property
-        Public ReadOnly Property IsFocusedView As Boolean
-            Get
-                Return _grid IsNot Nothing AndAlso _grid.FocusedView Is Me
-            End Get
-        End Property
         Public Overridable Sub BeginUpdate()
             UpdateCount += 1
         End Sub
@@ -83,7 +76,7 @@ Namespace DevExpress.XtraGrid.Views.Base
             EndUpdate()
             RefreshData()
         End Sub
-        Public Overridable Sub LayoutChanged()
+        Friend Overridable Sub LayoutChanged()
         End Sub
         Public Overridable Function CloseEditor() As Boolean
             Return True
@@ -125,7 +118,7 @@ Namespace DevExpress.XtraGrid.Views.Base
             SaveLayoutToXml(xmlFile)
         End Sub
         Public Sub RestoreLayoutFromXml(xmlFile As String)
-            If File.Exists(xmlFile) Then RestoreLayout(XElement.Load(xmlFile))
+            If File.Exists(xmlFile) Then RestoreLayout(LoadLayout(Function() XElement.Load(xmlFile)))
         End Sub
         Public Sub RestoreLayoutFromXml(xmlFile As String, options As Object)
             RestoreLayoutFromXml(xmlFile)
@@ -138,32 +131,25 @@ Namespace DevExpress.XtraGrid.Views.Base
         End Sub
         Public Sub RestoreLayoutFromStream(stream As Stream)
             If stream Is Nothing OrElse (stream.CanSeek AndAlso stream.Position >= stream.Length) Then Return
-            RestoreLayout(XElement.Load(stream))
+            RestoreLayout(LoadLayout(Function() XElement.Load(stream)))
         End Sub
+        ' A layout this stand-in did not write (another format) restores nothing.
+        Private Shared Function LoadLayout(load As Func(Of XElement)) As XElement
+            Try
+                Return load()
+            Catch ex As Xml.XmlException
+                Return New XElement("XtraSerializer")
+            End Try
+        End Function
         Public Sub RestoreLayoutFromStream(stream As Stream, options As Object)
             RestoreLayoutFromStream(stream)
         End Sub
-        Public Sub SaveLayoutToRegistry(path As String)
-            Using key = Microsoft.Win32.Registry.CurrentUser.CreateSubKey(RegistryPath(path))
-                key.SetValue("Layout", SaveLayout().ToString())
-            End Using
-        End Sub
-        Public Sub RestoreLayoutFromRegistry(path As String)
-            Using key = Microsoft.Win32.Registry.CurrentUser.OpenSubKey(RegistryPath(path))
-                Dim s = TryCast(key?.GetValue("Layout"), String)
-                If Not String.IsNullOrEmpty(s) Then RestoreLayout(XElement.Parse(s))
-            End Using
-        End Sub
-        Private Shared Function RegistryPath(path As String) As String
-            Return Regex.Replace(path, "^(HKEY_CURRENT_USER|HKCU)\\", "", RegexOptions.IgnoreCase)
-        End Function
 
         ' Exports and printing: the view's visible rows and columns.
         Public MustOverride Sub ExportToXlsx(filePath As String)
         Public Sub ExportToXlsx(filePath As String, options As Object)
             ExportToXlsx(filePath)
         End Sub
-        Public MustOverride Sub ExportToCsv(filePath As String)
         Public MustOverride Sub ShowPrintPreview()
         Public Sub ShowRibbonPrintPreview()
             ShowPrintPreview()
@@ -172,9 +158,6 @@ Namespace DevExpress.XtraGrid.Views.Base
 
         Protected Sub RaiseKeyDown(e As KeyEventArgs)
             RaiseEvent KeyDown(Me, e)
-        End Sub
-        Protected Sub RaiseKeyUp(e As KeyEventArgs)
-            RaiseEvent KeyUp(Me, e)
         End Sub
         Protected Sub RaiseKeyPress(e As KeyPressEventArgs)
             RaiseEvent KeyPress(Me, e)
@@ -187,9 +170,6 @@ Namespace DevExpress.XtraGrid.Views.Base
         End Sub
         Protected Sub RaiseMouseEnter()
             RaiseEvent MouseEnter(Me, EventArgs.Empty)
-        End Sub
-        Protected Sub RaiseMouseLeave()
-            RaiseEvent MouseLeave(Me, EventArgs.Empty)
         End Sub
         Protected Sub RaiseClick(e As EventArgs)
             RaiseEvent Click(Me, e)
@@ -205,9 +185,6 @@ Namespace DevExpress.XtraGrid.Views.Base
         End Sub
         Protected Sub RaisePrintInitialize()
             RaiseEvent PrintInitialize(Me, New PrintInitializeEventArgs())
-        End Sub
-        Protected Sub RaiseLayoutUpgrade(previousVersion As String)
-            RaiseEvent LayoutUpgrade(Me, New DevExpress.Utils.LayoutUpgradeEventArgs(previousVersion))
         End Sub
         Protected Sub RaiseLayout()
             RaiseEvent Layout(Me, EventArgs.Empty)
@@ -227,6 +204,7 @@ Namespace DevExpress.XtraGrid.Views.Base
         Private _focusedColumn As GridColumn
         Private _dirty As Boolean
         Private _sortLock As Integer
+        Private _inGrid As Integer, _rowCountPending As Boolean
         Private _editOldValue As Object
         Private ReadOnly _unbound As New Dictionary(Of Object, Dictionary(Of String, Object))
         Friend _dgv As DataGridView
@@ -237,7 +215,6 @@ Namespace DevExpress.XtraGrid.Views.Base
         Public ReadOnly Property FormatRules As New GridFormatRuleCollection()
         Public ReadOnly Property ActiveFilter As ViewFilter
         Public ReadOnly Property Appearance As New ViewAppearances()
-        Public ReadOnly Property AppearancePrint As New ViewAppearances()
         Public ReadOnly Property OptionsBehavior As New ViewOptionsBehavior()
         Public ReadOnly Property OptionsView As New ViewOptionsView()
         Public ReadOnly Property OptionsSelection As New ViewOptionsSelection()
@@ -251,11 +228,8 @@ Namespace DevExpress.XtraGrid.Views.Base
         Public ReadOnly Property OptionsNavigation As New ViewOptionsNavigation()
         Public ReadOnly Property OptionsClipboard As New ViewOptionsClipboard()
         Public ReadOnly Property OptionsPrint As New ViewOptionsPrint()
-        Public ReadOnly Property OptionsImageLoad As New ViewOptionsView()
-        Public Property FilterPanelText As String = ""
 
         Public Event FocusedRowChanged(sender As Object, e As FocusedRowChangedEventArgs)
-        Public Event FocusedColumnChanged(sender As Object, e As FocusedColumnChangedEventArgs)
         Public Event CellValueChanged(sender As Object, e As CellValueChangedEventArgs)
         Public Event CellValueChanging(sender As Object, e As CellValueChangedEventArgs)
         Public Event InitNewRow(sender As Object, e As DevExpress.XtraGrid.Views.Grid.InitNewRowEventArgs)
@@ -268,18 +242,18 @@ Namespace DevExpress.XtraGrid.Views.Base
         Public Event SelectionChanged(sender As Object, e As SelectionChangedEventArgs)
         Public Event ShowingEditor(sender As Object, e As CancelEventArgs)
         Public Event ShownEditor As EventHandler
-        Public Event HiddenEditor As EventHandler
         Public Event ValidatingEditor(sender As Object, e As DevExpress.XtraEditors.Controls.BaseContainerValidateEditorEventArgs)
         Public Event InvalidValueException(sender As Object, e As DevExpress.XtraEditors.Controls.InvalidValueExceptionEventArgs)
         Public Event CustomUnboundColumnData(sender As Object, e As CustomColumnDataEventArgs)
         Public Event CustomColumnDisplayText(sender As Object, e As CustomColumnDisplayTextEventArgs)
         Public Event CustomRowFilter(sender As Object, e As RowFilterEventArgs)
-        Public Event ColumnFilterChanged As EventHandler
         Public Event EndSorting As EventHandler
-        Public Event DataSourceChanged As EventHandler
         Public Event CustomSummaryCalculate(sender As Object, e As CustomSummaryEventArgs)
         Public Event CustomColumnSort(sender As Object, e As CustomColumnSortEventArgs)
         Public Event CustomDrawCell(sender As Object, e As RowCellCustomDrawEventArgs)
+        Public Event ShowingPopupEditForm(sender As Object, e As DevExpress.XtraGrid.Views.Grid.ShowingPopupEditFormEventArgs)
+        Public Event EditFormPrepared(sender As Object, e As DevExpress.XtraGrid.Views.Grid.EditFormPreparedEventArgs)
+        Public Event EditFormHidden(sender As Object, e As DevExpress.XtraGrid.Views.Grid.EditFormHiddenEventArgs)
 
         Public Sub New()
             Columns = New GridColumnCollection(Me)
@@ -330,6 +304,15 @@ Namespace DevExpress.XtraGrid.Views.Base
                 Catch ex As ArgumentException
                 End Try
             End If
+            If _cm IsNot Nothing Then RemoveHandler _cm.PositionChanged, AddressOf OnCurrencyPosition
+            _cm = Nothing
+            If Not _hasOwnSource AndAlso src IsNot Nothing AndAlso _grid?.Parent IsNot Nothing Then
+                Try
+                    _cm = TryCast(_grid.Parent.BindingContext(src, member), CurrencyManager)
+                Catch ex As ArgumentException
+                End Try
+                If _cm IsNot Nothing Then AddHandler _cm.PositionChanged, AddressOf OnCurrencyPosition
+            End If
             If TypeOf _list Is IBindingList Then RemoveHandler DirectCast(_list, IBindingList).ListChanged, AddressOf OnListChanged
             _srcList = lst
             _baseFilter = ""
@@ -344,18 +327,51 @@ Namespace DevExpress.XtraGrid.Views.Base
                 _list = New ArrayList()
             End If
             If TypeOf _list Is IBindingList Then AddHandler DirectCast(_list, IBindingList).ListChanged, AddressOf OnListChanged
-            If Columns.Count = 0 AndAlso lst IsNot Nothing Then PopulateColumns()
+            If Columns.Count = 0 AndAlso lst IsNot Nothing AndAlso OptionsBehavior.AutoPopulateColumns Then PopulateColumns()
             ApplyFilterAndSort()
             SyncGrid()
             Dim h = If(keep Is Nothing, -1, IndexOfItem(keep))
             If h < 0 Then h = If(_focused >= 0 AndAlso _focused < RowCount, _focused, 0)
             MoveFocus(If(RowCount = 0, GridControl.InvalidRowHandle, h), True, False)
-            RaiseEvent DataSourceChanged(Me, EventArgs.Empty)
+        End Sub
+        ' The focused row follows the form's currency manager of the data source, and the other way round,
+        ' so controls bound to the same source show the focused row.
+        Private _cm As CurrencyManager, _cmSync As Boolean
+        Private Sub OnCurrencyPosition(sender As Object, e As EventArgs)
+            If _cmSync OrElse _cm.Position < 0 OrElse _cm.Position >= _cm.Count Then Return
+            Dim h = IndexOfItem(_cm.List(_cm.Position))
+            If h < 0 OrElse h = _focused Then Return
+            _cmSync = True
+            Try
+                MoveFocus(h, True, True)
+            Finally
+                _cmSync = False
+            End Try
+        End Sub
+        Private Sub SyncCurrency()
+            If _cm Is Nothing OrElse _cmSync Then Return
+            Dim row = GetDataRow(_focused)
+            Dim item = GetRow(_focused)
+            For i = 0 To _cm.Count - 1
+                Dim o = _cm.List(i)
+                If o Is item OrElse (row IsNot Nothing AndAlso TypeOf o Is DataRowView AndAlso DirectCast(o, DataRowView).Row Is row) Then
+                    If _cm.Position = i Then Return
+                    _cmSync = True
+                    Try
+                        _cm.Position = i
+                    Finally
+                        _cmSync = False
+                    End Try
+                    Return
+                End If
+            Next
         End Sub
         Private Sub OnListChanged(sender As Object, e As ListChangedEventArgs)
             If e.ListChangedType = ListChangedType.PropertyDescriptorAdded OrElse e.ListChangedType = ListChangedType.PropertyDescriptorDeleted Then
                 If _dgv IsNot Nothing Then SyncColumns()
             End If
+            SyncRowCount()
+            _ruleRows.Clear()
             If _focused <> GridControl.InvalidRowHandle AndAlso _focused >= _list.Count Then MoveFocus(If(_list.Count = 0, GridControl.InvalidRowHandle, _list.Count - 1), True, False)
             If _focused = GridControl.InvalidRowHandle AndAlso _list.Count > 0 Then MoveFocus(0, True, False)
             UpdateFooter()
@@ -375,10 +391,11 @@ Namespace DevExpress.XtraGrid.Views.Base
         Public Overrides Sub RefreshData()
             If UpdateCount > 0 Then Return
             ApplyFilterAndSort()
+            ApplyOptions()
             _dgv?.Refresh()
             UpdateFooter()
         End Sub
-        Public Sub RefreshRow(rowHandle As Integer)
+        Friend Sub RefreshRow(rowHandle As Integer)
             If _dgv IsNot Nothing AndAlso rowHandle >= 0 AndAlso rowHandle < _dgv.RowCount Then _dgv.InvalidateRow(rowHandle)
         End Sub
         Public Sub BeginSort()
@@ -388,7 +405,7 @@ Namespace DevExpress.XtraGrid.Views.Base
             _sortLock = Math.Max(0, _sortLock - 1)
             If _sortLock = 0 Then OnColumnChanged(True) : RaiseEvent EndSorting(Me, EventArgs.Empty)
         End Sub
-        Public Overrides Sub LayoutChanged()
+        Friend Overrides Sub LayoutChanged()
             If Initializing OrElse UpdateCount > 0 Then Return
             ApplyFilterAndSort()
             SyncGrid()
@@ -401,6 +418,11 @@ Namespace DevExpress.XtraGrid.Views.Base
 
         ' The view's own DataView gets the filters (data source's, view's, columns', find panel's) and the sort.
         Private Sub ApplyFilterAndSort()
+            Dim bs = TryCast(_list, BindingSource)
+            If bs IsNot Nothing AndAlso bs.SupportsSorting AndAlso TypeOf bs.List Is DataView Then
+                Dim bsSort = SortString(DirectCast(bs.List, DataView).Table)
+                If bsSort <> "" AndAlso bs.Sort <> bsSort Then bs.Sort = bsSort
+            End If
             Dim dv = TryCast(_list, DataView)
             If dv Is Nothing OrElse Not _ownsList Then Return
             Dim keep = GetRow(_focused)
@@ -454,13 +476,7 @@ Namespace DevExpress.XtraGrid.Views.Base
             Set(value As String)
                 _filter = If(value, "")
                 ApplyFilterAndSort()
-                RaiseEvent ColumnFilterChanged(Me, EventArgs.Empty)
             End Set
-        End Property
-        Public ReadOnly Property ActiveFilterEnabled As Boolean
-            Get
-                Return ActiveFilter.Enabled
-            End Get
         End Property
         Public Sub ClearColumnsFilter()
             BeginUpdate()
@@ -554,7 +570,7 @@ Namespace DevExpress.XtraGrid.Views.Base
             Dim h = IndexOfItem(_srcList(dataSourceIndex))
             Return If(h < 0, GridControl.InvalidRowHandle, h)
         End Function
-        Public Function GetDataSourceRowIndex(rowHandle As Integer) As Integer
+        Friend Function GetDataSourceRowIndex(rowHandle As Integer) As Integer
             Dim item = GetRow(rowHandle)
             If item Is Nothing OrElse _srcList Is Nothing Then Return -1
             If _srcList Is _list Then Return rowHandle
@@ -568,14 +584,9 @@ Namespace DevExpress.XtraGrid.Views.Base
         Public Function GetVisibleRowHandle(rowVisibleIndex As Integer) As Integer
             Return If(rowVisibleIndex >= 0 AndAlso rowVisibleIndex < RowCount, rowVisibleIndex, GridControl.InvalidRowHandle)
         End Function
-        Public Function GetVisibleIndex(rowHandle As Integer) As Integer
-            Return If(IsValidRowHandle(rowHandle), rowHandle, -1)
-        End Function
-        Public Function IsValidRowHandle(rowHandle As Integer) As Boolean
-            Return GetRow(rowHandle) IsNot Nothing
-        End Function
-        Public Function IsDataRow(rowHandle As Integer) As Boolean
-            Return rowHandle >= 0 AndAlso rowHandle < RowCount
+        ' The row being added answers to NewItemRowHandle, as the grid's new-item row does.
+        Private Function PublicHandle(index As Integer) As Integer
+            Return If(index >= 0 AndAlso index = PendingNewIndex(), GridControl.NewItemRowHandle, index)
         End Function
         Public Function IsNewItemRow(rowHandle As Integer) As Boolean
             If rowHandle = GridControl.NewItemRowHandle Then Return True
@@ -586,9 +597,6 @@ Namespace DevExpress.XtraGrid.Views.Base
                 Return _focused >= 0 AndAlso _focused = RowCount - 1
             End Get
         End Property
-        Public Function IsFirstRow(rowHandle As Integer) As Boolean
-            Return rowHandle = 0
-        End Function
         Public Function IsFilterRow(rowHandle As Integer) As Boolean
             Return rowHandle = GridControl.AutoFilterRowHandle
         End Function
@@ -721,9 +729,6 @@ Namespace DevExpress.XtraGrid.Views.Base
         Public Function GetFocusedRowCellDisplayText(fieldName As String) As String
             Return GetRowCellDisplayText(_focused, fieldName)
         End Function
-        Public Function GetFocusedDisplayText() As String
-            Return GetRowCellDisplayText(_focused, FocusedColumn)
-        End Function
         ' Text of a cell: the column's editor (lookups give the display member), its format, then CustomColumnDisplayText.
         Friend Function DisplayText(rowHandle As Integer, column As GridColumn, value As Object) As String
             Dim t As String
@@ -734,6 +739,7 @@ Namespace DevExpress.XtraGrid.Views.Base
             Else
                 t = If(value Is Nothing OrElse TypeOf value Is DBNull, "", value.ToString())
             End If
+            If CustomColumnDisplayTextEvent Is Nothing Then Return t
             Dim e As New CustomColumnDisplayTextEventArgs(column, value, t, GetDataSourceRowIndex(rowHandle))
             RaiseEvent CustomColumnDisplayText(Me, e)
             Return e.DisplayText
@@ -746,7 +752,7 @@ Namespace DevExpress.XtraGrid.Views.Base
             StoreValue(item, column.FieldName, value)
             If IsNewItemRow(rowHandle) OrElse TypeOf item Is DataRowView AndAlso DirectCast(item, DataRowView).IsEdit Then _dirty = True
             RefreshRow(rowHandle)
-            RaiseEvent CellValueChanged(Me, New CellValueChangedEventArgs(rowHandle, column, value, old))
+            RaiseEvent CellValueChanged(Me, New CellValueChangedEventArgs(PublicHandle(rowHandle), column, value, old))
         End Sub
         Public Sub SetRowCellValue(rowHandle As Integer, fieldName As String, value As Object)
             Dim c = Columns.ColumnByFieldName(fieldName)
@@ -763,16 +769,14 @@ Namespace DevExpress.XtraGrid.Views.Base
         Public Sub SetFocusedRowCellValue(fieldName As String, value As Object)
             SetRowCellValue(_focused, fieldName, value)
         End Sub
-        Public Sub SetFocusedValue(value As Object)
-            SetRowCellValue(_focused, FocusedColumn, value)
-        End Sub
 
         ' ---- focus ----
         Public Property FocusedRowHandle As Integer
             Get
-                Return _focused
+                Return PublicHandle(_focused)
             End Get
             Set(value As Integer)
+                If value = GridControl.NewItemRowHandle AndAlso PendingNewIndex() >= 0 Then value = PendingNewIndex()
                 If value <> GridControl.InvalidRowHandle AndAlso GetRow(value) Is Nothing Then
                     If value = GridControl.NewItemRowHandle OrElse RowCount = 0 Then Return
                     value = Math.Max(0, Math.Min(value, RowCount - 1))
@@ -786,7 +790,6 @@ Namespace DevExpress.XtraGrid.Views.Base
             End Get
             Set(value As GridColumn)
                 If value Is _focusedColumn Then Return
-                Dim old = _focusedColumn
                 _focusedColumn = value
                 If _dgv IsNot Nothing AndAlso value IsNot Nothing AndAlso _focused >= 0 AndAlso _focused < _dgv.RowCount AndAlso _dgv.Columns.Contains(DgvName(value)) Then
                     _sync = True
@@ -796,7 +799,6 @@ Namespace DevExpress.XtraGrid.Views.Base
                     End Try
                     _sync = False
                 End If
-                RaiseEvent FocusedColumnChanged(Me, New FocusedColumnChangedEventArgs(old, value))
             End Set
         End Property
         ' Moves the focus; leaving a row that was edited validates and posts it (ValidateRow, RowUpdated).
@@ -812,8 +814,15 @@ Namespace DevExpress.XtraGrid.Views.Base
             End If
             _focused = handle
             If moveGrid Then MoveGridToFocus()
-            RaiseEvent FocusedRowChanged(Me, New FocusedRowChangedEventArgs(old, handle))
-            _grid?.ShowDetail(Me)
+            RaiseEvent FocusedRowChanged(Me, New FocusedRowChangedEventArgs(PublicHandle(handle)))
+            SyncCurrency()
+            If _grid Is Nothing Then Return
+            ' Inside the grid's own row update the detail is shown afterwards (its layout must not change midway).
+            If (_sync OrElse _inGrid > 0) AndAlso _grid.IsHandleCreated Then
+                _grid.BeginInvoke(New Action(Sub() _grid.ShowDetail(Me)))
+            Else
+                _grid.ShowDetail(Me)
+            End If
         End Sub
         Private Sub MoveGridToFocus()
             If _dgv Is Nothing OrElse _focused < 0 OrElse _focused >= _dgv.RowCount Then Return
@@ -830,17 +839,8 @@ Namespace DevExpress.XtraGrid.Views.Base
         Public Sub MoveFirst()
             FocusedRowHandle = 0
         End Sub
-        Public Sub MoveLast()
-            FocusedRowHandle = RowCount - 1
-        End Sub
         Public Sub MoveNext()
             If _focused < RowCount - 1 Then FocusedRowHandle = _focused + 1
-        End Sub
-        Public Sub MovePrev()
-            If _focused > 0 Then FocusedRowHandle = _focused - 1
-        End Sub
-        Public Sub MoveBy(delta As Integer)
-            FocusedRowHandle = _focused + delta
         End Sub
         Public Sub Focus()
             _dgv?.Focus()
@@ -877,22 +877,32 @@ Namespace DevExpress.XtraGrid.Views.Base
             Return TryCast(GetRow(rowHandle), DataRowView)
         End Function
         ' Validates and posts a row that was edited or added; False when ValidateRow refused it.
-        Private Function CommitRow(rowHandle As Integer) As Boolean
+        ' Leaving a row on screen posts it after the grid has moved (a re-sort must not happen inside the move).
+        Private Function CommitRow(rowHandle As Integer, Optional deferred As Boolean = False) As Boolean
             Dim drv = EditableRow(rowHandle)
-            If drv Is Nothing Then Return True
-            If Not (_dirty OrElse drv.IsNew OrElse drv.IsEdit) Then Return True
+            If drv Is Nothing OrElse Not _dirty Then Return True
             If Not ValidateRowAt(rowHandle, drv) Then Return False
-            If drv.IsNew OrElse drv.IsEdit Then drv.EndEdit()
             _dirty = False
-            RaiseEvent RowUpdated(Me, New RowObjectEventArgs(IndexOfItem(drv), drv))
-            UpdateFooter()
+            If deferred AndAlso _dgv IsNot Nothing AndAlso _dgv.IsHandleCreated Then
+                _dgv.BeginInvoke(New Action(Sub() PostRow(drv, True)))
+            Else
+                PostRow(drv, False)
+            End If
             Return True
         End Function
+        Private Sub PostRow(drv As DataRowView, refocus As Boolean)
+            Dim keep = GetRow(_focused)
+            If drv.IsNew OrElse drv.IsEdit Then drv.EndEdit()
+            RaiseEvent RowUpdated(Me, New RowObjectEventArgs(IndexOfItem(drv), drv))
+            Dim h = If(keep Is Nothing OrElse Not refocus, -1, IndexOfItem(keep))
+            If h >= 0 AndAlso h <> _focused Then MoveFocus(h, True, False)
+            UpdateFooter()
+        End Sub
         Private Function ValidateRowAt(rowHandle As Integer, row As Object) As Boolean
-            Dim leave As New RowAllowEventArgs(rowHandle, True)
+            Dim leave As New RowAllowEventArgs(PublicHandle(rowHandle), True)
             RaiseEvent BeforeLeaveRow(Me, leave)
             If Not leave.Allow Then Return False
-            Dim e As New ValidateRowEventArgs(rowHandle, row)
+            Dim e As New ValidateRowEventArgs(PublicHandle(rowHandle), row)
             RaiseEvent ValidateRow(Me, e)
             If e.Valid Then Return True
             Dim ex As New InvalidRowExceptionEventArgs(rowHandle, row, e.ErrorText)
@@ -933,20 +943,36 @@ Namespace DevExpress.XtraGrid.Views.Base
         Public Sub HideEditor()
             If _dgv IsNot Nothing AndAlso _dgv.IsCurrentCellInEditMode Then _dgv.CancelEdit() : _dgv.EndEdit()
         End Sub
-        Public Sub ShowEditor()
-            If _dgv IsNot Nothing AndAlso _dgv.CurrentCell IsNot Nothing Then _dgv.BeginEdit(True)
-        End Sub
         Public ReadOnly Property IsEditing As Boolean
             Get
                 Return _dgv IsNot Nothing AndAlso _dgv.IsCurrentCellInEditMode
             End Get
         End Property
-        Public ReadOnly Property EditingValue As Object
+        ' While a cell is edited: an editor of the column's kind holding the edited and the old value.
+        Private _activeEditor As DevExpress.XtraEditors.BaseEdit
+        Public ReadOnly Property ActiveEditor As DevExpress.XtraEditors.BaseEdit
             Get
-                Return If(IsEditing, _dgv.CurrentCell.EditedFormattedValue, Nothing)
+                Return _activeEditor
             End Get
         End Property
-        Public Property ActiveEditor As DevExpress.XtraEditors.BaseEdit
+        Private Sub OpenEditor(col As GridColumn, value As Object)
+            Dim ed As DevExpress.XtraEditors.BaseEdit
+            If TypeOf col.ColumnEdit Is RepositoryItemGridLookUpEdit Then
+                ed = New DevExpress.XtraEditors.GridLookUpEdit()
+            ElseIf TypeOf col.ColumnEdit Is RepositoryItemLookUpEdit Then
+                ed = New DevExpress.XtraEditors.LookUpEdit()
+            Else
+                ed = New DevExpress.XtraEditors.TextEdit()
+            End If
+            If col.ColumnEdit IsNot Nothing Then ed.Properties.Assign(col.ColumnEdit)
+            ed.EditValue = value
+            ed.OldEditValue = value
+            _activeEditor = ed
+        End Sub
+        Private Sub CloseActiveEditor()
+            _activeEditor?.Dispose()
+            _activeEditor = Nothing
+        End Sub
         Public Sub AddNewRow()
             CloseEditor()
             If Not CommitRow(_focused) Then Return
@@ -955,7 +981,7 @@ Namespace DevExpress.XtraGrid.Views.Base
             Dim item = bl.AddNew()
             Dim h = IndexOfItem(item)
             _dirty = True
-            RaiseEvent InitNewRow(Me, New DevExpress.XtraGrid.Views.Grid.InitNewRowEventArgs(h))
+            RaiseEvent InitNewRow(Me, New DevExpress.XtraGrid.Views.Grid.InitNewRowEventArgs(PublicHandle(h)))
             MoveFocus(h, True, False)
             RefreshRow(h)
         End Sub
@@ -992,13 +1018,6 @@ Namespace DevExpress.XtraGrid.Views.Base
                 _dgv.Rows(FocusedRowHandle).Cells(dc.Index).ErrorText = errorText
             End If
         End Sub
-        Public Sub ClearColumnErrors()
-            If _dgv Is Nothing OrElse FocusedRowHandle < 0 OrElse FocusedRowHandle >= _dgv.RowCount Then Return
-            _dgv.Rows(FocusedRowHandle).ErrorText = ""
-            For Each c As DataGridViewCell In _dgv.Rows(FocusedRowHandle).Cells
-                c.ErrorText = ""
-            Next
-        End Sub
         ' ---- selection ----
         Public Function GetSelectedRows() As Integer()
             If OptionsSelection.MultiSelect AndAlso _dgv IsNot Nothing AndAlso _dgv.RowCount > 0 Then
@@ -1018,9 +1037,6 @@ Namespace DevExpress.XtraGrid.Views.Base
                 Return GetSelectedRows().Length
             End Get
         End Property
-        Public Function IsRowSelected(rowHandle As Integer) As Boolean
-            Return GetSelectedRows().Contains(rowHandle)
-        End Function
         Public Sub SelectAll()
             _dgv?.SelectAll()
         End Sub
@@ -1029,9 +1045,6 @@ Namespace DevExpress.XtraGrid.Views.Base
         End Sub
         Public Sub SelectRow(rowHandle As Integer)
             If _dgv IsNot Nothing AndAlso rowHandle >= 0 AndAlso rowHandle < _dgv.RowCount Then _dgv.Rows(rowHandle).Selected = True
-        End Sub
-        Public Sub UnselectRow(rowHandle As Integer)
-            If _dgv IsNot Nothing AndAlso rowHandle >= 0 AndAlso rowHandle < _dgv.RowCount Then _dgv.Rows(rowHandle).Selected = False
         End Sub
 
         ' ---- summaries ----
@@ -1081,10 +1094,6 @@ Namespace DevExpress.XtraGrid.Views.Base
         Friend Function VisibleColumnsOrdered() As List(Of GridColumn)
             Return Columns.Where(Function(c) c.Visible).OrderBy(Function(c) c.VisibleIndex).ToList()
         End Function
-        Public Function GetVisibleColumn(visibleIndex As Integer) As GridColumn
-            Dim v = VisibleColumnsOrdered()
-            Return If(visibleIndex >= 0 AndAlso visibleIndex < v.Count, v(visibleIndex), Nothing)
-        End Function
         Private Function DgvName(c As GridColumn) As String
             Return "c" & Columns.IndexOf(c).ToString()
         End Function
@@ -1106,32 +1115,37 @@ Namespace DevExpress.XtraGrid.Views.Base
         Private Sub BuildHost()
             _host = New Panel With {.Dock = DockStyle.Fill}
             _dgv = New DataGridView With {.Dock = DockStyle.Fill, .AutoGenerateColumns = False, .BackgroundColor = SystemColors.Window,
-                .RowHeadersWidth = 24, .AllowUserToResizeRows = False, .EditMode = DataGridViewEditMode.EditOnKeystrokeOrF2}
+                .RowHeadersWidth = 24, .AllowUserToResizeRows = False, .EditMode = DataGridViewEditMode.EditOnKeystrokeOrF2, .VirtualMode = True,
+                .AllowUserToAddRows = False, .AllowUserToDeleteRows = False}
             _footer = New Label With {.Dock = DockStyle.Bottom, .Height = 20, .Visible = False, .TextAlign = ContentAlignment.MiddleRight}
             _find = New TextBox With {.Dock = DockStyle.Top, .Visible = False}
             _host.Controls.Add(_dgv)
             _host.Controls.Add(_footer)
             _host.Controls.Add(_find)
             AddHandler _find.TextChanged, Sub() ApplyFindFilter(_find.Text)
+            ' Options the code sets after the data is bound take effect when the grid is shown or entered.
+            AddHandler _dgv.Enter, Sub() ApplyOptions()
+            AddHandler _host.VisibleChanged, Sub() SyncGrid()
+            AddHandler _dgv.HandleCreated, Sub() SyncGrid()
             AddHandler _dgv.CurrentCellChanged, AddressOf Dgv_CurrentCellChanged
             AddHandler _dgv.CellBeginEdit, AddressOf Dgv_CellBeginEdit
             AddHandler _dgv.EditingControlShowing, AddressOf Dgv_EditingControlShowing
-            AddHandler _dgv.CellEndEdit, Sub() RaiseEvent HiddenEditor(Me, EventArgs.Empty)
+            AddHandler _dgv.CellEndEdit, Sub() CloseActiveEditor()
             AddHandler _dgv.CurrentCellDirtyStateChanged, AddressOf Dgv_DirtyStateChanged
             AddHandler _dgv.CellValidating, AddressOf Dgv_CellValidating
-            AddHandler _dgv.CellValueChanged, AddressOf Dgv_CellValueChanged
+            AddHandler _dgv.CellValueNeeded, AddressOf Dgv_CellValueNeeded
+            AddHandler _dgv.CellValuePushed, AddressOf Dgv_CellValuePushed
+            AddHandler _dgv.CancelRowEdit, AddressOf Dgv_CancelRowEdit
             AddHandler _dgv.CellFormatting, AddressOf Dgv_CellFormatting
             AddHandler _dgv.CellParsing, AddressOf Dgv_CellParsing
             AddHandler _dgv.RowValidating, AddressOf Dgv_RowValidating
-            AddHandler _dgv.DefaultValuesNeeded, AddressOf Dgv_DefaultValuesNeeded
-            AddHandler _dgv.UserDeletingRow, AddressOf Dgv_UserDeletingRow
+            AddHandler _dgv.NewRowNeeded, AddressOf Dgv_NewRowNeeded
             AddHandler _dgv.ColumnHeaderMouseClick, AddressOf Dgv_HeaderClick
             AddHandler _dgv.ColumnWidthChanged, Sub(s, e) If Not _sync AndAlso TypeOf e.Column.Tag Is GridColumn Then DirectCast(e.Column.Tag, GridColumn).Width = e.Column.Width
             AddHandler _dgv.ColumnDisplayIndexChanged, AddressOf Dgv_ColumnMoved
             AddHandler _dgv.SelectionChanged, Sub() RaiseEvent SelectionChanged(Me, New SelectionChangedEventArgs(CollectionChangeAction.Refresh, _focused))
             AddHandler _dgv.DataError, Sub(s, e) e.ThrowException = False
             AddHandler _dgv.KeyDown, AddressOf Dgv_KeyDown
-            AddHandler _dgv.KeyUp, Sub(s, e) RaiseKeyUp(e)
             AddHandler _dgv.KeyPress, Sub(s, e) RaiseKeyPress(e)
             AddHandler _dgv.GotFocus, Sub()
                                           If _grid IsNot Nothing Then _grid.FocusedView = Me
@@ -1139,7 +1153,6 @@ Namespace DevExpress.XtraGrid.Views.Base
                                       End Sub
             AddHandler _dgv.LostFocus, Sub() RaiseLostFocus()
             AddHandler _dgv.MouseEnter, Sub() RaiseMouseEnter()
-            AddHandler _dgv.MouseLeave, Sub() RaiseMouseLeave()
             AddHandler _dgv.MouseDown, Sub(s, e) RaiseMouseDown(ToGrid(e))
             AddHandler _dgv.MouseUp, AddressOf Dgv_MouseUp
             AddHandler _dgv.MouseWheel, Sub(s, e) _grid?.OnGridMouseWheel(e)
@@ -1159,20 +1172,46 @@ Namespace DevExpress.XtraGrid.Views.Base
             _sync = True
             Try
                 SyncColumns()
-                If _dgv.DataSource IsNot _list Then _dgv.DataSource = _list
                 ApplyOptions()
+                SyncRowCount()
             Finally
                 _sync = False
             End Try
             MoveGridToFocus()
             UpdateFooter()
         End Sub
+        ' The grid runs in virtual mode: one grid row per list item (plus the new-item row), values asked for.
+        Private Sub SyncRowCount()
+            If _dgv Is Nothing Then Return
+            If _inGrid > 0 AndAlso _dgv.IsHandleCreated Then
+                If Not _rowCountPending Then
+                    _rowCountPending = True
+                    _dgv.BeginInvoke(New Action(Sub()
+                                                    _rowCountPending = False
+                                                    SyncRowCount()
+                                                End Sub))
+                End If
+                Return
+            End If
+            Dim n = If(_dgv.ColumnCount = 0, 0, _list.Count + If(_dgv.AllowUserToAddRows, 1, 0))
+            Dim was = _sync
+            _sync = True
+            Try
+                If _dgv.RowCount <> n Then
+                    If n < _dgv.RowCount AndAlso _dgv.IsCurrentCellInEditMode Then _dgv.CancelEdit()
+                    _dgv.RowCount = n
+                End If
+            Catch ex As InvalidOperationException
+            Finally
+                _sync = was
+            End Try
+            _dgv.Invalidate()
+        End Sub
         Friend Overridable Sub ApplyOptions()
             If _dgv Is Nothing Then Return
             Dim editable = OptionsBehavior.Editable AndAlso Not OptionsBehavior.ReadOnly
             Dim newRow = editable AndAlso OptionsBehavior.AllowAddRows <> DefaultBoolean.False AndAlso OptionsView.NewItemRowPosition <> DevExpress.XtraGrid.Views.Grid.NewItemRowPosition.None
-            If _dgv.AllowUserToAddRows <> newRow Then _dgv.AllowUserToAddRows = newRow
-            _dgv.AllowUserToDeleteRows = editable AndAlso OptionsBehavior.AllowDeleteRows <> DefaultBoolean.False
+            If _dgv.AllowUserToAddRows <> newRow Then _dgv.AllowUserToAddRows = newRow : SyncRowCount()
             _dgv.AllowUserToOrderColumns = OptionsCustomization.AllowColumnMoving
             _dgv.AllowUserToResizeColumns = OptionsCustomization.AllowColumnResizing
             _dgv.MultiSelect = OptionsSelection.MultiSelect
@@ -1180,7 +1219,6 @@ Namespace DevExpress.XtraGrid.Views.Base
             Dim mode = If(fullRow, DataGridViewSelectionMode.FullRowSelect, DataGridViewSelectionMode.RowHeaderSelect)
             If _dgv.SelectionMode <> mode Then _dgv.SelectionMode = mode
             _dgv.ColumnHeadersVisible = OptionsView.ShowColumnHeaders
-            _dgv.RowHeadersVisible = OptionsView.ShowIndicator
             _dgv.AutoSizeColumnsMode = If(OptionsView.ColumnAutoWidth, DataGridViewAutoSizeColumnsMode.Fill, DataGridViewAutoSizeColumnsMode.None)
             _dgv.AutoSizeRowsMode = If(OptionsView.RowAutoHeight, DataGridViewAutoSizeRowsMode.AllCells, DataGridViewAutoSizeRowsMode.None)
             _dgv.DefaultCellStyle.WrapMode = If(OptionsView.RowAutoHeight, DataGridViewTriState.True, DataGridViewTriState.NotSet)
@@ -1205,13 +1243,14 @@ Namespace DevExpress.XtraGrid.Views.Base
                 End If
                 For Each c In wanted
                     Dim dc = _dgv.Columns(DgvName(c))
-                    Dim bound = props.Find(c.FieldName, True) IsNot Nothing
-                    dc.DataPropertyName = If(bound, c.FieldName, "")
+                    Dim pd = props.Find(c.FieldName, True)
+                    Dim bound = pd IsNot Nothing
+                    If bound AndAlso Not TypeOf dc Is DataGridViewCheckBoxColumn AndAlso Not TypeOf dc Is DataGridViewComboBoxColumn Then dc.ValueType = If(Nullable.GetUnderlyingType(pd.PropertyType), pd.PropertyType)
                     dc.HeaderText = c.GetCaption()
                     dc.ToolTipText = c.ToolTip
                     If dc.Width <> c.Width AndAlso c.Width > 0 Then dc.Width = c.Width
                     dc.MinimumWidth = Math.Max(2, Math.Min(c.MinWidth, Math.Max(2, c.Width)))
-                    dc.ReadOnly = Not c.OptionsColumn.AllowEdit OrElse c.OptionsColumn.ReadOnly OrElse (bound AndAlso props.Find(c.FieldName, True).IsReadOnly AndAlso table Is Nothing)
+                    dc.ReadOnly = Not c.OptionsColumn.AllowEdit OrElse c.OptionsColumn.ReadOnly OrElse (bound AndAlso pd.IsReadOnly AndAlso table Is Nothing)
                     dc.Frozen = c.Fixed = FixedStyle.Left
                     dc.SortMode = If(c.OptionsColumn.AllowSort = DefaultBoolean.False OrElse Not OptionsCustomization.AllowSort, DataGridViewColumnSortMode.NotSortable, DataGridViewColumnSortMode.Programmatic)
                     dc.HeaderCell.SortGlyphDirection = If(c.SortOrder = ColumnSortOrder.Ascending, SortOrder.Ascending, If(c.SortOrder = ColumnSortOrder.Descending, SortOrder.Descending, SortOrder.None))
@@ -1235,13 +1274,23 @@ Namespace DevExpress.XtraGrid.Views.Base
             Return DataGridViewContentAlignment.NotSet
         End Function
         Private Function SameKind(dc As DataGridViewColumn, c As GridColumn) As Boolean
-            Return TypeOf dc Is DataGridViewCheckBoxColumn = TypeOf c.ColumnEdit Is RepositoryItemCheckEdit
+            Return TypeOf dc Is DataGridViewCheckBoxColumn = TypeOf c.ColumnEdit Is RepositoryItemCheckEdit AndAlso
+                TypeOf dc Is DataGridViewComboBoxColumn = (LookupOf(c) IsNot Nothing)
+        End Function
+        ' A lookup column with a data source edits in a combo box of its display texts.
+        Private Shared Function LookupOf(c As GridColumn) As RepositoryItemLookUpEditBase
+            Dim lookup = TryCast(c.ColumnEdit, RepositoryItemLookUpEditBase)
+            Return If(lookup IsNot Nothing AndAlso lookup.DataSource IsNot Nothing AndAlso lookup.ValueMember <> "", lookup, Nothing)
         End Function
         Private Function MakeColumn(c As GridColumn) As DataGridViewColumn
             Dim dc As DataGridViewColumn
             Dim chk = TryCast(c.ColumnEdit, RepositoryItemCheckEdit)
+            Dim lookup = LookupOf(c)
             If chk IsNot Nothing Then
                 dc = New DataGridViewCheckBoxColumn With {.TrueValue = chk.ValueChecked, .FalseValue = chk.ValueUnchecked}
+            ElseIf lookup IsNot Nothing Then
+                dc = New DataGridViewComboBoxColumn With {.DataSource = GridData.ListOf(lookup.DataSource, ""), .ValueMember = lookup.ValueMember,
+                    .DisplayMember = If(lookup.DisplayMember <> "", lookup.DisplayMember, lookup.ValueMember), .DisplayStyle = DataGridViewComboBoxDisplayStyle.Nothing}
             Else
                 dc = New DataGridViewTextBoxColumn()
             End If
@@ -1253,16 +1302,103 @@ Namespace DevExpress.XtraGrid.Views.Base
         Private Sub Dgv_CurrentCellChanged(sender As Object, e As EventArgs)
             If _sync OrElse _dgv.CurrentCell Is Nothing Then Return
             Dim col = ColumnOf(_dgv.CurrentCell.ColumnIndex)
-            If col IsNot _focusedColumn Then
-                Dim old = _focusedColumn
-                _focusedColumn = col
-                RaiseEvent FocusedColumnChanged(Me, New FocusedColumnChangedEventArgs(old, col))
-            End If
+            _focusedColumn = col
             Dim h = HandleOf(_dgv.CurrentCell.RowIndex)
-            If h <> _focused Then MoveFocus(h, False, True)
+            _inGrid += 1
+            Try
+                If h <> _focused Then MoveFocus(h, False, True)
+            Finally
+                _inGrid -= 1
+            End Try
+        End Sub
+        ' Views in an edit-form mode edit a row in a dialog (double-click), not in the cells.
+        Friend Overridable ReadOnly Property UsesEditForm As Boolean
+            Get
+                Return OptionsBehavior.EditingMode = DevExpress.XtraGrid.Views.Grid.GridEditingMode.EditForm OrElse
+                    OptionsBehavior.EditingMode = DevExpress.XtraGrid.Views.Grid.GridEditingMode.EditFormInplace OrElse
+                    OptionsBehavior.EditingMode = DevExpress.XtraGrid.Views.Grid.GridEditingMode.EditFormInplaceHideCurrentRow
+            End Get
+        End Property
+        ' The edit form: one editor per column shown in it; Update writes the changed values and posts the row.
+        Public Sub ShowEditForm()
+            Dim h = _focused
+            If GetRow(h) Is Nothing OrElse Not OptionsBehavior.Editable OrElse OptionsBehavior.ReadOnly Then Return
+            CloseEditor()
+            Dim cols = Columns.Where(Function(c) c.OptionsEditForm.Visible = DefaultBoolean.True OrElse (c.Visible AndAlso c.OptionsEditForm.Visible <> DefaultBoolean.False)).
+                OrderBy(Function(c) If(c.VisibleIndex < 0, Integer.MaxValue, c.VisibleIndex)).ToList()
+            Dim per = Math.Max(1, OptionsEditForm.EditFormColumnCount)
+            Using f As New Form With {.Text = If(ViewCaption <> "", ViewCaption, "Edit"), .StartPosition = FormStartPosition.CenterParent,
+                    .Width = Math.Max(300, OptionsEditForm.PopupEditFormWidth), .Height = Math.Min(700, 90 + 30 * ((cols.Count + per - 1) \ per)),
+                    .FormBorderStyle = FormBorderStyle.Sizable, .MinimizeBox = False, .MaximizeBox = False, .ShowInTaskbar = False}
+                Dim panel As New TableLayoutPanel With {.Dock = DockStyle.Fill, .ColumnCount = per * 2, .AutoScroll = True, .Padding = New Padding(6)}
+                Dim editors As New Dictionary(Of GridColumn, Control)
+                For Each c In cols
+                    Dim v = GetRowCellValue(h, c)
+                    Dim ed As Control
+                    If TypeOf c.ColumnEdit Is RepositoryItemCheckEdit Then
+                        ed = New CheckBox With {.Checked = Equals(v, DirectCast(c.ColumnEdit, RepositoryItemCheckEdit).ValueChecked) OrElse (TypeOf v Is Boolean AndAlso CBool(v))}
+                    ElseIf TypeOf c.ColumnEdit Is RepositoryItemLookUpEditBase AndAlso DirectCast(c.ColumnEdit, RepositoryItemLookUpEditBase).ValueMember <> "" Then
+                        Dim lk = DirectCast(c.ColumnEdit, RepositoryItemLookUpEditBase)
+                        Dim cb As New ComboBox With {.DropDownStyle = ComboBoxStyle.DropDownList, .DataSource = GridData.ListOf(lk.DataSource, ""),
+                            .ValueMember = lk.ValueMember, .DisplayMember = If(lk.DisplayMember <> "", lk.DisplayMember, lk.ValueMember), .Width = 200}
+                        AddHandler cb.HandleCreated, Sub() cb.SelectedValue = If(v, DBNull.Value)
+                        ed = cb
+                    Else
+                        ed = New TextBox With {.Text = If(v Is Nothing OrElse TypeOf v Is DBNull, "", Convert.ToString(v)), .Width = 200,
+                            .ReadOnly = Not c.OptionsColumn.AllowEdit OrElse c.OptionsColumn.ReadOnly}
+                    End If
+                    ed.Enabled = c.OptionsColumn.AllowEdit OrElse TypeOf ed Is TextBox
+                    editors(c) = ed
+                    panel.Controls.Add(New Label With {.Text = c.GetCaption(), .AutoSize = True, .Anchor = AnchorStyles.Left})
+                    panel.Controls.Add(ed)
+                Next
+                Dim buttons As New FlowLayoutPanel With {.Dock = DockStyle.Bottom, .FlowDirection = FlowDirection.RightToLeft, .Height = 34}
+                Dim cancel As New Button With {.Text = "Cancel", .DialogResult = DialogResult.Cancel}
+                Dim ok As New Button With {.Text = "Update", .DialogResult = DialogResult.OK}
+                buttons.Controls.Add(cancel) : buttons.Controls.Add(ok)
+                f.Controls.Add(panel) : f.Controls.Add(buttons)
+                f.AcceptButton = ok : f.CancelButton = cancel
+                Dim se As New DevExpress.XtraGrid.Views.Grid.ShowingPopupEditFormEventArgs(h, f)
+                RaiseEvent ShowingPopupEditForm(Me, se)
+                If Not se.Allow Then Return
+                RaiseEvent EditFormPrepared(Me, New DevExpress.XtraGrid.Views.Grid.EditFormPreparedEventArgs(h, panel))
+                Dim result = DevExpress.XtraGrid.Views.Grid.EditFormResult.Cancel
+                If f.ShowDialog(_grid?.FindForm()) = DialogResult.OK Then
+                    For Each kv In editors
+                        Dim nv As Object
+                        If TypeOf kv.Value Is CheckBox Then
+                            Dim chk = DirectCast(kv.Key.ColumnEdit, RepositoryItemCheckEdit)
+                            nv = If(DirectCast(kv.Value, CheckBox).Checked, chk.ValueChecked, chk.ValueUnchecked)
+                        ElseIf TypeOf kv.Value Is ComboBox Then
+                            nv = DirectCast(kv.Value, ComboBox).SelectedValue
+                        Else
+                            If DirectCast(kv.Value, TextBox).ReadOnly Then Continue For
+                            nv = DirectCast(kv.Value, TextBox).Text
+                        End If
+                        Dim old = GetRowCellValue(h, kv.Key)
+                        If Convert.ToString(If(old Is DBNull.Value, Nothing, old)) <> Convert.ToString(nv) Then
+                            Dim drv = TryCast(GetRow(h), DataRowView)
+                            If drv IsNot Nothing AndAlso Not (drv.IsEdit OrElse drv.IsNew) Then drv.BeginEdit()
+                            Try
+                                StoreValue(GetRow(h), kv.Key.FieldName, nv)
+                            Catch ex As Exception When TypeOf ex Is FormatException OrElse TypeOf ex Is InvalidCastException OrElse TypeOf ex Is ArgumentException
+                                MessageBox.Show(kv.Key.GetCaption() & ": " & ex.Message, "Invalid value")
+                                Continue For
+                            End Try
+                            _dirty = True
+                            RaiseEvent CellValueChanged(Me, New CellValueChangedEventArgs(PublicHandle(h), kv.Key, GetRowCellValue(h, kv.Key), old))
+                        End If
+                    Next
+                    If UpdateCurrentRow() Then result = DevExpress.XtraGrid.Views.Grid.EditFormResult.Update
+                Else
+                    CancelUpdateCurrentRow()
+                End If
+                RaiseEvent EditFormHidden(Me, New DevExpress.XtraGrid.Views.Grid.EditFormHiddenEventArgs(h, result))
+            End Using
+            RefreshData()
         End Sub
         Private Function CanEdit(rowHandle As Integer, col As GridColumn) As Boolean
-            If Not OptionsBehavior.Editable OrElse OptionsBehavior.ReadOnly Then Return False
+            If Not OptionsBehavior.Editable OrElse OptionsBehavior.ReadOnly OrElse UsesEditForm Then Return False
             If col Is Nothing OrElse Not col.OptionsColumn.AllowEdit OrElse col.OptionsColumn.ReadOnly Then Return False
             Return True
         End Function
@@ -1273,9 +1409,15 @@ Namespace DevExpress.XtraGrid.Views.Base
             RaiseEvent ShowingEditor(Me, ce)
             e.Cancel = ce.Cancel
             _editOldValue = GetRowCellValue(HandleOf(e.RowIndex), col)
+            If Not e.Cancel Then OpenEditor(col, _editOldValue)
         End Sub
         Private Sub Dgv_EditingControlShowing(sender As Object, e As DataGridViewEditingControlShowingEventArgs)
             Dim tb = TryCast(e.Control, TextBox)
+            Dim col = ColumnOf(_dgv.CurrentCell.ColumnIndex)
+            If tb IsNot Nothing AndAlso col IsNot Nothing AndAlso col.ColumnEdit Is Nothing Then
+                Dim v = GetRowCellValue(_dgv.CurrentCell.RowIndex, col)
+                tb.Text = If(v Is Nothing OrElse TypeOf v Is DBNull, "", Convert.ToString(v))
+            End If
             If tb IsNot Nothing Then
                 RemoveHandler tb.TextChanged, AddressOf Editor_TextChanged
                 AddHandler tb.TextChanged, AddressOf Editor_TextChanged
@@ -1284,12 +1426,13 @@ Namespace DevExpress.XtraGrid.Views.Base
         End Sub
         Private Sub Editor_TextChanged(sender As Object, e As EventArgs)
             If _dgv.CurrentCell Is Nothing OrElse Not _dgv.IsCurrentCellInEditMode Then Return
-            RaiseEvent CellValueChanging(Me, New CellValueChangedEventArgs(HandleOf(_dgv.CurrentCell.RowIndex), ColumnOf(_dgv.CurrentCell.ColumnIndex), DirectCast(sender, Control).Text, _editOldValue))
+            If _activeEditor IsNot Nothing Then _activeEditor.EditValue = DirectCast(sender, Control).Text
+            RaiseEvent CellValueChanging(Me, New CellValueChangedEventArgs(PublicHandle(HandleOf(_dgv.CurrentCell.RowIndex)), ColumnOf(_dgv.CurrentCell.ColumnIndex), DirectCast(sender, Control).Text, _editOldValue))
         End Sub
         Private Sub Dgv_DirtyStateChanged(sender As Object, e As EventArgs)
             ' Check boxes post at once, as the grid's check editor does.
             If _dgv.IsCurrentCellDirty AndAlso TypeOf _dgv.CurrentCell Is DataGridViewCheckBoxCell Then
-                RaiseEvent CellValueChanging(Me, New CellValueChangedEventArgs(HandleOf(_dgv.CurrentCell.RowIndex), ColumnOf(_dgv.CurrentCell.ColumnIndex), _dgv.CurrentCell.EditedFormattedValue, _editOldValue))
+                RaiseEvent CellValueChanging(Me, New CellValueChangedEventArgs(PublicHandle(HandleOf(_dgv.CurrentCell.RowIndex)), ColumnOf(_dgv.CurrentCell.ColumnIndex), _dgv.CurrentCell.EditedFormattedValue, _editOldValue))
                 _dgv.CommitEdit(DataGridViewDataErrorContexts.Commit)
             End If
         End Sub
@@ -1306,32 +1449,69 @@ Namespace DevExpress.XtraGrid.Views.Base
         Private Sub Dgv_CellParsing(sender As Object, e As DataGridViewCellParsingEventArgs)
             If TypeOf e.Value Is String AndAlso CStr(e.Value) = "" AndAlso e.DesiredType IsNot GetType(String) Then e.Value = DBNull.Value : e.ParsingApplied = True
         End Sub
-        Private Sub Dgv_CellValueChanged(sender As Object, e As DataGridViewCellEventArgs)
-            If _sync OrElse e.RowIndex < 0 Then Return
+        Private Sub Dgv_CellValueNeeded(sender As Object, e As DataGridViewCellValueEventArgs)
+            If e.RowIndex >= _list.Count Then Return
             Dim col = ColumnOf(e.ColumnIndex)
-            If col Is Nothing Then Return
-            Dim h = HandleOf(e.RowIndex)
-            Dim dc = _dgv.Columns(e.ColumnIndex)
-            Dim value = _dgv.Rows(e.RowIndex).Cells(e.ColumnIndex).Value
-            If dc.DataPropertyName = "" Then StoreValue(GetRow(h), col.FieldName, value)
+            If col IsNot Nothing Then e.Value = GetRowCellValue(e.RowIndex, col)
+        End Sub
+        ' An edited cell: the value goes to the row at once (the row stays in edit until it is left or updated).
+        Private Sub Dgv_CellValuePushed(sender As Object, e As DataGridViewCellValueEventArgs)
+            Dim col = ColumnOf(e.ColumnIndex)
+            If GetRow(e.RowIndex) Is Nothing AndAlso e.RowIndex >= _list.Count Then AddNewFromGrid()
+            Dim item = GetRow(e.RowIndex)
+            If col Is Nothing OrElse item Is Nothing Then Return
+            Dim h = e.RowIndex
+            Dim drv = TryCast(item, DataRowView)
+            _inGrid += 1
+            Try
+                If drv IsNot Nothing AndAlso Not (drv.IsEdit OrElse drv.IsNew) Then drv.BeginEdit()
+                StoreValue(item, col.FieldName, e.Value)
+            Catch ex As Exception When TypeOf ex Is FormatException OrElse TypeOf ex Is InvalidCastException OrElse TypeOf ex Is ArgumentException
+                MessageBox.Show(ex.Message, "Invalid value")
+                Return
+            Finally
+                _inGrid -= 1
+            End Try
             _dirty = True
-            RaiseEvent CellValueChanged(Me, New CellValueChangedEventArgs(h, col, value, _editOldValue))
+            RaiseEvent CellValueChanged(Me, New CellValueChangedEventArgs(PublicHandle(h), col, e.Value, _editOldValue))
+        End Sub
+        Private Sub Dgv_NewRowNeeded(sender As Object, e As DataGridViewRowEventArgs)
+            AddNewFromGrid()
+        End Sub
+        ' The user entered the new-item row: a new item is added and InitNewRow raised.
+        Private Sub AddNewFromGrid()
+            If PendingNewIndex() >= 0 Then Return
+            Dim bl = TryCast(_list, IBindingList)
+            If bl Is Nothing OrElse Not bl.AllowNew Then Return
+            _inGrid += 1
+            Try
+                Dim item = bl.AddNew()
+                Dim h = IndexOfItem(item)
+                _dirty = True
+                _focused = h
+                RaiseEvent InitNewRow(Me, New DevExpress.XtraGrid.Views.Grid.InitNewRowEventArgs(PublicHandle(h)))
+            Finally
+                _inGrid -= 1
+            End Try
+        End Sub
+        Private Sub Dgv_CancelRowEdit(sender As Object, e As QuestionEventArgs)
+            Dim i = PendingNewIndex()
+            If i >= 0 Then DirectCast(_list(i), DataRowView).CancelEdit() : _dirty = False
         End Sub
         Private Sub Dgv_CellFormatting(sender As Object, e As DataGridViewCellFormattingEventArgs)
             If e.RowIndex < 0 OrElse e.RowIndex >= _list.Count Then Return
             Dim col = ColumnOf(e.ColumnIndex)
             If col Is Nothing Then Return
             Dim dc = _dgv.Columns(e.ColumnIndex)
-            Dim value = If(dc.DataPropertyName = "", GetRowCellValue(e.RowIndex, col), e.Value)
-            If Not TypeOf dc Is DataGridViewCheckBoxColumn Then
+            Dim value = GetRowCellValue(e.RowIndex, col)
+            If Not TypeOf dc Is DataGridViewCheckBoxColumn AndAlso Not TypeOf dc Is DataGridViewComboBoxColumn Then
                 Dim cd As New RowCellCustomDrawEventArgs(e.RowIndex, col, value, DisplayText(e.RowIndex, col, value))
                 RaiseEvent CustomDrawCell(Me, cd)
                 e.Value = cd.DisplayText
                 e.FormattingApplied = True
-            ElseIf dc.DataPropertyName = "" Then
-                e.Value = value
             End If
             Dim row As New AppearanceObject()
+            ApplyFormatRules(e.RowIndex, col, row)
             RaiseRowStyle(e.RowIndex, row)
             Dim cell As New AppearanceObject()
             RaiseRowCellStyle(e.RowIndex, col, value, cell)
@@ -1340,6 +1520,34 @@ Namespace DevExpress.XtraGrid.Views.Base
                 If Not a.ForeColor.IsEmpty Then e.CellStyle.ForeColor = a.ForeColor
                 If a.Options.UseFont Then e.CellStyle.Font = a.Font
                 If a.FontStyleDelta <> FontStyle.Regular Then e.CellStyle.Font = New Font(If(e.CellStyle.Font, _dgv.Font), a.FontStyleDelta)
+            Next
+        End Sub
+        ' Format rules with an expression: the rule's appearance goes to the rows (or the rule's column) it fits.
+        Private ReadOnly _ruleRows As New Dictionary(Of String, HashSet(Of DataRow))
+        Private Sub ApplyFormatRules(rowHandle As Integer, column As GridColumn, appearance As AppearanceObject)
+            Dim dataRow = GetDataRow(rowHandle)
+            If dataRow Is Nothing OrElse FormatRules.Count = 0 Then Return
+            For Each r In FormatRules
+                Dim rule = TryCast(r.Rule, DevExpress.XtraEditors.FormatConditionRuleBase)
+                Dim expr = If(TryCast(r.Rule, DevExpress.XtraEditors.FormatConditionRuleExpression)?.Expression, TryCast(r.Rule, DevExpress.XtraEditors.FormatConditionRuleValue)?.Expression)
+                If Not r.Enabled OrElse rule Is Nothing OrElse String.IsNullOrEmpty(expr) Then Continue For
+                If Not (r.ApplyToRow OrElse column Is If(r.ColumnApplyTo, r.Column)) Then Continue For
+                Dim rows As HashSet(Of DataRow) = Nothing
+                If Not _ruleRows.TryGetValue(expr, rows) Then
+                    rows = New HashSet(Of DataRow)
+                    Try
+                        For Each v As DataRowView In New DataView(dataRow.Table, CriteriaToRowFilter(expr), "", DataViewRowState.CurrentRows)
+                            rows.Add(v.Row)
+                        Next
+                    Catch ex As Exception When TypeOf ex Is EvaluateException OrElse TypeOf ex Is SyntaxErrorException
+                    End Try
+                    _ruleRows(expr) = rows
+                End If
+                If Not rows.Contains(dataRow) Then Continue For
+                appearance.Assign(rule.Appearance)
+                If rule.Appearance.Options.UseFont Then appearance.Font = rule.Appearance.Font
+                If rule.PredefinedName.StartsWith("Red") AndAlso rule.Appearance.ForeColor.IsEmpty Then appearance.ForeColor = Color.Red
+                If rule.PredefinedName.Contains("Bold") Then appearance.FontStyleDelta = FontStyle.Bold
             Next
         End Sub
         Friend Overridable Sub RaiseRowStyle(rowHandle As Integer, appearance As AppearanceObject)
@@ -1351,19 +1559,13 @@ Namespace DevExpress.XtraGrid.Views.Base
             Dim h = HandleOf(e.RowIndex)
             If h < 0 Then Return
             Dim drv = EditableRow(h)
-            If drv Is Nothing OrElse Not (_dirty OrElse drv.IsEdit OrElse drv.IsNew) Then Return
-            If drv.IsNew AndAlso Not _dirty Then Return
-            _dgv.EndEdit()
-            If Not CommitRow(h) Then e.Cancel = True
-        End Sub
-        Private Sub Dgv_DefaultValuesNeeded(sender As Object, e As DataGridViewRowEventArgs)
-            Dim h = If(e.Row.Index < _list.Count, e.Row.Index, GridControl.NewItemRowHandle)
-            RaiseEvent InitNewRow(Me, New DevExpress.XtraGrid.Views.Grid.InitNewRowEventArgs(h))
-            _dgv.InvalidateRow(e.Row.Index)
-        End Sub
-        Private Sub Dgv_UserDeletingRow(sender As Object, e As DataGridViewRowCancelEventArgs)
-            e.Cancel = True
-            DeleteRow(HandleOf(e.Row.Index))
+            If drv Is Nothing OrElse Not _dirty Then Return
+            _inGrid += 1
+            Try
+                If Not CommitRow(h, True) Then e.Cancel = True
+            Finally
+                _inGrid -= 1
+            End Try
         End Sub
         Private Sub Dgv_HeaderClick(sender As Object, e As DataGridViewCellMouseEventArgs)
             If e.Button <> MouseButtons.Left Then Return
@@ -1386,7 +1588,9 @@ Namespace DevExpress.XtraGrid.Views.Base
         Private Sub Dgv_KeyDown(sender As Object, e As KeyEventArgs)
             _grid?.OnProcessGridKey(e)
             If Not e.Handled Then RaiseKeyDown(e)
-            If Not e.Handled AndAlso e.KeyCode = Keys.Delete AndAlso Not _dgv.IsCurrentCellInEditMode AndAlso _dgv.AllowUserToDeleteRows AndAlso e.Modifiers = Keys.Control Then
+            ' Ctrl+Delete deletes the selected rows, as the grid does when rows may be deleted.
+            If Not e.Handled AndAlso e.KeyCode = Keys.Delete AndAlso e.Modifiers = Keys.Control AndAlso Not _dgv.IsCurrentCellInEditMode AndAlso
+                    OptionsBehavior.Editable AndAlso Not OptionsBehavior.ReadOnly AndAlso OptionsBehavior.AllowDeleteRows <> DefaultBoolean.False Then
                 DeleteSelectedRows() : e.Handled = True
             End If
         End Sub
@@ -1394,7 +1598,9 @@ Namespace DevExpress.XtraGrid.Views.Base
             If e.RowIndex >= 0 Then OnRowClick(HandleOf(e.RowIndex), e)
         End Sub
         Private Sub Dgv_CellMouseDoubleClick(sender As Object, e As DataGridViewCellMouseEventArgs)
-            If e.RowIndex >= 0 Then RaiseDoubleClick(New MouseEventArgs(e.Button, 2, e.X, e.Y, 0))
+            If e.RowIndex < 0 Then Return
+            RaiseDoubleClick(New MouseEventArgs(e.Button, 2, e.X, e.Y, 0))
+            If UsesEditForm AndAlso e.Button = MouseButtons.Left AndAlso e.RowIndex < RowCount Then ShowEditForm()
         End Sub
         Private Function ToGrid(e As MouseEventArgs) As MouseEventArgs
             If _grid Is Nothing Then Return e
@@ -1437,7 +1643,7 @@ Namespace DevExpress.XtraGrid.Views.Base
         ' ---- layouts ----
         Friend Overrides Function SaveLayout() As XElement
             Dim x As New XElement("XtraSerializer", New XAttribute("version", "1.0"), New XAttribute("application", "View"),
-                New XAttribute("LayoutVersion", OptionsLayout.LayoutVersion), New XElement("ActiveFilterString", _filter))
+                New XElement("ActiveFilterString", _filter))
             For Each c In Columns
                 x.Add(New XElement("Column", New XAttribute("Name", c.Name), New XAttribute("FieldName", c.FieldName),
                     New XAttribute("Caption", c.Caption), New XAttribute("Visible", c.Visible), New XAttribute("VisibleIndex", c.VisibleIndex),
@@ -1449,8 +1655,9 @@ Namespace DevExpress.XtraGrid.Views.Base
         Friend Overrides Sub RestoreLayout(layout As XElement)
             BeginUpdate()
             For Each e In layout.Elements("Column")
-                Dim c = If(Columns.ColumnByName(CStr(e.Attribute("Name"))), Columns.ColumnByFieldName(CStr(e.Attribute("FieldName"))))
-                If c Is Nothing OrElse (CStr(e.Attribute("Name")) = "" AndAlso CStr(e.Attribute("FieldName")) = "") Then Continue For
+                Dim name = If(CStr(e.Attribute("Name")), ""), field = If(CStr(e.Attribute("FieldName")), "")
+                Dim c = If(If(name = "", Nothing, Columns.ColumnByName(name)), If(field = "", Nothing, Columns.ColumnByFieldName(field)))
+                If c Is Nothing Then Continue For
                 c.Caption = CStr(e.Attribute("Caption"))
                 c.VisibleIndex = CInt(e.Attribute("VisibleIndex"))
                 c.Visible = CBool(e.Attribute("Visible"))
@@ -1460,10 +1667,9 @@ Namespace DevExpress.XtraGrid.Views.Base
                 c.GroupIndex = CInt(e.Attribute("GroupIndex"))
                 c.FilterInfo = New ColumnFilterInfo(CStr(e.Attribute("Filter")))
             Next
-            _filter = If(CStr(layout.Element("ActiveFilterString")), "")
+            If layout.Element("ActiveFilterString") IsNot Nothing Then _filter = CStr(layout.Element("ActiveFilterString"))
             EndUpdate()
-            Dim version = If(CStr(layout.Attribute("LayoutVersion")), "")
-            If version <> OptionsLayout.LayoutVersion Then RaiseLayoutUpgrade(version)
+
         End Sub
 
         ' ---- exports and printing: the visible rows and columns ----
@@ -1506,9 +1712,6 @@ Namespace DevExpress.XtraGrid.Views.Base
                 ws.Columns().AdjustToContents()
                 wb.SaveAs(filePath)
             End Using
-        End Sub
-        Public Overrides Sub ExportToCsv(filePath As String)
-            File.WriteAllLines(filePath, ExportTable().Select(Function(r) String.Join(",", r.Select(Function(s) """" & s.Replace("""", """""") & """"))))
         End Sub
         Private Function PrintDocument() As Printing.PrintDocument
             Dim rows = ExportTable()
@@ -1559,11 +1762,6 @@ Namespace DevExpress.XtraGrid.Views.Base
         Public Sub Clear()
             _view.ClearColumnsFilter()
         End Sub
-        Public ReadOnly Property IsEmpty As Boolean
-            Get
-                Return _view.ActiveFilterString = "" AndAlso _view.Columns.All(Function(c) c.FilterInfo.FilterString = "")
-            End Get
-        End Property
         Public Sub Add(column As GridColumn, filter As ColumnFilterInfo)
             If column IsNot Nothing Then column.FilterInfo = filter
         End Sub

@@ -37,24 +37,17 @@ Namespace DevExpress.XtraGrid.Columns
         Public Property AllowMove As Boolean = True
         Public Property AllowShowHide As Boolean = True
         Public Property AllowSort As DefaultBoolean
-        Public Property AllowSize As Boolean = True
-        Public Property AllowFocus As Boolean = True
-        Public Property FixedWidth As Boolean
         Public Property ShowInCustomizationForm As Boolean = True
-        Public Property ShowCaption As Boolean = True
-        Public Property TabStop As Boolean = True
+        Public Property FixedWidth As Boolean
     End Class
     Public Class OptionsColumnFilter
         Public Property AllowFilter As Boolean = True
-        Public Property AllowAutoFilter As Boolean = True
+        Public Property FilterPopupMode As FilterPopupMode
         Public Property AllowFilterModeChanging As DefaultBoolean
         Public Property AutoFilterCondition As AutoFilterCondition
-        Public Property FilterPopupMode As FilterPopupMode
-        Public Property ImmediateUpdateAutoFilter As Boolean = True
     End Class
     Public Class OptionsColumnEditForm
         Public Property ColumnSpan As Integer = 1
-        Public Property RowSpan As Integer = 1
         Public Property StartNewRow As Boolean
         Public Property Visible As DefaultBoolean
         Public Property CaptionLocation As DevExpress.XtraGrid.EditForm.EditFormColumnCaptionLocation
@@ -123,12 +116,7 @@ Namespace DevExpress.XtraGrid.Columns
                 _caption = If(value, "") : Changed(False)
             End Set
         End Property
-        Public ReadOnly Property CustomizationCaption As String
-            Get
-                Return GetCaption()
-            End Get
-        End Property
-        Public Function GetCaption() As String
+        Friend Function GetCaption() As String
             Return If(_caption <> "", _caption, _fieldName)
         End Function
         Public Property Visible As Boolean
@@ -198,7 +186,7 @@ Namespace DevExpress.XtraGrid.Columns
                 _groupIndex = value : Changed(True)
             End Set
         End Property
-        Public Property FilterInfo As ColumnFilterInfo
+        Friend Property FilterInfo As ColumnFilterInfo
             Get
                 Return _filter
             End Get
@@ -214,25 +202,10 @@ Namespace DevExpress.XtraGrid.Columns
                 _edit = value : Changed(False)
             End Set
         End Property
-        Public ReadOnly Property RealColumnEdit As RepositoryItem
-            Get
-                Return _edit
-            End Get
-        End Property
-        Public ReadOnly Property AbsoluteIndex As Integer
-            Get
-                Return If(View Is Nothing, -1, View.Columns.IndexOf(Me))
-            End Get
-        End Property
         Public ReadOnly Property SummaryItem As GridColumnSummaryItem
             Get
                 If Summary.Count = 0 Then Summary.Add(New GridColumnSummaryItem())
                 Return Summary(0)
-            End Get
-        End Property
-        Public ReadOnly Property SummaryText As String
-            Get
-                Return If(Summary.Count = 0, "", Summary(0).GetDisplayText())
             End Get
         End Property
         ' The type of the column's values (the data source's, else the unbound type).
@@ -255,9 +228,6 @@ Namespace DevExpress.XtraGrid.Columns
         Public Sub Group()
             If GroupIndex >= 0 Then Return
             GroupIndex = If(View Is Nothing, 0, View.Columns.Select(Function(c) c.GroupIndex).DefaultIfEmpty(-1).Max() + 1)
-        End Sub
-        Public Sub ClearFilter()
-            FilterInfo = Nothing
         End Sub
         Public Sub BestFit()
         End Sub
@@ -284,7 +254,7 @@ Namespace DevExpress.XtraGrid.Columns
                 Add(c)
             Next
         End Sub
-        Public Function AddField(fieldName As String) As GridColumn
+        Friend Function AddField(fieldName As String) As GridColumn
             Dim c As New GridColumn() With {.FieldName = fieldName, .Name = "col" & fieldName}
             Add(c)
             Return c
@@ -294,15 +264,10 @@ Namespace DevExpress.XtraGrid.Columns
             c.Visible = True
             Return c
         End Function
-        Public Function AddVisible(fieldName As String, caption As String) As GridColumn
-            Dim c = AddVisible(fieldName)
-            c.Caption = caption
-            Return c
-        End Function
         Public Function ColumnByFieldName(fieldName As String) As GridColumn
             Return Me.FirstOrDefault(Function(c) String.Equals(c.FieldName, fieldName, StringComparison.OrdinalIgnoreCase))
         End Function
-        Public Function ColumnByName(columnName As String) As GridColumn
+        Friend Function ColumnByName(columnName As String) As GridColumn
             Return Me.FirstOrDefault(Function(c) String.Equals(c.Name, columnName, StringComparison.OrdinalIgnoreCase))
         End Function
         ' By field name first, then by name (the designer's column names).
@@ -374,10 +339,6 @@ Namespace DevExpress.XtraGrid.Columns
             For Each i In infos
                 Add(i)
             Next
-        End Sub
-        Public Sub ClearAndAddRange(infos As GridColumnSortInfo())
-            Clear()
-            AddRange(infos)
         End Sub
         Public Sub Clear()
             _view.BeginSort()

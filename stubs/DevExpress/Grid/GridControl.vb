@@ -41,7 +41,6 @@ Namespace DevExpress.XtraGrid
         Public ReadOnly Property ViewCollection As New GridViewCollection(Me)
         Public ReadOnly Property LevelTree As New GridLevelNode()
         Public ReadOnly Property RepositoryItems As New DevExpress.XtraEditors.Repository.RepositoryItemCollection()
-        Public ReadOnly Property ExternalRepository As Object = Nothing
         Public ReadOnly Property EmbeddedNavigator As New ControlNavigatorSettings()
         Public Property MenuManager As Object
         Public Property UseEmbeddedNavigator As Boolean
@@ -105,9 +104,8 @@ Namespace DevExpress.XtraGrid
             End Get
             Set(value As BaseView)
                 If value Is _focusedView Then Return
-                Dim old = _focusedView
                 _focusedView = value
-                RaiseEvent FocusedViewChanged(Me, New ViewFocusEventArgs(old, value))
+                RaiseEvent FocusedViewChanged(Me, New ViewFocusEventArgs(value))
             End Set
         End Property
         Public ReadOnly Property Views As GridViewCollection
@@ -170,9 +168,6 @@ Namespace DevExpress.XtraGrid
             Next
             Return _mainView
         End Function
-        Public Sub RefreshDataSource()
-            If TypeOf _mainView Is ColumnView Then DirectCast(_mainView, ColumnView).RefreshData()
-        End Sub
         Public Sub ForceInitialize()
             If TypeOf _mainView Is ColumnView Then DirectCast(_mainView, ColumnView).RefreshAll()
         End Sub
@@ -194,9 +189,6 @@ Namespace DevExpress.XtraGrid
         Public Sub ExportToXlsx(filePath As String)
             _mainView?.ExportToXlsx(filePath)
         End Sub
-        Public Sub ExportToCsv(filePath As String)
-            _mainView?.ExportToCsv(filePath)
-        End Sub
 
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
             Initializing = True
@@ -216,8 +208,6 @@ Namespace DevExpress.XtraGrid
 
     Public Class ControlNavigatorSettings
         Public Property Margin As Padding
-        Public Property Enabled As Boolean = True
-        Public Property TextStringFormat As String = ""
     End Class
 
     Public Class GridViewCollection
@@ -254,10 +244,9 @@ Namespace DevExpress.XtraGrid
 
     Public Class ViewFocusEventArgs
         Inherits EventArgs
-        Public ReadOnly Property PreviousView As BaseView
         Public ReadOnly Property View As BaseView
-        Public Sub New(previousView As BaseView, view As BaseView)
-            Me.PreviousView = previousView : Me.View = view
+        Public Sub New(view As BaseView)
+            Me.View = view
         End Sub
     End Class
     Public Class ViewOperationEventArgs
@@ -312,12 +301,10 @@ Namespace DevExpress.XtraGrid
     End Class
     Public Class GridGroupSummaryItem
         Inherits GridSummaryItem
-        Public Property ShowInGroupColumnFooter As GridColumn
         Public Sub New()
         End Sub
         Public Sub New(summaryType As SummaryItemType, fieldName As String, showInGroupColumnFooter As GridColumn, displayFormat As String)
             MyBase.New(summaryType, fieldName, displayFormat)
-            Me.ShowInGroupColumnFooter = showInGroupColumnFooter
         End Sub
     End Class
     Public Class GridColumnSummaryItemCollection

@@ -20,13 +20,9 @@ Namespace DevExpress.XtraGrid.Views.Base
         Public Property KeepGroupExpandedOnSorting As Boolean = True
         Public Property SummariesIgnoreNullValues As Boolean
         Public Property EditingMode As GridEditingMode
-        Public Property EditorShowMode As EditorShowMode
         Public Property AutoPopulateColumns As Boolean = True
-        Public Property AllowIncrementalSearch As Boolean
         Public Property SmartVertScrollBar As Boolean = True
         Public Property AllowPixelScrolling As DefaultBoolean
-        Public Property ImmediateUpdateRowPosition As Boolean = True
-        Public Property CopyToClipboardWithColumnHeaders As Boolean = True
     End Class
     Public Enum EditorShowMode
         [Default] = 0
@@ -44,38 +40,25 @@ Namespace DevExpress.XtraGrid.Views.Base
         Public Property ShowFooter As Boolean
         Public Property ShowAutoFilterRow As Boolean
         Public Property ShowDetailButtons As Boolean = True
-        Public Property ShowIndicator As Boolean = True
         Public Property ShowColumnHeaders As Boolean = True
-        Public Property ShowHorizontalLines As DefaultBoolean
-        Public Property ShowVerticalLines As DefaultBoolean
         Public Property ShowButtonMode As ShowButtonModeEnum
         Public Property ShowFilterPanelMode As ShowFilterPanelMode
         Public Property ColumnAutoWidth As Boolean = True
         Public Property ColumnHeaderAutoHeight As DefaultBoolean
         Public Property RowAutoHeight As Boolean
         Public Property AllowHtmlDrawHeaders As Boolean
-        Public Property AllowCellMerge As Boolean
-        Public Property EnableAppearanceEvenRow As Boolean
-        Public Property EnableAppearanceOddRow As Boolean
         Public Property BestFitMode As GridBestFitMode
         Public Property GroupFooterShowMode As GroupFooterShowMode
         Public Property NewItemRowPosition As NewItemRowPosition
-        Public Property ShowPreview As Boolean
-        Public Property AutoCalcPreviewLineCount As Boolean
     End Class
     Public Class ViewOptionsSelection
         Public Property MultiSelect As Boolean
         Public Property MultiSelectMode As GridMultiSelectMode
         Public Property EnableAppearanceFocusedCell As Boolean = True
         Public Property EnableAppearanceFocusedRow As Boolean = True
-        Public Property EnableAppearanceHideSelection As Boolean = True
-        Public Property InvertSelection As Boolean
         Public Property CheckBoxSelectorField As String = ""
-        Public Property CheckBoxSelectorColumnWidth As Integer
         Public Property ShowCheckBoxSelectorInColumnHeader As DefaultBoolean
         Public Property ShowCheckBoxSelectorInGroupRow As DefaultBoolean
-        Public Property ShowCheckBoxSelectorInPrintExport As DefaultBoolean
-        Public Property UseIndicatorForSelection As Boolean = True
     End Class
     Public Class ViewOptionsCustomization
         Public Property AllowColumnMoving As Boolean = True
@@ -87,7 +70,6 @@ Namespace DevExpress.XtraGrid.Views.Base
         Public Property AllowQuickHideColumns As Boolean = True
         Public Property CustomizationFormSearchBoxVisible As Boolean
         Public Property UseAdvancedCustomizationForm As DefaultBoolean
-        Public Property AllowRowSizing As Boolean
         Public Property CustomizationFormSortMode As CustomizationFormSortMode
         Public Property AdvancedCustomizationFormSortMode As CustomizationFormSortMode
         Public Property CustomizationFormSnapMode As DevExpress.Utils.Controls.SnapMode
@@ -95,9 +77,6 @@ Namespace DevExpress.XtraGrid.Views.Base
     Public Class ViewOptionsFilter
         Public Property AllowFilterEditor As Boolean = True
         Public Property AllowMRUFilterList As Boolean = True
-        Public Property AllowColumnMRUFilterList As Boolean = True
-        Public Property ShowAllTableValuesInFilterPopup As Boolean
-        Public Property AllowFilterIncrementalSearch As Boolean = True
     End Class
     Public Class ViewOptionsFind
         Public Property AllowFindPanel As Boolean = True
@@ -105,17 +84,12 @@ Namespace DevExpress.XtraGrid.Views.Base
         Public Property ShowClearButton As Boolean = True
         Public Property ShowCloseButton As Boolean = True
         Public Property ShowFindButton As Boolean = True
-        Public Property FindNullPrompt As String = ""
-        Public Property SearchInPreview As Boolean
-        Public Property FindDelay As Integer = 1000
-        Public Property HighlightFindResults As Boolean = True
     End Class
     Public Class ViewOptionsLayoutColumns
         Public Property AddNewColumns As Boolean = True
         Public Property RemoveOldColumns As Boolean = True
         Public Property StoreAllOptions As Boolean
         Public Property StoreAppearance As Boolean
-        Public Property StoreLayout As Boolean = True
     End Class
     Public Class ViewOptionsLayout
         Public ReadOnly Property Columns As New ViewOptionsLayoutColumns()
@@ -123,21 +97,16 @@ Namespace DevExpress.XtraGrid.Views.Base
         Public Property StoreAppearance As Boolean
         Public Property StoreFormatRules As Boolean
         Public Property StoreDataSettings As Boolean = True
-        Public Property StoreVisualOptions As Boolean = True
-        Public Property LayoutVersion As String = ""
     End Class
     Public Class ViewOptionsMenu
         Public Property EnableColumnMenu As Boolean = True
         Public Property EnableGroupPanelMenu As Boolean = True
         Public Property EnableFooterMenu As Boolean = True
-        Public Property EnableGroupRowMenu As Boolean
         Public Property ShowAutoFilterRowItem As Boolean = True
         Public Property ShowConditionalFormattingItem As Boolean
         Public Property ShowDateTimeGroupIntervalItems As Boolean = True
         Public Property ShowFooterItem As Boolean
         Public Property ShowGroupSummaryEditorItem As Boolean
-        Public Property ShowAddNewSummaryItem As DefaultBoolean
-        Public Property ShowSplitItem As Boolean = True
         Public Property ShowGroupSortSummaryItems As Boolean = True
     End Class
     Public Class ViewOptionsDetail
@@ -145,89 +114,33 @@ Namespace DevExpress.XtraGrid.Views.Base
         Public Property AutoZoomDetail As Boolean
         Public Property EnableMasterViewMode As Boolean = True
         Public Property ShowDetailTabs As Boolean = True
-        Public Property ShowDetailTabsInEditMode As Boolean
-        Public Property AllowOnlyOneMasterRowExpanded As Boolean
         Public Property SmartDetailExpand As Boolean = True
-        Public Property DetailMode As Integer
     End Class
     Public Class ViewOptionsEditForm
         Public Property EditFormColumnCount As Integer = 3
         Public Property PopupEditFormWidth As Integer = 600
-        Public Property ShowOnDoubleClick As DefaultBoolean
-        Public Property ShowOnEnterKey As DefaultBoolean
-        Public Property ShowOnF2Key As DefaultBoolean
-        Public Property ShowUpdateCancelPanel As DefaultBoolean
-        Public Property BindingMode As Integer
-        Public Property FormCaptionFormat As String = ""
-        Public Property ActionOnModifiedRowChange As Integer
     End Class
     Public Class ViewOptionsNavigation
         Public Property AutoFocusNewRow As Boolean
-        Public Property AutoMoveRowFocus As Boolean = True
-        Public Property EnterMoveNextColumn As Boolean
-        Public Property UseTabKey As Boolean = True
     End Class
     Public Class ViewOptionsClipboard
         Public Property PasteMode As DevExpress.Export.PasteMode
-        Public Property AllowCopy As DefaultBoolean
-        Public Property AllowExcelFormat As DefaultBoolean
-        Public Property CopyColumnHeaders As DefaultBoolean
-        Public Property ClipboardMode As Integer
     End Class
     Public Class ViewOptionsPrint
-        Public Property AutoWidth As Boolean = True
-        Public Property PrintHeader As Boolean = True
-        Public Property PrintFooter As Boolean = True
-        Public Property PrintGroupFooter As Boolean = True
         Public Property PrintDetails As Boolean
-        Public Property ExpandAllDetails As Boolean
-        Public Property EnableAppearanceEvenRow As Boolean
-        Public Property EnableAppearanceOddRow As Boolean
-        Public Property UsePrintStyles As Boolean = True
-        Public Property PrintHorzLines As Boolean = True
-        Public Property PrintVertLines As Boolean = True
-        Public Property PrintFilterInfo As Boolean
-        Public Property PrintPreview As Boolean
-        Public Property AllowMultilineHeaders As Boolean
     End Class
     Public Class ViewAppearances
         Public ReadOnly Property Row As New AppearanceObject()
         Public ReadOnly Property HeaderPanel As New AppearanceObject()
         Public ReadOnly Property GroupRow As New AppearanceObject()
-        Public ReadOnly Property GroupPanel As New AppearanceObject()
-        Public ReadOnly Property GroupFooter As New AppearanceObject()
-        Public ReadOnly Property FooterPanel As New AppearanceObject()
         Public ReadOnly Property ViewCaption As New AppearanceObject()
-        Public ReadOnly Property FocusedRow As New AppearanceObject()
-        Public ReadOnly Property FocusedCell As New AppearanceObject()
-        Public ReadOnly Property SelectedRow As New AppearanceObject()
-        Public ReadOnly Property HideSelectionRow As New AppearanceObject()
-        Public ReadOnly Property EvenRow As New AppearanceObject()
-        Public ReadOnly Property OddRow As New AppearanceObject()
-        Public ReadOnly Property Preview As New AppearanceObject()
-        Public ReadOnly Property Empty As New AppearanceObject()
-        Public ReadOnly Property TopNewRow As New AppearanceObject()
-        Public ReadOnly Property FilterPanel As New AppearanceObject()
-        Public ReadOnly Property DetailTip As New AppearanceObject()
-        Public ReadOnly Property ItemFocused As New AppearanceObject()
-        Public ReadOnly Property ItemSelected As New AppearanceObject()
-        Public ReadOnly Property ItemNormal As New AppearanceObject()
     End Class
 
     Public Class FocusedRowChangedEventArgs
         Inherits EventArgs
-        Public ReadOnly Property PrevFocusedRowHandle As Integer
         Public ReadOnly Property FocusedRowHandle As Integer
-        Public Sub New(prevFocusedRowHandle As Integer, focusedRowHandle As Integer)
-            Me.PrevFocusedRowHandle = prevFocusedRowHandle : Me.FocusedRowHandle = focusedRowHandle
-        End Sub
-    End Class
-    Public Class FocusedColumnChangedEventArgs
-        Inherits EventArgs
-        Public ReadOnly Property PrevFocusedColumn As GridColumn
-        Public ReadOnly Property FocusedColumn As GridColumn
-        Public Sub New(prev As GridColumn, focused As GridColumn)
-            PrevFocusedColumn = prev : FocusedColumn = focused
+        Public Sub New(focusedRowHandle As Integer)
+            Me.FocusedRowHandle = focusedRowHandle
         End Sub
     End Class
     Public Class RowEventArgs
@@ -288,10 +201,9 @@ Namespace DevExpress.XtraGrid.Views.Base
         Public ReadOnly Property Row As Object
         Public Property Value As Object
         Public ReadOnly Property IsGetData As Boolean
-        Public ReadOnly Property IsSetData As Boolean
         Public Sub New(column As GridColumn, listSourceRowIndex As Integer, row As Object, value As Object, isGet As Boolean)
             Me.Column = column : Me.ListSourceRowIndex = listSourceRowIndex : Me.Row = row : Me.Value = value
-            IsGetData = isGet : IsSetData = Not isGet
+            IsGetData = isGet
         End Sub
     End Class
     Public Class CustomColumnDisplayTextEventArgs
@@ -300,7 +212,6 @@ Namespace DevExpress.XtraGrid.Views.Base
         Public ReadOnly Property Value As Object
         Public Property DisplayText As String
         Public ReadOnly Property ListSourceRowIndex As Integer
-        Public ReadOnly Property IsForGroupRow As Boolean
         Public Sub New(column As GridColumn, value As Object, displayText As String, listSourceRowIndex As Integer)
             Me.Column = column : Me.Value = value : Me.DisplayText = displayText : Me.ListSourceRowIndex = listSourceRowIndex
         End Sub
@@ -354,10 +265,6 @@ Namespace DevExpress.XtraGrid.Views.Base
     End Class
     Public Class DragObjectDropEventArgs
         Inherits EventArgs
-        Public ReadOnly Property DragObject As Object
-        Public Sub New(dragObject As Object)
-            Me.DragObject = dragObject
-        End Sub
     End Class
     Public Class GridCell
         Public ReadOnly Property RowHandle As Integer
@@ -436,50 +343,37 @@ Namespace DevExpress.XtraGrid.Views.Grid
         Public Property FooterPanelHeight As Integer = -1
         Public Property ColumnPanelRowHeight As Integer = -1
         Public Property NewItemRowText As String = ""
-        Public Property PreviewFieldName As String = ""
         Public Property GroupFormat As String = ""
-        Public Property HorzScrollVisibility As Integer
-        Public Property VertScrollVisibility As Integer
         Public Property CustomizationFormBounds As Rectangle
+        ' The column chooser: a small window listing the columns to show or hide (open while not Nothing).
+        Private _customization As Form
         Public ReadOnly Property CustomizationForm As Form
             Get
-                Return Nothing
+                Return _customization
             End Get
         End Property
-        Public Property IndicatorWidth As Integer = -1
         Public Property AutoFillColumn As GridColumn
         Public Function GetViewInfo() As Object
             Return New GridViewInfo()
         End Function
-        Public Sub ShowEditForm()
-            ShowPopupEditForm()
-        End Sub
+
 
         Public Event RowClick(sender As Object, e As RowClickEventArgs)
-        Public Event RowCellClick(sender As Object, e As RowCellClickEventArgs)
         Public Event RowStyle(sender As Object, e As RowStyleEventArgs)
         Public Event RowCellStyle(sender As Object, e As RowCellStyleEventArgs)
         Public Event PopupMenuShowing(sender As Object, e As PopupMenuShowingEventArgs)
         Public Event MasterRowExpanded(sender As Object, e As CustomMasterRowEventArgs)
         Public Event MasterRowExpanding(sender As Object, e As MasterRowCanExpandEventArgs)
-        Public Event MasterRowCollapsed(sender As Object, e As CustomMasterRowEventArgs)
         Public Event MasterRowGetRelationDisplayCaption(sender As Object, e As MasterRowGetRelationNameEventArgs)
         Public Event CustomRowCellEdit(sender As Object, e As CustomRowCellEditEventArgs)
         Public Event RowLoaded(sender As Object, e As RowEventArgs)
         Public Event CustomDrawRowPreview(sender As Object, e As RowObjectCustomDrawEventArgs)
         Public Event CustomDrawEmptyForeground(sender As Object, e As CustomDrawEventArgs)
-        Public Event EditFormPrepared(sender As Object, e As EditFormPreparedEventArgs)
-        Public Event ShowingPopupEditForm(sender As Object, e As ShowingPopupEditFormEventArgs)
         Public Event ShowCustomizationForm As EventHandler
         Public Event CustomizationFormSearch(sender As Object, e As CustomizationFormSearchEventArgs)
         Public Event DetailTabStyle(sender As Object, e As DetailTabStyleEventArgs)
         Public Event DragObjectDrop(sender As Object, e As DragObjectDropEventArgs)
 
-        Public Sub New()
-        End Sub
-        Public Sub New(grid As GridControl)
-            GridControl = grid
-        End Sub
 
         ' ---- grouping (rows are sorted by the group columns; no group rows are made) ----
         ' Setting it groups by the first sorted columns (as the designer writes it after SortInfo).
@@ -502,11 +396,6 @@ Namespace DevExpress.XtraGrid.Views.Grid
         Public Function GetChildRowHandle(rowHandle As Integer, childIndex As Integer) As Integer
             Return GridControl.InvalidRowHandle
         End Function
-        Public ReadOnly Property GroupedColumns As List(Of GridColumn)
-            Get
-                Return Columns.Where(Function(c) c.GroupIndex >= 0).OrderBy(Function(c) c.GroupIndex).ToList()
-            End Get
-        End Property
         Public Function IsGroupRow(rowHandle As Integer) As Boolean
             Return rowHandle < 0 AndAlso rowHandle > GridControl.AutoFilterRowHandle
         End Function
@@ -514,9 +403,6 @@ Namespace DevExpress.XtraGrid.Views.Grid
         End Sub
         Public Sub CollapseAllGroups()
         End Sub
-        Public Function GetParentRowHandle(rowHandle As Integer) As Integer
-            Return GridControl.InvalidRowHandle
-        End Function
         Public Function GetChildRowCount(rowHandle As Integer) As Integer
             Return 0
         End Function
@@ -539,16 +425,10 @@ Namespace DevExpress.XtraGrid.Views.Grid
             If r Is Nothing OrElse relationIndex < 0 OrElse relationIndex >= r.Table.ChildRelations.Count Then Return ""
             Return r.Table.ChildRelations(relationIndex).RelationName
         End Function
-        Public Function GetRelationDisplayName(rowHandle As Integer, relationIndex As Integer) As String
-            Return GetRelationName(rowHandle, relationIndex)
-        End Function
         Public Function GetDetailView(rowHandle As Integer, relationIndex As Integer) As BaseView
             Dim lv = Level()
             If lv Is Nothing OrElse rowHandle <> FocusedRowHandle Then Return Nothing
             Return TryCast(lv.LevelTemplate, ColumnView)
-        End Function
-        Public Function GetVisibleDetailView(rowHandle As Integer) As BaseView
-            Return GetDetailView(rowHandle, 0)
         End Function
         Public Function GetMasterRowExpanded(rowHandle As Integer) As Boolean
             Return Level() IsNot Nothing AndAlso rowHandle = FocusedRowHandle
@@ -570,8 +450,6 @@ Namespace DevExpress.XtraGrid.Views.Grid
         Public Sub ExpandMasterRow(rowHandle As Integer, relationIndex As Integer)
             SetMasterRowExpanded(rowHandle, relationIndex, True)
         End Sub
-        Public Sub CollapseMasterRow(rowHandle As Integer)
-        End Sub
         Public Sub CollapseAllDetails()
         End Sub
         Public Sub ZoomView()
@@ -580,11 +458,25 @@ Namespace DevExpress.XtraGrid.Views.Grid
         End Sub
 
         Public Sub ShowPopupEditForm()
-            ShowEditor()
+            ShowEditForm()
         End Sub
         Public Sub ShowCustomization()
+            If _customization IsNot Nothing Then _customization.Activate() : Return
+            Dim cols = Columns.Where(Function(c) c.OptionsColumn.ShowInCustomizationForm).ToList()
+            Dim list As New CheckedListBox With {.Dock = DockStyle.Fill, .CheckOnClick = True}
+            For Each c In cols
+                list.Items.Add(c.GetCaption(), c.Visible)
+            Next
+            AddHandler list.ItemCheck, Sub(s, e) cols(e.Index).Visible = e.NewValue = CheckState.Checked
+            _customization = New Form With {.Text = "Customization", .FormBorderStyle = FormBorderStyle.SizableToolWindow, .ShowInTaskbar = False,
+                .Size = If(CustomizationFormBounds.IsEmpty, New Size(220, 300), CustomizationFormBounds.Size), .StartPosition = FormStartPosition.CenterParent}
+            _customization.Controls.Add(list)
+            AddHandler _customization.FormClosed, Sub() _customization = Nothing
+            RaiseEvent ShowCustomizationForm(Me, EventArgs.Empty)
+            _customization.Show(_grid?.FindForm())
         End Sub
         Public Sub HideCustomization()
+            _customization?.Close()
         End Sub
         Public Function GetSelectedCells() As GridCell()
             If _dgv Is Nothing Then Return If(FocusedRowHandle >= 0, {New GridCell(FocusedRowHandle, FocusedColumn)}, New GridCell() {})
@@ -625,7 +517,6 @@ Namespace DevExpress.XtraGrid.Views.Grid
         Friend Overrides Sub OnRowClick(rowHandle As Integer, e As MouseEventArgs)
             Dim hit = CalcHitInfo(If(_grid Is Nothing, e.Location, _grid.PointToClient(Control.MousePosition)))
             RaiseEvent RowClick(Me, New RowClickEventArgs(e, hit, rowHandle))
-            RaiseEvent RowCellClick(Me, New RowCellClickEventArgs(e, hit, rowHandle))
         End Sub
         Friend Overrides Sub OnContextMenu(hit As DataGridView.HitTestInfo, location As Point)
             Dim kind = GridMenuType.User
@@ -697,6 +588,19 @@ Namespace DevExpress.XtraGrid.Views.Grid
             Me.DataRows = dataRows
         End Sub
     End Class
+    Public Enum EditFormResult
+        None = 0
+        Update = 1
+        Cancel = 2
+    End Enum
+    Public Class EditFormHiddenEventArgs
+        Inherits RowEventArgs
+        Public ReadOnly Property Result As EditFormResult
+        Public Sub New(rowHandle As Integer, result As EditFormResult)
+            MyBase.New(rowHandle)
+            Me.Result = result
+        End Sub
+    End Class
     Public Class InitNewRowEventArgs
         Inherits RowEventArgs
         Public Sub New(rowHandle As Integer)
@@ -713,18 +617,9 @@ Namespace DevExpress.XtraGrid.Views.Grid
             Me.HitInfo = hitInfo : Me.RowHandle = rowHandle
         End Sub
     End Class
-    Public Class RowCellClickEventArgs
-        Inherits RowClickEventArgs
-        Public ReadOnly Property Column As GridColumn
-        Public Sub New(e As MouseEventArgs, hitInfo As GridHitInfo, rowHandle As Integer)
-            MyBase.New(e, hitInfo, rowHandle)
-            Column = hitInfo.Column
-        End Sub
-    End Class
     Public Class RowStyleEventArgs
         Inherits RowEventArgs
         Public ReadOnly Property Appearance As AppearanceObject
-        Public Property HighPriority As Boolean
         Public ReadOnly Property State As Integer
         Public Sub New(rowHandle As Integer, appearance As AppearanceObject)
             MyBase.New(rowHandle)
@@ -822,37 +717,7 @@ Namespace DevExpress.XtraGrid.Views.Grid.ViewInfo
                 Case Else : HitTest = GridHitTest.EmptyRow
             End Select
         End Sub
-        Public ReadOnly Property InRow As Boolean
-            Get
-                Return HitTest = GridHitTest.RowCell OrElse HitTest = GridHitTest.RowIndicator OrElse HitTest = GridHitTest.Row
-            End Get
-        End Property
-        Public ReadOnly Property InRowCell As Boolean
-            Get
-                Return HitTest = GridHitTest.RowCell
-            End Get
-        End Property
-        Public ReadOnly Property InDataRow As Boolean
-            Get
-                Return InRow AndAlso RowHandle >= 0
-            End Get
-        End Property
-        Public ReadOnly Property InColumn As Boolean
-            Get
-                Return HitTest = GridHitTest.Column
-            End Get
-        End Property
-        Public ReadOnly Property InColumnPanel As Boolean
-            Get
-                Return HitTest = GridHitTest.Column OrElse HitTest = GridHitTest.ColumnPanel
-            End Get
-        End Property
         Public ReadOnly Property InGroupRow As Boolean
-            Get
-                Return False
-            End Get
-        End Property
-        Public ReadOnly Property InGroupPanel As Boolean
             Get
                 Return False
             End Get

@@ -33,6 +33,7 @@ Namespace DevExpress.XtraPivotGrid
         Private _source As Object, _member As String = "", _init As Boolean
         Private ReadOnly _dgv As New DataGridView With {.Dock = DockStyle.Fill, .AllowUserToAddRows = False, .AllowUserToDeleteRows = False,
             .ReadOnly = True, .RowHeadersVisible = False, .BackgroundColor = SystemColors.Window, .AllowUserToResizeRows = False}
+        Private _list As IList
         Private ReadOnly _rowKeys As New List(Of Object())
         Private ReadOnly _colKeys As New List(Of Object())
         Public ReadOnly Property Fields As PivotGridFieldCollection
@@ -73,12 +74,18 @@ Namespace DevExpress.XtraPivotGrid
         Private Shared Function KeyText(k As Object()) As String
             Return String.Join(" | ", k.Select(Function(v) Convert.ToString(v)))
         End Function
+        Private Sub OnListChanged(sender As Object, e As ListChangedEventArgs)
+            RefreshData()
+        End Sub
         Public Sub BestFit()
             _dgv.AutoResizeColumns(DataGridViewAutoSizeColumnsMode.AllCells)
         End Sub
         Public Sub RefreshData()
             If _init Then Return
+            If TypeOf _list Is IBindingList Then RemoveHandler DirectCast(_list, IBindingList).ListChanged, AddressOf OnListChanged
             Dim list = GridData.ListOf(_source, _member)
+            _list = list
+            If TypeOf _list Is IBindingList Then AddHandler DirectCast(_list, IBindingList).ListChanged, AddressOf OnListChanged
             Dim rf = Area(PivotArea.RowArea), cf = Area(PivotArea.ColumnArea), df = Area(PivotArea.DataArea)
             Dim sums As New Dictionary(Of String, Decimal)
             Dim rows As New Dictionary(Of String, Object()), cols As New Dictionary(Of String, Object())

@@ -29,14 +29,16 @@ Namespace DevExpress.XtraGrid.Views.Tile
         Public ReadOnly Property TileRows As New List(Of Object)
         Public ReadOnly Property TileSpans As New List(Of Object)
         Public Event ItemClick(sender As Object, e As TileViewItemClickEventArgs)
-        Public Event ItemDoubleClick(sender As Object, e As TileViewItemClickEventArgs)
         Public Event ItemDrop(sender As Object, e As ItemDropEventArgs)
         Public Event BeforeItemDrop(sender As Object, e As BeforeItemDropEventArgs)
-        Public Event EditFormHidden(sender As Object, e As EditFormHiddenEventArgs)
         Public Sub New()
             ColumnSet = New TileViewColumns(Me)
-            OptionsBehavior.Editable = False
         End Sub
+        Friend Overrides ReadOnly Property UsesEditForm As Boolean
+            Get
+                Return True
+            End Get
+        End Property
         Friend Overrides Sub OnRowClick(rowHandle As Integer, e As MouseEventArgs)
             RaiseEvent ItemClick(Me, New TileViewItemClickEventArgs(rowHandle))
         End Sub
@@ -50,8 +52,6 @@ Namespace DevExpress.XtraGrid.Views.Tile
     Public Class TileViewColumns
         Private ReadOnly _view As TileView
         Private _group As GridColumn
-        Public Property CheckedColumn As GridColumn
-        Public Property BackgroundImageColumn As GridColumn
         Public Sub New(view As TileView)
             _view = view
         End Sub
@@ -72,27 +72,16 @@ Namespace DevExpress.XtraGrid.Views.Tile
         Public Property ItemSize As Size
         Public Property LayoutMode As TileViewLayoutMode
         Public Property RowCount As Integer
-        Public Property ColumnCount As Integer
-        Public Property Orientation As Orientation
-        Public Property GroupTextPadding As Padding
-        Public Property IndentBetweenItems As Integer
-        Public Property ItemPadding As Padding
-        Public Property Padding As Padding
     End Class
     Public Class TileViewOptionsDragDrop
         Public Property AllowDrag As Boolean
-        Public Property DragCursor As Cursor
     End Class
     Public Class TileViewItemElementImageOptions
         Public Property ImageAlignment As Object
         Public Property ImageScaleMode As Object
-        Public Property Image As Image
     End Class
     Public Class TileViewItemElementAppearance
-        Public ReadOnly Property Normal As New AppearanceObject()
         Public ReadOnly Property Selected As New AppearanceObject()
-        Public ReadOnly Property Hovered As New AppearanceObject()
-        Public ReadOnly Property Pressed As New AppearanceObject()
     End Class
     Public Class TileViewItemElement
         Public Property Column As GridColumn
@@ -126,13 +115,6 @@ Namespace DevExpress.XtraGrid.Views.Tile
         Public Property Handled As Boolean
         Public Sub New(rowHandle As Integer, newGroupColumnValue As Object, newListSourceRowIndex As Integer)
             Me.RowHandle = rowHandle : Me.NewGroupColumnValue = newGroupColumnValue : Me.NewListSourceRowIndex = newListSourceRowIndex
-        End Sub
-    End Class
-    Public Class EditFormHiddenEventArgs
-        Inherits EventArgs
-        Public ReadOnly Property Result As DialogResult
-        Public Sub New(result As DialogResult)
-            Me.Result = result
         End Sub
     End Class
 End Namespace

@@ -79,10 +79,12 @@ Namespace DevExpress.XtraTreeList
             End Set
         End Property
         ' Builds the nodes: each item under the item whose key is its parent value; the rest at the root.
-        Public Sub RefreshDataSource()
+        Friend Sub RefreshDataSource()
             If _init OrElse _update > 0 Then Return
             Dim keep = If(_focused Is Nothing, Nothing, GridData.GetField(_focused.DataItem, KeyFieldName))
+            If TypeOf _list Is IBindingList Then RemoveHandler DirectCast(_list, IBindingList).ListChanged, AddressOf OnListChanged
             _list = GridData.ListOf(_source, _member)
+            If TypeOf _list Is IBindingList Then AddHandler DirectCast(_list, IBindingList).ListChanged, AddressOf OnListChanged
             Nodes.Clear()
             If Columns.Count = 0 Then
                 For Each pd As PropertyDescriptor In ListBindingHelper.GetListItemProperties(_list)
@@ -106,6 +108,11 @@ Namespace DevExpress.XtraTreeList
             ShowNodes()
             Dim f = If(keep Is Nothing, Nothing, _order.FirstOrDefault(Function(n) Equals(GridData.GetField(n.DataItem, KeyFieldName), keep)))
             FocusedNode = If(f, _order.FirstOrDefault())
+        End Sub
+        ' Changes of the data source show at once: a changed item's texts, otherwise the nodes anew.
+        Private Sub OnListChanged(sender As Object, e As ListChangedEventArgs)
+            If _sync Then Return
+            If e.ListChangedType = ListChangedType.ItemChanged Then ShowNodes() Else RefreshDataSource()
         End Sub
         Private Function Matches(n As TreeListNode) As Boolean
             If _findText = "" Then Return True
@@ -155,7 +162,13 @@ Namespace DevExpress.XtraTreeList
             If c Is Nothing OrElse e.RowIndex >= _order.Count Then Return
             Dim n = _order(e.RowIndex)
             Dim v = _dgv.Rows(e.RowIndex).Cells(e.ColumnIndex).Value
-            n.SetValue(c, v)
+            _sync = True
+            Try
+                n.SetValue(c, v)
+            Finally
+                _sync = False
+            End Try
+            If IsHandleCreated Then BeginInvoke(New Action(AddressOf ShowNodes))
             RaiseEvent CellValueChanged(Me, New CellValueChangedEventArgs(n, c, v))
         End Sub
 
@@ -165,9 +178,8 @@ Namespace DevExpress.XtraTreeList
             End Get
             Set(value As TreeListNode)
                 If value Is _focused Then Return
-                Dim b As New BeforeFocusNodeEventArgs(_focused, value)
+                Dim b As New BeforeFocusNodeEventArgs(value)
                 RaiseEvent BeforeFocusNode(Me, b)
-                If Not b.CanFocus Then Return
                 Dim old = _focused
                 _focused = value
                 Dim i = _order.IndexOf(value)
@@ -179,7 +191,7 @@ Namespace DevExpress.XtraTreeList
                     End Try
                     _sync = False
                 End If
-                RaiseEvent FocusedNodeChanged(Me, New FocusedNodeChangedEventArgs(old, value))
+                RaiseEvent FocusedNodeChanged(Me, New FocusedNodeChangedEventArgs(value))
             End Set
         End Property
         Public Function GetDataRow(nodeId As Integer) As DataRow
@@ -283,19 +295,16 @@ Namespace DevExpress.XtraTreeList
 
     Public Class FocusedNodeChangedEventArgs
         Inherits EventArgs
-        Public ReadOnly Property OldNode As TreeListNode
         Public ReadOnly Property Node As TreeListNode
-        Public Sub New(oldNode As TreeListNode, node As TreeListNode)
-            Me.OldNode = oldNode : Me.Node = node
+        Public Sub New(node As TreeListNode)
+            Me.Node = node
         End Sub
     End Class
     Public Class BeforeFocusNodeEventArgs
         Inherits EventArgs
-        Public ReadOnly Property OldNode As TreeListNode
         Public ReadOnly Property Node As TreeListNode
-        Public Property CanFocus As Boolean = True
-        Public Sub New(oldNode As TreeListNode, node As TreeListNode)
-            Me.OldNode = oldNode : Me.Node = node
+        Public Sub New(node As TreeListNode)
+            Me.Node = node
         End Sub
     End Class
     Public Class CellValueChangedEventArgs
@@ -322,7 +331,7 @@ Namespace DevExpress.XtraTreeList.Columns
         Public ReadOnly Property OptionsColumn As New DevExpress.XtraGrid.Columns.OptionsColumn()
         Public ReadOnly Property DisplayFormat As New FormatInfo()
         Public Property ColumnEdit As DevExpress.XtraEditors.Repository.RepositoryItem
-        Public Function GetCaption() As String
+        Friend Function GetCaption() As String
             Return If(Caption <> "", Caption, FieldName)
         End Function
         Public Property Visible As Boolean
@@ -357,7 +366,7 @@ Namespace DevExpress.XtraTreeList.Columns
                 Add(c)
             Next
         End Sub
-        Public Function AddField(fieldName As String) As TreeListColumn
+        Friend Function AddField(fieldName As String) As TreeListColumn
             Dim c As New TreeListColumn With {.FieldName = fieldName, .Name = "col" & fieldName}
             Add(c)
             Return c
@@ -427,7 +436,7 @@ Namespace DevExpress.XtraTreeList.Nodes
         Public Function GetDisplayText(fieldName As String) As String
             Return GetDisplayText(TreeList?.Columns(fieldName))
         End Function
-        Public Sub SetValue(column As TreeListColumn, value As Object)
+        Friend Sub SetValue(column As TreeListColumn, value As Object)
             Dim drv = TryCast(DataItem, DataRowView)
             GridData.SetField(DataItem, column.FieldName, value)
             If drv IsNot Nothing AndAlso drv.IsEdit Then drv.EndEdit()

@@ -64,10 +64,13 @@ Namespace DevExpress.XtraVerticalGrid
                 _member = If(value, "") : RefreshDataSource()
             End Set
         End Property
+        Private Sub OnListChanged(sender As Object, e As ListChangedEventArgs)
+            If Not _sync AndAlso Not _dgv.IsCurrentCellInEditMode Then ShowRecord()
+        End Sub
         Private Sub OnPosition(sender As Object, e As EventArgs)
             FocusedRecord = DirectCast(_source, BindingSource).Position
         End Sub
-        Public Property FocusedRecord As Integer
+        Friend Property FocusedRecord As Integer
             Get
                 Return _record
             End Get
@@ -85,9 +88,11 @@ Namespace DevExpress.XtraVerticalGrid
                 Return If(_record >= 0 AndAlso _record < _list.Count, _list(_record), Nothing)
             End Get
         End Property
-        Public Sub RefreshDataSource()
+        Friend Sub RefreshDataSource()
             If _init Then Return
+            If TypeOf _list Is IBindingList Then RemoveHandler DirectCast(_list, IBindingList).ListChanged, AddressOf OnListChanged
             _list = GridData.ListOf(_source, _member)
+            If TypeOf _list Is IBindingList Then AddHandler DirectCast(_list, IBindingList).ListChanged, AddressOf OnListChanged
             If TypeOf _source Is BindingSource Then _record = DirectCast(_source, BindingSource).Position
             If _record >= _list.Count Then _record = 0
             ShowRecord()
@@ -130,15 +135,15 @@ Namespace DevExpress.XtraVerticalGrid
             If _sync OrElse e.RowIndex >= _rowsShown.Count Then Return
             Dim r = _rowsShown(e.RowIndex)
             Dim v = _dgv.Rows(e.RowIndex).Cells(1).Value
+            _sync = True
             Try
                 GridData.SetField(Record, r.Properties.FieldName, v)
             Catch ex As Exception When TypeOf ex Is FormatException OrElse TypeOf ex Is InvalidCastException OrElse TypeOf ex Is ArgumentException
                 MessageBox.Show(ex.Message, "Invalid value")
             End Try
-            _sync = True
             _dgv.Rows(e.RowIndex).Cells(1).Value = CellText(r)
             _sync = False
-            RaiseEvent CellValueChanged(Me, New CellValueChangedEventArgs(r, _record, GridData.GetField(Record, r.Properties.FieldName)))
+            RaiseEvent CellValueChanged(Me, New CellValueChangedEventArgs(r, GridData.GetField(Record, r.Properties.FieldName)))
         End Sub
         Public Function PostEditor() As Boolean
             Return Not _dgv.IsCurrentCellInEditMode OrElse _dgv.EndEdit()
@@ -151,18 +156,9 @@ Namespace DevExpress.XtraVerticalGrid
             PostEditor()
             Dim drv = TryCast(Record, DataRowView)
             If drv IsNot Nothing AndAlso (drv.IsEdit OrElse drv.IsNew) Then drv.EndEdit()
-            If Record IsNot Nothing Then RaiseEvent RecordUpdated(Me, New RecordObjectEventArgs(_record, Record))
+            If Record IsNot Nothing Then RaiseEvent RecordUpdated(Me, New RecordObjectEventArgs(Record))
             Return True
         End Function
-        Public Function GetCellValue(row As BaseRow, recordIndex As Integer) As Object
-            Return If(recordIndex >= 0 AndAlso recordIndex < _list.Count, GridData.GetField(_list(recordIndex), row.Properties.FieldName), Nothing)
-        End Function
-        Public Sub SetCellValue(row As BaseRow, recordIndex As Integer, value As Object)
-            If recordIndex < 0 OrElse recordIndex >= _list.Count Then Return
-            GridData.SetField(_list(recordIndex), row.Properties.FieldName, value)
-            If recordIndex = _record Then ShowRecord()
-            RaiseEvent CellValueChanged(Me, New CellValueChangedEventArgs(row, recordIndex, value))
-        End Sub
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
             _init = True
         End Sub
@@ -255,18 +251,16 @@ Namespace DevExpress.XtraVerticalGrid.Events
     Public Class CellValueChangedEventArgs
         Inherits EventArgs
         Public ReadOnly Property Row As BaseRow
-        Public ReadOnly Property RecordIndex As Integer
         Public ReadOnly Property Value As Object
-        Public Sub New(row As BaseRow, recordIndex As Integer, value As Object)
-            Me.Row = row : Me.RecordIndex = recordIndex : Me.Value = value
+        Public Sub New(row As BaseRow, value As Object)
+            Me.Row = row : Me.Value = value
         End Sub
     End Class
     Public Class RecordObjectEventArgs
         Inherits EventArgs
-        Public ReadOnly Property RecordIndex As Integer
         Public ReadOnly Property Record As Object
-        Public Sub New(recordIndex As Integer, record As Object)
-            Me.RecordIndex = recordIndex : Me.Record = record
+        Public Sub New(record As Object)
+            Me.Record = record
         End Sub
     End Class
 End Namespace

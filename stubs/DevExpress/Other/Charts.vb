@@ -76,10 +76,20 @@ Namespace DevExpress.XtraCharts
         Public Property Label As SeriesLabelBase
         Public Property View As SeriesViewBase
     End Class
+    Public Enum ViewType
+        Bar
+        Pie
+    End Enum
     Public Class Series
         Inherits SeriesBase
         Public Property Name As String
         Public Property SeriesID As Integer
+        Public Sub New()
+        End Sub
+        ''' <summary>The view type only changes how a real chart draws; the point list here is the same.</summary>
+        Public Sub New(name As String, viewType As ViewType)
+            Me.Name = name
+        End Sub
     End Class
 
     Public Class ChartControl

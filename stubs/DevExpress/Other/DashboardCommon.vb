@@ -317,12 +317,9 @@ Namespace DevExpress.DashboardCommon
         Public ReadOnly Property Parameters As New NamedCollection(Of DashboardParameter)(Function(p) p.Name)
         Public Property LayoutRoot As DashboardLayoutGroup
         Public ReadOnly Property Title As New DashboardTitle With {.Text = "Dashboard"}
-        ''' <summary>The XML this dashboard was loaded from; saving writes it back with the current title and parameters.</summary>
+        ''' <summary>The XML this dashboard was loaded from; saving writes it back with the current title and parameter values.</summary>
         Private loadedXml As XDocument
 
-        Public Sub SaveToXml(stream As Stream)
-            ToXml().Save(stream)
-        End Sub
         Public Sub SaveToXml(path As String)
             ToXml().Save(path)
         End Sub
@@ -357,18 +354,23 @@ Namespace DevExpress.DashboardCommon
             Dim root = doc.Root
             root.Elements("Title").Remove()
             root.AddFirst(New XElement("Title", New XAttribute("Text", If(Title.Text, ""))))
-            root.Elements("Parameters").Remove()
-            If Parameters.Count > 0 Then
-                Dim ps As New XElement("Parameters")
-                For Each p In Parameters
-                    Dim x As New XElement("Parameter", New XAttribute("Name", p.Name), New XAttribute("Type", p.Type.FullName))
+            Dim ps = root.Element("Parameters")
+            If ps Is Nothing AndAlso Parameters.Count > 0 Then
+                ps = New XElement("Parameters")
+                root.Element("Title").AddAfterSelf(ps)
+            End If
+            ' Parameters loaded from XML keep their other settings; only their values are written anew.
+            For Each p In Parameters
+                Dim x = ps.Elements("Parameter").FirstOrDefault(Function(e) CStr(e.Attribute("Name")) = p.Name)
+                If x Is Nothing Then
+                    x = New XElement("Parameter", New XAttribute("Name", p.Name), New XAttribute("Type", p.Type.FullName))
                     If p.Description IsNot Nothing Then x.Add(New XAttribute("Description", p.Description))
                     If Not p.Visible Then x.Add(New XAttribute("Visible", "false"))
-                    If p.Value IsNot Nothing Then x.Add(New XAttribute("Value", If(TypeOf p.Value Is Date, CDate(p.Value).ToString("s"), Convert.ToString(p.Value, Globalization.CultureInfo.InvariantCulture))))
                     ps.Add(x)
-                Next
-                root.Elements("Title").First().AddAfterSelf(ps)
-            End If
+                End If
+                x.Element("Value")?.Remove()
+                x.SetAttributeValue("Value", If(p.Value Is Nothing, Nothing, If(TypeOf p.Value Is Date, CDate(p.Value).ToString("s"), Convert.ToString(p.Value, Globalization.CultureInfo.InvariantCulture))))
+            Next
             Return doc
         End Function
 
@@ -487,7 +489,7 @@ Namespace DevExpress.DashboardCommon
                 ds.ConnectionName = CStr(c.Attribute("Name"))
                 If c.Attribute("ConnectionString") IsNot Nothing Then
                     ds.ConnectionParameters = New DevExpress.DataAccess.ConnectionParameters.CustomStringConnectionParameters With {.ConnectionString = CStr(c.Attribute("ConnectionString"))}
-                Else
+                ElseIf c.Element("Parameters") IsNot Nothing Then
                     Dim v = Function(n As String) (From p In c.Descendants("Parameter") Where String.Equals(CStr(p.Attribute("Name")), n, StringComparison.OrdinalIgnoreCase) Select CStr(p.Attribute("Value"))).FirstOrDefault()
                     Dim port As Integer
                     Integer.TryParse(v("port"), port)
@@ -508,10 +510,13 @@ Namespace DevExpress.DashboardCommon
                     Dim p As New DevExpress.DataAccess.Sql.QueryParameter With {.Name = CStr(px.Attribute("Name"))}
                     Dim tn = If(CStr(px.Attribute("Type")), "System.String")
                     If tn = "DevExpress.DataAccess.Expression" Then
-                        ' Stored as "(System.Int32)(?parName)": result type, then the expression.
-                        Dim m = Text.RegularExpressions.Regex.Match(px.Value.Trim(), "^\(([\w.]+)\)\((.*)\)$", Text.RegularExpressions.RegexOptions.Singleline)
+                        ' Stored as "(result type)(expression)", e.g. "(System.Int32, mscorlib, ...)(?parName)"; a dashboard
+                        ' parameter may also be written [Parameters.parName].
+                        Dim m = Text.RegularExpressions.Regex.Match(px.Value.Trim(), "^\(([^()]*)\)\((.*)\)$", Text.RegularExpressions.RegexOptions.Singleline)
+                        Dim expr = If(m.Success, m.Groups(2).Value, px.Value)
+                        expr = Text.RegularExpressions.Regex.Replace(expr, "\[Parameters\.([^\]]+)\]", "?$1")
                         p.Type = GetType(DevExpress.DataAccess.Expression)
-                        p.Value = If(m.Success, New DevExpress.DataAccess.Expression(m.Groups(2).Value, Type.GetType(m.Groups(1).Value)), New DevExpress.DataAccess.Expression(px.Value))
+                        p.Value = New DevExpress.DataAccess.Expression(expr, If(m.Success, Type.GetType(m.Groups(1).Value), Nothing))
                     Else
                         p.Type = If(Type.GetType(tn), GetType(String))
                         p.Value = px.Value

@@ -25,13 +25,8 @@ Namespace DevExpress.DashboardWin
 
     Public Class DashboardItemControlEventArgs
         Inherits EventArgs
-        Public ReadOnly Property DashboardItemName As String
-        ''' <summary>The stand-in shows no pivot grids, so this stays Nothing.</summary>
+        ''' <summary>The stand-in shows items as plain grids, never as pivot grids, so this stays Nothing.</summary>
         Public ReadOnly Property PivotGridControl As DevExpress.XtraPivotGrid.PivotGridControl
-        Public ReadOnly Property GridControl As DataGridView
-        Friend Sub New(name As String, grid As DataGridView)
-            DashboardItemName = name : GridControl = grid
-        End Sub
     End Class
 
     Public Class DashboardItemMouseActionEventArgs
@@ -127,7 +122,14 @@ Namespace DevExpress.DashboardWin
                     End If
                 End If
                 BuildTabs()
-                ReloadData()
+                Try
+                    ReloadData()
+                Catch ex As Exception
+                    ' Like a viewer that cannot reach its data: the items stay empty and the reason is shown.
+                    Dim page As New TabPage("Data error")
+                    page.Controls.Add(New Label With {.Dock = DockStyle.Fill, .Text = ex.Message})
+                    tabs.TabPages.Add(page)
+                End Try
             End Set
         End Property
 
@@ -162,7 +164,7 @@ Namespace DevExpress.DashboardWin
                 page.Controls.Add(g)
                 tabs.TabPages.Add(page)
                 grids(di) = g
-                RaiseEvent DashboardItemControlCreated(Me, New DashboardItemControlEventArgs(it.ComponentName, g))
+                RaiseEvent DashboardItemControlCreated(Me, New DashboardItemControlEventArgs())
             Next
         End Sub
 
@@ -178,21 +180,23 @@ Namespace DevExpress.DashboardWin
             For Each ds In _dashboard.DataSources
                 Dim sql = TryCast(ds, DashboardSqlDataSource)
                 If sql Is Nothing Then Continue For
-                RaiseEvent ConfigureDataConnection(Me, New DashboardConfigureDataConnectionEventArgs(sql.ConnectionName, sql.ConnectionParameters))
+                Dim e As New DashboardConfigureDataConnectionEventArgs(sql.ConnectionName, sql.ConnectionParameters)
+                RaiseEvent ConfigureDataConnection(Me, e)
+                sql.ConnectionParameters = e.ConnectionParameters
                 sql.Fill(lookup)
             Next
             For Each kv In grids
                 Dim sql = TryCast(kv.Key.DataSource, DashboardSqlDataSource)
                 kv.Value.DataSource = If(sql Is Nothing, Nothing, sql.Table(kv.Key.DataMember))
-                RaiseEvent DashboardItemControlUpdated(Me, New DashboardItemControlEventArgs(kv.Key.ComponentName, kv.Value))
+                RaiseEvent DashboardItemControlUpdated(Me, New DashboardItemControlEventArgs())
             Next
         End Sub
 
-        ''' <summary>Writes the item's rows (as shown) to a plain text PDF.</summary>
+        ''' <summary>Writes the item's rows (as shown) to a plain text PDF; the item is named by component name or caption.</summary>
         Public Sub ExportDashboardItemToPdf(itemName As String, path As String)
             Dim lines As New List(Of String)
             For Each kv In grids
-                If kv.Key.ComponentName <> itemName Then Continue For
+                If kv.Key.ComponentName <> itemName AndAlso kv.Key.Name <> itemName Then Continue For
                 lines.Add(If(kv.Key.Name, kv.Key.ComponentName))
                 Dim t = TryCast(kv.Value.DataSource, DataTable)
                 If t Is Nothing Then Continue For
@@ -237,6 +241,9 @@ Namespace DevExpress.DashboardWin
 
     Public Class DashboardPopupMenu
         Inherits DevExpress.XtraBars.PopupMenu
+        Public Sub New(container As IContainer)
+            MyBase.New(container)
+        End Sub
     End Class
 End Namespace
 
@@ -244,6 +251,9 @@ Namespace DevExpress.DashboardWin.Native
     Public Class DashboardBarAndDockingController
         Inherits Component
         Implements ISupportInitialize
+        Public Sub New(container As IContainer)
+            container?.Add(Me)
+        End Sub
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
         End Sub
         Public Sub EndInit() Implements ISupportInitialize.EndInit

@@ -3,18 +3,15 @@
 Namespace DevExpress.XtraRichEdit
     Public Enum RichEditRulerVisibility
         Auto
-        Visible
         Hidden
     End Enum
     Public Enum RichEditViewType
         PrintLayout
-        Draft
         Simple
     End Enum
 
     Public NotInheritable Class DocumentFormat
         Public Shared ReadOnly PlainText As New DocumentFormat
-        Public Shared ReadOnly Rtf As New DocumentFormat
     End Class
 
     Public Class DocumentSaveOptions
@@ -48,10 +45,10 @@ Namespace DevExpress.XtraRichEdit.API.Native
         Friend Sub New(owner As Control)
             Me.owner = owner
         End Sub
-        ''' <summary>Page width in document units (1/300 inch): the control's client width.</summary>
+        ''' <summary>Page width in document units (1/300 inch): the control's client width at 96 dpi.</summary>
         Public ReadOnly Property Width As Single
             Get
-                Return owner.ClientSize.Width * 300.0F / Math.Max(1, owner.DeviceDpi)
+                Return owner.ClientSize.Width * 300.0F / 96.0F
             End Get
         End Property
     End Class

@@ -6,16 +6,11 @@ Imports System.ComponentModel
 Namespace DevExpress.XtraScheduler
     Public Enum SchedulerViewType
         Day
-        Week
-        Month
         Timeline
-        WorkWeek
-        FullWeek
     End Enum
     Public Enum SchedulerGroupType
         None
         [Date]
-        Resource
     End Enum
 
     Public Class TimeRuler
@@ -244,8 +239,8 @@ Namespace DevExpress.XtraScheduler
             e.ThrowException = False
         End Sub
 
-        Protected Overrides Sub OnRowValidated(e As DataGridViewCellEventArgs)
-            MyBase.OnRowValidated(e)
+        Protected Overrides Sub OnCellValueChanged(e As DataGridViewCellEventArgs)
+            MyBase.OnCellValueChanged(e)
             If e.RowIndex < 0 OrElse e.RowIndex >= Rows.Count OrElse _storage Is Nothing Then Return
             Dim drv = TryCast(Rows(e.RowIndex).DataBoundItem, DataRowView)
             If drv Is Nothing Then Return

@@ -364,6 +364,7 @@ Namespace DevExpress.XtraReports.UI
             BandKind = kind
         End Sub
         Public Property PageBreak As PageBreak
+        Public Property Expanded As Boolean = True
         Public Property SnapLinePadding As PaddingInfo
         Public ReadOnly Property SubBands As New List(Of SubBand)
     End Class

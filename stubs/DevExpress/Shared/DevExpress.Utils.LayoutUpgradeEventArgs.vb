@@ -2,9 +2,5 @@
 Namespace DevExpress.Utils
     Public Class LayoutUpgradeEventArgs
         Inherits EventArgs
-        Public ReadOnly Property PreviousVersion As String
-        Public Sub New(previousVersion As String)
-            Me.PreviousVersion = previousVersion
-        End Sub
     End Class
 End Namespace

@@ -20,15 +20,6 @@ Namespace DevExpress.Utils
         Wrap = 1
         NoWrap = 2
     End Enum
-    Public Enum Trimming
-        [Default] = 0
-        None = 1
-        Character = 2
-        Word = 3
-        EllipsisCharacter = 4
-        EllipsisWord = 5
-        EllipsisPath = 6
-    End Enum
     Public Enum FormatType
         None = 0
         Numeric = 1
@@ -53,7 +44,6 @@ Namespace DevExpress.Utils
         Public Property HAlignment As HorzAlignment
         Public Property VAlignment As VertAlignment
         Public Property WordWrap As WordWrap
-        Public Property Trimming As Trimming
     End Class
 
     Public Class AppearanceOptions
@@ -62,7 +52,6 @@ Namespace DevExpress.Utils
         Public Property UseBackColor As Boolean
         Public Property UseBorderColor As Boolean
         Public Property UseTextOptions As Boolean
-        Public Property UseImage As Boolean
     End Class
 
     ' Keeps what is set; Font/ForeColor/BackColor are read by controls that show it.
@@ -81,10 +70,8 @@ Namespace DevExpress.Utils
         End Property
         Public Property ForeColor As Color
         Public Property BackColor As Color
-        Public Property BackColor2 As Color
         Public Property BorderColor As Color
         Public Property FontStyleDelta As FontStyle
-        Public Property FontSizeDelta As Integer
         Public Property Image As Image
         Public ReadOnly Property Options As AppearanceOptions
             Get
@@ -99,7 +86,7 @@ Namespace DevExpress.Utils
         Public Sub Assign(source As AppearanceObject)
             If source Is Nothing Then Return
             _font = source._font : ForeColor = source.ForeColor : BackColor = source.BackColor
-            BackColor2 = source.BackColor2 : BorderColor = source.BorderColor : FontStyleDelta = source.FontStyleDelta
+            BorderColor = source.BorderColor : FontStyleDelta = source.FontStyleDelta
             _textOptions.HAlignment = source.TextOptions.HAlignment : _textOptions.VAlignment = source.TextOptions.VAlignment
             _textOptions.WordWrap = source.TextOptions.WordWrap
         End Sub
@@ -154,14 +141,6 @@ Namespace DevExpress.Utils
         Public Sub New(buttons As MouseButtons, clicks As Integer, x As Integer, y As Integer, delta As Integer)
             MyBase.New(buttons, clicks, x, y, delta)
         End Sub
-        Public Shared Function GetMouseArgs(e As EventArgs) As DXMouseEventArgs
-            Dim dx = TryCast(e, DXMouseEventArgs)
-            If dx IsNot Nothing Then Return dx
-            Dim m = TryCast(e, MouseEventArgs)
-            If m IsNot Nothing Then Return New DXMouseEventArgs(m.Button, m.Clicks, m.X, m.Y, m.Delta)
-            Dim p = Control.MousePosition
-            Return New DXMouseEventArgs(Control.MouseButtons, 0, p.X, p.Y, 0)
-        End Function
     End Class
 
     Public Class BaseToolTipItem

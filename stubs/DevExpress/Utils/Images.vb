@@ -18,14 +18,6 @@ Namespace DevExpress.Utils.Svg
 End Namespace
 
 Namespace DevExpress.Utils
-    Public Enum ImageAlignmentToText
-        None = 0
-        LeftCenter = 1
-        TopCenter = 2
-        RightCenter = 3
-        BottomCenter = 4
-    End Enum
-
     Public Class DxImageUri
         Public Property Uri As String = ""
     End Class
@@ -59,7 +51,6 @@ Namespace DevExpress.Utils
         Public Property SvgImageSize As Size
         Public Property AllowGlyphSkinning As DefaultBoolean = DefaultBoolean.Default
         Public Property Location As XtraEditors.ImageLocation
-        Public Property ImageToTextAlignment As ImageAlignmentToText
         Public ReadOnly Property ImageUri As New DxImageUri()
     End Class
 
