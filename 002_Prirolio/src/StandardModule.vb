@@ -185,7 +185,7 @@ Module StandardModule
     Public clrOverdue As Color
 
     'TimerControls
-    Public alvariaStopwatch As Stopwatch
+    Public alvariaStopwatch As Stopwatch = Stopwatch.StartNew()
     Public alvariaCounter As Decimal
 
     'Touch mode screens

@@ -37,7 +37,7 @@ Partial Public Class frmMaster
         curCompany = drUserCompany(0)!CompanyId
 
         host = System.Net.Dns.GetHostName()
-        LocalHostaddress = System.Net.Dns.GetHostEntry(host).AddressList(1).ToString()
+        LocalHostaddress = System.Net.Dns.GetHostEntry(host).AddressList.Last().ToString()
         DeviceHostIp = host & " - PC IP:" & LocalHostaddress
         Dim CurVer = My.Application.Info.Version.Major & "." & My.Application.Info.Version.Minor
         SetupCompanyDefaults()
