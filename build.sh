@@ -7,7 +7,6 @@ export MONO_IOMAP=all
 dotnet build Prirolio.slnx -nologo -clp:ErrorsOnly -v:q
 if [ "${1:-}" = test ]; then
   export PATH="$PWD/stubs/shell:$PATH"
-  runner=$(find "${NUGET_PACKAGES:-$HOME/.nuget/packages}/xunit.runner.console/2.9.3/tools/net472" -name xunit.console.exe | head -1)
   cd tests/bin/Debug
-  xvfb-run -a mono "$runner" Prirolio.Tests.dll -parallel none
+  xvfb-run -a -s "-screen 0 1600x1000x24" mono --debug xunit.console.exe Prirolio.Tests.dll -noappdomain -parallel none
 fi

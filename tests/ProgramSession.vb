@@ -1,0 +1,96 @@
+Imports System.Threading
+Imports Prirolio
+
+' The program, started once per test run as a user starts it: Prirolio's own entry point on a UI thread of its own,
+' the login dialog answered with the seeded user, the main window shown. Message boxes the program shows are
+' recorded and answered with their default button (or the answer a test queued).
+Public NotInheritable Class ProgramSession
+    Private Shared uiThread As Thread
+    Private Shared ReadOnly started As New ManualResetEventSlim(False)
+    Public Shared ReadOnly Messages As New List(Of String)
+    Public Shared ReadOnly Answers As New Queue(Of DialogResult)
+
+    ' The main window after log-in; the first call starts the program.
+    Public Shared ReadOnly Property Main As frmMaster
+        Get
+            SyncLock started
+                If uiThread Is Nothing Then
+                    uiThread = New Thread(AddressOf RunProgram) With {.IsBackground = True}
+                    uiThread.SetApartmentState(ApartmentState.STA)
+                    uiThread.Start()
+                End If
+            End SyncLock
+            Assert.True(started.Wait(TimeSpan.FromMinutes(3)), "the main window did not show: " & String.Join(" | ", Messages))
+            Return StandardModule.mainForm
+        End Get
+    End Property
+
+    Private Shared Sub RunProgram()
+        Prirolio.My.MySettings.Default.LoginState = False
+        AddHandler Application.Idle, AddressOf OnIdle
+        Prirolio.My.MyApplication.Main({})
+    End Sub
+
+    Private Shared Sub OnIdle(sender As Object, e As EventArgs)
+        For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+            Dim login = TryCast(f, frmAlvariaLogin)
+            If login IsNot Nothing AndAlso login.Visible AndAlso login.Tag Is Nothing Then
+                login.Tag = "answered"
+                login.txtLogin.Text = "prirolio"
+                login.txtPassword.Text = "demo"
+                login.btnAlvariaLogin.PerformClick()
+            ElseIf f.GetType().Name = "MessageBoxForm" AndAlso f.Visible AndAlso f.Tag Is Nothing Then
+                f.Tag = "answered"
+                Dim text = f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+                SyncLock Messages
+                    Messages.Add(If(text Is Nothing, f.Text, CStr(text.GetValue(f))))
+                End SyncLock
+                If Answers.Count > 0 Then
+                    f.DialogResult = Answers.Dequeue()
+                ElseIf f.AcceptButton IsNot Nothing Then
+                    f.AcceptButton.PerformClick()
+                Else
+                    f.Close()
+                End If
+            End If
+        Next
+        If Not started.IsSet AndAlso StandardModule.mainForm IsNot Nothing AndAlso StandardModule.mainForm.Visible AndAlso UserLoggedIn Then
+            started.Set()
+        End If
+    End Sub
+
+    ' Runs code on the program's UI thread and waits for it.
+    Public Shared Function Ui(Of T)(f As Func(Of T)) As T
+        Return CType(Main.Invoke(f), T)
+    End Function
+
+    Public Shared Sub Ui(a As Action)
+        Main.Invoke(a)
+    End Sub
+
+    ' Lets the program's message loop run (queued events, timers) for a while.
+    Public Shared Sub Pump(Optional milliseconds As Integer = 300)
+        Thread.Sleep(milliseconds)
+        Ui(Sub() Application.DoEvents())
+    End Sub
+
+    ' The open form or document of the given type, once the program has shown it.
+    Public Shared Function Find(Of T As Control)(Optional seconds As Integer = 20) As T
+        Dim deadline = DateTime.Now.AddSeconds(seconds)
+        Do
+            Dim found = Ui(Function() Application.OpenForms.Cast(Of Form)().SelectMany(Function(f) AllControls(f)).OfType(Of T)().FirstOrDefault())
+            If found IsNot Nothing Then Return found
+            Pump()
+        Loop While DateTime.Now < deadline
+        Return Nothing
+    End Function
+
+    Private Shared Iterator Function AllControls(c As Control) As IEnumerable(Of Control)
+        Yield c
+        For Each child As Control In c.Controls
+            For Each x In AllControls(child)
+                Yield x
+            Next
+        Next
+    End Function
+End Class

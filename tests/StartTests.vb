@@ -1,0 +1,13 @@
+Imports Prirolio
+
+' S-1: the seeded user logs in through the program's own start and reaches the main window.
+Public Class StartTests
+    <Fact>
+    Public Sub LogIn_ShowsMainWindowWithInstanceCompanyAndPermittedPages()
+        Dim main = ProgramSession.Main
+        Assert.Equal("prirolio_demo", curInstance)
+        Assert.Equal(1, CInt(curCompany))
+        Assert.True(ProgramSession.Ui(Function() main.Visible))
+        Assert.NotEmpty(ProgramSession.Ui(Function() main.documentManager.View.Documents.Cast(Of Object).ToList()))
+    End Sub
+End Class
