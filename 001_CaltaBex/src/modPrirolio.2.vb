@@ -141,6 +141,7 @@ Public Module modPrirolio
     Public googlePrirolioKeyAlvariaSecret As String = "YOUR_GOOGLE_CLIENT_SECRET"
 
     Public googleMapsApiKey As String = "YOUR_GOOGLE_MAPS_API_KEY"
+    Public googleMapsBaseUrl As String = If(Configuration.ConfigurationManager.AppSettings("GoogleMapsBaseUrl"), "https://maps.googleapis.com/")
     Public Sub SetSplitWidth(spl As DevExpress.XtraEditors.SplitContainerControl, topSize As Integer)
         Dim ySplit As Double
         ySplit = spl.Height * (topSize / 100)
@@ -260,7 +261,7 @@ Public Module modPrirolio
             End If
 
             Dim url As String =
-                "https://maps.googleapis.com/maps/api/distancematrix/json?" &
+                googleMapsBaseUrl & "maps/api/distancematrix/json?" &
                 "units=imperial" &
                 "&origins=" & Uri.EscapeDataString(originLookup) &
                 "&destinations=" & Uri.EscapeDataString(destinationLookup) &
@@ -402,7 +403,7 @@ Public Module modPrirolio
                                  ByRef errorMessage As String) As String
         Try
             Dim url As String =
-                "https://maps.googleapis.com/maps/api/geocode/json?" &
+                googleMapsBaseUrl & "maps/api/geocode/json?" &
                 "address=" & Uri.EscapeDataString(addressOrPlace) &
                 "&key=" & apiKey.Trim()
 
@@ -446,7 +447,7 @@ Public Module modPrirolio
                                         ByRef errorMessage As String) As String
         Try
             Dim url As String =
-                "https://maps.googleapis.com/maps/api/geocode/json?" &
+                googleMapsBaseUrl & "maps/api/geocode/json?" &
                 "place_id=" & Uri.EscapeDataString(placeId) &
                 "&key=" & apiKey.Trim()
 

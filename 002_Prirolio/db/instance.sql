@@ -1376,7 +1376,7 @@ CREATE TABLE IF NOT EXISTS `itdataconn` (
   `ConnectionId` INT NOT NULL AUTO_INCREMENT,
   `ConnectionDescription` TEXT NULL,
   `ConnectionString` TEXT NULL,
-  `ConnectionType` INT NULL,
+  `ConnectionType` VARCHAR(50) NULL,
   `AlvariaCrBy` INT NULL,
   `AlvariaCrByDa` DATETIME NULL,
   `AlvariaMoBy` INT NULL,
@@ -1604,7 +1604,6 @@ CREATE TABLE IF NOT EXISTS `prjph` (
   `AlvariaCrBy` INT NULL,
   `AlvariaMoBy` INT NULL,
   `PrjMaId` INT NULL,
-  `PrjPhCodeDesc` TEXT NULL,
   `PrjPhCostEqp` DECIMAL(20,8) NULL,
   `PrjPhCostLab` DECIMAL(20,8) NULL,
   `PrjPhCostLabHr` DECIMAL(20,8) NULL,
@@ -2069,7 +2068,6 @@ CREATE TABLE IF NOT EXISTS `settings_project_values` (
   `SettingNote` TEXT NULL,
   `SettingType` INT NULL,
   `SettingValue` TEXT NULL,
-  `SettingDataType` VARCHAR(50) NULL,
   PRIMARY KEY (`ProjectId`, `SettingId`)
 );
 
@@ -2254,6 +2252,10 @@ CREATE TABLE IF NOT EXISTS `bludam` (
   `BluDamLoc` VARCHAR(255) NULL,
   `BluDamNo` VARCHAR(100) NULL,
   `BluDamRptBy` VARCHAR(255) NULL,
+  `AlvariaCrBy` INT NULL,
+  `AlvariaCrByDa` DATETIME NULL,
+  `AlvariaMoBy` INT NULL,
+  `AlvariaMoByDa` DATETIME NULL,
   PRIMARY KEY (`BluDamId`)
 );
 

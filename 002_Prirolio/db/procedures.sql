@@ -1235,8 +1235,8 @@ END$$
 -- project setting it lacks.
 CREATE OR REPLACE PROCEDURE Prirolio_SyncProjectSettings(IN p_ProjectId INT)
 BEGIN
-  INSERT INTO settings_project_values (ProjectId, SettingId, SettingModule, SettingNote, SettingDataType, SettingValue)
-  SELECT p_ProjectId, s.SettingId, s.SettingModule, s.SettingNote, s.SettingDataType, s.SettingValue
+  INSERT INTO settings_project_values (ProjectId, SettingId, SettingModule, SettingNote, SettingValue)
+  SELECT p_ProjectId, s.SettingId, s.SettingModule, s.SettingNote, s.SettingValue
   FROM settings_project s
   WHERE NOT EXISTS (SELECT 1 FROM settings_project_values v WHERE v.ProjectId = p_ProjectId AND v.SettingId = s.SettingId);
 END$$

@@ -1236,6 +1236,7 @@ Public Class ClsPrjCmo
         End With
         With dtPrjResourceQuotes
             .Columns("CorMaId").DefaultValue = WoId
+            .Columns("QteMaId").AutoIncrement = False
             .Columns("QteMaId").DefaultValue = 0
             .Columns("QteMaUp").DefaultValue = 0.0000
             .Columns("QteMaTot").DefaultValue = 0
@@ -1249,6 +1250,7 @@ Public Class ClsPrjCmo
         End With
         With dtPrjPayCostQuotes
             .Columns("CorMaId").DefaultValue = WoId
+            .Columns("QteMaId").AutoIncrement = False
             .Columns("QteMaId").DefaultValue = 0
             .Columns("QteMaUp").DefaultValue = 0.0000
             .Columns("QteMaTot").DefaultValue = 0

@@ -1413,7 +1413,12 @@ Module StandardModule
     Public Sub WebsiteLink(webAddress As String)
         Try
             Dim linkInfo As New ProcessStartInfo With {.FileName = webAddress, .UseShellExecute = True}
-            Process.Start(linkInfo)
+            Try
+                Process.Start(linkInfo)
+            Catch When Environment.OSVersion.Platform = PlatformID.Unix
+                ' Mono's shell start never reaches the desktop's handler, so the link goes to xdg-open itself.
+                Process.Start("xdg-open", """" & webAddress & """")
+            End Try
         Catch ex As Exception
             XtraMessageBox.Show("Browser Error, please check map link and try again.", "Website Link", MessageBoxButtons.OK, MessageBoxIcon.Warning)
         End Try

@@ -102,7 +102,7 @@ Public Class diaTakeoffImport
                 importProject = PrjId
                 Select Case ImportFrom
                     Case "Planswift"
-                        modPlanswift.ImportItemsFromPS(PrjId, importProject, dtPlanswiftImport, "")
+                        modPlanswift.ImportItemsFromPS(PrjId, importType, dtPlanswiftImport, "")
                 End Select
 
         End Select

@@ -6,7 +6,7 @@ Imports CaltaBex
 Partial Public Class frmAddressBook
     Inherits DevExpress.XtraBars.Ribbon.RibbonForm
 
-    Private Sub frmAddressBook_Load(sender As Object, e As EventArgs)
+    Private Sub frmAddressBook_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
         grcAddressBook.DataSource = DT_AddCoMa
 

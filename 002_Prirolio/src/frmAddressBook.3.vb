@@ -157,7 +157,7 @@ Partial Public Class frmAddressBook
         End If
     End Sub
 
-    Private Sub frmAddressBook_FormClosing(sender As Object, e As FormClosingEventArgs)
+    Private Sub frmAddressBook_FormClosing(sender As Object, e As FormClosingEventArgs) Handles MyBase.FormClosing
 
         SaveGridLayout(dgvCompany, GridLayoutId, True)
 

@@ -82,7 +82,7 @@ Public Class frmAssetTree
         Dim myTableName As String = myDr.Table.TableName
         Using myConn As New MySqlConnection(csPrirolio)
             myConn.Open()
-            taAssetMa.UpdateCommand.Connection = myConn
+            taAssetMa.SelectCommand.Connection = myConn
             taAssetMa.Update(dsAssetMa.Tables(myTableName))
         End Using
 

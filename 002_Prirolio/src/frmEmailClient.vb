@@ -65,8 +65,6 @@ Public Class frmEmailClient
         ' visible text, so a blank body yields an HTML-only message.
         If Not String.IsNullOrWhiteSpace(txtEmailBody.Text) Then bodyBuilder.TextBody = txtEmailBody.Text
 
-        m.Body = bodyBuilder.ToMessageBody
-
         If dtEmailAttList.Rows.Count = 0 Then
         Else
             'attachments
@@ -91,16 +89,17 @@ Public Class frmEmailClient
                     .Content = File.OpenRead(filePath)
                 }
                     att.Add(item)
+                    bodyBuilder.Attachments.Add(item.FileName, item.Content)
                 Catch ex As Exception
                 End Try
             Next
 
         End If
+        m.Body = bodyBuilder.ToMessageBody
 
+        ' Sent through the client SmtpSetup connected and authenticated when the form was created.
         Try
-            Using client As New SmtpClient
-                client.Send(m)
-            End Using
+            CType(EmailClient, SmtpClient).Send(m)
         Catch ex As Exception
             XtraMessageBox.Show("Email could not be sent, please contact Administrator." & ex.ToString, "Email Send", MessageBoxButtons.OK, MessageBoxIcon.Warning)
             Exit Sub

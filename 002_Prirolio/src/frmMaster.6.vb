@@ -484,12 +484,13 @@ Partial Public Class frmMaster
     ''' </summary>
     Private Async Sub btnTestConnection_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnTestConnection.ItemClick
         Try
-            Dim api As New PrirolioApiClient("https://data.vendor.example/")
+            Dim settings = Configuration.ConfigurationManager.AppSettings
+            Dim api As New PrirolioApiClient(If(settings("VendorApiBaseUrl"), "https://data.vendor.example/"))
 
             Dim health = Await api.GetHealthAsync()
             MessageBox.Show($"Health: {health}")
 
-            Await api.LoginAsync("YOUR_TENANT_ID", "YOUR_USER_NAME", "YOUR_PASSWORD")
+            Await api.LoginAsync(If(settings("VendorApiTenant"), "YOUR_TENANT_ID"), If(settings("VendorApiUser"), "YOUR_USER_NAME"), If(settings("VendorApiPassword"), "YOUR_PASSWORD"))
 
             Dim me1 = Await api.GetMeAsync()
             MessageBox.Show($"Me: {me1}")

@@ -65,7 +65,7 @@ Partial Public Class frmPrjUser
         If frm.newStatus = 0 Then
             Exit Sub
         Else
-            UpdatePrjectState(dgv, frm.newStatus)
+            UpdatePrjectColumn(dgv, frm.newStatus, "PrjStPhId")
         End If
     End Sub
     Private Sub dgvProjects_FocusedRowChanged(sender As Object, e As FocusedRowChangedEventArgs) Handles dgvProjects.FocusedRowChanged
@@ -176,7 +176,7 @@ Partial Public Class frmPrjUser
         ' Escaping keeps spaces and punctuation in the address from breaking the query string.
         Dim encodedAddress As String = Uri.EscapeDataString(Address)
         Dim url As String =
-            $"https://maps.googleapis.com/maps/api/geocode/json?address={encodedAddress}&key={apiKey}"
+            $"{googleMapsBaseUrl}maps/api/geocode/json?address={encodedAddress}&key={apiKey}"
 
         Try
             Using response As HttpResponseMessage = Await _httpClient.GetAsync(url)

@@ -208,7 +208,7 @@ Public Class frmProjectHome
 
     Private Sub dgvProjects_RowDeleted(sender As Object, e As DevExpress.Data.RowDeletedEventArgs) Handles dgvProjectDetails.RowDeleted
         'UPDATE PROJECTS
-        UpdateProjects()
+        UpdateProject()
 
     End Sub
 
@@ -218,7 +218,7 @@ Public Class frmProjectHome
         ' This runs on the focused row before the save, so any change it makes to the row goes out
         ' in the same update.
         AlvariaMoByValuesDataRow(drCurrent)
-        UpdateProjects()
+        UpdateProject()
     End Sub
 
     Private Sub LoadContacts()

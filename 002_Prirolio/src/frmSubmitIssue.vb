@@ -52,12 +52,18 @@ Public Class frmSubmitIssue
 
         ALVARIAValues(drNew)
         Dim converter = New System.Drawing.ImageConverter
-        Dim imageInBytes As Byte() = CType(converter.ConvertTo(imgIssue.Image, GetType(Byte())), Byte())
+        ' No image is an empty array, as .NET's converter gives (Mono's gives the text "(none)").
+        Dim imageInBytes As Byte() = If(imgIssue.Image Is Nothing, New Byte() {}, CType(converter.ConvertTo(imgIssue.Image, GetType(Byte())), Byte()))
         drNew("IssMaImage") = imageInBytes
 
         dtIssRec.Rows.Add(drNew)
 
-        UpdateDatatable(dtIssRec, daIssRec)
+        ' Saved back to the operations database it was read from (UpdateDatatable writes to the instance database).
+        Using cnOperations As New MySqlConnector.MySqlConnection(csPrirolioOperations)
+            daIssRec.SelectCommand.Connection = cnOperations
+            SetupAutoIncrement(daIssRec, "IssMaId")
+            daIssRec.Update(dtIssRec)
+        End Using
 
         ' Read only after UpdateDatatable, because the generated IssMaId has to come back from the
         ' insert into this row.

@@ -75,6 +75,8 @@ Public Class frmTasks
         Try
         Catch ex As Exception
         End Try
+        ' The type, category and priority lists are set up here once; the lines below refill them.
+        If dtTaskCategory.Columns.Count = 0 Then SetupIssTypCat()
         dtTaskCategory.Clear()
         dtTaskPriority.Clear()
         dtTaskType.Clear()

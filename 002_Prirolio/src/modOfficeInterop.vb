@@ -128,7 +128,7 @@ Module modOfficeInterop
 
                 Try
                     ' Bind to the *currently running or launched* Outlook instance
-                    app = Activator.CreateInstance(Type.GetTypeFromProgID("Outlook.Application"))
+                    app = CreateObject("Outlook.Application")
                     msg = app.CreateItem(0) ' 0 = olMailItem
 
                     ' Set properties
@@ -178,10 +178,10 @@ Module modOfficeInterop
                     XtraMessageBox.Show("Error creating email with Outlook: " & ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Finally
                     ' Release COM objects
-                    If msg IsNot Nothing Then
+                    If msg IsNot Nothing AndAlso Marshal.IsComObject(msg) Then
                         Marshal.ReleaseComObject(msg)
                     End If
-                    If app IsNot Nothing Then
+                    If app IsNot Nothing AndAlso Marshal.IsComObject(app) Then
                         Marshal.ReleaseComObject(app)
                     End If
                 End Try
@@ -306,7 +306,7 @@ Module modOfficeInterop
 
         Try
             ' Try to bind to the currently running Outlook instance
-            app = Activator.CreateInstance(Type.GetTypeFromProgID("Outlook.Application"))
+            app = CreateObject("Outlook.Application")
             mailItem = app.CreateItem(0) ' 0 = olMailItem
 
             ' Set properties
@@ -340,12 +340,12 @@ Module modOfficeInterop
             Throw New Exception("Unable to create email with attachments using COM automation: " & ex.Message, ex)
         Finally
             ' Release COM objects
-            If mailItem IsNot Nothing Then
+            If mailItem IsNot Nothing AndAlso Marshal.IsComObject(mailItem) Then
                 ' Runs after the wrapping Throw as well, so COM references are released before the
                 ' caller falls back to the mail link.
                 Marshal.ReleaseComObject(mailItem)
             End If
-            If app IsNot Nothing Then
+            If app IsNot Nothing AndAlso Marshal.IsComObject(app) Then
                 Marshal.ReleaseComObject(app)
             End If
         End Try

@@ -266,6 +266,9 @@ Module modProjects
             .UseShellExecute = True ' This ensures the default browser is used
         }
             Process.Start(psi)
+        Catch When Environment.OSVersion.Platform = PlatformID.Unix
+            ' Mono's shell start never reaches the desktop's handler, so the link goes to xdg-open itself.
+            Process.Start("xdg-open", """" & urlUri.AbsoluteUri & """")
         Catch ex As Exception
             XtraMessageBox.Show("Browser Error, please check Plan Room link And Try again.", "Plan Room Link", MessageBoxButtons.OK, MessageBoxIcon.Warning)
         End Try

@@ -101,7 +101,7 @@ Module modTrades
                 Dim cmSelect As New MySqlCommand(selectCommand, cn)
 
                 ' Fill the data table
-                LoadDataTableCmd(taMasterFormat, cmSelect, dtMasterFormat)
+                LoadDataTableCmd(taMasterFormat, cmSelect, dtMasterFormat, True)
                 ' Close the connection
             End Using
         Else

@@ -66,7 +66,7 @@ Public Class xucProjectEdit
             drProject("AlvariaMoByDa") = DateTime.Now
             drProject("PrjMaTarget") = defMarkup
             drProject("PrjMaPreBidMan") = False
-            drProject("PrjCostVersion") = MinimumVersion
+            drProject("PrjCostVersion") = If(MinimumVersion, DBNull.Value)
             drProject("PrjMaPreBidMan") = False
             ' This is today at 16:00. For example, midnight plus 16 hours gives 4:00 PM on the
             ' current date.

@@ -249,6 +249,7 @@ Namespace DevExpress.XtraBars.Docking2010.Views
                     f.ControlBox = False
                     f.WindowState = FormWindowState.Maximized
                     Attach()
+                    If Not f.IsHandleCreated Then f.Handle.ToInt64()   ' hidden handle first: Mono activates an MDI child made visible before its Load
                     f.Show()
                 Finally
                     _updating = False

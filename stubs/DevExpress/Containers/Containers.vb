@@ -41,6 +41,14 @@ Namespace DevExpress.XtraEditors
         Public ReadOnly Property LookAndFeel As New LookAndFeel.UserLookAndFeel()
         Public ReadOnly Property Appearance As New AppearanceObject()
         Public Property AllowFormGlass As DefaultBoolean
+        ' Mono's forms lack DeviceDpi (the forms scale column widths by it).
+        Public Shadows ReadOnly Property DeviceDpi As Integer
+            Get
+                Using g = CreateGraphics()
+                    Return CInt(g.DpiX)
+                End Using
+            End Get
+        End Property
         Protected Overrides Sub OnLoad(e As EventArgs)
             If IconOptions.Icon IsNot Nothing Then
                 Icon = IconOptions.Icon

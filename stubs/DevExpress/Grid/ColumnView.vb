@@ -265,9 +265,8 @@ Namespace DevExpress.XtraGrid.Views.Base
         ' ---- data ----
         Public Property DataSource As Object
             Get
-                If _hasOwnSource Then Return _source
-                If _grid IsNot Nothing AndAlso _grid.MainView Is Me Then Return _grid.DataSource
-                Return _source
+                Dim s = If(Not _hasOwnSource AndAlso _grid IsNot Nothing AndAlso _grid.MainView Is Me, _grid.DataSource, _source)
+                Return If(TypeOf s Is DataTable, DirectCast(s, DataTable).DefaultView, s)   ' a table's rows come as its view
             End Get
             Set(value As Object)
                 _source = value : _hasOwnSource = True : _childSource = False : RefreshAll()
@@ -297,11 +296,14 @@ Namespace DevExpress.XtraGrid.Views.Base
             ElseIf _grid IsNot Nothing AndAlso _grid.MainView Is Me Then
                 src = _grid.DataSource : member = _grid.DataMember
             End If
+            If TypeOf src Is DataTable AndAlso member = DirectCast(src, DataTable).TableName Then member = ""   ' a table named as its own member
             Dim lst As IList = Nothing
             If src IsNot Nothing Then
                 Try
                     lst = TryCast(ListBindingHelper.GetList(src, member), IList)
                 Catch ex As ArgumentException
+                    ' a member the source's items do not have (a grid on a BindingSource of that table): the source itself
+                    lst = TryCast(ListBindingHelper.GetList(src), IList)
                 End Try
             End If
             If _cm IsNot Nothing Then RemoveHandler _cm.PositionChanged, AddressOf OnCurrencyPosition
@@ -420,7 +422,8 @@ Namespace DevExpress.XtraGrid.Views.Base
         Private Sub ApplyFilterAndSort()
             Dim bs = TryCast(_list, BindingSource)
             If bs IsNot Nothing AndAlso bs.SupportsSorting AndAlso TypeOf bs.List Is DataView Then
-                Dim bsSort = SortString(DirectCast(bs.List, DataView).Table)
+                ' (Mono's BindingSource takes no [ ] around names)
+                Dim bsSort = SortString(DirectCast(bs.List, DataView).Table).Replace("[", "").Replace("]", "")
                 If bsSort <> "" AndAlso bs.Sort <> bsSort Then bs.Sort = bsSort
             End If
             Dim dv = TryCast(_list, DataView)

@@ -450,6 +450,9 @@ Namespace DevExpress.XtraGrid.Views.Grid
         Public Sub ExpandMasterRow(rowHandle As Integer, relationIndex As Integer)
             SetMasterRowExpanded(rowHandle, relationIndex, True)
         End Sub
+        Public Sub ExpandMasterRow(rowHandle As Integer, relationName As String)
+            SetMasterRowExpanded(rowHandle, 0, True)
+        End Sub
         Public Sub CollapseAllDetails()
         End Sub
         Public Sub ZoomView()

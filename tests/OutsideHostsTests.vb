@@ -1,0 +1,332 @@
+Imports System.Configuration
+Imports System.IO
+Imports System.Security.Cryptography.X509Certificates
+Imports CaltaBex
+Imports MimeKit
+Imports Prirolio
+
+' Jobs that end in an outside host, run through the program against the stand-ins (stubs/): Outlook, SMTP, the
+' vendor web API, Google Maps and PlanSwift.
+Public Class OutsideHostsTests
+    Private Shared Function TempFolder() As String
+        Dim d = Path.Combine(Path.GetTempPath(), "prirolio-hosts-" & Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(d)
+        Return d
+    End Function
+
+    Private Shared Function NewMessages(from As Integer) As List(Of String)
+        SyncLock ProgramSession.Messages
+            Return ProgramSession.Messages.Skip(from).ToList()
+        End SyncLock
+    End Function
+
+    Private Shared Function WaitFor(condition As Func(Of Boolean), Optional seconds As Integer = 20) As Boolean
+        Dim deadline = DateTime.Now.AddSeconds(seconds)
+        Do
+            If condition() Then Return True
+            ProgramSession.Pump(200)
+        Loop While DateTime.Now < deadline
+        Return condition()
+    End Function
+
+    ' EM-1: a send fills the shared recipient and attachment tables and calls SendOutlookEmail; classic Outlook
+    ' shows the draft with its attachments.
+    <Fact>
+    Public Sub SendOutlookEmail_ShowsDraftWithRecipientsAndAttachments()
+        Dim main = ProgramSession.Main
+        Dim dir = TempFolder()
+        Dim outbox = Path.Combine(dir, "outbox")
+        Environment.SetEnvironmentVariable("PRIROLIO_OUTLOOK_OUTBOX", outbox)
+        File.WriteAllText(Path.Combine(dir, "invoice-7.pdf"), "pdf")
+        Dim before = ProgramSession.Messages.Count
+        ProgramSession.Ui(Sub()
+                              dtEmailTo.Rows.Add("Ann Owner", "ann@example.com")
+                              dtEmailTo.Rows.Add("Bob Builder", "bob@example.com")
+                              dtEmailAttList.Rows.Add(dir & Path.DirectorySeparatorChar, "invoice-7.pdf")
+                              SendOutlookEmail("Invoice 7", "<p>Please find the invoice attached.</p>")
+                          End Sub)
+        Assert.Empty(NewMessages(before))
+        Dim draft = File.ReadAllLines(Directory.GetFiles(outbox).Single())
+        Assert.Equal("To: ann@example.com;bob@example.com;", draft(0))
+        Assert.Equal("Subject: Invoice 7", draft(1))
+        Assert.Equal("Attachment: " & Path.Combine(dir, "invoice-7.pdf"), draft(2))
+        Assert.Contains("<p>Please find the invoice attached.</p>", draft)
+        Assert.Equal(0, ProgramSession.Ui(Function() dtEmailTo.Rows.Count + dtEmailAttList.Rows.Count))
+    End Sub
+
+    ' EM-2: the e-mail client connects through SmtpSetup (instance settings, STARTTLS, AUTH) and sends through
+    ' that connection, attachments included.
+    <Fact>
+    Public Sub EmailClient_SendsThroughSmtpSetupOverStartTls()
+        Dim main = ProgramSession.Main
+        Dim dir = TempFolder()
+        File.WriteAllText(Path.Combine(dir, "rfi-12.txt"), "rfi")
+        Dim pfx = If(Environment.GetEnvironmentVariable("PRIROLIO_SMTP_PFX"), Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), ".prirolio", "smtp-localhost.pfx"))
+        Dim server As New SmtpStandIn.SmtpServer(0, Path.Combine(dir, "outbox"), New X509Certificate2(pfx, ""))
+        server.Start()
+        Dim settings = {("SMTP Host", "localhost"), ("SMTP Port", server.Port.ToString()), ("SMTP Username", "estimator"), ("SMTP Secret", "pw")}
+        For Each s In settings
+            DbFixture.Exec("INSERT INTO settings_instance (SettingId, SettingValue) VALUES (@p0, @p1) ON DUPLICATE KEY UPDATE SettingValue = @p1", s.Item1, s.Item2)
+        Next
+        Dim before = ProgramSession.Messages.Count
+        Try
+            ProgramSession.Ui(Sub()
+                                  Dim f As New frmEmailClient()
+                                  f.Show()
+                                  f.txtEmailSubject.Text = "RFI 12"
+                                  f.txtEmailBody.Text = "See the attached RFI."
+                                  dtEmailTo.Rows.Add("Ann Owner", "ann@example.com")
+                                  dtEmailAttList.Rows.Add(Path.Combine(dir, "rfi-12.txt"), "rfi-12.txt")
+                                  f.btnEmailSend.PerformClick()
+                              End Sub)
+        Finally
+            ProgramSession.Ui(Sub() CType(EmailClient, MailKit.Net.Smtp.SmtpClient).Disconnect(True))
+            server.Stop()
+            For Each s In settings
+                DbFixture.Exec("DELETE FROM settings_instance WHERE SettingId = @p0", s.Item1)
+            Next
+        End Try
+        Assert.Empty(NewMessages(before))
+        Dim stored = Directory.GetFiles(Path.Combine(dir, "outbox")).Single()
+        Dim text = File.ReadAllText(stored)
+        Assert.Contains("X-Tls: yes", text)
+        Assert.Contains("X-Auth-User: estimator", text)
+        Dim msg = MimeMessage.Load(stored)
+        Assert.Equal("ann@example.com", msg.To.Mailboxes.Single().Address)
+        Assert.Equal("RFI 12", msg.Subject)
+        Assert.Equal("rfi-12.txt", msg.Attachments.OfType(Of MimePart)().Single().FileName)
+    End Sub
+
+    ' I-4: Test Connection on the main window reads health, logs in with the configured credentials and reads "me".
+    <Fact>
+    Public Sub TestConnection_ReadsHealthLogsInAndReadsMe()
+        Dim main = ProgramSession.Main
+        Dim host As New HttpHosts.VendorApiHost(New Uri(ConfigurationManager.AppSettings("VendorApiBaseUrl")).Port, modPrirolio.csPrirolioSystem)
+        host.Start()
+        Dim before = ProgramSession.Messages.Count
+        Try
+            ProgramSession.Ui(Sub() main.btnTestConnection.PerformClick())
+            Assert.True(WaitFor(Function() NewMessages(before).Count >= 2), String.Join(" | ", NewMessages(before)))
+        Finally
+            host.Stop()
+        End Try
+        Dim shown = NewMessages(before)
+        Assert.StartsWith("Health: ", shown(0))
+        Assert.Contains("healthy", shown(0))
+        Assert.StartsWith("Me: ", shown(1))
+        Assert.Contains("""userId"":""prirolio""", shown(1))
+    End Sub
+
+    <Fact>
+    Public Sub ApiClient_WrongPassword_FailsWith401()
+        Dim host As New HttpHosts.VendorApiHost(New Uri(ConfigurationManager.AppSettings("VendorApiBaseUrl")).Port, modPrirolio.csPrirolioSystem)
+        host.Start()
+        Try
+            Dim api As New PrirolioApiClient(host.BaseUrl)
+            Dim ex = Assert.ThrowsAny(Of Exception)(Sub() api.LoginAsync("prirolio_demo", "prirolio", "wrong").GetAwaiter().GetResult())
+            Assert.StartsWith("Login failed (401)", ex.Message)
+            Assert.Null(api.AccessToken)
+        Finally
+            host.Stop()
+        End Try
+    End Sub
+
+    ' P-7/CM-13: distance and travel time between two addresses, each geocoded first; the address book's
+    ' coordinates go through GoogleGeocodingService.
+    <Fact>
+    Public Sub GoogleMaps_GeocodesAddressesAndMeasuresDistance()
+        Dim dir = TempFolder()
+        Dim table = Path.Combine(dir, "places.txt")
+        File.WriteAllLines(table, {"1 Main St, Springfield" & vbTab & "40.0,-75.0", "9 Elm St, Shelbyville" & vbTab & "40.1,-75.0"})
+        Dim host As New HttpHosts.GoogleMapsHost(New Uri(modPrirolio.googleMapsBaseUrl).Port, table)
+        host.Start()
+        Try
+            Dim miles As Decimal, minutes As Decimal, err As String = ""
+            Assert.True(modPrirolio.GetGoogleMapsDistanceAndDuration("1 Main St, Springfield", "9 Elm St, Shelbyville", miles, minutes, err), err)
+            Assert.Equal(6.91D, miles)
+            Assert.Equal(8.3D, minutes)
+            Dim place = GoogleGeocodingService.GetCoordinatesFromAddressAsync("9 Elm St, Shelbyville").Result
+            Assert.True(place.Success)
+            Assert.Equal(40.1D, place.Latitude.Value)
+            Assert.Equal(-75D, place.Longitude.Value)
+            Assert.False(modPrirolio.GetGoogleMapsDistanceAndDuration("1 Main St, Springfield", "Nowhere 0", miles, minutes, err))
+            Assert.Contains("NOT_FOUND", err)
+        Finally
+            host.Stop()
+        End Try
+    End Sub
+
+    ' CM-3/CM-4: the takeoff import screen lists the items of PlanSwift's open job (folders walked, zero
+    ' quantities left out) as pay items or as work items.
+    <Theory>
+    <InlineData("Pay Item", "CmoPayDe", "CmoPayQt", "CmoPayUm")>
+    <InlineData("Work Item", "CmoCosMaDe", "CmoCosMaQ1", "CmoCosMaQ1Um")>
+    Public Sub TakeoffImport_ListsItemsOfPlanSwiftJob(importType As String, nameColumn As String, qtyColumn As String, umColumn As String)
+        Dim main = ProgramSession.Main
+        Dim dir = TempFolder()
+        Dim xml = Path.Combine(dir, "planswift.xml")
+        File.WriteAllText(xml,
+            "<PlanSwift><Item Name=""987654"" Type=""Job""><Item Name=""Takeoff"" Type=""Folder"">" &
+            "<Item Name=""Curb and gutter"" Type=""Linear""><Property Name=""Qty"" Formula=""120.4"" Units=""LF"" /><Property Name=""Takeoff"" Formula=""[Length]"" /></Item>" &
+            "<Item Name=""Site"" Type=""Folder""><Item Name=""Paving"" Type=""Area""><Property Name=""Qty"" Formula=""2500"" Units=""SF"" /><Property Name=""Takeoff"" Formula=""[Area]"" /></Item></Item>" &
+            "<Item Name=""Signs"" Type=""Count""><Property Name=""Qty"" Formula=""0"" Units=""EA"" /><Property Name=""Takeoff"" Formula="""" /></Item>" &
+            "</Item></Item></PlanSwift>")
+        Environment.SetEnvironmentVariable("PRIROLIO_PLANSWIFT", xml)
+        Dim before = ProgramSession.Messages.Count
+        Dim dia As diaTakeoffImport = Nothing
+        Try
+            ProgramSession.Ui(Sub()
+                                  dia = New diaTakeoffImport With {.ImportFrom = "Planswift", .mainForm = main, .PrjId = 987654, .importType = importType}
+                                  dia.Show()
+                              End Sub)
+            Assert.Empty(NewMessages(before))
+            Dim rows = ProgramSession.Ui(Function() dia.dtPlanswiftImport.Rows.Cast(Of DataRow)().Select(Function(r) $"{r(nameColumn)} {r(qtyColumn)} {r(umColumn)}").ToList())
+            Assert.Equal({"Curb and gutter 120 LF", "Paving 2500 SF"}, rows)
+        Finally
+            ProgramSession.Ui(Sub() dia?.Close())
+        End Try
+    End Sub
+
+    ' PlanSwift not running: the import says so and lists nothing.
+    <Fact>
+    Public Sub TakeoffImport_PlanSwiftNotRunning_SaysSo()
+        Dim main = ProgramSession.Main
+        Environment.SetEnvironmentVariable("PRIROLIO_PLANSWIFT", Path.Combine(TempFolder(), "none.xml"))
+        Dim before = ProgramSession.Messages.Count
+        Dim dia As diaTakeoffImport = Nothing
+        Try
+            ProgramSession.Ui(Sub()
+                                  dia = New diaTakeoffImport With {.ImportFrom = "Planswift", .mainForm = main, .PrjId = 987654, .importType = "Pay Item"}
+                                  dia.Show()
+                              End Sub)
+            Assert.Contains("Planswift could not load takeoff, open project and try again.", NewMessages(before))
+            Assert.Equal(0, ProgramSession.Ui(Function() dia.dtPlanswiftImport.Rows.Count))
+        Finally
+            ProgramSession.Ui(Sub() dia?.Close())
+        End Try
+    End Sub
+
+    ' I-2: admin-defined command buttons whose commands run on MS Access and on SQL Server, neither reachable
+    ' here: each click ends in the program's error message and the program goes on.
+    <Fact>
+    Public Sub CommandButton_UnreachableAccessAndSqlServer_ShowErrorAndProgramGoesOn()
+        Dim main = ProgramSession.Main
+        Dim tag = "j8-" & Guid.NewGuid().ToString("N").Substring(0, 8)
+        Dim targets = {("Access", "Provider=Microsoft.ACE.OLEDB.16.0;Data Source=" & Path.Combine(TempFolder(), "none.accdb") & ";"),
+                       ("SQL", "Data Source=127.0.0.1,1;Initial Catalog=EosDev;User ID=sa;Password=x;Connect Timeout=2")}
+        Dim made As New List(Of (Conn As Integer, Cmd As Integer, Btn As Integer))
+        For Each t In targets
+            Dim conn = DbFixture.Exec("INSERT INTO itdataconn (ConnectionDescription, ConnectionString, ConnectionType) VALUES (@p0, @p1, @p2)", tag, t.Item2, t.Item1)
+            Dim cmd = DbFixture.Exec("INSERT INTO commands (command_text, command_type_id, connection_id, display_text, is_enabled, name, show_grid) VALUES ('SELECT * FROM Items', 4, @p0, 'Items', 1, @p1, 0)", conn, tag)
+            Dim btn = DbFixture.Exec("INSERT INTO command_buttons (button_display_text, is_enabled, ribbon_page, ribbon_page_group) VALUES (@p0, 1, @p1, 'Outside')", t.Item1 & " items", tag)
+            DbFixture.Exec("INSERT INTO command_assignments (command_id, command_button_id, sort_order) VALUES (@p0, @p1, 1)", cmd, btn)
+            DbFixture.Exec("INSERT INTO command_button_assignments (command_button_id, form_id) SELECT @p0, id FROM forms WHERE name = 'frmMaster'", btn)
+            made.Add((conn, cmd, btn))
+        Next
+        Dim before = ProgramSession.Messages.Count
+        Try
+            ProgramSession.Ui(Sub() SetupPrirolioCommands(main.Name, main.RibbonControl1))
+            For Each m In made
+                ProgramSession.Ui(Sub() main.RibbonControl1.Items.Cast(Of DevExpress.XtraBars.BarItem)().First(Function(i) i.Name = "command_button_" & m.Btn).PerformClick())
+            Next
+        Finally
+            ProgramSession.Ui(Sub()
+                                  For Each i In main.RibbonControl1.Items.Cast(Of DevExpress.XtraBars.BarItem)().Where(Function(b) made.Any(Function(m) b.Name = "command_button_" & m.Btn)).ToList()
+                                      main.RibbonControl1.Items.Remove(i)
+                                  Next
+                                  For Each p In main.RibbonControl1.Pages.Cast(Of DevExpress.XtraBars.Ribbon.RibbonPage)().Where(Function(x) x.Text = tag).ToList()
+                                      main.RibbonControl1.Pages.Remove(p)
+                                  Next
+                              End Sub)
+            For Each m In made
+                DbFixture.Exec("DELETE FROM command_button_assignments WHERE command_button_id = @p0", m.Btn)
+                DbFixture.Exec("DELETE FROM command_assignments WHERE command_id = @p0", m.Cmd)
+                DbFixture.Exec("DELETE FROM command_buttons WHERE id = @p0", m.Btn)
+                DbFixture.Exec("DELETE FROM commands WHERE id = @p0", m.Cmd)
+                DbFixture.Exec("DELETE FROM itdataconn WHERE ConnectionId = @p0", m.Conn)
+            Next
+        End Try
+        Dim shown = NewMessages(before)
+        Assert.Equal(2, shown.Count)
+        Assert.All(shown, Sub(m) Assert.StartsWith("Error executing command: ", m))
+        Assert.True(ProgramSession.Ui(Function() main.Visible))
+    End Sub
+
+    ' I-1: Sage assemblies: pick a SQL Server connection in the data connections dialog; the server is not there, so
+    ' the screen says it could not connect and stays usable.
+    <Fact>
+    Public Sub SageAssemblies_UnreachableServer_SaysCouldNotConnect()
+        Dim main = ProgramSession.Main
+        Dim tag = "j8-sage-" & Guid.NewGuid().ToString("N").Substring(0, 8)
+        Dim conn = DbFixture.Exec("INSERT INTO itdataconn (ConnectionDescription, ConnectionString, ConnectionType, Server, DefaultDatabase, User, Password) VALUES (@p0, @p1, 'SQL Server', '127.0.0.1,1', 'EosDev', 'sa', 'x')",
+                                  tag, "Data Source=127.0.0.1,1;Initial Catalog=EosDev;User ID=sa;Password=x;Connect Timeout=2")
+        Dim before = ProgramSession.Messages.Count
+        Dim sage As frmSageDbAssy = Nothing
+        Try
+            main.BeginInvoke(Sub() main.btnSageAssemblies.PerformClick())
+            Dim dia = ProgramSession.Find(Of frmDataConnections)()
+            Assert.NotNull(dia)
+            ProgramSession.Ui(Sub()
+                                  RefreshDataConnections()
+                              End Sub)
+            ProgramSession.Pump()
+            ProgramSession.Ui(Sub()
+                                  For h = 0 To dia.dgvDataConn.RowCount - 1
+                                      If CInt(dia.dgvDataConn.GetDataRow(h)("ConnectionId")) = conn Then dia.dgvDataConn.FocusedRowHandle = h
+                                  Next
+                                  dia.btnDiaOk.PerformClick()
+                              End Sub)
+            Assert.True(WaitFor(Function() NewMessages(before).Contains("Could not connect to data connection.")), String.Join(" | ", NewMessages(before)))
+            sage = ProgramSession.Find(Of frmSageDbAssy)()
+            Assert.Contains("127.0.0.1,1", ProgramSession.Ui(Function() sage.dcSage.ConnectionString))
+        Finally
+            If sage IsNot Nothing Then ProgramSession.Ui(Sub() sage.Close())
+            DbFixture.Exec("DELETE FROM itdataconn WHERE ConnectionId = @p0", conn)
+            ProgramSession.Ui(Sub() RefreshDataConnections())
+        End Try
+    End Sub
+
+    ' The program reads its data connections once per run; the test's own row shows after a refresh.
+    Private Shared Sub RefreshDataConnections()
+        Using cn As New MySqlConnector.MySqlConnection(modPrirolio.csPrirolio)
+            taDataConn.SelectCommand.Connection = cn
+            dtDataConn.Clear()
+            taDataConn.Fill(dtDataConn)
+        End Using
+    End Sub
+
+    ' D-1: the company document library opens a stored picture in the image editor.
+    <Fact>
+    Public Sub Documents_OpenStoredPicture_ShowsItInImageEditor()
+        Dim main = ProgramSession.Main
+        Dim png As Byte()
+        Using bmp As New Bitmap(40, 30), ms As New MemoryStream()
+            bmp.Save(ms, Drawing.Imaging.ImageFormat.Png)
+            png = ms.ToArray()
+        End Using
+        Dim name = "j8-site-photo-" & Guid.NewGuid().ToString("N").Substring(0, 8) & ".png"
+        Dim id = DbFixture.Exec("INSERT INTO docmaster (DocMaDe, DocMaTyId, DocumentFileExtension, DocMaBlob) VALUES (@p0, 1, '.png', @p1)", name, png)
+        Dim docs As frmDocuments = Nothing, editor As frmImageEdit = Nothing
+        Try
+            ProgramSession.Ui(Sub() main.btnDocuments.PerformClick())
+            docs = ProgramSession.Find(Of frmDocuments)()
+            ProgramSession.Ui(Sub() docs.btnRefresh.PerformClick())
+            ProgramSession.Pump()
+            ProgramSession.Ui(Sub()
+                                  For h = 0 To docs.dgvPrjDocs.RowCount - 1
+                                      If CInt(docs.dgvPrjDocs.GetDataRow(h)("DocMaId")) = id Then docs.dgvPrjDocs.FocusedRowHandle = h
+                                  Next
+                                  docs.btnOpenDoc.PerformClick()
+                              End Sub)
+            editor = ProgramSession.Find(Of frmImageEdit)()
+            Assert.Equal(id & " " & name, ProgramSession.Ui(Function() editor.Text))
+            Assert.Equal(New Size(40, 30), ProgramSession.Ui(Function() editor.picEditor.Image.Size))
+        Finally
+            ProgramSession.Ui(Sub()
+                                  editor?.Close()
+                                  docs?.FindForm()?.Close()
+                              End Sub)
+            DbFixture.Exec("DELETE FROM docmaster WHERE DocMaId = @p0", id)
+        End Try
+    End Sub
+End Class

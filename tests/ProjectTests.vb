@@ -1,0 +1,350 @@
+Imports System.Reflection
+Imports MySqlConnector
+Imports Prirolio
+
+' B.3 Projects: the Projects tab (frmPrjUser) and what its ribbon starts, driven as a user drives it.
+Public Class ProjectTests
+    Private Const Cs As String = "Server=127.0.0.1;Port=3306;Database=prirolio_demo;User ID=prirolio;Password=prirolio-db"
+
+    Private Shared Function Scalar(sql As String, ParamArray values() As Object) As Object
+        Using cn As New MySqlConnection(Cs)
+            cn.Open()
+            Using cmd As New MySqlCommand(sql, cn)
+                For i = 0 To values.Length - 1
+                    cmd.Parameters.AddWithValue("@p" & i, values(i))
+                Next
+                Return cmd.ExecuteScalar()
+            End Using
+        End Using
+    End Function
+
+    ' A project row of the test's own, with the given status.
+    Private Shared Function NewProject(name As String, Optional status As Integer = 1) As Integer
+        Return CInt(Scalar("INSERT INTO prjma (PrjMaDe, PrjStPhId, PrjTyId) VALUES (@p0, @p1, 1); SELECT LAST_INSERT_ID()", name, status))
+    End Function
+
+    Private Shared Sub DropProject(id As Integer)
+        Scalar("DELETE FROM prjma WHERE PrjMaId=@p0", id)
+    End Sub
+
+    ' Opens the Projects tab from the main ribbon (or finds it open) and shows every status.
+    Private Shared Function OpenProjects() As frmPrjUser
+        Dim main = ProgramSession.Main
+        ProgramSession.Ui(Sub() main.btnProjects.PerformClick())
+        Dim f = ProgramSession.Find(Of frmPrjUser)()
+        Assert.NotNull(f)
+        Return f
+    End Function
+
+    ' Clicks the nav bar link whose caption starts with the text, as the mouse does.
+    Private Shared Sub ClickNavLink(f As frmPrjUser, captionStart As String)
+        ProgramSession.Ui(Sub()
+                              Dim node = f.nbcProjects.Nodes.Cast(Of TreeNode)().SelectMany(Function(g) g.Nodes.Cast(Of TreeNode)()).First(Function(n) n.Text.StartsWith(captionStart))
+                              Dim click = GetType(TreeView).GetMethod("OnNodeMouseClick", BindingFlags.NonPublic Or BindingFlags.Instance)
+                              click.Invoke(f.nbcProjects, {New TreeNodeMouseClickEventArgs(node, MouseButtons.Left, 1, 0, 0)})
+                          End Sub)
+    End Sub
+
+    ' Shows all projects and focuses the given one in the grid (once the grid shows it).
+    Private Shared Sub FocusProject(f As frmPrjUser, id As Integer)
+        ClickNavLink(f, "All")
+        Dim deadline = DateTime.Now.AddSeconds(15)
+        Do
+            Dim found = ProgramSession.Ui(Function()
+                                              f.dgvProjects.ClearSelection()
+                                              f.dgvProjects.FocusedRowHandle = f.dgvProjects.LocateByValue("PrjMaId", id)
+                                              f.dgvProjects.SelectRow(f.dgvProjects.FocusedRowHandle)
+                                              Return CInt(If(f.dgvProjects.GetFocusedDataRow()?("PrjMaId"), 0)) = id
+                                          End Function)
+            If found Then Return
+            ProgramSession.Ui(Sub() RefreshProjects(True))
+            ProgramSession.Pump(500)
+        Loop While DateTime.Now < deadline
+        Assert.Fail("project " & id & " is not in the grid: " & ProgramSession.Ui(Function() f.dgvProjects.RowCount))
+    End Sub
+
+    ' P-1: the status links of the nav bar filter the project grid.
+    <Fact>
+    Public Sub Browse_StatusLinkShowsOnlyProjectsOfThatStatus()
+        Dim name = "P1 browse " & Guid.NewGuid().ToString("N").Substring(0, 8)
+        Dim id = NewProject(name, 2)
+        Try
+            Dim f = OpenProjects()
+            ClickNavLink(f, "In Progress")
+            Dim rows = ProgramSession.Ui(Function() CaltaBex.modPrirolio.dtProjects.Rows.Cast(Of DataRow)().ToList())
+            Assert.Contains(rows, Function(r) CInt(r("PrjMaId")) = id)
+            Assert.All(rows, Sub(r) Assert.Equal(2, CInt(r("PrjStPhId"))))
+            Assert.Matches("In Progress \(\d+\)", ProgramSession.Ui(Function() f.nbcProjects.Nodes.Cast(Of TreeNode)().SelectMany(Function(g) g.Nodes.Cast(Of TreeNode)()).First(Function(n) n.Text.StartsWith("In Progress")).Text))
+        Finally
+            DropProject(id)
+        End Try
+    End Sub
+
+    ' P-2: "Add New Project" opens the project dialog; Save and Close writes the project.
+    <Fact>
+    Public Sub Create_AddNewProjectSavesTheProject()
+        Dim name = "P2 new " & Guid.NewGuid().ToString("N").Substring(0, 8)
+        Dim f = OpenProjects()
+        ProgramSession.Answers.Enqueue(DialogResult.No) ' "Do you want to open the new Project?"
+        ProgramSession.Main.BeginInvoke(Sub() f.btnPrjAddNew.PerformClick())
+        Dim dlg = ProgramSession.Find(Of frmEditProject)()
+        Assert.NotNull(dlg)
+        Dim edit = ProgramSession.Find(Of xucProjectEdit)()
+        ProgramSession.Ui(Sub()
+                              edit.txtProjectName.EditValue = name
+                              edit.txtCity.EditValue = "Springfield"
+                          End Sub)
+        ProgramSession.Ui(Sub() dlg.btnSaveAndClose.PerformClick())
+        ProgramSession.Pump(1000)
+        Dim id = Scalar("SELECT PrjMaId FROM prjma WHERE PrjMaDe=@p0", name)
+        Assert.NotNull(id)
+        Try
+            Assert.Equal("Springfield", CStr(Scalar("SELECT PrjMaLocCity FROM prjma WHERE PrjMaId=@p0", id)))
+            Assert.NotNull(Scalar("SELECT ItDirId FROM prjma WHERE PrjMaId=@p0", id))
+            Assert.Equal(1L, CLng(Scalar("SELECT COUNT(*) FROM event_history WHERE EventType='Add Project' AND ProjectId=@p0", id)))
+        Finally
+            DropProject(CInt(id))
+        End Try
+    End Sub
+    ' Waits for a form (the program's dialogs) of the given type or title, shown by a click started with BeginInvoke.
+    Private Shared Function FindForm(match As Func(Of Form, Boolean)) As Form
+        Dim deadline = DateTime.Now.AddSeconds(20)
+        Do
+            Dim found = ProgramSession.Ui(Function() Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(x) x.Visible AndAlso match(x)))
+            If found IsNot Nothing Then Return found
+            ProgramSession.Pump()
+        Loop While DateTime.Now < deadline
+        Throw New Xunit.Sdk.XunitException("no such form showed: " & String.Join(" | ", ProgramSession.Messages))
+    End Function
+
+    ' Clicks a ribbon item the way the user does; a modal dialog it opens is left for the test to answer.
+    Private Shared Sub ClickLater(item As DevExpress.XtraBars.BarItem)
+        ProgramSession.Main.BeginInvoke(Sub() item.PerformClick())
+        ProgramSession.Pump()
+    End Sub
+
+    Private Shared Function OpenLog() As String
+        Dim log = IO.Path.Combine(IO.Path.GetTempPath(), "prj-open-" & Guid.NewGuid().ToString("N") & ".log")
+        Environment.SetEnvironmentVariable("PRIROLIO_OPEN_LOG", log)
+        Return log
+    End Function
+
+    Private Shared Function WaitLines(log As String) As String()
+        Dim deadline = DateTime.Now.AddSeconds(10)
+        While Not IO.File.Exists(log) AndAlso DateTime.Now < deadline
+            Threading.Thread.Sleep(100)
+        End While
+        Return If(IO.File.Exists(log), IO.File.ReadAllLines(log), {})
+    End Function
+
+    ' P-3: "Edit Project" opens the focused project in the dialog; Save and Close writes the change.
+    <Fact>
+    Public Sub Edit_EditProjectSavesTheChangedFields()
+        Dim id = NewProject("P3 edit " & Guid.NewGuid().ToString("N").Substring(0, 8))
+        Try
+            Dim f = OpenProjects()
+            FocusProject(f, id)
+            ClickLater(f.btnEditProject)
+            Dim dlg = CType(FindForm(Function(x) TypeOf x Is frmEditProject), frmEditProject)
+            Dim edit = ProgramSession.Find(Of xucProjectEdit)()
+            Assert.Equal(CStr(id), ProgramSession.Ui(Function() CStr(edit.txtProjectId.EditValue)))
+            ProgramSession.Ui(Sub() edit.txtZip.EditValue = "84101")
+            ProgramSession.Ui(Sub() dlg.btnSaveAndClose.PerformClick())
+            ProgramSession.Pump(500)
+            Assert.Equal("84101", CStr(Scalar("SELECT PrjMaLocZip FROM prjma WHERE PrjMaId=@p0", id)))
+        Finally
+            DropProject(id)
+        End Try
+    End Sub
+
+    ' P-4: Project Tools updates status, stage, lead estimator and project manager of the selected projects.
+    <Fact>
+    Public Sub BulkUpdate_StatusStageEstimatorAndManagerAreWrittenToSelectedProjects()
+        Dim id = NewProject("P4 bulk " & Guid.NewGuid().ToString("N").Substring(0, 8))
+        Try
+            Dim f = OpenProjects()
+            FocusProject(f, id)
+            ClickLater(f.btnUpdateStatus)
+            Dim st = CType(FindForm(Function(x) TypeOf x Is diaStatusUpdate), diaStatusUpdate)
+            ProgramSession.Ui(Sub()
+                                  st.gluStatus.EditValue = 3
+                                  st.btnOK.PerformClick()
+                              End Sub)
+            ProgramSession.Pump(500)
+            Assert.Equal(3, CInt(Scalar("SELECT PrjStPhId FROM prjma WHERE PrjMaId=@p0", id)))
+
+            FocusProject(f, id)
+            ClickLater(f.btnUpdateState)
+            Dim stage = CType(FindForm(Function(x) TypeOf x Is frmEntityItems), frmEntityItems)
+            ProgramSession.Ui(Sub()
+                                  stage.dgvEntityItems.FocusedRowHandle = stage.dgvEntityItems.LocateByValue("EntityItemId", 1402)
+                                  stage.btnDiaOK.PerformClick()
+                              End Sub)
+            ProgramSession.Pump(500)
+            Assert.Equal(1402, CInt(Scalar("SELECT PrjStateId FROM prjma WHERE PrjMaId=@p0", id)))
+
+            For Each pick In {Tuple.Create(f.btnUpdateEstimator, "PrjMaEstId"), Tuple.Create(f.btnPrjManager, "PrjMaPrjManId")}
+                FocusProject(f, id)
+                ClickLater(pick.Item1)
+                Dim who = CType(FindForm(Function(x) TypeOf x Is diaSelectContacts), diaSelectContacts)
+                ProgramSession.Ui(Sub()
+                                      who.dgvSelectContacts.FocusedRowHandle = who.dgvSelectContacts.LocateByValue("AddCoCnId", 1)
+                                      who.btnOK.PerformClick()
+                                  End Sub)
+                ProgramSession.Pump(500)
+                Assert.Equal(1, CInt(Scalar("SELECT IFNULL(" & pick.Item2 & ",0) FROM prjma WHERE PrjMaId=@p0", id)))
+            Next
+        Finally
+            DropProject(id)
+        End Try
+    End Sub
+
+    ' P-5: "Delete Project" asks for the project's password (its number unless one is set); a wrong one keeps the project.
+    <Fact>
+    Public Sub Delete_NeedsTheProjectPassword()
+        Dim id = NewProject("P5 delete " & Guid.NewGuid().ToString("N").Substring(0, 8))
+        Try
+            Dim f = OpenProjects()
+            For Each typed In {"wrong", CStr(id)}
+                FocusProject(f, id)
+                ProgramSession.Answers.Enqueue(DialogResult.Yes) ' "Are you sure you want to delete this project?"
+                ClickLater(f.btnPrjDelete)
+                Dim box = FindForm(Function(x) x.Text = "Delete Project " & id)
+                ProgramSession.Ui(Sub()
+                                      box.Controls.OfType(Of DevExpress.XtraEditors.TextEdit)().Single().EditValue = typed
+                                      CType(box.AcceptButton, Button).PerformClick()
+                                  End Sub)
+                ProgramSession.Pump(1000)
+                Assert.Equal(If(typed = "wrong", 1L, 0L), CLng(Scalar("SELECT COUNT(*) FROM prjma WHERE PrjMaId=@p0", id)))
+            Next
+            Assert.Contains(ProgramSession.Messages, Function(m) m.Contains("Password was incorrect"))
+        Finally
+            DropProject(id)
+        End Try
+    End Sub
+
+    ' P-6: "Create/Update Prj Directory" names the project's folder, makes it under the user's directory and opens it.
+    <Fact>
+    Public Sub Folders_CreateProjectDirectoryMakesAndOpensTheFolder()
+        Dim name = "P6 folder " & Guid.NewGuid().ToString("N").Substring(0, 8)
+        Dim id = NewProject(name)
+        Dim log = OpenLog()
+        Dim dir = CaltaBex.modPrirolio.defDirectory & id & " " & name
+        Try
+            Dim f = OpenProjects()
+            FocusProject(f, id)
+            ProgramSession.Ui(Sub() f.btnUpdatePrjDirectory.PerformClick())
+            Assert.Equal(id & " " & name, CStr(Scalar("SELECT ItDirId FROM prjma WHERE PrjMaId=@p0", id)))
+            Assert.True(IO.Directory.Exists(dir), dir)
+            Assert.Contains("explorer.exe " & dir, WaitLines(log))
+        Finally
+            DropProject(id)
+            If IO.Directory.Exists(dir) Then IO.Directory.Delete(dir, True)
+        End Try
+    End Sub
+
+    ' P-7/8: "Plan Room" and "Map Link" open the project's plan room link and a map of its address in the browser.
+    <Fact>
+    Public Sub Links_PlanRoomAndMapOpenInTheBrowser()
+        Dim id = NewProject("P7 links " & Guid.NewGuid().ToString("N").Substring(0, 8))
+        Scalar("UPDATE prjma SET PrjMaPlanRoomLink='planroom.example/bid/42', PrjMaLoc='12 Main St', PrjMaLocCity='Ogden', PrjMaLocState='UT' WHERE PrjMaId=@p0", id)
+        Dim log = OpenLog()
+        Try
+            Dim f = OpenProjects()
+            FocusProject(f, id)
+            ProgramSession.Ui(Sub() f.btnPlanRoom.PerformClick())
+            ProgramSession.Ui(Sub() f.btnMapLink.PerformClick())
+            Dim deadline = DateTime.Now.AddSeconds(10)
+            While WaitLines(log).Length < 2 AndAlso DateTime.Now < deadline
+                Threading.Thread.Sleep(100)
+            End While
+            Assert.Equal({"https://planroom.example/bid/42", "https://maps.google.com/?q=12%20Main%20St%20Ogden%2C%20UT"}, WaitLines(log))
+        Finally
+            DropProject(id)
+        End Try
+    End Sub
+
+    ' P-9: "Bid Results" opens the project's bids; "Process Bid Results" sets each pay item's average, lowest and highest bid.
+    <Fact>
+    Public Sub BidResults_ProcessSetsPayItemBidPrices()
+        Dim id = NewProject("P9 bids " & Guid.NewGuid().ToString("N").Substring(0, 8))
+        Dim pay = CInt(Scalar("INSERT INTO cmopayma (PrjMaId, CmoPayDe) VALUES (@p0, 'Asphalt'); SELECT LAST_INSERT_ID()", id))
+        Dim bid = CInt(Scalar("INSERT INTO prjbidres (PrjMaId, PrjBidResAddCo, PrjBidResBid) VALUES (@p0, 1, 1000); SELECT LAST_INSERT_ID()", id))
+        Scalar("INSERT INTO prjbidres_items (PrjMaId, CmoPayId, PrjBidRes_Items_Bid) VALUES (@p0, @p1, 10), (@p0, @p1, 30)", id, pay)
+        Try
+            Dim f = OpenProjects()
+            FocusProject(f, id)
+            ProgramSession.Ui(Sub() f.btnPrjBidResults.PerformClick())
+            Dim bids = ProgramSession.Find(Of xucPrjBids)()
+            Assert.Equal(id, bids.prjNu)
+            Assert.Equal(1, ProgramSession.Ui(Function() bids.DT_PrjBidResults.Rows.Count))
+            ProgramSession.Ui(Sub() bids.btnUpdatePayItemPricing.PerformClick())
+            Assert.Equal("20.00|10.00|30.00", CStr(Scalar("SELECT CONCAT_WS('|', ROUND(PayItemPriceAvg,2), ROUND(PayItemPriceMin,2), ROUND(PayItemPriceMax,2)) FROM cmopayma WHERE CmoPayId=@p0", pay)))
+            ProgramSession.Ui(Sub() bids.FindForm().Close())
+        Finally
+            Scalar("DELETE FROM prjbidres_items WHERE PrjMaId=@p0; DELETE FROM prjbidres WHERE PrjMaId=@p0; DELETE FROM cmopayma WHERE PrjMaId=@p0", id)
+            DropProject(id)
+        End Try
+    End Sub
+
+    ' P-10: "Clean" removes the project's work tasks whose pay item is gone, and resources whose work task is gone.
+    <Fact>
+    Public Sub Clean_RemovesCostRowsWhoseParentIsGone()
+        Dim id = NewProject("P10 clean " & Guid.NewGuid().ToString("N").Substring(0, 8))
+        Dim pay = CInt(Scalar("INSERT INTO cmopayma (PrjMaId, CmoPayDe) VALUES (@p0, 'Kept'); SELECT LAST_INSERT_ID()", id))
+        Dim kept = CInt(Scalar("INSERT INTO cmocosma (PrjMaId, CmoPayId) VALUES (@p0, @p1); SELECT LAST_INSERT_ID()", id, pay))
+        Dim orphan = CInt(Scalar("INSERT INTO cmocosma (PrjMaId, CmoPayId) VALUES (@p0, @p1); SELECT LAST_INSERT_ID()", id, pay + 100000))
+        Dim keptRes = CInt(Scalar("INSERT INTO cmoresma (PrjMaId, CmoCosMaId) VALUES (@p0, @p1); SELECT LAST_INSERT_ID()", id, kept))
+        Dim orphanRes = CInt(Scalar("INSERT INTO cmoresma (PrjMaId, CmoCosMaId) VALUES (@p0, @p1); SELECT LAST_INSERT_ID()", id, orphan))
+        Try
+            Dim f = OpenProjects()
+            FocusProject(f, id)
+            ProgramSession.Ui(Sub() f.btnPrjClean.PerformClick())
+            Assert.Equal(CStr(kept), CStr(Scalar("SELECT GROUP_CONCAT(CmoCosMaId) FROM cmocosma WHERE PrjMaId=@p0", id)))
+            Assert.Equal(CStr(keptRes), CStr(Scalar("SELECT GROUP_CONCAT(CmoResMaId) FROM cmoresma WHERE PrjMaId=@p0", id)))
+            Assert.Equal(1L, CLng(Scalar("SELECT COUNT(*) FROM cmopayma WHERE PrjMaId=@p0", id)))
+        Finally
+            Scalar("DELETE FROM cmoresma WHERE PrjMaId=@p0; DELETE FROM cmocosma WHERE PrjMaId=@p0; DELETE FROM cmopayma WHERE PrjMaId=@p0", id)
+            DropProject(id)
+        End Try
+    End Sub
+
+    ' P-11: "Prj Info" previews the project's information report.
+    <Fact>
+    Public Sub Reports_PrjInfoPreviewsTheProject()
+        Dim name = "P11 report " & Guid.NewGuid().ToString("N").Substring(0, 8)
+        Dim id = NewProject(name)
+        Try
+            Dim f = OpenProjects()
+            FocusProject(f, id)
+            ProgramSession.Ui(Sub() f.btnRptPrjInfo.PerformClick())
+            Dim preview = FindForm(Function(x) TypeOf x Is DevExpress.XtraPrinting.Preview.PrintPreviewRibbonFormEx)
+            Dim text = ProgramSession.Ui(Function() String.Join(vbLf, preview.Controls.OfType(Of TextBox)().Select(Function(t) t.Text)))
+            ProgramSession.Ui(Sub() preview.Close())
+            Assert.Contains(name, text)
+        Finally
+            DropProject(id)
+        End Try
+    End Sub
+
+    ' P-12: "Project Management" opens the project's home; an edit of its details is saved to the project.
+    <Fact>
+    Public Sub ProjectManagement_OpensProjectHomeAndSavesDetails()
+        Dim id = NewProject("P12 home " & Guid.NewGuid().ToString("N").Substring(0, 8))
+        Try
+            Dim f = OpenProjects()
+            FocusProject(f, id)
+            ProgramSession.Ui(Sub() f.btnOpenProject.PerformClick())
+            Dim home = CType(FindForm(Function(x) TypeOf x Is frmProjectHome AndAlso CInt(CType(x, frmProjectHome).ProjectId) = id), frmProjectHome)
+            ProgramSession.Ui(Sub()
+                                  home.dgvProjectDetails.SetRowCellValue(0, "PrjMaLocCity", "Provo")
+                                  home.dgvProjectDetails.UpdateCurrentRow()
+                              End Sub)
+            ProgramSession.Pump(500)
+            Assert.Equal("Provo", CStr(Scalar("SELECT PrjMaLocCity FROM prjma WHERE PrjMaId=@p0", id)))
+            ProgramSession.Ui(Sub() home.Close())
+        Finally
+            DropProject(id)
+        End Try
+    End Sub
+End Class
