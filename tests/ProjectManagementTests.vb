@@ -63,8 +63,18 @@ Public Class ProjectManagementTests
 
     ' Clicks an item whose handler shows dialogs; answer them, then call the returned action to wait for the end.
     Private Function Click(item As DevExpress.XtraBars.BarItem) As Action
-        Dim r = main.BeginInvoke(New Action(Sub() item.PerformClick()))
-        Return Sub() Assert.True(r.AsyncWaitHandle.WaitOne(TimeSpan.FromSeconds(60)), "the click did not finish")
+        Dim failure As Exception = Nothing
+        Dim r = main.BeginInvoke(New Action(Sub()
+                                                Try
+                                                    item.PerformClick()
+                                                Catch ex As Exception
+                                                    failure = ex
+                                                End Try
+                                            End Sub))
+        Return Sub()
+                   Assert.True(r.AsyncWaitHandle.WaitOne(TimeSpan.FromSeconds(60)), "the click did not finish")
+                   Assert.Null(failure)
+               End Sub
     End Function
 
     ' The project's management page (Project Home), as the project list's "Project Management" opens it.
@@ -125,9 +135,6 @@ Public Class ProjectManagementTests
         Dim uc = ProgramSession.Find(Of xucRFI)()
         Try
             Dim done = Click(uc.btnNewRFI)
-            Threading.Thread.Sleep(5000)
-            Console.WriteLine("DEBUG " & ProgramSession.Ui(Function() String.Join(", ", Application.OpenForms.Cast(Of Form)().Select(Function(x) x.GetType().Name & "/" & x.Text & "/" & x.Visible & "/" & Convert.ToString(x.Tag)))) & " msgs " & String.Join("|", ProgramSession.Messages) & " enabled " & uc.btnNewRFI.Enabled)
-            done()
             PickProject(prj)
             Input("New RFI", tag & " subject")
             Input("New RFI", tag & " question")

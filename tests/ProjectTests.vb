@@ -114,7 +114,7 @@ Public Class ProjectTests
             If found IsNot Nothing Then Return found
             ProgramSession.Pump()
         Loop While DateTime.Now < deadline
-        Throw New Xunit.Sdk.XunitException("no such form showed: " & String.Join(" | ", ProgramSession.Messages))
+        Throw New Xunit.Sdk.XunitException("no such form showed: " & String.Join(" | ", ProgramSession.Messages) & " forms: " & ProgramSession.Ui(Function() String.Join(",", Application.OpenForms.Cast(Of Form)().Select(Function(x) x.GetType().Name & ":" & x.Text & ":" & x.Visible))))
     End Function
 
     ' Clicks a ribbon item the way the user does; a modal dialog it opens is left for the test to answer.

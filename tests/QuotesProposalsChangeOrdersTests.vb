@@ -49,6 +49,8 @@ Public Class QuotesProposalsChangeOrdersTests
         Dim prj = NewBiddingProject("Proposal recipients")
         Dim f = OpenProposals(prj)
         Try
+            ProgramSession.Pump()
+            Assert.Fail("opened")
             AddProposal(f)
             AddProposal(f)
             Dim written = Rows("SELECT * FROM prjprocn WHERE PrjMaId = @p0 AND CorMaId = 0 ORDER BY PrjProCnId", prj)

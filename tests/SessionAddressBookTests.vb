@@ -194,10 +194,13 @@ Public Class SessionAddressBookTests
                               End Sub)
             Assert.Equal("Springfield", CStr(Db("SELECT AddCoCi FROM addcoma WHERE AddCoNm=@p0", name)))
             ProgramSession.Ui(Sub()
+                                  f.grcAddressBook.FocusedView = f.dgvCompany ' as a click into the company grid does
+                                  f.dgvCompany.ClearSelection()
                                   f.dgvCompany.FocusedRowHandle = f.dgvCompany.LocateByValue("AddCoNm", name)
+                                  f.dgvCompany.SelectRow(f.dgvCompany.FocusedRowHandle)
                                   f.btnDelete.PerformClick()
                               End Sub)
-            Assert.Equal(0L, CLng(Db("SELECT COUNT(*) FROM addcoma WHERE AddCoNm=@p0", name)))
+            Assert.True(0L = CLng(Db("SELECT COUNT(*) FROM addcoma WHERE AddCoNm=@p0", name)), "not deleted: " & String.Join(" | ", ProgramSession.Messages))
         Finally
             Db("DELETE FROM addcoma WHERE AddCoNm=@p0", name)
             ProgramSession.Ui(Sub() f.Close())
@@ -227,30 +230,63 @@ Public Class SessionAddressBookTests
         End Try
     End Sub
 
+    ' Opens Contacts and adds a contact of company 1 through its grid, as the user does.
+    Private Shared Function AddContact(last As String) As frmContacts
+        ClickMain("btnContacts")
+        Dim f = ProgramSession.Find(Of frmContacts)()
+        Assert.NotNull(f)
+        ProgramSession.Ui(Sub()
+                              f.dgvContacts.AddNewRow()
+                              f.dgvContacts.SetFocusedRowCellValue(f.colAddCoNu, 1)
+                              f.dgvContacts.SetFocusedRowCellValue(f.colAddCnFn, "Ada")
+                              f.dgvContacts.SetFocusedRowCellValue(f.colAddCnLn, last)
+                              f.dgvContacts.SetFocusedRowCellValue(f.colAddCnEm, "ada@example.com")
+                              f.dgvContacts.UpdateCurrentRow()
+                          End Sub)
+        Return f
+    End Function
+
+    Private Shared Sub DropContact(f As frmContacts, last As String)
+        ProgramSession.Ui(Sub()
+                              Dim h = f.dgvContacts.LocateByValue("AddCnLn", last)
+                              If h >= 0 Then f.dgvContacts.DeleteRow(h)
+                              f.Close()
+                          End Sub)
+        Db("DELETE FROM addcocn WHERE AddCnLn=@p0", last)
+    End Sub
+
     ' AB-2: a contact added in the Contacts list is saved to addcocn.
     <Fact>
     Public Sub Contacts_AddContactSavesToAddcocn()
         Dim last = Unique("AB2")
-        ClickMain("btnContacts")
-        Dim f = ProgramSession.Find(Of frmContacts)()
-        Assert.NotNull(f)
+        Dim f = AddContact(last)
         Try
-            ProgramSession.Ui(Sub()
-                                  f.dgvContacts.AddNewRow()
-                                  f.dgvContacts.SetFocusedRowCellValue(f.colAddCoNu, 1)
-                                  f.dgvContacts.SetFocusedRowCellValue(f.colAddCnFn, "Ada")
-                                  f.dgvContacts.SetFocusedRowCellValue(f.colAddCnLn, last)
-                                  f.dgvContacts.SetFocusedRowCellValue(f.colAddCnEm, "ada@example.com")
-                                  f.dgvContacts.UpdateCurrentRow()
-                              End Sub)
             Assert.Equal("1|Ada|ada@example.com", CStr(Db("SELECT CONCAT_WS('|', AddCoNu, AddCnFn, AddCnEm) FROM addcocn WHERE AddCnLn=@p0", last)))
         Finally
+            DropContact(f, last)
+        End Try
+    End Sub
+
+    ' AB-3: Send Email (Outlook) opens a draft addressed to the selected contacts.
+    <Fact>
+    Public Sub Contacts_SendEmailAddressesDraftToSelectedContacts()
+        Dim last = Unique("AB3")
+        Dim outbox = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), "j1-outbox-" & Guid.NewGuid().ToString("N"))).FullName
+        Environment.SetEnvironmentVariable("PRIROLIO_OUTLOOK_OUTBOX", outbox)
+        Dim f = AddContact(last)
+        Try
             ProgramSession.Ui(Sub()
-                                  Dim h = f.dgvContacts.LocateByValue("AddCnLn", last)
-                                  If h >= 0 Then f.dgvContacts.DeleteRow(h)
-                                  f.Close()
+                                  f.dgvContacts.ClearSelection()
+                                  f.dgvContacts.FocusedRowHandle = f.dgvContacts.LocateByValue("AddCnLn", last)
+                                  f.dgvContacts.SelectRow(f.dgvContacts.FocusedRowHandle)
+                                  f.btnSendEmail.PerformClick()
                               End Sub)
-            Db("DELETE FROM addcocn WHERE AddCnLn=@p0", last)
+            Dim draft = Directory.GetFiles(outbox)
+            Assert.True(draft.Length = 1, "no draft: " & String.Join(" | ", ProgramSession.Messages))
+            Assert.Equal("To: ada@example.com;", File.ReadAllLines(draft(0)).First())
+        Finally
+            DropContact(f, last)
+            Directory.Delete(outbox, True)
         End Try
     End Sub
 End Class

@@ -149,7 +149,8 @@ Module bidcrm
         parPrjFillStatus.Value = prjStPhId
         parPrjFillState.Value = PrjStateId
         FillDatatable(dtProjects, taProjects, True)
-        FillDatatable(dtPrjStatusCount, taPrjStatusCount, True)
+        ' The counts' query is set up by the project list (frmPrjUser.SetupNavBar), which may not have opened yet.
+        If taPrjStatusCount.SelectCommand IsNot Nothing Then FillDatatable(dtPrjStatusCount, taPrjStatusCount, True)
     End Sub
 
     Public Sub FillPayLibraryBidResults(ByVal CmoPayLibId As Integer, Optional ByVal clearData As Boolean = True)

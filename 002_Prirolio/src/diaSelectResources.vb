@@ -49,6 +49,8 @@ Public Class diaSelectResources
         colCmoResLiTde.ColumnEdit = rilTrades
         'setup drop downs
         DropDowns.SetupResourceLibrary()
+        ' The layout file is saved on closing; its folder is otherwise made only on the Projects start.
+        IO.Directory.CreateDirectory(IO.Path.GetDirectoryName(fileLayout))
 
         'Setup resources to gridview
         Select Case formType

@@ -571,7 +571,11 @@ ORDER BY h.Path;"
         Select Case emailApplication
             Case 1  ' Outlook
 
-                ' The Outlook path does not use the selected rows.
+                ' The selected contacts with an address are the draft's recipients.
+                For Each h In arrSelected
+                    Dim drAddCoCnInfo = dtAddCoCnInfo.Rows.Find(dgv.GetDataRow(h)("AddCoCnId"))
+                    If Not IsDBNull(drAddCoCnInfo("AddCnEm")) Then dtEmailTo.Rows.Add(drAddCoCnInfo("AddCnFnLn"), drAddCoCnInfo("AddCnEm"))
+                Next
                 SendOutlookEmail(emailSubject, "")
 
             Case 2

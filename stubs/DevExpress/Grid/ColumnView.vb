@@ -175,6 +175,14 @@ Namespace DevExpress.XtraGrid.Views.Base
             RaiseEvent Click(Me, e)
         End Sub
         Protected Sub RaiseDoubleClick(e As EventArgs)
+            ' DevExpress passes DXMouseEventArgs (handlers read its Location)
+            Dim m = TryCast(e, MouseEventArgs)
+            If m Is Nothing Then
+                Dim p = If(_grid Is Nothing, Point.Empty, _grid.PointToClient(Control.MousePosition))
+                e = New DXMouseEventArgs(MouseButtons.Left, 2, p.X, p.Y, 0)
+            ElseIf Not TypeOf e Is DXMouseEventArgs Then
+                e = New DXMouseEventArgs(m.Button, m.Clicks, m.X, m.Y, m.Delta)
+            End If
             RaiseEvent DoubleClick(Me, e)
         End Sub
         Protected Sub RaiseMouseDown(e As MouseEventArgs)
@@ -296,7 +304,7 @@ Namespace DevExpress.XtraGrid.Views.Base
             ElseIf _grid IsNot Nothing AndAlso _grid.MainView Is Me Then
                 src = _grid.DataSource : member = _grid.DataMember
             End If
-            If TypeOf src Is DataTable AndAlso member = DirectCast(src, DataTable).TableName Then member = ""   ' a table named as its own member
+            If TypeOf src Is DataTable AndAlso Not DirectCast(src, DataTable).ChildRelations.Contains(member) Then member = ""   ' a member left from the designer's source
             Dim lst As IList = Nothing
             If src IsNot Nothing Then
                 Try
@@ -1424,12 +1432,33 @@ Namespace DevExpress.XtraGrid.Views.Base
             If tb IsNot Nothing Then
                 RemoveHandler tb.TextChanged, AddressOf Editor_TextChanged
                 AddHandler tb.TextChanged, AddressOf Editor_TextChanged
+                RemoveHandler tb.KeyDown, AddressOf Editor_KeyDown
+                AddHandler tb.KeyDown, AddressOf Editor_KeyDown
+            End If
+            Dim cb = TryCast(e.Control, ComboBox)
+            If cb IsNot Nothing Then
+                RemoveHandler cb.DropDown, AddressOf Editor_DropDown
+                AddHandler cb.DropDown, AddressOf Editor_DropDown
             End If
             RaiseEvent ShownEditor(Me, EventArgs.Empty)
+        End Sub
+        ' The cell's drop-down opens: the column's item raises BeforePopup and Popup, the cell's editor the sender.
+        Private Sub Editor_DropDown(sender As Object, e As EventArgs)
+            Dim item = TryCast(ColumnOf(_dgv.CurrentCell.ColumnIndex)?.ColumnEdit, RepositoryItemPopupBase)
+            If item IsNot Nothing Then item.RaisePopup(If(CObj(_activeEditor), sender))
+        End Sub
+        ' F4 (or Ctrl+Enter) in a button-edit cell presses its first button, as a click on the cell's button does.
+        Private Sub Editor_KeyDown(sender As Object, e As KeyEventArgs)
+            If e.KeyCode <> Keys.F4 AndAlso e.KeyData <> (Keys.Control Or Keys.Enter) Then Return
+            Dim item = TryCast(ColumnOf(_dgv.CurrentCell.ColumnIndex)?.ColumnEdit, RepositoryItemButtonEdit)
+            If item Is Nothing OrElse TypeOf item Is RepositoryItemPopupBase OrElse item.Buttons.Count = 0 Then Return
+            item.RaiseButtonClick(If(CObj(_activeEditor), sender), New DevExpress.XtraEditors.Controls.ButtonPressedEventArgs(item.Buttons(0)))
+            e.Handled = True
         End Sub
         Private Sub Editor_TextChanged(sender As Object, e As EventArgs)
             If _dgv.CurrentCell Is Nothing OrElse Not _dgv.IsCurrentCellInEditMode Then Return
             If _activeEditor IsNot Nothing Then _activeEditor.EditValue = DirectCast(sender, Control).Text
+            ColumnOf(_dgv.CurrentCell.ColumnIndex)?.ColumnEdit?.RaiseEditValueChanged(If(CObj(_activeEditor), sender), EventArgs.Empty)
             RaiseEvent CellValueChanging(Me, New CellValueChangedEventArgs(PublicHandle(HandleOf(_dgv.CurrentCell.RowIndex)), ColumnOf(_dgv.CurrentCell.ColumnIndex), DirectCast(sender, Control).Text, _editOldValue))
         End Sub
         Private Sub Dgv_DirtyStateChanged(sender As Object, e As EventArgs)

@@ -1,0 +1,421 @@
+Imports Prirolio
+Imports DevExpress.XtraBars
+Imports DevExpress.XtraGrid.Views.Grid
+
+' B.11 Cost DB libraries & historical data, B.12 Admin settings & lookup lists (notes/jobs.md): each job started from
+' frmMaster's ribbon as a user starts it, rows entered in the program's grids, what they wrote read back.
+Public Class LibrariesAdminTests
+    Implements IDisposable
+
+    Private ReadOnly Tag As String = "j7-" & Guid.NewGuid().ToString("N").Substring(0, 8)
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Cleanup()
+        Exec("DELETE FROM umid WHERE UmId = @p0", Tag)
+        Exec("DELETE FROM settings_user WHERE UserId = @p0", Tag)
+        Exec("DELETE FROM usersettings WHERE UserId = @p0", Tag)
+        Exec("DELETE FROM settings_instance WHERE SettingId = @p0", Tag)
+    End Sub
+
+    ' Clicks a ribbon button of the main window (some are Private there) and returns the document of type T it opens.
+    Private Shared Function Open(Of T As Control)(button As String) As T
+        Dim main = ProgramSession.Main
+        Dim item = CType(main.GetType().GetProperty(button, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public Or
+                                                    Reflection.BindingFlags.Instance).GetValue(main), BarItem)
+        ProgramSession.Ui(Sub() item.PerformClick())
+        Dim found = ProgramSession.Find(Of T)()
+        Assert.NotNull(found)
+        Return found
+    End Function
+
+    Private Shared Sub Close(c As Control)
+        ProgramSession.Ui(Sub() c.FindForm().Close())
+    End Sub
+
+    ' A form the program shows (a dialog), once it is open and visible.
+    Private Shared Function WaitForm(Of T As Form)(Optional match As Func(Of T, Boolean) = Nothing) As T
+        Dim deadline = DateTime.Now.AddSeconds(20)
+        Do
+            Dim f = ProgramSession.Ui(Function() Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(x) x.Visible AndAlso (match Is Nothing OrElse match(x))))
+            If f IsNot Nothing Then Return f
+            ProgramSession.Pump()
+        Loop While DateTime.Now < deadline
+        Throw New TimeoutException("no " & GetType(T).Name & " showed")
+    End Function
+
+    ' Starts an action that shows a modal dialog, without waiting for it.
+    Private Shared Sub Start(action As Action)
+        ProgramSession.Main.BeginInvoke(action)
+    End Sub
+
+    ' Enters a new row in a grid (new row, its values, leave the row) and returns the row.
+    Private Shared Function AddRow(view As GridView, ParamArray cells As (Field As String, Value As Object)()) As DataRow
+        Return ProgramSession.Ui(Function()
+                                     view.AddNewRow()
+                                     Dim r = view.GetFocusedDataRow()
+                                     For Each c In cells
+                                         r(c.Field) = c.Value
+                                     Next
+                                     Assert.True(view.UpdateCurrentRow())
+                                     Return r
+                                 End Function)
+    End Function
+
+    ' Edits a cell of the focused row as the grid's editor does (the row goes into edit, the value in) and leaves the row.
+    Private Shared Sub EditCell(view As GridView, field As String, value As Object)
+        CType(view.GetFocusedRow(), DataRowView).BeginEdit()
+        view.SetFocusedRowCellValue(field, value)
+        Assert.True(view.UpdateCurrentRow())
+    End Sub
+
+    ' L-5/6/9: cost codes, soft costs, default phases, units of measure and fuel: a row entered in each library's grid is
+    ' saved at once with the id the form gives it.
+    <Fact>
+    Public Sub SmallLibraries_RowEnteredInGrid_IsSavedWithItsId()
+        Dim costCodes = Open(Of frmCostAccLibrary)("btnCostAccLib")
+        Dim code = AddRow(costCodes.dgvCostAccLib, ("CmoCosAccLibCode", Tag), ("CmoCosAccLibDesc", "Cost code"))
+        Track("cmocosacclib", "CmoCosAccLibId", CInt(code("CmoCosAccLibId")))
+        Assert.Equal("Cost code", CStr(Row("SELECT CmoCosAccLibDesc FROM cmocosacclib WHERE CmoCosAccLibCode = @p0", Tag)(0)))
+        Close(costCodes)
+
+        Dim softCosts = Open(Of frmProjectSoftCostLibrary)("btnSoftCostLibrary")
+        Dim soft = AddRow(softCosts.dgvProjectSoftCostLibrary, ("ProjectSoftCostDesc", Tag), ("ProjectSoftCostValue", 2.5D))
+        Track("projectsoftcostlibrary", "ProjectSoftCostLibId", CInt(soft("ProjectSoftCostLibId")))
+        Assert.Equal(2.5D, CDec(Row("SELECT ProjectSoftCostValue FROM projectsoftcostlibrary WHERE ProjectSoftCostDesc = @p0", Tag)(0)))
+        Close(softCosts)
+
+        Dim phases = Open(Of diaPhaseDef)("btnPhases")
+        Dim phase = AddRow(phases.dgvDefPhases, ("PrjPhDefCode", Tag), ("PrjPhDefDesc", "Phase"))
+        Track("prjphdef", "PrjPhDefId", CInt(phase("PrjPhDefId")))
+        Assert.Equal("Phase", CStr(Row("SELECT PrjPhDefDesc FROM prjphdef WHERE PrjPhDefCode = @p0", Tag)(0)))
+        Close(phases)
+
+        Dim units = Open(Of xucUmLibrary)("btnUm")
+        AddRow(units.dgvUm, ("UmId", Tag), ("UmDesc", "Unit"))
+        Assert.Equal("Unit", CStr(Row("SELECT UmDesc FROM umid WHERE UmId = @p0", Tag)(0)))
+        Close(units)
+
+        Dim fuel = Open(Of frmFuelLibrary)("btnFuelLibrary")
+        Dim fuelRow = AddRow(fuel.dgvFuelLibrary, ("CmoResLiFuelDesc", Tag), ("CmoResLiFuelRate", 3.25D))
+        Track("cmoreslifuel", "CmoResLiFuelId", CInt(fuelRow("CmoResLiFuelId")))
+        Assert.Equal(3.25D, CDec(Row("SELECT CmoResLiFuelRate FROM cmoreslifuel WHERE CmoResLiFuelDesc = @p0", Tag)(0)))
+        Close(fuel)
+    End Sub
+
+    ' L-2 and L-3: a new work task entered through New Work Task (its edit form) goes into the library; a new work task
+    ' group takes it through Add Work Task (the library as a dialog, rows ticked).
+    <Fact>
+    Public Sub WorkTaskLibrary_NewTask_ThenGroupAddsItThroughTheDialog()
+        Dim tasks = Open(Of frmWorkTasks)("btnCostItems")
+        ProgramSession.Ui(Sub()
+                              tasks.btnAddNewWorkTask.PerformClick()
+                              With tasks.dgvCostItemLibrary
+                                  .SetFocusedRowCellValue("CmoCosLibDe", Tag)
+                                  .SetFocusedRowCellValue("CmoCosLibUm", "EA")
+                                  .SetFocusedRowCellValue("CmoCosSource", 1)
+                                  .SetFocusedRowCellValue("CmoCosLibTde", 1)
+                              End With
+                          End Sub)
+        Dim editForm = WaitForm(Of Form)(Function(f) f.GetType() Is GetType(Form) AndAlso f.Modal)
+        ProgramSession.Ui(Sub() editForm.AcceptButton.PerformClick())
+        ProgramSession.Pump()
+        Dim taskId = Track("cmocoslib", "CmoCosLibId", CInt(Row("SELECT CmoCosLibId FROM cmocoslib WHERE CmoCosLibDe = @p0", Tag)(0)))
+        Close(tasks)
+
+        Dim groups = Open(Of frmWorkTaskGroup)("btnWorkTaskGroups")
+        AddRow(groups.dgvWorkTaskGroup, ("GroupDescription", Tag), ("Um", "EA"))
+        Dim groupId = Track("worktask_group", "Id", CInt(Row("SELECT Id FROM worktask_group WHERE GroupDescription = @p0", Tag)(0)))
+        Track("worktask_group_tasks", "WorkTaskGroupId", groupId)
+        ProgramSession.Ui(Sub() groups.dgvWorkTaskGroup.FocusedRowHandle = groups.dgvWorkTaskGroup.LocateByValue("GroupDescription", Tag))
+        Start(Sub() groups.btnAddWorkTask.PerformClick())
+        Dim picker = WaitForm(Of frmWorkTasks)(Function(f) f.formType = "Dialog")
+        ProgramSession.Ui(Sub()
+                              With picker.dgvCostItemLibrary
+                                  .SelectRow(.LocateByValue("CmoCosLibDe", Tag))
+                              End With
+                              picker.btnOk.PerformClick()
+                          End Sub)
+        ProgramSession.Pump()
+        Dim member = Row("SELECT WorkTaskId, ParentQtyRatio FROM worktask_group_tasks WHERE WorkTaskGroupId = @p0", groupId)
+        Assert.Equal(taskId, CInt(member("WorkTaskId")))
+        Assert.Equal(1D, CDec(member("ParentQtyRatio")))
+        Close(groups)
+    End Sub
+
+    ' L-1: New Resource: the wizard (type, trade, description, rate, unit) adds a material to the company resource library.
+    <Fact>
+    Public Sub ResourceLibrary_NewResourceWizard_AddsTheResource()
+        Dim resources = Open(Of diaSelectResources)("btnResources")
+        Start(Sub() resources.btnNewResource.PerformClick())
+        Dim wizard = WaitForm(Of wizNewLibResource)()
+        ProgramSession.Ui(Sub()
+                              wizard.radResType.EditValue = 300
+                              wizard.txtTrade.Tag = 1 : wizard.txtTrade.Text = "01"
+                              wizard.WizardControl1.SelectedPage = wizard.WizardPage1
+                              wizard.txtResDesc.EditValue = Tag
+                              wizard.txtRate.EditValue = "12.5"
+                              wizard.cboUm.EditValue = "EA"
+                              wizard.WizardControl1.SetNextPage()
+                              FindButton(wizard.WizardControl1, "&Finish").PerformClick()
+                          End Sub)
+        ProgramSession.Pump()
+        Dim res = Row("SELECT CmoResLiUi, CmoResLiTy, CmoResLiBr, CmoResLiUm, CmoResLiTde, ProductionBased FROM cmoresli WHERE CmoResLiDe = @p0", Tag)
+        Track("cmoresli", "CmoResLiUi", CInt(res("CmoResLiUi")))
+        Assert.Equal((300, 12.5D, "EA", 1, 0), (CInt(res("CmoResLiTy")), CDec(res("CmoResLiBr")), CStr(res("CmoResLiUm")), CInt(res("CmoResLiTde")), CInt(res("ProductionBased"))))
+        Assert.True(ProgramSession.Ui(Function() resources.dgvSelectResources.LocateByValue("CmoResLiDe", Tag) >= 0))
+        Close(resources)
+    End Sub
+
+    Private Shared Function FindButton(c As Control, text As String) As Button
+        For Each child As Control In c.Controls
+            If TypeOf child Is Button AndAlso child.Text = text Then Return DirectCast(child, Button)
+            Dim b = FindButton(child, text)
+            If b IsNot Nothing Then Return b
+        Next
+        Return Nothing
+    End Function
+
+    ' L-7: Trades > Import Master Format: the Master Format entry picked in the dialog becomes a trade with its code.
+    <Fact>
+    Public Sub Trades_ImportFromMasterFormat_AddsTheTrade()
+        Dim system = ConnectionString.Replace("Database=prirolio_demo", "Database=prirolio_system")
+        Dim id = 900000 + New Random().Next(99999)
+        Using cn As New MySqlConnector.MySqlConnection(system)
+            cn.Open()
+            Dim cmd As New MySqlConnector.MySqlCommand("INSERT INTO masterformat (MasterFormatId, MasterFormatCode, MasterFormatDesc) VALUES (@id, @code, 'Master format entry')", cn)
+            cmd.Parameters.AddWithValue("@id", id) : cmd.Parameters.AddWithValue("@code", Tag)
+            cmd.ExecuteNonQuery()
+        End Using
+        Try
+            Dim trades = Open(Of frmTdeSetup)("btnCostItemTrades")
+            Start(Sub() trades.btnImportMasterFormat.PerformClick())
+            Dim picker = WaitForm(Of frmMasterFormat)()
+            ProgramSession.Ui(Sub()
+                                  picker.tlsMasterFormat.FocusedNode = picker.tlsMasterFormat.Nodes.First(Function(n) Equals(n.GetValue("MasterFormatCode"), Tag))
+                                  picker.btnOkDialog.PerformClick()
+                              End Sub)
+            ProgramSession.Pump()
+            Dim trade = Row("SELECT TdeId, TdeDesc FROM trade WHERE TdeCode = @p0", Tag)
+            Track("trade", "TdeId", CInt(trade("TdeId")))
+            Assert.Equal("Master format entry", CStr(trade("TdeDesc")))
+            Close(trades)
+        Finally
+            Using cn As New MySqlConnector.MySqlConnection(system)
+                cn.Open()
+                Dim cmd As New MySqlConnector.MySqlCommand("DELETE FROM masterformat WHERE MasterFormatId = @id", cn)
+                cmd.Parameters.AddWithValue("@id", id)
+                cmd.ExecuteNonQuery()
+            End Using
+        End Try
+    End Sub
+
+    ' L-8 (and the entity lists of AD-3): a scope group added in Scope Groups, then a scope of that group in the scope
+    ' library, numbered within its group.
+    <Fact>
+    Public Sub Scopes_NewGroupThenScopeOfThatGroup_IsNumberedAndSaved()
+        Dim groups = Open(Of frmEntityItems)("btnScopeGroups")
+        Dim group = CInt(AddRow(groups.dgvEntityItems, ("EntityItemDesc", Tag))("EntityItemId"))
+        Track("entityitems", "EntityItemId", group)
+        Assert.Equal(4, CInt(Row("SELECT EntityId FROM entityitems WHERE EntityItemId = @p0 AND EntityItemDesc = @p1", group, Tag)(0)))
+        Close(groups)
+
+        Dim scopes = Open(Of frmScopes)("btnScopes")
+        Track("prjproscopesstd", "PrjProScopeStdType", group)
+        ProgramSession.Ui(Sub()
+                              scopes.dgvScopes.AddNewRow()
+                              scopes.dgvScopes.SetFocusedRowCellValue("PrjProScopeStdType", group)   ' picked in the group column
+                              scopes.dgvScopes.GetFocusedDataRow()("PrjProScopeStdDe") = Tag
+                              Assert.True(scopes.dgvScopes.UpdateCurrentRow())
+                          End Sub)
+        Dim scope = Row("SELECT PrjProScopeStdNu FROM prjproscopesstd WHERE PrjProScopeStdType = @p0 AND PrjProScopeStdDe = @p1", group, Tag)
+        Assert.False(IsDBNull(scope(0)))
+        Close(scopes)
+    End Sub
+
+    ' L-10: Pay Item History: a search by description lists the matching pay items of past estimates with their project.
+    <Fact>
+    Public Sub PayItemHistory_SearchByDescription_ListsPastPayItems()
+        Dim pay = NewPayItem(NewProject(), 5, 0)
+        Exec("UPDATE cmopayma SET CmoPayDe = @p1, CmoPayUp = 42 WHERE CmoPayId = @p0", pay, Tag & " trench")
+        Dim history = Open(Of frmPayHist)("btnPayItemHistory")
+        Dim found = ProgramSession.Ui(Function()
+                                          history.txtDescription.Text = Tag
+                                          history.btnLoadPayItems.PerformClick()
+                                          Return Enumerable.Range(0, history.dgvPayItemHist.RowCount).Select(Function(h) history.dgvPayItemHist.GetDataRow(h)).ToList()
+                                      End Function)
+        Assert.Equal(pay, CInt(Assert.Single(found)("CmoPayId")))
+        Assert.Equal(42D, CDec(found(0)("CmoPayUp")))
+        Close(history)
+    End Sub
+
+    ' L-11: Work Task History: a past estimate's task found by description and assigned to a library work task takes the
+    ' library task's id and trade.
+    <Fact>
+    Public Sub WorkTaskHistory_AssignToLibraryTask_SetsLibraryIdAndTrade()
+        Dim task = NewTask(NewPayItem(NewProject(), 1, 0), 10)
+        Exec("UPDATE cmocosma SET CmoCosMaDe = @p1 WHERE CmoCosMaId = @p0", task, Tag & " history")
+        Dim library = Track("cmocoslib", "CmoCosLibId", Exec("INSERT INTO cmocoslib (CmoCosLibDe, CmoCosLibUm, CmoCosLibTde, CmoCosSource, Active) VALUES (@p0, 'EA', 2, 1, 1)", Tag & " library"))
+        Dim history = Open(Of frmCostItemHistory)("btnCostItemHistory")
+        ProgramSession.Ui(Sub()
+                              history.txtDescription.Text = Tag & " history"
+                              history.btnLoadCostItems.PerformClick()
+                              Assert.Equal(1, history.dgvCostItem.RowCount)
+                              history.dgvCostItem.FocusedRowHandle = 0
+                              history.dgvCostItem.SelectRow(0)
+                          End Sub)
+        Start(Sub() history.btnAssignLibraryItem.PerformClick())
+        Dim picker = WaitForm(Of frmWorkTasks)(Function(f) f.formType = "Assign")
+        ProgramSession.Ui(Sub()
+                              picker.dgvCostItemLibrary.FocusedRowHandle = picker.dgvCostItemLibrary.LocateByValue("CmoCosLibId", library)
+                              picker.btnDiaOk.PerformClick()
+                          End Sub)
+        ProgramSession.Pump()
+        Dim assigned = Row("SELECT CmoCosLibId, TdeId FROM cmocosma WHERE CmoCosMaId = @p0", task)
+        Assert.Equal((library, 2), (CInt(assigned("CmoCosLibId")), CInt(assigned("TdeId"))))
+        Close(history)
+    End Sub
+
+    ' L-12: Resource Quote History lists the vendor quotes a library resource got, found by the resource's description.
+    <Fact>
+    Public Sub ResourceQuoteHistory_SearchByResource_ListsItsQuotes()
+        Dim prj = NewProject()
+        Dim resource = NewLibraryResource(300, 0, 10)
+        Exec("UPDATE cmoresli SET CmoResLiDe = @p1 WHERE CmoResLiUi = @p0", resource, Tag & " pipe")
+        Exec("INSERT INTO qtema_res (PrjMaId, CmoResLiId, QteMaQty, QteMaUp, QteMaTot) VALUES (@p0, @p1, 10, 7.5, 75)", prj, resource)
+        Dim history = Open(Of frmQuoteHistoryResource)("btnRfqRes")
+        Dim found = ProgramSession.Ui(Function()
+                                          history.txtDescription.Text = Tag
+                                          history.btnLoadCostItems.PerformClick()
+                                          Return Enumerable.Range(0, history.dgvQuoteResource.RowCount).Select(Function(h) history.dgvQuoteResource.GetDataRow(h)).ToList()
+                                      End Function)
+        Assert.Equal((prj, 7.5D), (CInt(Assert.Single(found)("PrjMaId")), CDec(found(0)("QteMaUp"))))
+        Close(history)
+    End Sub
+
+    ' AD-3: the project lookup lists: a project status, a project type, a project folder and a project stage (an entity
+    ' list) entered in their grids are saved with the ids the forms give them.
+    <Fact>
+    Public Sub ProjectLookupLists_RowsEnteredInGrids_AreSaved()
+        Dim statuses = Open(Of frmPrjStatus)("btnPrjStatus")
+        Track("prjstph", "PrjStPhId", CInt(AddRow(statuses.gvwPrjStatus, ("PrjStPhDe", Tag))("PrjStPhId")))
+        Assert.Equal(1000, CInt(Row("SELECT PrjStId FROM prjstph WHERE PrjStPhDe = @p0", Tag)(0)))
+        Close(statuses)
+
+        Dim types = Open(Of frmPrjType)("btnPrjTypes")
+        Track("prjty", "PrjTyId", CInt(AddRow(types.dgvPrjTypes, ("PrjTyDe", Tag))("PrjTyId")))
+        Assert.Equal(TestUser, CInt(Row("SELECT AlvariaCrBy FROM prjty WHERE PrjTyDe = @p0", Tag)(0)))
+        Close(types)
+
+        Dim folders = Open(Of frmPrjFoldersStructure)("btnPrjFolders")
+        Track("projectfolders", "ProjectFolderId", CInt(AddRow(folders.dgvPrjFolders, ("ProjectFolderDesc", Tag))("ProjectFolderId")))
+        Assert.Single(Rows("SELECT * FROM projectfolders WHERE ProjectFolderDesc = @p0", Tag))
+        Close(folders)
+
+        Dim stages = Open(Of frmEntityItems)("btnPrjStages")
+        Track("entityitems", "EntityItemId", CInt(AddRow(stages.dgvEntityItems, ("EntityItemDesc", Tag))("EntityItemId")))
+        Assert.Equal(14, CInt(Row("SELECT EntityId FROM entityitems WHERE EntityItemDesc = @p0", Tag)(0)))
+        Close(stages)
+    End Sub
+
+    ' AD-1: Users > Edit User opens the user's settings; a setting changed in its grid is saved for that user.
+    <Fact>
+    Public Sub Users_EditUser_SettingChangedIsSavedForThatUser()
+        Dim contact = Track("addcocn", "AddCoCnId", Exec("INSERT INTO addcocn (AddCnFn, AddCnLn) VALUES ('Test', @p0)", Tag))
+        Exec("INSERT INTO usersettings (UserId, ContactId) VALUES (@p0, @p1)", Tag, contact)
+        Exec("INSERT INTO settings_user (UserId, SettingId, SettingType, SettingValue, SettingModule) VALUES (@p0, 'Default Um', 1, 'EA', 'User')", Tag)
+        Dim users = Open(Of frmAlvariaUserList)("btnUsers")
+        ProgramSession.Ui(Sub()
+                              users.btnRefresh.PerformClick()
+                              users.dgvUsers.FocusedRowHandle = users.dgvUsers.LocateByValue("UserId", Tag)
+                              users.btnEditUser.PerformClick()
+                          End Sub)
+        Dim settings = ProgramSession.Find(Of frmUserLocalSettings)()
+        Assert.Equal(Tag, settings.UserName)
+        ProgramSession.Ui(Sub()
+                              With settings.dgvAttributeSettings
+                                  .FocusedRowHandle = .LocateByValue("SettingId", "Default Um")
+                                  EditCell(settings.dgvAttributeSettings, "SettingValue", "LF")
+                              End With
+                          End Sub)
+        Assert.Equal("LF", CStr(Row("SELECT SettingValue FROM settings_user WHERE UserId = @p0 AND SettingId = 'Default Um'", Tag)(0)))
+        Close(settings)
+        Close(users)
+    End Sub
+
+    ' AD-2: Company Settings lists the instance settings; a value changed in its grid is what the program reads next.
+    <Fact>
+    Public Sub CompanySettings_ValueChangedInGrid_IsTheInstanceSetting()
+        Exec("INSERT INTO settings_instance (SettingId, SettingModule, SettingValue, SettingDataType) VALUES (@p0, 'Test', 'before', 'Text')", Tag)
+        Dim settings = Open(Of frmCompanySettings)("btnCompanySettings")
+        ProgramSession.Ui(Sub()
+                              settings.dgvAttributeSettings.FocusedRowHandle = settings.dgvAttributeSettings.LocateByValue("SettingId", Tag)
+                              EditCell(settings.dgvAttributeSettings, "SettingValue", "after")
+                          End Sub)
+        Assert.Equal("after", CStr(CaltaBex.modPrirolio.GetInstanceSetting(Tag)))
+        Close(settings)
+    End Sub
+
+    ' AD-5: Exceptions lists the company's reported exceptions; one deleted there leaves the system database.
+    <Fact>
+    Public Sub Exceptions_DeletedInList_LeavesTheSystemDatabase()
+        Dim system = ConnectionString.Replace("Database=prirolio_demo", "Database=prirolio_system")
+        Dim id As Integer
+        Using cn As New MySqlConnector.MySqlConnection(system)
+            cn.Open()
+            Dim cmd As New MySqlConnector.MySqlCommand("INSERT INTO seiexceptions (AddCoNu, AlvariaExceptionsDate, AlvariaExceptionsForm, AlvariaExceptionsDetail) VALUES (1, NOW(), @form, 'detail')", cn)
+            cmd.Parameters.AddWithValue("@form", Tag)
+            cmd.ExecuteNonQuery()
+            id = CInt(cmd.LastInsertedId)
+        End Using
+        Dim count = Function()
+                        Using cn As New MySqlConnector.MySqlConnection(system)
+                            cn.Open()
+                            Dim cmd As New MySqlConnector.MySqlCommand("SELECT COUNT(*) FROM seiexceptions WHERE AlvariaExceptionsId = @id", cn)
+                            cmd.Parameters.AddWithValue("@id", id)
+                            Return CInt(cmd.ExecuteScalar())
+                        End Using
+                    End Function
+        Try
+            Dim exceptions = Open(Of xucExceptions)("btnLocalExceptions")
+            ProgramSession.Ui(Sub()
+                                  exceptions.btnExceptionRefresh.PerformClick()
+                                  With exceptions.dgvExceptions
+                                      Dim h = .LocateByValue("AlvariaExceptionsId", id)
+                                      Assert.True(h >= 0)
+                                      .ClearSelection() : .FocusedRowHandle = h : .SelectRow(h)
+                                  End With
+                                  exceptions.btnDelete.PerformClick()
+                              End Sub)
+            Assert.Equal(0, count())
+            Close(exceptions)
+        Finally
+            If count() > 0 Then
+                Using cn As New MySqlConnector.MySqlConnection(system)
+                    cn.Open()
+                    Dim cmd As New MySqlConnector.MySqlCommand("DELETE FROM seiexceptions WHERE AlvariaExceptionsId = @id", cn)
+                    cmd.Parameters.AddWithValue("@id", id)
+                    cmd.ExecuteNonQuery()
+                End Using
+            End If
+        End Try
+    End Sub
+
+    ' AD-8: a grid's layout (here a column hidden in Cost Codes) is saved with the grid's layout row on closing, comes back
+    ' on the next opening, and the layout is listed in Grid Layouts.
+    <Fact>
+    Public Sub GridLayout_SavedOnClosing_IsRestoredOnOpening()
+        Dim codes = Open(Of frmCostAccLibrary)("btnCostAccLib")
+        ProgramSession.Ui(Sub() codes.dgvCostAccLib.Columns("CmoCosAccLibNotes").Visible = False)
+        Close(codes)
+        Try
+            codes = Open(Of frmCostAccLibrary)("btnCostAccLib")
+            Assert.False(ProgramSession.Ui(Function() codes.dgvCostAccLib.Columns("CmoCosAccLibNotes").Visible))
+            Dim layouts = Open(Of frmGridLayouts)("btnGridLayouts")
+            Assert.True(ProgramSession.Ui(Function() layouts.dgvGridLayouts.LocateByValue("AlvariaGridName", "Cost Account Library") >= 0))
+            Close(layouts)
+        Finally
+            ProgramSession.Ui(Sub() codes.dgvCostAccLib.Columns("CmoCosAccLibNotes").Visible = True)
+            Close(codes)
+        End Try
+    End Sub
+End Class
