@@ -44,7 +44,8 @@ Public Class BillingTimeReportsTests
     Private Sub Answer(caption As String)
         Dim dialog As Form = Nothing
         WaitFor(Function()
-                    dialog = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.Visible AndAlso f.Text = caption AndAlso f.Tag IsNot "answered")
+                    dialog = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.Visible AndAlso f.Modal AndAlso f.Text = caption AndAlso
+                                                                              f.AcceptButton IsNot Nothing AndAlso Not Equals(f.Tag, "answered"))
                     Return dialog IsNot Nothing
                 End Function, "no dialog " & caption)
         ProgramSession.Ui(Sub()
@@ -76,6 +77,29 @@ Public Class BillingTimeReportsTests
     Private Function NewPayItem(project As Integer) As Integer
         Return Exec("INSERT INTO cmopayma (PrjMaId, CorMaId, CmoPayNo, CmoPayDe, CmoPayQt, CmoPayUp, CmoPayTot, CmoPayType, CmoPaySt) " &
                     "VALUES (@p0, 0, '10', 'Paving', 10, 100, 1000, 1, 1)", project)
+    End Function
+
+    ' A custom report as the report designer stores it in rptmaster.rptFile: a title label with the test's name.
+    Private Function NewStoredReport() As Integer
+        Dim layout As New DevExpress.XtraReports.UI.XtraReport()
+        Dim header As New DevExpress.XtraReports.UI.ReportHeaderBand()
+        header.Controls.Add(New DevExpress.XtraReports.UI.XRLabel With {.Name = "lblTitle", .Text = name})
+        layout.Bands.Add(header)
+        Using ms As New IO.MemoryStream()
+            layout.SaveLayoutToXml(ms)
+            Return Track("rptmaster", "rptId", Exec("INSERT INTO rptmaster (rptDescription, rptDataSourceType, Module, rptFile) VALUES (@p0, 1, 'Home', @p1)", name, ms.ToArray()))
+        End Using
+    End Function
+
+    ' A dashboard whose file is an uploaded document (docmaster), as Upload Dashboard stores it.
+    Private Function NewStoredDashboard() As Integer
+        Dim design As New DevExpress.DashboardCommon.Dashboard()
+        design.Title.Text = name
+        Dim file = IO.Path.GetTempFileName()
+        design.SaveToXml(file)
+        Dim documentId = Track("docmaster", "DocMaId", Exec("INSERT INTO docmaster (DocMaDe, DocMaTyId, DocMaBlob) VALUES (@p0, 3, @p1)", name, IO.File.ReadAllBytes(file)))
+        IO.File.Delete(file)
+        Return Track("dashboard", "DashboardId", Exec("INSERT INTO dashboard (DashboardDesc, DashboardDataSource, DocumentId, Module) VALUES (@p0, 1, @p1, 'Home')", name, documentId))
     End Function
 
     ' A mouse click on a tree node (nav bar links, tree lists).
@@ -153,6 +177,7 @@ Public Class BillingTimeReportsTests
         NewPayItem(project)
         Dim invoiceId = NewDraftInvoice(project, 1)
         Dim folder = IO.Path.Combine(CaltaBex.modPrirolio.defDirectory.Replace("\", "/"), project.ToString(), defFolderInvoices)
+        IO.Directory.CreateDirectory(folder) ' made with the project's folders when a project is created
         Dim list As xucInvoices = Nothing
         Dim invoice = OpenFromList(invoiceId, list)
         Post(Sub() invoice.btnSendInvoice.PerformClick())
@@ -162,5 +187,129 @@ Public Class BillingTimeReportsTests
         CloseDocument(invoice)
         CloseDocument(list)
         IO.Directory.Delete(IO.Path.Combine(CaltaBex.modPrirolio.defDirectory.Replace("\", "/"), project.ToString()), True)
+    End Sub
+
+    ' T-1: Home → My Timesheets → New Timesheet (date confirmed) writes a draft sheet; Submit Timesheet sends it (20).
+    <Fact>
+    Public Sub MyTimesheets_NewTimesheetThenSubmit_WritesSheetAndSubmitsIt()
+        Dim before = CInt(Row("SELECT IFNULL(MAX(TimeSheetId), 0) FROM timesheet")(0))
+        ProgramSession.Ui(Sub() UserHome.titMyTimesheets.PerformItemClick())
+        Dim sheets = Shown(Of frmTimeSheet)()
+        Post(Sub() sheets.btnNewTimesheet.PerformClick())
+        Answer("")   ' the proposed date
+        WaitFor(Function() Rows("SELECT 1 FROM timesheet WHERE TimeSheetId > @p0 AND TimeSheetResp = @p1", before, curUser).Length > 0, "no timesheet was written")
+        Dim sheetId = Track("timesheet", "TimeSheetId", CInt(Row("SELECT MAX(TimeSheetId) FROM timesheet WHERE TimeSheetResp = @p0", curUser)(0)))
+        Assert.Equal(10, CInt(Row("SELECT TimeSheetStatus FROM timesheet WHERE TimeSheetId = @p0", sheetId)(0)))
+        ProgramSession.Ui(Sub()
+                              sheets.dgvTimeSheet.FocusedRowHandle = sheets.dgvTimeSheet.LocateByValue("TimeSheetId", sheetId)
+                              sheets.btnSubmit.PerformClick()
+                          End Sub)
+        Assert.Equal(20, CInt(Row("SELECT TimeSheetStatus FROM timesheet WHERE TimeSheetId = @p0", sheetId)(0)))
+        ProgramSession.Ui(Sub() sheets.Close())
+    End Sub
+
+    ' T-2: Timesheet Admin lists submitted sheets with the admin group shown; Approve sets the sheet and its entries to 30.
+    <Fact>
+    Public Sub TimesheetAdmin_ApproveSubmittedSheet_ApprovesSheetAndEntries()
+        Dim sheetId = Track("timesheet", "TimeSheetId", Exec("INSERT INTO timesheet (TimeSheetDate, TimeSheetResp, TimeSheetStatus) VALUES ('2026-11-02', @p0, 20)", curUser))
+        Track("resourceactual", "TimeSheetId", sheetId)
+        Exec("INSERT INTO resourceactual (TimeSheetId, ResourceActualStatus) VALUES (@p0, 20)", sheetId)
+        ProgramSession.Ui(Sub() main.btnTimeSheetAdmin.PerformClick())
+        Dim admin = Shown(Of frmTimeSheet)()
+        WaitFor(Function() admin.dgvTimeSheet.LocateByValue("TimeSheetId", sheetId) >= 0, "the submitted sheet is not listed")
+        Assert.True(ProgramSession.Ui(Function() admin.pgrAdmin.Visible), "the Approve/Reject group is hidden")
+        ProgramSession.Ui(Sub()
+                              admin.dgvTimeSheet.FocusedRowHandle = admin.dgvTimeSheet.LocateByValue("TimeSheetId", sheetId)
+                              admin.btnApprove.PerformClick()
+                          End Sub)
+        Dim sheet = Row("SELECT TimeSheetStatus, TimeSheetAppBy FROM timesheet WHERE TimeSheetId = @p0", sheetId)
+        Assert.Equal(30, CInt(sheet("TimeSheetStatus")))
+        Assert.Equal(CInt(curUser), CInt(sheet("TimeSheetAppBy")))
+        Assert.Equal(30, CInt(Row("SELECT ResourceActualStatus FROM resourceactual WHERE TimeSheetId = @p0", sheetId)(0)))
+        ProgramSession.Ui(Sub() admin.Close())
+    End Sub
+
+    ' R-1: a custom report stored in rptmaster.rptFile: Run and Export shows it and writes its xlsx into Exports; Edit Report
+    ' → change in the designer → Save to Database writes the changed layout back to its row.
+    <Fact>
+    Public Sub ReportManager_RunAndExport_ThenEditAndSaveLayoutToItsRow()
+        Dim reportId = NewStoredReport()
+        ProgramSession.Ui(Sub() main.btnReports.PerformClick())
+        Dim manager = Shown(Of frmReportMaster)()
+        WaitFor(Function() manager.dgvReports.LocateByValue("rptId", reportId) >= 0, "the report is not listed")
+        ProgramSession.Ui(Sub()
+                              manager.dgvReports.FocusedRowHandle = manager.dgvReports.LocateByValue("rptId", reportId)
+                              manager.btnRunAndExport.PerformClick()
+                          End Sub)
+        Dim viewer = Shown(Of frmRptViewer)()
+        Assert.Equal(name, ProgramSession.Ui(Function() viewer.Text))
+        Dim exports = IO.Path.Combine(CaltaBex.modPrirolio.defDirectory.Replace("\", "/"), "Exports")
+        Dim files = IO.Directory.GetFiles(exports, name & "_*.xlsx")
+        Assert.Single(files)
+        Assert.True(New IO.FileInfo(files(0)).Length > 0)
+        IO.File.Delete(files(0))
+        ProgramSession.Ui(Sub()
+                              viewer.Close()
+                              manager.btnEditReport.PerformClick()
+                          End Sub)
+        Dim designer = Shown(Of frmRptDesigner)()
+        ProgramSession.Ui(Sub()
+                              Dim label = designer.lstParts.Items.OfType(Of DevExpress.XtraReports.UI.XRLabel)().Single()
+                              designer.lstParts.SelectedItem = label
+                              label.Text = name & " edited"
+                              designer.btnSaveDb.PerformClick()
+                              designer.Close()
+                          End Sub)
+        Dim saved = New Text.UTF8Encoding(False).GetString(CType(Row("SELECT rptFile FROM rptmaster WHERE rptId = @p0", reportId)(0), Byte()))
+        Assert.Contains(name & " edited", saved)
+        ProgramSession.Ui(Sub() manager.Close())
+    End Sub
+
+    ' R-3: a dashboard whose file is an uploaded document: Dashboards → View opens it in a tab, Edit opens it in the designer.
+    <Fact>
+    Public Sub Dashboards_ViewAndEdit_LoadTheStoredDashboard()
+        Dim dashboardId = NewStoredDashboard()
+        ProgramSession.Ui(Sub() main.btnDashboards.PerformClick())
+        Dim list = Shown(Of frmDashBoardList)()
+        ProgramSession.Ui(Sub() list.btnRefresh.PerformClick())
+        WaitFor(Function() list.dgvDbdList.LocateByValue("DashboardId", dashboardId) >= 0, "the dashboard is not listed")
+        ProgramSession.Ui(Sub()
+                              list.dgvDbdList.FocusedRowHandle = list.dgvDbdList.LocateByValue("DashboardId", dashboardId)
+                              list.btnViewDashboard.PerformClick()
+                          End Sub)
+        Dim view = Shown(Of frmDashboard)()
+        Assert.Equal(name, ProgramSession.Ui(Function() view.dbvMaster.Dashboard.Title.Text))
+        ProgramSession.Ui(Sub() list.btnEditDashboard.PerformClick())
+        Dim designer = Shown(Of frmDbDesigner)()
+        Assert.Equal(name, ProgramSession.Ui(Function() designer.dbdDesigner.Dashboard.Title.Text))
+        CloseDocument(designer)
+        CloseDocument(view)
+        ProgramSession.Ui(Sub() list.Close())
+    End Sub
+
+    ' R-2: Home → Reports lists the Home module's reports and dashboards as tiles; a report tile runs the report, a dashboard
+    ' tile opens the dashboard.
+    <Fact>
+    Public Sub HomeReportsTiles_RunTheModulesReportAndDashboard()
+        Dim reportId = NewStoredReport()
+        Dim dashboardId = NewStoredDashboard()
+        ' The lists are re-read where a user keeps them: the report manager and the dashboard list.
+        ProgramSession.Ui(Sub() main.btnReports.PerformClick())
+        ProgramSession.Ui(Sub() Shown(Of frmReportMaster)().Close())
+        ProgramSession.Ui(Sub() main.btnDashboards.PerformClick())
+        ProgramSession.Ui(Sub() Shown(Of frmDashBoardList)().Close())
+        ProgramSession.Ui(Sub() UserHome.TileItem1.PerformItemClick())
+        Dim tile = Function(tileName As String) ProgramSession.Ui(Function() UserHome.tileReports.Groups.Cast(Of DevExpress.XtraEditors.TileGroup)().
+            SelectMany(Function(g) g.Items.Cast(Of DevExpress.XtraEditors.TileItem)()).Single(Function(t) t.Name = tileName))
+        Dim reportTile = tile("Report_" & reportId)
+        Assert.Equal(name, reportTile.Text)
+        ProgramSession.Ui(Sub() reportTile.PerformItemClick())
+        Dim viewer = Shown(Of frmRptViewer)()
+        Assert.Equal(name, ProgramSession.Ui(Function() viewer.Text))
+        ProgramSession.Ui(Sub() viewer.Close())
+        ProgramSession.Ui(Sub() tile("Dashboard_" & dashboardId).PerformItemClick())
+        Dim view = Shown(Of frmDashboard)()
+        Assert.Equal(name, ProgramSession.Ui(Function() view.dbvMaster.Dashboard.Title.Text))
+        CloseDocument(view)
     End Sub
 End Class

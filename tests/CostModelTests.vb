@@ -9,7 +9,7 @@ Public Class CostModelTests
     Private Shared ReadOnly Dialogs As New Queue(Of (Match As Func(Of Form, Boolean), Answer As Action(Of Form)))
     Private Shared watching As Boolean
     Private Shared answerFailure As Exception
-    Private costModel As frmPrjCmo
+    Private ReadOnly opened As New List(Of frmPrjCmo)
 
     Public Sub New()
         If Not watching Then
@@ -21,7 +21,9 @@ Public Class CostModelTests
     Public Sub Dispose() Implements IDisposable.Dispose
         Dialogs.Clear()
         answerFailure = Nothing
-        If costModel IsNot Nothing Then ProgramSession.Ui(Sub() costModel.Close())
+        For Each f In opened
+            ProgramSession.Ui(Sub() f.Close())
+        Next
         Cleanup()
     End Sub
 
@@ -34,7 +36,7 @@ Public Class CostModelTests
         Try
             Dialogs.Dequeue().Answer(f)
         Catch ex As Exception
-            answerFailure = ex
+            If answerFailure Is Nothing Then answerFailure = ex
             f.Close()
         End Try
     End Sub
@@ -47,8 +49,9 @@ Public Class CostModelTests
                                                         End Sub))
     End Sub
 
-    Private Shared Sub Dialog(Of T As Form)(answer As Action(Of T))
-        Dialogs.Enqueue((Function(f) TypeOf f Is T, Sub(f) answer(DirectCast(f, T))))
+    ' A dialog of this type answered, once ready (its Load may pump messages before it has bound its data).
+    Private Shared Sub Dialog(Of T As Form)(answer As Action(Of T), Optional ready As Func(Of T, Boolean) = Nothing)
+        Dialogs.Enqueue((Function(f) TypeOf f Is T AndAlso (ready Is Nothing OrElse ready(DirectCast(f, T))), Sub(f) answer(DirectCast(f, T))))
     End Sub
 
     ' A project with a first pay item (under Mono a cost model without pay items does not open: its binding chain
@@ -57,7 +60,8 @@ Public Class CostModelTests
     Private Function Open(prj As Integer) As frmPrjCmo
         Exec("UPDATE cmopayma SET CmoPayDe = 'Mobilization', CmoPayUm = 'LS' WHERE CmoPayId = @p0", NewPayItem(prj, 1, 0))
         ProgramSession.Ui(Sub() OpenCostModel(prj))
-        costModel = ProgramSession.Ui(Function() Application.OpenForms.OfType(Of frmPrjCmo)().Single(Function(f) f.curProject = prj))
+        Dim costModel = ProgramSession.Ui(Function() Application.OpenForms.OfType(Of frmPrjCmo)().Single(Function(f) f.curProject = prj))
+        opened.Add(costModel)
         ProgramSession.Pump()
         Return costModel
     End Function
@@ -231,7 +235,7 @@ Public Class CostModelTests
     ' into the pay item with its library crew and material, priced.
     <Fact>
     Public Sub WorkTaskTakeoff_FromTradeLibrary_AddsThePricedTask()
-        Dim trade = Track("trade", "TdeId", Exec("INSERT INTO trade (TdeCode, TdeDesc, TradeParent, TradeLevel) VALUES ('T-J4', @p0, 0, 1)", "Takeoff trade " & Guid.NewGuid().ToString("N")))
+        Dim trade = CInt(Row("SELECT TdeId FROM trade WHERE TdeCode = '31'")(0))   ' the seeded Earthwork (the program keeps trades loaded)
         Dim workTask = Track("cmocoslib", "CmoCosLibId", Exec("INSERT INTO cmocoslib (CmoCosLibDe, CmoCosLibUm, CmoCosLibQ1Hr, CmoCosLibTde, Active) VALUES ('Lay pipe', 'LF', 25, @p0, 1)", trade))
         Dim labour = NewLibraryResource(100, -1, 30)
         Dim material = NewLibraryResource(300, 0, 4)
@@ -243,16 +247,15 @@ Public Class CostModelTests
         ProgramSession.Ui(Sub() cm.dgvCmoPayMa.FocusedRowHandle = cm.dgvCmoPayMa.LocateByValue("CmoPayId", pay))
 
         Dialog(Of frmTdeSetup)(Sub(d)
-                                   d.tlsTrades.FocusedNode = AllNodes(d.tlsTrades.Nodes).Single(Function(n) CInt(n.GetValue("TdeId")) = trade)
+                                   d.tlsTrades.FocusedNode = AllNodes(d.tlsTrades.Nodes).Single(Function(n) trade.Equals(n.GetValue("TdeId")))
                                    d.btnDiaOK.PerformClick()
-                                   Console.WriteLine($"tde {d.DialogResult} {d.tlsTrades.FocusedNode IsNot Nothing} {d.tlsTrades.GetFocusedRowCellValue(d.tlcTradeId)} {String.Join("|", ProgramSession.Messages)}")
-                               End Sub)
+                               End Sub, Function(d) d.tlsTrades.DataSource IsNot Nothing)
         Dialog(Of diaWorkTaskTakeoff)(Sub(d)
                                           Dim h = d.dgvTakeoffTemplate.LocateByValue("CmoCosLibId", workTask)
                                           d.dgvTakeoffTemplate.FocusedRowHandle = h
                                           d.dgvTakeoffTemplate.SetRowCellValue(h, "TakeoffQty", 50)
                                           d.btnAddToPayItem.PerformClick()
-                                      End Sub)
+                                      End Sub, Function(d) d.grcTakeoffTemplate.DataSource IsNot Nothing)
         Click(cm.btnCostItemTakeoff)
 
         ' 50 LF at 25 an hour = 2 h; crew 2 x 30 x 2 = 120; material 25 x 4 = 100
@@ -270,4 +273,58 @@ Public Class CostModelTests
             Next
         Next
     End Function
+
+    ' CM-1: a pay item copied in one project's cost model and pasted into another's comes over with its tasks and
+    ' resources, renumbered after the target's items and priced.
+    <Fact>
+    Public Sub CopyPayItem_PasteIntoAnotherProject_CopiesTasksAndResources()
+        Dim source = NewProject()
+        Dim pay = NewPayItem(source, 10, 0)
+        Exec("UPDATE cmopayma SET CmoPayDe = 'Curb and gutter', CmoPayUm = 'LF' WHERE CmoPayId = @p0", pay)
+        NewResource(NewTask(pay, 40), 300, 0, 80, 2)
+        Dim target = NewProject()
+        Dim from = Open(source)
+        ProgramSession.Ui(Sub()
+                              from.grcPrjCmo.FocusedView = from.dgvCmoPayMa
+                              from.dgvCmoPayMa.FocusedRowHandle = from.dgvCmoPayMa.LocateByValue("CmoPayId", pay)
+                          End Sub)
+        Click(from.btnCosCopy)
+        Dim into = Open(target)
+
+        Click(into.btnCosPaste)
+
+        Dim copy = Row("SELECT * FROM cmopayma WHERE PrjMaId = @p0 AND CmoPayCopyId = @p1", target, pay)
+        Assert.Equal("Curb and gutter", copy("CmoPayDe"))
+        Assert.True(CInt(copy("CmoPayNo")) > 10, "numbered after the target's item 10")
+        Dim task = Row("SELECT * FROM cmocosma WHERE CmoPayId = @p0", copy("CmoPayId"))
+        AssertValues(Row("SELECT * FROM cmoresma WHERE CmoCosMaId = @p0", task("CmoCosMaId")), ("CmoResQty", 80), ("CmoResTotal", 160))
+        AssertValues(copy, ("CmoPayCostTot", 160))
+        Assert.True(ProgramSession.Ui(Function() into.dgvCmoPayMa.LocateByValue("CmoPayId", copy("CmoPayId")) >= 0), "the copy shows in the target's grid")
+    End Sub
+
+    ' CM-8: Assign Phase on a pay item: the phase picked in the dialog goes to the pay item, its tasks and resources.
+    <Fact>
+    Public Sub AssignPhase_ToPayItem_ReachesItsTasksAndResources()
+        Dim prj = NewProject()
+        Dim phase = Exec("INSERT INTO prjph (PrjMaId, PrjPhDe, PrjPhSort) VALUES (@p0, 'Phase 2 - North', 20)", prj)
+        Dim pay = NewPayItem(prj, 1, 0)
+        Dim task = NewTask(pay, 10)
+        Dim res = NewResource(task, 300, 0, 10, 3)
+        Dim cm = Open(prj)
+        ProgramSession.Ui(Sub()
+                              cm.grcPrjCmo.FocusedView = cm.dgvCmoPayMa
+                              cm.dgvCmoPayMa.FocusedRowHandle = cm.dgvCmoPayMa.LocateByValue("CmoPayId", pay)
+                          End Sub)
+
+        Dialog(Of diaUserControl)(Sub(d)
+                                      Dim phases = d.pnlMain.Controls.OfType(Of xucPhases)().Single().dgvPrjPhases
+                                      phases.FocusedRowHandle = phases.LocateByValue("PrjPhId", phase)
+                                      d.btnOk.PerformClick()
+                                  End Sub)
+        Click(cm.btnAssignPhases)
+
+        Assert.Equal(phase, CInt(Row("SELECT CmoPaySuId FROM cmopayma WHERE CmoPayId = @p0", pay)(0)))
+        Assert.Equal(phase, CInt(Row("SELECT PrjPhaId FROM cmocosma WHERE CmoCosMaId = @p0", task)(0)))
+        Assert.Equal(phase, CInt(Row("SELECT PrjPhId FROM cmoresma WHERE CmoResMaId = @p0", res)(0)))
+    End Sub
 End Class

@@ -70,7 +70,7 @@ Public Module DbFixture
     End Sub
 
     Public Function NewProject(Optional targetMarkup As Decimal = 0) As Integer
-        Return Track("prjma", "PrjMaId", Exec("INSERT INTO prjma (PrjMaDe, PrjTyId, PrjMaTarget, AlvariaCrBy) VALUES (@p0, 1, @p1, @p2)",
+        Return Track("prjma", "PrjMaId", Exec("INSERT INTO prjma (PrjMaDe, PrjTyId, PrjStPhId, PrjMaTarget, AlvariaCrBy) VALUES (@p0, 1, 1, @p1, @p2)",
                                               "Procedure test", targetMarkup, TestUser))
     End Function
 

@@ -61,6 +61,13 @@ Public Class LibrariesAdminTests
                                  End Function)
     End Function
 
+    ' A past project as the program keeps it: with a status (the Projects page cannot list one without).
+    Private Shared Function Project() As Integer
+        Dim prj = NewProject()
+        Exec("UPDATE prjma SET PrjStPhId = 1 WHERE PrjMaId = @p0", prj)
+        Return prj
+    End Function
+
     ' Edits a cell of the focused row as the grid's editor does (the row goes into edit, the value in) and leaves the row.
     Private Shared Sub EditCell(view As GridView, field As String, value As Object)
         CType(view.GetFocusedRow(), DataRowView).BeginEdit()
@@ -166,6 +173,31 @@ Public Class LibrariesAdminTests
         Close(resources)
     End Sub
 
+    ' L-1, the wizard's checks: Finish without a description is refused with the program's message and adds nothing.
+    <Fact>
+    Public Sub ResourceLibrary_WizardWithoutDescription_IsRefused()
+        Dim resources = Open(Of diaSelectResources)("btnResources")
+        Start(Sub() resources.btnNewResource.PerformClick())
+        Dim wizard = WaitForm(Of wizNewLibResource)()
+        Dim before = ProgramSession.Messages.Count
+        ProgramSession.Ui(Sub()
+                              wizard.radResType.EditValue = 300
+                              wizard.txtTrade.Tag = 1 : wizard.txtTrade.Text = "01"
+                              wizard.WizardControl1.SelectedPage = wizard.WizardPage1
+                              wizard.txtRate.EditValue = "3"
+                              wizard.WizardControl1.SetNextPage()
+                              wizard.txtNotes.EditValue = Tag
+                              FindButton(wizard.WizardControl1, "&Finish").PerformClick()
+                          End Sub)
+        ProgramSession.Pump()
+        Assert.Contains(ProgramSession.Messages.Skip(before), Function(m) m.StartsWith("Resource Description requires a value"))
+        Assert.True(ProgramSession.Ui(Function() wizard.Visible))
+        Assert.Empty(Rows("SELECT * FROM cmoresli WHERE CmoResLiNotes = @p0", Tag))
+        ProgramSession.Ui(Sub() wizard.Close())
+        ProgramSession.Pump()
+        Close(resources)
+    End Sub
+
     Private Shared Function FindButton(c As Control, text As String) As Button
         For Each child As Control In c.Controls
             If TypeOf child Is Button AndAlso child.Text = text Then Return DirectCast(child, Button)
@@ -235,7 +267,7 @@ Public Class LibrariesAdminTests
     ' L-10: Pay Item History: a search by description lists the matching pay items of past estimates with their project.
     <Fact>
     Public Sub PayItemHistory_SearchByDescription_ListsPastPayItems()
-        Dim pay = NewPayItem(NewProject(), 5, 0)
+        Dim pay = NewPayItem(Project(), 5, 0)
         Exec("UPDATE cmopayma SET CmoPayDe = @p1, CmoPayUp = 42 WHERE CmoPayId = @p0", pay, Tag & " trench")
         Dim history = Open(Of frmPayHist)("btnPayItemHistory")
         Dim found = ProgramSession.Ui(Function()
@@ -252,7 +284,7 @@ Public Class LibrariesAdminTests
     ' library task's id and trade.
     <Fact>
     Public Sub WorkTaskHistory_AssignToLibraryTask_SetsLibraryIdAndTrade()
-        Dim task = NewTask(NewPayItem(NewProject(), 1, 0), 10)
+        Dim task = NewTask(NewPayItem(Project(), 1, 0), 10)
         Exec("UPDATE cmocosma SET CmoCosMaDe = @p1 WHERE CmoCosMaId = @p0", task, Tag & " history")
         Dim library = Track("cmocoslib", "CmoCosLibId", Exec("INSERT INTO cmocoslib (CmoCosLibDe, CmoCosLibUm, CmoCosLibTde, CmoCosSource, Active) VALUES (@p0, 'EA', 2, 1, 1)", Tag & " library"))
         Dim history = Open(Of frmCostItemHistory)("btnCostItemHistory")
@@ -278,7 +310,7 @@ Public Class LibrariesAdminTests
     ' L-12: Resource Quote History lists the vendor quotes a library resource got, found by the resource's description.
     <Fact>
     Public Sub ResourceQuoteHistory_SearchByResource_ListsItsQuotes()
-        Dim prj = NewProject()
+        Dim prj = Project()
         Dim resource = NewLibraryResource(300, 0, 10)
         Exec("UPDATE cmoresli SET CmoResLiDe = @p1 WHERE CmoResLiUi = @p0", resource, Tag & " pipe")
         Exec("INSERT INTO qtema_res (PrjMaId, CmoResLiId, QteMaQty, QteMaUp, QteMaTot) VALUES (@p0, @p1, 10, 7.5, 75)", prj, resource)

@@ -295,18 +295,14 @@ Public Class OutsideHostsTests
         End Using
     End Sub
 
-    ' D-1: the company document library opens a stored picture in the image editor.
+    ' D-1: the company document library opens a stored PDF in the program's PDF viewer.
     <Fact>
-    Public Sub Documents_OpenStoredPicture_ShowsItInImageEditor()
+    Public Sub Documents_OpenStoredPdf_ShowsItAsDocument()
         Dim main = ProgramSession.Main
-        Dim png As Byte()
-        Using bmp As New Bitmap(40, 30), ms As New MemoryStream()
-            bmp.Save(ms, Drawing.Imaging.ImageFormat.Png)
-            png = ms.ToArray()
-        End Using
-        Dim name = "j8-site-photo-" & Guid.NewGuid().ToString("N").Substring(0, 8) & ".png"
-        Dim id = DbFixture.Exec("INSERT INTO docmaster (DocMaDe, DocMaTyId, DocumentFileExtension, DocMaBlob) VALUES (@p0, 1, '.png', @p1)", name, png)
-        Dim docs As frmDocuments = Nothing, editor As frmImageEdit = Nothing
+        Dim pdf = System.Text.Encoding.ASCII.GetBytes("%PDF-1.4" & vbLf & "1 0 obj << /Type /Catalog >> endobj" & vbLf & "trailer << /Root 1 0 R >>" & vbLf & "%%EOF")
+        Dim name = "j8-spec-" & Guid.NewGuid().ToString("N").Substring(0, 8) & ".pdf"
+        Dim id = DbFixture.Exec("INSERT INTO docmaster (DocMaDe, DocMaTyId, DocumentFileExtension, DocMaBlob) VALUES (@p0, 1, '.pdf', @p1)", name, pdf)
+        Dim docs As frmDocuments = Nothing, viewer As frmDocPdf = Nothing
         Try
             ProgramSession.Ui(Sub() main.btnDocuments.PerformClick())
             docs = ProgramSession.Find(Of frmDocuments)()
@@ -318,12 +314,11 @@ Public Class OutsideHostsTests
                                   Next
                                   docs.btnOpenDoc.PerformClick()
                               End Sub)
-            editor = ProgramSession.Find(Of frmImageEdit)()
-            Assert.Equal(id & " " & name, ProgramSession.Ui(Function() editor.Text))
-            Assert.Equal(New Size(40, 30), ProgramSession.Ui(Function() editor.picEditor.Image.Size))
+            viewer = ProgramSession.Find(Of frmDocPdf)()
+            Assert.Equal(id & " " & name, ProgramSession.Ui(Function() viewer.Text))
         Finally
             ProgramSession.Ui(Sub()
-                                  editor?.Close()
+                                  viewer?.Close()
                                   docs?.FindForm()?.Close()
                               End Sub)
             DbFixture.Exec("DELETE FROM docmaster WHERE DocMaId = @p0", id)

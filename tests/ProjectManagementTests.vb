@@ -7,13 +7,14 @@ Public Class ProjectManagementTests
 
     Private ReadOnly main As frmMaster = ProgramSession.Main
     Private ReadOnly tag As String = "PM " & Guid.NewGuid().ToString("N").Substring(0, 8)
+    Private ReadOnly answered As New HashSet(Of Form)
 
     Public Sub Dispose() Implements IDisposable.Dispose
         DbFixture.Cleanup()
     End Sub
 
-    ' A project that the project picker lists (status 1).
-    Private Function PickableProject() As Integer
+    ' A project with status 1, as the program gives each new project a status (the project picker lists these).
+    Private Function NewProject() As Integer
         Dim prj = DbFixture.NewProject()
         DbFixture.Exec("UPDATE prjma SET PrjStPhId = 1, PrjMaDe = @p1 WHERE PrjMaId = @p0", prj, tag)
         Return prj
@@ -30,17 +31,16 @@ Public Class ProjectManagementTests
         Dim deadline = DateTime.Now.AddSeconds(30)
         Do
             Dim done = ProgramSession.Ui(Function()
-                                             Dim f = Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(x) x.Visible AndAlso x.Tag Is Nothing AndAlso fits(x))
+                                             Dim f = Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(x) x.Visible AndAlso Not answered.Contains(x) AndAlso fits(x))
                                              If f Is Nothing Then Return False
-                                             f.Tag = "answered"
+                                             answered.Add(f)
                                              act(f)
                                              Return True
                                          End Function)
             If done Then Return
             ProgramSession.Pump()
         Loop While DateTime.Now < deadline
-        Assert.Fail("no dialog came up; messages: " & String.Join(" | ", ProgramSession.Messages) & "; open: " &
-                    ProgramSession.Ui(Function() String.Join(", ", Application.OpenForms.Cast(Of Form)().Select(Function(x) x.GetType().Name & "/" & x.Text & "/" & x.Visible & "/" & Convert.ToString(x.Tag)))))
+        Assert.Fail("no " & GetType(T).Name & " came up; messages: " & String.Join(" | ", ProgramSession.Messages))
     End Sub
 
     ' Types text into the input box with this caption and presses OK.
@@ -77,16 +77,21 @@ Public Class ProjectManagementTests
                End Sub
     End Function
 
-    ' The project's management page (Project Home), as the project list's "Project Management" opens it.
-    Private Function OpenProjectHome(prj As Integer) As frmProjectHome
-        ProgramSession.Ui(Sub() StandardModule.OpenProject(prj))
-        Return ProgramSession.Find(Of frmProjectHome)()
+    ' The project's management page (Project Home) as the project list's "Project Management" opens it, on a tab.
+    Private Function OpenProjectHome(prj As Integer, page As Func(Of frmProjectHome, DevExpress.XtraBars.Navigation.TabNavigationPage)) As frmProjectHome
+        Dim home = ProgramSession.Ui(Function()
+                                         StandardModule.OpenProject(prj)
+                                         Return Application.OpenForms.OfType(Of frmProjectHome)().Single(Function(h) h.ProjectId = prj)
+                                     End Function)
+        ProgramSession.Ui(Sub() home.TabPane1.SelectedPage = page(home))
+        ProgramSession.Pump()
+        Return home
     End Function
 
     ' PM-1: Home > Tasks lists every project's open tasks; a task typed into the grid is saved as an open task of the user.
     <Fact>
     Public Sub Tasks_NewTaskInGrid_IsSavedOpenForUser()
-        Dim prj = DbFixture.NewProject()
+        Dim prj = NewProject()
         ProgramSession.Ui(Sub() main.btnTasks.PerformClick())
         Dim f = ProgramSession.Find(Of frmTasks)()
         Try
@@ -105,11 +110,34 @@ Public Class ProjectManagementTests
         End Try
     End Sub
 
+    ' PM-1 rule: choosing the status "Closed" (1) for a task stamps its completed date, and both are saved.
+    <Fact>
+    Public Sub Tasks_ClosingTask_StampsCompletedDate()
+        Dim prj = NewProject()
+        DbFixture.Exec("INSERT INTO issma (PrjMaId, CorMaId, IssMaStId, IssMaDe) VALUES (@p0, 0, 701, @p1)", prj, tag)
+        ProgramSession.Ui(Sub() main.btnTasks.PerformClick())
+        Dim f = ProgramSession.Find(Of frmTasks)()
+        Try
+            ProgramSession.Ui(Sub()
+                                  Dim h = f.dgvIssMa.LocateByValue("IssMaDe", tag)
+                                  f.dgvIssMa.FocusedRowHandle = h
+                                  CType(f.dgvIssMa.GetRow(h), DataRowView).BeginEdit() ' the user opens the status cell
+                                  f.dgvIssMa.SetRowCellValue(h, f.colIssMaStId, 1)
+                                  f.dgvIssMa.UpdateCurrentRow()
+                              End Sub)
+            Dim r = DbFixture.Row("SELECT * FROM issma WHERE PrjMaId = @p0", prj)
+            Assert.Equal(1, CInt(r!IssMaStId))
+            Assert.InRange(CDate(r!IssMaDaCom), DateTime.Now.AddMinutes(-5), DateTime.Now.AddMinutes(5))
+        Finally
+            Close(f)
+        End Try
+    End Sub
+
     ' PM-2: Project Home > Contacts > Add Contact puts the picked contact on the project team.
     <Fact>
     Public Sub ProjectTeam_AddContact_SavesTeamMember()
-        Dim prj = DbFixture.NewProject()
-        Dim home = OpenProjectHome(prj)
+        Dim prj = NewProject()
+        Dim home = OpenProjectHome(prj, Function(h) h.tnpContacts)
         Try
             Dim done = Click(home.Contacts.btnAddContacts)
             Answer(Of diaSelectContacts)(Function(d) True,
@@ -130,7 +158,7 @@ Public Class ProjectManagementTests
     ' PM-3: Home > RFI > New RFI asks for the project, subject and description and saves the RFI.
     <Fact>
     Public Sub Rfi_NewRfi_SavesSubjectDescriptionForPickedProject()
-        Dim prj = PickableProject()
+        Dim prj = NewProject()
         ProgramSession.Ui(Sub() main.btnRFI.PerformClick())
         Dim uc = ProgramSession.Find(Of xucRFI)()
         Try
@@ -151,7 +179,7 @@ Public Class ProjectManagementTests
     ' PM-4: Home > Submittals > New Submittal asks for the project and description and saves a submittal due now.
     <Fact>
     Public Sub Submittals_NewSubmittal_SavesForPickedProject()
-        Dim prj = PickableProject()
+        Dim prj = NewProject()
         ProgramSession.Ui(Sub() main.btnSubmittals.PerformClick())
         Dim f = ProgramSession.Find(Of frmPrjSubmittals)()
         Try
@@ -171,7 +199,7 @@ Public Class ProjectManagementTests
     ' PM-5: Home > Dig Notices (811) > New Bluestake asks for the project and description and saves the notice.
     <Fact>
     Public Sub DigNotices_NewNotice_SavesForPickedProject()
-        Dim prj = PickableProject()
+        Dim prj = NewProject()
         ProgramSession.Ui(Sub() main.btnBluestake.PerformClick())
         Dim f = ProgramSession.Find(Of frmBluestake)()
         Try
@@ -187,11 +215,40 @@ Public Class ProjectManagementTests
         End Try
     End Sub
 
+    ' PM-3/4/5 on Project Home: the RFI, Submittals and Dig Notices tabs list only this project's rows (a notice with
+    ' its damage incidents), not those of other projects.
+    <Fact>
+    Public Sub ProjectHome_RfiSubmittalAndDigNoticeTabs_ListOnlyThisProject()
+        Dim prj = NewProject()
+        Dim other = NewProject()
+        For Each p In {prj, other}
+            DbFixture.Exec("INSERT INTO rfimaster (PrjMaId, RfimaStId, RfimaSj) VALUES (@p0, '1', @p1)", p, tag)
+            DbFixture.Exec("INSERT INTO subma (PrjMaId, SubStId, SubMaDe) VALUES (@p0, 10, @p1)", p, tag)
+            Dim blu = DbFixture.Row("SELECT IFNULL(MAX(BluMaId), 10000) + 1 FROM bluma")(0)
+            DbFixture.Exec("INSERT INTO bluma (BluMaId, PrjMaId, BluMaStatus, BluMaDe) VALUES (@p0, @p1, '1', @p2)", blu, p, tag)
+            DbFixture.Exec("INSERT INTO bludam (BluMaId, PrjMaId, BluDamDe) VALUES (@p0, @p1, @p2)", blu, p, tag)
+        Next
+        Dim home = OpenProjectHome(prj, Function(h) h.tnpRfi)
+        Try
+            For Each page In {home.tnpSubmittals, home.tnpDigNotices}
+                ProgramSession.Ui(Sub() home.TabPane1.SelectedPage = page)
+                ProgramSession.Pump()
+            Next
+            Dim views = {home.RFI.dgvPrjRfi, home.Submittals.dgvPrjSubmittals, home.DigNotices.dgvPrjBluestake}
+            For Each gv In views
+                Assert.Equal({prj}, ProgramSession.Ui(Function() Enumerable.Range(0, gv.RowCount).Select(Function(h) CInt(gv.GetRowCellValue(h, "PrjMaId"))).ToArray()))
+            Next
+            Assert.Single(ProgramSession.Ui(Function() home.DigNotices.dgvPrjBluestake.GetDataRow(0).GetChildRows("blumabludam")))
+        Finally
+            Close(home)
+        End Try
+    End Sub
+
     ' PM-6: Project Home > Credentials: an account typed into the grid is saved for the project.
     <Fact>
     Public Sub Credentials_NewAccountInGrid_IsSavedForProject()
-        Dim prj = DbFixture.NewProject()
-        Dim home = OpenProjectHome(prj)
+        Dim prj = NewProject()
+        Dim home = OpenProjectHome(prj, Function(h) h.tnpCredentials)
         Try
             ProgramSession.Ui(Sub()
                                   Dim gv = home.Credentials.dgvPrjITServices
@@ -223,6 +280,22 @@ Public Class ProjectManagementTests
             DbFixture.Track("asset_ma", "AssetMaId", CInt(r!AssetMaId))
             Assert.Equal(1, CInt(r!AssetMaLevel))
             Assert.Equal(1, CInt(r!AssetMaTypeId))
+        Finally
+            Close(f)
+        End Try
+    End Sub
+
+    ' W-1: the tree shows a level-2 asset under its parent (AssetMaParent).
+    <Fact>
+    Public Sub AssetTree_ChildAsset_ShowsUnderItsParent()
+        Dim parent = DbFixture.Exec("INSERT INTO asset_ma (AssetMaDesc, AssetMaLevel) VALUES (@p0, 1)", tag)
+        Dim child = DbFixture.Track("asset_ma", "AssetMaId", DbFixture.Exec("INSERT INTO asset_ma (AssetMaDesc, AssetMaLevel, AssetMaParent) VALUES (@p0, 2, @p1)", tag & " child", parent))
+        DbFixture.Track("asset_ma", "AssetMaId", parent)
+        ProgramSession.Ui(Sub() main.btnAssetTree.PerformClick())
+        Dim f = ProgramSession.Find(Of frmAssetTree)()
+        Try
+            Dim children = ProgramSession.Ui(Function() f.dgvAssets.GetDataRow(f.dgvAssets.LocateByValue("AssetMaDesc", tag)).GetChildRows("asset_lev_2"))
+            Assert.Equal(tag & " child", Assert.Single(children)!AssetMaDesc)
         Finally
             Close(f)
         End Try

@@ -27,7 +27,7 @@ Public Class ProjectTests
         Scalar("DELETE FROM prjma WHERE PrjMaId=@p0", id)
     End Sub
 
-    ' Opens the Projects tab from the main ribbon (or finds it open) and shows every status.
+    ' Opens the Projects tab from the main ribbon (or finds it open).
     Private Shared Function OpenProjects() As frmPrjUser
         Dim main = ProgramSession.Main
         ProgramSession.Ui(Sub() main.btnProjects.PerformClick())
@@ -63,6 +63,48 @@ Public Class ProjectTests
         Assert.Fail("project " & id & " is not in the grid: " & ProgramSession.Ui(Function() f.dgvProjects.RowCount))
     End Sub
 
+    ' Waits for a form (the program's dialogs) of the given type or title, shown by a click started with BeginInvoke.
+    Private Shared Function FindForm(match As Func(Of Form, Boolean)) As Form
+        Dim deadline = DateTime.Now.AddSeconds(20)
+        Do
+            Dim found = ProgramSession.Ui(Function() Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(x) x.Visible AndAlso match(x)))
+            If found IsNot Nothing Then Return found
+            ProgramSession.Pump()
+        Loop While DateTime.Now < deadline
+        Throw New Xunit.Sdk.XunitException("no such form showed: " & String.Join(" | ", ProgramSession.Messages) & " forms: " & ProgramSession.Ui(Function() String.Join(",", Application.OpenForms.Cast(Of Form)().Select(Function(x) x.GetType().Name & ":" & x.Text & ":" & x.Visible))))
+    End Function
+
+    ' Clicks a ribbon item the way the user does; a modal dialog it opens is left for the test to answer.
+    Private Shared Sub ClickLater(item As DevExpress.XtraBars.BarItem)
+        ProgramSession.Main.BeginInvoke(Sub() item.PerformClick())
+        ProgramSession.Pump()
+    End Sub
+
+    ' Waits until the condition, checked on the UI thread, holds (a grid shows its rows once the form has laid out).
+    Private Shared Sub WaitFor(what As String, cond As Func(Of Boolean))
+        Dim deadline = DateTime.Now.AddSeconds(15)
+        While Not ProgramSession.Ui(cond)
+            If DateTime.Now > deadline Then Assert.Fail("timed out waiting for " & what)
+            ProgramSession.Pump(300)
+        End While
+    End Sub
+
+    ' A fresh log for the stand-in open handlers (stubs/shell), which this process's children inherit.
+    Private Shared Function OpenLog() As String
+        Dim log = IO.Path.Combine(IO.Path.GetTempPath(), "prj-open-" & Guid.NewGuid().ToString("N") & ".log")
+        Environment.SetEnvironmentVariable("PRIROLIO_OPEN_LOG", log)
+        Return log
+    End Function
+
+    ' The lines the open handlers logged, once the log exists.
+    Private Shared Function WaitLines(log As String) As String()
+        Dim deadline = DateTime.Now.AddSeconds(10)
+        While Not IO.File.Exists(log) AndAlso DateTime.Now < deadline
+            Threading.Thread.Sleep(100)
+        End While
+        Return If(IO.File.Exists(log), IO.File.ReadAllLines(log), {})
+    End Function
+
     ' P-1: the status links of the nav bar filter the project grid.
     <Fact>
     Public Sub Browse_StatusLinkShowsOnlyProjectsOfThatStatus()
@@ -85,10 +127,10 @@ Public Class ProjectTests
     Public Sub Create_AddNewProjectSavesTheProject()
         Dim name = "P2 new " & Guid.NewGuid().ToString("N").Substring(0, 8)
         Dim f = OpenProjects()
+        ProgramSession.Answers.Clear()
         ProgramSession.Answers.Enqueue(DialogResult.No) ' "Do you want to open the new Project?"
-        ProgramSession.Main.BeginInvoke(Sub() f.btnPrjAddNew.PerformClick())
-        Dim dlg = ProgramSession.Find(Of frmEditProject)()
-        Assert.NotNull(dlg)
+        ClickLater(f.btnPrjAddNew)
+        Dim dlg = CType(FindForm(Function(x) TypeOf x Is frmEditProject), frmEditProject)
         Dim edit = ProgramSession.Find(Of xucProjectEdit)()
         ProgramSession.Ui(Sub()
                               edit.txtProjectName.EditValue = name
@@ -106,36 +148,30 @@ Public Class ProjectTests
             DropProject(CInt(id))
         End Try
     End Sub
-    ' Waits for a form (the program's dialogs) of the given type or title, shown by a click started with BeginInvoke.
-    Private Shared Function FindForm(match As Func(Of Form, Boolean)) As Form
-        Dim deadline = DateTime.Now.AddSeconds(20)
-        Do
-            Dim found = ProgramSession.Ui(Function() Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(x) x.Visible AndAlso match(x)))
-            If found IsNot Nothing Then Return found
-            ProgramSession.Pump()
-        Loop While DateTime.Now < deadline
-        Throw New Xunit.Sdk.XunitException("no such form showed: " & String.Join(" | ", ProgramSession.Messages) & " forms: " & ProgramSession.Ui(Function() String.Join(",", Application.OpenForms.Cast(Of Form)().Select(Function(x) x.GetType().Name & ":" & x.Text & ":" & x.Visible))))
-    End Function
 
-    ' Clicks a ribbon item the way the user does; a modal dialog it opens is left for the test to answer.
-    Private Shared Sub ClickLater(item As DevExpress.XtraBars.BarItem)
-        ProgramSession.Main.BeginInvoke(Sub() item.PerformClick())
-        ProgramSession.Pump()
+    ' P-2: "New Prj w/Old No." keeps the number the user types for the new project.
+    <Fact>
+    Public Sub Create_NewProjectWithOldNumberKeepsTheTypedNumber()
+        Dim number = 800000 + New Random().Next(99999)
+        Dim name = "P2 old number " & Guid.NewGuid().ToString("N").Substring(0, 8)
+        Try
+            Dim f = OpenProjects()
+            ProgramSession.Answers.Clear()
+            ProgramSession.Answers.Enqueue(DialogResult.No) ' "Do you want to open the new Project?"
+            ClickLater(f.btnPrjNewOldNumber)
+            Dim dlg = CType(FindForm(Function(x) TypeOf x Is frmEditProject), frmEditProject)
+            Dim edit = ProgramSession.Find(Of xucProjectEdit)()
+            ProgramSession.Ui(Sub()
+                                  edit.txtProjectId.EditValue = number
+                                  edit.txtProjectName.EditValue = name
+                              End Sub)
+            ProgramSession.Ui(Sub() dlg.btnSaveAndClose.PerformClick())
+            ProgramSession.Pump(1000)
+            Assert.Equal(name, CStr(Scalar("SELECT PrjMaDe FROM prjma WHERE PrjMaId=@p0", number)))
+        Finally
+            DropProject(number)
+        End Try
     End Sub
-
-    Private Shared Function OpenLog() As String
-        Dim log = IO.Path.Combine(IO.Path.GetTempPath(), "prj-open-" & Guid.NewGuid().ToString("N") & ".log")
-        Environment.SetEnvironmentVariable("PRIROLIO_OPEN_LOG", log)
-        Return log
-    End Function
-
-    Private Shared Function WaitLines(log As String) As String()
-        Dim deadline = DateTime.Now.AddSeconds(10)
-        While Not IO.File.Exists(log) AndAlso DateTime.Now < deadline
-            Threading.Thread.Sleep(100)
-        End While
-        Return If(IO.File.Exists(log), IO.File.ReadAllLines(log), {})
-    End Function
 
     ' P-3: "Edit Project" opens the focused project in the dialog; Save and Close writes the change.
     <Fact>
@@ -187,9 +223,10 @@ Public Class ProjectTests
                 FocusProject(f, id)
                 ClickLater(pick.Item1)
                 Dim who = CType(FindForm(Function(x) TypeOf x Is diaSelectContacts), diaSelectContacts)
+                WaitFor("the contacts", Function() who.dgvSelectContacts.LocateByValue("AddCoCnId", 1) >= 0)
                 ProgramSession.Ui(Sub()
                                       who.dgvSelectContacts.FocusedRowHandle = who.dgvSelectContacts.LocateByValue("AddCoCnId", 1)
-                                      who.btnOK.PerformClick()
+                                      who.btnDiaOK.PerformClick()
                                   End Sub)
                 ProgramSession.Pump(500)
                 Assert.Equal(1, CInt(Scalar("SELECT IFNULL(" & pick.Item2 & ",0) FROM prjma WHERE PrjMaId=@p0", id)))
@@ -207,6 +244,7 @@ Public Class ProjectTests
             Dim f = OpenProjects()
             For Each typed In {"wrong", CStr(id)}
                 FocusProject(f, id)
+                ProgramSession.Answers.Clear()
                 ProgramSession.Answers.Enqueue(DialogResult.Yes) ' "Are you sure you want to delete this project?"
                 ClickLater(f.btnPrjDelete)
                 Dim box = FindForm(Function(x) x.Text = "Delete Project " & id)
@@ -336,12 +374,15 @@ Public Class ProjectTests
             FocusProject(f, id)
             ProgramSession.Ui(Sub() f.btnOpenProject.PerformClick())
             Dim home = CType(FindForm(Function(x) TypeOf x Is frmProjectHome AndAlso CInt(CType(x, frmProjectHome).ProjectId) = id), frmProjectHome)
+            WaitFor("the project details", Function() home.dgvProjectDetails.RowCount = 1)
             ProgramSession.Ui(Sub()
-                                  home.dgvProjectDetails.SetRowCellValue(0, "PrjMaLocCity", "Provo")
+                                  home.dgvProjectDetails.FocusedRowHandle = 0
+                                  CType(home.dgvProjectDetails.GetRow(0), DataRowView).BeginEdit() ' the cell editor is open
+                                  home.dgvProjectDetails.SetRowCellValue(0, "PrjMaOwnNu", "OWN-12")
                                   home.dgvProjectDetails.UpdateCurrentRow()
                               End Sub)
             ProgramSession.Pump(500)
-            Assert.Equal("Provo", CStr(Scalar("SELECT PrjMaLocCity FROM prjma WHERE PrjMaId=@p0", id)))
+            Assert.Equal("OWN-12", CStr(Scalar("SELECT PrjMaOwnNu FROM prjma WHERE PrjMaId=@p0", id)))
             ProgramSession.Ui(Sub() home.Close())
         Finally
             DropProject(id)

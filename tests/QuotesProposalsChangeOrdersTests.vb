@@ -1,4 +1,3 @@
-Imports CaltaBex
 Imports Prirolio
 
 ' Jobs of quotes / RFQ (Q-*), proposals (PR-*) and change orders (CO-*), started through the program on a project
@@ -7,6 +6,7 @@ Public Class QuotesProposalsChangeOrdersTests
     Implements IDisposable
 
     Private Const Contact As Integer = 1
+    Private Shared failure As String = ""
 
     Public Sub New()
         UseTestDatabase()
@@ -17,27 +17,44 @@ Public Class QuotesProposalsChangeOrdersTests
     End Sub
 
     Private Shared Function NewBiddingProject(name As String) As Integer
-        Return Track("prjma", "PrjMaId", Exec("INSERT INTO prjma (PrjMaDe, PrjTyId, PrjStPhId, PrjMaContPriceOriginal, AlvariaCrBy) VALUES (@p0, 1, 1, 1250, @p1)",
+        Return Track("prjma", "PrjMaId", Exec("INSERT INTO prjma (PrjMaDe, PrjTyId, PrjStPhId, PrjMaTarget, PrjMaContPriceOriginal, PrjMaContPrice, PrjMaTotCost, AlvariaCrBy) VALUES (@p0, 1, 1, 10, 1250, 1250, 0, @p1)",
                                               name & " " & Guid.NewGuid().ToString("N").Substring(0, 8), TestUser))
     End Function
 
     ' Proposals of a project as its Proposals buttons open them (modProjects.LoadPrjProposals).
-    Private Shared Function OpenProposals(prj As Integer, Optional changeOrder As Integer = 0) As frmProposals
-        ProgramSession.Ui(Sub() modProjects.LoadPrjProposals(prj, changeOrder))
-        Dim f = ProgramSession.Ui(Function() Application.OpenForms.OfType(Of frmProposals)().LastOrDefault(Function(x) x.prjNu = prj AndAlso x.woId = changeOrder))
+    Private Shared Function OpenProposals(prj As Integer) As frmProposals
+        ProgramSession.Ui(Sub() modProjects.LoadPrjProposals(prj, 0))
+        Dim f = ProgramSession.Ui(Function() Application.OpenForms.OfType(Of frmProposals)().LastOrDefault(Function(x) x.prjNu = prj))
         Assert.NotNull(f)
         Return f
     End Function
 
+    ' Clicks a button whose handler shows a modal dialog; a failure of the handler fails the test at Done.
+    Private Shared Sub ClickLater(item As DevExpress.XtraBars.BarItem)
+        failure = ""
+        ProgramSession.Main.BeginInvoke(Sub()
+                                            Try
+                                                item.PerformClick()
+                                            Catch ex As Exception
+                                                failure = ex.ToString()
+                                            End Try
+                                        End Sub)
+    End Sub
+
+    Private Shared Sub Done()
+        ProgramSession.Pump()
+        Assert.True(failure = "", failure)
+    End Sub
+
     ' Add Proposal: the contact picker, contact checked, OK.
     Private Shared Sub AddProposal(f As frmProposals)
-        ProgramSession.Main.BeginInvoke(Sub() f.btnAddProposal.PerformClick())
+        ClickLater(f.btnAddProposal)
         Dim dia = ProgramSession.Find(Of diaSelectContacts)()
         ProgramSession.Ui(Sub()
                               dia.dtSelectContacts.Select("AddCoCnId=" & Contact).Single()("Selected") = True
                               dia.btnDiaOK.PerformClick()
                           End Sub)
-        ProgramSession.Pump()
+        Done()
     End Sub
 
     Private Shared Sub Close(f As Form)
@@ -49,8 +66,6 @@ Public Class QuotesProposalsChangeOrdersTests
         Dim prj = NewBiddingProject("Proposal recipients")
         Dim f = OpenProposals(prj)
         Try
-            ProgramSession.Pump()
-            Assert.Fail("opened")
             AddProposal(f)
             AddProposal(f)
             Dim written = Rows("SELECT * FROM prjprocn WHERE PrjMaId = @p0 AND CorMaId = 0 ORDER BY PrjProCnId", prj)
@@ -64,6 +79,322 @@ Public Class QuotesProposalsChangeOrdersTests
             Assert.Single(Rows("SELECT * FROM prjprocn WHERE PrjMaId = @p0", prj))
         Finally
             Close(f)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub PR2_ImportScopes_CopiesTheCheckedLibraryScopeNumbered()
+        Dim prj = NewBiddingProject("Proposal scopes")
+        Dim text = "Test exclusion " & Guid.NewGuid().ToString("N")
+        Exec("INSERT INTO prjproscopesstd (PrjProScopeStdId, PrjProScopeStdDe, PrjProScopeStdDefault, PrjProScopeStdType) " &
+             "SELECT IFNULL(MAX(PrjProScopeStdId), 0) + 1, @p0, 0, 2 FROM prjproscopesstd", text)
+        Dim std = Track("prjproscopesstd", "PrjProScopeStdId", CInt(Row("SELECT PrjProScopeStdId FROM prjproscopesstd WHERE PrjProScopeStdDe = @p0", text)(0)))
+        Dim f = OpenProposals(prj)
+        Try
+            ClickLater(f.btnImportScopes)
+            Dim dia = ProgramSession.Find(Of frmScopes)()
+            ProgramSession.Ui(Sub()
+                                  For h = 0 To dia.dgvScopes.RowCount - 1
+                                      If CInt(dia.dgvScopes.GetDataRow(h)("PrjProScopeStdId")) = std Then dia.dgvScopes.SelectRow(h)
+                                  Next
+                                  dia.btnOK.PerformClick()
+                              End Sub)
+            Done()
+            Dim scope = Row("SELECT * FROM prjproscopes WHERE PrjMaId = @p0 AND CorMaId = 0", prj)
+            Assert.Equal(text, CStr(scope("PrjProScopeDe")))
+            Assert.Equal(std, CInt(scope("PrjProScopeStdId")))
+            Assert.Equal(2, CInt(scope("PrjProScopeType")))
+            Assert.Equal(1, CInt(scope("PrjProScopeNu")))
+        Finally
+            Close(f)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub PR4_SendProposal_ExportsTheProposalPdfIntoTheProjectProposalsFolder()
+        Dim prj = NewBiddingProject("Proposal send")
+        Dim f = OpenProposals(prj)
+        Dim folder = ""
+        Try
+            AddProposal(f)
+            folder = ProgramSession.Ui(Function() f.ProposalDirectory).Replace("\", IO.Path.DirectorySeparatorChar)
+            IO.Directory.CreateDirectory(folder)   ' with "Project Folders" on, the project's folders exist from its creation
+            ProgramSession.Ui(Sub()
+                                  f.dgvProposals.FocusedRowHandle = 0
+                                  f.dgvProposals.SelectRow(0)
+                                  f.btnSendProposal.PerformClick()   ' shown when instance setting "Project Folders" is 1
+                              End Sub)
+            ProgramSession.Pump()
+            Dim pdfs = If(IO.Directory.Exists(folder), IO.Directory.GetFiles(folder, "Proposal_*.pdf"), {})
+            Assert.True(pdfs.Length = 1, folder & ": " & String.Join(" | ", ProgramSession.Messages))
+            Dim content = IO.File.ReadAllText(pdfs(0))
+            Assert.StartsWith("%PDF", content)
+            Assert.True(content.Contains(CStr(Row("SELECT PrjMaDe FROM prjma WHERE PrjMaId = @p0", prj)(0))), content)
+            Assert.Equal(1250D, CDec(Row("SELECT PrjProTotal FROM prjprocn WHERE PrjMaId = @p0", prj)(0)))
+        Finally
+            Close(f)
+            If IO.Directory.Exists(folder) Then IO.Directory.Delete(IO.Path.GetDirectoryName(folder.TrimEnd(IO.Path.DirectorySeparatorChar)), True)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub PR5_SaveAndSubmit_SetsTheProjectToTheSubmitStatusAndCloses()
+        Dim prj = NewBiddingProject("Proposal submit")
+        Dim own = Rows("SELECT 1 FROM settings_instance WHERE SettingId = 'Project Submit Status'").Length = 0
+        If own Then Exec("INSERT INTO settings_instance (SettingId, SettingModule, SettingValue, SettingDataType) VALUES ('Project Submit Status', 'Proposals', '2', 'Integer')")
+        Try
+            Dim status = CInt(Row("SELECT SettingValue FROM settings_instance WHERE SettingId = 'Project Submit Status'")(0))
+            Dim f = OpenProposals(prj)
+            ProgramSession.Ui(Sub() f.btnSaveAndSubmit.PerformClick())
+            Assert.Equal(status, CInt(Row("SELECT PrjStPhId FROM prjma WHERE PrjMaId = @p0", prj)(0)))
+            Assert.True(ProgramSession.Ui(Function() f.IsDisposed OrElse Not f.Visible))
+        Finally
+            If own Then Exec("DELETE FROM settings_instance WHERE SettingId = 'Project Submit Status'")
+        End Try
+    End Sub
+
+    ' Change orders of a project as its Change Orders button opens them (modProjects.OpenPrjChangeOrders).
+    Private Shared Function OpenChangeOrders(prj As Integer) As xucWorkOrders
+        ProgramSession.Ui(Sub() modProjects.OpenPrjChangeOrders(modProjects.GetProjectDataRow(prj)))
+        Dim uc As xucWorkOrders = Nothing
+        For i = 1 To 20
+            uc = ProgramSession.Ui(Function() Application.OpenForms.Cast(Of Form)().SelectMany(Function(f) Descendants(f)).OfType(Of xucWorkOrders)().
+                                       LastOrDefault(Function(x) Not x.IsDisposed AndAlso x.PrjMaId = prj.ToString()))
+            If uc IsNot Nothing Then Exit For
+            ProgramSession.Pump()
+        Next
+        Assert.True(uc IsNot Nothing, String.Join(" | ", ProgramSession.Messages))
+        Return uc
+    End Function
+
+    Private Shared Iterator Function Descendants(c As Control) As IEnumerable(Of Control)
+        For Each child As Control In c.Controls
+            Yield child
+            For Each x In Descendants(child)
+                Yield x
+            Next
+        Next
+    End Function
+
+    Private Shared Sub CloseCostModels(changeOrder As Integer)
+        ProgramSession.Ui(Sub()
+                              For Each c In Application.OpenForms.OfType(Of frmPrjCmo)().Where(Function(x) x.woId = changeOrder).ToList()
+                                  c.Close()
+                              Next
+                          End Sub)
+    End Sub
+
+    ' A pending change order of the project with one priced pay item (CorMaTotal is what the estimate writes back).
+    Private Shared Function NewChangeOrder(prj As Integer, desc As String, total As Decimal) As Integer
+        Dim co = Track("corma", "CorMaId", Exec("INSERT INTO corma (PrjMaId, CorMaDe, CorMaStId, CorMaTyId, CorMaTotal, AlvariaCrBy) VALUES (@p0, @p1, 10, 1, @p2, @p3)",
+                                               prj, desc, total, TestUser))
+        Exec("UPDATE cmopayma SET CmoPayDe = 'Extra work', CmoPayUm = 'LS', CmoPayUp = @p1, CmoPayTot = @p1 WHERE CmoPayId = @p0",
+             NewPayItem(prj, 1, 0, status:=2, changeOrder:=co), total)
+        Return co
+    End Function
+
+    Private Shared Sub FocusChangeOrder(uc As xucWorkOrders, co As Integer)
+        ProgramSession.Ui(Sub()
+                              Dim v = uc.woInfo.dgvWorkOrders
+                              v.FocusedRowHandle = v.LocateByValue("CorMaId", co)
+                              v.SelectRow(v.FocusedRowHandle)
+                          End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub CO1_ApproveLocksPayItemsAndRaisesTheContractPrice_DeleteRemovesTheSelectedOne()
+        Dim prj = NewBiddingProject("Change orders")
+        Dim co = NewChangeOrder(prj, "Extra footing", 300)
+        Dim dropped = NewChangeOrder(prj, "Dropped fence", 200)
+        Dim uc = OpenChangeOrders(prj)
+        Try
+            FocusChangeOrder(uc, co)
+            ProgramSession.Ui(Sub() uc.btnApprove.PerformClick())
+            Dim order = Row("SELECT * FROM corma WHERE CorMaId = @p0", co)
+            Assert.Equal(30, CInt(order("CorMaStId")))
+            Assert.False(IsDBNull(order("CorMaDaApp")))
+            Dim pay = Row("SELECT * FROM cmopayma WHERE CorMaId = @p0", co)
+            Assert.Equal(1, CInt(pay("CmoPaySt")))
+            Assert.Equal(1, CInt(pay("CmoPayUpLock")))
+            AssertValues(Row("SELECT * FROM prjma WHERE PrjMaId = @p0", prj), ("PrjMaChgPrice", 300), ("PrjMaContPrice", 1550))
+
+            FocusChangeOrder(uc, dropped)   ' still pending, so still listed
+            ProgramSession.Answers.Enqueue(DialogResult.Yes)
+            ClickLater(uc.btnWoDelete)
+            For i = 1 To 20
+                Done()
+                If Rows("SELECT * FROM corma WHERE CorMaId = @p0", dropped).Length = 0 Then Exit For
+            Next
+            Assert.True(Rows("SELECT * FROM corma WHERE CorMaId = @p0", dropped).Length = 0, String.Join(" | ", ProgramSession.Messages))
+            Assert.Empty(Rows("SELECT * FROM cmopayma WHERE CorMaId = @p0", dropped))
+            Assert.Single(Rows("SELECT * FROM corma WHERE CorMaId = @p0", co))
+        Finally
+            Close(uc.FindForm())
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub CO2_CostModelButton_OpensTheChangeOrdersOwnEstimate()
+        Dim prj = NewBiddingProject("Change order estimate")
+        Dim co = NewChangeOrder(prj, "Added driveway", 500)
+        Dim uc = OpenChangeOrders(prj)
+        Try
+            FocusChangeOrder(uc, co)
+            ProgramSession.Ui(Sub() uc.btnWoOpen.PerformClick())
+            Dim cm = ProgramSession.Ui(Function() Application.OpenForms.OfType(Of frmPrjCmo)().SingleOrDefault(Function(x) x.woId = co))
+            Assert.True(cm IsNot Nothing, String.Join(" | ", ProgramSession.Messages))
+            Assert.Equal({"Extra work"}, ProgramSession.Ui(Function() cm.clsCostModel.DT_CmoPayMa.Rows.Cast(Of DataRow)().Select(Function(r) CStr(r("CmoPayDe"))).ToArray()))
+        Finally
+            CloseCostModels(co)
+            Close(uc.FindForm())
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub CO4_CreateInvoice_OnAnApprovedChangeOrderWritesTheProjectsInvoice()
+        Dim prj = NewBiddingProject("Change order invoice")
+        Dim co = NewChangeOrder(prj, "Approved curb", 400)
+        Exec("UPDATE corma SET CorMaStId = 30, CorMaDaApp = NOW() WHERE CorMaId = @p0", co)
+        Dim uc = OpenChangeOrders(prj)
+        Try
+            ' The "Approved" link of the status bar lists it.
+            ProgramSession.Ui(Sub()
+                                  Dim node = uc.nbcStatus.Nodes.Cast(Of TreeNode)().SelectMany(Function(g) g.Nodes.Cast(Of TreeNode)()).
+                                      First(Function(n) CStr(CType(n.Tag, DevExpress.XtraNavBar.NavBarItemLink).Item.Tag) = "30")
+                                  GetType(TreeView).GetMethod("OnNodeMouseClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).
+                                      Invoke(uc.nbcStatus, {New TreeNodeMouseClickEventArgs(node, MouseButtons.Left, 1, 0, 0)})
+                              End Sub)
+            FocusChangeOrder(uc, co)
+            ClickLater(uc.btnWOInvoice)
+            Dim dates = ProgramSession.Find(Of diaDateTime)()
+            ProgramSession.Ui(Sub() dates.btnOk.PerformClick())
+            Done()
+            Dim inv = Row("SELECT * FROM arima WHERE PrjMaId = @p0", prj)
+            Track("arima", "AriMaId", CInt(inv("AriMaId")))
+            Assert.Equal("Approved curb", CStr(inv("AriMaDesc")))
+            Assert.Equal(1, CInt(inv("AriMaStatus")))
+            Assert.Equal(Date.Today.AddDays(1 - Date.Today.Day).AddMonths(-1), CDate(inv("AriMaDateBegin")))
+            Dim invoice = ProgramSession.Find(Of xucInvoice)(5)
+            Assert.True(invoice IsNot Nothing, String.Join(" | ", ProgramSession.Messages))
+            Close(invoice.FindForm())
+        Finally
+            Close(uc.FindForm())
+        End Try
+    End Sub
+
+    ' The project's cost model as its starts open it (StandardModule.OpenCostModel); it has a first pay item of the trade.
+    Private Shared Function OpenCostModel(prj As Integer, trade As Integer) As frmPrjCmo
+        Exec("UPDATE cmopayma SET CmoPayDe = 'Curb and gutter', CmoPayUm = 'LF', TdeId = @p1 WHERE CmoPayId = @p0", NewPayItem(prj, 100, 0), trade)
+        ProgramSession.Ui(Sub() StandardModule.OpenCostModel(prj))
+        Return ProgramSession.Ui(Function() Application.OpenForms.OfType(Of frmPrjCmo)().Single(Function(f) f.curProject = prj AndAlso f.woId = 0))
+    End Function
+
+    <Fact>
+    Public Sub Q1_NewTaskSubcontractRfq_PicksTradeAndVendor_WritesRfqNamedAfterTheTrade()
+        Dim prj = NewBiddingProject("Quotes")
+        Dim cm = OpenCostModel(prj, 2)
+        Try
+            ClickLater(cm.btnNewPayCostQuote)
+            Dim trades = ProgramSession.Find(Of diaPrjQteTdeSel)()
+            ProgramSession.Ui(Sub()
+                                  Dim v = trades.dgvTradeSelection
+                                  For h = 0 To v.RowCount - 1
+                                      If CInt(v.GetDataRow(h)("TdeId")) = 2 Then v.SelectRow(h)
+                                  Next
+                                  trades.btnDiaOk.PerformClick()
+                              End Sub)
+            Dim vendors = ProgramSession.Find(Of diaSelectContacts)()
+            Assert.True(vendors IsNot Nothing, failure & String.Join(" | ", ProgramSession.Messages))
+            ProgramSession.Ui(Sub()
+                                  vendors.dtSelectContacts.Select("AddCoCnId=" & Contact).Single()("Selected") = True
+                                  vendors.btnDiaOK.PerformClick()
+                              End Sub)
+            Done()
+            Dim rfq = Row("SELECT * FROM rfqma WHERE PrjMaId = @p0", prj)
+            Dim id = CInt(rfq("RfqMaId"))
+            Assert.Equal("Earthwork", CStr(rfq("RfqMaDe")))
+            Assert.Equal(2, CInt(rfq("RfqEntityId")))
+            Assert.False(IsDBNull(rfq("RfqMaDateDue")))
+            Assert.Equal(2, CInt(Row("SELECT tdeid FROM rfqtdesel WHERE rfqmaid = @p0", id)(0)))
+            Assert.Equal(Contact, CInt(Row("SELECT AddCoCnId FROM rfqmacn WHERE RfqMaId = @p0", id)(0)))
+        Finally
+            Close(cm)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub Q2_SendAll_ExportsEachVendorsRfqPdfIntoTheProjectRfqFolder()
+        Dim prj = NewBiddingProject("RFQ send")
+        Dim rfq = Exec("INSERT INTO rfqma (PrjMaId, CorMaId, RfqEntityId, RfqMaDe, RfqMaDateDue) VALUES (@p0, 0, 2, 'Earthwork', '2030-01-15')", prj)
+        Exec("INSERT INTO rfqtdesel (PrjMaId, CorMaId, RfqMaId, tdeid) VALUES (@p0, 0, @p1, 2)", prj, rfq)
+        Exec("INSERT INTO rfqmacn (PrjMaId, CorMaId, RfqMaId, AddCoCnId, RfqMaCnStatus, RfqQteTot) VALUES (@p0, 0, @p1, @p2, 75, 0)", prj, rfq, Contact)
+        Dim cm = OpenCostModel(prj, 2)
+        Dim folder = ""
+        Try
+            folder = ProgramSession.Ui(Function() cm.clsCostModel.filePathRfq).Replace("\", IO.Path.DirectorySeparatorChar)
+            IO.Directory.CreateDirectory(folder)   ' with "Project Folders" on, the project's folders exist from its creation
+            ProgramSession.Ui(Sub()
+                                  cm.dgvRfqMa.FocusedRowHandle = cm.dgvRfqMa.LocateByValue("RfqMaId", rfq)
+                                  cm.btnRfqSendAll.PerformClick()
+                              End Sub)
+            ProgramSession.Pump()
+            Dim pdfs = IO.Directory.GetFiles(folder, prj & "_RFQ_PDC_*.pdf")
+            Assert.True(pdfs.Length = 1, folder & ": " & String.Join(" | ", ProgramSession.Messages))
+            Dim content = IO.File.ReadAllText(pdfs(0))
+            Assert.StartsWith("%PDF", content)
+            Assert.Contains("Earthwork", content)
+            Assert.Contains("01-15-2030", content)
+            Assert.Contains("Prirolio Demo Company", content)
+        Finally
+            Close(cm)
+            If IO.Directory.Exists(folder) Then IO.Directory.Delete(IO.Path.GetDirectoryName(folder.TrimEnd(IO.Path.DirectorySeparatorChar)), True)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub Q3_AwardVendor_MakesItsQuotedPriceThePayItemsSubcontractCost()
+        Dim prj = NewBiddingProject("Quote award")
+        Dim rfq = Exec("INSERT INTO rfqma (PrjMaId, CorMaId, RfqEntityId, RfqMaDe) VALUES (@p0, 0, 2, 'Earthwork')", prj)
+        Exec("INSERT INTO rfqtdesel (PrjMaId, CorMaId, RfqMaId, tdeid) VALUES (@p0, 0, @p1, 2)", prj, rfq)
+        Dim vendor = Exec("INSERT INTO rfqmacn (PrjMaId, CorMaId, RfqMaId, AddCoCnId, RfqMaCnStatus, RfqQteTot) VALUES (@p0, 0, @p1, @p2, 75, 0)", prj, rfq, Contact)
+        Dim cm = OpenCostModel(prj, 2)
+        Try
+            Dim pay = CInt(Row("SELECT CmoPayId FROM cmopayma WHERE PrjMaId = @p0", prj)(0))
+            ' the vendor's price for the pay item, as recorded on its quote line
+            Exec("INSERT INTO qtema_pay (PrjMaId, CorMaId, RfqMaId, RfqCnId, AddCoCnId, CmoResLiId, QteItemType, QteTdeId, QteMaQty, QteMaUp, QteMaTot) " &
+                 "VALUES (@p0, 0, @p1, @p2, @p3, @p4, 1, 2, 100, 12, 1200)", prj, rfq, vendor, Contact, pay)
+            ProgramSession.Ui(Sub()
+                                  cm.dgvRfqMa.FocusedRowHandle = cm.dgvRfqMa.LocateByValue("RfqMaId", rfq)
+                                  cm.grcQuotes.FocusedView = cm.dgvRfqMaCn
+                                  cm.dgvRfqMaCn.FocusedRowHandle = cm.dgvRfqMaCn.LocateByValue("RfqMaCnId", vendor)
+                                  cm.btnQteAward.PerformClick()
+                              End Sub)
+            ProgramSession.Pump()
+            AssertValues(Row("SELECT * FROM cmopayma WHERE CmoPayId = @p0", pay), ("CmoPayCostQuoteSubUp", 12), ("CmoPayCostSource", 3), ("RfqCnId", vendor))
+            AssertValues(Row("SELECT * FROM rfqmacn WHERE RfqMaCnId = @p0", vendor), ("RfqQteAward", 1), ("RfqMaCnStatus", 77), ("RfqQteTot", 1200))
+            Assert.Equal(1, CInt(Row("SELECT QteAward FROM qtema_pay WHERE RfqCnId = @p0", vendor)(0)))
+        Finally
+            Close(cm)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub CO3_EstimateTasks_PreviewsTheChangeOrderSummaryReport()
+        Dim prj = NewBiddingProject("Change order report")
+        Dim co = NewChangeOrder(prj, "Storm drain reroute", 900)
+        Dim uc = OpenChangeOrders(prj)
+        Dim preview As Form = Nothing
+        Try
+            FocusChangeOrder(uc, co)
+            ProgramSession.Ui(Sub() uc.btnWorkOrderSummary.PerformClick())
+            preview = ProgramSession.Find(Of DevExpress.XtraPrinting.Preview.PrintPreviewRibbonFormEx)()
+            Assert.True(preview IsNot Nothing, String.Join(" | ", ProgramSession.Messages))
+            Dim text = ProgramSession.Ui(Function() preview.Controls.OfType(Of TextBox)().Single().Text)
+            Assert.DoesNotContain("could not be built", text)
+            Assert.Contains("Storm drain reroute", text)
+        Finally
+            If preview IsNot Nothing Then Close(preview)
+            Close(uc.FindForm())
         End Try
     End Sub
 End Class

@@ -211,8 +211,8 @@ Public Class SessionAddressBookTests
     <Fact>
     Public Sub AddressBook_MapLinkOpensCompanyAddress()
         Dim name = Unique("AB4 Co")
-        Db("INSERT INTO addcoma (AddCoNm, AddCoAdd, AddCoCi, AddCoSt, AddCoZi) VALUES (@p0, '12 Main St', 'Springfield', 'IL', '62701')", name)
         Dim f = OpenAddressBook()
+        Db("INSERT INTO addcoma (AddCoNm, AddCoAdd, AddCoCi, AddCoSt, AddCoZi) VALUES (@p0, '12 Main St', 'Springfield', 'IL', '62701')", name)
         Try
             ProgramSession.Ui(Sub()
                                   f.btnRefreshAddBook.PerformClick()
@@ -247,11 +247,13 @@ Public Class SessionAddressBookTests
     End Function
 
     Private Shared Sub DropContact(f As frmContacts, last As String)
-        ProgramSession.Ui(Sub()
-                              Dim h = f.dgvContacts.LocateByValue("AddCnLn", last)
-                              If h >= 0 Then f.dgvContacts.DeleteRow(h)
-                              f.Close()
-                          End Sub)
+        If f IsNot Nothing Then
+            ProgramSession.Ui(Sub()
+                                  Dim h = f.dgvContacts.LocateByValue("AddCnLn", last)
+                                  If h >= 0 Then f.dgvContacts.DeleteRow(h)
+                                  f.Close()
+                              End Sub)
+        End If
         Db("DELETE FROM addcocn WHERE AddCnLn=@p0", last)
     End Sub
 
@@ -259,8 +261,9 @@ Public Class SessionAddressBookTests
     <Fact>
     Public Sub Contacts_AddContactSavesToAddcocn()
         Dim last = Unique("AB2")
-        Dim f = AddContact(last)
+        Dim f As frmContacts = Nothing
         Try
+            f = AddContact(last)
             Assert.Equal("1|Ada|ada@example.com", CStr(Db("SELECT CONCAT_WS('|', AddCoNu, AddCnFn, AddCnEm) FROM addcocn WHERE AddCnLn=@p0", last)))
         Finally
             DropContact(f, last)
@@ -273,8 +276,9 @@ Public Class SessionAddressBookTests
         Dim last = Unique("AB3")
         Dim outbox = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), "j1-outbox-" & Guid.NewGuid().ToString("N"))).FullName
         Environment.SetEnvironmentVariable("PRIROLIO_OUTLOOK_OUTBOX", outbox)
-        Dim f = AddContact(last)
+        Dim f As frmContacts = Nothing
         Try
+            f = AddContact(last)
             ProgramSession.Ui(Sub()
                                   f.dgvContacts.ClearSelection()
                                   f.dgvContacts.FocusedRowHandle = f.dgvContacts.LocateByValue("AddCnLn", last)

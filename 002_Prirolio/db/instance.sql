@@ -225,7 +225,7 @@ CREATE TABLE IF NOT EXISTS `rptmaster` (
   `Module` VARCHAR(100) NULL,
   `rptDataSourceType` INT NULL,
   `rptDescription` TEXT NULL,
-  `rptFile` LONGTEXT NULL,
+  `rptFile` LONGBLOB NULL,
   `rptNotes` TEXT NULL,
   PRIMARY KEY (`rptId`)
 );
@@ -932,6 +932,15 @@ CREATE TABLE IF NOT EXISTS `asset_ma` (
   `AssetMaTypeId` INT NULL,
   `AssetMaValue` DECIMAL(20,8) NULL,
   `ResourceRate` DECIMAL(20,8) NULL,
+  `AssetMaParent` INT NULL,
+  `ResourceId` INT NULL,
+  `AssetMaCode` VARCHAR(100) NULL,
+  `AssetMaManf` VARCHAR(255) NULL,
+  `AssetMaModel` VARCHAR(255) NULL,
+  `AssetMaSerNo` VARCHAR(255) NULL,
+  `AssetMaNotes` TEXT NULL,
+  `AssetMaPurPrice` DECIMAL(20,8) NULL,
+  `PrjMaId` INT NULL,
   PRIMARY KEY (`AssetMaId`)
 );
 
@@ -1561,6 +1570,8 @@ CREATE TABLE IF NOT EXISTS `prcsteps` (
   `PrcMaId` INT NULL,
   `PrcStepDesc` TEXT NULL,
   `PrcStepSeq` INT NULL,
+  `PrcStepCode` VARCHAR(100) NULL,
+  `PrcStepNotes` TEXT NULL,
   `AlvariaCrBy` INT NULL,
   `AlvariaCrByDa` DATETIME NULL,
   `AlvariaMoBy` INT NULL,
@@ -1667,6 +1678,8 @@ CREATE TABLE IF NOT EXISTS `prjprocn` (
   `PrjProRevNotes` TEXT NULL,
   `TotalCost` DECIMAL(20,8) NULL,
   `TotalPrice` DECIMAL(20,8) NULL,
+  `CompanyId` INT NULL,
+  `PrjProTotal` DECIMAL(20,8) NULL,
   PRIMARY KEY (`PrjProCnId`)
 );
 
@@ -2027,6 +2040,10 @@ CREATE TABLE IF NOT EXISTS `rfqtdesel` (
   `PrjMaId` INT NULL,
   `RfqMaId` INT NULL,
   `tdeid` INT NULL,
+  `AlvariaCrBy` INT NULL,
+  `AlvariaCrByDa` DATETIME NULL,
+  `AlvariaMoBy` INT NULL,
+  `AlvariaMoByDa` DATETIME NULL,
   PRIMARY KEY (`rfqtdeselid`)
 );
 
@@ -2129,6 +2146,16 @@ CREATE TABLE IF NOT EXISTS `timesheet` (
   `TimeSheetDate` DATETIME NULL,
   `TimeSheetResp` INT NULL,
   `TimeSheetStatus` INT NULL,
+  `TimeSheetAppBy` INT NULL,
+  `TimeSheetAppDate` DATETIME NULL,
+  `TimeSheetLabor` DECIMAL(20,8) NULL,
+  `TimeSheetLaborHours` DECIMAL(20,8) NULL,
+  `TimeSheetAmount` DECIMAL(20,8) NULL,
+  `TimeSheetNotes` TEXT NULL,
+  `AlvariaCrBy` INT NULL,
+  `AlvariaCrByDa` DATETIME NULL,
+  `AlvariaMoBy` INT NULL,
+  `AlvariaMoByDa` DATETIME NULL,
   PRIMARY KEY (`TimeSheetId`)
 );
 
@@ -2185,6 +2212,10 @@ CREATE TABLE IF NOT EXISTS `whsstoreitem` (
   `CmoResLiId_Part` INT NULL,
   `WhsStoreId` INT NULL,
   `CmoResLiId_Part_Desc` VARCHAR(255) NULL,
+  `WhsStoreItemQty` DECIMAL(20,8) NULL,
+  `WhsStoreItemQtyMin` DECIMAL(20,8) NULL,
+  `WhsStoreItemQtyMax` DECIMAL(20,8) NULL,
+  `WhsStoreStockType` INT NULL,
   PRIMARY KEY (`WhsStoreItemId`)
 );
 
@@ -2301,8 +2332,8 @@ CREATE OR REPLACE VIEW v_invoices AS
 
 -- modWorkOrders reads the first row's ApprovedWOTotal as the project's approved change-order total.
 CREATE OR REPLACE VIEW v_prjwoapproved AS
-  SELECT PrjMaId, SUM(IFNULL(CorMaTotal, 0)) AS ApprovedWOTotal, COUNT(*) AS ApprovedWOCount
-  FROM corma WHERE CorMaDaApp IS NOT NULL GROUP BY PrjMaId;
+  SELECT PrjMaId, SUM(IFNULL(CmoPayTot, 0)) AS ApprovedWOTotal, COUNT(DISTINCT CorMaId) AS ApprovedWOCount
+  FROM cmopayma WHERE IFNULL(CorMaId, 0) <> 0 AND CmoPaySt = 1 GROUP BY PrjMaId;
 
 CREATE OR REPLACE VIEW v_resourceutilization AS
   SELECT r.PrjMaId, r.CorMaId, r.CmoResLiId, l.CmoResLiId AS CmoResLiCode, l.CmoResLiDe, l.CmoResLiTy, l.CmoResLiUm, l.CmoResLiTde,

@@ -416,8 +416,8 @@ Module StandardModule
                     docPdf.Text = DocumentTitle
                     docPdf.WindowState = FormWindowState.Maximized
                     docPdf.TopLevel = False
-                    docPdf.Show()
                     DocMaPar = mainForm.documentManager.View.AddDocument(docPdf)
+                    docPdf.Show()
                 Case ".jpg", ".jpeg", ".png", ".bmp", ".gif", ".tif", ".tiff"
                     Dim docImage As New frmImageEdit
                     docImage.dr = dr
@@ -430,8 +430,8 @@ Module StandardModule
                     docImage.Text = DocumentTitle
                     docImage.Tag = DocumentTitle
                     docImage.WindowState = FormWindowState.Maximized
-                    docImage.Show()
                     DocMaPar = mainForm.documentManager.View.AddDocument(docImage)
+                    docImage.Show()
                 Case Else
                     XtraMessageBox.Show("File type not supported.")
                     Exit Sub

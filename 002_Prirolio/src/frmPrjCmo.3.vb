@@ -401,6 +401,8 @@ Partial Public Class frmPrjCmo
 
                 ' /* Update Pay Item & Phases Datatable */
                 clsCostModel.UpdatePayItems()
+                clsCostModel.UpdateCostItems()
+                clsCostModel.UpdateResources()
                 StopWaitForm()
             End With
         End Using

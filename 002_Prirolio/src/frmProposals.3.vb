@@ -548,11 +548,6 @@ Partial Public Class frmProposals
         SendContactEmail()
 
     End Sub
-    Private Sub btnDelete_ItemClick(sender As Object, e As ItemClickEventArgs) Handles btnDeleteProposal.ItemClick
-
-        dgvProposals.DeleteSelectedRows()
-
-    End Sub
     Private Sub dgvPrjScopes_CellValueChanging(sender As Object, e As DevExpress.XtraGrid.Views.Base.CellValueChangedEventArgs) Handles dgvPrjScopes.CellValueChanging
 
 

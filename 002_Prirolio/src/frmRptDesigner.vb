@@ -5,7 +5,7 @@ Imports DevExpress.XtraReports.UI
 ''' <summary>
 ''' Report designer: lists the parts (report, bands, controls, parameters) of the report opened in
 ''' ReportDesigner1 and edits the chosen one's properties. Save to Database writes the layout into
-''' drReport("rptFile") and saves the report master table.
+''' drReport("rptFile") and saves it to that rptmaster row.
 ''' </summary>
 Public Class frmRptDesigner
     Public rptType As String
@@ -46,7 +46,13 @@ Public Class frmRptDesigner
             DesignReport.SaveLayoutToXml(ms)
             drReport("rptFile") = ms.ToArray()
         End Using
-        UpdateReportMaster()
+        ' The row is the one Edit Report read with its layout (the report master list holds no layout): saved by its id.
+        Using cn As New MySqlConnector.MySqlConnection(csPrirolio), cmd As New MySqlConnector.MySqlCommand("UPDATE rptmaster SET rptFile = @rptFile WHERE rptId = @rptId", cn)
+            cmd.Parameters.AddWithValue("@rptFile", drReport("rptFile"))
+            cmd.Parameters.AddWithValue("@rptId", drReport("rptId"))
+            cn.Open()
+            cmd.ExecuteNonQuery()
+        End Using
         XtraMessageBox.Show("Report saved.", "Report Designer")
     End Sub
 

@@ -65,7 +65,7 @@ Public Class frmSubmitIssue
             daIssRec.Update(dtIssRec)
         End Using
 
-        ' Read only after UpdateDatatable, because the generated IssMaId has to come back from the
+        ' Read only after the save, because the generated IssMaId has to come back from the
         ' insert into this row.
         issId = drNew("IssMaId")
 

@@ -930,6 +930,7 @@ ValidDate:
         SetupNavBar(nbcStatus, dtStatus, "StatusId", "StatusDesc", curStatusId)
         AddHandler nbcStatus.LinkClicked, AddressOf NavLinkClick
         pgrStatus.Visible = (curStatusId = "10" OrElse curStatusId = "20")
+        pgrAdmin.Visible = (FormType = "Admin")
 
         ' Kept so Reset Layout can restore the designer layout of the entries grid.
         strLayoutDefault = New IO.MemoryStream()

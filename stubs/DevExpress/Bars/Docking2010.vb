@@ -247,9 +247,9 @@ Namespace DevExpress.XtraBars.Docking2010.Views
                     If f.MdiParent IsNot parent Then f.MdiParent = parent
                     f.FormBorderStyle = FormBorderStyle.None
                     f.ControlBox = False
+                    f.Dock = DockStyle.None   ' a maximised MDI child that is also docked resizes itself without end under Mono
                     f.WindowState = FormWindowState.Maximized
                     Attach()
-                    If Not f.IsHandleCreated Then f.Handle.ToInt64()   ' hidden handle first: Mono activates an MDI child made visible before its Load
                     f.Show()
                 Finally
                     _updating = False

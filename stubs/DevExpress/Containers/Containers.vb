@@ -49,6 +49,12 @@ Namespace DevExpress.XtraEditors
                 End Using
             End Get
         End Property
+        ' Mono activates an MDI child while making its handle, before its Load: Activated waits for the end of Load, as in .NET.
+        Private _loaded, _activatedEarly As Boolean
+        Protected Overrides Sub OnActivated(e As EventArgs)
+            If Not _loaded Then _activatedEarly = True : Return
+            MyBase.OnActivated(e)
+        End Sub
         Protected Overrides Sub OnLoad(e As EventArgs)
             If IconOptions.Icon IsNot Nothing Then
                 Icon = IconOptions.Icon
@@ -59,6 +65,8 @@ Namespace DevExpress.XtraEditors
                 End Try
             End If
             MyBase.OnLoad(e)
+            _loaded = True
+            If _activatedEarly Then _activatedEarly = False : MyBase.OnActivated(EventArgs.Empty)
         End Sub
     End Class
 
