@@ -54,11 +54,10 @@ Public Class CostModelTests
         Dialogs.Enqueue((Function(f) TypeOf f Is T AndAlso (ready Is Nothing OrElse ready(DirectCast(f, T))), Sub(f) answer(DirectCast(f, T))))
     End Sub
 
-    ' A project with a first pay item (under Mono a cost model without pay items does not open: its binding chain
-    ' pay item > work task > resource finds no relation on an empty list), its cost model opened as every start of
-    ' the program opens it (StandardModule.OpenCostModel).
-    Private Function Open(prj As Integer) As frmPrjCmo
-        Exec("UPDATE cmopayma SET CmoPayDe = 'Mobilization', CmoPayUm = 'LS' WHERE CmoPayId = @p0", NewPayItem(prj, 1, 0))
+    ' A project with a first pay item (unless told otherwise), its cost model opened as every start of the program
+    ' opens it (StandardModule.OpenCostModel).
+    Private Function Open(prj As Integer, Optional firstPayItem As Boolean = True) As frmPrjCmo
+        If firstPayItem Then Exec("UPDATE cmopayma SET CmoPayDe = 'Mobilization', CmoPayUm = 'LS' WHERE CmoPayId = @p0", NewPayItem(prj, 1, 0))
         ProgramSession.Ui(Sub() OpenCostModel(prj))
         Dim costModel = ProgramSession.Ui(Function() Application.OpenForms.OfType(Of frmPrjCmo)().Single(Function(f) f.curProject = prj))
         opened.Add(costModel)
@@ -77,8 +76,6 @@ Public Class CostModelTests
     End Sub
 
     ' CM-1/2: a pay item and a work task under it; the quantity entered in the pay item grid reaches the task.
-    ' (Add Resources is left out: under Mono setting diaSelectResources.DialogResult closes it at once, and its
-    ' FormClosing drops the "Selected" column before OkDialog reads it.)
     <Fact>
     Public Sub AddPayItem_AddTask_QuantityFlowsToTheTask()
         Dim prj = NewProject()
@@ -102,6 +99,16 @@ Public Class CostModelTests
         ProgramSession.Pump()
         Click(cm.btnCalcProject)
         AssertValues(Row("SELECT * FROM cmocosma WHERE CmoCosMaId = @p0", task("CmoCosMaId")), ("CmoCosMaQ1", 40))
+    End Sub
+
+    ' CM-1 on a new project: the cost model of a project without pay items opens, and its first pay item is added.
+    <Fact>
+    Public Sub EmptyProject_OpensCostModel_AddsTheFirstPayItem()
+        Dim prj = NewProject()
+        Dim cm = Open(prj, firstPayItem:=False)
+        Input("Pay Item", "Site clearing")
+        Click(cm.btnAddPayItem)
+        Assert.Equal("Site clearing", Row("SELECT CmoPayDe FROM cmopayma WHERE PrjMaId = @p0", prj)(0))
     End Sub
 
     ' CM-6: Calc Project prices the estimate from its resources: cost 500 on 10 units, +20 % = 60 a unit; the totals
@@ -174,6 +181,30 @@ Public Class CostModelTests
         Assert.Empty(Rows("SELECT * FROM cmoresma WHERE CmoCosMaId = @p0", gone))
         Assert.Single(Rows("SELECT * FROM cmoresma WHERE CmoCosMaId = @p0", kept))
         AssertValues(Row("SELECT * FROM cmopayma WHERE CmoPayId = @p0", pay), ("CmoPayCostTot", 30))
+    End Sub
+
+    ' CM-1/2: Add Resources on a work task: the library resource ticked in the dialog becomes a resource of the task.
+    <Fact>
+    Public Sub AddResources_TickedInTheLibrary_AddsThemToTheTask()
+        Dim prj = NewProject()
+        Dim pay = NewPayItem(prj, 1, 0)
+        Dim task = NewTask(pay, 10)
+        Exec("UPDATE cmocosma SET CmoCosMaDe = 'Pour slab', CmoCosMaQ1Um = 'SF' WHERE CmoCosMaId = @p0", task)
+        Dim libRes = NewLibraryResource(1, 0, 25)
+        Dim cm = Open(prj)
+        ProgramSession.Ui(Sub()
+                              cm.dgvCmoPayMa.FocusedRowHandle = cm.dgvCmoPayMa.LocateByValue("CmoPayId", pay)
+                              cm.grcPrjCmo.FocusedView = cm.dgvCmoCosMa
+                          End Sub)
+        ProgramSession.Pump()
+        ProgramSession.Ui(Sub() cm.dgvCmoCosMa.FocusedRowHandle = cm.dgvCmoCosMa.LocateByValue("CmoCosMaId", task))
+
+        Dialog(Of diaSelectResources)(Sub(d)
+                                          dtResourceLibrary.Select("CmoResLiUi = " & libRes).Single()("Selected") = True
+                                          d.btnOK.PerformClick()
+                                      End Sub, Function(d) dtResourceLibrary.Columns.Contains("Selected") AndAlso dtResourceLibrary.Select("CmoResLiUi = " & libRes).Any())
+        Click(cm.btnResAddResource)
+        Assert.Single(Rows("SELECT * FROM cmoresma WHERE CmoCosMaId = @p0 AND CmoResLiId = @p1", task, libRes))
     End Sub
 
     ' CM-9: a soft cost taken from the library (Import Soft Cost) is priced at once: 10 % of the labour, added to the

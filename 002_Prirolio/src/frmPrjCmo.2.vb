@@ -225,11 +225,18 @@ Partial Public Class frmPrjCmo
         bsPayItemDocuments.DataSource = bsPayItems
         bsPayItemDocuments.DataMember = "cmopayma_document"
         bsResources.DataSource = bsCostItems
-        bsResources.DataMember = "cmocosma_cmoresma"
+        Try
+            bsResources.DataMember = "cmocosma_cmoresma"
+        Catch ex As ArgumentException
+            ' (Mono: under a project with no pay items the cost items list has no relations; the member stays set)
+        End Try
         bsPayItemQuotes.DataSource = bsPayItems
         bsPayItemQuotes.DataMember = "cmopayma_qtemapay"
         bsCostItemQuotes.DataSource = bsCostItems
-        bsCostItemQuotes.DataMember = "cmocosma_qtemacos"
+        Try
+            bsCostItemQuotes.DataMember = "cmocosma_qtemacos"
+        Catch ex As ArgumentException
+        End Try
 
         ' Reset the layouts to the user defaults
         If UserCostModelLayout = 0 Then

@@ -68,6 +68,28 @@ Namespace DevExpress.XtraEditors
             _loaded = True
             If _activatedEarly Then _activatedEarly = False : MyBase.OnActivated(EventArgs.Empty)
         End Sub
+        ' Mono closes a modal form as soon as DialogResult is set; .NET closes it after the current handler returns.
+        Private _pendingResult As DialogResult?
+        Public Shadows Property DialogResult As DialogResult
+            Get
+                Return If(_pendingResult, MyBase.DialogResult)
+            End Get
+            Set(value As DialogResult)
+                If Not (Modal AndAlso Visible AndAlso IsHandleCreated) Then MyBase.DialogResult = value : Return
+                If _pendingResult Is Nothing Then BeginInvoke(New MethodInvoker(AddressOf ApplyPendingResult))
+                _pendingResult = value
+            End Set
+        End Property
+        Private Sub ApplyPendingResult()
+            If _pendingResult Is Nothing Then Return
+            Dim value = _pendingResult.Value
+            _pendingResult = Nothing
+            MyBase.DialogResult = value
+        End Sub
+        Protected Overrides Sub OnFormClosing(e As FormClosingEventArgs)
+            ApplyPendingResult()
+            MyBase.OnFormClosing(e)
+        End Sub
     End Class
 
     Public Class XtraUserControl
