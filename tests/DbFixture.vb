@@ -33,6 +33,18 @@ Public Module DbFixture
         End Using
     End Function
 
+    ' Runs one statement with @p0, @p1, ... bound to args and returns its first value.
+    Public Function Scalar(sql As String, ParamArray args As Object()) As Object
+        Return ScalarOn(ConnectionString, sql, args)
+    End Function
+
+    Public Function ScalarOn(connectionString As String, sql As String, ParamArray args As Object()) As Object
+        Using connection As New MySqlConnection(connectionString)
+            connection.Open()
+            Return Command(connection, sql, args).ExecuteScalar()
+        End Using
+    End Function
+
     Public Function Rows(sql As String, ParamArray args As Object()) As DataRow()
         Using connection As New MySqlConnection(ConnectionString)
             connection.Open()

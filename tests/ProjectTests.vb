@@ -4,20 +4,6 @@ Imports Prirolio
 
 ' B.3 Projects: the Projects tab (frmPrjUser) and what its ribbon starts, driven as a user drives it.
 Public Class ProjectTests
-    Private Const Cs As String = "Server=127.0.0.1;Port=3306;Database=prirolio_demo;User ID=prirolio;Password=prirolio-db"
-
-    Private Shared Function Scalar(sql As String, ParamArray values() As Object) As Object
-        Using cn As New MySqlConnection(Cs)
-            cn.Open()
-            Using cmd As New MySqlCommand(sql, cn)
-                For i = 0 To values.Length - 1
-                    cmd.Parameters.AddWithValue("@p" & i, values(i))
-                Next
-                Return cmd.ExecuteScalar()
-            End Using
-        End Using
-    End Function
-
     ' A project row of the test's own, with the given status.
     Private Shared Function NewProject(name As String, Optional status As Integer = 1) As Integer
         Return CInt(Scalar("INSERT INTO prjma (PrjMaDe, PrjStPhId, PrjTyId) VALUES (@p0, @p1, 1); SELECT LAST_INSERT_ID()", name, status))

@@ -6,20 +6,8 @@ Imports Prirolio
 ' B.1 Session, shell, home and B.2 Address book & contacts, driven through the program as a user drives them.
 Public Class SessionAddressBookTests
 
-    Private Shared Function Scalar(cs As String, sql As String, ParamArray values() As Object) As Object
-        Using cn As New MySqlConnection(cs)
-            cn.Open()
-            Using cmd As New MySqlCommand(sql, cn)
-                For i = 0 To values.Length - 1
-                    cmd.Parameters.AddWithValue("@p" & i, values(i))
-                Next
-                Return cmd.ExecuteScalar()
-            End Using
-        End Using
-    End Function
-
     Private Shared Function Db(sql As String, ParamArray values() As Object) As Object
-        Return Scalar(DbFixture.ConnectionString, sql, values)
+        Return DbFixture.Scalar(sql, values)
     End Function
 
     Private Shared Function Unique(prefix As String) As String
@@ -145,11 +133,11 @@ Public Class SessionAddressBookTests
         ProgramSession.Pump()
         Dim ops = CaltaBex.modPrirolio.csPrirolioOperations
         Try
-            Assert.Equal("1|100020|418|0", CStr(Scalar(ops, "SELECT CONCAT_WS('|', IssMaRes, PrjMaId, IssMaTyId, IssMaStId) FROM issma WHERE IssMaDe=@p0", text)))
+            Assert.Equal("1|100020|418|0", CStr(DbFixture.ScalarOn(ops, "SELECT CONCAT_WS('|', IssMaRes, PrjMaId, IssMaTyId, IssMaStId) FROM issma WHERE IssMaDe=@p0", text)))
             Assert.Equal(0L, CLng(Db("SELECT COUNT(*) FROM issma WHERE IssMaDe=@p0", text)))
             Assert.False(ProgramSession.Ui(Function() dlg.Visible))
         Finally
-            Scalar(ops, "DELETE FROM issma WHERE IssMaDe=@p0", text)
+            DbFixture.ScalarOn(ops, "DELETE FROM issma WHERE IssMaDe=@p0", text)
         End Try
     End Sub
 
