@@ -37,15 +37,6 @@ Public Class SessionAddressBookTests
         Return File.ReadAllLines(log).Single()
     End Function
 
-    Private Shared Function Xdo(args As String) As String
-        Dim psi As New ProcessStartInfo("timeout", "90 xdotool " & args) With {.UseShellExecute = False, .RedirectStandardOutput = True}
-        Using p = Process.Start(psi)
-            Dim output = p.StandardOutput.ReadToEnd()
-            p.WaitForExit()
-            Return output.Trim()
-        End Using
-    End Function
-
     ' S-1 (error path): a wrong password ends in the program's own "Invalid Credentials" message and Logout
     ' (Environment.Exit), so it runs in a child Prirolio.exe with a clean HOME (the login form shows the saved defaults).
     <Fact>
