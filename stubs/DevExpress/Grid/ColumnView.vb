@@ -214,6 +214,7 @@ Namespace DevExpress.XtraGrid.Views.Base
         Private _sortLock As Integer
         Private _inGrid As Integer, _rowCountPending As Boolean
         Private _editOldValue As Object
+        Private _posting As Boolean, _discard As Boolean, _newItemRow As Boolean, _editModified As Boolean, _showingEditor As Boolean
         Private ReadOnly _unbound As New Dictionary(Of Object, Dictionary(Of String, Object))
         Friend _dgv As DataGridView
         Private _host As Panel, _footer As Label, _find As TextBox, _sync As Boolean
@@ -788,7 +789,7 @@ Namespace DevExpress.XtraGrid.Views.Base
             End Get
             Set(value As Integer)
                 If value = GridControl.NewItemRowHandle AndAlso PendingNewIndex() >= 0 Then value = PendingNewIndex()
-                If value <> GridControl.InvalidRowHandle AndAlso GetRow(value) Is Nothing Then
+                If value <> GridControl.InvalidRowHandle AndAlso GetRow(value) Is Nothing AndAlso Not (value = GridControl.NewItemRowHandle AndAlso _newItemRow) Then
                     If value = GridControl.NewItemRowHandle OrElse RowCount = 0 Then Return
                     value = Math.Max(0, Math.Min(value, RowCount - 1))
                 End If
@@ -802,23 +803,23 @@ Namespace DevExpress.XtraGrid.Views.Base
             Set(value As GridColumn)
                 If value Is _focusedColumn Then Return
                 _focusedColumn = value
-                If _dgv IsNot Nothing AndAlso value IsNot Nothing AndAlso _focused >= 0 AndAlso _focused < _dgv.RowCount AndAlso _dgv.Columns.Contains(DgvName(value)) Then
+                Dim r = GridRowOf(_focused)
+                If _dgv IsNot Nothing AndAlso value IsNot Nothing AndAlso r >= 0 AndAlso r < _dgv.RowCount AndAlso _dgv.Columns.Contains(DgvName(value)) Then
                     _sync = True
                     Try
-                        _dgv.CurrentCell = _dgv.Rows(_focused).Cells(DgvName(value))
+                        _dgv.CurrentCell = _dgv.Rows(r).Cells(DgvName(value))
                     Catch ex As InvalidOperationException
                     End Try
                     _sync = False
                 End If
             End Set
         End Property
-        ' Moves the focus; leaving a row that was edited validates and posts it (ValidateRow, RowUpdated).
+        ' Moves the focus; the row left raises BeforeLeaveRow and, when edited, is validated and posted (ValidateRow, RowUpdated).
         Private Sub MoveFocus(handle As Integer, moveGrid As Boolean, commit As Boolean)
             If handle = _focused Then Return
             Dim old = _focused
-            If commit AndAlso Not CommitRow(old) Then Return
-            If old <> _focused Then old = _focused
-            Dim target = GetRow(handle)
+            Dim target = If(handle = GridControl.NewItemRowHandle, Nothing, GetRow(handle))   ' the row asked for, wherever posting the row left moves it
+            If commit AndAlso Not LeaveRow(old) Then Return
             If commit AndAlso target IsNot Nothing Then
                 Dim h = IndexOfItem(target)
                 If h >= 0 Then handle = h
@@ -836,13 +837,14 @@ Namespace DevExpress.XtraGrid.Views.Base
             End If
         End Sub
         Private Sub MoveGridToFocus()
-            If _dgv Is Nothing OrElse _focused < 0 OrElse _focused >= _dgv.RowCount Then Return
+            Dim r = GridRowOf(_focused)
+            If _dgv Is Nothing OrElse r < 0 OrElse r >= _dgv.RowCount Then Return
             Dim colName = If(_dgv.CurrentCell IsNot Nothing, _dgv.Columns(_dgv.CurrentCell.ColumnIndex).Name, Nothing)
             Dim col = If(colName IsNot Nothing AndAlso _dgv.Columns.Contains(colName), _dgv.Columns(colName), _dgv.Columns.GetFirstColumn(DataGridViewElementStates.Visible))
             If col Is Nothing Then Return
             _sync = True
             Try
-                _dgv.CurrentCell = _dgv.Rows(_focused).Cells(col.Index)
+                _dgv.CurrentCell = _dgv.Rows(r).Cells(col.Index)
             Catch ex As InvalidOperationException
             End Try
             _sync = False
@@ -893,6 +895,13 @@ Namespace DevExpress.XtraGrid.Views.Base
             Dim drv = EditableRow(rowHandle)
             If drv Is Nothing OrElse Not _dirty Then Return True
             If Not ValidateRowAt(rowHandle, drv) Then Return False
+            If drv.IsNew OrElse drv.IsEdit Then
+                Try
+                    drv.EndEdit()
+                Catch ex As DataException   ' the data source refuses the row (a column that takes no null): as an invalid row
+                    Return RowRefused(rowHandle, drv, ex.Message)
+                End Try
+            End If
             _dirty = False
             If deferred AndAlso _dgv IsNot Nothing AndAlso _dgv.IsHandleCreated Then
                 _dgv.BeginInvoke(New Action(Sub() PostRow(drv, True)))
@@ -909,18 +918,35 @@ Namespace DevExpress.XtraGrid.Views.Base
             If h >= 0 AndAlso h <> _focused Then MoveFocus(h, True, False)
             UpdateFooter()
         End Sub
+        ' A row about to lose focus: BeforeLeaveRow may keep the focus on it (not on the new-item row), then the row is posted.
+        Private Function LeaveRow(rowHandle As Integer) As Boolean
+            If rowHandle >= 0 OrElse rowHandle = GridControl.NewItemRowHandle Then
+                Dim leave As New RowAllowEventArgs(PublicHandle(rowHandle), True)
+                RaiseEvent BeforeLeaveRow(Me, leave)
+                If Not leave.Allow AndAlso Not IsNewItemRow(rowHandle) Then Return False
+            End If
+            Return CommitRow(rowHandle)
+        End Function
         Private Function ValidateRowAt(rowHandle As Integer, row As Object) As Boolean
-            Dim leave As New RowAllowEventArgs(PublicHandle(rowHandle), True)
-            RaiseEvent BeforeLeaveRow(Me, leave)
-            If Not leave.Allow Then Return False
             Dim e As New ValidateRowEventArgs(PublicHandle(rowHandle), row)
             RaiseEvent ValidateRow(Me, e)
             If e.Valid Then Return True
-            Dim ex As New InvalidRowExceptionEventArgs(rowHandle, row, e.ErrorText)
+            Return RowRefused(rowHandle, row, e.ErrorText)
+        End Function
+        ' An error shown from inside the grid's events: owned by the grid's form, the keyboard back on the grid after it.
+        Private Sub ShowError(text As String, caption As String, Optional icon As MessageBoxIcon = MessageBoxIcon.None)
+            Dim f = _grid?.FindForm()
+            If f Is Nothing Then MessageBox.Show(text, caption, MessageBoxButtons.OK, icon) Else MessageBox.Show(f, text, caption, MessageBoxButtons.OK, icon)
+            If _dgv Is Nothing OrElse Not _dgv.IsHandleCreated Then Return
+            f?.Activate()
+            If _dgv.EditingControl IsNot Nothing Then _dgv.EditingControl.Focus() Else _dgv.Focus()
+        End Sub
+        Private Function RowRefused(rowHandle As Integer, row As Object, errorText As String) As Boolean
+            Dim ex As New InvalidRowExceptionEventArgs(rowHandle, row, errorText)
             RaiseEvent InvalidRowException(Me, ex)
             Select Case ex.ExceptionMode
                 Case DevExpress.XtraEditors.Controls.ExceptionMode.DisplayError
-                    MessageBox.Show(If(String.IsNullOrEmpty(ex.ErrorText), "Invalid row.", ex.ErrorText), ex.WindowCaption, MessageBoxButtons.OK, MessageBoxIcon.Warning)
+                    ShowError(If(String.IsNullOrEmpty(ex.ErrorText), "Invalid row.", ex.ErrorText), ex.WindowCaption, MessageBoxIcon.Warning)
                 Case DevExpress.XtraEditors.Controls.ExceptionMode.Ignore
                     CancelUpdateCurrentRow()
                     Return True
@@ -936,15 +962,19 @@ Namespace DevExpress.XtraGrid.Views.Base
         Public Sub CancelUpdateCurrentRow()
             If _dgv IsNot Nothing AndAlso _dgv.IsCurrentCellInEditMode Then _dgv.CancelEdit()
             Dim drv = EditableRow(_focused)
+            If drv IsNot Nothing AndAlso drv.IsNew AndAlso _newItemRow Then _focused = GridControl.NewItemRowHandle   ' back on the empty new-item row
             If drv IsNot Nothing AndAlso (drv.IsNew OrElse drv.IsEdit) Then drv.CancelEdit()
             _dirty = False
             If _focused >= _list.Count Then MoveFocus(If(_list.Count = 0, GridControl.InvalidRowHandle, _list.Count - 1), True, False)
         End Sub
+        ' While the editor's value is being posted (the grid's CellValueChanged handlers) it is not posted again.
         Public Function PostEditor() As Boolean
+            If _posting Then Return True
             If _dgv IsNot Nothing AndAlso _dgv.IsCurrentCellInEditMode Then Return _dgv.CommitEdit(DataGridViewDataErrorContexts.Commit)
             Return True
         End Function
         Public Overrides Function CloseEditor() As Boolean
+            If _posting Then Return True
             If _dgv IsNot Nothing AndAlso _dgv.IsCurrentCellInEditMode Then
                 PostEditor()
                 Return _dgv.EndEdit()
@@ -1114,8 +1144,13 @@ Namespace DevExpress.XtraGrid.Views.Base
         End Function
         Private Function HandleOf(dgvRowIndex As Integer) As Integer
             If _dgv Is Nothing OrElse dgvRowIndex < 0 OrElse dgvRowIndex >= _dgv.RowCount Then Return GridControl.InvalidRowHandle
-            If _dgv.Rows(dgvRowIndex).IsNewRow AndAlso dgvRowIndex >= _list.Count Then Return GridControl.NewItemRowHandle
+            If dgvRowIndex >= _list.Count Then Return GridControl.NewItemRowHandle
             Return dgvRowIndex
+        End Function
+        ' The grid row that shows a handle (the new-item row: the new item, or the empty row under the data).
+        Private Function GridRowOf(handle As Integer) As Integer
+            If handle = GridControl.NewItemRowHandle Then Return If(PendingNewIndex() >= 0, PendingNewIndex(), If(_newItemRow, _list.Count, -1))
+            Return handle
         End Function
         Friend ReadOnly Property Host As Panel
             Get
@@ -1155,7 +1190,7 @@ Namespace DevExpress.XtraGrid.Views.Base
             AddHandler _dgv.ColumnWidthChanged, Sub(s, e) If Not _sync AndAlso TypeOf e.Column.Tag Is GridColumn Then DirectCast(e.Column.Tag, GridColumn).Width = e.Column.Width
             AddHandler _dgv.ColumnDisplayIndexChanged, AddressOf Dgv_ColumnMoved
             AddHandler _dgv.SelectionChanged, Sub() RaiseEvent SelectionChanged(Me, New SelectionChangedEventArgs(CollectionChangeAction.Refresh, _focused))
-            AddHandler _dgv.DataError, Sub(s, e) e.ThrowException = False
+            AddHandler _dgv.DataError, AddressOf Dgv_DataError
             AddHandler _dgv.KeyDown, AddressOf Dgv_KeyDown
             AddHandler _dgv.KeyPress, Sub(s, e) RaiseKeyPress(e)
             AddHandler _dgv.GotFocus, Sub()
@@ -1164,7 +1199,7 @@ Namespace DevExpress.XtraGrid.Views.Base
                                       End Sub
             AddHandler _dgv.LostFocus, Sub() RaiseLostFocus()
             AddHandler _dgv.MouseEnter, Sub() RaiseMouseEnter()
-            AddHandler _dgv.MouseDown, Sub(s, e) RaiseMouseDown(ToGrid(e))
+            AddHandler _dgv.MouseDown, AddressOf Dgv_MouseDown
             AddHandler _dgv.MouseUp, AddressOf Dgv_MouseUp
             AddHandler _dgv.MouseWheel, Sub(s, e) _grid?.OnGridMouseWheel(e)
             AddHandler _dgv.CellMouseClick, AddressOf Dgv_CellMouseClick
@@ -1194,17 +1229,11 @@ Namespace DevExpress.XtraGrid.Views.Base
         ' The grid runs in virtual mode: one grid row per list item (plus the new-item row), values asked for.
         Private Sub SyncRowCount()
             If _dgv Is Nothing Then Return
-            If _inGrid > 0 AndAlso _dgv.IsHandleCreated Then
-                If Not _rowCountPending Then
-                    _rowCountPending = True
-                    _dgv.BeginInvoke(New Action(Sub()
-                                                    _rowCountPending = False
-                                                    SyncRowCount()
-                                                End Sub))
-                End If
-                Return
-            End If
-            Dim n = If(_dgv.ColumnCount = 0, 0, _list.Count + If(_dgv.AllowUserToAddRows, 1, 0))
+            If _inGrid > 0 AndAlso _dgv.IsHandleCreated Then _rowCountPending = True : Return   ' made once the grid's event is over (LeaveGrid)
+            _rowCountPending = False
+            ' the new-item row: an empty row under the data (a new item the user started is the last data row; going to
+            ' the empty row posts it)
+            Dim n = If(_dgv.ColumnCount = 0, 0, _list.Count + If(_newItemRow, 1, 0))
             Dim was = _sync
             _sync = True
             Try
@@ -1218,11 +1247,17 @@ Namespace DevExpress.XtraGrid.Views.Base
             End Try
             _dgv.Invalidate()
         End Sub
+        ' The grid's own event is over: a row count change asked for meanwhile follows (once, also when a message box
+        ' shown inside the event kept it open).
+        Private Sub LeaveGrid()
+            _inGrid -= 1
+            If _inGrid = 0 AndAlso _rowCountPending AndAlso _dgv IsNot Nothing AndAlso _dgv.IsHandleCreated Then _dgv.BeginInvoke(New Action(AddressOf SyncRowCount))
+        End Sub
         Friend Overridable Sub ApplyOptions()
             If _dgv Is Nothing Then Return
             Dim editable = OptionsBehavior.Editable AndAlso Not OptionsBehavior.ReadOnly
             Dim newRow = editable AndAlso OptionsBehavior.AllowAddRows <> DefaultBoolean.False AndAlso OptionsView.NewItemRowPosition <> DevExpress.XtraGrid.Views.Grid.NewItemRowPosition.None
-            If _dgv.AllowUserToAddRows <> newRow Then _dgv.AllowUserToAddRows = newRow : SyncRowCount()
+            If _newItemRow <> newRow Then _newItemRow = newRow : SyncRowCount()
             _dgv.AllowUserToOrderColumns = OptionsCustomization.AllowColumnMoving
             _dgv.AllowUserToResizeColumns = OptionsCustomization.AllowColumnResizing
             _dgv.MultiSelect = OptionsSelection.MultiSelect
@@ -1319,8 +1354,10 @@ Namespace DevExpress.XtraGrid.Views.Base
             Try
                 If h <> _focused Then MoveFocus(h, False, True)
             Finally
-                _inGrid -= 1
+                LeaveGrid()
             End Try
+            ' the row kept the focus (BeforeLeaveRow, ValidateRow) or moved when posted: the grid follows the focused row
+            If _dgv.CurrentCell IsNot Nothing AndAlso GridRowOf(_focused) <> _dgv.CurrentCell.RowIndex AndAlso _dgv.IsHandleCreated Then _dgv.BeginInvoke(New Action(AddressOf MoveGridToFocus))
         End Sub
         ' Views in an edit-form mode edit a row in a dialog (double-click), not in the cells.
         Friend Overridable ReadOnly Property UsesEditForm As Boolean
@@ -1419,6 +1456,7 @@ Namespace DevExpress.XtraGrid.Views.Base
             Dim ce As New CancelEventArgs()
             RaiseEvent ShowingEditor(Me, ce)
             e.Cancel = ce.Cancel
+            _showingEditor = Not e.Cancel
             _editOldValue = GetRowCellValue(HandleOf(e.RowIndex), col)
             If Not e.Cancel Then OpenEditor(col, _editOldValue)
         End Sub
@@ -1436,10 +1474,22 @@ Namespace DevExpress.XtraGrid.Views.Base
                 AddHandler tb.KeyDown, AddressOf Editor_KeyDown
             End If
             Dim cb = TryCast(e.Control, ComboBox)
+            Dim lookup = If(col Is Nothing, Nothing, LookupOf(col))
+            If cb IsNot Nothing AndAlso lookup IsNot Nothing Then
+                ' the list shows the item of the cell's value
+                Dim v = GetRowCellValue(_dgv.CurrentCell.RowIndex, col)
+                cb.SelectedIndex = -1
+                For i = 0 To cb.Items.Count - 1
+                    If RepositoryItemLookUpEditBase.ValuesEqual(lookup.GetItemValue(cb.Items(i)), v) Then cb.SelectedIndex = i : Exit For
+                Next
+            End If
             If cb IsNot Nothing Then
                 RemoveHandler cb.DropDown, AddressOf Editor_DropDown
                 AddHandler cb.DropDown, AddressOf Editor_DropDown
+                RemoveHandler cb.SelectedIndexChanged, AddressOf Editor_SelectedIndexChanged
+                AddHandler cb.SelectedIndexChanged, AddressOf Editor_SelectedIndexChanged
             End If
+            _showingEditor = False : _editModified = False
             RaiseEvent ShownEditor(Me, EventArgs.Empty)
         End Sub
         ' The cell's drop-down opens: the column's item raises BeforePopup and Popup, the cell's editor the sender.
@@ -1455,57 +1505,121 @@ Namespace DevExpress.XtraGrid.Views.Base
             item.RaiseButtonClick(If(CObj(_activeEditor), sender), New DevExpress.XtraEditors.Controls.ButtonPressedEventArgs(item.Buttons(0)))
             e.Handled = True
         End Sub
+        ' The user changed the editor's value: in the new-item row this starts the new item (InitNewRow), so that the
+        ' value is validated (ValidatingEditor) and posted to a row of its own.
+        Private Sub EditChanged()
+            If _showingEditor OrElse _dgv.CurrentCell Is Nothing Then Return
+            _editModified = True
+            If _dgv.CurrentCell.RowIndex >= _list.Count Then AddNewFromGrid()
+        End Sub
+        Private Sub Editor_SelectedIndexChanged(sender As Object, e As EventArgs)
+            If _dgv.IsCurrentCellInEditMode AndAlso _dgv.EditingControl Is sender Then EditChanged()
+        End Sub
         Private Sub Editor_TextChanged(sender As Object, e As EventArgs)
             If _dgv.CurrentCell Is Nothing OrElse Not _dgv.IsCurrentCellInEditMode Then Return
+            EditChanged()
             If _activeEditor IsNot Nothing Then _activeEditor.EditValue = DirectCast(sender, Control).Text
             ColumnOf(_dgv.CurrentCell.ColumnIndex)?.ColumnEdit?.RaiseEditValueChanged(If(CObj(_activeEditor), sender), EventArgs.Empty)
             RaiseEvent CellValueChanging(Me, New CellValueChangedEventArgs(PublicHandle(HandleOf(_dgv.CurrentCell.RowIndex)), ColumnOf(_dgv.CurrentCell.ColumnIndex), DirectCast(sender, Control).Text, _editOldValue))
         End Sub
         Private Sub Dgv_DirtyStateChanged(sender As Object, e As EventArgs)
             ' Check boxes post at once, as the grid's check editor does.
+            If _dgv.IsCurrentCellDirty Then
+                If TypeOf _dgv.CurrentCell Is DataGridViewCheckBoxCell Then _showingEditor = False
+                EditChanged()
+            End If
             If _dgv.IsCurrentCellDirty AndAlso TypeOf _dgv.CurrentCell Is DataGridViewCheckBoxCell Then
                 RaiseEvent CellValueChanging(Me, New CellValueChangedEventArgs(PublicHandle(HandleOf(_dgv.CurrentCell.RowIndex)), ColumnOf(_dgv.CurrentCell.ColumnIndex), _dgv.CurrentCell.EditedFormattedValue, _editOldValue))
                 _dgv.CommitEdit(DataGridViewDataErrorContexts.Commit)
             End If
         End Sub
         Private Sub Dgv_CellValidating(sender As Object, e As DataGridViewCellValidatingEventArgs)
-            If _sync OrElse Not _dgv.IsCurrentCellInEditMode Then Return
-            Dim v As New DevExpress.XtraEditors.Controls.BaseContainerValidateEditorEventArgs(e.FormattedValue)
-            RaiseEvent ValidatingEditor(Me, v)
+            If _sync OrElse _posting OrElse Not _editModified OrElse Not _dgv.IsCurrentCellInEditMode Then Return   ' an editor left unchanged posts nothing
+            Dim v As New DevExpress.XtraEditors.Controls.BaseContainerValidateEditorEventArgs(EditorValue(ColumnOf(e.ColumnIndex), e.FormattedValue, GetRowCellValue(HandleOf(e.RowIndex), ColumnOf(e.ColumnIndex))))
+            Try
+                RaiseEvent ValidatingEditor(Me, v)
+            Catch ex As Exception
+                Application.OnThreadException(ex)
+                e.Cancel = True
+                Return
+            End Try
             If v.Valid Then Return
-            Dim ie As New DevExpress.XtraEditors.Controls.InvalidValueExceptionEventArgs(v.ErrorText, v.Value)
-            RaiseEvent InvalidValueException(Me, ie)
-            If ie.ExceptionMode = DevExpress.XtraEditors.Controls.ExceptionMode.DisplayError Then MessageBox.Show(If(String.IsNullOrEmpty(ie.ErrorText), "Invalid value.", ie.ErrorText), ie.WindowCaption)
-            If ie.ExceptionMode = DevExpress.XtraEditors.Controls.ExceptionMode.Ignore Then _dgv.CancelEdit() Else e.Cancel = True
+            If InvalidValue(v.ErrorText, v.Value) Then e.Cancel = True Else _discard = True
         End Sub
+        ' A value refused (ValidatingEditor, or a text the cell's type does not take): InvalidValueException shows the error
+        ' and keeps the editor open (True), or drops the edit.
+        Private Function InvalidValue(errorText As String, value As Object) As Boolean
+            Dim ie As New DevExpress.XtraEditors.Controls.InvalidValueExceptionEventArgs(errorText, value)
+            RaiseEvent InvalidValueException(Me, ie)
+            If ie.ExceptionMode = DevExpress.XtraEditors.Controls.ExceptionMode.DisplayError Then ShowError(If(String.IsNullOrEmpty(ie.ErrorText), "Invalid value.", ie.ErrorText), ie.WindowCaption)
+            If ie.ExceptionMode <> DevExpress.XtraEditors.Controls.ExceptionMode.Ignore Then Return True
+            If _dgv.IsCurrentCellInEditMode Then _dgv.CancelEdit()
+            Return False
+        End Function
+        Private Sub Dgv_DataError(sender As Object, e As DataGridViewDataErrorEventArgs)
+            e.ThrowException = False
+            If (e.Context And DataGridViewDataErrorContexts.Commit) <> 0 AndAlso _dgv.IsCurrentCellInEditMode Then InvalidValue(e.Exception.Message, _dgv.CurrentCell.EditedFormattedValue)
+        End Sub
+        ' The value the cell's editor holds: for a look-up, the ValueMember of the item picked (the list shows its text).
+        Private Function EditorValue(col As GridColumn, shown As Object, current As Object) As Object
+            Dim lookup = If(col Is Nothing, Nothing, LookupOf(col))
+            If lookup Is Nothing Then Return shown
+            Dim cb = TryCast(_dgv.EditingControl, ComboBox)
+            If cb IsNot Nothing AndAlso cb.SelectedIndex >= 0 Then Return lookup.GetItemValue(cb.SelectedItem)
+            Dim text = TryCast(shown, String)
+            If text Is Nothing OrElse text = lookup.GetDisplayText(current) Then Return current
+            If text = "" Then Return DBNull.Value
+            For Each item In lookup.GetItems()
+                If lookup.GetItemText(item) = text Then Return lookup.GetItemValue(item)
+            Next
+            Return shown
+        End Function
         Private Sub Dgv_CellParsing(sender As Object, e As DataGridViewCellParsingEventArgs)
             If TypeOf e.Value Is String AndAlso CStr(e.Value) = "" AndAlso e.DesiredType IsNot GetType(String) Then e.Value = DBNull.Value : e.ParsingApplied = True
         End Sub
         Private Sub Dgv_CellValueNeeded(sender As Object, e As DataGridViewCellValueEventArgs)
             If e.RowIndex >= _list.Count Then Return
             Dim col = ColumnOf(e.ColumnIndex)
-            If col IsNot Nothing Then e.Value = GetRowCellValue(e.RowIndex, col)
+            If col Is Nothing Then Return
+            e.Value = GetRowCellValue(e.RowIndex, col)
+            ' a look-up's list cell holds the item's text (the text the user picks; the value is the item's)
+            If TypeOf _dgv.Columns(e.ColumnIndex) Is DataGridViewComboBoxColumn Then e.Value = LookupOf(col)?.GetDisplayText(e.Value)
         End Sub
         ' An edited cell: the value goes to the row at once (the row stays in edit until it is left or updated).
+        ' CellValueChanged follows once per posted value: a handler's PostEditor, CloseEditor or UpdateCurrentRow does not
+        ' post it again, and an editor closed without a change posts nothing.
         Private Sub Dgv_CellValuePushed(sender As Object, e As DataGridViewCellValueEventArgs)
+            If _posting Then Return
+            If _discard Then _discard = False : Return
+            If Not _editModified Then Return
+            _editModified = False
             Dim col = ColumnOf(e.ColumnIndex)
-            If GetRow(e.RowIndex) Is Nothing AndAlso e.RowIndex >= _list.Count Then AddNewFromGrid()
             Dim item = GetRow(e.RowIndex)
             If col Is Nothing OrElse item Is Nothing Then Return
             Dim h = e.RowIndex
             Dim drv = TryCast(item, DataRowView)
+            Dim old = ValueOf(item, col.FieldName)
+            Dim value = EditorValue(col, e.Value, old)
             _inGrid += 1
             Try
-                If drv IsNot Nothing AndAlso Not (drv.IsEdit OrElse drv.IsNew) Then drv.BeginEdit()
-                StoreValue(item, col.FieldName, e.Value)
-            Catch ex As Exception When TypeOf ex Is FormatException OrElse TypeOf ex Is InvalidCastException OrElse TypeOf ex Is ArgumentException
-                MessageBox.Show(ex.Message, "Invalid value")
-                Return
+                Dim began = drv IsNot Nothing AndAlso Not (drv.IsEdit OrElse drv.IsNew)
+                If began Then drv.BeginEdit()
+                StoreValue(item, col.FieldName, value)
+                If RepositoryItemLookUpEditBase.ValuesEqual(old, ValueOf(item, col.FieldName)) Then
+                    If began Then drv.CancelEdit()
+                    Return
+                End If
+                _dirty = True
+                _posting = True
+                RaiseEvent CellValueChanged(Me, New CellValueChangedEventArgs(PublicHandle(h), col, ValueOf(item, col.FieldName), _editOldValue))
+            Catch ex As Exception When Not _posting AndAlso (TypeOf ex Is FormatException OrElse TypeOf ex Is InvalidCastException OrElse TypeOf ex Is ArgumentException)
+                ShowError(ex.Message, "Invalid value")
+            Catch ex As Exception When _posting
+                Application.OnThreadException(ex)   ' a handler's fault reaches the program as from any event (the grid's commit would hide it)
             Finally
-                _inGrid -= 1
+                _posting = False
+                LeaveGrid()
             End Try
-            _dirty = True
-            RaiseEvent CellValueChanged(Me, New CellValueChangedEventArgs(PublicHandle(h), col, e.Value, _editOldValue))
         End Sub
         Private Sub Dgv_NewRowNeeded(sender As Object, e As DataGridViewRowEventArgs)
             AddNewFromGrid()
@@ -1523,7 +1637,7 @@ Namespace DevExpress.XtraGrid.Views.Base
                 _focused = h
                 RaiseEvent InitNewRow(Me, New DevExpress.XtraGrid.Views.Grid.InitNewRowEventArgs(PublicHandle(h)))
             Finally
-                _inGrid -= 1
+                LeaveGrid()
             End Try
         End Sub
         Private Sub Dgv_CancelRowEdit(sender As Object, e As QuestionEventArgs)
@@ -1536,7 +1650,7 @@ Namespace DevExpress.XtraGrid.Views.Base
             If col Is Nothing Then Return
             Dim dc = _dgv.Columns(e.ColumnIndex)
             Dim value = GetRowCellValue(e.RowIndex, col)
-            If Not TypeOf dc Is DataGridViewCheckBoxColumn AndAlso Not TypeOf dc Is DataGridViewComboBoxColumn Then
+            If Not TypeOf dc Is DataGridViewCheckBoxColumn Then   ' a look-up's cell shows its item's text
                 Dim cd As New RowCellCustomDrawEventArgs(e.RowIndex, col, value, DisplayText(e.RowIndex, col, value))
                 RaiseEvent CustomDrawCell(Me, cd)
                 e.Value = cd.DisplayText
@@ -1596,7 +1710,7 @@ Namespace DevExpress.XtraGrid.Views.Base
             Try
                 If Not CommitRow(h, True) Then e.Cancel = True
             Finally
-                _inGrid -= 1
+                LeaveGrid()
             End Try
         End Sub
         Private Sub Dgv_HeaderClick(sender As Object, e As DataGridViewCellMouseEventArgs)
@@ -1620,6 +1734,11 @@ Namespace DevExpress.XtraGrid.Views.Base
         Private Sub Dgv_KeyDown(sender As Object, e As KeyEventArgs)
             _grid?.OnProcessGridKey(e)
             If Not e.Handled Then RaiseKeyDown(e)
+            ' Escape out of the cells drops a new item not yet posted (the new-item row is empty again)
+            If Not e.Handled AndAlso e.KeyCode = Keys.Escape AndAlso Not _dgv.IsCurrentCellInEditMode AndAlso IsNewItemRow(_focused) AndAlso PendingNewIndex() >= 0 Then
+                CancelUpdateCurrentRow()
+                e.Handled = True
+            End If
             ' Ctrl+Delete deletes the selected rows, as the grid does when rows may be deleted.
             If Not e.Handled AndAlso e.KeyCode = Keys.Delete AndAlso e.Modifiers = Keys.Control AndAlso Not _dgv.IsCurrentCellInEditMode AndAlso
                     OptionsBehavior.Editable AndAlso Not OptionsBehavior.ReadOnly AndAlso OptionsBehavior.AllowDeleteRows <> DefaultBoolean.False Then
@@ -1639,6 +1758,18 @@ Namespace DevExpress.XtraGrid.Views.Base
             Dim p = _grid.PointToClient(_dgv.PointToScreen(e.Location))
             Return New MouseEventArgs(e.Button, e.Clicks, p.X, p.Y, e.Delta)
         End Function
+        ' A row selected by its header becomes the focused row (the grid moves its current cell only for a cell click).
+        Private Sub Dgv_MouseDown(sender As Object, e As MouseEventArgs)
+            RaiseMouseDown(ToGrid(e))
+            Dim hit = _dgv.HitTest(e.X, e.Y)
+            If e.Button <> MouseButtons.Left OrElse hit.Type <> DataGridViewHitTestType.RowHeader OrElse hit.RowIndex < 0 Then Return
+            Dim col = If(_dgv.CurrentCell IsNot Nothing, _dgv.Columns(_dgv.CurrentCell.ColumnIndex), _dgv.Columns.GetFirstColumn(DataGridViewElementStates.Visible))
+            If col Is Nothing OrElse (_dgv.CurrentCell IsNot Nothing AndAlso _dgv.CurrentCell.RowIndex = hit.RowIndex) Then Return
+            Try
+                _dgv.CurrentCell = _dgv.Rows(hit.RowIndex).Cells(col.Index)
+            Catch ex As InvalidOperationException
+            End Try
+        End Sub
         Private Sub Dgv_MouseUp(sender As Object, e As MouseEventArgs)
             RaiseMouseUp(ToGrid(e))
             If e.Button = MouseButtons.Right Then
