@@ -75,6 +75,21 @@ CREATE TABLE IF NOT EXISTS `sqlupdates` (
   PRIMARY KEY (`AlvariaSqlId`)
 );
 
+-- frmSqlUpdates: which sqlupdates scripts ran for a company and instance, and how (status 1 started, 2 failed, 3 done).
+CREATE TABLE IF NOT EXISTS `sqlupdateresults` (
+  `AlvariaSqlId` INT NOT NULL,
+  `AlvariaCompany` VARCHAR(100) NOT NULL,
+  `AlvariaInstance` VARCHAR(100) NOT NULL,
+  `AlvariaSqlVersion` VARCHAR(50) NULL,
+  `AlvariaSqlDesc` TEXT NULL,
+  `AlvariaSqlStatement` TEXT NULL,
+  `AlvariaSqlNotes` TEXT NULL,
+  `AlvariaUser` VARCHAR(100) NULL,
+  `AlvariaSqlStatus` INT NULL,
+  `AlvariaSqlDateUpdated` DATETIME NULL,
+  PRIMARY KEY (`AlvariaSqlId`, `AlvariaCompany`, `AlvariaInstance`)
+);
+
 -- Which instances (company databases) a login may open; vwUserInstance adds the instance description.
 CREATE TABLE IF NOT EXISTS userinstance (
   UserId VARCHAR(100) NOT NULL,

@@ -16,6 +16,8 @@ Public Class frmSqlUpdates
         LoadDataTableSystem(dtSqlUpdates, taSqlUpdates, "SELECT * FROM sqlupdates", True)
         SetupAutoIncrement(taSqlUpdates, "AlvariaSqlId")
         grcSqlUpdates.DataSource = dtSqlUpdates
+        LoadDataTableSystem(dtSqlUpdateResultEntry, taSqlUpdateResultEntry, "SELECT * FROM sqlupdateresults", True)
+        grcSqlUpdateResults.DataSource = dtSqlUpdateResultEntry
         With dgvSqlUpdates
             AddHandler .RowUpdated, Sub() UpdateSql()
             AddHandler .RowDeleted, Sub() UpdateSql()
@@ -84,13 +86,13 @@ Public Class frmSqlUpdates
                         Dim cmdRun As New MySqlCommand(sqlCmd, cn)
                         cmdRun.ExecuteNonQuery()
                         drFind("AlvariaSqlStatus") = 3
-                        modPrirolio.UpdateDatatable(dtSqlUpdateResultEntry, taSqlUpdateResultEntry, "")
+                        modPrirolio.UpdateSystemDatatable(dtSqlUpdateResultEntry, taSqlUpdateResultEntry, "")
                     Catch ex As Exception
                         ' The full exception text goes to the notes so the failure can be read on
                         ' the results tab.
                         drFind("AlvariaSqlStatus") = 2
                         drFind("AlvariaSqlNotes") = ex.ToString
-                        modPrirolio.UpdateDatatable(dtSqlUpdateResultEntry, taSqlUpdateResultEntry, "")
+                        modPrirolio.UpdateSystemDatatable(dtSqlUpdateResultEntry, taSqlUpdateResultEntry, "")
 
                     End Try
                 End If

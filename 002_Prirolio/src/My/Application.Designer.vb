@@ -9,6 +9,9 @@ Namespace My
             Me.EnableVisualStyles = True
             Me.SaveMySettingsOnExit = True
             Me.ShutDownStyle = Global.Microsoft.VisualBasic.ApplicationServices.ShutdownMode.AfterMainFormCloses
+            ' The program's own handlers record a crash in seiexceptions (StandardModule).
+            AddHandler Global.System.AppDomain.CurrentDomain.UnhandledException, AddressOf Global.Prirolio.StandardModule.AlvariaExceptionHandler
+            AddHandler Global.System.Windows.Forms.Application.ThreadException, AddressOf Global.Prirolio.StandardModule.AlvariaThreadExceptionHandler
         End Sub
 
         <Global.System.Diagnostics.DebuggerStepThroughAttribute()>

@@ -159,6 +159,28 @@ Namespace DevExpress.XtraEditors
             Appearance.ApplyTo(Me)
             If Not AllowFocus Then SetStyle(ControlStyles.Selectable, False)
         End Sub
+        ' Mono's button leaves out a caption taller than its face less the border (a designer's 23-pixel button once
+        ' scaled): the caption is drawn here, centred and clipped, as DevExpress draws it.
+        Private _painting As Boolean
+        Public Overrides Property Text As String
+            Get
+                Return If(_painting, "", MyBase.Text)
+            End Get
+            Set(value As String)
+                MyBase.Text = value
+            End Set
+        End Property
+        Protected Overrides Sub OnPaint(e As PaintEventArgs)
+            If Image IsNot Nothing Then MyBase.OnPaint(e) : Return
+            _painting = True
+            Try
+                MyBase.OnPaint(e)
+            Finally
+                _painting = False
+            End Try
+            TextRenderer.DrawText(e.Graphics, Text, Font, ClientRectangle, If(Enabled, ForeColor, SystemColors.GrayText),
+                                  TextFormatFlags.HorizontalCenter Or TextFormatFlags.VerticalCenter Or TextFormatFlags.SingleLine Or TextFormatFlags.EndEllipsis)
+        End Sub
     End Class
 
     Public Class LabelControl

@@ -90,7 +90,17 @@ Namespace DevExpress.XtraEditors
     End Class
 
     Public Class TileItemElement
-        Public Property Text As String = ""
+        Friend Owner As TileItem
+        Private _text As String = ""
+        Public Property Text As String
+            Get
+                Return _text
+            End Get
+            Set(value As String)
+                _text = value
+                Owner?.Refresh()
+            End Set
+        End Property
         Public Property TextAlignment As TileItemContentAlignment
         Public Property Name As String = ""
         Public Property Width As Integer
@@ -118,20 +128,61 @@ Namespace DevExpress.XtraEditors
 
     Public Class TileItemElementCollection
         Inherits Collection(Of TileItemElement)
+        Private ReadOnly _owner As TileItem
+        Public Sub New(owner As TileItem)
+            _owner = owner
+        End Sub
+        Protected Overrides Sub InsertItem(index As Integer, item As TileItemElement)
+            item.Owner = _owner
+            MyBase.InsertItem(index, item)
+            _owner.Refresh()
+        End Sub
+        Protected Overrides Sub ClearItems()
+            MyBase.ClearItems()
+            _owner.Refresh()
+        End Sub
     End Class
 
     Public Class TileItem
         Inherits Component
         Public Event ItemClick As TileItemClickEventHandler
-        Public ReadOnly Property Elements As New TileItemElementCollection()
+        Public ReadOnly Property Elements As TileItemElementCollection
         Public ReadOnly Property AppearanceItem As New TileItemAppearances()
         Public Property Name As String = ""
         Public Property Tag As Object
         Public Property Id As Integer
         Public Property ItemSize As TileItemSize
-        Public Property Enabled As Boolean = True
-        Public Property Visible As Boolean = True
         Public Property Checked As Boolean
+        Private _enabled As Boolean = True, _visible As Boolean = True
+        Friend Button As Button
+        Public Sub New()
+            Elements = New TileItemElementCollection(Me)
+        End Sub
+        Public Property Enabled As Boolean
+            Get
+                Return _enabled
+            End Get
+            Set(value As Boolean)
+                _enabled = value : Refresh()
+            End Set
+        End Property
+        Public Property Visible As Boolean
+            Get
+                Return _visible
+            End Get
+            Set(value As Boolean)
+                _visible = value : Refresh()
+            End Set
+        End Property
+        ' The tile on screen follows the item's text, image, state and visibility.
+        Friend Sub Refresh()
+            If Button Is Nothing Then Return
+            Button.Text = Text
+            Button.Enabled = Enabled
+            Button.Visible = Visible
+            Button.Image = If(Elements.Count > 0, Elements(0).ImageOptions.Image, Nothing)
+            If Button.Image IsNot Nothing Then Button.TextImageRelation = TextImageRelation.ImageAboveText
+        End Sub
         Public Property Text As String
             Get
                 Return If(Elements.Count > 0, Elements(0).Text, "")
@@ -174,10 +225,28 @@ Namespace DevExpress.XtraEditors
         Inherits Component
         Public ReadOnly Property Items As TileItemCollection
         Public Property Name As String = ""
-        Public Property Text As String = ""
         Public Property Tag As Object
-        Public Property Visible As Boolean = True
+        Private _text As String = "", _visible As Boolean = True
+        Friend Box As Control, Label As Label
         Friend Control As TileControl
+        Public Property Text As String
+            Get
+                Return _text
+            End Get
+            Set(value As String)
+                _text = value
+                If Label IsNot Nothing Then Label.Text = value
+            End Set
+        End Property
+        Public Property Visible As Boolean
+            Get
+                Return _visible
+            End Get
+            Set(value As Boolean)
+                _visible = value
+                If Box IsNot Nothing Then Box.Visible = value
+            End Set
+        End Property
         Public Sub New()
             Items = New TileItemCollection(Me)
         End Sub
@@ -227,24 +296,23 @@ Namespace DevExpress.XtraEditors
             SuspendLayout()
             Controls.Clear()
             For Each g In Groups
-                If Not g.Visible Then Continue For
-                Dim box As New FlowLayoutPanel With {.AutoSize = True, .FlowDirection = FlowDirection.TopDown, .WrapContents = False, .Margin = New Padding(6)}
-                If ShowGroupText Then box.Controls.Add(New Label With {.Text = g.Text, .AutoSize = True})
+                Dim box As New FlowLayoutPanel With {.AutoSize = True, .FlowDirection = FlowDirection.TopDown, .WrapContents = False, .Margin = New Padding(6), .Visible = g.Visible}
+                g.Box = box
+                g.Label = New Label With {.Text = g.Text, .AutoSize = True}
+                If ShowGroupText Then box.Controls.Add(g.Label)
                 Dim tiles As New FlowLayoutPanel With {.AutoSize = True, .FlowDirection = FlowDirection.TopDown, .WrapContents = True,
                                                        .MaximumSize = New Size(0, Math.Max(1, If(RowCount > 0, RowCount, 2)) * (ItemSize + 6))}
                 For Each it In g.Items
-                    If Not it.Visible Then Continue For
                     Dim item = it
                     Dim w = If(it.ItemSize = TileItemSize.Wide OrElse it.ItemSize = TileItemSize.Large, ItemSize * 2, If(it.ItemSize = TileItemSize.Small, ItemSize \ 2, ItemSize))
-                    Dim b As New Button With {.Text = it.Text, .Size = New Size(w, If(it.ItemSize = TileItemSize.Small, ItemSize \ 2, ItemSize)),
-                                              .Enabled = it.Enabled, .FlatStyle = FlatStyle.Flat, .Margin = New Padding(3), .Tag = it}
-                    If it.Elements.Count > 0 AndAlso it.Elements(0).ImageOptions.Image IsNot Nothing Then
-                        b.Image = it.Elements(0).ImageOptions.Image : b.TextImageRelation = TextImageRelation.ImageAboveText
-                    End If
+                    Dim b As New Button With {.Size = New Size(w, If(it.ItemSize = TileItemSize.Small, ItemSize \ 2, ItemSize)),
+                                              .FlatStyle = FlatStyle.Flat, .Margin = New Padding(3), .Tag = it}
                     Dim n = AppearanceItem.Normal
                     If Not n.BackColor.IsEmpty Then b.BackColor = n.BackColor : b.ForeColor = If(n.ForeColor.IsEmpty, Color.White, n.ForeColor)
                     If n.Options.UseFont Then b.Font = n.Font
                     AddHandler b.Click, Sub(s, e) item.PerformItemClick()
+                    it.Button = b
+                    it.Refresh()
                     tiles.Controls.Add(b)
                 Next
                 box.Controls.Add(tiles)

@@ -17,7 +17,8 @@ Namespace DevExpress.XtraVerticalGrid
     Public Class VGridControl
         Inherits UserControl
         Implements ISupportInitialize
-        Private _source As Object, _member As String = "", _init As Boolean, _sync As Boolean, _record As Integer
+        Private _source As Object, _member As String = "", _init As Boolean, _sync As Boolean, _record As Integer, _modified As Boolean
+        Private _form As Form
         Private _list As IList = New ArrayList()
         Private ReadOnly _rowsShown As New List(Of BaseRow)
         Private ReadOnly _dgv As New DataGridView With {.Dock = DockStyle.Fill, .AllowUserToAddRows = False, .AllowUserToDeleteRows = False,
@@ -135,9 +136,11 @@ Namespace DevExpress.XtraVerticalGrid
             If _sync OrElse e.RowIndex >= _rowsShown.Count Then Return
             Dim r = _rowsShown(e.RowIndex)
             Dim v = _dgv.Rows(e.RowIndex).Cells(1).Value
+            Dim old = GridData.GetField(Record, r.Properties.FieldName)
             _sync = True
             Try
                 GridData.SetField(Record, r.Properties.FieldName, v)
+                _modified = _modified OrElse Not Object.Equals(old, GridData.GetField(Record, r.Properties.FieldName))
             Catch ex As Exception When TypeOf ex Is FormatException OrElse TypeOf ex Is InvalidCastException OrElse TypeOf ex Is ArgumentException
                 MessageBox.Show(ex.Message, "Invalid value")
             End Try
@@ -151,14 +154,35 @@ Namespace DevExpress.XtraVerticalGrid
         Public Function CloseEditor() As Boolean
             Return PostEditor()
         End Function
-        ' Ends the record's edit and raises RecordUpdated.
+        ' Ends the record's edit and, when it was modified, raises RecordUpdated.
         Public Function UpdateFocusedRecord() As Boolean
             PostEditor()
             Dim drv = TryCast(Record, DataRowView)
+            Dim modified = _modified OrElse (drv IsNot Nothing AndAlso (drv.IsEdit OrElse drv.IsNew))
             If drv IsNot Nothing AndAlso (drv.IsEdit OrElse drv.IsNew) Then drv.EndEdit()
-            If Record IsNot Nothing Then RaiseEvent RecordUpdated(Me, New RecordObjectEventArgs(Record))
+            _modified = False
+            If modified AndAlso Record IsNot Nothing Then RaiseEvent RecordUpdated(Me, New RecordObjectEventArgs(Record))
             Return True
         End Function
+        ' The focused record loses the focus when the user clicks outside the grid or its form closes: a modified
+        ' record is saved then, as DevExpress does when a record loses focus.
+        Protected Overrides Sub OnLeave(e As EventArgs)
+            MyBase.OnLeave(e)
+            LeaveRecord()
+        End Sub
+        Protected Overrides Sub OnHandleCreated(e As EventArgs)
+            MyBase.OnHandleCreated(e)
+            If _form IsNot Nothing Then RemoveHandler _form.FormClosing, AddressOf FormClosing
+            _form = FindForm()
+            If _form IsNot Nothing Then AddHandler _form.FormClosing, AddressOf FormClosing
+        End Sub
+        Private Sub FormClosing(sender As Object, e As FormClosingEventArgs)
+            LeaveRecord()
+        End Sub
+        Private Sub LeaveRecord()
+            PostEditor()
+            If _modified Then UpdateFocusedRecord()
+        End Sub
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
             _init = True
         End Sub
