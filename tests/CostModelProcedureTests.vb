@@ -50,7 +50,7 @@ Public Class CostModelProcedureTests
         AssertValues(Row("SELECT * FROM cmopayma WHERE CmoPayId = @p0", pay),
                      ("CmoPayCostLab", 300), ("CmoPayCostMat", 200), ("CmoPayCostTot", 500), ("CmoPayCostUp", 50), ("CmoPayCostLabHr", 12),
                      ("AllocatedUnitCost", 50), ("MarkupUnitAmount", 10), ("CmoPayUnitBal", 60), ("CmoPayUp", 60), ("CmoPayTot", 600),
-                     ("CmoPayCostMargin", 100))
+                     ("CmoPayCostMargin", 100D / 600D))  ' shown as a percent (p2): a fraction of the price
 
         Exec("UPDATE cmopayma SET CmoPayUp = @p1 WHERE CmoPayId = @p0", pay, 75)
         Run(Sub() clsCostModel.ExecuteCalcPayItemTotalPrice(pay))
@@ -82,9 +82,42 @@ Public Class CostModelProcedureTests
                      ("AllocatedOhCost", 200), ("AllocatedUnitCost", 120), ("CmoPayUp", 132), ("CmoPayTot", 1320))
         AssertValues(Row("SELECT * FROM prjma WHERE PrjMaId = @p0", prj),
                      ("PrjMaDirCost", 1000), ("PrjMaOhCost", 200), ("PrjMaTotCost", 1200), ("PrjMaEstPrice", 1320), ("PrjMaChgPrice", 500),
-                     ("PrjMaContPrice", 1820), ("PrjMaEstFee", 620), ("PrjMaEstMargin", 620D / 1820D * 100D),
+                     ("PrjMaContPriceOriginal", 1320), ("PrjMaContPrice", 1820), ("PrjMaEstFee", 620), ("PrjMaEstMargin", 620D / 1820D),
                      ("PrjMaTargetFee", 120), ("PrjMaTargetPrice", 1320))
-        AssertValues(Row("SELECT * FROM corma WHERE CorMaId = @p0", approved), ("CorMaTotal", 500))
+        AssertValues(Row("SELECT * FROM corma WHERE CorMaId = @p0", approved), ("CorMaTotal", 500), ("PrjMaContPriceOriginal", 500), ("PrjMaEstMargin", 1))
+    End Sub
+
+    <Fact>
+    Public Sub CalcCostAccounts_BudgetOfTheAccountsResourcesByType_AndItsTimeEntries()
+        Dim prj = NewProject()
+        Dim account = Exec("INSERT INTO cmocosacc (PrjMaId, CmoCosAccCode, CmoCosAccQty, CmoCosAccQtySource) VALUES (@p0, '100', 0, 1)", prj)
+        Dim pay = NewPayItem(prj, 1, 0)
+        Exec("UPDATE cmopayma SET CmoPayCostSource = 1, CmoCosAccId = @p1 WHERE CmoPayId = @p0", pay, account)
+        Dim task = NewTask(pay, 40, hours:=10)
+        NewResource(task, 100, 1, 2, 30)   ' labour 2 x 30 x 10 = 600, 20 man-hours
+        NewResource(task, 300, 0, 40, 5)   ' material 200
+        Run(Sub() clsCostModel.ExecuteCalcProjectDetails(prj, 0))
+        Track("resourceactual", "ResourceActualUid", Exec("INSERT INTO resourceactual (Project, CostAccount, ResourceType, ResourceQty, ResourceTotal) VALUES (@p0, @p1, 100, 8, 240)", prj, account))
+
+        Run(Sub() ExecuteCalcProjectCostAccounts(prj))
+
+        ' the task takes its pay item's account and gives it its quantity (40): 800 a total, 20 a unit
+        AssertValues(Row("SELECT * FROM cmocosacc WHERE CmoCosAccId = @p0", account),
+                     ("CmoCosAccQty", 40), ("CmoCosAccLabEstCost", 600), ("CmoCosAccMatEstCost", 200), ("CmoCosAccTotEstCost", 800),
+                     ("CmoCosAccTotEstUnitCost", 20), ("CmoCosAccLabHrEst", 20), ("CmoCosAccLabEstMhQty", 0.5D),
+                     ("CmoCosAccLabActCost", 240), ("CmoCosAccTotActCost", 240), ("CmoCosAccLabHrAct", 8))
+    End Sub
+
+    ' PM-1 Import from Project (modTasks.ImportTasks): the source project's tasks come over open (701), a closed one too.
+    <Fact>
+    Public Sub ImportProjectTasks_CopiesTheTasksOpen()
+        Dim source = NewProject()
+        Dim target = NewProject()
+        Exec("INSERT INTO issma (PrjMaId, CorMaId, IssMaStId, IssMaDe) VALUES (@p0, 0, 1, 'Closed'), (@p0, 0, 701, 'Open')", source)
+
+        Exec("CALL Prirolio_ImportProjectTasks(@p0, @p1, @p2)", source, target, TestUser)
+
+        Assert.Equal({701, 701}, Rows("SELECT IssMaStId FROM issma WHERE PrjMaId = @p0", target).Select(Function(r) CInt(r(0))))
     End Sub
 
     <Fact>

@@ -520,7 +520,7 @@ CREATE TABLE IF NOT EXISTS `cmopayma` (
   `PayItemPriceMin` DECIMAL(20,8) NULL,
   `PayItemType` INT NULL,
   `PrjMaId` INT NULL,
-  `PrjQuantity` DECIMAL(20,8) NULL,
+  `PrjQuantity` INT NULL,
   `RfqCnId` INT NULL,
   `RfqMaId` INT NULL,
   `TdeId` INT NULL,
@@ -621,7 +621,7 @@ CREATE TABLE IF NOT EXISTS `cmocosma` (
   `PrjMaId` INT NULL,
   `PrjPhaId` INT NULL,
   `PrjPhId` INT NULL,
-  `PrjQuantity` DECIMAL(20,8) NULL,
+  `PrjQuantity` INT NULL,
   `RfqCnId` INT NULL,
   `RfqMaId` INT NULL,
   `ShiftHours` DECIMAL(20,8) NULL,
@@ -684,6 +684,8 @@ CREATE TABLE IF NOT EXISTS `cmocosma` (
   `CmoPayCostOth` DECIMAL(20,8) NULL,
   `DirectCostTotal` DECIMAL(20,8) NULL,
   `CmoCosMaQ1Hr` DECIMAL(20,8) NULL,
+  `ProductionSource` VARCHAR(100) NULL,
+  `WorkMinutesPerQty` DECIMAL(20,8) NULL,
   PRIMARY KEY (`CmoCosMaId`)
 );
 
@@ -765,6 +767,9 @@ CREATE TABLE IF NOT EXISTS `cmoresli` (
   `ProductionBased` INT NULL,
   `AlvariaCrByDa` DATETIME NULL,
   `AlvariaMoByDa` DATETIME NULL,
+  `Contact` INT NULL,
+  `ResourceBasis` INT NULL,
+  `Actual` INT NULL,
   PRIMARY KEY (`CmoResLiUi`)
 );
 
@@ -830,9 +835,9 @@ CREATE TABLE IF NOT EXISTS `resourceactual` (
   `ResourceActualStatus` INT NULL,
   `ResourceDate` DATETIME NULL,
   `ResourceDescription` TEXT NULL,
-  `ResourceEndTime` DATETIME NULL,
+  `ResourceEndTime` TIME NULL,
   `ResourceQty` DECIMAL(20,8) NULL,
-  `ResourceStartTime` DATETIME NULL,
+  `ResourceStartTime` TIME NULL,
   `ResourceTimeType` INT NULL,
   `ResourceType` INT NULL,
   `ResourceUm` VARCHAR(50) NULL,
@@ -912,7 +917,7 @@ CREATE TABLE IF NOT EXISTS `arima` (
   `AriMaPrjTot` DECIMAL(20,8) NULL,
   `AriMaRetTot` DECIMAL(20,8) NULL,
   `AriMaRetTotStoredMat` DECIMAL(20,8) NULL,
-  `AriMaSubTo` VARCHAR(255) NULL,
+  `AriMaSubTo` INT NULL,
   `AriMaTotStoredMat` DECIMAL(20,8) NULL,
   PRIMARY KEY (`AriMaId`)
 );
@@ -979,6 +984,28 @@ CREATE TABLE IF NOT EXISTS `cmocosacc` (
   `CmoCosAccNotes` TEXT NULL,
   `AlvariaCrByDa` DATETIME NULL,
   `AlvariaMoByDa` DATETIME NULL,
+  `CmoCosAccLibId` INT NULL,
+  `TdeId` INT NULL,
+  `CmoCosAccTotEstCost` DECIMAL(20,8) NULL,
+  `CmoCosAccTotEstUnitCost` DECIMAL(20,8) NULL,
+  `CmoCosAccLabEstCost` DECIMAL(20,8) NULL,
+  `CmoCosAccEqpEstCost` DECIMAL(20,8) NULL,
+  `CmoCosAccMatEstCost` DECIMAL(20,8) NULL,
+  `CmoCosAccSubEstCost` DECIMAL(20,8) NULL,
+  `CmoCosAccOthEstCost` DECIMAL(20,8) NULL,
+  `CmoCosAccLabHrEst` DECIMAL(20,8) NULL,
+  `CmoCosAccLabEstMhQty` DECIMAL(20,8) NULL,
+  `CmoCosAccLabEstQtyMh` DECIMAL(20,8) NULL,
+  `CmoCosAccLabEstUnitCost` DECIMAL(20,8) NULL,
+  `CmoCosAccTotActCost` DECIMAL(20,8) NULL,
+  `CmoCosAccLabActCost` DECIMAL(20,8) NULL,
+  `CmoCosAccEqpActCost` DECIMAL(20,8) NULL,
+  `CmoCosAccMatActCost` DECIMAL(20,8) NULL,
+  `CmoCosAccSubActCost` DECIMAL(20,8) NULL,
+  `CmoCosAccOthActCost` DECIMAL(20,8) NULL,
+  `CmoCosAccLabHrAct` DECIMAL(20,8) NULL,
+  `CmoCosAccLabActMhQty` DECIMAL(20,8) NULL,
+  `CmoCosAccLabActQtyMh` DECIMAL(20,8) NULL,
   PRIMARY KEY (`CmoCosAccId`)
 );
 
@@ -1015,7 +1042,7 @@ CREATE TABLE IF NOT EXISTS `cmocoslib` (
   `CmoCostPlugMatUp` DECIMAL(20,8) NULL,
   `CmoCostPlugOthUp` DECIMAL(20,8) NULL,
   `CmoCostPlugSubUp` DECIMAL(20,8) NULL,
-  `ProductionSource` INT NULL,
+  `ProductionSource` VARCHAR(100) NULL,
   `TakeoffItem` INT NULL,
   `CmoCosCalcId` INT NULL,
   `CostItemUnitAvg` DECIMAL(20,8) NULL,
@@ -1026,6 +1053,7 @@ CREATE TABLE IF NOT EXISTS `cmocoslib` (
   `AlvariaCrByDa` DATETIME NULL,
   `AlvariaMoBy` INT NULL,
   `AlvariaMoByDa` DATETIME NULL,
+  `TradeCode` VARCHAR(100) NULL,
   PRIMARY KEY (`CmoCosLibId`)
 );
 
@@ -1229,6 +1257,8 @@ CREATE TABLE IF NOT EXISTS `corma` (
   `PrjMaTargetFee` DECIMAL(20,8) NULL,
   `PrjMaTargetPrice` DECIMAL(20,8) NULL,
   `PrjMaTotCost` DECIMAL(20,8) NULL,
+  `PrjMaContPriceOriginal` DECIMAL(20,8) NULL,
+  `PrjSoftCost` DECIMAL(20,8) NULL,
   PRIMARY KEY (`CorMaId`)
 );
 
@@ -1828,6 +1858,10 @@ CREATE TABLE IF NOT EXISTS `proposal_items` (
   `PayItemId` INT NULL,
   `ProjectId` INT NULL,
   `ProposalId` INT NULL,
+  `AlvariaCrBy` INT NULL,
+  `AlvariaCrByDa` DATETIME NULL,
+  `AlvariaMoBy` INT NULL,
+  `AlvariaMoByDa` DATETIME NULL,
   PRIMARY KEY (`ItemId`)
 );
 
@@ -1944,9 +1978,9 @@ CREATE TABLE IF NOT EXISTS `resourceschedule` (
   `ResourceDate` DATETIME NULL,
   `ResourceQty` DECIMAL(20,8) NULL,
   `ResourceType` INT NULL,
-  `ResourceEndTime` DATETIME NULL,
+  `ResourceEndTime` TIME NULL,
   `ResourceNote` TEXT NULL,
-  `ResourceStartTime` DATETIME NULL,
+  `ResourceStartTime` TIME NULL,
   `ResourceUm` VARCHAR(50) NULL,
   `AlvariaCrBy` INT NULL,
   `AlvariaCrByDa` DATETIME NULL,
@@ -2054,12 +2088,6 @@ CREATE TABLE IF NOT EXISTS `rptdist` (
   PRIMARY KEY (`RptDistId`)
 );
 
-CREATE TABLE IF NOT EXISTS `rptsublog` (
-  `RptSubLogId` INT NOT NULL,
-  `PrjMaId` INT NULL,
-  PRIMARY KEY (`RptSubLogId`)
-);
-
 CREATE TABLE IF NOT EXISTS `seimod` (
   `AlvariaModId` INT NOT NULL,
   `AlvariaModNo` VARCHAR(255) NULL,
@@ -2096,7 +2124,7 @@ CREATE TABLE IF NOT EXISTS `subma` (
   `SubMaBy` INT NULL,
   `SubMaDaSch` DATETIME NULL,
   `SubMaDe` TEXT NULL,
-  `SubMaNu` VARCHAR(100) NULL,
+  `SubMaNu` DECIMAL(10,2) NULL,
   `SubStId` INT NULL,
   `AlvariaCrBy` INT NULL,
   `AlvariaCrByDa` DATETIME NULL,
@@ -2106,14 +2134,14 @@ CREATE TABLE IF NOT EXISTS `subma` (
   `SubMaAppBy` INT NULL,
   `SubMaDaRet` DATETIME NULL,
   `SubMaDaSen` DATETIME NULL,
-  `SubMaFile` VARCHAR(1000) NULL,
+  `SubMaFile` LONGBLOB NULL,
   `SubMaNar` TEXT NULL,
   `SubMaNo` VARCHAR(255) NULL,
   `SubMaReqBy` INT NULL,
   `SubMaRs` VARCHAR(255) NULL,
   `SubMaSpec` VARCHAR(255) NULL,
-  `SubMaTo` VARCHAR(255) NULL,
-  `SubMaVe` VARCHAR(255) NULL,
+  `SubMaTo` INT NULL,
+  `SubMaVe` INT NULL,
   PRIMARY KEY (`SubMaId`)
 );
 
@@ -2175,6 +2203,8 @@ CREATE TABLE IF NOT EXISTS `trade` (
   `AlvariaCrByDa` DATETIME NULL,
   `AlvariaMoBy` INT NULL,
   `AlvariaMoByDa` DATETIME NULL,
+  `OverridePayItem` VARCHAR(255) NULL,
+  `TradeAccountCode` VARCHAR(100) NULL,
   PRIMARY KEY (`TdeId`)
 );
 
@@ -2355,7 +2385,16 @@ CREATE OR REPLACE VIEW v_rptpayitems AS
   FROM cmopayma p LEFT JOIN prjph ph ON ph.PrjPhId = p.CmoPaySuId LEFT JOIN trade t ON t.TdeId = p.TdeId;
 
 CREATE OR REPLACE VIEW v_submarpt AS
-  SELECT s.*, p.PrjMaDe, p.PrjMaLoc, p.PrjMaLocCity, p.PrjMaLocState FROM subma s LEFT JOIN prjma p ON p.PrjMaId = s.PrjMaId;
+  SELECT s.*, p.PrjMaDe, p.PrjMaLoc, p.PrjMaLocCity, p.PrjMaLocState, t.AddCoNm AS SubMaTo_AddCoNm, t.AddCnFnLn AS SubMaTo_AddCnFnLn,
+         t.AddCnEm AS SubMaTo_AddCnEm, v.AddCoNm AS SubMaVe_AddCoNm, b.AddCnFnLn AS SubMaBy_AddCnFnLn, b.AddCoNm AS SubMaBy_AddCoNm
+  FROM subma s LEFT JOIN prjma p ON p.PrjMaId = s.PrjMaId LEFT JOIN vwaddcocninfo t ON t.AddCoCnId = s.SubMaTo
+       LEFT JOIN vwaddcocninfo v ON v.AddCoCnId = s.SubMaVe LEFT JOIN vwaddcocninfo b ON b.AddCoCnId = s.SubMaBy;
+
+-- The submittal log (rptSubLog): each submittal with its vendor, addressee and status code.
+CREATE OR REPLACE VIEW rptsublog AS
+  SELECT s.*, v.AddFnLnCo AS vendor_AddFnLnCo, t.AddFnLnCo AS sentto_AddFnLnCo, IFNULL(e.EntityItemCode, e.EntityItemDesc) AS SubStAc
+  FROM subma s LEFT JOIN vwaddcocninfo v ON v.AddCoCnId = s.SubMaVe LEFT JOIN vwaddcocninfo t ON t.AddCoCnId = s.SubMaTo
+       LEFT JOIN entityitems e ON e.EntityItemId = s.SubStId;
 
 CREATE OR REPLACE VIEW vw_project_team AS
   SELECT t.*, i.AddCnFnLn, i.AddCnFn, i.AddCnLn, i.AddCnEm, i.AddCnPhMob, i.AddCnTi, i.AddCoNm, i.AddCoPh, i.AddCoFa, i.AddCoAdd, i.AddCoCiStZi
@@ -2460,3 +2499,8 @@ CREATE OR REPLACE FUNCTION GetProjectNoDesc(pId INT) RETURNS VARCHAR(500) READS 
 CREATE OR REPLACE FUNCTION GetResourceDesc(pId INT) RETURNS TEXT READS SQL DATA
   RETURN (SELECT CmoResLiDe FROM cmoresli WHERE CmoResLiUi = pId)$$
 DELIMITER ;
+
+-- A company's project team row (AddPrjCompany) has no contact: 0, not NULL, so that the "NOT IN (SELECT ContactId ...)"
+-- list of Add Contact (modAddressBook.vb) keeps working.
+CREATE OR REPLACE TRIGGER project_team_ins BEFORE INSERT ON project_team FOR EACH ROW SET NEW.ContactId = IFNULL(NEW.ContactId, 0);
+CREATE OR REPLACE TRIGGER project_team_upd BEFORE UPDATE ON project_team FOR EACH ROW SET NEW.ContactId = IFNULL(NEW.ContactId, 0);

@@ -127,7 +127,7 @@ BEGIN
     CmoPayUnitBal = AllocatedUnitCost + MarkupUnitAmount,
     CmoPayUp = IF(p_PriceMode = 0 AND IFNULL(CmoPayUpLock, 0) <> 1 AND PayItemMarkupPercent IS NOT NULL, CmoPayUnitBal, IFNULL(CmoPayUp, 0)),
     CmoPayTot = CmoPayUp * v_q,
-    CmoPayCostMargin = CmoPayTot - CmoPayCostTot,
+    CmoPayCostMargin = IFNULL((CmoPayTot - CmoPayCostTot) / NULLIF(CmoPayTot, 0), 0),
     CmoPayQtyBilled = v_bq, CmoPayTotBilled = v_bt, CmoPayRetTot = v_bret, CmoPayTotBilledStoredMat = v_bsm,
     CmoPayQtyRem = v_q - v_bq, CmoPayTotRem = CmoPayTot - v_bt,
     CmoPayPerBilled = IFNULL(v_bt / NULLIF(CmoPayTot, 0) * 100, 0)
@@ -143,14 +143,15 @@ BEGIN
   UPDATE corma w
     LEFT JOIN (SELECT CorMaId, SUM(CmoPayTot) price, SUM(IF(IFNULL(CmoPayType, 2) <> 3, CmoPayCostTot, 0)) dir,
         SUM(IF(CmoPayType = 3, CmoPayCostTot, 0)) oh, SUM(CmoPayCostLab) lab, SUM(CmoPayCostEqp) eqp, SUM(CmoPayCostMat) mat,
-        SUM(CmoPayCostSub) sub, SUM(CmoPayCostOth) oth, SUM(CmoPayCostLabHr) hr
+        SUM(CmoPayCostSub) sub, SUM(CmoPayCostOth) oth, SUM(CmoPayCostLabHr) hr, SUM(PayItemSoftCostAmount) soft
       FROM cmopayma WHERE PrjMaId = p_ProjectId AND CorMaId <> 0 AND IFNULL(CmoPaySt, 1) <> 3 GROUP BY CorMaId) s ON s.CorMaId = w.CorMaId
   SET w.CorMaTotal = IFNULL(s.price, 0), w.PrjMaContPrice = IFNULL(s.price, 0),
       w.PrjMaDirCost = IFNULL(s.dir, 0), w.PrjMaOhCost = IFNULL(s.oh, 0), w.PrjMaTotCost = IFNULL(s.dir, 0) + IFNULL(s.oh, 0),
       w.PrjMaDirCostLab = IFNULL(s.lab, 0), w.PrjMaDirCostEqp = IFNULL(s.eqp, 0), w.PrjMaDirCostMat = IFNULL(s.mat, 0),
       w.PrjMaDirCostSub = IFNULL(s.sub, 0), w.PrjMaDirCostOth = IFNULL(s.oth, 0), w.PrjMaDirCostLabHr = IFNULL(s.hr, 0),
       w.PrjMaEstFee = IFNULL(s.price, 0) - IFNULL(s.dir, 0) - IFNULL(s.oh, 0),
-      w.PrjMaEstMargin = IFNULL((IFNULL(s.price, 0) - IFNULL(s.dir, 0) - IFNULL(s.oh, 0)) / NULLIF(s.price, 0) * 100, 0)
+      w.PrjMaEstMargin = IFNULL((IFNULL(s.price, 0) - IFNULL(s.dir, 0) - IFNULL(s.oh, 0)) / NULLIF(s.price, 0), 0),
+      w.PrjMaContPriceOriginal = IFNULL(s.price, 0), w.PrjSoftCost = IFNULL(s.soft, 0)
   WHERE w.PrjMaId = p_ProjectId;
 
   SELECT IFNULL(SUM(IF(IFNULL(CmoPayType, 1) <> 3, CmoPayCostTot, 0)), 0), IFNULL(SUM(IF(IFNULL(CmoPayType, 1) <> 3, CmoPayCostLab, 0)), 0),
@@ -176,11 +177,11 @@ BEGIN
     PrjMaEstCostSub = v_dsub + v_osub, PrjMaEstCostOth = v_doth + v_ooth, PrjMaEstCostLabHr = v_dhr + v_ohr,
     PrjSoftCost = v_soft,
     PrjMaTotCost = v_dir + v_oh + v_soft,
-    PrjMaEstPrice = v_price, PrjMaEstVal = v_price,
+    PrjMaEstPrice = v_price, PrjMaEstVal = v_price, PrjMaContPriceOriginal = v_price,
     PrjMaChgPrice = v_chg,
     PrjMaContPrice = v_price + v_chg,
     PrjMaEstFee = PrjMaContPrice - PrjMaTotCost,
-    PrjMaEstMargin = IFNULL(PrjMaEstFee / NULLIF(PrjMaContPrice, 0) * 100, 0),
+    PrjMaEstMargin = IFNULL(PrjMaEstFee / NULLIF(PrjMaContPrice, 0), 0),
     PrjMaTargetFee = PrjMaTotCost * IFNULL(PrjMaTarget, 0) / 100,
     PrjMaTargetPrice = PrjMaTotCost + PrjMaTargetFee,
     PrjMaContBilled = v_billed, PrjMaRetTotal = v_ret,
@@ -412,13 +413,13 @@ BEGIN
   SELECT IFNULL(MAX(CmoCosMaSeq), 0) + 10 INTO v_seq FROM cmocosma WHERE CmoPayId = p_PayItemId;
   INSERT INTO cmocosma (CmoPayId, PrjMaId, CorMaId, CmoPaySt, CmoCosAccId, CmoCosLibId, CmoCosMaDe, CmoCosMaQ1, CmoCosMaQ1Um, CmoCosQtyHr,
     CmoCosMaHr, ShiftHours, CmoCosDay, CmoCosQtyDay, CmoCosMaCal, CmoCosLabCount, CmoCostPlugLabUp, CmoCostPlugEqpUp, CmoCostPlugMatUp,
-    CmoCostPlugSubUp, CmoCostPlugOthUp, CmoCosSource, TdeId, ParentQtyRatio, CmoCosMaSeq, SoftCostAmount,
+    CmoCostPlugSubUp, CmoCostPlugOthUp, CmoCosSource, TdeId, ParentQtyRatio, CmoCosMaSeq, SoftCostAmount, ProductionSource,
     AlvariaCrBy, AlvariaCrByDa, AlvariaMoBy, AlvariaMoByDa)
   SELECT p.CmoPayId, p.PrjMaId, IFNULL(p.CorMaId, 0), IFNULL(p.CmoPaySt, 1), p.CmoCosAccId, l.CmoCosLibId, l.CmoCosLibDe, p_Qty, l.CmoCosLibUm,
     IFNULL(l.CmoCosLibQ1Hr, 0), IFNULL(p_Qty / NULLIF(l.CmoCosLibQ1Hr, 0), 0), 8, IFNULL(p_Qty / NULLIF(l.CmoCosLibQ1Hr, 0), 0) / 8,
     IFNULL(p_Qty / NULLIF(IFNULL(p_Qty / NULLIF(l.CmoCosLibQ1Hr, 0), 0) / 8, 0), 0), 1, l.CmoCostLibCrew,
     l.CmoCostPlugLabUp, l.CmoCostPlugEqpUp, l.CmoCostPlugMatUp, l.CmoCostPlugSubUp, l.CmoCostPlugOthUp, IFNULL(l.CmoCosSource, 1),
-    IFNULL(l.CmoCosLibTde, p.TdeId), IFNULL(p_Qty / NULLIF(v_payqt, 0), 1), v_seq, 0, p_UserId, NOW(), p_UserId, NOW()
+    IFNULL(l.CmoCosLibTde, p.TdeId), IFNULL(p_Qty / NULLIF(v_payqt, 0), 1), v_seq, 0, l.ProductionSource, p_UserId, NOW(), p_UserId, NOW()
   FROM cmopayma p JOIN cmocoslib l ON l.CmoCosLibId = p_LibId WHERE p.CmoPayId = p_PayItemId;
   SET p_NewId = LAST_INSERT_ID();
   CALL Prirolio_AddLibraryResources(p_NewId, p_LibId, p_UserId);
@@ -1065,7 +1066,8 @@ BEGIN
 END$$
 
 -- CALL Prirolio_CalcCostAccounts(ProjectId) (frmPrjCosAcc): tasks and resources without a cost account take their
--- parent's; an account with quantity source 1 (installation) takes the quantity of its tasks.
+-- parent's; an account with quantity source 1 (installation) takes the quantity of its tasks; then each account's
+-- budget (its active resources, by type) and actuals (its time and resource entries), as vwprjestvsact has them.
 CREATE OR REPLACE PROCEDURE Prirolio_CalcCostAccounts(IN p_ProjectId INT)
 BEGIN
   UPDATE cmocosma c JOIN cmopayma p ON p.CmoPayId = c.CmoPayId SET c.CmoCosAccId = p.CmoCosAccId
@@ -1075,6 +1077,26 @@ BEGIN
   UPDATE cmocosacc a SET CmoCosAccQty = (SELECT IFNULL(SUM(c.CmoCosMaQ1), 0) FROM cmocosma c
                                          WHERE c.CmoCosAccId = a.CmoCosAccId AND IFNULL(c.CmoPaySt, 1) <> 3)
   WHERE a.PrjMaId = p_ProjectId AND a.CmoCosAccQtySource = 1;
+  UPDATE cmocosacc a
+    LEFT JOIN (SELECT CmoCosAccId, SUM(IF(CmoResMaTy = 100, CmoResTotal, 0)) lab, SUM(IF(CmoResMaTy IN (200, 210), CmoResTotal, 0)) eqp,
+        SUM(IF(CmoResMaTy = 300, CmoResTotal, 0)) mat, SUM(IF(CmoResMaTy = 400, CmoResTotal, 0)) sub,
+        SUM(IF(CmoResMaTy IN (100, 200, 210, 300, 400), 0, CmoResTotal)) oth, SUM(CmoResTotal) tot, SUM(CmoResManHr) hr
+      FROM cmoresma WHERE PrjMaId = p_ProjectId AND IFNULL(CmoPaySt, 1) <> 3 GROUP BY CmoCosAccId) e ON e.CmoCosAccId = a.CmoCosAccId
+    LEFT JOIN (SELECT CostAccount, SUM(IF(ResourceType = 100, ResourceTotal, 0)) lab, SUM(IF(ResourceType IN (200, 210), ResourceTotal, 0)) eqp,
+        SUM(IF(ResourceType = 300, ResourceTotal, 0)) mat, SUM(IF(ResourceType = 400, ResourceTotal, 0)) sub,
+        SUM(IF(IFNULL(ResourceType, 0) IN (100, 200, 210, 300, 400), 0, ResourceTotal)) oth, SUM(ResourceTotal) tot,
+        SUM(IF(ResourceType = 100, ResourceQty, 0)) hr
+      FROM resourceactual WHERE Project = p_ProjectId GROUP BY CostAccount) x ON x.CostAccount = a.CmoCosAccId
+  SET a.CmoCosAccLabEstCost = IFNULL(e.lab, 0), a.CmoCosAccEqpEstCost = IFNULL(e.eqp, 0), a.CmoCosAccMatEstCost = IFNULL(e.mat, 0),
+      a.CmoCosAccSubEstCost = IFNULL(e.sub, 0), a.CmoCosAccOthEstCost = IFNULL(e.oth, 0), a.CmoCosAccTotEstCost = IFNULL(e.tot, 0),
+      a.CmoCosAccLabHrEst = IFNULL(e.hr, 0), a.CmoCosAccTotEstUnitCost = IFNULL(e.tot / NULLIF(a.CmoCosAccQty, 0), 0),
+      a.CmoCosAccLabEstUnitCost = IFNULL(e.lab / NULLIF(a.CmoCosAccQty, 0), 0),
+      a.CmoCosAccLabEstMhQty = IFNULL(e.hr / NULLIF(a.CmoCosAccQty, 0), 0), a.CmoCosAccLabEstQtyMh = IFNULL(a.CmoCosAccQty / NULLIF(e.hr, 0), 0),
+      a.CmoCosAccLabActCost = IFNULL(x.lab, 0), a.CmoCosAccEqpActCost = IFNULL(x.eqp, 0), a.CmoCosAccMatActCost = IFNULL(x.mat, 0),
+      a.CmoCosAccSubActCost = IFNULL(x.sub, 0), a.CmoCosAccOthActCost = IFNULL(x.oth, 0), a.CmoCosAccTotActCost = IFNULL(x.tot, 0),
+      a.CmoCosAccLabHrAct = IFNULL(x.hr, 0),
+      a.CmoCosAccLabActMhQty = IFNULL(x.hr / NULLIF(a.CmoCosAccQty, 0), 0), a.CmoCosAccLabActQtyMh = IFNULL(a.CmoCosAccQty / NULLIF(x.hr, 0), 0)
+  WHERE a.PrjMaId = p_ProjectId;
 END$$
 
 -- CALL Prirolio_CalcProjectActualCost(@ProjectId) (frmTimeEntry): actual cost of the time and resource entries at their
@@ -1202,7 +1224,7 @@ BEGIN
   DROP TEMPORARY TABLE IF EXISTS tmp_copy_iss;
   CREATE TEMPORARY TABLE tmp_copy_iss AS SELECT * FROM issma WHERE PrjMaId = p_Source AND IFNULL(CorMaId, 0) = 0;
   UPDATE tmp_copy_iss SET IssMaId = 0, PrjMaId = p_Target, CorMaId = 0, CmoPayMaId = NULL, CmoCosMaId = NULL, CmoResMaId = NULL, PrjPhId = NULL,
-    IssMaStId = IF(IssMaStId = 1, 0, IssMaStId), IssMaDaCom = NULL,
+    IssMaStId = IF(IssMaStId = 1, 701, IssMaStId), IssMaDaCom = NULL,
     AlvariaCrBy = p_UserId, AlvariaCrByDa = NOW(), AlvariaMoBy = p_UserId, AlvariaMoByDa = NOW();
   INSERT INTO issma SELECT * FROM tmp_copy_iss;
   DROP TEMPORARY TABLE tmp_copy_iss;
@@ -1262,7 +1284,8 @@ END$$
 
 -- SP Prirolio_AddNewUser(@p_ContactId, @p_TemplateUserId) (admin connection, frmAddressBook.3): a user profile for a
 -- contact, copied from the template user's (given by contact id or login): usersettings and settings_user. The login
--- is the contact's e-mail (else 'user<contact id>'); the system database's User / userinstance rows are made there.
+-- is the contact's e-mail (else 'user<contact id>'); it may open this instance, its company being the contact's
+-- (system database: User, active, without a password until an admin sets one in Edit User, and userinstance).
 CREATE OR REPLACE PROCEDURE Prirolio_AddNewUser(IN p_ContactId INT, IN p_TemplateUserId VARCHAR(255))
 BEGIN
   DECLARE v_login, v_template VARCHAR(100);
@@ -1293,6 +1316,9 @@ BEGIN
     SELECT v_login, SettingId, SettingValue, SettingType, SettingModule, SettingDataType, SettingNote FROM settings_user WHERE UserId = v_template;
   END IF;
   UPDATE addcocn SET AlvariaUser = 1 WHERE AddCoCnId = p_ContactId;
+  INSERT IGNORE INTO prirolio_system.`User` (UserId, UserDefInstance, UserStatus) VALUES (v_login, DATABASE(), 100);
+  INSERT IGNORE INTO prirolio_system.userinstance (UserId, InstanceId, CompanyId)
+  SELECT v_login, DATABASE(), IFNULL(AddCoNu, 0) FROM addcocn WHERE AddCoCnId = p_ContactId;
 END$$
 
 DELIMITER ;

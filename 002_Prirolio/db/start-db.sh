@@ -11,7 +11,7 @@ case $port in (*[!0-9]*|'') echo "PRIROLIO_DB_PORT must be a number" >&2; exit 1
 sock=$dir/mysqld.sock
 rootuser=${PRIROLIO_DB_ROOT_USER:-root}
 rootpw=${PRIROLIO_DB_ROOT_PASSWORD:-}
-sysdb=prirolio_system opsdb=prirolio_operations instdb=prirolio_demo
+sysdb=prirolio_system opsdb=prirolio_operations
 appuser=prirolio apppw=prirolio-db
 
 alive() { mariadb-admin --protocol=TCP -h127.0.0.1 -P"$port" --connect-timeout=2 ping >/dev/null 2>&1; }
@@ -61,24 +61,28 @@ has_db() { [ "$(sql -N -e "SELECT COUNT(*) FROM information_schema.SCHEMATA WHER
 if ! has_db $sysdb; then
   sql -e "CREATE DATABASE $sysdb"
   { sql $sysdb < "$here/system.sql" && sql $sysdb < "$here/seed_system.sql" &&
-    sql $sysdb -e "UPDATE Instance SET InstanceServer='127.0.0.1', InstancePort=$port WHERE InstanceId='$instdb'"; } ||
+    sql $sysdb -e "UPDATE Instance SET InstanceServer='127.0.0.1', InstancePort=$port"; } ||
     { sql -e "DROP DATABASE $sysdb"; exit 1; }
 fi
 if ! has_db $opsdb; then
   sql -e "CREATE DATABASE $opsdb"
   sql $opsdb < "$here/operations.sql" || { sql -e "DROP DATABASE $opsdb"; exit 1; }
 fi
-if ! has_db $instdb; then
-  sql -e "CREATE DATABASE $instdb"
-  { sql $instdb < "$here/instance.sql" && sql $instdb < "$here/procedures.sql" && sql $instdb < "$here/seed_instance.sql"; } ||
-    { sql -e "DROP DATABASE $instdb"; exit 1; }
-else
-  sql $instdb < "$here/procedures.sql"
-fi
+# Every registered instance (the seeded ones, and clients added by Create New Client) has its company database.
+instdbs=$(sql -N $sysdb -e "SELECT InstanceId FROM Instance WHERE InstanceId REGEXP '^[a-z0-9_]+\$'")
+for instdb in $instdbs; do
+  if ! has_db $instdb; then
+    sql -e "CREATE DATABASE $instdb"
+    { sql $instdb < "$here/instance.sql" && sql $instdb < "$here/procedures.sql" && sql $instdb < "$here/seed_instance.sql"; } ||
+      { sql -e "DROP DATABASE $instdb"; exit 1; }
+  else
+    sql $instdb < "$here/procedures.sql"
+  fi
+done
 
 for h in localhost 127.0.0.1 '%'; do
   sql -e "CREATE USER IF NOT EXISTS '$appuser'@'$h' IDENTIFIED BY '$apppw'"
-  for d in $sysdb $opsdb $instdb; do sql -e "GRANT ALL PRIVILEGES ON \`$d\`.* TO '$appuser'@'$h'"; done
+  for d in $sysdb $opsdb $instdbs; do sql -e "GRANT ALL PRIVILEGES ON \`$d\`.* TO '$appuser'@'$h'"; done
 done
 sql -e "FLUSH PRIVILEGES"
-echo "MariaDB on 127.0.0.1:$port; databases $sysdb, $opsdb, $instdb; login $appuser"
+echo "MariaDB on 127.0.0.1:$port; databases $sysdb, $opsdb," $instdbs"; login $appuser"

@@ -88,7 +88,8 @@ CREATE OR REPLACE VIEW vwUserInstance AS
 
 DELIMITER $$
 -- frmAddressBook.3.vb: registers a new client instance for a company (address-book company id) and returns its id.
--- The new instance takes the server and logins of the instance registered first; its database is made with start-db.sh.
+-- The new instance takes the server and logins of the instance registered first, and the vendor's users (company
+-- 1092) may open it to add its users; start-db.sh makes its database (schema, procedures, seed) at the next start.
 CREATE OR REPLACE PROCEDURE Prirolio_CreateInstanceSettings(IN CompanyId INT, OUT Instance VARCHAR(100))
 BEGIN
   SET Instance = CONCAT('prirolio_', CompanyId);
@@ -97,5 +98,7 @@ BEGIN
     SELECT Instance, CONCAT('Company ', CompanyId), InstanceServer, InstancePort, InstanceDbUser, InstanceDbPw, MinimumVersion, LicenseExpiration
     FROM Instance ORDER BY InstanceId LIMIT 1;
   END IF;
+  INSERT IGNORE INTO userinstance (UserId, InstanceId, CompanyId)
+  SELECT DISTINCT u.UserId, Instance, 1092 FROM userinstance u WHERE u.CompanyId = 1092;
 END$$
 DELIMITER ;

@@ -31,9 +31,9 @@ Partial Public Class frmPrjCmo
         rpt.curProject = curProject
         rpt.payItem = payItemId
 
-        ' The margin is stored as a percentage, so it is divided by 100 for the "p2" format. For
-        ' example, 12.5 becomes 0.125 and shows as 12.50 %.
-        Dim prjMargin As Decimal = clsCostModel.DR_PrjInfo!PrjMaEstMargin / 100
+        ' The margin is stored as a fraction of the price, as the "p2" format shows it: 0.125
+        ' shows as 12.50 %.
+        Dim prjMargin As Decimal = clsCostModel.DR_PrjInfo!PrjMaEstMargin
         Dim contPrice As Decimal = clsCostModel.DR_PrjInfo!PrjMaContPrice
         Dim totalCost As Decimal = clsCostModel.DR_PrjInfo!PrjMaTotCost
         Dim estCost As Decimal = clsCostModel.DR_PrjInfo!PrjMaDirCost
