@@ -204,16 +204,18 @@ CREATE TABLE IF NOT EXISTS `entity` (
   PRIMARY KEY (`EntityId`)
 );
 
+-- An item's id is its value within its list (EntityId): lists reuse the small values the code names (a closed task 1,
+-- RFQ types 1-3, soft-cost calculation types 1-4, ...).
 CREATE TABLE IF NOT EXISTS `entityitems` (
   `EntityItemId` INT NOT NULL AUTO_INCREMENT,
-  `EntityId` INT NULL,
+  `EntityId` INT NOT NULL,
   `EntityInActive` INT NULL,
   `EntityItemDesc` TEXT NULL,
   `EntityItemSequence` INT NULL,
   `EntityItemSystem` INT NULL,
   `EntityItemCode` VARCHAR(100) NULL,
   `EntityItemNotes` TEXT NULL,
-  PRIMARY KEY (`EntityItemId`)
+  PRIMARY KEY (`EntityItemId`, `EntityId`)
 );
 
 CREATE TABLE IF NOT EXISTS `rptmaster` (
@@ -232,7 +234,7 @@ CREATE TABLE IF NOT EXISTS `rptmaster` (
 
 CREATE TABLE IF NOT EXISTS `dashboard` (
   `DashboardId` INT NOT NULL AUTO_INCREMENT,
-  `DashboardDataSource` VARCHAR(255) NULL,
+  `DashboardDataSource` INT NULL,
   `DashboardDesc` TEXT NULL,
   `DocumentId` INT NULL,
   `Module` VARCHAR(100) NULL,
@@ -2342,7 +2344,7 @@ CREATE OR REPLACE VIEW vwgrids AS SELECT * FROM alvaria_grid;
 
 CREATE OR REPLACE VIEW v_corma AS
   SELECT c.*, e.EntityItemDesc AS WorkOrderTypeDesc
-  FROM corma c LEFT JOIN entityitems e ON e.EntityItemId = c.CorMaTyId;
+  FROM corma c LEFT JOIN entityitems e ON e.EntityItemId = c.CorMaTyId AND e.EntityId = 3;
 
 CREATE OR REPLACE VIEW v_cosacc_lookup AS
   SELECT CmoCosAccId, PrjMaId, CmoCosAccCode, CmoCosAccDesc, CONCAT_WS(' - ', CmoCosAccCode, CmoCosAccDesc) AS CostAccount
@@ -2394,7 +2396,7 @@ CREATE OR REPLACE VIEW v_submarpt AS
 CREATE OR REPLACE VIEW rptsublog AS
   SELECT s.*, v.AddFnLnCo AS vendor_AddFnLnCo, t.AddFnLnCo AS sentto_AddFnLnCo, IFNULL(e.EntityItemCode, e.EntityItemDesc) AS SubStAc
   FROM subma s LEFT JOIN vwaddcocninfo v ON v.AddCoCnId = s.SubMaVe LEFT JOIN vwaddcocninfo t ON t.AddCoCnId = s.SubMaTo
-       LEFT JOIN entityitems e ON e.EntityItemId = s.SubStId;
+       LEFT JOIN entityitems e ON e.EntityItemId = s.SubStId AND e.EntityId = 6;
 
 CREATE OR REPLACE VIEW vw_project_team AS
   SELECT t.*, i.AddCnFnLn, i.AddCnFn, i.AddCnLn, i.AddCnEm, i.AddCnPhMob, i.AddCnTi, i.AddCoNm, i.AddCoPh, i.AddCoFa, i.AddCoAdd, i.AddCoCiStZi
@@ -2467,7 +2469,7 @@ CREATE OR REPLACE VIEW vwrptbluestakelog AS
 
 CREATE OR REPLACE VIEW vwtasksummary AS
   SELECT i.IssMaId, i.IssMaDe, i.IssMaStId, i.CorMaId, i.PrjMaId, i.IssMaRes, i.IssMaDaDue, e.EntityItemDesc AS IssueStatus
-  FROM issma i LEFT JOIN entityitems e ON e.EntityItemId = i.IssMaStId;
+  FROM issma i LEFT JOIN entityitems e ON e.EntityItemId = i.IssMaStId AND e.EntityId = 7;
 
 CREATE OR REPLACE VIEW vwtradeutilizedpaycos AS
   SELECT DISTINCT x.PrjMaId, x.CorMaId, x.TdeId, t.TdeCode, t.TdeDesc

@@ -28,17 +28,39 @@ INSERT INTO settings_instance (SettingId, SettingValue, SettingModule, SettingDa
  ('Task Folder', 'Tasks', 'Folders', 'Text', NULL),
  ('Change Order Folder', 'Change Orders', 'Folders', 'Text', NULL),
  ('Billing Folder', 'Billing', 'Folders', 'Text', NULL),
- ('Budget Folder', 'Budget', 'Folders', 'Text', NULL);
-INSERT INTO settings_user (UserId, SettingId, SettingValue, SettingType, SettingModule) VALUES
- ('prirolio', 'Admin', '1', 0, 'User'),
- ('prirolio', 'Prirolio Home', '1', 1, 'User'),
- ('prirolio', 'Projects', '1', 1, 'User'),
- ('prirolio', 'Time Tracking', '0', 1, 'User');
+ ('Budget Folder', 'Budget', 'Folders', 'Text', NULL),
+ ('Default Cost DB', '1000', 'Cost Model', 'Integer', 'Template project used as the cost database'),
+ ('Locations', '0', 'Cost Model', 'Boolean', 'Work task group take-off by location'),
+ ('PlanswiftStorage', '', 'Cost Model', 'Text', 'PlanSwift storage of the templates'),
+ ('Project Submit Status', '4', 'Projects', 'Integer', 'Project status after Save and Submit of a proposal'),
+ ('Proposal Pricing', '0', 'Proposals', 'Boolean', 'Proposal line items and pricing'),
+ ('Default Proposal Report', '', 'Proposals', 'Integer', 'Stored report for proposals (empty: the built-in one)'),
+ ('Proposal File Name Pattern', '{Proposal}_{Company}_{Project}_{Date:yyyyMMdd_HHmmss}_{PropCompany}', 'Proposals', 'Text', NULL),
+ ('Header Report', '', 'Reports', 'Integer', 'Stored report used as the report header (empty: the built-in one)'),
+ ('Home', '1', 'Module', 'Boolean', 'Report module'), ('Projects', '1', 'Module', 'Boolean', 'Report module'),
+ ('Cost Model', '1', 'Module', 'Boolean', 'Report module'),
+ ('SMTP Host', 'localhost', 'Email', 'Text', 'Outgoing mail server (the SMTP stand-in of stubs/Smtp for runs)'),
+ ('SMTP Port', '2525', 'Email', 'Integer', NULL), ('SMTP Username', 'prirolio', 'Email', 'Text', NULL),
+ ('SMTP Secret', 'smtp-demo', 'Email', 'Text', NULL);
+-- The user settings the code reads (GetUserSetting, and the ribbon pages and groups of SetModulePermissions), at the
+-- program's own defaults: an admin switches them in Edit User.
+INSERT INTO settings_user (UserId, SettingId, SettingValue, SettingType, SettingModule, SettingDataType) VALUES
+ ('prirolio', 'Admin', '1', 0, 'User', 'Boolean'),
+ ('prirolio', 'Prirolio Home', '1', 1, 'User', 'Boolean'),
+ ('prirolio', 'Projects', '1', 1, 'User', 'Boolean'),
+ ('prirolio', 'Time Tracking', '0', 1, 'User', 'Boolean'),
+ ('prirolio', 'Employees', '0', 0, 'Module', 'Boolean'), ('prirolio', 'Cost DB', '1', 0, 'Module', 'Boolean'),
+ ('prirolio', 'PriroLio Global Libraries', '0', 0, 'Module', 'Boolean'),
+ ('prirolio', 'New Outlook', '0', 1, 'User', 'Boolean'), ('prirolio', 'VOIP Service', '', 1, 'User', 'Text'),
+ ('prirolio', 'Default Um', '', 1, 'User', 'Text'), ('prirolio', 'Default Project Type', '', 1, 'User', 'Text'),
+ ('prirolio', 'Default State', '', 1, 'User', 'Text'), ('prirolio', 'Project Template Folder', '', 1, 'User', 'Text'),
+ ('prirolio', 'Load All Pay Items', '0', 1, 'User', 'Boolean'), ('prirolio', 'Load All Work Tasks', '0', 1, 'User', 'Boolean'),
+ ('prirolio', 'Create OH Pay Item', '0', 1, 'User', 'Boolean'), ('prirolio', 'Default OH Pay Item', '', 1, 'User', 'Text');
 
 INSERT INTO entity (EntityId, EntityCode, EntityDescription, EntitySystem, EntityTable) VALUES
  (1, 'rfqtype', 'RFQ Type', 1, 'entityitems'), (2, 'qteitemtype', 'Quote Item Type', 1, 'entityitems'),
  (3, 'wotype', 'Work Order Type', 1, 'entityitems'), (4, 'scopegroup', 'Scope Group', 1, 'entityitems'),
- (5, 'entity5', 'List 5', 1, 'entityitems'), (6, 'submst', 'Submittal Status', 1, 'entityitems'),
+ (5, 'rfistatus', 'RFI Status', 1, 'entityitems'), (6, 'submst', 'Submittal Status', 1, 'entityitems'),
  (7, 'taskstatus', 'Task Status', 1, 'entityitems'), (8, 'tasktype', 'Task Type', 1, 'entityitems'),
  (9, 'taskcategory', 'Task Category', 1, 'entityitems'), (10, 'taskpriority', 'Task Priority', 1, 'entityitems'),
  (11, 'prjcontactcategory', 'Project Contact Category', 1, 'entityitems'), (12, 'rfqcnstatus', 'RFQ Contact Status', 1, 'entityitems'),
@@ -47,22 +69,48 @@ INSERT INTO entity (EntityId, EntityCode, EntityDescription, EntitySystem, Entit
  (19, 'prcrespassigntype', 'Process Responsibility', 1, 'entityitems'), (23, 'cosaccqtysource', 'Cost Account Qty Source', 1, 'entityitems'),
  (24, 'payitemtype', 'Pay Item Type', 1, 'entityitems'), (25, 'fiscalcycle', 'Fiscal Cycle', 1, 'entityitems'),
  (26, 'prjpriority', 'Project Priority', 1, 'entityitems'), (27, 'rpttype', 'Report Type', 1, 'entityitems'),
- (29, 'expensestatus', 'Expense Status', 1, 'entityitems'), (30, 'entity30', 'List 30', 1, 'entityitems'),
- (31, 'entity31', 'List 31', 1, 'entityitems'), (32, 'entity32', 'List 32', 1, 'entityitems'),
+ (29, 'expensestatus', 'Expense Status', 1, 'entityitems'), (30, 'softcosttype', 'Soft Cost Type', 1, 'entityitems'),
+ (31, 'softcostcalctype', 'Soft Cost Calculation', 1, 'entityitems'), (32, 'softcostcalcitem', 'Soft Cost Applies To', 1, 'entityitems'),
  (33, 'umtype', 'Unit Type', 1, 'entityitems'), (36, 'rptmodule', 'Report Module', 1, 'entityitems'),
- (37, 'emailapplication', 'E-mail Application', 1, 'entityitems');
-INSERT INTO entityitems (EntityItemId, EntityId, EntityItemDesc, EntityItemSequence, EntityItemSystem, EntityInActive) VALUES
- (301, 3, 'Change Order', 1, 1, 0), (302, 3, 'Work Order', 2, 1, 0),
- (701, 7, 'Open', 1, 1, 0), (1, 7, 'Closed', 2, 1, 0),
- (1401, 14, 'Active', 1, 1, 0), (1402, 14, 'On Hold', 2, 1, 0),
- (1501, 15, 'Project Manager', 1, 1, 0), (1502, 15, 'Estimator', 2, 1, 0),
- (2601, 26, 'High', 1, 1, 0), (2602, 26, 'Normal', 2, 1, 0), (2603, 26, 'Low', 3, 1, 0),
- (2701, 27, 'Report', 1, 1, 0), (3301, 33, 'Count', 1, 1, 0), (3302, 33, 'Length', 2, 1, 0), (3303, 33, 'Area', 3, 1, 0),
- (3304, 33, 'Volume', 4, 1, 0), (3305, 33, 'Time', 5, 1, 0), (3601, 36, 'Home', 1, 1, 0), (3602, 36, 'Projects', 2, 1, 0),
- (3701, 37, 'Outlook', 1, 1, 0), (3702, 37, 'SMTP', 2, 1, 0);
+ (37, 'costmodelview', 'Cost Model View', 1, 'entityitems');
+-- Item ids are the values the code stores and compares (a closed task 1, a new submittal 10, RFQ contact 75-77, ...).
+INSERT INTO entityitems (EntityItemId, EntityId, EntityItemDesc, EntityItemSequence, EntityItemSystem, EntityInActive, EntityItemCode) VALUES
+ (1, 1, 'Pay-Cost Material', 1, 1, 0, NULL), (2, 1, 'Pay-Cost Subcontract', 2, 1, 0, NULL), (3, 1, 'Resource', 3, 1, 0, NULL),
+ (1, 2, 'Pay-Cost Material', 1, 1, 0, NULL), (2, 2, 'Pay-Cost Subcontract', 2, 1, 0, NULL), (3, 2, 'Resource', 3, 1, 0, NULL),
+ (1, 3, 'Change Order', 1, 1, 0, NULL), (2, 3, 'Work Order', 2, 1, 0, NULL),
+ (401, 4, 'Inclusions', 1, 1, 0, NULL), (402, 4, 'Exclusions', 2, 1, 0, NULL), (403, 4, 'Clarifications', 3, 1, 0, NULL),
+ (1, 5, 'Draft', 1, 1, 0, NULL), (2, 5, 'Sent', 2, 1, 0, NULL), (3, 5, 'Answered', 3, 1, 0, NULL), (4, 5, 'Closed', 4, 1, 0, NULL),
+ (10, 6, 'Pending', 1, 1, 0, 'P'), (20, 6, 'Submitted', 2, 1, 0, 'S'), (30, 6, 'Approved', 3, 1, 0, 'A'),
+ (40, 6, 'Approved as Noted', 4, 1, 0, 'AN'), (50, 6, 'Revise and Resubmit', 5, 1, 0, 'R'), (60, 6, 'Rejected', 6, 1, 0, 'X'),
+ (701, 7, 'Open', 1, 1, 0, NULL), (1, 7, 'Closed', 2, 1, 0, NULL),
+ (801, 8, 'Task', 1, 1, 0, NULL), (802, 8, 'Issue', 2, 1, 0, NULL), (803, 8, 'Punch List', 3, 1, 0, NULL),
+ (901, 9, 'Estimating', 1, 1, 0, NULL), (902, 9, 'Project Management', 2, 1, 0, NULL), (903, 9, 'Field', 3, 1, 0, NULL),
+ (1001, 10, 'High', 1, 1, 0, NULL), (1002, 10, 'Normal', 2, 1, 0, NULL), (1003, 10, 'Low', 3, 1, 0, NULL),
+ (1101, 11, 'Owner', 1, 1, 0, NULL), (1102, 11, 'General Contractor', 2, 1, 0, NULL), (1103, 11, 'Subcontractor', 3, 1, 0, NULL),
+ (1104, 11, 'Supplier', 4, 1, 0, NULL),
+ (75, 12, 'Added', 1, 1, 0, NULL), (76, 12, 'Sent', 2, 1, 0, NULL), (77, 12, 'Quoted', 3, 1, 0, NULL),
+ (1401, 14, 'Active', 1, 1, 0, NULL), (1402, 14, 'On Hold', 2, 1, 0, NULL),
+ (1501, 15, 'Project Manager', 1, 1, 0, NULL), (1502, 15, 'Estimator', 2, 1, 0, NULL),
+ (1, 17, 'Active', 1, 1, 0, NULL), (2, 17, 'Closed', 2, 1, 0, NULL),
+ (1, 18, 'Active', 1, 1, 0, NULL), (2, 18, 'Inactive', 2, 1, 0, NULL),
+ (1901, 19, 'Contact', 1, 1, 0, NULL), (1902, 19, 'Project Role', 2, 1, 0, NULL),
+ (1, 23, 'Installed (work tasks)', 1, 1, 0, NULL), (2, 23, 'Entered', 2, 1, 0, NULL),
+ (1, 24, 'Pay Item', 1, 1, 0, NULL), (2, 24, 'Overhead', 2, 1, 0, NULL),
+ (2501, 25, 'This Year', 1, 1, 0, NULL), (2502, 25, 'Next Year', 2, 1, 0, NULL),
+ (2601, 26, 'High', 1, 1, 0, NULL), (2602, 26, 'Normal', 2, 1, 0, NULL), (2603, 26, 'Low', 3, 1, 0, NULL),
+ (1, 27, 'Prirolio Database', 1, 1, 0, NULL), (2, 27, 'Stored Connection', 2, 1, 0, NULL),
+ (2901, 29, 'Open', 1, 1, 0, NULL), (2902, 29, 'Approved', 2, 1, 0, NULL), (2903, 29, 'Paid', 3, 1, 0, NULL),
+ (1, 30, 'Overhead', 1, 1, 0, NULL), (2, 30, 'Labor Burden', 2, 1, 0, NULL), (3, 30, 'Insurance', 3, 1, 0, NULL), (4, 30, 'Tax', 4, 1, 0, NULL),
+ (1, 31, 'Unit Amount', 1, 1, 0, NULL), (2, 31, 'Lump Sum', 2, 1, 0, NULL), (3, 31, 'Note', 3, 1, 0, NULL), (4, 31, 'Percent of Cost', 4, 1, 0, NULL),
+ (1, 32, 'Pay Items', 1, 1, 0, NULL), (2, 32, 'Project', 2, 1, 0, NULL),
+ (3301, 33, 'Count', 1, 1, 0, NULL), (3302, 33, 'Length', 2, 1, 0, NULL), (3303, 33, 'Area', 3, 1, 0, NULL),
+ (3304, 33, 'Volume', 4, 1, 0, NULL), (3305, 33, 'Time', 5, 1, 0, NULL),
+ (3601, 36, 'Home', 1, 1, 0, NULL), (3602, 36, 'Projects', 2, 1, 0, NULL), (3603, 36, 'Cost Model', 3, 1, 0, NULL),
+ (1, 37, 'Pay Items', 1, 1, 0, NULL), (2, 37, 'Pay Items and Work Tasks', 2, 1, 0, NULL);
 
 INSERT INTO prjst (PrjStId, PrjStDe) VALUES (1, 'Estimating'), (2, 'Awarded'), (3, 'Closed');
-INSERT INTO prjstph (PrjStPhId, PrjStId, PrjStPhDe, PrjStPhSequence) VALUES (1, 1, 'Bidding', 1), (2, 2, 'In Progress', 2), (3, 3, 'Complete', 3);
+INSERT INTO prjstph (PrjStPhId, PrjStId, PrjStPhDe, PrjStPhSequence) VALUES (1, 1, 'Bidding', 1), (2, 2, 'In Progress', 2), (3, 3, 'Complete', 3),
+ (4, 1, 'Submitted', 1);
 INSERT INTO prjty (PrjTyId, PrjTyDe, PrjTyCode) VALUES (0, 'Template', 'TPL'), (1, 'Estimate', 'EST'), (2, 'Contract', 'CON');
 INSERT INTO umid (UmId, UmDesc, UmTypeId, UmPsType, UmPsConversion) VALUES
  ('EA', 'Each', '3301', 'Count', 1), ('LF', 'Linear Foot', '3302', 'Length', 1), ('SF', 'Square Foot', '3303', 'Area', 1),
@@ -85,3 +133,34 @@ INSERT INTO forms (id, name) VALUES (1, 'frmMaster');
 INSERT INTO prjma (PrjMaId, PrjMaDe, PrjTyId, PrjStPhId, PrjMaOwn, PrjMaEstId, PrjMaPreBidMan, PrjMaContPrice, PrjMaTotCost, PrjMaDirCost, PrjMaOhCost,
   AlvariaCrBy, AlvariaCrByDa, AlvariaMoBy, AlvariaMoByDa)
 VALUES (1000, 'Cost Database', 0, 1, 1, 1, 0, 0, 0, 0, 0, 1, NOW(), 1, NOW());
+
+-- The project folder template (Create/Update Prj Directory): one folder for each folder setting above, by its name.
+INSERT INTO projectfolders (ProjectFolderId, ProjectFolderDesc) VALUES
+ (1, 'Estimate'), (2, 'RFI'), (3, 'RFQ'), (4, 'Submittals'), (5, 'Proposals'), (6, 'Setup'), (7, 'Change Orders'), (8, 'Billing'),
+ (9, 'Tasks'), (10, 'Dig Notices'), (11, 'Budget');
+
+-- One stored report (Report Manager, a Home report button) in the layout format of the report stand-in
+-- (stubs/DevExpress/Reports/ReportLayout.vb), on the instance database (data source type 1).
+INSERT INTO rptmaster (rptId, rptDescription, Module, rptDataSourceType, rptNotes, rptFile, AlvariaCrBy, AlvariaCrByDa) VALUES
+ (1, 'Project List', 'Home', 1, 'Projects with their contract price', '<XtraReportsLayout><Report Type="XtraReport" Name="rptProjectList" DisplayName="Project List" DataMember="Projects">
+<Band Type="ReportHeaderBand" Name="ReportHeader" Bounds="0,0,650,40"><Control Type="XRLabel" Name="lblTitle" Text="Project List" Bounds="0,0,650,30" Font="Arial,14,1" /></Band>
+<Band Type="DetailBand" Name="Detail" Bounds="0,0,650,22">
+<Control Type="XRLabel" Name="lblPrjMaId" Bounds="0,0,80,20"><Expression Event="BeforePrint" Property="Text" Text="[PrjMaId]" /></Control>
+<Control Type="XRLabel" Name="lblPrjMaDe" Bounds="80,0,370,20"><Expression Event="BeforePrint" Property="Text" Text="[PrjMaDe]" /></Control>
+<Control Type="XRLabel" Name="lblPrjMaContPrice" TextFormatString="{0:c2}" Bounds="450,0,200,20"><Expression Event="BeforePrint" Property="Text" Text="[PrjMaContPrice]" /></Control>
+</Band>
+<SqlDataSource Name="sqlDataSource1" ConnectionName=""><Query Name="Projects"><Sql>SELECT PrjMaId, PrjMaDe, PrjMaContPrice FROM prjma WHERE PrjTyId &lt;&gt; 0 ORDER BY PrjMaId</Sql></Query></SqlDataSource>
+</Report></XtraReportsLayout>', 1, NOW());
+
+-- One dashboard (Dashboards, a Home dashboard button): its XML (dashboard stand-in, stubs/DevExpress/Other/DashboardCommon.vb)
+-- is a document; data source type 1 connects it to the instance database.
+INSERT INTO docmaster (DocMaId, DocMaDe, DocumentFileExtension, DocMaDa, DocMaBlob) VALUES
+ (1, 'Projects dashboard', 'xml', NOW(), '<Dashboard><Title Text="Projects" /><DataSources>
+<SqlDataSource Name="Projects" ComponentName="dashboardSqlDataSource1"><Connection Name="prirolio" ProviderKey="MySql"><Parameters>
+<Parameter Name="server" Value="127.0.0.1" /><Parameter Name="port" Value="3306" /><Parameter Name="database" Value="prirolio_demo" />
+<Parameter Name="userid" Value="prirolio" /><Parameter Name="password" Value="" /></Parameters></Connection>
+<Query Type="CustomSqlQuery" Name="Projects"><Sql>SELECT PrjMaId, PrjMaDe, PrjMaContPrice, PrjMaTotCost FROM prjma WHERE PrjTyId &lt;&gt; 0</Sql></Query>
+</SqlDataSource></DataSources>
+<Items><Grid ComponentName="prjGridProjects" Name="Projects" DataSource="dashboardSqlDataSource1" DataMember="Projects" /></Items></Dashboard>');
+INSERT INTO dashboard (DashboardId, DashboardDesc, DashboardDataSource, DocumentId, Module, CreatedBy, CreatedDate) VALUES
+ (1, 'Projects', '1', 1, 'Home', 1, NOW());

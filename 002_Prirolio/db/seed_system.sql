@@ -6,3 +6,9 @@ INSERT INTO Instance (InstanceId, InstanceDesc, InstanceServer, InstancePort, In
 VALUES ('prirolio_demo', 'Prirolio Demo Company', '127.0.0.1', 3306, 'prirolio', 'prirolio-db', '1.0.0', '2099-12-31', 0);
 INSERT INTO userinstance (UserId, InstanceId, CompanyId) VALUES ('prirolio', 'prirolio_demo', 1);
 INSERT INTO seiexceptionsstatus (AlvariaExceptionsStatusId, AlvariaExceptionsStatusDesc) VALUES (1, 'New'), (2, 'Reviewed'), (3, 'Closed');
+-- A few Master Format entries for Import Master Format (Trades): divisions at the root, their sections under them.
+INSERT INTO masterformat (MasterFormatId, Code, MasterFormatCode, ParentId, MasterFormatDesc) VALUES
+ (1, '01', '01 00 00', NULL, 'General Requirements'), (2, '03', '03 00 00', NULL, 'Concrete'),
+ (3, '03', '03 30 00', 2, 'Cast-in-Place Concrete'), (4, '31', '31 00 00', NULL, 'Earthwork'),
+ (5, '31', '31 23 00', 4, 'Excavation and Fill'), (6, '32', '32 00 00', NULL, 'Exterior Improvements'),
+ (7, '32', '32 12 00', 6, 'Flexible Paving'), (8, '33', '33 00 00', NULL, 'Utilities'), (9, '33', '33 10 00', 8, 'Water Utilities');
