@@ -9,6 +9,9 @@ Public NotInheritable Class ProgramSession
     Private Shared ReadOnly started As New ManualResetEventSlim(False)
     Public Shared ReadOnly Messages As New List(Of String)
     Public Shared ReadOnly Answers As New Queue(Of DialogResult)
+    ' The log-in offers the user's instances (S-1): the session records their descriptions and chooses Instance.
+    Public Shared Instance As String = "prirolio_demo"
+    Public Shared ReadOnly InstancesOffered As New List(Of String)
 
     ' The main window after log-in; the first call starts the program.
     Public Shared ReadOnly Property Main As frmMaster
@@ -27,6 +30,7 @@ Public NotInheritable Class ProgramSession
 
     Private Shared Sub RunProgram()
         Prirolio.My.MySettings.Default.LoginState = False
+        Prirolio.My.MySettings.Default.LoginInstance = ""
         AddHandler Application.Idle, AddressOf OnIdle
         Prirolio.My.MyApplication.Main({})
     End Sub
@@ -34,7 +38,13 @@ Public NotInheritable Class ProgramSession
     Private Shared Sub OnIdle(sender As Object, e As EventArgs)
         For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
             Dim login = TryCast(f, frmAlvariaLogin)
-            If login IsNot Nothing AndAlso login.Visible AndAlso login.Tag Is Nothing Then
+            Dim choice = TryCast(f, diaInstance)
+            If choice IsNot Nothing AndAlso choice.Visible AndAlso choice.Tag Is Nothing Then
+                choice.Tag = "answered"
+                InstancesOffered.AddRange(dtUserCompanies.Rows.Cast(Of DataRow)().Select(Function(r) CStr(r!InstanceDesc)))
+                choice.lueUserCompanies.EditValue = Instance
+                choice.btnSelectInstance.PerformClick()
+            ElseIf login IsNot Nothing AndAlso login.Visible AndAlso login.Tag Is Nothing Then
                 login.Tag = "answered"
                 login.txtLogin.Text = "prirolio"
                 login.txtPassword.Text = "demo"

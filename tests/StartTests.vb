@@ -1,10 +1,12 @@
 Imports Prirolio
 
-' S-1: the seeded user logs in through the program's own start and reaches the main window.
+' S-1: the seeded user logs in through the program's own start, chooses one of the two instances offered and reaches
+' the main window.
 Public Class StartTests
     <Fact>
     Public Sub LogIn_ShowsMainWindowWithInstanceCompanyAndPermittedPages()
         Dim main = ProgramSession.Main
+        Assert.Equal({"Prirolio (vendor)", "Prirolio Demo Company"}, ProgramSession.InstancesOffered.OrderBy(Function(d) d))
         Assert.Equal("prirolio_demo", curInstance)
         Assert.Equal(1, CInt(curCompany))
         Assert.True(ProgramSession.Ui(Function() main.Visible))
