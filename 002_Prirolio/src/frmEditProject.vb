@@ -215,6 +215,7 @@ Public Class frmEditProject
             PostGridChanges(dgvProjectSettings)
             PostGridChanges(dgvProposalsEditProject)
             SaveProject()
+            Me.DialogResult = DialogResult.OK
             Me.Close()
         End If
 

@@ -1150,6 +1150,12 @@ Namespace DevExpress.XtraGrid.Views.Base
             AddHandler _dgv.CellFormatting, AddressOf Dgv_CellFormatting
             AddHandler _dgv.CellParsing, AddressOf Dgv_CellParsing
             AddHandler _dgv.RowValidating, AddressOf Dgv_RowValidating
+            ' An edited row is posted when the user clicks outside the view too (Mono's grid validates no row on leaving).
+            AddHandler _dgv.Leave, Sub()
+                                       If _dgv.CurrentCell Is Nothing Then Return
+                                       _dgv.EndEdit()
+                                       Dgv_RowValidating(_dgv, New DataGridViewCellCancelEventArgs(_dgv.CurrentCell.ColumnIndex, _dgv.CurrentCell.RowIndex))
+                                   End Sub
             AddHandler _dgv.NewRowNeeded, AddressOf Dgv_NewRowNeeded
             AddHandler _dgv.ColumnHeaderMouseClick, AddressOf Dgv_HeaderClick
             AddHandler _dgv.ColumnWidthChanged, Sub(s, e) If Not _sync AndAlso TypeOf e.Column.Tag Is GridColumn Then DirectCast(e.Column.Tag, GridColumn).Width = e.Column.Width
@@ -1234,6 +1240,8 @@ Namespace DevExpress.XtraGrid.Views.Base
             _dgv.AutoSizeRowsMode = If(OptionsView.RowAutoHeight, DataGridViewAutoSizeRowsMode.AllCells, DataGridViewAutoSizeRowsMode.None)
             _dgv.DefaultCellStyle.WrapMode = If(OptionsView.RowAutoHeight, DataGridViewTriState.True, DataGridViewTriState.NotSet)
             If Appearance.Row.Options.UseFont Then _dgv.DefaultCellStyle.Font = Appearance.Row.Font
+            ' Mono paints no cell text taller than its row: a row is as tall as its font at least, as in DevExpress.
+            _dgv.RowTemplate.Height = Math.Max(_dgv.RowTemplate.Height, If(_dgv.DefaultCellStyle.Font, _dgv.Font).Height + 7)
             If Appearance.HeaderPanel.Options.UseFont Then _dgv.ColumnHeadersDefaultCellStyle.Font = Appearance.HeaderPanel.Font
             If _find IsNot Nothing Then _find.Visible = OptionsFind.AlwaysVisible
         End Sub
