@@ -370,7 +370,17 @@ Public Class LibrariesAdminTests
                               End With
                           End Sub)
         Assert.Equal("LF", CStr(Row("SELECT SettingValue FROM settings_user WHERE UserId = @p0 AND SettingId = 'Default Um'", Tag)(0)))
+        ' Legacy Settings: a value typed into the vertical grid is kept when the tab closes.
+        ProgramSession.Ui(Sub() settings.TabPane1.SelectedPage = settings.npgLegacySettings)
+        ProgramSession.Pump()
+        Dim legacy = ProgramSession.Ui(Function() settings.vgcLocalUserSettings.Controls.OfType(Of DataGridView)().Single())
+        Dim cell = ProgramSession.Ui(Function() legacy.GetCellDisplayRectangle(1, legacy.Rows.Cast(Of DataGridViewRow)().First(Function(r) CStr(r.Cells(0).Value) = "Pay Item Increment").Index, False))
+        Click(legacy, New Point(cell.X + 20, cell.Y + cell.Height \ 2))
+        Key("F2", "ctrl+a", "BackSpace")
+        Type("15")
+        Key("Return")
         Close(settings)
+        Assert.Equal(15, CInt(Row("SELECT PayItemIncrement FROM usersettings WHERE UserId = @p0", Tag)(0)))
         Close(users)
     End Sub
 
@@ -387,48 +397,77 @@ Public Class LibrariesAdminTests
         Close(settings)
     End Sub
 
-    ' AD-5: Exceptions lists the company's reported exceptions; one deleted there leaves the system database.
+    ' AD-5: an error in a screen (here thrown once by a click on the Exceptions list's Refresh) is recorded by the program's
+    ' own handler: the user is told, the error shows in the company's Exceptions list, and one deleted there leaves the
+    ' system database.
     <Fact>
-    Public Sub Exceptions_DeletedInList_LeavesTheSystemDatabase()
-        Dim system = ConnectionString.Replace("Database=prirolio_demo", "Database=prirolio_system")
-        Dim id As Integer
-        Using cn As New MySqlConnector.MySqlConnection(system)
-            cn.Open()
-            Dim cmd As New MySqlConnector.MySqlCommand("INSERT INTO seiexceptions (AddCoNu, AlvariaExceptionsDate, AlvariaExceptionsForm, AlvariaExceptionsDetail) VALUES (1, NOW(), @form, 'detail')", cn)
-            cmd.Parameters.AddWithValue("@form", Tag)
-            cmd.ExecuteNonQuery()
-            id = CInt(cmd.LastInsertedId)
-        End Using
-        Dim count = Function()
-                        Using cn As New MySqlConnector.MySqlConnection(system)
-                            cn.Open()
-                            Dim cmd As New MySqlConnector.MySqlCommand("SELECT COUNT(*) FROM seiexceptions WHERE AlvariaExceptionsId = @id", cn)
-                            cmd.Parameters.AddWithValue("@id", id)
-                            Return CInt(cmd.ExecuteScalar())
-                        End Using
-                    End Function
+    Public Sub Exceptions_ErrorInAScreenIsListed_DeletedInList_LeavesTheSystemDatabase()
+        Dim system = CaltaBex.modPrirolio.csPrirolioSystem
+        Dim exceptions = Open(Of xucExceptions)("btnLocalExceptions")
+        Dim thrown = False
+        Dim failOnce As DevExpress.XtraBars.ItemClickEventHandler = Sub(s, e)
+                                                                     If thrown Then Return
+                                                                     thrown = True
+                                                                     Fail(Tag)
+                                                                 End Sub
+        AddHandler exceptions.btnExceptionRefresh.ItemClick, failOnce
+        Dim id As Object = Nothing
         Try
-            Dim exceptions = Open(Of xucExceptions)("btnLocalExceptions")
+            ProgramSession.Messages.Clear()
+            ClickItem(exceptions.btnExceptionRefresh)
+            Assert.Contains("Exception ocurred, data will be sent to ALVARIA for evaluation.", ProgramSession.Messages)
+            id = ScalarOn(system, "SELECT AlvariaExceptionsId FROM seiexceptions WHERE AlvariaExceptionsDetail LIKE CONCAT('%', @p0, '%')", Tag)
+            Assert.NotNull(id)
+            Assert.Equal("Unhandled Exception Thread|1|prirolio_demo", CStr(ScalarOn(system, "SELECT CONCAT_WS('|', AlvariaExceptionsForm, AddCoNu, Instance) FROM seiexceptions WHERE AlvariaExceptionsId = @p0", id)))
+            ClickItem(exceptions.btnExceptionRefresh)
             ProgramSession.Ui(Sub()
-                                  exceptions.btnExceptionRefresh.PerformClick()
                                   With exceptions.dgvExceptions
-                                      Dim h = .LocateByValue("AlvariaExceptionsId", id)
+                                      Dim h = .LocateByValue("AlvariaExceptionsId", CInt(id))
                                       Assert.True(h >= 0)
                                       .ClearSelection() : .FocusedRowHandle = h : .SelectRow(h)
                                   End With
                                   exceptions.btnDelete.PerformClick()
                               End Sub)
-            Assert.Equal(0, count())
+            Assert.Equal(0L, CLng(ScalarOn(system, "SELECT COUNT(*) FROM seiexceptions WHERE AlvariaExceptionsId = @p0", id)))
             Close(exceptions)
         Finally
-            If count() > 0 Then
-                Using cn As New MySqlConnector.MySqlConnection(system)
-                    cn.Open()
-                    Dim cmd As New MySqlConnector.MySqlCommand("DELETE FROM seiexceptions WHERE AlvariaExceptionsId = @id", cn)
-                    cmd.Parameters.AddWithValue("@id", id)
-                    cmd.ExecuteNonQuery()
-                End Using
-            End If
+            RemoveHandler exceptions.btnExceptionRefresh.ItemClick, failOnce
+            ScalarOn(system, "DELETE FROM seiexceptions WHERE AlvariaExceptionsDetail LIKE CONCAT('%', @p0, '%')", Tag)
+        End Try
+    End Sub
+
+    <Runtime.CompilerServices.MethodImpl(Runtime.CompilerServices.MethodImplOptions.NoInlining)>
+    Private Shared Sub Fail(message As String)
+        Throw New InvalidOperationException(message)
+    End Sub
+
+    ' AD-6: the hidden Prirolio Admin page (Ctrl+Shift+P, 2, 6) > SQL Updates: a statement typed in as a new row runs on
+    ' Run SQL Update, and its result is recorded for the company and instance.
+    <Fact>
+    Public Sub SqlUpdates_StatementTypedIn_RunsAndItsResultIsRecorded()
+        Dim system = CaltaBex.modPrirolio.csPrirolioSystem
+        Dim main = ProgramSession.Main
+        ProgramSession.Ui(Sub() main.Activate())
+        Xdo("keydown ctrl keydown shift key p key 2 key 6 keyup shift keyup ctrl")
+        ProgramSession.Pump()
+        Assert.True(ProgramSession.Ui(Function() main.rpgPrirolioAdmin.Visible))
+        ProgramSession.Ui(Sub() main.RibbonControl1.SelectedPage = main.rpgPrirolioAdmin)
+        ClickItem(main.btnSqlUpdates)
+        Dim f = ProgramSession.Find(Of frmSqlUpdates)()
+        Assert.NotNull(f)
+        Try
+            Dim newRow = ProgramSession.Ui(Function() GridOf(f.dgvSqlUpdates).RowCount - 1)
+            TypeCell(f.dgvSqlUpdates, newRow, "AlvariaSqlDesc", Tag)
+            TypeCell(f.dgvSqlUpdates, newRow, "AlvariaSqlStatement", $"UPDATE sqlupdates SET AlvariaSqlNotes = 'ran' WHERE AlvariaSqlDesc = '{Tag}'")
+            Dim id = ScalarOn(system, "SELECT AlvariaSqlId FROM sqlupdates WHERE AlvariaSqlDesc = @p0", Tag)
+            Assert.NotNull(id)
+            ClickItem(f.btnRunSqlUpdate)
+            Assert.Equal("ran", CStr(ScalarOn(system, "SELECT AlvariaSqlNotes FROM sqlupdates WHERE AlvariaSqlId = @p0", id)))
+            Assert.Equal("3|1|prirolio_demo", CStr(ScalarOn(system, "SELECT CONCAT_WS('|', AlvariaSqlStatus, AlvariaCompany, AlvariaInstance) FROM sqlupdateresults WHERE AlvariaSqlId = @p0", id)))
+            Close(f)
+        Finally
+            ScalarOn(system, "DELETE r FROM sqlupdateresults r JOIN sqlupdates u ON u.AlvariaSqlId = r.AlvariaSqlId WHERE u.AlvariaSqlDesc = @p0", Tag)
+            ScalarOn(system, "DELETE FROM sqlupdates WHERE AlvariaSqlDesc = @p0", Tag)
         End Try
     End Sub
 

@@ -64,7 +64,9 @@ Public NotInheritable Class ProgramSession
                 End If
             End If
         Next
-        If Not started.IsSet AndAlso StandardModule.mainForm IsNot Nothing AndAlso StandardModule.mainForm.Visible AndAlso UserLoggedIn Then
+        ' The start is over when the main window has recorded its start-up time (the end of its Shown handler).
+        If Not started.IsSet AndAlso StandardModule.mainForm IsNot Nothing AndAlso StandardModule.mainForm.Visible AndAlso UserLoggedIn AndAlso
+           bidcrm.dr_Session IsNot Nothing AndAlso Not IsDBNull(bidcrm.dr_Session("SessionStartUp")) Then
             started.Set()
         End If
     End Sub

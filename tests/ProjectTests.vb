@@ -114,6 +114,7 @@ Public Class ProjectTests
         Dim name = "P2 new " & Guid.NewGuid().ToString("N").Substring(0, 8)
         Dim f = OpenProjects()
         ProgramSession.Answers.Clear()
+        ProgramSession.Messages.Clear()
         ProgramSession.Answers.Enqueue(DialogResult.No) ' "Do you want to open the new Project?"
         ClickLater(f.btnPrjAddNew)
         Dim dlg = CType(FindForm(Function(x) TypeOf x Is frmEditProject), frmEditProject)
@@ -126,6 +127,7 @@ Public Class ProjectTests
         ProgramSession.Pump(1000)
         Dim id = Scalar("SELECT PrjMaId FROM prjma WHERE PrjMaDe=@p0", name)
         Assert.NotNull(id)
+        Assert.Contains("Do you want to open the new Project?", ProgramSession.Messages)
         Try
             Assert.Equal("Springfield", CStr(Scalar("SELECT PrjMaLocCity FROM prjma WHERE PrjMaId=@p0", id)))
             Assert.NotNull(Scalar("SELECT ItDirId FROM prjma WHERE PrjMaId=@p0", id))
@@ -351,7 +353,8 @@ Public Class ProjectTests
         End Try
     End Sub
 
-    ' P-12: "Project Management" opens the project's home; an edit of its details is saved to the project.
+    ' P-12: "Project Management" opens the project's home; a name typed in its details is saved to the project once the
+    ' user clicks outside the details.
     <Fact>
     Public Sub ProjectManagement_OpensProjectHomeAndSavesDetails()
         Dim id = NewProject("P12 home " & Guid.NewGuid().ToString("N").Substring(0, 8))
@@ -361,14 +364,9 @@ Public Class ProjectTests
             ProgramSession.Ui(Sub() f.btnOpenProject.PerformClick())
             Dim home = CType(FindForm(Function(x) TypeOf x Is frmProjectHome AndAlso CInt(CType(x, frmProjectHome).ProjectId) = id), frmProjectHome)
             WaitFor("the project details", Function() home.dgvProjectDetails.RowCount = 1)
-            ProgramSession.Ui(Sub()
-                                  home.dgvProjectDetails.FocusedRowHandle = 0
-                                  CType(home.dgvProjectDetails.GetRow(0), DataRowView).BeginEdit() ' the cell editor is open
-                                  home.dgvProjectDetails.SetRowCellValue(0, "PrjMaOwnNu", "OWN-12")
-                                  home.dgvProjectDetails.UpdateCurrentRow()
-                              End Sub)
-            ProgramSession.Pump(500)
-            Assert.Equal("OWN-12", CStr(Scalar("SELECT PrjMaOwnNu FROM prjma WHERE PrjMaId=@p0", id)))
+            TypeCell(home.dgvProjectDetails, 0, "PrjMaDe", "P12 renamed")
+            ClickCell(home.dgvProjectCostSummary, 0, "PrjMaDirCost")
+            Assert.Equal("P12 renamed", CStr(Scalar("SELECT PrjMaDe FROM prjma WHERE PrjMaId=@p0", id)))
             ProgramSession.Ui(Sub() home.Close())
         Finally
             DropProject(id)
