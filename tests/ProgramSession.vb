@@ -7,6 +7,7 @@ Imports Prirolio
 Public NotInheritable Class ProgramSession
     Private Shared uiThread As Thread
     Private Shared ReadOnly started As New ManualResetEventSlim(False)
+    Private Shared hooked As Boolean
     Public Shared ReadOnly Messages As New List(Of String)
     Public Shared ReadOnly Answers As New Queue(Of DialogResult)
     ' The log-in offers the user's instances (S-1): the session records their descriptions and chooses Instance.
@@ -64,8 +65,10 @@ Public NotInheritable Class ProgramSession
                 End If
             End If
         Next
-        If Not started.IsSet AndAlso StandardModule.mainForm IsNot Nothing AndAlso StandardModule.mainForm.Visible AndAlso UserLoggedIn Then
-            started.Set()
+        ' The main window is there once its Shown handler has run (the log-in and the instance choice run in its Load).
+        If StandardModule.mainForm IsNot Nothing AndAlso Not hooked Then
+            hooked = True
+            AddHandler StandardModule.mainForm.Shown, Sub() started.Set()
         End If
     End Sub
 
