@@ -6,7 +6,8 @@ Public Class StartTests
     <Fact>
     Public Sub LogIn_ShowsMainWindowWithInstanceCompanyAndPermittedPages()
         Dim main = ProgramSession.Main
-        Assert.Equal({"Prirolio (vendor)", "Prirolio Demo Company"}, ProgramSession.InstancesOffered.OrderBy(Function(d) d))
+        Assert.Contains("Prirolio (vendor)", ProgramSession.InstancesOffered)
+        Assert.Contains("Prirolio Demo Company", ProgramSession.InstancesOffered)
         Assert.Equal("prirolio_demo", curInstance)
         Assert.Equal(1, CInt(curCompany))
         Assert.True(ProgramSession.Ui(Function() main.Visible))

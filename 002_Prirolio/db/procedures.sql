@@ -1309,7 +1309,7 @@ BEGIN
     DROP TEMPORARY TABLE IF EXISTS tmp_copy_user;
     CREATE TEMPORARY TABLE tmp_copy_user AS SELECT * FROM usersettings WHERE UserId = v_template;
     UPDATE tmp_copy_user SET UserId = v_login, ContactId = p_ContactId, AlvariaUserName = v_login, AlvariaUserPw = NULL,
-      ResourceId = NULL, DashboardId = NULL;
+      ResourceId = NULL, DashboardId = NULL, UserDefInstance = DATABASE();
     INSERT INTO usersettings SELECT * FROM tmp_copy_user;
     DROP TEMPORARY TABLE tmp_copy_user;
     INSERT INTO settings_user (UserId, SettingId, SettingValue, SettingType, SettingModule, SettingDataType, SettingNote)
