@@ -924,7 +924,7 @@ CREATE TABLE IF NOT EXISTS `arimastatus` (
 );
 
 CREATE TABLE IF NOT EXISTS `asset_ma` (
-  `AssetMaId` INT NOT NULL AUTO_INCREMENT,
+  `AssetMaId` INT NOT NULL,
   `AssetMaDesc` TEXT NULL,
   `AssetMaLevel` INT NULL,
   `AssetMaOrg` VARCHAR(255) NULL,

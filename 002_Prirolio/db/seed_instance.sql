@@ -28,7 +28,11 @@ INSERT INTO settings_instance (SettingId, SettingValue, SettingModule, SettingDa
  ('Task Folder', 'Tasks', 'Folders', 'Text', NULL),
  ('Change Order Folder', 'Change Orders', 'Folders', 'Text', NULL),
  ('Billing Folder', 'Billing', 'Folders', 'Text', NULL),
- ('Budget Folder', 'Budget', 'Folders', 'Text', NULL);
+ ('Budget Folder', 'Budget', 'Folders', 'Text', NULL),
+ ('SMTP Host', 'localhost', 'Email', 'Text', 'Outgoing mail server (the SMTP stand-in of stubs/Smtp for runs)'),
+ ('SMTP Port', '2525', 'Email', 'Integer', NULL),
+ ('SMTP Username', 'prirolio', 'Email', 'Text', NULL),
+ ('SMTP Secret', 'smtp-demo', 'Email', 'Text', NULL);
 INSERT INTO settings_user (UserId, SettingId, SettingValue, SettingType, SettingModule) VALUES
  ('prirolio', 'Admin', '1', 0, 'User'),
  ('prirolio', 'Prirolio Home', '1', 1, 'User'),

@@ -83,7 +83,12 @@ Public Class frmAssetTree
         Using myConn As New MySqlConnection(csPrirolio)
             myConn.Open()
             taAssetMa.SelectCommand.Connection = myConn
+            ' The command builder keeps the insert and update commands it built on the first save,
+            ' with that save's connection; each save hands them its own open connection.
+            Dim useConn As MySqlRowUpdatingEventHandler = Sub(s, e) e.Command.Connection = myConn
+            AddHandler taAssetMa.RowUpdating, useConn
             taAssetMa.Update(dsAssetMa.Tables(myTableName))
+            RemoveHandler taAssetMa.RowUpdating, useConn
         End Using
 
     End Sub

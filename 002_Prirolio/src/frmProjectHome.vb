@@ -237,6 +237,7 @@ Public Class frmProjectHome
         Credentials = New xucItServices(ProjectId)
         With Credentials
             .Tag = .Name & ProjectId
+            .dr_PrjInfo = drProject
             .Parent = tnpCredentials
             .Dock = DockStyle.Fill
             .Show()

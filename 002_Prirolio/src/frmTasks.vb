@@ -388,7 +388,7 @@ Public Class frmTasks
 
     Private Sub btnSendSummary_ItemClick(sender As Object, e As ItemClickEventArgs) Handles btnSendSummary.ItemClick
         bidcrm.StartWaitForm("Prirolio", "Loading...")
-
+        CreateTaskNotification(dgvIssMa.GetFocusedRowCellValue(colIssMaId), "Task Summary")
         bidcrm.StopWaitForm()
     End Sub
 
@@ -400,7 +400,7 @@ Public Class frmTasks
     End Sub
     Private Sub btnPreviewTaskSummary_ItemClick(sender As Object, e As ItemClickEventArgs) Handles btnPreviewTaskSummary.ItemClick
         bidcrm.StartWaitForm("Prirolio", "Loading...")
-
+        CreateTaskNotification(dgvIssMa.GetFocusedRowCellValue(colIssMaId), "Task Summary", Preview:=True)
         bidcrm.StopWaitForm()
     End Sub
 

@@ -600,7 +600,7 @@ ORDER BY h.Path;"
 
                 Next
 
-                CreateNewOutlookEmail(strAys, "Test", "Test", Nothing, Nothing, Nothing)
+                CreateNewOutlookEmail(strAys, emailSubject, "", Nothing, Nothing, Nothing)
 
             Case Else
 

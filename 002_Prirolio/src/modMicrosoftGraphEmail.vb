@@ -10,6 +10,9 @@ Module modMicrosoftGraphEmail
     ' Note: For redirect, use http://localhost (Azure requires http:// not https:// for localhost)
     Public MsGraphClientId As String = "YOUR_CLIENT_ID" ' Set your registered app client ID here
     Public MsGraphTenantId As String = "common" ' or your specific tenant ID
+    ' The sign-in and Graph hosts; app.config's MicrosoftLoginBaseUrl and MicrosoftGraphBaseUrl point them at this machine.
+    Public MsLoginBaseUrl As String = If(System.Configuration.ConfigurationManager.AppSettings("MicrosoftLoginBaseUrl"), "https://login.microsoftonline.com/")
+    Public MsGraphBaseUrl As String = If(System.Configuration.ConfigurationManager.AppSettings("MicrosoftGraphBaseUrl"), "https://graph.microsoft.com/")
     ''' <summary>
     ''' The same value is sent in the authorize and token requests and used as the listener prefix.
     ''' It must match exactly in all three, and HttpListener requires the trailing "/".
@@ -42,7 +45,7 @@ Module modMicrosoftGraphEmail
     ''' </summary>
     Private Function BuildAuthorizationUrl(userEmail As String) As String
         Dim scopes = "https://graph.microsoft.com/Mail.Send offline_access"
-        Dim authUrl = $"https://login.microsoftonline.com/{MsGraphTenantId}/oauth2/v2.0/authorize"
+        Dim authUrl = $"{MsLoginBaseUrl}{MsGraphTenantId}/oauth2/v2.0/authorize"
 
         ' Each sign-in gets a new state and verifier, which the callback and the token exchange
         ' read back. A second sign-in started before the first finishes overwrites them and makes
@@ -96,7 +99,7 @@ Module modMicrosoftGraphEmail
     Private Async Function ExchangeCodeForTokenAsync(authCode As String) As Task(Of Boolean)
         Try
             Using client = New Net.Http.HttpClient()
-                Dim tokenUrl = $"https://login.microsoftonline.com/{MsGraphTenantId}/oauth2/v2.0/token"
+                Dim tokenUrl = $"{MsLoginBaseUrl}{MsGraphTenantId}/oauth2/v2.0/token"
                 
                 ' The scope and redirect_uri must be the same as in the authorization URL, and the
                 ' verifier must be the one whose hash was sent as the challenge.
@@ -208,7 +211,7 @@ Module modMicrosoftGraphEmail
                 Dim jsonContent = JsonConvert.SerializeObject(emailObject)
                 Dim content = New Net.Http.StringContent(jsonContent, Text.Encoding.UTF8, "application/json")
                 
-                Dim response = Await client.PostAsync("https://graph.microsoft.com/v1.0/me/sendMail", content)
+                Dim response = Await client.PostAsync(MsGraphBaseUrl & "v1.0/me/sendMail", content)
                 
                 If response.IsSuccessStatusCode Then
                     XtraMessageBox.Show("Email sent successfully!", "Success", MessageBoxButtons.OK, MessageBoxIcon.Information)

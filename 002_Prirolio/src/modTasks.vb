@@ -108,6 +108,8 @@ Module modTasks
 
         ' A send failure is shown to the user and not rethrown.
         Try
+            ' EmailClient is connected and authenticated by SmtpSetup, once per session.
+            If Not EmailClient.IsConnected Then SmtpSetup()
             With EmailClient
                 .Send(Msg)
             End With

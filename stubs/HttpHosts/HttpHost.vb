@@ -40,6 +40,7 @@ Public MustInherit Class HttpHost
             End Try
             Dim bytes = Encoding.UTF8.GetBytes(body)
             ctx.Response.StatusCode = status
+            If status = 302 Then ctx.Response.RedirectLocation = body ' a redirect's body is its location
             ctx.Response.ContentType = "application/json"
             ctx.Response.OutputStream.Write(bytes, 0, bytes.Length)
             ctx.Response.Close()
@@ -53,8 +54,10 @@ End Class
 Public Module HostProgram
     ' Usage: HttpHosts.exe vendorapi <port> <system database connection string>
     '        HttpHosts.exe maps <port> <address table file>
+    '        HttpHosts.exe graph <port> <outbox folder>
     Public Sub Main(args As String())
-        Dim host As HttpHost = If(args(0) = "maps", CType(New GoogleMapsHost(CInt(args(1)), args(2)), HttpHost), New VendorApiHost(CInt(args(1)), args(2)))
+        Dim host As HttpHost = If(args(0) = "maps", New GoogleMapsHost(CInt(args(1)), args(2)),
+                                  If(args(0) = "graph", CType(New MicrosoftGraphHost(CInt(args(1)), args(2)), HttpHost), New VendorApiHost(CInt(args(1)), args(2))))
         host.Start()
         Console.WriteLine($"{args(0)} stand-in on {host.BaseUrl}")
         Thread.Sleep(Timeout.Infinite)

@@ -533,11 +533,12 @@ Namespace DevExpress.XtraReports.UI
             w.Write(ReportContent.ToHtml(ReportContent.Build(Me), DisplayName))
             w.Flush()
         End Sub
-        Public Function ExportToMail(from As String, [to] As String, toName As String) As Net.Mail.MailMessage
+        ' to: a comma-separated list of recipients.
+        Public Function ExportToMail(from As String, [to] As String, subject As String) As Net.Mail.MailMessage
             Dim m As New Net.Mail.MailMessage()
             m.From = New Net.Mail.MailAddress(from)
-            m.To.Add(New Net.Mail.MailAddress([to], toName))
-            m.Subject = If(DisplayName, Name)
+            m.To.Add([to])
+            m.Subject = subject
             m.IsBodyHtml = True
             m.Body = ReportContent.ToHtml(ReportContent.Build(Me), DisplayName)
             Return m
