@@ -6,8 +6,14 @@ Imports MimeKit
 Imports Prirolio
 
 ' Jobs that end in an outside host, run through the program against the stand-ins (stubs/): Outlook, SMTP, the
-' vendor web API, Google Maps and PlanSwift.
+' vendor web API, Google Maps and PlanSwift. The session logs in as a user whose login is an e-mail address (the
+' program mails to and signs in with the login), made for this class (MailUser).
 Public Class OutsideHostsTests
+    Implements IClassFixture(Of MailUser)
+
+    Public Sub New(user As MailUser)
+    End Sub
+
     Private Shared Function TempFolder() As String
         Dim d = Path.Combine(Path.GetTempPath(), "prirolio-hosts-" & Guid.NewGuid().ToString("N"))
         Directory.CreateDirectory(d)
@@ -18,6 +24,11 @@ Public Class OutsideHostsTests
         SyncLock ProgramSession.Messages
             Return ProgramSession.Messages.Skip(from).ToList()
         End SyncLock
+    End Function
+
+    ' A main-window ribbon item (some are Private fields of frmMaster), as the user clicks it.
+    Private Shared Function MainItem(name As String) As DevExpress.XtraBars.BarItem
+        Return CType(GetType(frmMaster).GetProperty(name, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public).GetValue(ProgramSession.Main), DevExpress.XtraBars.BarItem)
     End Function
 
     Private Shared Function WaitFor(condition As Func(Of Boolean), Optional seconds As Integer = 20) As Boolean
@@ -54,47 +65,77 @@ Public Class OutsideHostsTests
         Assert.Equal(0, ProgramSession.Ui(Function() dtEmailTo.Rows.Count + dtEmailAttList.Rows.Count))
     End Sub
 
-    ' EM-2: the e-mail client connects through SmtpSetup (instance settings, STARTTLS, AUTH) and sends through
-    ' that connection, attachments included.
+    ' PM-1 / EM-2: Tasks > Send Summary mails the summary of the task the user clicked to the user and the notify
+    ' address, over the connection SmtpSetup makes from the instance's SMTP settings (STARTTLS, AUTH).
     <Fact>
-    Public Sub EmailClient_SendsThroughSmtpSetupOverStartTls()
+    Public Sub Tasks_SendSummary_MailsClickedTaskOverSmtp()
         Dim main = ProgramSession.Main
         Dim dir = TempFolder()
-        File.WriteAllText(Path.Combine(dir, "rfi-12.txt"), "rfi")
         Dim pfx = If(Environment.GetEnvironmentVariable("PRIROLIO_SMTP_PFX"), Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), ".prirolio", "smtp-localhost.pfx"))
         Dim server As New SmtpStandIn.SmtpServer(0, Path.Combine(dir, "outbox"), New X509Certificate2(pfx, ""))
         server.Start()
-        Dim settings = {("SMTP Host", "localhost"), ("SMTP Port", server.Port.ToString()), ("SMTP Username", "estimator"), ("SMTP Secret", "pw")}
-        For Each s In settings
-            DbFixture.Exec("INSERT INTO settings_instance (SettingId, SettingValue) VALUES (@p0, @p1) ON DUPLICATE KEY UPDATE SettingValue = @p1", s.Item1, s.Item2)
-        Next
+        Dim seededPort = DbFixture.Scalar("SELECT SettingValue FROM settings_instance WHERE SettingId = 'SMTP Port'")
+        DbFixture.Exec("UPDATE settings_instance SET SettingValue = @p0 WHERE SettingId = 'SMTP Port'", server.Port)
+        Dim task = "j8 task " & Guid.NewGuid().ToString("N").Substring(0, 8)
+        DbFixture.Exec("INSERT INTO issma (PrjMaId, CorMaId, IssMaStId, IssMaDe) VALUES (@p0, 0, 701, @p1)", DbFixture.NewProject(), task)
         Dim before = ProgramSession.Messages.Count
+        Dim f As frmTasks = Nothing
         Try
-            ProgramSession.Ui(Sub()
-                                  Dim f As New frmEmailClient()
-                                  f.Show()
-                                  f.txtEmailSubject.Text = "RFI 12"
-                                  f.txtEmailBody.Text = "See the attached RFI."
-                                  dtEmailTo.Rows.Add("Ann Owner", "ann@example.com")
-                                  dtEmailAttList.Rows.Add(Path.Combine(dir, "rfi-12.txt"), "rfi-12.txt")
-                                  f.btnEmailSend.PerformClick()
-                              End Sub)
+            ProgramSession.Ui(Sub() main.btnTasks.PerformClick())
+            f = ProgramSession.Find(Of frmTasks)()
+            ClickCell(f.dgvIssMa, ProgramSession.Ui(Function() f.dgvIssMa.LocateByValue("IssMaDe", task)), "IssMaDe")
+            ProgramSession.Ui(Sub() f.btnSendSummary.PerformClick())
         Finally
-            ProgramSession.Ui(Sub() CType(EmailClient, MailKit.Net.Smtp.SmtpClient).Disconnect(True))
+            ProgramSession.Ui(Sub()
+                                  CType(EmailClient, MailKit.Net.Smtp.SmtpClient).Disconnect(True)
+                                  f?.FindForm()?.Close()
+                              End Sub)
             server.Stop()
-            For Each s In settings
-                DbFixture.Exec("DELETE FROM settings_instance WHERE SettingId = @p0", s.Item1)
-            Next
+            DbFixture.Exec("UPDATE settings_instance SET SettingValue = @p0 WHERE SettingId = 'SMTP Port'", seededPort)
+            DbFixture.Cleanup()
         End Try
         Assert.Empty(NewMessages(before))
         Dim stored = Directory.GetFiles(Path.Combine(dir, "outbox")).Single()
         Dim text = File.ReadAllText(stored)
         Assert.Contains("X-Tls: yes", text)
-        Assert.Contains("X-Auth-User: estimator", text)
+        Assert.Contains("X-Auth-User: " & CStr(DbFixture.Scalar("SELECT SettingValue FROM settings_instance WHERE SettingId = 'SMTP Username'")), text)
         Dim msg = MimeMessage.Load(stored)
-        Assert.Equal("ann@example.com", msg.To.Mailboxes.Single().Address)
-        Assert.Equal("RFI 12", msg.Subject)
-        Assert.Equal("rfi-12.txt", msg.Attachments.OfType(Of MimePart)().Single().FileName)
+        Assert.Equal({MailUser.Login, "tasks@notify.example"}, msg.To.Mailboxes.Select(Function(m) m.Address))
+        Assert.Equal("Prirolio Task Update - Status: Open", msg.Subject)
+        Assert.Contains(task, msg.HtmlBody)
+    End Sub
+
+    ' EM-1: with the user setting "New Outlook", Contacts > Send Email to the picked contacts signs in to Microsoft (the
+    ' browser's part: the open handler follows the sign-in page, whose redirect brings the code to the program's
+    ' listener) and sends the mail through Graph's me/sendMail.
+    <Fact>
+    Public Sub NewOutlook_SendEmail_SignsInAndSendsThroughGraph()
+        Dim main = ProgramSession.Main
+        Dim dir = TempFolder()
+        Dim host As New HttpHosts.MicrosoftGraphHost(New Uri(ConfigurationManager.AppSettings("MicrosoftGraphBaseUrl")).Port, dir)
+        host.Start()
+        DbFixture.Exec("INSERT INTO settings_user (UserId, SettingId, SettingValue, SettingType, SettingModule) VALUES (@p0, 'New Outlook', '1', 1, 'User') " &
+                       "ON DUPLICATE KEY UPDATE SettingValue = '1'", MailUser.Login)
+        Dim before = ProgramSession.Messages.Count
+        Dim f As frmContacts = Nothing
+        Try
+            main.BeginInvoke(Sub() MainItem("btnContacts").PerformClick())
+            f = ProgramSession.Find(Of frmContacts)()
+            Dim rows = ProgramSession.Ui(Function() {f.dgvContacts.LocateByValue("AddCnEm", "admin@example.com"), f.dgvContacts.LocateByValue("AddCnEm", MailUser.Login)})
+            ClickCell(f.dgvContacts, rows(0), "AddCnLn")
+            ProgramSession.Ui(Sub() MainItem("btnMultiSelectRow").PerformClick()) ' Appearance > Layout Options > Multi Select Row
+            ClickCell(f.dgvContacts, rows(0), Nothing)
+            Xdo("keydown ctrl") : ClickCell(f.dgvContacts, rows(1), Nothing) : Xdo("keyup ctrl")
+            ProgramSession.Answers.Enqueue(DialogResult.Yes) ' "New Outlook detected!": Yes signs in through Microsoft Graph
+            main.BeginInvoke(Sub() f.btnSendEmail.PerformClick())
+            Assert.True(WaitFor(Function() NewMessages(before).Contains("Email sent successfully!"), 60), String.Join(" | ", NewMessages(before)))
+        Finally
+            host.Stop()
+            DbFixture.Exec("UPDATE settings_user SET SettingValue = '0' WHERE UserId = @p0 AND SettingId = 'New Outlook'", MailUser.Login)
+            ProgramSession.Ui(Sub() f?.FindForm()?.Close())
+        End Try
+        Dim sent = Newtonsoft.Json.Linq.JObject.Parse(File.ReadAllText(Directory.GetFiles(dir, "*.json").Single()))
+        Assert.Equal({"admin@example.com", MailUser.Login}, sent("message")("toRecipients").Select(Function(t) CStr(t("emailAddress")("address"))))
     End Sub
 
     ' I-4: Test Connection on the main window reads health, logs in with the configured credentials and reads "me".
@@ -323,5 +364,32 @@ Public Class OutsideHostsTests
                               End Sub)
             DbFixture.Exec("DELETE FROM docmaster WHERE DocMaId = @p0", id)
         End Try
+    End Sub
+End Class
+
+' The user the outside-host jobs log in as: a contact of the seeded company whose login is its e-mail address, with the
+' seeded admin's profile and settings. Made before the session logs in (each test class runs in a process of its own)
+' and removed after the class.
+Public Class MailUser
+    Implements IDisposable
+    Public Const Login As String = "mail.tester@example.com"
+
+    Public Sub New()
+        Dim system = CaltaBex.modPrirolio.csPrirolioSystem
+        DbFixture.ScalarOn(system, "INSERT IGNORE INTO User (UserId, UserPw, UserStatus, UserDefInstance) VALUES (@p0, 'demo', 100, 'prirolio_demo'); " &
+                           "INSERT IGNORE INTO userinstance (UserId, InstanceId, CompanyId) VALUES (@p0, 'prirolio_demo', 1)", Login)
+        If DbFixture.Scalar("SELECT COUNT(*) FROM usersettings WHERE UserId = @p0", Login) = 0 Then
+            Dim contact = DbFixture.Exec("INSERT INTO addcocn (AddCoNu, AddCnFn, AddCnLn, AddCnEm, AddCnInAct, AlvariaUser) VALUES (1, 'Mail', 'Tester', @p0, 0, 1)", Login)
+            DbFixture.Exec("CREATE TEMPORARY TABLE mailuser AS SELECT * FROM usersettings WHERE UserId = 'prirolio'; " &
+                           "UPDATE mailuser SET UserId = @p0, AlvariaUserName = @p0, ContactId = @p1; INSERT INTO usersettings SELECT * FROM mailuser; " &
+                           "INSERT INTO settings_user (UserId, SettingId, SettingValue, SettingType, SettingModule, SettingDataType, SettingNote) " &
+                           "SELECT @p0, SettingId, SettingValue, SettingType, SettingModule, SettingDataType, SettingNote FROM settings_user WHERE UserId = 'prirolio'", Login, contact)
+        End If
+        ProgramSession.LoginName = Login
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        DbFixture.Exec("DELETE FROM settings_user WHERE UserId = @p0; DELETE FROM usersettings WHERE UserId = @p0; DELETE FROM addcocn WHERE AddCnEm = @p0", Login)
+        DbFixture.ScalarOn(CaltaBex.modPrirolio.csPrirolioSystem, "DELETE FROM userinstance WHERE UserId = @p0; DELETE FROM User WHERE UserId = @p0", Login)
     End Sub
 End Class

@@ -11,6 +11,8 @@ Public NotInheritable Class ProgramSession
     Public Shared ReadOnly Answers As New Queue(Of DialogResult)
     ' The log-in offers the user's instances (S-1): the session records their descriptions and chooses Instance.
     Public Shared Instance As String = "prirolio_demo"
+    ' The login the session answers with; a test class may set another before its first Main.
+    Public Shared LoginName As String = "prirolio"
     Public Shared ReadOnly InstancesOffered As New List(Of String)
 
     ' The main window after log-in; the first call starts the program.
@@ -46,7 +48,7 @@ Public NotInheritable Class ProgramSession
                 choice.btnSelectInstance.PerformClick()
             ElseIf login IsNot Nothing AndAlso login.Visible AndAlso login.Tag Is Nothing Then
                 login.Tag = "answered"
-                login.txtLogin.Text = "prirolio"
+                login.txtLogin.Text = LoginName
                 login.txtPassword.Text = "demo"
                 login.btnAlvariaLogin.PerformClick()
             ElseIf f.GetType().Name = "MessageBoxForm" AndAlso f.Visible AndAlso f.Tag Is Nothing Then

@@ -133,6 +133,27 @@ Public Class ProjectManagementTests
         End Try
     End Sub
 
+    ' PM-1: Tasks > Preview Task Summary shows the summary of the task the user clicked (its status in the header).
+    <Fact>
+    Public Sub Tasks_PreviewTaskSummary_ShowsClickedTask()
+        Dim prj = NewProject()
+        DbFixture.Exec("INSERT INTO issma (PrjMaId, CorMaId, IssMaStId, IssMaDe) VALUES (@p0, 0, 701, @p1)", prj, tag)
+        ProgramSession.Ui(Sub() main.btnTasks.PerformClick())
+        Dim f = ProgramSession.Find(Of frmTasks)()
+        Dim preview As Form = Nothing
+        Try
+            ClickCell(f.dgvIssMa, ProgramSession.Ui(Function() f.dgvIssMa.LocateByValue("IssMaDe", tag)), "IssMaDe")
+            ProgramSession.Ui(Sub() f.btnPreviewTaskSummary.PerformClick())
+            preview = ProgramSession.Find(Of DevExpress.XtraPrinting.Preview.PrintPreviewRibbonFormEx)()
+            Dim text = ProgramSession.Ui(Function() preview.Controls.OfType(Of TextBox)().Single().Text)
+            Assert.Contains("Prirolio Task Update - Status: Open", text)
+            Assert.Contains(tag, text)
+        Finally
+            If preview IsNot Nothing Then Close(preview)
+            Close(f)
+        End Try
+    End Sub
+
     ' PM-2: Project Home > Contacts > Add Contact puts the picked contact on the project team.
     <Fact>
     Public Sub ProjectTeam_AddContact_SavesTeamMember()
@@ -244,42 +265,50 @@ Public Class ProjectManagementTests
         End Try
     End Sub
 
-    ' PM-6: Project Home > Credentials: an account typed into the grid is saved for the project.
+    ' PM-6: Project Home > Credentials: an account typed into the grid is saved for the project, and Account List shows
+    ' the project's accounts with the project named in the footer.
     <Fact>
-    Public Sub Credentials_NewAccountInGrid_IsSavedForProject()
+    Public Sub Credentials_TypedAccount_IsSavedAndListed()
         Dim prj = NewProject()
         Dim home = OpenProjectHome(prj, Function(h) h.tnpCredentials)
+        Dim preview As Form = Nothing
         Try
-            ProgramSession.Ui(Sub()
-                                  Dim gv = home.Credentials.dgvPrjITServices
-                                  gv.AddNewRow()
-                                  gv.SetFocusedRowCellValue("ItAccDesc", tag)
-                                  gv.SetFocusedRowCellValue("ItAccLogin", "site-login")
-                                  gv.UpdateCurrentRow()
-                              End Sub)
+            Dim gv = home.Credentials.dgvPrjITServices
+            TypeCell(gv, 0, "ItAccDesc", tag)
+            TypeCell(gv, 0, "ItAccLogin", "site-login")
+            LeaveRow(gv, 1, "ItAccDesc")
             Dim r = DbFixture.Row("SELECT * FROM itacc WHERE PrjMaId = @p0", prj)
             Assert.Equal(tag, r!ItAccDesc)
             Assert.Equal("site-login", r!ItAccLogin)
+            ProgramSession.Ui(Sub() home.Credentials.btnAccountList.PerformClick())
+            preview = ProgramSession.Find(Of DevExpress.XtraPrinting.Preview.PrintPreviewRibbonFormEx)()
+            Dim text = ProgramSession.Ui(Function() preview.Controls.OfType(Of TextBox)().Single().Text)
+            Assert.Contains(tag, text)
+            Assert.Contains("Account Info For: " & prj & " " & tag, text)
         Finally
+            If preview IsNot Nothing Then Close(preview)
             Close(home)
         End Try
     End Sub
 
-    ' W-1: Home > Asset Tree: an asset typed into the top level is saved as a level-1 asset.
+    ' W-1: Home > Asset Tree: two assets typed one after the other are saved at the top level, and an edit of the first
+    ' is saved too (each save on its own connection, under the id the program gave the row).
     <Fact>
-    Public Sub AssetTree_NewAsset_IsSavedAtTopLevel()
+    Public Sub AssetTree_TwoTypedAssetsAndAnEdit_AreSaved()
         ProgramSession.Ui(Sub() main.btnAssetTree.PerformClick())
         Dim f = ProgramSession.Find(Of frmAssetTree)()
         Try
-            ProgramSession.Ui(Sub()
-                                  f.dgvAssets.AddNewRow()
-                                  f.dgvAssets.SetFocusedRowCellValue(f.colAssetMaDesc, tag)
-                                  f.dgvAssets.UpdateCurrentRow()
-                              End Sub)
-            Dim r = DbFixture.Row("SELECT * FROM asset_ma WHERE AssetMaDesc = @p0", tag)
-            DbFixture.Track("asset_ma", "AssetMaId", CInt(r!AssetMaId))
-            Assert.Equal(1, CInt(r!AssetMaLevel))
-            Assert.Equal(1, CInt(r!AssetMaTypeId))
+            Dim a = ProgramSession.Ui(Function() GridOf(f.dgvAssets).RowCount - 1)
+            TypeCell(f.dgvAssets, a, "AssetMaDesc", tag & " A")
+            TypeCell(f.dgvAssets, a + 1, "AssetMaDesc", tag & " B")
+            TypeCell(f.dgvAssets, a, "AssetMaDesc", tag & " A2")
+            LeaveRow(f.dgvAssets, a + 1, "AssetMaDesc")
+            Dim rows = DbFixture.Rows("SELECT * FROM asset_ma WHERE AssetMaDesc LIKE @p0 ORDER BY AssetMaId", tag & "%")
+            For Each r In rows
+                DbFixture.Track("asset_ma", "AssetMaId", CInt(r!AssetMaId))
+            Next
+            Assert.True({tag & " A2", tag & " B"}.SequenceEqual(rows.Select(Function(r) CStr(r!AssetMaDesc))), "saved: " & String.Join(" | ", rows.Select(Function(r) r!AssetMaDesc)) & "; messages: " & String.Join(" | ", ProgramSession.Messages))
+            Assert.All(rows, Sub(r) Assert.Equal(1, CInt(r!AssetMaLevel)))
         Finally
             Close(f)
         End Try
@@ -288,9 +317,10 @@ Public Class ProjectManagementTests
     ' W-1: the tree shows a level-2 asset under its parent (AssetMaParent).
     <Fact>
     Public Sub AssetTree_ChildAsset_ShowsUnderItsParent()
-        Dim parent = DbFixture.Exec("INSERT INTO asset_ma (AssetMaDesc, AssetMaLevel) VALUES (@p0, 1)", tag)
-        Dim child = DbFixture.Track("asset_ma", "AssetMaId", DbFixture.Exec("INSERT INTO asset_ma (AssetMaDesc, AssetMaLevel, AssetMaParent) VALUES (@p0, 2, @p1)", tag & " child", parent))
-        DbFixture.Track("asset_ma", "AssetMaId", parent)
+        Dim parent = DbFixture.Track("asset_ma", "AssetMaId", CInt(DbFixture.Scalar("SELECT IFNULL(MAX(AssetMaId), 10000) + 1 FROM asset_ma")))
+        DbFixture.Exec("INSERT INTO asset_ma (AssetMaId, AssetMaDesc, AssetMaLevel) VALUES (@p0, @p1, 1)", parent, tag)
+        DbFixture.Exec("INSERT INTO asset_ma (AssetMaId, AssetMaDesc, AssetMaLevel, AssetMaParent) VALUES (@p0, @p1, 2, @p2)",
+                       DbFixture.Track("asset_ma", "AssetMaId", parent + 1), tag & " child", parent)
         ProgramSession.Ui(Sub() main.btnAssetTree.PerformClick())
         Dim f = ProgramSession.Find(Of frmAssetTree)()
         Try

@@ -286,10 +286,7 @@ Module modMicrosoftGraphEmail
             listener.Start()
             
             ' Open browser for authentication
-            Dim psi As New ProcessStartInfo(authUrl) With {
-                .UseShellExecute = True
-            }
-            Process.Start(psi)
+            WebsiteLink(authUrl)
             
             ' This box blocks until dismissed. A redirect arriving meanwhile is queued by the
             ' started listener and picked up by GetContextAsync.

@@ -87,9 +87,9 @@ Module modOfficeInterop
                         End If
 
                         Dim success = SendEmailViaMicrosoftGraph(userEmail, emailSubject, emailBody.ToString(), True)
-                        ' Blocks the calling thread until the Graph task completes, so Result
-                        ' below is already available.
-                        success.Wait()
+                        ' Waits for the Graph task while the message loop runs: its awaits go on on this
+                        ' thread, so a plain Wait would never return. Result below is then available.
+                        Do Until success.IsCompleted : Application.DoEvents() : Threading.Thread.Sleep(20) : Loop
 
                         If Not success.Result Then
                             ' Graph failed, offer mailto as fallback WITHOUT attachments
