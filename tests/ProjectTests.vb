@@ -22,14 +22,21 @@ Public Class ProjectTests
         Return f
     End Function
 
-    ' Clicks the nav bar link whose caption starts with the text, as the mouse does.
+    ' Clicks the nav bar link whose caption starts with the text, with the mouse.
     Private Shared Sub ClickNavLink(f As frmPrjUser, captionStart As String)
-        ProgramSession.Ui(Sub()
-                              Dim node = f.nbcProjects.Nodes.Cast(Of TreeNode)().SelectMany(Function(g) g.Nodes.Cast(Of TreeNode)()).First(Function(n) n.Text.StartsWith(captionStart))
-                              Dim click = GetType(TreeView).GetMethod("OnNodeMouseClick", BindingFlags.NonPublic Or BindingFlags.Instance)
-                              click.Invoke(f.nbcProjects, {New TreeNodeMouseClickEventArgs(node, MouseButtons.Left, 1, 0, 0)})
-                          End Sub)
+        Dim at = ProgramSession.Ui(Function()
+                                       Dim node = f.nbcProjects.Nodes.Cast(Of TreeNode)().SelectMany(Function(g) g.Nodes.Cast(Of TreeNode)()).First(Function(n) n.Text.StartsWith(captionStart))
+                                       node.EnsureVisible()
+                                       Return New Point(node.Bounds.X + 5, node.Bounds.Y + node.Bounds.Height \ 2)
+                                   End Function)
+        UserInput.Click(f.nbcProjects, at)
+        ProgramSession.Pump(500)
     End Sub
+
+    ' The captions of a nav bar group's links.
+    Private Shared Function NavCaptions(f As frmPrjUser, group As String) As String()
+        Return ProgramSession.Ui(Function() f.nbcProjects.Nodes.Cast(Of TreeNode)().First(Function(g) g.Text = group).Nodes.Cast(Of TreeNode)().Select(Function(n) n.Text).ToArray())
+    End Function
 
     ' Shows all projects and focuses the given one in the grid (once the grid shows it).
     Private Shared Sub FocusProject(f As frmPrjUser, id As Integer)
@@ -91,7 +98,7 @@ Public Class ProjectTests
         Return If(IO.File.Exists(log), IO.File.ReadAllLines(log), {})
     End Function
 
-    ' P-1: the status links of the nav bar filter the project grid.
+    ' P-1: the status links of the nav bar filter the project grid and recount the statuses, not the stages.
     <Fact>
     Public Sub Browse_StatusLinkShowsOnlyProjectsOfThatStatus()
         Dim name = "P1 browse " & Guid.NewGuid().ToString("N").Substring(0, 8)
@@ -102,7 +109,8 @@ Public Class ProjectTests
             Dim rows = ProgramSession.Ui(Function() CaltaBex.modPrirolio.dtProjects.Rows.Cast(Of DataRow)().ToList())
             Assert.Contains(rows, Function(r) CInt(r("PrjMaId")) = id)
             Assert.All(rows, Sub(r) Assert.Equal(2, CInt(r("PrjStPhId"))))
-            Assert.Matches("In Progress \(\d+\)", ProgramSession.Ui(Function() f.nbcProjects.Nodes.Cast(Of TreeNode)().SelectMany(Function(g) g.Nodes.Cast(Of TreeNode)()).First(Function(n) n.Text.StartsWith("In Progress")).Text))
+            Assert.Contains(NavCaptions(f, "Status"), Function(c) c Like "In Progress (#*)")
+            Assert.Equal({"Active", "On Hold"}, NavCaptions(f, "Project Stage")) ' the stages keep their names, counted or not
         Finally
             DropProject(id)
         End Try
@@ -288,25 +296,56 @@ Public Class ProjectTests
         End Try
     End Sub
 
-    ' P-9: "Bid Results" opens the project's bids; "Process Bid Results" sets each pay item's average, lowest and highest bid.
+    ' Enter Bid Results: the bidder picked in the address book (refreshed, the row clicked, OK); its items window opens.
+    Private Shared Function EnterBidder(bids As xucPrjBids, company As String) As frmPrjBidResults
+        ClickItem(bids.btnEnterBidResults)
+        Dim book = CType(FindForm(Function(x) TypeOf x Is frmAddressBook), frmAddressBook)
+        ClickItem(book.btnRefreshAddBook)
+        ClickCell(book.dgvCompany, ProgramSession.Ui(Function() book.dgvCompany.LocateByValue("AddCoNm", company)), "AddCoNm")
+        ClickItem(book.rbtnOk)
+        Return CType(FindForm(Function(x) TypeOf x Is frmPrjBidResults AndAlso x.Text.EndsWith(company)), frmPrjBidResults)
+    End Function
+
+    ' P-9: "Bid Results": each new bidder gets an item for each pay item; one bidder's prices typed, the other's pasted
+    ' from Excel, each bid calculated; "Process Bid Results" sets each pay item's average, lowest and highest bid.
     <Fact>
-    Public Sub BidResults_ProcessSetsPayItemBidPrices()
+    Public Sub BidResults_TwoBiddersPricedThenProcessed()
         Dim id = NewProject("P9 bids " & Guid.NewGuid().ToString("N").Substring(0, 8))
-        Dim pay = CInt(Scalar("INSERT INTO cmopayma (PrjMaId, CmoPayDe) VALUES (@p0, 'Asphalt'); SELECT LAST_INSERT_ID()", id))
-        Dim bid = CInt(Scalar("INSERT INTO prjbidres (PrjMaId, PrjBidResAddCo, PrjBidResBid) VALUES (@p0, 1, 1000); SELECT LAST_INSERT_ID()", id))
-        Scalar("INSERT INTO prjbidres_items (PrjMaId, CmoPayId, PrjBidRes_Items_Bid) VALUES (@p0, @p1, 10), (@p0, @p1, 30)", id, pay)
+        Dim tag = Guid.NewGuid().ToString("N").Substring(0, 6)
+        Dim pays = {Exec("INSERT INTO cmopayma (PrjMaId, CorMaId, CmoPayDe, CmoPayQt) VALUES (@p0, 0, 'Asphalt', 10)", id),
+                    Exec("INSERT INTO cmopayma (PrjMaId, CorMaId, CmoPayDe, CmoPayQt) VALUES (@p0, 0, 'Curb', 3)", id)}
+        Dim cos = {Exec("INSERT INTO addcoma (AddCoNm) VALUES (@p0)", "P9 Acme " & tag), Exec("INSERT INTO addcoma (AddCoNm) VALUES (@p0)", "P9 Beta " & tag)}
         Try
             Dim f = OpenProjects()
             FocusProject(f, id)
-            ProgramSession.Ui(Sub() f.btnPrjBidResults.PerformClick())
+            ClickItem(f.btnPrjBidResults)
             Dim bids = ProgramSession.Find(Of xucPrjBids)()
-            Assert.Equal(id, bids.prjNu)
-            Assert.Equal(1, ProgramSession.Ui(Function() bids.DT_PrjBidResults.Rows.Count))
-            ProgramSession.Ui(Sub() bids.btnUpdatePayItemPricing.PerformClick())
-            Assert.Equal("20.00|10.00|30.00", CStr(Scalar("SELECT CONCAT_WS('|', ROUND(PayItemPriceAvg,2), ROUND(PayItemPriceMin,2), ROUND(PayItemPriceMax,2)) FROM cmopayma WHERE CmoPayId=@p0", pay)))
-            ProgramSession.Ui(Sub() bids.FindForm().Close())
+            Dim acme = EnterBidder(bids, "P9 Acme " & tag)
+            WaitFor("the bidder's items", Function() acme.dgvPrjBidResItems.RowCount = 2)
+            Dim typed = ProgramSession.Ui(Function() {CInt(acme.dgvPrjBidResItems.GetRowCellValue(0, "CmoPayId")), CInt(acme.dgvPrjBidResItems.GetRowCellValue(1, "CmoPayId"))})
+            TypeCell(acme.dgvPrjBidResItems, 0, "PrjBidRes_Items_Bid", "12.5")
+            TypeCell(acme.dgvPrjBidResItems, 1, "PrjBidRes_Items_Bid", "20")
+            LeaveRow(acme.dgvPrjBidResItems, 0, "CmoPayDe")
+            ClickItem(acme.btnCalcBidResults)
+            Dim beta = EnterBidder(bids, "P9 Beta " & tag)
+            ProgramSession.Ui(Sub() Clipboard.SetText("15" & vbCrLf & "25")) ' the Unit Price column copied from Excel
+            ClickItem(beta.btnPasteFromExcel)
+            ClickItem(beta.btnCalcBidResults)
+            Dim acmeTotal = If(typed(0) = pays(0), 12.5 * 10 + 20 * 3, 12.5 * 3 + 20 * 10)
+            Assert.Equal($"{acmeTotal:0.00}|225.00", CStr(Scalar("SELECT GROUP_CONCAT(ROUND(PrjBidResBid_Ext_Total,2) ORDER BY PrjBidResAddCo SEPARATOR '|') FROM prjbidres WHERE PrjMaId=@p0", id)))
+            ProgramSession.Ui(Sub() ProgramSession.Main.tabbedView.ActivateDocument(bids.FindForm()))
+            ClickItem(bids.btnUpdatePayItemPricing)
+            Dim acmeAsphalt = If(typed(0) = pays(0), 12.5, 20)
+            Assert.Equal($"{(acmeAsphalt + 15) / 2:0.00}|{Math.Min(acmeAsphalt, 15):0.00}|{Math.Max(acmeAsphalt, 15):0.00}",
+                         CStr(Scalar("SELECT CONCAT_WS('|', ROUND(PayItemPriceAvg,2), ROUND(PayItemPriceMin,2), ROUND(PayItemPriceMax,2)) FROM cmopayma WHERE CmoPayId=@p0", pays(0))))
+            ProgramSession.Ui(Sub()
+                                  acme.Close()
+                                  beta.Close()
+                                  bids.FindForm().Close()
+                              End Sub)
         Finally
             Scalar("DELETE FROM prjbidres_items WHERE PrjMaId=@p0; DELETE FROM prjbidres WHERE PrjMaId=@p0; DELETE FROM cmopayma WHERE PrjMaId=@p0", id)
+            Scalar("DELETE FROM addcoma WHERE AddCoNu IN (@p0, @p1)", cos(0), cos(1))
             DropProject(id)
         End Try
     End Sub

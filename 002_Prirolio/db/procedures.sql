@@ -1150,6 +1150,15 @@ BEGIN
   WHERE i.PrjMaId = v_prj;
 END$$
 
+-- A new bid result gets its bidder's items (unless the bidder has them already), one for each of the project's pay items (those frmPrjBidResults lists),
+-- priced at 0 until the bidder's prices are entered, pasted or synced.
+CREATE OR REPLACE TRIGGER prjbidres_ai AFTER INSERT ON prjbidres FOR EACH ROW
+  INSERT INTO prjbidres_items (PrjMaId, PrjBidRes_Items_AddCoCn, CmoPayId, CmoPayDe, CmoPayQt, PrjBidRes_Items_Bid, PrjBidRes_Items_Extension)
+  SELECT NEW.PrjMaId, NEW.PrjBidResAddCo, CmoPayId, CmoPayDe, CmoPayQt, 0, 0 FROM cmopayma
+  WHERE PrjMaId = NEW.PrjMaId AND CorMaId = 0
+    AND NOT EXISTS (SELECT 1 FROM prjbidres_items WHERE PrjMaId = NEW.PrjMaId AND PrjBidRes_Items_AddCoCn = NEW.PrjBidResAddCo)
+  ORDER BY CmoPayId$$
+
 -- ---------------------------------------------------------------------------------------------------------------
 -- Projects, change orders, proposals, settings, users.
 

@@ -392,7 +392,7 @@ Partial Public Class frmPrjCmo
 
     End Sub
 
-    Private Sub btnCostModel_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub btnCostModel_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnCostModelReport.ItemClick
         RunCustomReportProject(e.Item.Tag, curProject)
     End Sub
 

@@ -119,8 +119,8 @@ Partial Public Class frmPrjUser
 
     ''' <summary>
     ''' Refreshes each status item's caption as "description (count)", for example
-    ''' "&lt;description&gt; (12)". Items with no Tag are skipped. The "%" item keeps its caption
-    ''' unchanged.
+    ''' "&lt;description&gt; (12)". Items with no Tag, and the Project Stage items, are skipped. The
+    ''' "%" item keeps its caption unchanged.
     ''' </summary>
     Public Sub NavBarCounts()
         Dim grp As DevExpress.XtraNavBar.NavBarItem
@@ -133,7 +133,7 @@ Partial Public Class frmPrjUser
             ' Reset for every item so that a status with no count row shows 0 instead of the
             ' previous item's count.
             intCount = 0
-            If grp.Tag Is Nothing Then
+            If grp.Tag Is Nothing OrElse grp.Links(0).Group.Name <> "Status" Then
             Else
                 Select Case grp.Tag.ToString
                     Case "%"

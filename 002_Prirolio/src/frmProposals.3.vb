@@ -558,7 +558,9 @@ Partial Public Class frmProposals
 
         Dim dr = dgv.GetDataRow(e.RowHandle)
 
-        ' New scope numbers are taken per scope type from the rows already in dtPrjProScopes.
+        ' New scope numbers are taken per scope type from the rows already in dtPrjProScopes; the
+        ' row takes the type it is numbered for.
+        dr(colPrjProScopeType.FieldName) = curScopeType
         dr(colPrjProScopeNu.FieldName) = NextScopeNumber(dtPrjProScopes, colPrjProScopeNu.FieldName, curScopeType, "PrjProScopeType")
 
         ALVARIAValues(dr, True)

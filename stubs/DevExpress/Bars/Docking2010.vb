@@ -244,7 +244,10 @@ Namespace DevExpress.XtraBars.Docking2010.Views
             If parent IsNot Nothing Then
                 _updating = True
                 Try
-                    If f.MdiParent IsNot parent Then f.MdiParent = parent
+                    If f.MdiParent IsNot parent Then
+                        f.Visible = False ' a form already shown on its own is unmapped first; X refuses to move a mapped one in
+                        f.MdiParent = parent
+                    End If
                     f.FormBorderStyle = FormBorderStyle.None
                     f.ControlBox = False
                     f.Dock = DockStyle.None   ' a maximised MDI child that is also docked resizes itself without end under Mono

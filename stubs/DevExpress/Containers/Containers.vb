@@ -56,6 +56,7 @@ Namespace DevExpress.XtraEditors
             MyBase.OnActivated(e)
         End Sub
         Protected Overrides Sub OnLoad(e As EventArgs)
+            If _loaded Then Return ' Load comes once, as in .NET; Mono raises it again for a shown form moved into an MDI parent
             If IconOptions.Icon IsNot Nothing Then
                 Icon = IconOptions.Icon
             ElseIf TypeOf IconOptions.Image Is Bitmap Then
