@@ -50,7 +50,7 @@ Public Class CostModelProcedureTests
         AssertValues(Row("SELECT * FROM cmopayma WHERE CmoPayId = @p0", pay),
                      ("CmoPayCostLab", 300), ("CmoPayCostMat", 200), ("CmoPayCostTot", 500), ("CmoPayCostUp", 50), ("CmoPayCostLabHr", 12),
                      ("AllocatedUnitCost", 50), ("MarkupUnitAmount", 10), ("CmoPayUnitBal", 60), ("CmoPayUp", 60), ("CmoPayTot", 600),
-                     ("CmoPayCostMargin", 100))
+                     ("CmoPayCostMargin", 100D / 600D))  ' shown as a percent (p2): a fraction of the price
 
         Exec("UPDATE cmopayma SET CmoPayUp = @p1 WHERE CmoPayId = @p0", pay, 75)
         Run(Sub() clsCostModel.ExecuteCalcPayItemTotalPrice(pay))
@@ -82,9 +82,78 @@ Public Class CostModelProcedureTests
                      ("AllocatedOhCost", 200), ("AllocatedUnitCost", 120), ("CmoPayUp", 132), ("CmoPayTot", 1320))
         AssertValues(Row("SELECT * FROM prjma WHERE PrjMaId = @p0", prj),
                      ("PrjMaDirCost", 1000), ("PrjMaOhCost", 200), ("PrjMaTotCost", 1200), ("PrjMaEstPrice", 1320), ("PrjMaChgPrice", 500),
-                     ("PrjMaContPrice", 1820), ("PrjMaEstFee", 620), ("PrjMaEstMargin", 620D / 1820D * 100D),
+                     ("PrjMaContPriceOriginal", 1320), ("PrjMaContPrice", 1820), ("PrjMaEstFee", 620), ("PrjMaEstMargin", 620D / 1820D),
                      ("PrjMaTargetFee", 120), ("PrjMaTargetPrice", 1320))
-        AssertValues(Row("SELECT * FROM corma WHERE CorMaId = @p0", approved), ("CorMaTotal", 500))
+        AssertValues(Row("SELECT * FROM corma WHERE CorMaId = @p0", approved), ("CorMaTotal", 500), ("PrjMaContPriceOriginal", 500), ("PrjMaEstMargin", 1))
+    End Sub
+
+    <Fact>
+    Public Sub CalcCostAccounts_BudgetOfTheAccountsResourcesByType_AndItsTimeEntries()
+        Dim prj = NewProject()
+        Dim account = Exec("INSERT INTO cmocosacc (PrjMaId, CmoCosAccCode, CmoCosAccQty, CmoCosAccQtySource) VALUES (@p0, '100', 0, 1)", prj)
+        Dim pay = NewPayItem(prj, 1, 0)
+        Exec("UPDATE cmopayma SET CmoPayCostSource = 1, CmoCosAccId = @p1 WHERE CmoPayId = @p0", pay, account)
+        Dim task = NewTask(pay, 40, hours:=10)
+        NewResource(task, 100, 1, 2, 30)   ' labour 2 x 30 x 10 = 600, 20 man-hours
+        NewResource(task, 300, 0, 40, 5)   ' material 200
+        Run(Sub() clsCostModel.ExecuteCalcProjectDetails(prj, 0))
+        Track("resourceactual", "ResourceActualUid", Exec("INSERT INTO resourceactual (Project, CostAccount, ResourceType, ResourceQty, ResourceTotal) VALUES (@p0, @p1, 100, 8, 240)", prj, account))
+
+        Run(Sub() ExecuteCalcProjectCostAccounts(prj))
+
+        ' the task takes its pay item's account and gives it its quantity (40): 800 a total, 20 a unit
+        AssertValues(Row("SELECT * FROM cmocosacc WHERE CmoCosAccId = @p0", account),
+                     ("CmoCosAccQty", 40), ("CmoCosAccLabEstCost", 600), ("CmoCosAccMatEstCost", 200), ("CmoCosAccTotEstCost", 800),
+                     ("CmoCosAccTotEstUnitCost", 20), ("CmoCosAccLabHrEst", 20), ("CmoCosAccLabEstMhQty", 0.5D),
+                     ("CmoCosAccLabActCost", 240), ("CmoCosAccTotActCost", 240), ("CmoCosAccLabHrAct", 8))
+    End Sub
+
+    ' PM-1 Import from Project (modTasks.ImportTasks): the source project's tasks come over open (701), a closed one too.
+    <Fact>
+    Public Sub ImportProjectTasks_CopiesTheTasksOpen()
+        Dim source = NewProject()
+        Dim target = NewProject()
+        Exec("INSERT INTO issma (PrjMaId, CorMaId, IssMaStId, IssMaDe) VALUES (@p0, 0, 1, 'Closed'), (@p0, 0, 701, 'Open')", source)
+
+        Exec("CALL Prirolio_ImportProjectTasks(@p0, @p1, @p2)", source, target, TestUser)
+
+        Assert.Equal({701, 701}, Rows("SELECT IssMaStId FROM issma WHERE PrjMaId = @p0", target).Select(Function(r) CInt(r(0))))
+    End Sub
+
+    ' AB-5 Create New Client and Add User to Instance (frmAddressBook.3.vb), as the program calls them: a client instance
+    ' the vendor's users (company 1092) may open, and a contact with a login to this instance and the template's profile.
+    <Fact>
+    Public Sub CreateInstanceSettingsAndAddNewUser_LeaveAnInstanceItsUserCanOpen()
+        Dim login = "user-" & Guid.NewGuid().ToString("N").Substring(0, 8) & "@example.com"
+        Dim contact = Track("addcocn", "AddCoCnId", Exec("INSERT INTO addcocn (AddCoNu, AddCnFn, AddCnLn, AddCnEm) VALUES (1, 'New', 'User', @p0)", login))
+        Dim sys = ConnectionString.Replace("Database=prirolio_demo", "Database=prirolio_system")
+        Try
+            Using cn As New MySqlConnector.MySqlConnection(sys), cmd As New MySqlConnector.MySqlCommand("Prirolio_CreateInstanceSettings", cn)
+                cn.Open()
+                cmd.CommandType = CommandType.StoredProcedure
+                cmd.Parameters.AddWithValue("@CompanyId", 999001)
+                cmd.Parameters.Add(New MySqlConnector.MySqlParameter("@Instance", MySqlConnector.MySqlDbType.String) With {.Direction = ParameterDirection.Output})
+                cmd.ExecuteNonQuery()
+                Assert.Equal("prirolio_999001", cmd.Parameters("@Instance").Value)
+            End Using
+            Assert.Equal("prirolio", ScalarOn(sys, "SELECT GROUP_CONCAT(UserId) FROM userinstance WHERE InstanceId = 'prirolio_999001' AND CompanyId = 1092"))
+            Using cn As New MySqlConnector.MySqlConnection(ConnectionString), cmd As New MySqlConnector.MySqlCommand("Prirolio_AddNewUser", cn)
+                cn.Open()
+                cmd.CommandType = CommandType.StoredProcedure
+                cmd.Parameters.Add("@p_ContactId", MySqlConnector.MySqlDbType.Int32).Value = contact
+                cmd.Parameters.Add("@p_TemplateUserId", MySqlConnector.MySqlDbType.VarChar, 255).Value = "1"
+                cmd.ExecuteNonQuery()
+            End Using
+            Assert.Equal("100|prirolio_demo|1", ScalarOn(sys, "SELECT CONCAT_WS('|', u.UserStatus, i.InstanceId, i.CompanyId) FROM `User` u " &
+                                                            "JOIN userinstance i ON i.UserId = u.UserId WHERE u.UserId = @p0", login))
+            Assert.Equal(Scalar("SELECT COUNT(*) FROM settings_user WHERE UserId = 'prirolio'"), Scalar("SELECT COUNT(*) FROM settings_user WHERE UserId = @p0", login))
+        Finally
+            Exec("DELETE FROM usersettings WHERE UserId = @p0", login)
+            Exec("DELETE FROM settings_user WHERE UserId = @p0", login)
+            ScalarOn(sys, "DELETE FROM userinstance WHERE UserId = @p0 OR InstanceId = 'prirolio_999001'", login)
+            ScalarOn(sys, "DELETE FROM `User` WHERE UserId = @p0", login)
+            ScalarOn(sys, "DELETE FROM Instance WHERE InstanceId = 'prirolio_999001'")
+        End Try
     End Sub
 
     <Fact>

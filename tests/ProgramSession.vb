@@ -7,8 +7,14 @@ Imports Prirolio
 Public NotInheritable Class ProgramSession
     Private Shared uiThread As Thread
     Private Shared ReadOnly started As New ManualResetEventSlim(False)
+    Private Shared hooked As Boolean
     Public Shared ReadOnly Messages As New List(Of String)
     Public Shared ReadOnly Answers As New Queue(Of DialogResult)
+    ' The log-in offers the user's instances (S-1): the session records their descriptions and chooses Instance.
+    Public Shared Instance As String = "prirolio_demo"
+    ' The login the session answers with; a test class may set another before its first Main.
+    Public Shared LoginName As String = "prirolio"
+    Public Shared ReadOnly InstancesOffered As New List(Of String)
 
     ' The main window after log-in; the first call starts the program.
     Public Shared ReadOnly Property Main As frmMaster
@@ -27,6 +33,7 @@ Public NotInheritable Class ProgramSession
 
     Private Shared Sub RunProgram()
         Prirolio.My.MySettings.Default.LoginState = False
+        Prirolio.My.MySettings.Default.LoginInstance = ""
         AddHandler Application.Idle, AddressOf OnIdle
         Prirolio.My.MyApplication.Main({})
     End Sub
@@ -34,9 +41,15 @@ Public NotInheritable Class ProgramSession
     Private Shared Sub OnIdle(sender As Object, e As EventArgs)
         For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
             Dim login = TryCast(f, frmAlvariaLogin)
-            If login IsNot Nothing AndAlso login.Visible AndAlso login.Tag Is Nothing Then
+            Dim choice = TryCast(f, diaInstance)
+            If choice IsNot Nothing AndAlso choice.Visible AndAlso choice.Tag Is Nothing Then
+                choice.Tag = "answered"
+                InstancesOffered.AddRange(dtUserCompanies.Rows.Cast(Of DataRow)().Select(Function(r) CStr(r!InstanceDesc)))
+                choice.lueUserCompanies.EditValue = Instance
+                choice.btnSelectInstance.PerformClick()
+            ElseIf login IsNot Nothing AndAlso login.Visible AndAlso login.Tag Is Nothing Then
                 login.Tag = "answered"
-                login.txtLogin.Text = "prirolio"
+                login.txtLogin.Text = LoginName
                 login.txtPassword.Text = "demo"
                 login.btnAlvariaLogin.PerformClick()
             ElseIf f.GetType().Name = "MessageBoxForm" AndAlso f.Visible AndAlso f.Tag Is Nothing Then
@@ -54,8 +67,10 @@ Public NotInheritable Class ProgramSession
                 End If
             End If
         Next
-        If Not started.IsSet AndAlso StandardModule.mainForm IsNot Nothing AndAlso StandardModule.mainForm.Visible AndAlso UserLoggedIn Then
-            started.Set()
+        ' The main window is there once its Shown handler has run (the log-in and the instance choice run in its Load).
+        If StandardModule.mainForm IsNot Nothing AndAlso Not hooked Then
+            hooked = True
+            AddHandler StandardModule.mainForm.Shown, Sub() started.Set()
         End If
     End Sub
 
