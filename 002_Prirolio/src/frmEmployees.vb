@@ -2,13 +2,29 @@ Imports MySqlConnector
 Imports CaltaBex
 Public Class frmEmployees
 
-    Dim dtEmpSetup As New DataTable
-    Dim taEmpSetup As New MySqlDataAdapter
+    ' Shared, as the pay log they relate to in DS_CompanyData: a second opening refills them.
+    Shared dtEmpSetup As New DataTable
+    Shared taEmpSetup As New MySqlDataAdapter
     Dim rilLabor As DevExpress.XtraEditors.Repository.RepositoryItemGridLookUpEdit
 
     Private Sub frmEmployees_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
         SetupResourceLibrary()
+
+        ' Contacts: the employees are the contacts tracked as resources
+        devart_mysql.LoadData(DS_CompanyData, dtEmpSetup, taEmpSetup, "SELECT * FROM addcocn WHERE ResourceTracking = 1", "empsetup", True)
+
+        'HrPayLog
+        Dim qry = "SELECT * FROM hrpaylog"
+        devart_mysql.LoadData(DS_CompanyData, dtHrPayLog, taHrPayLog, qry, "hrpaylog", True)
+
+        ' Relationships
+        If Not DS_CompanyData.Relations.Contains("hrpaylog") Then
+            Dim colHrPayLog As DataRelation = New DataRelation("hrpaylog", dtEmpSetup.Columns("AddCoCnId"), dtHrPayLog.Columns("AddCoCnId"))
+            ' The name "hrpaylog" must match the grid level's RelationName and the GetParentRow call
+            ' in CellValueChanged, which both look the relation up by it.
+            DS_CompanyData.Relations.Add(colHrPayLog)
+        End If
 
         ' Contacts
         grcEmployees.DataSource = dtEmpSetup
@@ -43,16 +59,6 @@ Public Class frmEmployees
         colHrPayLogStatus.ColumnEdit = modHR.rilPayHistoryStatus
 
         colHrPayLogSupv.ColumnEdit = rilEmployees
-
-        'HrPayLog
-        Dim qry = "SELECT * FROM hrpaylog"
-        devart_mysql.LoadData(DS_CompanyData, dtHrPayLog, taHrPayLog, qry, "hrpaylog", False)
-
-        ' Relationships
-        Dim colHrPayLog As DataRelation = New DataRelation("hrpaylog", dtEmpSetup.Columns("AddCoCnId"), dtHrPayLog.Columns("AddCoCnId"))
-        ' The name "hrpaylog" must match the grid level's RelationName and the GetParentRow call
-        ' in CellValueChanged, which both look the relation up by it.
-        DS_CompanyData.Relations.Add(colHrPayLog)
 
     End Sub
 

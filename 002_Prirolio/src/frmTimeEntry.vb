@@ -93,6 +93,7 @@ Public Class frmTimeEntry
         'Setup table to hold other resources
         SetupResourceTable(dtOther)
         grcOther.DataSource = dtOther
+        SetupResourceLibrary()
         rilResources.Assign(rilResLibCodeDesc)
         rilResources.View.Columns("CmoResLiBr").Visible = False
         ' The filter keeps only active, actual resources of ResourceType, and the filter panel is

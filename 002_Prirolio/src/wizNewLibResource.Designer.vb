@@ -301,7 +301,7 @@ Partial Class wizNewLibResource
         ' wizNewLibResource
         ' 
         Appearance.Options.UseFont = True
-        AutoScaleDimensions = New SizeF(7F, 16F)
+        AutoScaleDimensions = New SizeF(96F, 96F)
         AutoScaleMode = AutoScaleMode.Dpi
         ClientSize = New Size(716, 422)
         Controls.Add(WizardControl1)
