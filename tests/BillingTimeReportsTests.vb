@@ -229,6 +229,26 @@ Public Class BillingTimeReportsTests
         ProgramSession.Ui(Sub() admin.Close())
     End Sub
 
+    ' T-5: Admin → Employees lists the contacts tracked as resources (not the others), and a click on one shows its pay log.
+    <Fact>
+    Public Sub Employees_ListsTheContactsTrackedAsResources_WithTheirPayLog()
+        Dim worker = Track("addcocn", "AddCoCnId", Exec("INSERT INTO addcocn (AddCnFn, AddCnLn, AddCoNu, AddCnInAct, ResourceTracking) VALUES (@p0, 'Field', 1, 0, 1)", name))
+        Dim office = Track("addcocn", "AddCoCnId", Exec("INSERT INTO addcocn (AddCnFn, AddCnLn, AddCoNu, AddCnInAct, ResourceTracking) VALUES (@p0, 'Office', 1, 0, 0)", name))
+        Track("hrpaylog", "AddCoCnId", worker)
+        Exec("INSERT INTO hrpaylog (AddCoCnId, HrPayLogStatus, HrPayLogType, HrPayLogRate, HrPayLogNotes) VALUES (@p0, 1, 1, 31.5, @p1)", worker, name)
+        ProgramSession.Ui(Sub() main.btnEmployees.PerformClick())
+        Dim employees = Shown(Of frmEmployees)()
+        Dim h = ProgramSession.Ui(Function() employees.dgvEmployees.LocateByValue("AddCoCnId", worker))
+        Assert.True(h >= 0, "the tracked contact is not listed")
+        Assert.True(ProgramSession.Ui(Function() employees.dgvEmployees.LocateByValue("AddCoCnId", office)) < 0, "an untracked contact is listed")
+        ClickCell(employees.dgvEmployees, h, "AddCnLn")
+        WaitFor(Function() employees.dgvEmployees.FocusedRowHandle = h, "the clicked employee is not focused")
+        Dim payLog = GridOf(employees.dgvHrPayLog)
+        Assert.Equal({name}, ProgramSession.Ui(Function() payLog.Rows.Cast(Of DataGridViewRow)().Where(Function(r) Not r.IsNewRow).
+            Select(Function(r) CStr(r.Cells.Cast(Of DataGridViewCell)().Single(Function(c) TryCast(payLog.Columns(c.ColumnIndex).Tag, DevExpress.XtraGrid.Columns.GridColumn)?.FieldName = "HrPayLogNotes").FormattedValue)).ToArray()))
+        CloseDocument(employees)
+    End Sub
+
     ' R-1: a custom report stored in rptmaster.rptFile: Run and Export shows it and writes its xlsx into Exports; Edit Report
     ' → change in the designer → Save to Database writes the changed layout back to its row.
     <Fact>

@@ -109,8 +109,9 @@ Public Class LibrariesAdminTests
         Close(fuel)
     End Sub
 
-    ' L-2 and L-3: a new work task entered through New Work Task (its edit form) goes into the library; a new work task
-    ' group takes it through Add Work Task (the library as a dialog, rows ticked).
+    ' L-2 and L-3: a new work task entered through New Work Task (its edit form) goes into the library. A work task group
+    ' is made as the program makes one: a past pay item sent to the cost database (Pay Item History > Update Cost DB);
+    ' the group, listed under Work Task Groups, takes the new task through Add Work Task (the library as a dialog).
     <Fact>
     Public Sub WorkTaskLibrary_NewTask_ThenGroupAddsItThroughTheDialog()
         Dim tasks = Open(Of frmWorkTasks)("btnCostItems")
@@ -129,11 +130,24 @@ Public Class LibrariesAdminTests
         Dim taskId = Track("cmocoslib", "CmoCosLibId", CInt(Row("SELECT CmoCosLibId FROM cmocoslib WHERE CmoCosLibDe = @p0", Tag)(0)))
         Close(tasks)
 
-        Dim groups = Open(Of frmWorkTaskGroup)("btnWorkTaskGroups")
-        AddRow(groups.dgvWorkTaskGroup, ("GroupDescription", Tag), ("Um", "EA"))
-        Dim groupId = Track("worktask_group", "Id", CInt(Row("SELECT Id FROM worktask_group WHERE GroupDescription = @p0", Tag)(0)))
+        Dim pay = NewPayItem(Project(), 4, 0)
+        Exec("UPDATE cmopayma SET CmoPayDe = @p1, CmoPayUm = 'EA', TdeId = 2 WHERE CmoPayId = @p0", pay, Tag)
+        Dim dig = NewTask(pay, 8)
+        Exec("UPDATE cmocosma SET CmoCosMaDe = 'Dig', CmoCosMaQ1Um = 'CY', TdeId = 2 WHERE CmoCosMaId = @p0", dig)
+        Dim history = Open(Of frmPayHist)("btnPayItemHistory")
+        Click(history.txtDescription)
+        Type(Tag)
+        Click(history.btnLoadPayItems)
+        ClickCell(history.dgvPayItemHist, ProgramSession.Ui(Function() history.dgvPayItemHist.LocateByValue("CmoPayId", pay)), "CmoPayDe")
+        ProgramSession.Ui(Sub() history.btnSendToLibrary.PerformClick())
+        Dim groupId = Track("worktask_group", "Id", CInt(Row("SELECT CmoPayLibId FROM cmopayma WHERE CmoPayId = @p0", pay)(0)))
         Track("worktask_group_tasks", "WorkTaskGroupId", groupId)
-        ProgramSession.Ui(Sub() groups.dgvWorkTaskGroup.FocusedRowHandle = groups.dgvWorkTaskGroup.LocateByValue("GroupDescription", Tag))
+        Track("cmocoslib", "CmoCosLibId", CInt(Row("SELECT WorkTaskId FROM worktask_group_tasks WHERE WorkTaskGroupId = @p0", groupId)(0)))
+        Assert.Equal(Tag, CStr(Row("SELECT GroupDescription FROM worktask_group WHERE Id = @p0", groupId)(0)))
+        Close(history)
+
+        Dim groups = Open(Of frmWorkTaskGroup)("btnWorkTaskGroups")
+        ClickCell(groups.dgvWorkTaskGroup, ProgramSession.Ui(Function() groups.dgvWorkTaskGroup.LocateByValue("Id", groupId)), "GroupDescription")
         Start(Sub() groups.btnAddWorkTask.PerformClick())
         Dim picker = WaitForm(Of frmWorkTasks)(Function(f) f.formType = "Dialog")
         ProgramSession.Ui(Sub()
@@ -143,58 +157,48 @@ Public Class LibrariesAdminTests
                               picker.btnOk.PerformClick()
                           End Sub)
         ProgramSession.Pump()
-        Dim member = Row("SELECT WorkTaskId, ParentQtyRatio FROM worktask_group_tasks WHERE WorkTaskGroupId = @p0", groupId)
-        Assert.Equal(taskId, CInt(member("WorkTaskId")))
-        Assert.Equal(1D, CDec(member("ParentQtyRatio")))
+        Assert.Equal(1D, CDec(Row("SELECT ParentQtyRatio FROM worktask_group_tasks WHERE WorkTaskGroupId = @p0 AND WorkTaskId = @p1", groupId, taskId)(0)))
         Close(groups)
     End Sub
 
-    ' L-1: New Resource: the wizard (type, trade, description, rate, unit) adds a material to the company resource library.
+    ' L-1: New Resource, filled in as a user does: the type ticked, the trade picked in its dialog, Finish without a
+    ' description refused with the program's message; the description, rate and unit typed, Finish adds the resource.
     <Fact>
-    Public Sub ResourceLibrary_NewResourceWizard_AddsTheResource()
+    Public Sub ResourceLibrary_NewResourceWizard_RefusesNoDescription_ThenAddsTheResource()
         Dim resources = Open(Of diaSelectResources)("btnResources")
         Start(Sub() resources.btnNewResource.PerformClick())
         Dim wizard = WaitForm(Of wizNewLibResource)()
-        ProgramSession.Ui(Sub()
-                              wizard.radResType.EditValue = 300
-                              wizard.txtTrade.Tag = 1 : wizard.txtTrade.Text = "01"
-                              wizard.WizardControl1.SelectedPage = wizard.WizardPage1
-                              wizard.txtResDesc.EditValue = Tag
-                              wizard.txtRate.EditValue = "12.5"
-                              wizard.cboUm.EditValue = "EA"
-                              wizard.WizardControl1.SetNextPage()
-                              FindButton(wizard.WizardControl1, "&Finish").PerformClick()
-                          End Sub)
+        Assert.True(ProgramSession.Ui(Function() Screen.PrimaryScreen.WorkingArea.Contains(wizard.Bounds)), "the wizard is larger than the screen")
+        Dim nextButton = ProgramSession.Ui(Function() FindButton(wizard.WizardControl1, "&Next >"))
+        Click(ProgramSession.Ui(Function() wizard.radResType.Controls.Cast(Of Control)().SelectMany(Function(c) c.Controls.OfType(Of RadioButton)()).Single(Function(r) r.Text = "Materials")))
+        Click(nextButton)
+        Dim trade = CInt(Row("SELECT TdeId FROM trade WHERE TdeCode = '31'")(0))
+        Start(Sub() wizard.btnAddTrade.PerformClick())
+        Dim trades = WaitForm(Of frmTdeSetup)(Function(f) f.Modal)
+        Dim list = ProgramSession.Ui(Function() trades.tlsTrades.Controls.OfType(Of DataGridView)().Single())
+        Dim cell = ProgramSession.Ui(Function() list.Rows.Cast(Of DataGridViewRow)().SelectMany(Function(r) r.Cells.Cast(Of DataGridViewCell)()).Single(Function(c) "Earthwork".Equals(c.FormattedValue)))
+        Click(list, ProgramSession.Ui(Function() list.GetCellDisplayRectangle(cell.ColumnIndex, cell.RowIndex, False).Location + New Size(10, 5)))
+        ProgramSession.Ui(Sub() trades.btnDiaOK.PerformClick())
         ProgramSession.Pump()
+        Dim finish = ProgramSession.Ui(Function() FindButton(wizard.WizardControl1, "&Finish"))
+        Assert.True(finish IsNot Nothing, "the trade did not take the wizard to its last page")
+        Click(wizard.txtRate)
+        Key("ctrl+a")
+        Type("12.50")
+        Dim before = ProgramSession.Messages.Count
+        Click(finish)
+        Assert.Contains(ProgramSession.Messages.Skip(before), Function(m) m.StartsWith("Resource Description requires a value"))
+        Click(wizard.txtResDesc)
+        Type(Tag)
+        Click(wizard.cboUm)
+        Type("E")
+        Key("Return")
+        Click(finish)
         Dim res = Row("SELECT CmoResLiUi, CmoResLiTy, CmoResLiBr, CmoResLiUm, CmoResLiTde, ProductionBased FROM cmoresli WHERE CmoResLiDe = @p0", Tag)
         Track("cmoresli", "CmoResLiUi", CInt(res("CmoResLiUi")))
-        Assert.Equal((300, 12.5D, "EA", 1, 0), (CInt(res("CmoResLiTy")), CDec(res("CmoResLiBr")), CStr(res("CmoResLiUm")), CInt(res("CmoResLiTde")), CInt(res("ProductionBased"))))
+        Assert.Equal((300, 12.5D, "EA", trade, 0), (CInt(res("CmoResLiTy")), CDec(res("CmoResLiBr")), CStr(res("CmoResLiUm")), CInt(res("CmoResLiTde")), CInt(res("ProductionBased"))))
+        Assert.False(ProgramSession.Ui(Function() wizard.Visible))
         Assert.True(ProgramSession.Ui(Function() resources.dgvSelectResources.LocateByValue("CmoResLiDe", Tag) >= 0))
-        Close(resources)
-    End Sub
-
-    ' L-1, the wizard's checks: Finish without a description is refused with the program's message and adds nothing.
-    <Fact>
-    Public Sub ResourceLibrary_WizardWithoutDescription_IsRefused()
-        Dim resources = Open(Of diaSelectResources)("btnResources")
-        Start(Sub() resources.btnNewResource.PerformClick())
-        Dim wizard = WaitForm(Of wizNewLibResource)()
-        Dim before = ProgramSession.Messages.Count
-        ProgramSession.Ui(Sub()
-                              wizard.radResType.EditValue = 300
-                              wizard.txtTrade.Tag = 1 : wizard.txtTrade.Text = "01"
-                              wizard.WizardControl1.SelectedPage = wizard.WizardPage1
-                              wizard.txtRate.EditValue = "3"
-                              wizard.WizardControl1.SetNextPage()
-                              wizard.txtNotes.EditValue = Tag
-                              FindButton(wizard.WizardControl1, "&Finish").PerformClick()
-                          End Sub)
-        ProgramSession.Pump()
-        Assert.Contains(ProgramSession.Messages.Skip(before), Function(m) m.StartsWith("Resource Description requires a value"))
-        Assert.True(ProgramSession.Ui(Function() wizard.Visible))
-        Assert.Empty(Rows("SELECT * FROM cmoresli WHERE CmoResLiNotes = @p0", Tag))
-        ProgramSession.Ui(Sub() wizard.Close())
-        ProgramSession.Pump()
         Close(resources)
     End Sub
 
