@@ -233,12 +233,26 @@ End Namespace
 
 Namespace DevExpress.XtraVerticalGrid.Rows
     Public Class RowProperties
+        Private ReadOnly _row As BaseRow
+        Private _edit As DevExpress.XtraEditors.Repository.RepositoryItem
+        Friend Sub New(row As BaseRow)
+            _row = row
+        End Sub
         Public Property FieldName As String = ""
         Public Property Caption As String = ""
         Public Property AllowEdit As Boolean = True
         Public Property [ReadOnly] As Boolean
         Public Property ToolTip As String = ""
+        ' The row shows its value through its editor (a look-up's display text) as soon as it is given one.
         Public Property RowEdit As DevExpress.XtraEditors.Repository.RepositoryItem
+            Get
+                Return _edit
+            End Get
+            Set(value As DevExpress.XtraEditors.Repository.RepositoryItem)
+                _edit = value
+                _row.Grid?.ShowRecord()
+            End Set
+        End Property
         Public ReadOnly Property DisplayFormat As New FormatInfo()
     End Class
     Public MustInherit Class BaseRow
@@ -248,11 +262,14 @@ Namespace DevExpress.XtraVerticalGrid.Rows
         Public Property Name As String = ""
         Public Property Tag As Object
         Public Property Height As Integer
-        Public ReadOnly Property Properties As New RowProperties()
+        Public ReadOnly Property Properties As RowProperties
         Public ReadOnly Property AppearanceCell As New AppearanceObject()
         Public ReadOnly Property Appearance As New AppearanceObject()
         Public ReadOnly Property AppearanceHeader As New AppearanceObject()
         Public ReadOnly Property ChildRows As New VGridRows(Nothing)
+        Public Sub New()
+            Properties = New RowProperties(Me)
+        End Sub
         Public Property Visible As Boolean
             Get
                 Return _visible
