@@ -75,6 +75,21 @@ CREATE TABLE IF NOT EXISTS `sqlupdates` (
   PRIMARY KEY (`AlvariaSqlId`)
 );
 
+-- frmSqlUpdates: which sqlupdates scripts ran for a company and instance, and how (status 1 started, 2 failed, 3 done).
+CREATE TABLE IF NOT EXISTS `sqlupdateresults` (
+  `AlvariaSqlId` INT NOT NULL,
+  `AlvariaCompany` VARCHAR(100) NOT NULL,
+  `AlvariaInstance` VARCHAR(100) NOT NULL,
+  `AlvariaSqlVersion` VARCHAR(50) NULL,
+  `AlvariaSqlDesc` TEXT NULL,
+  `AlvariaSqlStatement` TEXT NULL,
+  `AlvariaSqlNotes` TEXT NULL,
+  `AlvariaUser` VARCHAR(100) NULL,
+  `AlvariaSqlStatus` INT NULL,
+  `AlvariaSqlDateUpdated` DATETIME NULL,
+  PRIMARY KEY (`AlvariaSqlId`, `AlvariaCompany`, `AlvariaInstance`)
+);
+
 -- Which instances (company databases) a login may open; vwUserInstance adds the instance description.
 CREATE TABLE IF NOT EXISTS userinstance (
   UserId VARCHAR(100) NOT NULL,
@@ -88,7 +103,8 @@ CREATE OR REPLACE VIEW vwUserInstance AS
 
 DELIMITER $$
 -- frmAddressBook.3.vb: registers a new client instance for a company (address-book company id) and returns its id.
--- The new instance takes the server and logins of the instance registered first; its database is made with start-db.sh.
+-- The new instance takes the server and logins of the instance registered first, and the vendor's users (company
+-- 1092) may open it to add its users; start-db.sh makes its database (schema, procedures, seed) at the next start.
 CREATE OR REPLACE PROCEDURE Prirolio_CreateInstanceSettings(IN CompanyId INT, OUT Instance VARCHAR(100))
 BEGIN
   SET Instance = CONCAT('prirolio_', CompanyId);
@@ -97,5 +113,7 @@ BEGIN
     SELECT Instance, CONCAT('Company ', CompanyId), InstanceServer, InstancePort, InstanceDbUser, InstanceDbPw, MinimumVersion, LicenseExpiration
     FROM Instance ORDER BY InstanceId LIMIT 1;
   END IF;
+  INSERT IGNORE INTO userinstance (UserId, InstanceId, CompanyId)
+  SELECT DISTINCT u.UserId, Instance, 1092 FROM userinstance u WHERE u.CompanyId = 1092;
 END$$
 DELIMITER ;
