@@ -1769,6 +1769,7 @@ Namespace DevExpress.XtraGrid.Views.Base
         ' A row selected by its header becomes the focused row (the grid moves its current cell only for a cell click).
         Private Sub Dgv_MouseDown(sender As Object, e As MouseEventArgs)
             RaiseMouseDown(ToGrid(e))
+            If Not _dgv.ContainsFocus Then _dgv.Focus()   ' a click puts the keyboard on the grid (Mono's grid takes no focus itself)
             Dim hit = _dgv.HitTest(e.X, e.Y)
             If e.Button <> MouseButtons.Left OrElse hit.Type <> DataGridViewHitTestType.RowHeader OrElse hit.RowIndex < 0 Then Return
             Dim col = If(_dgv.CurrentCell IsNot Nothing, _dgv.Columns(_dgv.CurrentCell.ColumnIndex), _dgv.Columns.GetFirstColumn(DataGridViewElementStates.Visible))
