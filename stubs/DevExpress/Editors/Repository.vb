@@ -261,8 +261,14 @@ Namespace DevExpress.XtraEditors.Repository
                     If Not _index.ContainsKey(k) Then _index(k) = item
                 Next
             End If
-            Dim found As Object = Nothing
-            _index.TryGetValue(KeyOf(value), found)
+            Dim found As Object = Nothing, d As Decimal
+            If _index.TryGetValue(KeyOf(value), found) Then Return found
+            ' a value kept in another type than the list's (an id held as text, or the other way round)
+            If TypeOf value Is String AndAlso Decimal.TryParse(CStr(value), Globalization.NumberStyles.Number, Globalization.CultureInfo.InvariantCulture, d) Then
+                _index.TryGetValue(KeyOf(d), found)
+            ElseIf Not TypeOf value Is String Then
+                _index.TryGetValue("s" & value.ToString(), found)
+            End If
             Return found
         End Function
         Public Shared Function ValuesEqual(a As Object, b As Object) As Boolean

@@ -1343,7 +1343,7 @@ Namespace DevExpress.XtraGrid.Views.Base
             If chk IsNot Nothing Then
                 dc = New DataGridViewCheckBoxColumn With {.TrueValue = chk.ValueChecked, .FalseValue = chk.ValueUnchecked}
             ElseIf lookup IsNot Nothing Then
-                dc = New DataGridViewComboBoxColumn With {.DataSource = GridData.ListOf(lookup.DataSource, ""), .ValueMember = lookup.ValueMember,
+                dc = New DataGridViewComboBoxColumn With {.CellTemplate = New LookupCell(), .DataSource = GridData.ListOf(lookup.DataSource, ""), .ValueMember = lookup.ValueMember,
                     .DisplayMember = If(lookup.DisplayMember <> "", lookup.DisplayMember, lookup.ValueMember), .DisplayStyle = DataGridViewComboBoxDisplayStyle.Nothing}
             Else
                 dc = New DataGridViewTextBoxColumn()
@@ -1352,6 +1352,29 @@ Namespace DevExpress.XtraGrid.Views.Base
             dc.Tag = c
             Return dc
         End Function
+
+        ' A look-up cell's list: the arrow keys go through its items, as in a look-up editor, not to another row.
+        Private Class LookupCell
+            Inherits DataGridViewComboBoxCell
+            Public Overrides ReadOnly Property EditType As Type
+                Get
+                    Return GetType(LookupEditingControl)
+                End Get
+            End Property
+        End Class
+        Private Class LookupEditingControl
+            Inherits DataGridViewComboBoxEditingControl
+            Private Shared Function ListKey(keyData As Keys) As Boolean
+                Dim k = keyData And Keys.KeyCode
+                Return k = Keys.Up OrElse k = Keys.Down OrElse k = Keys.PageUp OrElse k = Keys.PageDown
+            End Function
+            Public Overrides Function EditingControlWantsInputKey(keyData As Keys, dataGridViewWantsInputKey As Boolean) As Boolean
+                Return ListKey(keyData) OrElse MyBase.EditingControlWantsInputKey(keyData, dataGridViewWantsInputKey)
+            End Function
+            Protected Overrides Function ProcessDialogKey(keyData As Keys) As Boolean
+                Return If(ListKey(keyData), False, MyBase.ProcessDialogKey(keyData))
+            End Function
+        End Class
 
         Private Sub Dgv_CurrentCellChanged(sender As Object, e As EventArgs)
             If _sync OrElse _dgv.CurrentCell Is Nothing Then Return
@@ -1496,6 +1519,8 @@ Namespace DevExpress.XtraGrid.Views.Base
                 AddHandler cb.DropDown, AddressOf Editor_DropDown
                 RemoveHandler cb.SelectedIndexChanged, AddressOf Editor_SelectedIndexChanged
                 AddHandler cb.SelectedIndexChanged, AddressOf Editor_SelectedIndexChanged
+                ' the list takes the keys once shown (Mono's grid keeps them, and would move to another row on an arrow key)
+                _dgv.BeginInvoke(New Action(Sub() If _dgv.EditingControl Is cb AndAlso cb.Visible Then cb.Focus()))
             End If
             _showingEditor = False : _editModified = False
             RaiseEvent ShownEditor(Me, EventArgs.Empty)
