@@ -1240,18 +1240,21 @@ Namespace DevExpress.XtraGrid.Views.Base
             ' the new-item row: an empty row under the data (a new item the user started is the last data row; going to
             ' the empty row posts it)
             Dim n = If(_dgv.ColumnCount = 0, 0, _list.Count + If(_newItemRow, 1, 0))
-            Dim was = _sync
+            Dim was = _sync, changed = False
             _sync = True
             Try
                 If _dgv.RowCount <> n Then
                     If n < _dgv.RowCount AndAlso _dgv.IsCurrentCellInEditMode Then _dgv.CancelEdit()
                     _dgv.RowCount = n
+                    changed = True
                 End If
             Catch ex As InvalidOperationException
             Finally
                 _sync = was
             End Try
             _dgv.Invalidate()
+            ' rows came or went: the grid's current row is the focused row again (it was set before the rows were there)
+            If changed AndAlso Not _dgv.IsCurrentCellInEditMode AndAlso If(_dgv.CurrentCell Is Nothing, -1, _dgv.CurrentCell.RowIndex) <> GridRowOf(_focused) Then MoveGridToFocus()
         End Sub
         ' The grid's own event is over: a row count change asked for meanwhile follows (once, also when a message box
         ' shown inside the event kept it open).
@@ -1624,7 +1627,7 @@ Namespace DevExpress.XtraGrid.Views.Base
         Private Sub Dgv_CellValuePushed(sender As Object, e As DataGridViewCellValueEventArgs)
             If _posting Then Return
             If _discard Then _discard = False : Return
-            If Not _editModified Then Return
+            If Not _editModified AndAlso _dgv.IsCurrentCellInEditMode Then Return
             _editModified = False
             Dim col = ColumnOf(e.ColumnIndex)
             Dim item = GetRow(e.RowIndex)
@@ -1794,15 +1797,22 @@ Namespace DevExpress.XtraGrid.Views.Base
         ' A row selected by its header becomes the focused row (the grid moves its current cell only for a cell click).
         Private Sub Dgv_MouseDown(sender As Object, e As MouseEventArgs)
             RaiseMouseDown(ToGrid(e))
-            If Not _dgv.ContainsFocus Then _dgv.Focus()   ' a click puts the keyboard on the grid (Mono's grid takes no focus itself)
+            ' a click puts the keyboard on the grid (Mono's grid takes no focus itself), once the grid has handled the click
+            If Not _dgv.ContainsFocus Then _dgv.BeginInvoke(New Action(Sub() If Not _dgv.ContainsFocus Then _dgv.Focus()))
             Dim hit = _dgv.HitTest(e.X, e.Y)
             If e.Button <> MouseButtons.Left OrElse hit.Type <> DataGridViewHitTestType.RowHeader OrElse hit.RowIndex < 0 Then Return
             Dim col = If(_dgv.CurrentCell IsNot Nothing, _dgv.Columns(_dgv.CurrentCell.ColumnIndex), _dgv.Columns.GetFirstColumn(DataGridViewElementStates.Visible))
             If col Is Nothing OrElse (_dgv.CurrentCell IsNot Nothing AndAlso _dgv.CurrentCell.RowIndex = hit.RowIndex) Then Return
+            Dim kept = _dgv.SelectedRows.Cast(Of DataGridViewRow)().Select(Function(r) r.Index).ToList()
             Try
                 _dgv.CurrentCell = _dgv.Rows(hit.RowIndex).Cells(col.Index)
             Catch ex As InvalidOperationException
             End Try
+            ' with Ctrl or Shift the selection is the grid's to change: it is as before the click
+            If (Control.ModifierKeys And (Keys.Control Or Keys.Shift)) <> 0 Then
+                _dgv.ClearSelection()
+                kept.ForEach(Sub(i) _dgv.Rows(i).Selected = True)
+            End If
         End Sub
         Private Sub Dgv_MouseUp(sender As Object, e As MouseEventArgs)
             RaiseMouseUp(ToGrid(e))
