@@ -152,15 +152,40 @@ INSERT INTO rptmaster (rptId, rptDescription, Module, rptDataSourceType, rptNote
 <SqlDataSource Name="sqlDataSource1" ConnectionName=""><Query Name="Projects"><Sql>SELECT PrjMaId, PrjMaDe, PrjMaContPrice FROM prjma WHERE PrjTyId &lt;&gt; 0 ORDER BY PrjMaId</Sql></Query></SqlDataSource>
 </Report></XtraReportsLayout>', 1, NOW());
 
+-- A second report, of one project (its "Project" parameter, set by the Projects and Cost Model buttons): the project's pay items.
+INSERT INTO rptmaster (rptId, rptDescription, Module, rptDataSourceType, rptNotes, rptFile, AlvariaCrBy, AlvariaCrByDa) VALUES
+ (2, 'Project Pay Items', 'Projects', 1, 'The pay items of one project', '<XtraReportsLayout><Report Type="XtraReport" Name="rptProjectPayItems" DisplayName="Project Pay Items" DataMember="PayItems">
+<Band Type="ReportHeaderBand" Name="ReportHeader" Bounds="0,0,650,40"><Control Type="XRLabel" Name="lblTitle" Text="Project Pay Items" Bounds="0,0,650,30" Font="Arial,14,1" /></Band>
+<Band Type="DetailBand" Name="Detail" Bounds="0,0,650,22">
+<Control Type="XRLabel" Name="lblCmoPayNo" Bounds="0,0,80,20"><Expression Event="BeforePrint" Property="Text" Text="[CmoPayNo]" /></Control>
+<Control Type="XRLabel" Name="lblCmoPayDe" Bounds="80,0,370,20"><Expression Event="BeforePrint" Property="Text" Text="[CmoPayDe]" /></Control>
+<Control Type="XRLabel" Name="lblCmoPayTot" TextFormatString="{0:c2}" Bounds="450,0,200,20"><Expression Event="BeforePrint" Property="Text" Text="[CmoPayTot]" /></Control>
+</Band>
+<SqlDataSource Name="sqlDataSource1" ConnectionName=""><Query Name="PayItems"><Sql>SELECT CmoPayNo, CmoPayDe, CmoPayTot FROM cmopayma WHERE PrjMaId = @Project AND CorMaId = 0 ORDER BY CmoPayNo</Sql><Parameter Name="Project" Type="System.Int32" Expression="?Project" /></Query></SqlDataSource>
+<Parameter Name="Project" Type="System.Int32" Value="0" Description="Project" Visible="False" />
+</Report></XtraReportsLayout>', 1, NOW());
+
 -- One dashboard (Dashboards, a Home dashboard button): its XML (dashboard stand-in, stubs/DevExpress/Other/DashboardCommon.vb)
 -- is a document; data source type 1 connects it to the instance database.
 INSERT INTO docmaster (DocMaId, DocMaDe, DocumentFileExtension, DocMaDa, DocMaBlob) VALUES
  (1, 'Projects dashboard', 'xml', NOW(), '<Dashboard><Title Text="Projects" /><DataSources>
 <SqlDataSource Name="Projects" ComponentName="dashboardSqlDataSource1"><Connection Name="prirolio" ProviderKey="MySql"><Parameters>
 <Parameter Name="server" Value="127.0.0.1" /><Parameter Name="port" Value="3306" /><Parameter Name="database" Value="prirolio_demo" />
-<Parameter Name="userid" Value="prirolio" /><Parameter Name="password" Value="" /></Parameters></Connection>
+<Parameter Name="userid" Value="prirolio" /><Parameter Name="password" Value="prirolio-db" /></Parameters></Connection>
 <Query Type="CustomSqlQuery" Name="Projects"><Sql>SELECT PrjMaId, PrjMaDe, PrjMaContPrice, PrjMaTotCost FROM prjma WHERE PrjTyId &lt;&gt; 0</Sql></Query>
 </SqlDataSource></DataSources>
 <Items><Grid ComponentName="prjGridProjects" Name="Projects" DataSource="dashboardSqlDataSource1" DataMember="Projects" /></Items></Dashboard>');
 INSERT INTO dashboard (DashboardId, DashboardDesc, DashboardDataSource, DocumentId, Module, CreatedBy, CreatedDate) VALUES
  (1, 'Projects', '1', 1, 'Home', 1, NOW());
+-- A second dashboard, of one project (its "Project" parameter): the project's pay items.
+INSERT INTO docmaster (DocMaId, DocMaDe, DocumentFileExtension, DocMaDa, DocMaBlob) VALUES
+ (2, 'Project pay items dashboard', 'xml', NOW(), '<Dashboard><Title Text="Project Pay Items" /><Parameters><Parameter Name="Project" Type="System.Int32" Value="0" Visible="false" /></Parameters><DataSources>
+<SqlDataSource Name="PayItems" ComponentName="dashboardSqlDataSource1"><Connection Name="prirolio" ProviderKey="MySql"><Parameters>
+<Parameter Name="server" Value="127.0.0.1" /><Parameter Name="port" Value="3306" /><Parameter Name="database" Value="prirolio_demo" />
+<Parameter Name="userid" Value="prirolio" /><Parameter Name="password" Value="prirolio-db" /></Parameters></Connection>
+<Query Type="CustomSqlQuery" Name="PayItems"><Sql>SELECT CmoPayNo, CmoPayDe, CmoPayQt, CmoPayTot FROM cmopayma WHERE PrjMaId = @Project AND CorMaId = 0</Sql>
+<Parameter Name="Project" Type="DevExpress.DataAccess.Expression">(System.Int32)(?Project)</Parameter></Query>
+</SqlDataSource></DataSources>
+<Items><Grid ComponentName="prjGridPayItems" Name="Pay Items" DataSource="dashboardSqlDataSource1" DataMember="PayItems" /></Items></Dashboard>');
+INSERT INTO dashboard (DashboardId, DashboardDesc, DashboardDataSource, DocumentId, Module, CreatedBy, CreatedDate) VALUES
+ (2, 'Project Pay Items', '1', 2, 'Cost Model', 1, NOW());

@@ -229,7 +229,7 @@ Public Class frmDashBoardList
         'Set User Default Dashboard
         Dim intDashboardId As Integer = dgvDbdList.GetFocusedRowCellValue(colDashboardId)
         ' The default is stored on the current user's profile row, and that row is then saved.
-        drUser.Item("DefaultDashboardId") = intDashboardId
+        drUser.Item("DashboardId") = intDashboardId
         UpdateUserProfile()
     End Sub
 

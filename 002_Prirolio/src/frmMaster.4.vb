@@ -97,6 +97,7 @@ Partial Public Class frmMaster
         End If
 
         SetupCustomReports(Me.Ribbon, "Home")
+        LoadUserDashboard()
         SetModulePermissions()
         StopWaitForm()
         alvariaStopwatch.Stop()

@@ -110,10 +110,11 @@ Partial Public Class frmPrjCmo
     End Sub
     ''' <summary>
     ''' There is no Handles clause, so this runs only for bar items attached to it at run time. The
-    ''' clicked item's Name is the report key, so renaming an item changes which custom report runs
-    ''' for the current project.
+    ''' clicked item's Name is the report key (a dashboard's, when its Tag's TypeId says so), so renaming
+    ''' an item changes which custom report runs for the current project.
     ''' </summary>
     Private Sub ReportItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+        If CType(e.Item.Tag, Dictionary(Of String, Object))("TypeId") = "Dashboard" Then RunCustomDashboardProject(e.Item.Name, curProject) : Exit Sub
         RunCustomReportProject(e.Item.Name, curProject)
 
     End Sub

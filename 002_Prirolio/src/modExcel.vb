@@ -78,7 +78,12 @@ Module modExcel
                     .FileName = filePath,
                     .UseShellExecute = True
                 }
-                Process.Start(startInfo)
+                Try
+                    Process.Start(startInfo)
+                Catch When Environment.OSVersion.Platform = PlatformID.Unix
+                    ' Mono's shell start never reaches the desktop's handler, so the file goes to xdg-open itself.
+                    Process.Start("xdg-open", """" & filePath & """")
+                End Try
             Else
                 MessageBox.Show("Excel file not found.")
             End If
