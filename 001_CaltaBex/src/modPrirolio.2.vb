@@ -1323,7 +1323,7 @@ Public Module modPrirolio
     Public Sub GoToFolder(FolderDirectory As String, ObjectDirectory As String, ProjectId As Integer)
 
         If Directory.Exists(FolderDirectory) Then
-            Process.Start("explorer.exe", FolderDirectory)
+            Process.Start("explorer.exe", """" & FolderDirectory.TrimEnd("\"c) & """")
         Else
             If XtraMessageBox.Show("Could not locate Directory, Do you want to create it?.", "Go To Folder", MessageBoxButtons.YesNo) = DialogResult.Yes Then
                 If Directory.Exists(defDirectory) Then
@@ -1338,10 +1338,10 @@ Public Module modPrirolio
                     End If
 
                 End If
-                Dim newDirectory As String = defDirectory & ObjectDirectory
+                Dim newDirectory As String = ObjectDirectory
                 AddFolders(newDirectory, ProjectId)
                 If Directory.Exists(newDirectory) Then
-                    Process.Start("explorer.exe", newDirectory)
+                    Process.Start("explorer.exe", """" & newDirectory.TrimEnd("\"c) & """")
                 Else
                     XtraMessageBox.Show("Could not locate Directory, Contact your administrator.", "Go To Folder", MessageBoxButtons.OK)
                 End If
@@ -1349,12 +1349,12 @@ Public Module modPrirolio
         End If
 
     End Sub
-    Public Function CheckDirectory(FolderDirectory As String, ProjectDirectory As String)
+    Public Function CheckDirectory(FolderDirectory As String, ProjectDirectory As String, ProjectId As Integer)
         Dim results As DialogResult
         If Directory.Exists(FolderDirectory) Then
         Else
             If XtraMessageBox.Show("Could not locate Directory, Do you want to create it?.", "Go To Folder", MessageBoxButtons.YesNo) = DialogResult.Yes Then
-                AddFolders(ProjectDirectory, ProjectDirectory)
+                AddFolders(ProjectDirectory, ProjectId)
                 results = DialogResult.Yes
             Else
                 results = DialogResult.No

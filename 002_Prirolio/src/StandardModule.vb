@@ -1191,14 +1191,14 @@ Module StandardModule
     Public Sub GoToDirectoryFolder(FolderDirectory As String, Optional NewDirectory As Boolean = False)
         If NewDirectory Then
             MkDir(FolderDirectory)
-            System.Diagnostics.Process.Start("explorer.exe", FolderDirectory)
+            System.Diagnostics.Process.Start("explorer.exe", """" & FolderDirectory.TrimEnd("\"c) & """")
         Else
             If Directory.Exists(FolderDirectory) = True Then
-                Process.Start("explorer.exe", FolderDirectory)
+                Process.Start("explorer.exe", """" & FolderDirectory.TrimEnd("\"c) & """")
             Else
                 If XtraMessageBox.Show("Could not locate Directory, Do you want to create it?.", "Go To Folder", MessageBoxButtons.YesNo) = vbYes Then
                     MkDir(FolderDirectory)
-                    System.Diagnostics.Process.Start("explorer.exe", FolderDirectory)
+                    System.Diagnostics.Process.Start("explorer.exe", """" & FolderDirectory.TrimEnd("\"c) & """")
                 Else
                 End If
             End If
@@ -1416,8 +1416,9 @@ Module StandardModule
             Try
                 Process.Start(linkInfo)
             Catch When Environment.OSVersion.Platform = PlatformID.Unix
-                ' Mono's shell start never reaches the desktop's handler, so the link goes to xdg-open itself.
-                Process.Start("xdg-open", """" & webAddress & """")
+                ' Mono's shell start never reaches the desktop's handler, so the link or file goes to xdg-open itself,
+                ' with the separators of a path here.
+                Process.Start("xdg-open", """" & webAddress.Replace("\", "/") & """")
             End Try
         Catch ex As Exception
             XtraMessageBox.Show("Browser Error, please check map link and try again.", "Website Link", MessageBoxButtons.OK, MessageBoxIcon.Warning)

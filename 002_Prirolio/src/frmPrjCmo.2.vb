@@ -31,9 +31,8 @@ Partial Public Class frmPrjCmo
         SetupGridLayouts(dtCmoLayoutDevGrid, rilCmoGridLayouts, f, taCmoLayoutDevGrid)
         ' PrjCmo class handles all the project specific tasks. 
         clsCostModel = New ClsPrjCmo(curProject, costModelType, woId)
-        ' defFolderCmo is appended with no separator, so any path separator must already be part
-        ' of one of the two strings.
-        If defFolderCmo = "" Then CostModelDirectoryPath = clsCostModel.prjDirectory Else CostModelDirectoryPath = clsCostModel.prjDirectory & defFolderCmo
+        ' Both paths end with a separator, as the file names are appended to them directly.
+        If defFolderCmo = "" Then CostModelDirectoryPath = clsCostModel.prjDirectory Else CostModelDirectoryPath = clsCostModel.prjDirectory & defFolderCmo & "\"
 
         colRfqMaCnStatus.ColumnEdit = rilRfqStatus
         colQteTdeId_Pay.ColumnEdit = rilTrades

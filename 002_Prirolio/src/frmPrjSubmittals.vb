@@ -202,6 +202,7 @@ Public Class frmPrjSubmittals
         ' This overwrites the form-level PrjMaId with the row's project. The header, file name and
         ' log use it from here on.
         PrjMaId = dr_subma("PrjMaId")
+        prjDirectory = GetPrjDirectory(GetProjectDataRow(PrjMaId))
         'Check if recipient is selected, if not exit
         If IsDBNull(dr_subma("SubMaTo")) Then
             XtraMessageBox.Show("No Recipient is Selected for this Submittal.", "Preview Submittal Cover Sheet", MessageBoxButtons.OK)

@@ -344,7 +344,7 @@ Partial Public Class frmPrjUser
             Else
                 focusedPrjDirectory = view.GetFocusedRowCellValue(colItDirId)
                 diretoriesPath = defDirectory & focusedPrjDirectory
-                GoToFolder(diretoriesPath, focusedPrjDirectory, focusedPrjNu)
+                GoToFolder(diretoriesPath, diretoriesPath, focusedPrjNu)
             End If
 
         Catch ex As Exception

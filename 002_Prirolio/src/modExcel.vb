@@ -72,13 +72,7 @@ Module modExcel
         Try
             ' Start Excel and open the file
             If File.Exists(filePath) Then
-                ' UseShellExecute must be True on .NET to open a document through its file
-                ' association instead of running it as a program.
-                Dim startInfo As New ProcessStartInfo() With {
-                    .FileName = filePath,
-                    .UseShellExecute = True
-                }
-                Process.Start(startInfo)
+                WebsiteLink(filePath)
             Else
                 MessageBox.Show("Excel file not found.")
             End If

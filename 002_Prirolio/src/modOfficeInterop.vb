@@ -288,12 +288,7 @@ Module modOfficeInterop
         End If
 
         ' Open email client using mailto
-        Dim proc As New System.Diagnostics.ProcessStartInfo(mailtoUri.ToString()) With {
-            .UseShellExecute = True
-        }
-        ' UseShellExecute must be True for the mailto URI to reach the registered mail handler
-        ' rather than being started as an executable.
-        System.Diagnostics.Process.Start(proc)
+        WebsiteLink(mailtoUri.ToString())
 
         ' Clear data tables
         ClearEmailDatatables()

@@ -476,7 +476,7 @@ Module modProjects
     End Sub
 
     ''' <summary>
-    ''' Exceptions from Process.Start are not caught here and reach the caller.
+    ''' The link opens through WebsiteLink, which reports a failed start itself.
     ''' </summary>
     Public Sub OpenGoogleMaps(ByVal coordinates As String)
         If String.IsNullOrWhiteSpace(coordinates) Then
@@ -487,13 +487,8 @@ Module modProjects
         ' Modify URL for Google Maps to focus on the coordinates
         Dim url As String = "https://www.google.com/maps?q=" & Uri.EscapeDataString(coordinates.Trim())
 
-        ' Prepare to open the URL in the default web browser
-        Dim psi As New ProcessStartInfo()
-        psi.FileName = url
-        psi.UseShellExecute = True ' Ensures the system's default handler for URLs is used
-
-        ' Attempt to start the default browser
-        Process.Start(psi)
+        ' Open the URL in the default web browser
+        WebsiteLink(url)
     End Sub
 
     ''' <summary>

@@ -636,7 +636,7 @@ Module modReports
             Dim rptDir As String = PrjDir & defFolderCmo & "\"
 
             ' When CheckDirectory answers No, a modeless preview is shown instead of exporting.
-            If CheckDirectory(rptDir, PrjDir) = DialogResult.No Then
+            If CheckDirectory(rptDir, PrjDir, prjNum) = DialogResult.No Then
                 payItemsReport.ShowRibbonPreview()
                 Exit Sub
             Else

@@ -67,14 +67,14 @@ Public Class xucPrjSetup
         End With
 
         ' For example, project 42 gives "42 Email List.xlsx" in the project's setup folder.
-        Dim xlFn As String = defDirectory & prjDirectory & "\" & defFolderSetup & "\" & ProjectId & " Email List.xlsx"
+        Dim xlFn As String = prjDirectory & defFolderSetup & "\" & ProjectId & " Email List.xlsx"
         Try
             rptTest.ExportToXlsx(xlFn)
 
             Dim prjSetupPath As String
-            prjSetupPath = defDirectory & prjDirectory & "\" & defFolderSetup
+            prjSetupPath = prjDirectory & defFolderSetup
 
-            GoToFolder(prjSetupPath, defDirectory & prjDirectory & "\", ProjectId)
+            GoToFolder(prjSetupPath, prjDirectory, ProjectId)
 
             bidcrm.StopWaitForm()
         Catch ex As Exception

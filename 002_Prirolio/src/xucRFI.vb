@@ -209,6 +209,7 @@ Public Class xucRFI
         End Try
 
         '================================================================================================================
+        PrjDirectoryRFI = GetPrjDirectory(GetProjectDataRow(prjId)) & defFolderRfi & "\"
         rptMangRfi.ExportOptions.PrintPreview.DefaultDirectory = PrjDirectoryRFI
         ' These defaults apply when the user saves from the print preview.
         rptMangRfi.ExportOptions.PrintPreview.DefaultFileName = fileName

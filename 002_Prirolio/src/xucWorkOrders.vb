@@ -319,9 +319,9 @@ Public Class xucWorkOrders
             Dim workOrderNu As Integer = drWorkOrder("CorMaId")
             Dim prjDirectory As String
             ' drPrjInfo must be set at this point. A stored ItDirId is used as is; when it is
-            ' null, GetPrjDirectory supplies the project directory.
+            ' null, the project id names the folder, as in GetPrjDirectory.
             If IsDBNull(drPrjInfo("ItDirId")) Then
-                prjDirectory = GetPrjDirectory(drPrjInfo, False)
+                prjDirectory = drPrjInfo("PrjMaId")
             Else
                 prjDirectory = drPrjInfo("ItDirId")
             End If
