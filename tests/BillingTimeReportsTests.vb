@@ -229,11 +229,13 @@ Public Class BillingTimeReportsTests
         ProgramSession.Ui(Sub() admin.Close())
     End Sub
 
-    ' R-1: a custom report stored in rptmaster.rptFile: Run and Export shows it and writes its xlsx into Exports; Edit Report
-    ' → change in the designer → Save to Database writes the changed layout back to its row.
+    ' R-1: a custom report stored in rptmaster.rptFile: Run and Export shows it, writes its xlsx into Exports and opens it;
+    ' Edit Report → change in the designer → Save to Database writes the changed layout back to its row.
     <Fact>
     Public Sub ReportManager_RunAndExport_ThenEditAndSaveLayoutToItsRow()
         Dim reportId = NewStoredReport()
+        Dim log = IO.Path.Combine(IO.Path.GetTempPath(), "r1-" & Guid.NewGuid().ToString("N") & ".log")
+        Environment.SetEnvironmentVariable("PRIROLIO_OPEN_LOG", log)
         ProgramSession.Ui(Sub() main.btnReports.PerformClick())
         Dim manager = Shown(Of frmReportMaster)()
         WaitFor(Function() manager.dgvReports.LocateByValue("rptId", reportId) >= 0, "the report is not listed")
@@ -247,6 +249,8 @@ Public Class BillingTimeReportsTests
         Dim files = IO.Directory.GetFiles(exports, name & "_*.xlsx")
         Assert.Single(files)
         Assert.True(New IO.FileInfo(files(0)).Length > 0)
+        ProgramSession.Pump(1000)
+        Assert.Equal(files, IO.File.ReadAllLines(log))   ' the workbook opened
         IO.File.Delete(files(0))
         ProgramSession.Ui(Sub()
                               viewer.Close()

@@ -75,6 +75,25 @@ Public Class CostModelTests
         Assert.True(ProgramSession.Messages.Count - shown = messages, item.Caption & ": " & String.Join(" | ", ProgramSession.Messages.Skip(shown)))
     End Sub
 
+    ' CM-16: Export to Excel writes the clicked grid into the project's Estimate folder and opens the workbook.
+    <Fact>
+    Public Sub ExportToExcel_WritesTheGridIntoTheEstimateFolderAndOpensIt()
+        Dim prj = NewProject()
+        Dim cm = Open(prj)
+        Dim dir = CaltaBex.modPrirolio.defDirectory & prj
+        Dim log = IO.Path.Combine(IO.Path.GetTempPath(), "cm16-" & Guid.NewGuid().ToString("N") & ".log")
+        Environment.SetEnvironmentVariable("PRIROLIO_OPEN_LOG", log)
+        Try
+            ClickCell(cm.dgvCmoPayMa, 0, "CmoPayDe")
+            Click(cm.btnExportToExcel)
+            Dim book = IO.Directory.GetFiles(IO.Path.Combine(dir, "Estimate"), "*_" & prj & "_PayItems_*.xlsx").Single()
+            ProgramSession.Pump(1000)
+            Assert.Equal({book}, IO.File.ReadAllLines(log))
+        Finally
+            If IO.Directory.Exists(dir) Then IO.Directory.Delete(dir, True)
+        End Try
+    End Sub
+
     ' CM-1/2: a pay item and a work task under it; the quantity entered in the pay item grid reaches the task.
     <Fact>
     Public Sub AddPayItem_AddTask_QuantityFlowsToTheTask()

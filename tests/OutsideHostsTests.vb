@@ -138,6 +138,29 @@ Public Class OutsideHostsTests
         Assert.Equal({"admin@example.com", MailUser.Login}, sent("message")("toRecipients").Select(Function(t) CStr(t("emailAddress")("address"))))
     End Sub
 
+    ' EM-1: with "New Outlook", answering No to the Microsoft sign-in opens a mailto link to the picked contact instead.
+    <Fact>
+    Public Sub NewOutlook_SendEmailByMailto_OpensTheMailLink()
+        Dim main = ProgramSession.Main
+        Dim log = Path.Combine(TempFolder(), "opened.log")
+        Environment.SetEnvironmentVariable("PRIROLIO_OPEN_LOG", log)
+        DbFixture.Exec("INSERT INTO settings_user (UserId, SettingId, SettingValue, SettingType, SettingModule) VALUES (@p0, 'New Outlook', '1', 1, 'User') " &
+                       "ON DUPLICATE KEY UPDATE SettingValue = '1'", MailUser.Login)
+        Dim f As frmContacts = Nothing
+        Try
+            main.BeginInvoke(Sub() MainItem("btnContacts").PerformClick())
+            f = ProgramSession.Find(Of frmContacts)()
+            ClickCell(f.dgvContacts, ProgramSession.Ui(Function() f.dgvContacts.LocateByValue("AddCnEm", "admin@example.com")), "AddCnLn")
+            ProgramSession.Answers.Enqueue(DialogResult.No) ' "New Outlook detected!": No opens the mail client by mailto
+            main.BeginInvoke(Sub() f.btnSendEmail.PerformClick())
+            Assert.True(WaitFor(Function() File.Exists(log)), String.Join(" | ", ProgramSession.Messages))
+            Assert.Equal({"mailto:admin%40example.com?subject="}, File.ReadAllLines(log))
+        Finally
+            DbFixture.Exec("UPDATE settings_user SET SettingValue = '0' WHERE UserId = @p0 AND SettingId = 'New Outlook'", MailUser.Login)
+            ProgramSession.Ui(Sub() f?.FindForm()?.Close())
+        End Try
+    End Sub
+
     ' I-4: Test Connection on the main window reads health, logs in with the configured credentials and reads "me".
     <Fact>
     Public Sub TestConnection_ReadsHealthLogsInAndReadsMe()

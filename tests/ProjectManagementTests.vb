@@ -88,6 +88,13 @@ Public Class ProjectManagementTests
         Return home
     End Function
 
+    ' The project's folders, made from the folder template as Projects > Create/Update Prj Directory makes them.
+    Private Shared Function Folders(prj As Integer) As String
+        Dim dir = CaltaBex.modPrirolio.defDirectory & prj
+        ProgramSession.Ui(Sub() CaltaBex.modPrirolio.AddFolders(dir, prj))
+        Return dir
+    End Function
+
     ' PM-1: Home > Tasks lists every project's open tasks; a task typed into the grid is saved as an open task of the user.
     <Fact>
     Public Sub Tasks_NewTaskInGrid_IsSavedOpenForUser()
@@ -176,6 +183,26 @@ Public Class ProjectManagementTests
         End Try
     End Sub
 
+    ' PM-2: Contacts > Export Emails writes the team's e-mail list into the project's Setup folder and opens the folder.
+    <Fact>
+    Public Sub ProjectTeam_ExportEmails_WritesTheListIntoTheSetupFolder()
+        Dim prj = NewProject()
+        DbFixture.Exec("INSERT INTO project_team (CompanyId, ContactId, ProjectId) VALUES (1, 1, @p0)", prj)
+        Dim dir = Folders(prj)
+        Dim log = IO.Path.Combine(IO.Path.GetTempPath(), "pm2-" & Guid.NewGuid().ToString("N") & ".log")
+        Environment.SetEnvironmentVariable("PRIROLIO_OPEN_LOG", log)
+        Dim home = OpenProjectHome(prj, Function(h) h.tnpContacts)
+        Try
+            ProgramSession.Ui(Sub() home.Contacts.btnEmailExcel.PerformClick())
+            Assert.True(IO.File.Exists(IO.Path.Combine(dir, "Setup", prj & " Email List.xlsx")))
+            ProgramSession.Pump(1000)
+            Assert.Equal({"explorer.exe " & dir & "\Setup"}, IO.File.ReadAllLines(log))
+        Finally
+            Close(home)
+            IO.Directory.Delete(dir, True)
+        End Try
+    End Sub
+
     ' PM-3: Home > RFI > New RFI asks for the project, subject and description and saves the RFI.
     <Fact>
     Public Sub Rfi_NewRfi_SavesSubjectDescriptionForPickedProject()
@@ -197,6 +224,25 @@ Public Class ProjectManagementTests
         End Try
     End Sub
 
+    ' PM-3: RFI > Send on Project Home writes the RFI's PDF into the project's RFI folder for the draft.
+    <Fact>
+    Public Sub Rfi_Send_WritesThePdfIntoTheProjectsRfiFolder()
+        Dim prj = NewProject()
+        DbFixture.Exec("INSERT INTO rfimaster (PrjMaId, RfimaStId, RfimaNu, RfimaSj, RfimaSentTo, RfimaSentBy, RfimaSentDa) VALUES (@p0, '1', 1, 'Door frame', 1, 1, NOW())", prj)
+        Dim dir = Folders(prj)
+        Dim home = OpenProjectHome(prj, Function(h) h.tnpRfi)
+        Try
+            ProgramSession.Ui(Sub()
+                                  home.RFI.dgvPrjRfi.FocusedRowHandle = 0
+                                  home.RFI.btnPrjRfiSend.PerformClick()
+                              End Sub)
+            Assert.True(IO.File.Exists(IO.Path.Combine(dir, "RFI", prj & "_1_1_Door_frame.pdf")), String.Join(" | ", ProgramSession.Messages))
+        Finally
+            Close(home)
+            IO.Directory.Delete(dir, True)
+        End Try
+    End Sub
+
     ' PM-4: Home > Submittals > New Submittal asks for the project and description and saves a submittal due now.
     <Fact>
     Public Sub Submittals_NewSubmittal_SavesForPickedProject()
@@ -214,6 +260,27 @@ Public Class ProjectManagementTests
             Assert.Equal(CInt(modUsers.curUser), CInt(r!SubMaBy))
         Finally
             Close(f)
+        End Try
+    End Sub
+
+    ' PM-4: Home > Submittals > Send writes the submittal's PDF into its project's Submittals folder.
+    <Fact>
+    Public Sub Submittals_Send_WritesThePdfIntoTheProjectsSubmittalsFolder()
+        Dim prj = NewProject()
+        DbFixture.Exec("INSERT INTO subma (PrjMaId, SubStId, SubMaNu, SubMaDe, SubMaTo) VALUES (@p0, 10, 1, @p1, 1)", prj, tag)
+        Dim dir = Folders(prj)
+        ProgramSession.Ui(Sub() main.btnSubmittals.PerformClick())
+        Dim f = ProgramSession.Find(Of frmPrjSubmittals)()
+        Try
+            ProgramSession.Answers.Enqueue(DialogResult.Yes) ' "No Vender has been selected, do you want to continue?"
+            ProgramSession.Ui(Sub()
+                                  f.dgvPrjSubmittals.FocusedRowHandle = f.dgvPrjSubmittals.LocateByValue("SubMaDe", tag)
+                                  f.btnSend.PerformClick()
+                              End Sub)
+            Assert.Single(IO.Directory.GetFiles(IO.Path.Combine(dir, "Submittals"), prj & "_*.pdf"))
+        Finally
+            Close(f)
+            IO.Directory.Delete(dir, True)
         End Try
     End Sub
 

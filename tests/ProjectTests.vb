@@ -296,6 +296,40 @@ Public Class ProjectTests
         End Try
     End Sub
 
+    ' P-7/8: "Map Link" on a project with coordinates opens the map at them.
+    <Fact>
+    Public Sub Links_MapOfProjectWithCoordinatesOpensAtThem()
+        Dim id = NewProject("P8 coordinates " & Guid.NewGuid().ToString("N").Substring(0, 8))
+        Scalar("UPDATE prjma SET LocationCoordinates='40.7608,-111.8910' WHERE PrjMaId=@p0", id)
+        Dim log = OpenLog()
+        Try
+            Dim f = OpenProjects()
+            FocusProject(f, id)
+            ClickItem(f.btnMapLink)
+            Assert.Equal({"https://www.google.com/maps?q=40.7608%2C-111.8910"}, WaitLines(log))
+        Finally
+            DropProject(id)
+        End Try
+    End Sub
+
+    ' P-11: "Pay Item Resources" of a project without folders makes them when the user agrees and exports the report
+    ' into its Estimate folder.
+    <Fact>
+    Public Sub Reports_PayItemResourcesExportsIntoTheEstimateFolder()
+        Dim id = NewProject("P11 resources " & Guid.NewGuid().ToString("N").Substring(0, 8))
+        Dim f = OpenProjects()
+        Dim dir = CaltaBex.modPrirolio.defDirectory & id
+        Try
+            FocusProject(f, id)
+            ProgramSession.Answers.Enqueue(DialogResult.Yes) ' "Could not locate Directory, Do you want to create it?"
+            ProgramSession.Ui(Sub() f.btnPayItemResources.PerformClick())
+            Assert.Single(IO.Directory.GetFiles(IO.Path.Combine(dir, "Estimate"), id & "_*.pdf"))
+        Finally
+            DropProject(id)
+            If IO.Directory.Exists(dir) Then IO.Directory.Delete(dir, True)
+        End Try
+    End Sub
+
     ' Enter Bid Results: the bidder picked in the address book (refreshed, the row clicked, OK); its items window opens.
     Private Shared Function EnterBidder(bids As xucPrjBids, company As String) As frmPrjBidResults
         ClickItem(bids.btnEnterBidResults)

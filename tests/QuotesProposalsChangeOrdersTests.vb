@@ -57,6 +57,15 @@ Public Class QuotesProposalsChangeOrdersTests
         Done()
     End Sub
 
+    ' What the open handlers (stubs/shell) are given while the action runs.
+    Private Shared Function Opened(action As Action) As String()
+        Dim log = IO.Path.Combine(IO.Path.GetTempPath(), "qpco-" & Guid.NewGuid().ToString("N") & ".log")
+        Environment.SetEnvironmentVariable("PRIROLIO_OPEN_LOG", log)
+        ProgramSession.Ui(action)
+        ProgramSession.Pump(1000)
+        Return If(IO.File.Exists(log), IO.File.ReadAllLines(log), {})
+    End Function
+
     Private Shared Sub Close(f As Form)
         ProgramSession.Ui(Sub() f.Close())
     End Sub
@@ -131,6 +140,7 @@ Public Class QuotesProposalsChangeOrdersTests
             Assert.StartsWith("%PDF", content)
             Assert.True(content.Contains(CStr(Row("SELECT PrjMaDe FROM prjma WHERE PrjMaId = @p0", prj)(0))), content)
             Assert.Equal(1250D, CDec(Row("SELECT PrjProTotal FROM prjprocn WHERE PrjMaId = @p0", prj)(0)))
+            Assert.Equal({"explorer.exe " & ProgramSession.Ui(Function() f.ProposalDirectory).TrimEnd("\"c)}, Opened(Sub() f.btnProposalFolder.PerformClick()))
         Finally
             Close(f)
             If IO.Directory.Exists(folder) Then IO.Directory.Delete(IO.Path.GetDirectoryName(folder.TrimEnd(IO.Path.DirectorySeparatorChar)), True)
@@ -230,6 +240,38 @@ Public Class QuotesProposalsChangeOrdersTests
             Assert.Single(Rows("SELECT * FROM corma WHERE CorMaId = @p0", co))
         Finally
             Close(uc.FindForm())
+        End Try
+    End Sub
+
+    ' CO-1: Add Change Order makes the change order's folder in the project's Change Orders folder.
+    <Fact>
+    Public Sub CO1_AddChangeOrder_MakesItsFolderInTheProjectsChangeOrdersFolder()
+        Dim prj = NewBiddingProject("Change order folder")
+        Dim uc = OpenChangeOrders(prj)
+        Dim dir = CaltaBex.modPrirolio.defDirectory & prj
+        Try
+            ClickLater(uc.btnAddWorkOrder)
+            Dim box As Form = Nothing
+            For i = 1 To 40
+                box = ProgramSession.Ui(Function() Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(x) x.Visible AndAlso x.Text = "New Change Order"))
+                If box IsNot Nothing Then Exit For
+                ProgramSession.Pump()
+            Next
+            ProgramSession.Ui(Sub()
+                                  box.Controls.OfType(Of DevExpress.XtraEditors.TextEdit)().Single().EditValue = "Extra footing"
+                                  box.AcceptButton.PerformClick()
+                              End Sub)
+            Dim folder = ""
+            For i = 1 To 20
+                Done()
+                folder = CStr(If(Rows("SELECT Directory FROM corma WHERE PrjMaId = @p0", prj).FirstOrDefault()?(0), ""))
+                If folder <> "" AndAlso IO.Directory.Exists(IO.Path.Combine(dir, "Change Orders", folder)) Then Exit For
+            Next
+            Assert.True(IO.Directory.Exists(IO.Path.Combine(dir, "Change Orders", folder)), folder & ": " & String.Join(" | ", ProgramSession.Messages))
+        Finally
+            CloseCostModels(CInt(Row("SELECT IFNULL(MAX(CorMaId), 0) FROM corma WHERE PrjMaId = @p0", prj)(0)))
+            Close(uc.FindForm())
+            If IO.Directory.Exists(dir) Then IO.Directory.Delete(dir, True)
         End Try
     End Sub
 
@@ -345,6 +387,7 @@ Public Class QuotesProposalsChangeOrdersTests
             Assert.Contains("Earthwork", content)
             Assert.Contains("01-15-2030", content)
             Assert.Contains("Prirolio Demo Company", content)
+            Assert.Equal({"explorer.exe " & ProgramSession.Ui(Function() cm.clsCostModel.filePathRfq).TrimEnd("\"c)}, Opened(Sub() cm.btnQuotesFolder.PerformClick()))
         Finally
             Close(cm)
             If IO.Directory.Exists(folder) Then IO.Directory.Delete(IO.Path.GetDirectoryName(folder.TrimEnd(IO.Path.DirectorySeparatorChar)), True)

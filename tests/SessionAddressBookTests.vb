@@ -186,7 +186,7 @@ Public Class SessionAddressBookTests
         End Try
     End Sub
 
-    ' AB-4: Map Link opens the company's address in Google Maps.
+    ' AB-4: Map Link opens the company's address, or its coordinates, in Google Maps.
     <Fact>
     Public Sub AddressBook_MapLinkOpensCompanyAddress()
         Dim name = Unique("AB4 Co")
@@ -200,6 +200,15 @@ Public Class SessionAddressBookTests
             Dim log = OpenLog()
             ProgramSession.Ui(Sub() f.btnMapLink.PerformClick())
             Assert.Equal("https://maps.google.com/?q=" & Uri.EscapeDataString("12 Main St Springfield, IL 62701"), Opened(log))
+            ' With coordinates the map opens at them.
+            Db("UPDATE addcoma SET LocationCoordinates='40.7608,-111.8910' WHERE AddCoNm=@p0", name)
+            ProgramSession.Ui(Sub()
+                                  f.btnRefreshAddBook.PerformClick()
+                                  f.dgvCompany.FocusedRowHandle = f.dgvCompany.LocateByValue("AddCoNm", name)
+                              End Sub)
+            log = OpenLog()
+            ProgramSession.Ui(Sub() f.btnMapLink.PerformClick())
+            Assert.Equal("https://www.google.com/maps?q=40.7608%2C-111.8910", Opened(log))
         Finally
             Db("DELETE FROM addcoma WHERE AddCoNm=@p0", name)
             ProgramSession.Ui(Sub()
