@@ -311,8 +311,8 @@ Public Class BillingTimeReportsTests
     ' tile opens the dashboard.
     <Fact>
     Public Sub HomeReportsTiles_RunTheModulesReportAndDashboard()
-        Dim reportId = NewStoredReport()
-        Dim dashboardId = NewStoredDashboard()
+        ' The seeded report and dashboard of the Home module (002_Prirolio/db/seed_instance.sql).
+        Const reportId = 1, dashboardId = 1
         ' The lists are re-read where a user keeps them: the report manager and the dashboard list.
         ProgramSession.Ui(Sub() main.btnReports.PerformClick())
         ProgramSession.Ui(Sub() Shown(Of frmReportMaster)().Close())
@@ -322,14 +322,14 @@ Public Class BillingTimeReportsTests
         Dim tile = Function(tileName As String) ProgramSession.Ui(Function() UserHome.tileReports.Groups.Cast(Of DevExpress.XtraEditors.TileGroup)().
             SelectMany(Function(g) g.Items.Cast(Of DevExpress.XtraEditors.TileItem)()).Single(Function(t) t.Name = tileName))
         Dim reportTile = tile("Report_" & reportId)
-        Assert.Equal(name, reportTile.Text)
+        Assert.Equal("Project List", reportTile.Text)
         ProgramSession.Ui(Sub() reportTile.PerformItemClick())
         Dim viewer = Shown(Of frmRptViewer)()
-        Assert.Equal(name, ProgramSession.Ui(Function() viewer.Text))
+        Assert.Equal("Project List", ProgramSession.Ui(Function() viewer.Text))
         ProgramSession.Ui(Sub() viewer.Close())
         ProgramSession.Ui(Sub() tile("Dashboard_" & dashboardId).PerformItemClick())
         Dim view = Shown(Of frmDashboard)()
-        Assert.Equal(name, ProgramSession.Ui(Function() view.dbvMaster.Dashboard.Title.Text))
+        Assert.Equal("Projects", ProgramSession.Ui(Function() view.dbvMaster.Dashboard.Title.Text))
         CloseDocument(view)
     End Sub
 End Class

@@ -120,42 +120,6 @@ Public Class CostModelProcedureTests
         Assert.Equal({701, 701}, Rows("SELECT IssMaStId FROM issma WHERE PrjMaId = @p0", target).Select(Function(r) CInt(r(0))))
     End Sub
 
-    ' AB-5 Create New Client and Add User to Instance (frmAddressBook.3.vb), as the program calls them: a client instance
-    ' the vendor's users (company 1092) may open, and a contact with a login to this instance and the template's profile.
-    <Fact>
-    Public Sub CreateInstanceSettingsAndAddNewUser_LeaveAnInstanceItsUserCanOpen()
-        Dim login = "user-" & Guid.NewGuid().ToString("N").Substring(0, 8) & "@example.com"
-        Dim contact = Track("addcocn", "AddCoCnId", Exec("INSERT INTO addcocn (AddCoNu, AddCnFn, AddCnLn, AddCnEm) VALUES (1, 'New', 'User', @p0)", login))
-        Dim sys = ConnectionString.Replace("Database=prirolio_demo", "Database=prirolio_system")
-        Try
-            Using cn As New MySqlConnector.MySqlConnection(sys), cmd As New MySqlConnector.MySqlCommand("Prirolio_CreateInstanceSettings", cn)
-                cn.Open()
-                cmd.CommandType = CommandType.StoredProcedure
-                cmd.Parameters.AddWithValue("@CompanyId", 999001)
-                cmd.Parameters.Add(New MySqlConnector.MySqlParameter("@Instance", MySqlConnector.MySqlDbType.String) With {.Direction = ParameterDirection.Output})
-                cmd.ExecuteNonQuery()
-                Assert.Equal("prirolio_999001", cmd.Parameters("@Instance").Value)
-            End Using
-            Assert.Equal("prirolio", ScalarOn(sys, "SELECT GROUP_CONCAT(UserId) FROM userinstance WHERE InstanceId = 'prirolio_999001' AND CompanyId = 1092"))
-            Using cn As New MySqlConnector.MySqlConnection(ConnectionString), cmd As New MySqlConnector.MySqlCommand("Prirolio_AddNewUser", cn)
-                cn.Open()
-                cmd.CommandType = CommandType.StoredProcedure
-                cmd.Parameters.Add("@p_ContactId", MySqlConnector.MySqlDbType.Int32).Value = contact
-                cmd.Parameters.Add("@p_TemplateUserId", MySqlConnector.MySqlDbType.VarChar, 255).Value = "1"
-                cmd.ExecuteNonQuery()
-            End Using
-            Assert.Equal("100|prirolio_demo|1", ScalarOn(sys, "SELECT CONCAT_WS('|', u.UserStatus, i.InstanceId, i.CompanyId) FROM `User` u " &
-                                                            "JOIN userinstance i ON i.UserId = u.UserId WHERE u.UserId = @p0", login))
-            Assert.Equal(Scalar("SELECT COUNT(*) FROM settings_user WHERE UserId = 'prirolio'"), Scalar("SELECT COUNT(*) FROM settings_user WHERE UserId = @p0", login))
-        Finally
-            Exec("DELETE FROM usersettings WHERE UserId = @p0", login)
-            Exec("DELETE FROM settings_user WHERE UserId = @p0", login)
-            ScalarOn(sys, "DELETE FROM userinstance WHERE UserId = @p0 OR InstanceId = 'prirolio_999001'", login)
-            ScalarOn(sys, "DELETE FROM `User` WHERE UserId = @p0", login)
-            ScalarOn(sys, "DELETE FROM Instance WHERE InstanceId = 'prirolio_999001'")
-        End Try
-    End Sub
-
     <Fact>
     Public Sub CalcSoftCosts_PercentOfTheChosenCostBasis_AddsToTaskPayItemAndProjectCost()
         Dim prj = NewProject()

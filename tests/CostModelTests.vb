@@ -112,7 +112,7 @@ Public Class CostModelTests
     End Sub
 
     ' CM-6: Calc Project prices the estimate from its resources: cost 500 on 10 units, +20 % = 60 a unit; the totals
-    ' the form shows follow.
+    ' the form shows follow (the header's Total Price; margins as fractions, shown as percents).
     <Fact>
     Public Sub CalcProject_PricesPayItemsAndProjectTotals()
         Dim prj = NewProject()
@@ -122,15 +122,16 @@ Public Class CostModelTests
 
         Click(cm.btnCalcProject)
 
-        AssertValues(Row("SELECT * FROM cmopayma WHERE CmoPayId = @p0", pay), ("CmoPayCostTot", 500), ("CmoPayUp", 60), ("CmoPayTot", 600))
-        AssertValues(Row("SELECT * FROM prjma WHERE PrjMaId = @p0", prj), ("PrjMaTotCost", 500), ("PrjMaEstPrice", 600))
+        AssertValues(Row("SELECT * FROM cmopayma WHERE CmoPayId = @p0", pay), ("CmoPayCostTot", 500), ("CmoPayUp", 60), ("CmoPayTot", 600), ("CmoPayCostMargin", 100D / 600D))
+        AssertValues(Row("SELECT * FROM prjma WHERE PrjMaId = @p0", prj), ("PrjMaTotCost", 500), ("PrjMaEstPrice", 600), ("PrjMaEstMargin", 100D / 600D))
+        Assert.Equal(600D, ProgramSession.Ui(Function() CDec(cm.dgvProject.GetRowCellValue(0, "PrjMaContPriceOriginal"))))
         Assert.Equal(600D, ProgramSession.Ui(Function() CDec(cm.clsCostModel.DR_PrjInfo("PrjMaEstPrice"))))
         Dim h = ProgramSession.Ui(Function() cm.dgvCmoPayMa.LocateByValue("CmoPayId", pay))
         Assert.Equal(600D, ProgramSession.Ui(Function() CDec(cm.dgvCmoPayMa.GetRowCellValue(h, "CmoPayTot"))))
     End Sub
 
     ' CM-11: the project's cost codes opened from the cost model; Calc Budget hands the pay item's code down to its
-    ' tasks and resources and sums the coded task quantities into the code's budget quantity.
+    ' tasks and resources and sums the coded task quantities and resource costs into the code's budget.
     <Fact>
     Public Sub CostCodes_CalcBudget_AssignsCodesAndSumsQuantities()
         Dim prj = NewProject()
@@ -140,6 +141,7 @@ Public Class CostModelTests
         Dim task = NewTask(pay, 120)
         Dim res = NewResource(task, 300, 0, 60, 2)
         Dim cm = Open(prj)
+        Click(cm.btnCalcProject)
 
         Click(cm.btnAccountCodes)
         Dim codes = ProgramSession.Find(Of frmPrjCosAcc)()
@@ -148,7 +150,7 @@ Public Class CostModelTests
             Click(codes.btnCalcAccounts)
             Assert.Equal(code, CInt(Row("SELECT CmoCosAccId FROM cmocosma WHERE CmoCosMaId = @p0", task)(0)))
             Assert.Equal(code, CInt(Row("SELECT CmoCosAccId FROM cmoresma WHERE CmoResMaId = @p0", res)(0)))
-            AssertValues(Row("SELECT * FROM cmocosacc WHERE CmoCosAccId = @p0", code), ("CmoCosAccQty", 120))
+            AssertValues(Row("SELECT * FROM cmocosacc WHERE CmoCosAccId = @p0", code), ("CmoCosAccQty", 120), ("CmoCosAccMatEstCost", 120), ("CmoCosAccTotEstCost", 120), ("CmoCosAccTotEstUnitCost", 1))
         Finally
             ProgramSession.Ui(Sub() codes.Close())
         End Try
