@@ -154,10 +154,12 @@ Public Class ProjectManagementTests
         End Try
     End Sub
 
-    ' PM-2: Project Home > Contacts > Add Contact puts the picked contact on the project team.
+    ' PM-2: Project Home > Contacts > Add Contact puts the picked contact on the project team, also after a company
+    ' (a team row without a contact, as Add Company leaves it).
     <Fact>
     Public Sub ProjectTeam_AddContact_SavesTeamMember()
         Dim prj = NewProject()
+        DbFixture.Exec("INSERT INTO project_team (ProjectId, CompanyId) VALUES (@p0, 1)", prj)
         Dim home = OpenProjectHome(prj, Function(h) h.tnpContacts)
         Try
             Dim done = Click(home.Contacts.btnAddContacts)
@@ -167,10 +169,9 @@ Public Class ProjectManagementTests
                                              d.btnDiaOK.PerformClick()
                                          End Sub)
             done()
-            Dim r = DbFixture.Row("SELECT * FROM project_team WHERE ProjectId = @p0", prj)
-            Assert.Equal(1, CInt(r!ContactId))
+            Dim r = DbFixture.Row("SELECT * FROM project_team WHERE ProjectId = @p0 AND ContactId = 1", prj)
             Assert.Equal(1, CInt(r!CompanyId))
-            Assert.Equal(1, ProgramSession.Ui(Function() home.Contacts.dgvPrjContacts.RowCount))
+            Assert.Equal(2, ProgramSession.Ui(Function() home.Contacts.dgvPrjContacts.RowCount))
         Finally
             Close(home)
         End Try

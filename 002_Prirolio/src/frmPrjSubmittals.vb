@@ -238,6 +238,7 @@ Public Class frmPrjSubmittals
         LoadDataSimple(DTSubmRpt, DANSubmRpt, sql, "submarpt")
         'Assign RptSubma Datasource to DTSubmRpt
         RptSubm.DataSource = DTSubmRpt
+        RptSubm.rppSubmittalId.Value = curSubma
         'Get Contact Name via DT
         ' (Works for hard contact report criteria)
         Dim drSubmCn As DataRow

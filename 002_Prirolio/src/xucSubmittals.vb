@@ -280,6 +280,7 @@ Public Class xucSubmittals
 
         LoadDataSimple(DT_Subm, TA_Subm, rptSql, "submarpt")
         rpt.DataSource = DT_Subm
+        rpt.rppSubmittalId.Value = SubmMaId
 
         ' Find looks up dtAddCoCnInfo by its primary key. When the contact is missing, the
         ' greeting starts with an empty name.
