@@ -199,8 +199,8 @@ Public Class frmPrjSubmittals
         PreviewReport(Rpt)
     End Sub
     Public Sub RunSubmReport(action As Integer, dr_subma As DataRow)
-        ' This overwrites the form-level PrjMaId with the row's project. The header, file name and
-        ' log use it from here on.
+        ' This overwrites the form-level PrjMaId with the row's project. The folder, header, file
+        ' name and log use it from here on.
         PrjMaId = dr_subma("PrjMaId")
         prjDirectory = GetPrjDirectory(GetProjectDataRow(PrjMaId))
         'Check if recipient is selected, if not exit
