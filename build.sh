@@ -12,7 +12,7 @@ if [ "${1:-}" = test ]; then
   # Each test class runs in a process of its own: the program is started once per class, as a user starts it.
   failed=0
   for class in $(ls ../../*Tests.vb | xargs -n1 basename | sed 's/\.vb$//'); do
-    timeout 900 xvfb-run -a -s "-screen 0 1600x1000x24" mono --debug xunit.console.exe Prirolio.Tests.dll \
+    timeout 900 xvfb-run -a -s "-screen 0 1920x1200x24" mono --debug xunit.console.exe Prirolio.Tests.dll \
       -noappdomain -parallel none -class "Prirolio.Tests.$class" || { echo "FAILED: $class"; failed=1; }
   done
   exit $failed
