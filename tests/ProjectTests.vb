@@ -122,6 +122,7 @@ Public Class ProjectTests
         Dim name = "P2 new " & Guid.NewGuid().ToString("N").Substring(0, 8)
         Dim f = OpenProjects()
         ProgramSession.Answers.Clear()
+        ProgramSession.Messages.Clear()
         ProgramSession.Answers.Enqueue(DialogResult.No) ' "Do you want to open the new Project?"
         ClickLater(f.btnPrjAddNew)
         Dim dlg = CType(FindForm(Function(x) TypeOf x Is frmEditProject), frmEditProject)
@@ -134,6 +135,7 @@ Public Class ProjectTests
         ProgramSession.Pump(1000)
         Dim id = Scalar("SELECT PrjMaId FROM prjma WHERE PrjMaDe=@p0", name)
         Assert.NotNull(id)
+        Assert.Contains("Do you want to open the new Project?", ProgramSession.Messages)
         Try
             Assert.Equal("Springfield", CStr(Scalar("SELECT PrjMaLocCity FROM prjma WHERE PrjMaId=@p0", id)))
             Assert.NotNull(Scalar("SELECT ItDirId FROM prjma WHERE PrjMaId=@p0", id))
@@ -296,6 +298,40 @@ Public Class ProjectTests
         End Try
     End Sub
 
+    ' P-7/8: "Map Link" on a project with coordinates opens the map at them.
+    <Fact>
+    Public Sub Links_MapOfProjectWithCoordinatesOpensAtThem()
+        Dim id = NewProject("P8 coordinates " & Guid.NewGuid().ToString("N").Substring(0, 8))
+        Scalar("UPDATE prjma SET LocationCoordinates='40.7608,-111.8910' WHERE PrjMaId=@p0", id)
+        Dim log = OpenLog()
+        Try
+            Dim f = OpenProjects()
+            FocusProject(f, id)
+            ClickItem(f.btnMapLink)
+            Assert.Equal({"https://www.google.com/maps?q=40.7608%2C-111.8910"}, WaitLines(log))
+        Finally
+            DropProject(id)
+        End Try
+    End Sub
+
+    ' P-11: "Pay Item Resources" of a project without folders makes them when the user agrees and exports the report
+    ' into its Estimate folder.
+    <Fact>
+    Public Sub Reports_PayItemResourcesExportsIntoTheEstimateFolder()
+        Dim id = NewProject("P11 resources " & Guid.NewGuid().ToString("N").Substring(0, 8))
+        Dim f = OpenProjects()
+        Dim dir = CaltaBex.modPrirolio.defDirectory & id
+        Try
+            FocusProject(f, id)
+            ProgramSession.Answers.Enqueue(DialogResult.Yes) ' "Could not locate Directory, Do you want to create it?"
+            ProgramSession.Ui(Sub() f.btnPayItemResources.PerformClick())
+            Assert.Single(IO.Directory.GetFiles(IO.Path.Combine(dir, "Estimate"), id & "_*.pdf"))
+        Finally
+            DropProject(id)
+            If IO.Directory.Exists(dir) Then IO.Directory.Delete(dir, True)
+        End Try
+    End Sub
+
     ' Enter Bid Results: the bidder picked in the address book (refreshed, the row clicked, OK); its items window opens.
     Private Shared Function EnterBidder(bids As xucPrjBids, company As String) As frmPrjBidResults
         ClickItem(bids.btnEnterBidResults)
@@ -390,7 +426,8 @@ Public Class ProjectTests
         End Try
     End Sub
 
-    ' P-12: "Project Management" opens the project's home; an edit of its details is saved to the project.
+    ' P-12: "Project Management" opens the project's home; a name typed in its details is saved to the project once the
+    ' user clicks outside the details.
     <Fact>
     Public Sub ProjectManagement_OpensProjectHomeAndSavesDetails()
         Dim id = NewProject("P12 home " & Guid.NewGuid().ToString("N").Substring(0, 8))
@@ -400,14 +437,9 @@ Public Class ProjectTests
             ProgramSession.Ui(Sub() f.btnOpenProject.PerformClick())
             Dim home = CType(FindForm(Function(x) TypeOf x Is frmProjectHome AndAlso CInt(CType(x, frmProjectHome).ProjectId) = id), frmProjectHome)
             WaitFor("the project details", Function() home.dgvProjectDetails.RowCount = 1)
-            ProgramSession.Ui(Sub()
-                                  home.dgvProjectDetails.FocusedRowHandle = 0
-                                  CType(home.dgvProjectDetails.GetRow(0), DataRowView).BeginEdit() ' the cell editor is open
-                                  home.dgvProjectDetails.SetRowCellValue(0, "PrjMaOwnNu", "OWN-12")
-                                  home.dgvProjectDetails.UpdateCurrentRow()
-                              End Sub)
-            ProgramSession.Pump(500)
-            Assert.Equal("OWN-12", CStr(Scalar("SELECT PrjMaOwnNu FROM prjma WHERE PrjMaId=@p0", id)))
+            TypeCell(home.dgvProjectDetails, 0, "PrjMaDe", "P12 renamed")
+            ClickCell(home.dgvProjectCostSummary, 0, "PrjMaDirCost")
+            Assert.Equal("P12 renamed", CStr(Scalar("SELECT PrjMaDe FROM prjma WHERE PrjMaId=@p0", id)))
             ProgramSession.Ui(Sub() home.Close())
         Finally
             DropProject(id)

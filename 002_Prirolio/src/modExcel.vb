@@ -72,18 +72,7 @@ Module modExcel
         Try
             ' Start Excel and open the file
             If File.Exists(filePath) Then
-                ' UseShellExecute must be True on .NET to open a document through its file
-                ' association instead of running it as a program.
-                Dim startInfo As New ProcessStartInfo() With {
-                    .FileName = filePath,
-                    .UseShellExecute = True
-                }
-                Try
-                    Process.Start(startInfo)
-                Catch When Environment.OSVersion.Platform = PlatformID.Unix
-                    ' Mono's shell start never reaches the desktop's handler, so the file goes to xdg-open itself.
-                    Process.Start("xdg-open", """" & filePath & """")
-                End Try
+                WebsiteLink(filePath)
             Else
                 MessageBox.Show("Excel file not found.")
             End If
