@@ -47,11 +47,11 @@ Public Class QuotesProposalsChangeOrdersTests
     End Sub
 
     ' Add Proposal: the contact picker, contact checked, OK.
-    Private Shared Sub AddProposal(f As frmProposals)
+    Private Shared Sub AddProposal(f As frmProposals, Optional recipient As Integer = Contact)
         ClickLater(f.btnAddProposal)
         Dim dia = ProgramSession.Find(Of diaSelectContacts)()
         ProgramSession.Ui(Sub()
-                              dia.dtSelectContacts.Select("AddCoCnId=" & Contact).Single()("Selected") = True
+                              dia.dtSelectContacts.Select("AddCoCnId=" & recipient).Single()("Selected") = True
                               dia.btnDiaOK.PerformClick()
                           End Sub)
         Done()
@@ -119,31 +119,73 @@ Public Class QuotesProposalsChangeOrdersTests
         End Try
     End Sub
 
+    ' PR-2: two scopes typed in the new row without a type: each takes the type it is numbered for and is clicked again.
     <Fact>
-    Public Sub PR4_SendProposal_ExportsTheProposalPdfIntoTheProjectProposalsFolder()
-        Dim prj = NewBiddingProject("Proposal send")
+    Public Sub PR2_ScopesTypedWithoutAType_AreNumberedInTheirTypeAndCanBeClicked()
+        Dim prj = NewBiddingProject("Typed scopes")
         Dim f = OpenProposals(prj)
+        Try
+            Dim tabs = CType(f.tpgScopes.Parent, TabControl)
+            Dim header = ProgramSession.Ui(Function() tabs.GetTabRect(tabs.TabPages.IndexOf(f.tpgScopes)))
+            Click(tabs, New Point(header.X + header.Width \ 2, header.Y + header.Height \ 2))
+            For Each scopeText In {"Excludes traffic control", "Excludes permits"}
+                TypeCell(f.dgvPrjScopes, ProgramSession.Ui(Function() GridOf(f.dgvPrjScopes).RowCount - 1), "PrjProScopeDe", scopeText, "Return")
+                ClickCell(f.dgvPrjScopes, 0, "PrjProScopeDe")
+            Next
+            Assert.False(ProgramSession.Ui(Function() f.IsDisposed), String.Join(" | ", ProgramSession.Messages))
+            Dim typed = Rows("SELECT PrjProScopeType, PrjProScopeNu FROM prjproscopes WHERE PrjMaId = @p0 ORDER BY PrjProScopeNu", prj)
+            Assert.Equal({"0:1", "0:2"}, typed.Select(Function(r) r(0).ToString() & ":" & r(1).ToString()))
+        Finally
+            Close(f)
+            Exec("DELETE FROM prjproscopes WHERE PrjMaId = @p0", prj)
+        End Try
+    End Sub
+
+    ' PR-4: with "Project Folders" on, two recipients' proposals selected and sent: each proposal's PDF (naming its own
+    ' recipient) lies in the project's Proposals folder and each recipient gets an Outlook draft that carries it.
+    <Fact>
+    Public Sub PR4_SendProposal_TwoRecipientsEachGetTheirOwnPdfInAnOutlookDraft()
+        Dim prj = NewBiddingProject("Proposal send")
+        Dim recipients = Rows("SELECT AddCoCnId, AddCnEm, CONCAT(AddCnFn, ' ', AddCnLn) FROM addcocn WHERE AddCnEm IS NOT NULL AND AddCnEm <> '' ORDER BY AddCoCnId LIMIT 2")
+        Dim folders = CStr(Row("SELECT SettingValue FROM settings_instance WHERE SettingId = 'Project Folders'")(0))
+        Dim outbox = IO.Directory.CreateDirectory(IO.Path.Combine(IO.Path.GetTempPath(), "pr4-outbox-" & Guid.NewGuid().ToString("N"))).FullName
+        Environment.SetEnvironmentVariable("PRIROLIO_OUTLOOK_OUTBOX", outbox)
+        Exec("UPDATE settings_instance SET SettingValue = '1' WHERE SettingId = 'Project Folders'")
+        Dim f = OpenProposals(prj)
+        Exec("UPDATE settings_instance SET SettingValue = @p0 WHERE SettingId = 'Project Folders'", folders)
         Dim folder = ""
         Try
-            AddProposal(f)
+            For Each r In recipients
+                AddProposal(f, CInt(r(0)))
+            Next
             folder = ProgramSession.Ui(Function() f.ProposalDirectory).Replace("\", IO.Path.DirectorySeparatorChar)
             IO.Directory.CreateDirectory(folder)   ' with "Project Folders" on, the project's folders exist from its creation
-            ProgramSession.Ui(Sub()
-                                  f.dgvProposals.FocusedRowHandle = 0
-                                  f.dgvProposals.SelectRow(0)
-                                  f.btnSendProposal.PerformClick()   ' shown when instance setting "Project Folders" is 1
-                              End Sub)
-            ProgramSession.Pump()
-            Dim pdfs = If(IO.Directory.Exists(folder), IO.Directory.GetFiles(folder, "Proposal_*.pdf"), {})
-            Assert.True(pdfs.Length = 1, folder & ": " & String.Join(" | ", ProgramSession.Messages))
-            Dim content = IO.File.ReadAllText(pdfs(0))
-            Assert.StartsWith("%PDF", content)
-            Assert.True(content.Contains(CStr(Row("SELECT PrjMaDe FROM prjma WHERE PrjMaId = @p0", prj)(0))), content)
-            Assert.Equal(1250D, CDec(Row("SELECT PrjProTotal FROM prjprocn WHERE PrjMaId = @p0", prj)(0)))
+            ClickCell(f.dgvProposals, 0, Nothing)
+            Xdo("keydown ctrl")
+            ClickCell(f.dgvProposals, 1, Nothing)
+            Xdo("keyup ctrl")
+            ClickItem(f.btnSendProposal)
+            Dim deadline = DateTime.Now.AddSeconds(20)
+            While IO.Directory.GetFiles(outbox).Length < 2 AndAlso DateTime.Now < deadline
+                ProgramSession.Pump(500)
+            End While
+            Dim drafts = IO.Directory.GetFiles(outbox).Select(Function(d) IO.File.ReadAllText(d)).ToArray()
+            Assert.True(drafts.Length = 2, String.Join(" | ", ProgramSession.Messages))
+            For Each r In recipients
+                Dim draft = drafts.Single(Function(d) d.Contains("To: " & CStr(r(1))))
+                Dim pdf = Text.RegularExpressions.Regex.Match(draft, "Attachment: (.*\.pdf)").Groups(1).Value.Replace("\", IO.Path.DirectorySeparatorChar)
+                Assert.Equal(folder, IO.Path.GetDirectoryName(pdf) & IO.Path.DirectorySeparatorChar)
+                Dim content = IO.File.ReadAllText(pdf)
+                Assert.StartsWith("%PDF", content)
+                Assert.Contains(CStr(r(2)), content)
+                Assert.True(content.Contains(CStr(Row("SELECT PrjMaDe FROM prjma WHERE PrjMaId = @p0", prj)(0))), content)
+            Next
+            Assert.Equal({1250D, 1250D}, Rows("SELECT PrjProTotal FROM prjprocn WHERE PrjMaId = @p0", prj).Select(Function(r) CDec(r(0))))
             Assert.Equal({"explorer.exe " & ProgramSession.Ui(Function() f.ProposalDirectory).TrimEnd("\"c)}, Opened(Sub() f.btnProposalFolder.PerformClick()))
         Finally
             Close(f)
             If IO.Directory.Exists(folder) Then IO.Directory.Delete(IO.Path.GetDirectoryName(folder.TrimEnd(IO.Path.DirectorySeparatorChar)), True)
+            IO.Directory.Delete(outbox, True)
         End Try
     End Sub
 

@@ -262,11 +262,11 @@ Partial Public Class frmProposals
         Dim strHtml As String = String.Empty
 
         Try
-            Dim ProposalId = dgvProposals.GetFocusedRowCellValue(colPrjProCnId)
-
             If DR_PrjProCn Is Nothing Then
                 Throw New ApplicationException("No proposal row is selected.")
             End If
+            ' The report prints the proposal being sent, also when several selected proposals are sent in turn.
+            Dim ProposalId = DR_PrjProCn!PrjProCnId
 
             If IsDBNull(DR_PrjProCn!AddCoCnId) Then
                 Throw New ApplicationException("The proposal does not have a contact assigned.")
