@@ -91,17 +91,6 @@ Public Class BillingTimeReportsTests
         End Using
     End Function
 
-    ' A dashboard whose file is an uploaded document (docmaster), as Upload Dashboard stores it.
-    Private Function NewStoredDashboard() As Integer
-        Dim design As New DevExpress.DashboardCommon.Dashboard()
-        design.Title.Text = name
-        Dim file = IO.Path.GetTempFileName()
-        design.SaveToXml(file)
-        Dim documentId = Track("docmaster", "DocMaId", Exec("INSERT INTO docmaster (DocMaDe, DocMaTyId, DocMaBlob) VALUES (@p0, 3, @p1)", name, IO.File.ReadAllBytes(file)))
-        IO.File.Delete(file)
-        Return Track("dashboard", "DashboardId", Exec("INSERT INTO dashboard (DashboardDesc, DashboardDataSource, DocumentId, Module) VALUES (@p0, 1, @p1, 'Home')", name, documentId))
-    End Function
-
     ' A mouse click on a tree node (nav bar links, tree lists).
     Private Shared Sub ClickNode(tree As TreeView, node As TreeNode)
         GetType(TreeView).GetMethod("OnNodeMouseClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).
@@ -249,66 +238,183 @@ Public Class BillingTimeReportsTests
         CloseDocument(employees)
     End Sub
 
-    ' R-1: a custom report stored in rptmaster.rptFile: Run and Export shows it, writes its xlsx into Exports and opens it;
-    ' Edit Report → change in the designer → Save to Database writes the changed layout back to its row.
-    <Fact>
-    Public Sub ReportManager_RunAndExport_ThenEditAndSaveLayoutToItsRow()
-        Dim reportId = NewStoredReport()
-        Dim log = IO.Path.Combine(IO.Path.GetTempPath(), "r1-" & Guid.NewGuid().ToString("N") & ".log")
-        Environment.SetEnvironmentVariable("PRIROLIO_OPEN_LOG", log)
-        ProgramSession.Ui(Sub() main.btnReports.PerformClick())
-        Dim manager = Shown(Of frmReportMaster)()
-        WaitFor(Function() manager.dgvReports.LocateByValue("rptId", reportId) >= 0, "the report is not listed")
-        ProgramSession.Ui(Sub()
-                              manager.dgvReports.FocusedRowHandle = manager.dgvReports.LocateByValue("rptId", reportId)
-                              manager.btnRunAndExport.PerformClick()
-                          End Sub)
-        Dim viewer = Shown(Of frmRptViewer)()
-        Assert.Equal(name, ProgramSession.Ui(Function() viewer.Text))
-        Dim exports = IO.Path.Combine(CaltaBex.modPrirolio.defDirectory.Replace("\", "/"), "Exports")
-        Dim files = IO.Directory.GetFiles(exports, name & "_*.xlsx")
-        Assert.Single(files)
-        Assert.True(New IO.FileInfo(files(0)).Length > 0)
-        ProgramSession.Pump(1000)
-        Assert.Equal(files, IO.File.ReadAllLines(log))   ' the workbook opened
-        IO.File.Delete(files(0))
-        ProgramSession.Ui(Sub()
-                              viewer.Close()
-                              manager.btnEditReport.PerformClick()
-                          End Sub)
-        Dim designer = Shown(Of frmRptDesigner)()
-        ProgramSession.Ui(Sub()
-                              Dim label = designer.lstParts.Items.OfType(Of DevExpress.XtraReports.UI.XRLabel)().Single()
-                              designer.lstParts.SelectedItem = label
-                              label.Text = name & " edited"
-                              designer.btnSaveDb.PerformClick()
-                              designer.Close()
-                          End Sub)
-        Dim saved = New Text.UTF8Encoding(False).GetString(CType(Row("SELECT rptFile FROM rptmaster WHERE rptId = @p0", reportId)(0), Byte()))
-        Assert.Contains(name & " edited", saved)
-        ProgramSession.Ui(Sub() manager.Close())
+    ' A project report (a "Project" parameter, as the Projects and Cost Model buttons set it) or a project dashboard of a
+    ' module: the project's pay items.
+    Private Function NewProjectReport(moduleId As String) As Integer
+        Dim layout As New DevExpress.XtraReports.UI.XtraReport() With {.DataMember = "PayItems"}
+        layout.Parameters.Add(New DevExpress.XtraReports.Parameters.Parameter With {.Name = "Project", .Type = GetType(Integer), .Value = 0})
+        Dim source As New DevExpress.DataAccess.Sql.SqlDataSource()
+        Dim query As New DevExpress.DataAccess.Sql.CustomSqlQuery("PayItems", "SELECT CmoPayDe FROM cmopayma WHERE PrjMaId = @Project")
+        query.Parameters.Add(New DevExpress.DataAccess.Sql.QueryParameter With {.Name = "Project", .Type = GetType(Integer), .Value = New DevExpress.DataAccess.Expression("?Project")})
+        source.Queries.Add(query)
+        layout.DataSource = source
+        Dim detail As New DevExpress.XtraReports.UI.DetailBand()
+        Dim label As New DevExpress.XtraReports.UI.XRLabel With {.Name = "lblPayItem"}
+        label.ExpressionBindings.Add(New DevExpress.XtraReports.UI.ExpressionBinding("BeforePrint", "Text", "[CmoPayDe]"))
+        detail.Controls.Add(label)
+        layout.Bands.Add(detail)
+        layout.Bands.Add(New DevExpress.XtraReports.UI.ReportHeaderBand())   ' where the company header goes
+        Using ms As New IO.MemoryStream()
+            layout.SaveLayoutToXml(ms)
+            Return Track("rptmaster", "rptId", Exec("INSERT INTO rptmaster (rptDescription, rptDataSourceType, Module, rptFile) VALUES (@p0, 1, @p1, @p2)", name, moduleId, ms.ToArray()))
+        End Using
+    End Function
+
+    Private Function NewProjectDashboard(moduleId As String) As Integer
+        Dim xml = "<Dashboard><Title Text=""" & name & """ /><Parameters><Parameter Name=""Project"" Type=""System.Int32"" Value=""0"" Visible=""false"" /></Parameters><DataSources>" &
+            "<SqlDataSource Name=""PayItems"" ComponentName=""ds1""><Connection Name=""prirolio"" ProviderKey=""MySql""><Parameters><Parameter Name=""server"" Value=""127.0.0.1"" />" &
+            "<Parameter Name=""database"" Value=""prirolio_demo"" /><Parameter Name=""userid"" Value=""prirolio"" /></Parameters></Connection>" &
+            "<Query Type=""CustomSqlQuery"" Name=""PayItems""><Sql>SELECT CmoPayDe FROM cmopayma WHERE PrjMaId = @Project</Sql>" &
+            "<Parameter Name=""Project"" Type=""DevExpress.DataAccess.Expression"">(System.Int32)(?Project)</Parameter></Query></SqlDataSource></DataSources>" &
+            "<Items><Grid ComponentName=""grid1"" Name=""Pay Items"" DataSource=""ds1"" DataMember=""PayItems"" /></Items></Dashboard>"
+        Dim documentId = Track("docmaster", "DocMaId", Exec("INSERT INTO docmaster (DocMaDe, DocMaTyId, DocMaBlob) VALUES (@p0, 3, @p1)", name, Text.Encoding.UTF8.GetBytes(xml)))
+        Return Track("dashboard", "DashboardId", Exec("INSERT INTO dashboard (DashboardDesc, DashboardDataSource, DocumentId, Module) VALUES (@p0, 1, @p1, @p2)", name, documentId, moduleId))
+    End Function
+
+    ' The report manager's and dashboard list's rows re-read where a user keeps them (the lists they open).
+    Private Sub ReadReportLists()
+        ClickItem(main.btnReports)
+        ProgramSession.Ui(Sub() Shown(Of frmReportMaster)().Close())
+        ClickItem(main.btnDashboards)
+        ProgramSession.Ui(Sub() Shown(Of frmDashBoardList)().Close())
     End Sub
 
-    ' R-3: a dashboard whose file is an uploaded document: Dashboards → View opens it in a tab, Edit opens it in the designer.
+    ' The text a report viewer shows.
+    Private Shared Function ViewerText(viewer As Control) As String
+        Return ProgramSession.Ui(Function() String.Join(vbLf, AllOf(viewer).OfType(Of TextBox)().Select(Function(t) t.Text)))
+    End Function
+
+    Private Shared Iterator Function AllOf(c As Control) As IEnumerable(Of Control)
+        Yield c
+        For Each child As Control In c.Controls
+            For Each x In AllOf(child)
+                Yield x
+            Next
+        Next
+    End Function
+
+    ' R-1: Reports, the stored report's row clicked: Run shows it, Run and Email puts it in an Outlook draft, Run and Export
+    ' writes its workbook into Exports and opens it, Edit Report opens its layout and Save to Database writes it back.
     <Fact>
-    Public Sub Dashboards_ViewAndEdit_LoadTheStoredDashboard()
-        Dim dashboardId = NewStoredDashboard()
-        ProgramSession.Ui(Sub() main.btnDashboards.PerformClick())
-        Dim list = Shown(Of frmDashBoardList)()
-        ProgramSession.Ui(Sub() list.btnRefresh.PerformClick())
-        WaitFor(Function() list.dgvDbdList.LocateByValue("DashboardId", dashboardId) >= 0, "the dashboard is not listed")
+    Public Sub ReportManager_RunEmailExportAndEditTheStoredReport()
+        Dim reportId = NewStoredReport()
+        Dim outbox = IO.Directory.CreateDirectory(IO.Path.Combine(IO.Path.GetTempPath(), "r1-outbox-" & Guid.NewGuid().ToString("N"))).FullName
+        Dim opened = IO.Path.Combine(IO.Path.GetTempPath(), "r1-open-" & Guid.NewGuid().ToString("N") & ".log")
+        Environment.SetEnvironmentVariable("PRIROLIO_OUTLOOK_OUTBOX", outbox)
+        Environment.SetEnvironmentVariable("PRIROLIO_OPEN_LOG", opened)
+        ClickItem(main.btnReports)
+        Dim manager = Shown(Of frmReportMaster)()
+        WaitFor(Function() manager.dgvReports.LocateByValue("rptId", reportId) >= 0, "the report is not listed")
+        ClickCell(manager.dgvReports, ProgramSession.Ui(Function() manager.dgvReports.LocateByValue("rptId", reportId)), "rptDescription")
+        ClickItem(manager.btnRunReport)
+        Dim viewer = Shown(Of frmRptViewer)()
+        Assert.Contains(name, ViewerText(viewer))
+        ProgramSession.Ui(Sub() viewer.Close())
+        ClickItem(manager.btnRunAndEmail)
+        WaitFor(Function() IO.Directory.GetFiles(outbox).Length = 1, "no Outlook draft")
+        Dim draft = IO.File.ReadAllText(IO.Directory.GetFiles(outbox).Single())
+        Assert.Contains("Subject: " & name, draft)
+        Assert.Contains(name, draft.Substring(draft.IndexOf(vbLf & vbLf)))
+        ClickItem(manager.btnRunAndExport)
+        ProgramSession.Ui(Sub() Shown(Of frmRptViewer)().Close())
+        Dim exports = IO.Path.Combine(CaltaBex.modPrirolio.defDirectory.Replace("\", "/"), "Exports")
+        Dim workbook = IO.Directory.GetFiles(exports, name & "_*.xlsx").Single()
+        Assert.True(New IO.FileInfo(workbook).Length > 0)
+        WaitFor(Function() IO.File.Exists(opened), "the workbook was not opened")
+        Assert.Equal(workbook, IO.File.ReadAllLines(opened).Single().Replace("\", "/"))
+        IO.File.Delete(workbook)
+        ClickItem(manager.btnEditReport)
+        Dim designer = Shown(Of frmRptDesigner)()
+        Dim label = ProgramSession.Ui(Function() designer.lstParts.Items.OfType(Of DevExpress.XtraReports.UI.XRLabel)().Single())
+        Click(designer.lstParts, ProgramSession.Ui(Function() designer.lstParts.GetItemRectangle(designer.lstParts.Items.IndexOf(label)).Location + New Size(5, 5)))
+        ProgramSession.Ui(Sub() label.Text = name & " edited")   ' typed into the property grid
+        ClickItem(designer.btnSaveDb)
+        Dim saved = New Text.UTF8Encoding(False).GetString(CType(Row("SELECT rptFile FROM rptmaster WHERE rptId = @p0", reportId)(0), Byte()))
+        Assert.Contains(name & " edited", saved)
         ProgramSession.Ui(Sub()
-                              list.dgvDbdList.FocusedRowHandle = list.dgvDbdList.LocateByValue("DashboardId", dashboardId)
-                              list.btnViewDashboard.PerformClick()
+                              designer.Close()
+                              manager.Close()
                           End Sub)
+        IO.Directory.Delete(outbox, True)
+    End Sub
+
+    ' R-3: Dashboards, the stored dashboard's row clicked: View shows its data in a tab, Export PDF writes them, Edit opens it
+    ' in the designer, Set My Default makes it the dashboard the start shows.
+    <Fact>
+    Public Sub Dashboards_ViewExportEditAndSetMyDefault()
+        Dim prj = NewBillingProject()
+        NewPayItem(prj)
+        Dim dashboardId = NewProjectDashboard("Home")
+        Exec("UPDATE docmaster SET DocMaBlob = REPLACE(DocMaBlob, '@Project', @p0) WHERE DocMaId = (SELECT DocumentId FROM dashboard WHERE DashboardId = @p1)", prj, dashboardId)
+        ClickItem(main.btnDashboards)
+        Dim list = Shown(Of frmDashBoardList)()
+        ClickItem(list.btnRefresh)
+        WaitFor(Function() list.dgvDbdList.LocateByValue("DashboardId", dashboardId) >= 0, "the dashboard is not listed")
+        Dim pick = Sub() ClickCell(list.dgvDbdList, ProgramSession.Ui(Function() list.dgvDbdList.LocateByValue("DashboardId", dashboardId)), "DashboardDesc")
+        pick()
+        ClickItem(list.btnViewDashboard)
         Dim view = Shown(Of frmDashboard)()
         Assert.Equal(name, ProgramSession.Ui(Function() view.dbvMaster.Dashboard.Title.Text))
-        ProgramSession.Ui(Sub() list.btnEditDashboard.PerformClick())
+        Dim pdf = IO.Path.Combine(Environment.CurrentDirectory, "DashboardExport.pdf")
+        IO.File.Delete(pdf)
+        ClickItem(view.btnExportPdf)
+        WaitFor(Function() IO.File.Exists(pdf), "no PDF")
+        Assert.Contains("Paving", IO.File.ReadAllText(pdf))
+        ProgramSession.Ui(Sub() main.tabbedView.ActivateDocument(list))
+        pick()
+        ClickItem(list.btnEditDashboard)
         Dim designer = Shown(Of frmDbDesigner)()
         Assert.Equal(name, ProgramSession.Ui(Function() designer.dbdDesigner.Dashboard.Title.Text))
         CloseDocument(designer)
+        ProgramSession.Ui(Sub() main.tabbedView.ActivateDocument(list))
+        pick()
+        Try
+            ClickItem(list.btnSetMyDefault)
+            Assert.Equal(dashboardId, CInt(Row("SELECT DashboardId FROM usersettings WHERE UserId = 'prirolio'")(0)))
+        Finally
+            Exec("UPDATE usersettings SET DashboardId = NULL WHERE UserId = 'prirolio'")
+            ProgramSession.Ui(Sub() CaltaBex.modPrirolio.drUser("DashboardId") = DBNull.Value)
+        End Try
         CloseDocument(view)
         ProgramSession.Ui(Sub() list.Close())
+    End Sub
+
+    ' R-2: a report put on "Projects" and a dashboard put on "Cost Model" are buttons there that run for the project;
+    ' the cost model's own "Cost Model" report button runs the report it names (none here).
+    <Fact>
+    Public Sub ModuleButtons_ProjectsReportAndCostModelDashboardRunForTheProject()
+        Dim prj = NewBillingProject()
+        NewPayItem(prj)
+        Dim reportId = NewProjectReport("Projects")
+        Dim dashboardId = NewProjectDashboard("Cost Model")
+        ReadReportLists()
+        For Each open In ProgramSession.Ui(Function() Application.OpenForms.OfType(Of frmPrjUser)().ToList())
+            CloseDocument(open)
+        Next
+        ClickItem(main.btnProjects)
+        Dim projects = Shown(Of frmPrjUser)()
+        WaitFor(Function() projects.dgvProjects.LocateByValue("PrjMaId", prj) >= 0, "the project is not listed")
+        ClickCell(projects.dgvProjects, ProgramSession.Ui(Function() projects.dgvProjects.LocateByValue("PrjMaId", prj)), "PrjMaId")
+        Dim button = Function(ribbon As DevExpress.XtraBars.Ribbon.RibbonControl, id As Integer) ProgramSession.Ui(Function() ribbon.Items.Cast(Of DevExpress.XtraBars.BarItem)().
+            Single(Function(i) TypeOf i.Tag Is Dictionary(Of String, Object) AndAlso CInt(CType(i.Tag, Dictionary(Of String, Object))("RptId")) = id))
+        ClickItem(button(projects.RibbonControl1, reportId))
+        Dim viewer = Shown(Of frmRptViewer)()
+        Assert.Equal(prj & " " & name, ProgramSession.Ui(Function() viewer.Text))
+        Assert.Contains("Paving", ViewerText(viewer))
+        CloseDocument(viewer)
+        ClickItem(projects.btnPrjCostModel)
+        Dim costModel = Shown(Of frmPrjCmo)()
+        ClickItem(button(costModel.RibbonControl1, dashboardId))
+        Dim view = Shown(Of frmDashboard)()
+        Assert.Equal(prj & " " & name, ProgramSession.Ui(Function() view.Text))
+        Assert.Equal(prj, CInt(ProgramSession.Ui(Function() view.dbvMaster.Dashboard.Parameters("Project").Value)))
+        CloseDocument(view)
+        Assert.Empty(ProgramSession.Ui(Function() Application.OpenForms.OfType(Of frmRptViewer)().ToList()))   ' the dashboard's button runs no report
+        ProgramSession.Messages.Clear()
+        ClickItem(costModel.btnCostModelReport)
+        Assert.Contains("No report was found.", ProgramSession.Messages)
+        CloseDocument(costModel)
+        CloseDocument(projects)
     End Sub
 
     ' R-2: Home → Reports lists the Home module's reports and dashboards as tiles; a report tile runs the report, a dashboard

@@ -33,6 +33,7 @@ Public NotInheritable Class ProgramSession
 
     Private Shared Sub RunProgram()
         Prirolio.My.MySettings.Default.LoginState = False
+        Prirolio.My.MySettings.Default.FormSize = Size.Empty   ' as on a first start: the window takes the screen, not a size another run saved
         Prirolio.My.MySettings.Default.LoginInstance = ""
         AddHandler Application.Idle, AddressOf OnIdle
         Prirolio.My.MyApplication.Main({})
