@@ -332,6 +332,13 @@ Public Class ProjectTests
         End Try
     End Sub
 
+    ' Clicks the tab of a document (a form shown in the main window's tabs).
+    Private Shared Sub ClickTab(document As Form)
+        Dim tabs = ProgramSession.Ui(Function() ProgramSession.Main.Controls.OfType(Of TabControl)().First())
+        Dim header = ProgramSession.Ui(Function() tabs.GetTabRect(tabs.TabPages.Cast(Of TabPage)().ToList().FindIndex(Function(p) CType(p.Tag, DevExpress.XtraBars.Docking2010.Views.BaseDocument).Control Is document)))
+        UserInput.Click(tabs, New Point(header.X + header.Width \ 2, header.Y + header.Height \ 2))
+    End Sub
+
     ' Enter Bid Results: the bidder picked in the address book (refreshed, the row clicked, OK); its items window opens.
     Private Shared Function EnterBidder(bids As xucPrjBids, company As String) As frmPrjBidResults
         ClickItem(bids.btnEnterBidResults)
@@ -363,13 +370,14 @@ Public Class ProjectTests
             TypeCell(acme.dgvPrjBidResItems, 1, "PrjBidRes_Items_Bid", "20")
             LeaveRow(acme.dgvPrjBidResItems, 0, "CmoPayDe")
             ClickItem(acme.btnCalcBidResults)
+            ClickTab(bids.FindForm())
             Dim beta = EnterBidder(bids, "P9 Beta " & tag)
             ProgramSession.Ui(Sub() Clipboard.SetText("15" & vbCrLf & "25")) ' the Unit Price column copied from Excel
             ClickItem(beta.btnPasteFromExcel)
             ClickItem(beta.btnCalcBidResults)
             Dim acmeTotal = If(typed(0) = pays(0), 12.5 * 10 + 20 * 3, 12.5 * 3 + 20 * 10)
             Assert.Equal($"{acmeTotal:0.00}|225.00", CStr(Scalar("SELECT GROUP_CONCAT(ROUND(PrjBidResBid_Ext_Total,2) ORDER BY PrjBidResAddCo SEPARATOR '|') FROM prjbidres WHERE PrjMaId=@p0", id)))
-            ProgramSession.Ui(Sub() ProgramSession.Main.tabbedView.ActivateDocument(bids.FindForm()))
+            ClickTab(bids.FindForm())
             ClickItem(bids.btnUpdatePayItemPricing)
             Dim acmeAsphalt = If(typed(0) = pays(0), 12.5, 20)
             Assert.Equal($"{(acmeAsphalt + 15) / 2:0.00}|{Math.Min(acmeAsphalt, 15):0.00}|{Math.Max(acmeAsphalt, 15):0.00}",
