@@ -191,9 +191,12 @@ Namespace DevExpress.XtraGrid.Views.Base
         Protected Sub RaiseMouseUp(e As MouseEventArgs)
             RaiseEvent MouseUp(Me, e)
         End Sub
-        Protected Sub RaisePrintInitialize()
-            RaiseEvent PrintInitialize(Me, New PrintInitializeEventArgs())
-        End Sub
+        ' The code may change the print settings (landscape) before the view is printed.
+        Protected Function RaisePrintInitialize() As DevExpress.XtraPrinting.PrintingSystemBase
+            Dim ps As New DevExpress.XtraPrinting.PrintingSystem()
+            RaiseEvent PrintInitialize(Me, New PrintInitializeEventArgs() With {.PrintingSystem = ps, .Link = New DevExpress.XtraPrinting.PrintableComponentLink(ps) With {.Component = _grid}})
+            Return ps
+        End Function
         Protected Sub RaiseLayout()
             RaiseEvent Layout(Me, EventArgs.Empty)
         End Sub
@@ -1030,7 +1033,18 @@ Namespace DevExpress.XtraGrid.Views.Base
             End If
         End Sub
         ' ---- selection ----
+        ' Grid views that select rows by check boxes: the checked rows (Nothing for other views); a row checked or not.
+        Friend Overridable Function CheckedRows() As Integer()
+            Return Nothing
+        End Function
+        Friend Overridable Sub SetRowChecked(rowHandle As Integer, value As Boolean)
+        End Sub
+        Friend Sub RaiseSelectionChanged(action As CollectionChangeAction, rowHandle As Integer)
+            RaiseEvent SelectionChanged(Me, New SelectionChangedEventArgs(action, rowHandle))
+        End Sub
         Public Function GetSelectedRows() As Integer()
+            Dim chk = CheckedRows()
+            If chk IsNot Nothing Then Return chk
             If OptionsSelection.MultiSelect AndAlso _dgv IsNot Nothing AndAlso _dgv.RowCount > 0 Then
                 Dim s As New SortedSet(Of Integer)
                 For Each r As DataGridViewRow In _dgv.SelectedRows
@@ -1049,12 +1063,21 @@ Namespace DevExpress.XtraGrid.Views.Base
             End Get
         End Property
         Public Sub SelectAll()
+            If CheckedRows() IsNot Nothing Then
+                For h = 0 To RowCount - 1
+                    SetRowChecked(h, True)
+                Next
+            End If
             _dgv?.SelectAll()
         End Sub
         Public Sub ClearSelection()
+            For Each h In If(CheckedRows(), New Integer() {})
+                SetRowChecked(h, False)
+            Next
             _dgv?.ClearSelection()
         End Sub
         Public Sub SelectRow(rowHandle As Integer)
+            SetRowChecked(rowHandle, True)
             If _dgv IsNot Nothing AndAlso rowHandle >= 0 AndAlso rowHandle < _dgv.RowCount Then _dgv.Rows(rowHandle).Selected = True
         End Sub
 
@@ -1164,7 +1187,10 @@ Namespace DevExpress.XtraGrid.Views.Base
                                       End Sub
             AddHandler _dgv.LostFocus, Sub() RaiseLostFocus()
             AddHandler _dgv.MouseEnter, Sub() RaiseMouseEnter()
-            AddHandler _dgv.MouseDown, Sub(s, e) RaiseMouseDown(ToGrid(e))
+            AddHandler _dgv.MouseDown, Sub(s, e)
+                                           If _grid IsNot Nothing Then _grid.FocusedView = Me   ' a click in a view focuses it
+                                           RaiseMouseDown(ToGrid(e))
+                                       End Sub
             AddHandler _dgv.MouseUp, AddressOf Dgv_MouseUp
             AddHandler _dgv.MouseWheel, Sub(s, e) _grid?.OnGridMouseWheel(e)
             AddHandler _dgv.CellMouseClick, AddressOf Dgv_CellMouseClick
@@ -1245,9 +1271,12 @@ Namespace DevExpress.XtraGrid.Views.Base
                 Dim table = If(TypeOf _list Is DataView, DirectCast(_list, DataView).Table, Nothing)
                 Dim props = ListBindingHelper.GetListItemProperties(_list)
                 Dim wanted = VisibleColumnsOrdered()
-                Dim same = _dgv.Columns.Count = wanted.Count AndAlso Enumerable.Range(0, wanted.Count).All(Function(i) _dgv.Columns(i).Tag Is wanted(i) AndAlso SameKind(_dgv.Columns(i), wanted(i)))
+                Dim shown = _dgv.Columns.Cast(Of DataGridViewColumn)().Where(Function(d) TypeOf d.Tag Is GridColumn).ToList()   ' (not the check-box column)
+                Dim same = shown.Count = wanted.Count AndAlso Enumerable.Range(0, wanted.Count).All(Function(i) shown(i).Tag Is wanted(i) AndAlso SameKind(shown(i), wanted(i)))
                 If Not same Then
-                    _dgv.Columns.Clear()
+                    For Each d In shown
+                        _dgv.Columns.Remove(d)
+                    Next
                     For Each c In wanted
                         _dgv.Columns.Add(MakeColumn(c))
                     Next
@@ -1745,9 +1774,10 @@ Namespace DevExpress.XtraGrid.Views.Base
                 wb.SaveAs(filePath)
             End Using
         End Sub
-        Private Function PrintDocument() As Printing.PrintDocument
+        Private Function PrintDocument(ps As DevExpress.XtraPrinting.PrintingSystemBase) As Printing.PrintDocument
             Dim rows = ExportTable()
             Dim doc As New Printing.PrintDocument With {.DocumentName = If(ViewCaption <> "", ViewCaption, Name)}
+            doc.DefaultPageSettings.Landscape = ps.PageSettings.Landscape
             Dim index = 0
             AddHandler doc.BeginPrint, Sub() index = 0
             AddHandler doc.PrintPage, Sub(s, e)
@@ -1774,14 +1804,12 @@ Namespace DevExpress.XtraGrid.Views.Base
             Return doc
         End Function
         Public Overrides Sub ShowPrintPreview()
-            RaisePrintInitialize()
-            Using dlg As New PrintPreviewDialog With {.Document = PrintDocument(), .Width = 900, .Height = 700}
+            Using dlg As New PrintPreviewDialog With {.Document = PrintDocument(RaisePrintInitialize()), .Width = 900, .Height = 700}
                 dlg.ShowDialog()
             End Using
         End Sub
         Public Overrides Sub Print()
-            RaisePrintInitialize()
-            PrintDocument().Print()
+            PrintDocument(RaisePrintInitialize()).Print()
         End Sub
     End Class
 

@@ -71,8 +71,10 @@ Namespace DevExpress.XtraGrid
                 If TypeOf _mainView Is ColumnView Then DirectCast(_mainView, ColumnView).RefreshAll()
             End Set
         End Property
+        ' A grid made in code (no designer view) gets a grid view as its main view, as the grid does.
         Public Property MainView As BaseView
             Get
+                If _mainView Is Nothing AndAlso Not Initializing Then MainView = New DevExpress.XtraGrid.Views.Grid.GridView()
                 Return _mainView
             End Get
             Set(value As BaseView)
@@ -104,6 +106,8 @@ Namespace DevExpress.XtraGrid
             End Get
             Set(value As BaseView)
                 If value Is _focusedView Then Return
+                ' The view left posts its edited row first; a row that fails validation keeps the focus.
+                If _focusedView IsNot Nothing AndAlso Not _focusedView.UpdateCurrentRow() Then Return
                 _focusedView = value
                 RaiseEvent FocusedViewChanged(Me, New ViewFocusEventArgs(value))
             End Set
@@ -114,38 +118,87 @@ Namespace DevExpress.XtraGrid
             End Get
         End Property
 
-        ' The main view's focused row changed: show its detail rows (first relation of the level tree).
+        ' The level of the tree a view shows: the tree itself for the main view, else the node whose template it is.
+        Friend Function NodeOf(view As BaseView) As GridLevelNode
+            If view Is Nothing Then Return Nothing
+            If view Is _mainView Then Return LevelTree
+            Return FindNode(LevelTree, view)
+        End Function
+        Private Shared Function FindNode(parent As GridLevelNode, view As BaseView) As GridLevelNode
+            For Each n In parent.Nodes
+                If n.LevelTemplate Is view Then Return n
+                Dim found = FindNode(n, view)
+                If found IsNot Nothing Then Return found
+            Next
+            Return Nothing
+        End Function
+
+        ' A view's focused row changed: below the view, one tab per level under it shows that row's detail rows
+        ' (the level's relation), and each detail view shows its own levels below it in turn.
+        Private ReadOnly _detailTabs As New Dictionary(Of BaseView, TabControl)
+        Private ReadOnly _detailSplits As New Dictionary(Of BaseView, SplitContainer)
         Friend Sub ShowDetail(master As ColumnView)
-            If master IsNot _mainView OrElse LevelTree.Nodes.Count = 0 Then Return
-            Dim node = LevelTree.Nodes(0)
-            Dim detail = TryCast(node.LevelTemplate, ColumnView)
-            If detail Is Nothing Then Return
+            Dim node = NodeOf(master)
+            If node Is Nothing OrElse node.Nodes.Count = 0 Then Return
+            Dim split = If(master Is _mainView, _split, SplitOf(master))
             Dim drv = TryCast(master.GetRow(master.FocusedRowHandle), DataRowView)
-            Dim child As DataView = Nothing
-            If drv IsNot Nothing AndAlso drv.Row.RowState <> DataRowState.Detached AndAlso drv.Row.RowState <> DataRowState.Deleted Then
-                Dim relName = node.RelationName
-                If Not drv.Row.Table.ChildRelations.Contains(relName) AndAlso drv.Row.Table.ChildRelations.Count > 0 Then relName = drv.Row.Table.ChildRelations(0).RelationName
-                If drv.Row.Table.ChildRelations.Contains(relName) Then child = drv.CreateChildView(relName)
+            If drv IsNot Nothing AndAlso (drv.Row.RowState = DataRowState.Detached OrElse drv.Row.RowState = DataRowState.Deleted) Then drv = Nothing
+            Dim tabs As TabControl = Nothing
+            If Not _detailTabs.TryGetValue(master, tabs) Then
+                tabs = New TabControl With {.Dock = DockStyle.Fill}
+                _detailTabs(master) = tabs
+                split.Panel2.Controls.Add(tabs)
             End If
-            detail.GridControl = Me
-            detail.SetDetailSource(child, master, master.FocusedRowHandle)
-            If child Is Nothing Then
-                _split.Panel2Collapsed = True
-                Return
+            Dim pages As New List(Of TabPage)
+            For Each n In node.Nodes
+                Dim detail = TryCast(n.LevelTemplate, ColumnView)
+                If detail Is Nothing Then Continue For
+                Dim child As DataView = Nothing
+                If drv IsNot Nothing Then
+                    Dim relName = n.RelationName
+                    If Not drv.Row.Table.ChildRelations.Contains(relName) AndAlso node.Nodes.Count = 1 AndAlso drv.Row.Table.ChildRelations.Count > 0 Then relName = drv.Row.Table.ChildRelations(0).RelationName
+                    If drv.Row.Table.ChildRelations.Contains(relName) Then child = drv.CreateChildView(relName)
+                End If
+                detail.GridControl = Me
+                detail.SetDetailSource(child, master, master.FocusedRowHandle)
+                If child Is Nothing Then Continue For
+                Dim content As Control = If(n.Nodes.Count > 0, SplitOf(detail), detail.Host)
+                Dim page = TryCast(content.Parent, TabPage)
+                If page Is Nothing Then
+                    page = New TabPage(If(detail.ViewCaption <> "", detail.ViewCaption, n.RelationName))
+                    page.Controls.Add(content)
+                End If
+                pages.Add(page)
+                If _registered.Add(detail) Then RaiseEvent ViewRegistered(Me, New ViewOperationEventArgs(detail))
+                ShowDetail(detail)
+            Next
+            If Not pages.SequenceEqual(tabs.TabPages.Cast(Of TabPage)()) Then
+                Dim i = tabs.SelectedIndex
+                Dim selected = If(i >= 0 AndAlso i < tabs.TabPages.Count, tabs.TabPages(i), Nothing)
+                tabs.TabPages.Clear()
+                tabs.TabPages.AddRange(pages.ToArray())
+                If pages.Count > 0 Then tabs.SelectedIndex = Math.Max(0, pages.IndexOf(selected))
             End If
-            If Not _split.Panel2.Controls.Contains(detail.Host) Then
-                _split.Panel2.Controls.Clear()
-                _split.Panel2.Controls.Add(detail.Host)
-            End If
-            If _split.Panel2Collapsed Then
-                _split.Panel2Collapsed = False
+            If pages.Count = 0 Then
+                split.Panel2Collapsed = True
+            ElseIf split.Panel2Collapsed Then
+                split.Panel2Collapsed = False
                 Try
-                    _split.SplitterDistance = Math.Max(1, _split.Height * 3 \ 5)
+                    split.SplitterDistance = Math.Max(1, split.Height * 3 \ 5)
                 Catch ex As InvalidOperationException
                 End Try
             End If
-            If _registered.Add(detail) Then RaiseEvent ViewRegistered(Me, New ViewOperationEventArgs(detail))
         End Sub
+        ' A detail view with levels of its own: the view above, its detail tabs below.
+        Private Function SplitOf(view As ColumnView) As SplitContainer
+            Dim s As SplitContainer = Nothing
+            If Not _detailSplits.TryGetValue(view, s) Then
+                s = New SplitContainer With {.Dock = DockStyle.Fill, .Orientation = Orientation.Horizontal, .Panel2Collapsed = True}
+                s.Panel1.Controls.Add(view.Host)
+                _detailSplits(view) = s
+            End If
+            Return s
+        End Function
         Friend Sub OnProcessGridKey(e As KeyEventArgs)
             RaiseEvent ProcessGridKey(Me, e)
         End Sub

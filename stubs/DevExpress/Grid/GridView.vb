@@ -407,10 +407,10 @@ Namespace DevExpress.XtraGrid.Views.Grid
             Return 0
         End Function
 
-        ' ---- master-detail: the first level shows the focused master row's detail rows ----
+        ' ---- master-detail: the levels under this view's level show the focused master row's detail rows ----
         Private Function Level() As GridLevelNode
-            If _grid Is Nothing OrElse _grid.MainView IsNot Me OrElse _grid.LevelTree.Nodes.Count = 0 Then Return Nothing
-            Return _grid.LevelTree.Nodes(0)
+            Dim n = _grid?.NodeOf(Me)
+            Return If(n Is Nothing OrElse n.Nodes.Count = 0, Nothing, n)
         End Function
         Public Function IsMasterRow(rowHandle As Integer) As Boolean
             Return GetRelationCount(rowHandle) > 0
@@ -428,7 +428,9 @@ Namespace DevExpress.XtraGrid.Views.Grid
         Public Function GetDetailView(rowHandle As Integer, relationIndex As Integer) As BaseView
             Dim lv = Level()
             If lv Is Nothing OrElse rowHandle <> FocusedRowHandle Then Return Nothing
-            Return TryCast(lv.LevelTemplate, ColumnView)
+            Dim relName = GetRelationName(rowHandle, relationIndex)
+            Dim n = If(lv.Nodes.FirstOrDefault(Function(x) x.RelationName = relName), If(relationIndex >= 0 AndAlso relationIndex < lv.Nodes.Count, lv.Nodes(relationIndex), Nothing))
+            Return TryCast(n?.LevelTemplate, ColumnView)
         End Function
         Public Function GetMasterRowExpanded(rowHandle As Integer) As Boolean
             Return Level() IsNot Nothing AndAlso rowHandle = FocusedRowHandle
@@ -509,6 +511,64 @@ Namespace DevExpress.XtraGrid.Views.Grid
             OptionsBehavior.Editable = v.OptionsBehavior.Editable
             OptionsView.ShowGroupPanel = v.OptionsView.ShowGroupPanel
             EndUpdate()
+        End Sub
+
+        ' ---- check-box row selection (MultiSelect with CheckBoxRowSelect): a check column before the columns; a ticked
+        ' row is selected. With a CheckBoxSelectorField the check is that field of the row, else the view keeps it. ----
+        Private _selector As DataGridViewCheckBoxColumn
+        Private ReadOnly _checked As New HashSet(Of Object)
+        Private ReadOnly Property ChecksRows As Boolean
+            Get
+                Return OptionsSelection.MultiSelect AndAlso OptionsSelection.MultiSelectMode = GridMultiSelectMode.CheckBoxRowSelect
+            End Get
+        End Property
+        Friend Overrides Sub ApplyOptions()
+            MyBase.ApplyOptions()
+            If _dgv Is Nothing OrElse ChecksRows = (_selector IsNot Nothing AndAlso _dgv.Columns.Contains(_selector)) Then Return
+            If _selector Is Nothing Then
+                _selector = New DataGridViewCheckBoxColumn With {.Name = "CheckBoxSelector", .HeaderText = "", .Width = 30, .ReadOnly = True,
+                    .SortMode = DataGridViewColumnSortMode.NotSortable, .Resizable = DataGridViewTriState.False}
+                AddHandler _dgv.CellValueNeeded, Sub(s, e) If e.ColumnIndex = _selector.Index AndAlso _dgv.Columns.Contains(_selector) Then e.Value = IsRowChecked(e.RowIndex)
+                AddHandler _dgv.CellMouseClick, Sub(s, e)
+                                                    If e.Button = MouseButtons.Left AndAlso _dgv.Columns.Contains(_selector) AndAlso e.ColumnIndex = _selector.Index Then ToggleRow(e.RowIndex)
+                                                End Sub
+                AddHandler _dgv.KeyDown, Sub(s, e)
+                                             If e.KeyCode = Keys.Space AndAlso ChecksRows AndAlso Not _dgv.IsCurrentCellInEditMode AndAlso _dgv.CurrentCell IsNot Nothing Then ToggleRow(_dgv.CurrentCell.RowIndex) : e.Handled = True
+                                         End Sub
+            End If
+            If ChecksRows Then
+                _dgv.Columns.Insert(0, _selector)
+                _selector.DisplayIndex = 0
+            Else
+                _dgv.Columns.Remove(_selector)
+            End If
+        End Sub
+        Private Function IsRowChecked(rowHandle As Integer) As Boolean
+            Dim item = GetRow(rowHandle)
+            If item Is Nothing OrElse rowHandle >= RowCount Then Return False
+            If OptionsSelection.CheckBoxSelectorField = "" Then Return _checked.Contains(If(TryCast(item, DataRowView)?.Row, item))
+            Dim v = ValueOf(item, OptionsSelection.CheckBoxSelectorField)
+            Return v IsNot Nothing AndAlso Not TypeOf v Is DBNull AndAlso CBool(v)
+        End Function
+        Private Sub ToggleRow(rowHandle As Integer)
+            SetRowChecked(rowHandle, Not IsRowChecked(rowHandle))
+        End Sub
+        Friend Overrides Function CheckedRows() As Integer()
+            If Not ChecksRows Then Return Nothing
+            Return Enumerable.Range(0, RowCount).Where(AddressOf IsRowChecked).ToArray()
+        End Function
+        Friend Overrides Sub SetRowChecked(rowHandle As Integer, value As Boolean)
+            Dim item = GetRow(rowHandle)
+            If Not ChecksRows OrElse item Is Nothing OrElse rowHandle >= RowCount OrElse IsRowChecked(rowHandle) = value Then Return
+            If OptionsSelection.CheckBoxSelectorField <> "" Then
+                StoreValue(item, OptionsSelection.CheckBoxSelectorField, value)
+            ElseIf value Then
+                _checked.Add(If(TryCast(item, DataRowView)?.Row, item))
+            Else
+                _checked.Remove(If(TryCast(item, DataRowView)?.Row, item))
+            End If
+            RefreshRow(rowHandle)
+            RaiseSelectionChanged(If(value, CollectionChangeAction.Add, CollectionChangeAction.Remove), rowHandle)
         End Sub
 
         Friend Overrides Sub RaiseRowStyle(rowHandle As Integer, appearance As AppearanceObject)
