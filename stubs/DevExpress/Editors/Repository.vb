@@ -323,6 +323,12 @@ Namespace DevExpress.XtraEditors.Repository
                 Return PopupView
             End Get
         End Property
+        ' The popup view (its columns and options) is copied with the rest.
+        Public Overrides Sub Assign(item As RepositoryItem)
+            MyBase.Assign(item)
+            Dim g = TryCast(item, RepositoryItemGridLookUpEdit)
+            If g IsNot Nothing Then View.Assign(g.View, False)
+        End Sub
         ' One column per field of the data source, as the popup grid would show.
         Public Sub PopulateViewColumns()
             Dim list = GetItems()
