@@ -2416,12 +2416,16 @@ CREATE OR REPLACE VIEW vwresourceaudit AS
   FROM cmoresma r LEFT JOIN cmoresli l ON l.CmoResLiUi = r.CmoResLiId;
 
 CREATE OR REPLACE VIEW vwrfqquoteanalysis AS
-  SELECT q.*, n.RfqMaCnStatus, n.RfqQteTot, n.RfqQteAward, i.AddCoNm, i.AddCnFnLn
-  FROM qtema_res q LEFT JOIN rfqmacn n ON n.RfqMaCnId = q.RfqCnId LEFT JOIN vwaddcocninfo i ON i.AddCoCnId = n.AddCoCnId;
+  SELECT q.*, n.RfqMaCnId, n.RfqMaCnStatus, n.RfqQteTot, n.RfqQteAward, i.AddCoNm, i.AddCnFnLn,
+         q.CmoResLiCode AS QteItemCode, q.CmoResLiDe AS QteItemDesc, q.CmoResLiUm AS QteItemUm, l.CmoResLiBr AS LibraryRate, t.TdeDesc
+  FROM qtema_res q LEFT JOIN rfqmacn n ON n.RfqMaCnId = q.RfqCnId LEFT JOIN vwaddcocninfo i ON i.AddCoCnId = n.AddCoCnId
+  LEFT JOIN cmoresli l ON l.CmoResLiUi = q.CmoResLiId LEFT JOIN trade t ON t.TdeId = q.QteTdeId;
 
 CREATE OR REPLACE VIEW vwrfqquoteanalysispaycost AS
-  SELECT q.*, n.RfqMaCnStatus, n.RfqQteTot, n.RfqQteAward, i.AddCoNm, i.AddCnFnLn
-  FROM qtema_pay q LEFT JOIN rfqmacn n ON n.RfqMaCnId = q.RfqCnId LEFT JOIN vwaddcocninfo i ON i.AddCoCnId = n.AddCoCnId;
+  SELECT q.*, n.RfqMaCnId, n.RfqMaCnStatus, n.RfqQteTot, n.RfqQteAward, i.AddCoNm, i.AddCnFnLn,
+         q.CmoResLiCode AS QteItemCode, q.CmoResLiDe AS QteItemDesc, q.CmoResLiUm AS QteItemUm, t.TdeDesc
+  FROM qtema_pay q LEFT JOIN rfqmacn n ON n.RfqMaCnId = q.RfqCnId LEFT JOIN vwaddcocninfo i ON i.AddCoCnId = n.AddCoCnId
+  LEFT JOIN trade t ON t.TdeId = q.QteTdeId;
 
 CREATE OR REPLACE VIEW vwrptbluestakelog AS
   SELECT b.*, p.PrjMaDe FROM bluma b LEFT JOIN prjma p ON p.PrjMaId = b.PrjMaId;

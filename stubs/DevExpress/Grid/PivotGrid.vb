@@ -107,11 +107,12 @@ Namespace DevExpress.XtraPivotGrid
             _dgv.Columns.Clear()
             _dgv.Rows.Clear()
             For Each f In rf
-                _dgv.Columns.Add("r" & _dgv.Columns.Count, f.Caption)
+                _dgv.Columns.Add("r" & _dgv.Columns.Count, f.HeaderText)
             Next
             For Each ck In _colKeys
                 For i = 0 To df.Count - 1
-                    _dgv.Columns.Add("c" & _dgv.Columns.Count, If(cf.Count = 0, df(i).Caption, KeyText(ck) & If(df.Count > 1, " - " & df(i).Caption, "")))
+                    Dim colText = String.Join(" | ", cf.Select(Function(f, j) f.ValueFormat.GetDisplayText(ck(j))))
+                    _dgv.Columns.Add("c" & _dgv.Columns.Count, If(cf.Count = 0, df(i).HeaderText, colText & If(df.Count > 1, " - " & df(i).HeaderText, "")))
                 Next
             Next
             If df.Count > 0 AndAlso OptionsView.ShowRowGrandTotals Then _dgv.Columns.Add("t", "Grand Total")
@@ -206,12 +207,42 @@ Namespace DevExpress.XtraPivotGrid
     End Class
     Public Class PivotGridField
         Inherits Component
+        Friend Grid As PivotGridControl
+        Private _area As PivotArea, _areaIndex As Integer = -1, _visible As Boolean = True
         Public Property Name As String = ""
         Public Property FieldName As String = ""
         Public Property Caption As String = ""
+        ' Moving or showing a field lays the grid out anew.
         Public Property Area As PivotArea
-        Public Property AreaIndex As Integer = -1
-        Public Property Visible As Boolean = True
+            Get
+                Return _area
+            End Get
+            Set(value As PivotArea)
+                _area = value : Grid?.RefreshData()
+            End Set
+        End Property
+        Public Property AreaIndex As Integer
+            Get
+                Return _areaIndex
+            End Get
+            Set(value As Integer)
+                _areaIndex = value : Grid?.RefreshData()
+            End Set
+        End Property
+        Public Property Visible As Boolean
+            Get
+                Return _visible
+            End Get
+            Set(value As Boolean)
+                _visible = value : Grid?.RefreshData()
+            End Set
+        End Property
+        ' The header shows the caption, else the field name.
+        Friend ReadOnly Property HeaderText As String
+            Get
+                Return If(Caption <> "", Caption, FieldName)
+            End Get
+        End Property
         Public Property SortOrder As PivotSortOrder
         Public Property DataBinding As DataSourceColumnBinding
         Public Property FieldEdit As DevExpress.XtraEditors.Repository.RepositoryItem
@@ -235,6 +266,11 @@ Namespace DevExpress.XtraPivotGrid
             For Each f In fields
                 Add(f)
             Next
+        End Sub
+        Protected Overrides Sub InsertItem(index As Integer, item As PivotGridField)
+            MyBase.InsertItem(index, item)
+            item.Grid = _grid
+            _grid.RefreshData()
         End Sub
     End Class
 
