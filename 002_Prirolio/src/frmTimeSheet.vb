@@ -918,6 +918,7 @@ ValidDate:
 
         SetupTImePeriod()
         SetupDropDownEmployee()
+        SetupResourceLibrary()   ' the resource look-up Enter Time copies, as the scheduler sets it up before its time entry
         SetupPrjCostAccounts()
         colResourceSheetResponsibility.ColumnEdit = rilEmployees
         colTimeSheetAppBy.ColumnEdit = rilEmployees

@@ -1803,10 +1803,10 @@ Namespace DevExpress.XtraGrid.Views.Base
                                       End Sub
             Return doc
         End Function
+        ' The preview shows the grid's rows as text, with its exports, as a printable link's preview does.
         Public Overrides Sub ShowPrintPreview()
-            Using dlg As New PrintPreviewDialog With {.Document = PrintDocument(RaisePrintInitialize()), .Width = 900, .Height = 700}
-                dlg.ShowDialog()
-            End Using
+            Dim ps = RaisePrintInitialize()
+            Call New DevExpress.XtraPrinting.PrintableComponentLink(ps) With {.Component = If(CObj(_grid), Host), .Landscape = ps.PageSettings.Landscape}.ShowPreview()
         End Sub
         Public Overrides Sub Print()
             PrintDocument(RaisePrintInitialize()).Print()

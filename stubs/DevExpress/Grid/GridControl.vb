@@ -74,7 +74,7 @@ Namespace DevExpress.XtraGrid
         ' A grid made in code (no designer view) gets a grid view as its main view, as the grid does.
         Public Property MainView As BaseView
             Get
-                If _mainView Is Nothing AndAlso Not Initializing Then MainView = New DevExpress.XtraGrid.Views.Grid.GridView()
+                If _mainView Is Nothing AndAlso Not Initializing Then Me.MainView = New DevExpress.XtraGrid.Views.Grid.GridView()
                 Return _mainView
             End Get
             Set(value As BaseView)
