@@ -75,6 +75,23 @@ Public Class CostModelTests
         Assert.True(ProgramSession.Messages.Count - shown = messages, item.Caption & ": " & String.Join(" | ", ProgramSession.Messages.Skip(shown)))
     End Sub
 
+    ' An item whose dialog lists rows with check boxes: the row whose field holds the value ticked by a click, then OK.
+    Private Shared Sub TickInDialog(Of T As Form)(item As DevExpress.XtraBars.BarItem, view As Func(Of T, DevExpress.XtraGrid.Views.Base.ColumnView),
+                                                 field As String, value As Object, ok As Action(Of T))
+        ProgramSession.Main.BeginInvoke(Sub() item.PerformClick())
+        Dim d = ProgramSession.Find(Of T)()
+        Assert.True(d IsNot Nothing, "no " & GetType(T).Name & "; messages: " & String.Join(" | ", ProgramSession.Messages))
+        Dim h = -1
+        For i = 1 To 50
+            h = ProgramSession.Ui(Function() If(d.Visible, view(d).LocateByValue(field, value), -1))
+            If h >= 0 Then Exit For
+            ProgramSession.Pump()
+        Next
+        TickRow(view(d), h)
+        ProgramSession.Ui(Sub() ok(d))
+        ProgramSession.Pump()
+    End Sub
+
     ' CM-1/2: a pay item and a work task under it; the quantity entered in the pay item grid reaches the task.
     <Fact>
     Public Sub AddPayItem_AddTask_QuantityFlowsToTheTask()
@@ -144,13 +161,41 @@ Public Class CostModelTests
         Click(cm.btnAccountCodes)
         Dim codes = ProgramSession.Find(Of frmPrjCosAcc)()
         Assert.NotNull(codes)
+        Dim printed As Form = Nothing
         Try
             Click(codes.btnCalcAccounts)
             Assert.Equal(code, CInt(Row("SELECT CmoCosAccId FROM cmocosma WHERE CmoCosMaId = @p0", task)(0)))
             Assert.Equal(code, CInt(Row("SELECT CmoCosAccId FROM cmoresma WHERE CmoResMaId = @p0", res)(0)))
             AssertValues(Row("SELECT * FROM cmocosacc WHERE CmoCosAccId = @p0", code), ("CmoCosAccQty", 120))
+            ' Print-Export Grid previews the codes as printed (landscape, set by the screen's PrintInitialize)
+            Click(codes.btnPrintGrid)
+            printed = ProgramSession.Ui(Function() Application.OpenForms.Cast(Of Form)().LastOrDefault(
+                Function(f) f.Controls.OfType(Of TextBox)().Any(Function(t) t.Text.Contains("02-100"))))
+            Assert.NotNull(printed)
         Finally
-            ProgramSession.Ui(Sub() codes.Close())
+            ProgramSession.Ui(Sub()
+                                  printed?.Close()
+                                  codes.Close()
+                              End Sub)
+        End Try
+    End Sub
+
+    ' CM-5: Create Import Template writes the pay items, in the pay item grid's layout, into an xlsx in the project folder.
+    <Fact>
+    Public Sub CreateImportTemplate_WritesThePayItemsIntoAnXlsx()
+        Dim prj = NewProject()
+        Dim cm = Open(prj)
+        Dim folder = ProgramSession.Ui(Function() cm.clsCostModel.prjDirectory).Replace("\", "/")
+        ProgramSession.Answers.Enqueue(DialogResult.No)   ' "Do you want to open file?"
+        Click(cm.btnCreateTakeoffTemplate, messages:=1)
+        Dim files = IO.Directory.GetFiles(folder, "*Pay Items Template - *.xlsx")
+        Try
+            Assert.Single(files)
+            Assert.True(New IO.FileInfo(files(0)).Length > 0)
+        Finally
+            For Each f In files
+                IO.File.Delete(f)
+            Next
         End Try
     End Sub
 
@@ -192,18 +237,10 @@ Public Class CostModelTests
         Exec("UPDATE cmocosma SET CmoCosMaDe = 'Pour slab', CmoCosMaQ1Um = 'SF' WHERE CmoCosMaId = @p0", task)
         Dim libRes = NewLibraryResource(1, 0, 25)
         Dim cm = Open(prj)
-        ProgramSession.Ui(Sub()
-                              cm.dgvCmoPayMa.FocusedRowHandle = cm.dgvCmoPayMa.LocateByValue("CmoPayId", pay)
-                              cm.grcPrjCmo.FocusedView = cm.dgvCmoCosMa
-                          End Sub)
-        ProgramSession.Pump()
-        ProgramSession.Ui(Sub() cm.dgvCmoCosMa.FocusedRowHandle = cm.dgvCmoCosMa.LocateByValue("CmoCosMaId", task))
+        ClickCell(cm.dgvCmoPayMa, ProgramSession.Ui(Function() cm.dgvCmoPayMa.LocateByValue("CmoPayId", pay)), "CmoPayDe")
+        ClickCell(cm.dgvCmoCosMa, ProgramSession.Ui(Function() cm.dgvCmoCosMa.LocateByValue("CmoCosMaId", task)), "CmoCosMaDe")
 
-        Dialog(Of diaSelectResources)(Sub(d)
-                                          dtResourceLibrary.Select("CmoResLiUi = " & libRes).Single()("Selected") = True
-                                          d.btnOK.PerformClick()
-                                      End Sub, Function(d) dtResourceLibrary.Columns.Contains("Selected") AndAlso dtResourceLibrary.Select("CmoResLiUi = " & libRes).Any())
-        Click(cm.btnResAddResource)
+        TickInDialog(Of diaSelectResources)(cm.btnResAddResource, Function(d) d.dgvSelectResources, "CmoResLiUi", libRes, Sub(d) d.btnOK.PerformClick())
         Assert.Single(Rows("SELECT * FROM cmoresma WHERE CmoCosMaId = @p0 AND CmoResLiId = @p1", task, libRes))
     End Sub
 
@@ -222,11 +259,7 @@ Public Class CostModelTests
         NewResource(task, 300, 0, 100, 5)  ' material 500
         Dim cm = Open(prj)
 
-        Dialog(Of frmProjectSoftCostLibrary)(Sub(d)
-                                                 d.dgvProjectSoftCostLibrary.FocusedRowHandle = d.dgvProjectSoftCostLibrary.LocateByValue("ProjectSoftCostLibId", libSoft)
-                                                 d.btnOkDialog.PerformClick()
-                                             End Sub)
-        Click(cm.btnImportSoftCost)
+        TickInDialog(Of frmProjectSoftCostLibrary)(cm.btnImportSoftCost, Function(d) d.dgvProjectSoftCostLibrary, "ProjectSoftCostLibId", libSoft, Sub(d) d.btnOkDialog.PerformClick())
 
         Dim soft = Row("SELECT * FROM projectsoftcost WHERE ProjectId = @p0", prj)
         Assert.StartsWith("Labour burden", CStr(soft("ProjectSoftCostDesc")))

@@ -161,11 +161,9 @@ Public Class ProjectManagementTests
         Dim home = OpenProjectHome(prj, Function(h) h.tnpContacts)
         Try
             Dim done = Click(home.Contacts.btnAddContacts)
-            Answer(Of diaSelectContacts)(Function(d) True,
-                                         Sub(d)
-                                             d.dtSelectContacts.Select("AddCoCnId = 1").Single()!Selected = True
-                                             d.btnDiaOK.PerformClick()
-                                         End Sub)
+            Dim d = ProgramSession.Find(Of diaSelectContacts)()
+            TickRow(d.dgvSelectContacts, ProgramSession.Ui(Function() d.dgvSelectContacts.LocateByValue("AddCoCnId", 1)))
+            ProgramSession.Ui(Sub() d.btnDiaOK.PerformClick())
             done()
             Dim r = DbFixture.Row("SELECT * FROM project_team WHERE ProjectId = @p0", prj)
             Assert.Equal(1, CInt(r!ContactId))

@@ -218,10 +218,8 @@ Public Class ProjectTests
                 ClickLater(pick.Item1)
                 Dim who = CType(FindForm(Function(x) TypeOf x Is diaSelectContacts), diaSelectContacts)
                 WaitFor("the contacts", Function() who.dgvSelectContacts.LocateByValue("AddCoCnId", 1) >= 0)
-                ProgramSession.Ui(Sub()
-                                      who.dgvSelectContacts.FocusedRowHandle = who.dgvSelectContacts.LocateByValue("AddCoCnId", 1)
-                                      who.btnDiaOK.PerformClick()
-                                  End Sub)
+                ClickCell(who.dgvSelectContacts, ProgramSession.Ui(Function() who.dgvSelectContacts.LocateByValue("AddCoCnId", 1)), "AddCnFnLn")
+                ProgramSession.Ui(Sub() who.btnDiaOK.PerformClick())
                 ProgramSession.Pump(500)
                 Assert.Equal(1, CInt(Scalar("SELECT IFNULL(" & pick.Item2 & ",0) FROM prjma WHERE PrjMaId=@p0", id)))
             Next

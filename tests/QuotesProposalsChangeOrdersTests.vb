@@ -50,10 +50,8 @@ Public Class QuotesProposalsChangeOrdersTests
     Private Shared Sub AddProposal(f As frmProposals)
         ClickLater(f.btnAddProposal)
         Dim dia = ProgramSession.Find(Of diaSelectContacts)()
-        ProgramSession.Ui(Sub()
-                              dia.dtSelectContacts.Select("AddCoCnId=" & Contact).Single()("Selected") = True
-                              dia.btnDiaOK.PerformClick()
-                          End Sub)
+        TickRow(dia.dgvSelectContacts, ProgramSession.Ui(Function() dia.dgvSelectContacts.LocateByValue("AddCoCnId", Contact)))
+        ProgramSession.Ui(Sub() dia.btnDiaOK.PerformClick())
         Done()
     End Sub
 
@@ -289,6 +287,12 @@ Public Class QuotesProposalsChangeOrdersTests
         Return ProgramSession.Ui(Function() Application.OpenForms.OfType(Of frmPrjCmo)().Single(Function(f) f.curProject = prj AndAlso f.woId = 0))
     End Function
 
+    ' The cost model's Quotes ribbon page, which shows its RFQ grid.
+    Private Shared Sub ShowQuotes(cm As frmPrjCmo)
+        ProgramSession.Ui(Sub() ProgramSession.Main.RibbonControl1.SelectedPage = cm.rpgQuotes)
+        ProgramSession.Pump()
+    End Sub
+
     <Fact>
     Public Sub Q1_NewTaskSubcontractRfq_PicksTradeAndVendor_WritesRfqNamedAfterTheTrade()
         Dim prj = NewBiddingProject("Quotes")
@@ -296,19 +300,12 @@ Public Class QuotesProposalsChangeOrdersTests
         Try
             ClickLater(cm.btnNewPayCostQuote)
             Dim trades = ProgramSession.Find(Of diaPrjQteTdeSel)()
-            ProgramSession.Ui(Sub()
-                                  Dim v = trades.dgvTradeSelection
-                                  For h = 0 To v.RowCount - 1
-                                      If CInt(v.GetDataRow(h)("TdeId")) = 2 Then v.SelectRow(h)
-                                  Next
-                                  trades.btnDiaOk.PerformClick()
-                              End Sub)
+            TickRow(trades.dgvTradeSelection, ProgramSession.Ui(Function() trades.dgvTradeSelection.LocateByValue("TdeId", 2)))
+            ProgramSession.Ui(Sub() trades.btnDiaOk.PerformClick())
             Dim vendors = ProgramSession.Find(Of diaSelectContacts)()
             Assert.True(vendors IsNot Nothing, failure & String.Join(" | ", ProgramSession.Messages))
-            ProgramSession.Ui(Sub()
-                                  vendors.dtSelectContacts.Select("AddCoCnId=" & Contact).Single()("Selected") = True
-                                  vendors.btnDiaOK.PerformClick()
-                              End Sub)
+            TickRow(vendors.dgvSelectContacts, ProgramSession.Ui(Function() vendors.dgvSelectContacts.LocateByValue("AddCoCnId", Contact)))
+            ProgramSession.Ui(Sub() vendors.btnDiaOK.PerformClick())
             Done()
             Dim rfq = Row("SELECT * FROM rfqma WHERE PrjMaId = @p0", prj)
             Dim id = CInt(rfq("RfqMaId"))
@@ -327,16 +324,16 @@ Public Class QuotesProposalsChangeOrdersTests
         Dim prj = NewBiddingProject("RFQ send")
         Dim rfq = Exec("INSERT INTO rfqma (PrjMaId, CorMaId, RfqEntityId, RfqMaDe, RfqMaDateDue) VALUES (@p0, 0, 2, 'Earthwork', '2030-01-15')", prj)
         Exec("INSERT INTO rfqtdesel (PrjMaId, CorMaId, RfqMaId, tdeid) VALUES (@p0, 0, @p1, 2)", prj, rfq)
-        Exec("INSERT INTO rfqmacn (PrjMaId, CorMaId, RfqMaId, AddCoCnId, RfqMaCnStatus, RfqQteTot) VALUES (@p0, 0, @p1, @p2, 75, 0)", prj, rfq, Contact)
+        Exec("INSERT INTO rfqmacn (PrjMaId, CorMaId, RfqMaId, AddCoCnId, RfqMaCnStatus, RfqQteTot, RfqQteAward) VALUES (@p0, 0, @p1, @p2, 75, 0, 0)", prj, rfq, Contact)
         Dim cm = OpenCostModel(prj, 2)
         Dim folder = ""
         Try
             folder = ProgramSession.Ui(Function() cm.clsCostModel.filePathRfq).Replace("\", IO.Path.DirectorySeparatorChar)
             IO.Directory.CreateDirectory(folder)   ' with "Project Folders" on, the project's folders exist from its creation
-            ProgramSession.Ui(Sub()
-                                  cm.dgvRfqMa.FocusedRowHandle = cm.dgvRfqMa.LocateByValue("RfqMaId", rfq)
-                                  cm.btnRfqSendAll.PerformClick()
-                              End Sub)
+            ShowQuotes(cm)
+            ClickCell(cm.dgvRfqMa, ProgramSession.Ui(Function() cm.dgvRfqMa.LocateByValue("RfqMaId", rfq)), "RfqMaDe")
+            ClickCell(cm.dgvRfqMaCn, 0, "RfqQteTot")   ' the vendor's row in the RFQ's detail grid
+            ProgramSession.Ui(Sub() cm.btnRfqSendAll.PerformClick())
             ProgramSession.Pump()
             Dim pdfs = IO.Directory.GetFiles(folder, prj & "_RFQ_PDC_*.pdf")
             Assert.True(pdfs.Length = 1, folder & ": " & String.Join(" | ", ProgramSession.Messages))
@@ -356,19 +353,21 @@ Public Class QuotesProposalsChangeOrdersTests
         Dim prj = NewBiddingProject("Quote award")
         Dim rfq = Exec("INSERT INTO rfqma (PrjMaId, CorMaId, RfqEntityId, RfqMaDe) VALUES (@p0, 0, 2, 'Earthwork')", prj)
         Exec("INSERT INTO rfqtdesel (PrjMaId, CorMaId, RfqMaId, tdeid) VALUES (@p0, 0, @p1, 2)", prj, rfq)
-        Dim vendor = Exec("INSERT INTO rfqmacn (PrjMaId, CorMaId, RfqMaId, AddCoCnId, RfqMaCnStatus, RfqQteTot) VALUES (@p0, 0, @p1, @p2, 75, 0)", prj, rfq, Contact)
+        Dim vendor = Exec("INSERT INTO rfqmacn (PrjMaId, CorMaId, RfqMaId, AddCoCnId, RfqMaCnStatus, RfqQteTot, RfqQteAward) VALUES (@p0, 0, @p1, @p2, 75, 0, 0)", prj, rfq, Contact)
         Dim cm = OpenCostModel(prj, 2)
         Try
             Dim pay = CInt(Row("SELECT CmoPayId FROM cmopayma WHERE PrjMaId = @p0", prj)(0))
             ' the vendor's price for the pay item, as recorded on its quote line
             Exec("INSERT INTO qtema_pay (PrjMaId, CorMaId, RfqMaId, RfqCnId, AddCoCnId, CmoResLiId, QteItemType, QteTdeId, QteMaQty, QteMaUp, QteMaTot) " &
                  "VALUES (@p0, 0, @p1, @p2, @p3, @p4, 1, 2, 100, 12, 1200)", prj, rfq, vendor, Contact, pay)
-            ProgramSession.Ui(Sub()
-                                  cm.dgvRfqMa.FocusedRowHandle = cm.dgvRfqMa.LocateByValue("RfqMaId", rfq)
-                                  cm.grcQuotes.FocusedView = cm.dgvRfqMaCn
-                                  cm.dgvRfqMaCn.FocusedRowHandle = cm.dgvRfqMaCn.LocateByValue("RfqMaCnId", vendor)
-                                  cm.btnQteAward.PerformClick()
-                              End Sub)
+            ProgramSession.Ui(Sub() cm.btnRefreshData.PerformClick())   ' Project Tools > Refresh Data shows the line recorded meanwhile
+            ' the quote line clicked under its vendor, two levels below the RFQ
+            ShowQuotes(cm)
+            ClickCell(cm.dgvRfqMa, ProgramSession.Ui(Function() cm.dgvRfqMa.LocateByValue("RfqMaId", rfq)), "RfqMaDe")
+            ClickCell(cm.dgvRfqMaCn, ProgramSession.Ui(Function() cm.dgvRfqMaCn.LocateByValue("RfqMaCnId", vendor)), "RfqQteTot")
+            ShowDetailTab(cm.dgvQteMaPay)
+            ClickCell(cm.dgvQteMaPay, 0, "QteMaUp")
+            ProgramSession.Ui(Sub() cm.btnQteAward.PerformClick())
             ProgramSession.Pump()
             AssertValues(Row("SELECT * FROM cmopayma WHERE CmoPayId = @p0", pay), ("CmoPayCostQuoteSubUp", 12), ("CmoPayCostSource", 3), ("RfqCnId", vendor))
             AssertValues(Row("SELECT * FROM rfqmacn WHERE RfqMaCnId = @p0", vendor), ("RfqQteAward", 1), ("RfqMaCnStatus", 77), ("RfqQteTot", 1200))

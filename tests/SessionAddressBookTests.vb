@@ -172,13 +172,8 @@ Public Class SessionAddressBookTests
                                   f.dgvCompany.UpdateCurrentRow()
                               End Sub)
             Assert.Equal("Springfield", CStr(Db("SELECT AddCoCi FROM addcoma WHERE AddCoNm=@p0", name)))
-            ProgramSession.Ui(Sub()
-                                  f.grcAddressBook.FocusedView = f.dgvCompany ' as a click into the company grid does
-                                  f.dgvCompany.ClearSelection()
-                                  f.dgvCompany.FocusedRowHandle = f.dgvCompany.LocateByValue("AddCoNm", name)
-                                  f.dgvCompany.SelectRow(f.dgvCompany.FocusedRowHandle)
-                                  f.btnDelete.PerformClick()
-                              End Sub)
+            ClickCell(f.dgvCompany, ProgramSession.Ui(Function() f.dgvCompany.LocateByValue("AddCoNm", name)), "AddCoNm")
+            ProgramSession.Ui(Sub() f.btnDelete.PerformClick())
             Assert.True(0L = CLng(Db("SELECT COUNT(*) FROM addcoma WHERE AddCoNm=@p0", name)), "not deleted: " & String.Join(" | ", ProgramSession.Messages))
         Finally
             Db("DELETE FROM addcoma WHERE AddCoNm=@p0", name)

@@ -1806,7 +1806,7 @@ Namespace DevExpress.XtraGrid.Views.Base
         ' The preview shows the grid's rows as text, with its exports, as a printable link's preview does.
         Public Overrides Sub ShowPrintPreview()
             Dim ps = RaisePrintInitialize()
-            Call New DevExpress.XtraPrinting.PrintableComponentLink(ps) With {.Component = If(CObj(_grid), Host), .Landscape = ps.PageSettings.Landscape}.ShowPreview()
+            Call New DevExpress.XtraPrinting.PrintableComponentLink(ps) With {.Component = Host, .Landscape = ps.PageSettings.Landscape}.ShowPreview()
         End Sub
         Public Overrides Sub Print()
             PrintDocument(RaisePrintInitialize()).Print()
