@@ -176,7 +176,7 @@ INSERT INTO docmaster (DocMaId, DocMaDe, DocumentFileExtension, DocMaDa, DocMaBl
 </SqlDataSource></DataSources>
 <Items><Grid ComponentName="prjGridProjects" Name="Projects" DataSource="dashboardSqlDataSource1" DataMember="Projects" /></Items></Dashboard>');
 INSERT INTO dashboard (DashboardId, DashboardDesc, DashboardDataSource, DocumentId, Module, CreatedBy, CreatedDate) VALUES
- (1, 'Projects', '1', 1, 'Home', 1, NOW());
+ (1, 'Project Summary', '1', 1, 'Home', 1, NOW());
 -- A second dashboard, of one project (its "Project" parameter): the project's pay items.
 INSERT INTO docmaster (DocMaId, DocMaDe, DocumentFileExtension, DocMaDa, DocMaBlob) VALUES
  (2, 'Project pay items dashboard', 'xml', NOW(), '<Dashboard><Title Text="Project Pay Items" /><Parameters><Parameter Name="Project" Type="System.Int32" Value="0" Visible="false" /></Parameters><DataSources>

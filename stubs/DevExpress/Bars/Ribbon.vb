@@ -573,8 +573,10 @@ Namespace DevExpress.XtraBars.Ribbon
             SuspendLayout()
             Clear(_headers)
             Clear(_body)
-            If _toolbarLocation <> RibbonQuickAccessToolbarLocation.Hidden AndAlso Toolbar.ItemLinks.Count > 0 Then
-                BarsUI.FillToolStrip(_headers.Items, Toolbar.ItemLinks, False)
+            ' The quick access toolbar shows the merged child ribbons' toolbar items too.
+            Dim quick = Toolbar.ItemLinks.Concat(AllMerged().SelectMany(Function(m) m.Toolbar.ItemLinks)).ToList()
+            If _toolbarLocation <> RibbonQuickAccessToolbarLocation.Hidden AndAlso quick.Count > 0 Then
+                BarsUI.FillToolStrip(_headers.Items, quick, False)
                 _headers.Items.Add(New ToolStripSeparator())
             End If
             For Each v In vs
