@@ -115,7 +115,7 @@ Partial Public Class frmPrjCmo
                         ' check for other unit value
                         If IsNothing(formulaId) Then
                             ' normal column, no action
-                        ElseIf formulaId.Substring(0, 5) = "Prirolio" Then
+                        ElseIf formulaId.StartsWith("Prirolio") Then
                             Select Case e.Column.FieldName
 
                                 ' Hours equal quantity times minutes per unit, divided by 60. For
