@@ -301,5 +301,7 @@ Partial Public Class frmPrjCosAcc
         grcAccountCodes.DataSource = dtCostAccounts
         LoadCharts()
         SystemGridLayout(dgvAccountCodes, LayoutId)
+        ' The screen has loaded: the wait form OpenPrjAccountCodes started goes.
+        StopWaitForm()
     End Sub
 End Class
