@@ -249,11 +249,13 @@ Public Class BillingTimeReportsTests
         CloseDocument(employees)
     End Sub
 
-    ' R-1: a custom report stored in rptmaster.rptFile: Run and Export shows it and writes its xlsx into Exports; Edit Report
-    ' → change in the designer → Save to Database writes the changed layout back to its row.
+    ' R-1: a custom report stored in rptmaster.rptFile: Run and Export shows it, writes its xlsx into Exports and opens it;
+    ' Edit Report → change in the designer → Save to Database writes the changed layout back to its row.
     <Fact>
     Public Sub ReportManager_RunAndExport_ThenEditAndSaveLayoutToItsRow()
         Dim reportId = NewStoredReport()
+        Dim log = IO.Path.Combine(IO.Path.GetTempPath(), "r1-" & Guid.NewGuid().ToString("N") & ".log")
+        Environment.SetEnvironmentVariable("PRIROLIO_OPEN_LOG", log)
         ProgramSession.Ui(Sub() main.btnReports.PerformClick())
         Dim manager = Shown(Of frmReportMaster)()
         WaitFor(Function() manager.dgvReports.LocateByValue("rptId", reportId) >= 0, "the report is not listed")
@@ -267,6 +269,8 @@ Public Class BillingTimeReportsTests
         Dim files = IO.Directory.GetFiles(exports, name & "_*.xlsx")
         Assert.Single(files)
         Assert.True(New IO.FileInfo(files(0)).Length > 0)
+        ProgramSession.Pump(1000)
+        Assert.Equal(files, IO.File.ReadAllLines(log))   ' the workbook opened
         IO.File.Delete(files(0))
         ProgramSession.Ui(Sub()
                               viewer.Close()
@@ -311,8 +315,8 @@ Public Class BillingTimeReportsTests
     ' tile opens the dashboard.
     <Fact>
     Public Sub HomeReportsTiles_RunTheModulesReportAndDashboard()
-        Dim reportId = NewStoredReport()
-        Dim dashboardId = NewStoredDashboard()
+        ' The seeded report and dashboard of the Home module (002_Prirolio/db/seed_instance.sql).
+        Const reportId = 1, dashboardId = 1
         ' The lists are re-read where a user keeps them: the report manager and the dashboard list.
         ProgramSession.Ui(Sub() main.btnReports.PerformClick())
         ProgramSession.Ui(Sub() Shown(Of frmReportMaster)().Close())
@@ -322,14 +326,14 @@ Public Class BillingTimeReportsTests
         Dim tile = Function(tileName As String) ProgramSession.Ui(Function() UserHome.tileReports.Groups.Cast(Of DevExpress.XtraEditors.TileGroup)().
             SelectMany(Function(g) g.Items.Cast(Of DevExpress.XtraEditors.TileItem)()).Single(Function(t) t.Name = tileName))
         Dim reportTile = tile("Report_" & reportId)
-        Assert.Equal(name, reportTile.Text)
+        Assert.Equal("Project List", reportTile.Text)
         ProgramSession.Ui(Sub() reportTile.PerformItemClick())
         Dim viewer = Shown(Of frmRptViewer)()
-        Assert.Equal(name, ProgramSession.Ui(Function() viewer.Text))
+        Assert.Equal("Project List", ProgramSession.Ui(Function() viewer.Text))
         ProgramSession.Ui(Sub() viewer.Close())
         ProgramSession.Ui(Sub() tile("Dashboard_" & dashboardId).PerformItemClick())
         Dim view = Shown(Of frmDashboard)()
-        Assert.Equal(name, ProgramSession.Ui(Function() view.dbvMaster.Dashboard.Title.Text))
+        Assert.Equal("Projects", ProgramSession.Ui(Function() view.dbvMaster.Dashboard.Title.Text))
         CloseDocument(view)
     End Sub
 End Class

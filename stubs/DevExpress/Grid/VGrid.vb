@@ -17,7 +17,8 @@ Namespace DevExpress.XtraVerticalGrid
     Public Class VGridControl
         Inherits UserControl
         Implements ISupportInitialize
-        Private _source As Object, _member As String = "", _init As Boolean, _sync As Boolean, _record As Integer
+        Private _source As Object, _member As String = "", _init As Boolean, _sync As Boolean, _record As Integer, _modified As Boolean
+        Private _form As Form
         Private _list As IList = New ArrayList()
         Private ReadOnly _rowsShown As New List(Of BaseRow)
         Private ReadOnly _dgv As New DataGridView With {.Dock = DockStyle.Fill, .AllowUserToAddRows = False, .AllowUserToDeleteRows = False,
@@ -135,9 +136,11 @@ Namespace DevExpress.XtraVerticalGrid
             If _sync OrElse e.RowIndex >= _rowsShown.Count Then Return
             Dim r = _rowsShown(e.RowIndex)
             Dim v = _dgv.Rows(e.RowIndex).Cells(1).Value
+            Dim old = GridData.GetField(Record, r.Properties.FieldName)
             _sync = True
             Try
                 GridData.SetField(Record, r.Properties.FieldName, v)
+                _modified = _modified OrElse Not Object.Equals(old, GridData.GetField(Record, r.Properties.FieldName))
             Catch ex As Exception When TypeOf ex Is FormatException OrElse TypeOf ex Is InvalidCastException OrElse TypeOf ex Is ArgumentException
                 MessageBox.Show(ex.Message, "Invalid value")
             End Try
@@ -151,14 +154,35 @@ Namespace DevExpress.XtraVerticalGrid
         Public Function CloseEditor() As Boolean
             Return PostEditor()
         End Function
-        ' Ends the record's edit and raises RecordUpdated.
+        ' Ends the record's edit and, when it was modified, raises RecordUpdated.
         Public Function UpdateFocusedRecord() As Boolean
             PostEditor()
             Dim drv = TryCast(Record, DataRowView)
+            Dim modified = _modified OrElse (drv IsNot Nothing AndAlso (drv.IsEdit OrElse drv.IsNew))
             If drv IsNot Nothing AndAlso (drv.IsEdit OrElse drv.IsNew) Then drv.EndEdit()
-            If Record IsNot Nothing Then RaiseEvent RecordUpdated(Me, New RecordObjectEventArgs(Record))
+            _modified = False
+            If modified AndAlso Record IsNot Nothing Then RaiseEvent RecordUpdated(Me, New RecordObjectEventArgs(Record))
             Return True
         End Function
+        ' The focused record loses the focus when the user clicks outside the grid or its form closes: a modified
+        ' record is saved then, as DevExpress does when a record loses focus.
+        Protected Overrides Sub OnLeave(e As EventArgs)
+            MyBase.OnLeave(e)
+            LeaveRecord()
+        End Sub
+        Protected Overrides Sub OnHandleCreated(e As EventArgs)
+            MyBase.OnHandleCreated(e)
+            If _form IsNot Nothing Then RemoveHandler _form.FormClosing, AddressOf FormClosing
+            _form = FindForm()
+            If _form IsNot Nothing Then AddHandler _form.FormClosing, AddressOf FormClosing
+        End Sub
+        Private Sub FormClosing(sender As Object, e As FormClosingEventArgs)
+            LeaveRecord()
+        End Sub
+        Private Sub LeaveRecord()
+            PostEditor()
+            If _modified Then UpdateFocusedRecord()
+        End Sub
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
             _init = True
         End Sub
@@ -209,12 +233,26 @@ End Namespace
 
 Namespace DevExpress.XtraVerticalGrid.Rows
     Public Class RowProperties
+        Private ReadOnly _row As BaseRow
+        Private _edit As DevExpress.XtraEditors.Repository.RepositoryItem
+        Friend Sub New(row As BaseRow)
+            _row = row
+        End Sub
         Public Property FieldName As String = ""
         Public Property Caption As String = ""
         Public Property AllowEdit As Boolean = True
         Public Property [ReadOnly] As Boolean
         Public Property ToolTip As String = ""
+        ' The row shows its value through its editor (a look-up's display text) as soon as it is given one.
         Public Property RowEdit As DevExpress.XtraEditors.Repository.RepositoryItem
+            Get
+                Return _edit
+            End Get
+            Set(value As DevExpress.XtraEditors.Repository.RepositoryItem)
+                _edit = value
+                _row.Grid?.ShowRecord()
+            End Set
+        End Property
         Public ReadOnly Property DisplayFormat As New FormatInfo()
     End Class
     Public MustInherit Class BaseRow
@@ -224,11 +262,14 @@ Namespace DevExpress.XtraVerticalGrid.Rows
         Public Property Name As String = ""
         Public Property Tag As Object
         Public Property Height As Integer
-        Public ReadOnly Property Properties As New RowProperties()
+        Public ReadOnly Property Properties As RowProperties
         Public ReadOnly Property AppearanceCell As New AppearanceObject()
         Public ReadOnly Property Appearance As New AppearanceObject()
         Public ReadOnly Property AppearanceHeader As New AppearanceObject()
         Public ReadOnly Property ChildRows As New VGridRows(Nothing)
+        Public Sub New()
+            Properties = New RowProperties(Me)
+        End Sub
         Public Property Visible As Boolean
             Get
                 Return _visible
