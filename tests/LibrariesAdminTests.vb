@@ -211,38 +211,23 @@ Public Class LibrariesAdminTests
         Return Nothing
     End Function
 
-    ' L-7: Trades > Import Master Format: the Master Format entry picked in the dialog becomes a trade with its code.
+    ' L-7: Trades > Import Master Format: the Master Format entry picked in the dialog (one of the seed's) becomes a trade
+    ' with its code.
     <Fact>
     Public Sub Trades_ImportFromMasterFormat_AddsTheTrade()
-        Dim system = ConnectionString.Replace("Database=prirolio_demo", "Database=prirolio_system")
-        Dim id = 900000 + New Random().Next(99999)
-        Using cn As New MySqlConnector.MySqlConnection(system)
-            cn.Open()
-            Dim cmd As New MySqlConnector.MySqlCommand("INSERT INTO masterformat (MasterFormatId, MasterFormatCode, MasterFormatDesc) VALUES (@id, @code, 'Master format entry')", cn)
-            cmd.Parameters.AddWithValue("@id", id) : cmd.Parameters.AddWithValue("@code", Tag)
-            cmd.ExecuteNonQuery()
-        End Using
-        Try
-            Dim trades = Open(Of frmTdeSetup)("btnCostItemTrades")
-            Start(Sub() trades.btnImportMasterFormat.PerformClick())
-            Dim picker = WaitForm(Of frmMasterFormat)()
-            ProgramSession.Ui(Sub()
-                                  picker.tlsMasterFormat.FocusedNode = picker.tlsMasterFormat.Nodes.First(Function(n) Equals(n.GetValue("MasterFormatCode"), Tag))
-                                  picker.btnOkDialog.PerformClick()
-                              End Sub)
-            ProgramSession.Pump()
-            Dim trade = Row("SELECT TdeId, TdeDesc FROM trade WHERE TdeCode = @p0", Tag)
-            Track("trade", "TdeId", CInt(trade("TdeId")))
-            Assert.Equal("Master format entry", CStr(trade("TdeDesc")))
-            Close(trades)
-        Finally
-            Using cn As New MySqlConnector.MySqlConnection(system)
-                cn.Open()
-                Dim cmd As New MySqlConnector.MySqlCommand("DELETE FROM masterformat WHERE MasterFormatId = @id", cn)
-                cmd.Parameters.AddWithValue("@id", id)
-                cmd.ExecuteNonQuery()
-            End Using
-        End Try
+        Dim before = CInt(Row("SELECT IFNULL(MAX(TdeId), 0) FROM trade")(0))
+        Dim trades = Open(Of frmTdeSetup)("btnCostItemTrades")
+        Start(Sub() trades.btnImportMasterFormat.PerformClick())
+        Dim picker = WaitForm(Of frmMasterFormat)()
+        ProgramSession.Ui(Sub()
+                              picker.tlsMasterFormat.FocusedNode = picker.tlsMasterFormat.Nodes.Concat(picker.tlsMasterFormat.Nodes.SelectMany(Function(n) n.Nodes)).First(Function(n) Equals(n.GetValue("MasterFormatCode"), "31 23 00"))
+                              picker.btnOkDialog.PerformClick()
+                          End Sub)
+        ProgramSession.Pump()
+        Dim trade = Row("SELECT TdeId, TdeDesc FROM trade WHERE TdeCode = '31 23 00' AND TdeId > @p0", before)
+        Track("trade", "TdeId", CInt(trade("TdeId")))
+        Assert.Equal("Excavation and Fill", CStr(trade("TdeDesc")))
+        Close(trades)
     End Sub
 
     ' L-8 (and the entity lists of AD-3): a scope group added in Scope Groups, then a scope of that group in the scope
@@ -308,6 +293,27 @@ Public Class LibrariesAdminTests
         ProgramSession.Pump()
         Dim assigned = Row("SELECT CmoCosLibId, TdeId FROM cmocosma WHERE CmoCosMaId = @p0", task)
         Assert.Equal((library, 2), (CInt(assigned("CmoCosLibId")), CInt(assigned("TdeId"))))
+        Close(history)
+    End Sub
+
+    ' L-11: Work Task History > Update Cost DB: a past estimate's task goes into the library with its trade's code, and
+    ' the task is linked to that library task.
+    <Fact>
+    Public Sub WorkTaskHistory_UpdateCostDb_AddsTheTaskToTheLibraryWithItsTrade()
+        Dim task = NewTask(NewPayItem(Project(), 1, 0), 10)
+        Exec("UPDATE cmocosma SET CmoCosMaDe = @p1, TdeId = 2, CmoCosMaQ1Um = 'EA' WHERE CmoCosMaId = @p0", task, Tag & " to library")
+        Dim history = Open(Of frmCostItemHistory)("btnCostItemHistory")
+        ProgramSession.Ui(Sub()
+                              history.txtDescription.Text = Tag & " to library"
+                              history.btnLoadCostItems.PerformClick()
+                              history.dgvCostItem.FocusedRowHandle = 0
+                              history.dgvCostItem.SelectRow(0)
+                              history.btnUpdateCostDb.PerformClick()
+                          End Sub)
+        ProgramSession.Pump()
+        Dim library = Row("SELECT l.CmoCosLibId, l.CmoCosLibDe, l.TradeCode FROM cmocosma c JOIN cmocoslib l ON l.CmoCosLibId = c.CmoCosLibId WHERE c.CmoCosMaId = @p0", task)
+        Track("cmocoslib", "CmoCosLibId", CInt(library("CmoCosLibId")))
+        Assert.Equal((Tag & " to library", "31"), (CStr(library("CmoCosLibDe")), CStr(library("TradeCode"))))
         Close(history)
     End Sub
 

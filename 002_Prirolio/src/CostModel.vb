@@ -944,6 +944,7 @@ Module CostModel
                 dc.Open()
                 cmd = New MySqlCommand(sqlLibCos, dc)
                 LoadDataTableCmdPar(dtCostItemLibrary, taCostItemLibrary, cmd, True)
+                SetupAutoIncrement(taCostItemLibrary, "CmoCosLibId")
                 ' The defaults set further down replace these, so TakeoffItem ends with a default
                 ' of 1.
                 dtCostItemLibrary.Columns("CmoCosLibQ1Hr").DefaultValue = 0

@@ -129,6 +129,7 @@ Module modCostDB
         Dim newTradeCode As String = ""
 
         newItmforLib = True
+        LoadCostItemLibrary()
 
         StartWaitForm("Sending Work Tasks to Library", "Loading...")
 
@@ -264,8 +265,8 @@ Module modCostDB
                     End Select
 
                     dr.Item("CmoCosLibTde") = newTradeId
-                    ' The id is taken before the row is added so the same value can be stored in
-                    ' the library row and written back to the cost model row.
+                    ' The saved row keeps the id the database gives it (the library's adapter reads
+                    ' it back), and that id is written back to the cost model row.
                     cosItemIdWp = GetMaxValue("cmocoslib", "CmoCosLibId", 10000)
                     'assign to new group
                     dr.Item("CmoCosLibCc") = itmDescription
@@ -275,6 +276,7 @@ Module modCostDB
 
                     'save data
                     UpdateCosLibrary()
+                    cosItemIdWp = dr.Item("CmoCosLibId")
 
                     'assign libraryid
                     drx.Item("CmoCosLIbId") = cosItemIdWp
