@@ -209,7 +209,7 @@ Public Class CostModelTests
         Dim folder = ProgramSession.Ui(Function() cm.clsCostModel.prjDirectory).Replace("\", "/")
         ProgramSession.Answers.Enqueue(DialogResult.No)   ' "Do you want to open file?"
         Click(cm.btnCreateTakeoffTemplate, messages:=1)
-        Dim files = IO.Directory.GetFiles(folder, "*Pay Items Template - *.xlsx")
+        Dim files = IO.Directory.GetFiles(folder, "Pay Items Template - *.xlsx", IO.SearchOption.AllDirectories)
         Try
             Assert.Single(files)
             Assert.True(New IO.FileInfo(files(0)).Length > 0)
