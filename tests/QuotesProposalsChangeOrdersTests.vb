@@ -280,12 +280,16 @@ Public Class QuotesProposalsChangeOrdersTests
         Dim prj = NewBiddingProject("Change order estimate")
         Dim co = NewChangeOrder(prj, "Added driveway", 500)
         Dim uc = OpenChangeOrders(prj)
+        Dim before = ProgramSession.Messages.Count
         Try
             FocusChangeOrder(uc, co)
             ProgramSession.Ui(Sub() uc.btnWoOpen.PerformClick())
             Dim cm = ProgramSession.Ui(Function() Application.OpenForms.OfType(Of frmPrjCmo)().SingleOrDefault(Function(x) x.woId = co))
             Assert.True(cm IsNot Nothing, String.Join(" | ", ProgramSession.Messages))
             Assert.Equal({"Extra work"}, ProgramSession.Ui(Function() cm.clsCostModel.DT_CmoPayMa.Rows.Cast(Of DataRow)().Select(Function(r) CStr(r("CmoPayDe"))).ToArray()))
+            ' The header (the change order's row) paints its Total Price without an error.
+            ProgramSession.Pump()
+            Assert.DoesNotContain(ProgramSession.Messages.Skip(before), Function(m) m.StartsWith("Exception"))
         Finally
             CloseCostModels(co)
             Close(uc.FindForm())
