@@ -395,6 +395,7 @@ Public Class BillingTimeReportsTests
         Dim projects = Shown(Of frmPrjUser)()
         WaitFor(Function() projects.dgvProjects.LocateByValue("PrjMaId", prj) >= 0, "the project is not listed")
         ClickCell(projects.dgvProjects, ProgramSession.Ui(Function() projects.dgvProjects.LocateByValue("PrjMaId", prj)), "PrjMaId")
+        Assert.Equal(prj, ProgramSession.Ui(Function() CInt(projects.dgvProjects.GetFocusedRowCellValue("PrjMaId"))))
         Dim button = Function(ribbon As DevExpress.XtraBars.Ribbon.RibbonControl, id As Integer) ProgramSession.Ui(Function() ribbon.Items.Cast(Of DevExpress.XtraBars.BarItem)().
             Single(Function(i) TypeOf i.Tag Is Dictionary(Of String, Object) AndAlso CInt(CType(i.Tag, Dictionary(Of String, Object))("RptId")) = id))
         ClickItem(button(projects.RibbonControl1, reportId))
