@@ -856,6 +856,8 @@ CREATE TABLE IF NOT EXISTS `resourceactual` (
   `ResourceRate` DECIMAL(20,8) NULL,
   `ResourceTotal` DECIMAL(20,8) NULL,
   `Vendor` INT NULL,
+  `ResourceLibraryId` INT NULL,
+  `TimePeriodId` INT NULL,
   PRIMARY KEY (`ResourceActualUid`)
 );
 
