@@ -677,7 +677,7 @@ CREATE TABLE IF NOT EXISTS `cmocosma` (
   `Tag08` VARCHAR(255) NULL,
   `Tag09` VARCHAR(255) NULL,
   `Tag10` VARCHAR(255) NULL,
-  `DirectCostUnit` INT NULL,
+  `DirectCostUnit` DECIMAL(20,8) NULL,
   `CmoCosResEqpHr` DECIMAL(20,8) NULL,
   `CmoPayCostLab` DECIMAL(20,8) NULL,
   `CmoPayCostEqp` DECIMAL(20,8) NULL,
