@@ -93,7 +93,6 @@ Public Class frmTimeEntry
         'Setup table to hold other resources
         SetupResourceTable(dtOther)
         grcOther.DataSource = dtOther
-        SetupResourceLibrary()
         rilResources.Assign(rilResLibCodeDesc)
         rilResources.View.Columns("CmoResLiBr").Visible = False
         ' The filter keeps only active, actual resources of ResourceType, and the filter panel is
