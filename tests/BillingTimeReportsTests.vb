@@ -208,6 +208,47 @@ Public Class BillingTimeReportsTests
         ProgramSession.Ui(Sub() sheets.Close())
     End Sub
 
+    ' T-1: My Timesheets → a sheet clicked → Enter Time: the project and its cost code picked in their dialogs, the user's
+    ' own crew row (the resource set in My Settings) submitted: the hours land on the sheet, the project and the cost code.
+    <Fact>
+    Public Sub MyTimesheets_EnterTime_BooksTheUsersHoursOnTheProjectsCostCode()
+        Dim prj = NewBillingProject()
+        Dim code = Exec("INSERT INTO cmocosacc (PrjMaId, CmoCosAccCode, CmoCosAccDesc, CmoCosAccUm) VALUES (@p0, '02-100', 'Earthwork', 'EA')", prj)
+        Dim labour = NewLibraryResource(100, -1, 40)
+        Dim sheetId = Track("timesheet", "TimeSheetId", Exec("INSERT INTO timesheet (TimeSheetDate, TimeSheetResp, TimeSheetStatus) VALUES (CURDATE(), @p0, 10)", curUser))
+        Track("resourceactual", "TimeSheetId", sheetId)
+        Dim ownResource = ProgramSession.Ui(Function() CaltaBex.modPrirolio.drUser("ResourceId"))
+        ProgramSession.Ui(Sub() CaltaBex.modPrirolio.drUser("ResourceId") = labour)
+        Try
+            ProgramSession.Ui(Sub() UserHome.titMyTimesheets.PerformItemClick())
+            Dim sheets = Shown(Of frmTimeSheet)()
+            ProgramSession.Ui(Sub() sheets.btnRefresh.PerformClick())
+            WaitFor(Function() sheets.dgvTimeSheet.LocateByValue("TimeSheetId", sheetId) >= 0, "the sheet is not listed")
+            Dim h = ProgramSession.Ui(Function() sheets.dgvTimeSheet.LocateByValue("TimeSheetId", sheetId))
+            ClickCell(sheets.dgvTimeSheet, h, "TimeSheetDate")
+            WaitFor(Function() sheets.dgvTimeSheet.FocusedRowHandle = h, "the clicked sheet is not focused")
+            Post(Sub() sheets.btnEnterTime.PerformClick())
+            Dim projects = Shown(Of xucPrjInfo)()
+            WaitFor(Function() projects.dgvProjects.LocateByValue("PrjMaId", prj) >= 0, "the project is not offered")
+            ClickCell(projects.dgvProjects, ProgramSession.Ui(Function() projects.dgvProjects.LocateByValue("PrjMaId", prj)), "PrjMaDe")
+            ProgramSession.Ui(Sub() DirectCast(projects.FindForm(), diaUserControl).btnDialogOK.PerformClick())
+            Dim accounts = Shown(Of diaCostAccount)()
+            WaitFor(Function() accounts.dgvCostAccount.LocateByValue("CmoCosAccId", code) >= 0, "the cost code is not offered")
+            ClickCell(accounts.dgvCostAccount, ProgramSession.Ui(Function() accounts.dgvCostAccount.LocateByValue("CmoCosAccId", code)), "CmoCosAccCode")
+            ProgramSession.Ui(Sub() accounts.btnOK.PerformClick())
+            Dim entry = Shown(Of frmTimeEntry)()
+            WaitFor(Function() entry.drTimeDetails IsNot Nothing AndAlso prj.Equals(entry.drTimeDetails("PrjMaId")), "the picked project is not the entry's")
+            ProgramSession.Ui(Sub() entry.btnSubmit.PerformClick())
+            WaitFor(Function() Rows("SELECT 1 FROM resourceactual WHERE TimeSheetId = @p0", sheetId).Length > 0, "no time was booked")
+            Dim booked = Row("SELECT * FROM resourceactual WHERE TimeSheetId = @p0", sheetId)
+            Assert.Equal((prj, code, labour, CInt(curUser)), (CInt(booked("Project")), CInt(booked("CostAccount")), CInt(booked("ResourceLibraryId")), CInt(booked("Resource"))))
+            Assert.Equal(8D, CDec(booked("ResourceQty")))
+        Finally
+            ProgramSession.Ui(Sub() CaltaBex.modPrirolio.drUser("ResourceId") = ownResource)
+        End Try
+        ProgramSession.Ui(Sub() Shown(Of frmTimeSheet)().Close())
+    End Sub
+
     ' T-2: Timesheet Admin lists submitted sheets with the admin group shown; Approve sets the sheet and its entries to 30.
     <Fact>
     Public Sub TimesheetAdmin_ApproveSubmittedSheet_ApprovesSheetAndEntries()
