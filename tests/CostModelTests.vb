@@ -387,6 +387,61 @@ Public Class CostModelTests
         Assert.True(ProgramSession.Ui(Function() into.dgvCmoPayMa.LocateByValue("CmoPayId", copy("CmoPayId")) >= 0), "the copy shows in the target's grid")
     End Sub
 
+    ' CM-7: a work task sent to the cost database (Update Cost DB on the clicked task) becomes a library task with its
+    ' production and resources; once the library task changes, Update Cost DB Work Tasks brings the change back.
+    <Fact>
+    Public Sub WorkTask_SentToCostDb_ThenUpdatedFromIt()
+        Dim prj = NewProject()
+        Dim pay = NewPayItem(prj, 50, 0)
+        Dim task = NewTask(pay, 50, qtyPerHour:=10, hours:=5)
+        Exec("UPDATE cmocosma SET CmoCosMaDe = 'Place base', CmoCosMaQ1Um = 'CY', TdeId = 2 WHERE CmoCosMaId = @p0", task)
+        Dim material = NewLibraryResource(300, 0, 4)
+        NewResource(task, 300, 0, 50, 4, material)
+        Dim cm = Open(prj, firstPayItem:=False)
+        ClickCell(cm.dgvCmoPayMa, ProgramSession.Ui(Function() cm.dgvCmoPayMa.LocateByValue("CmoPayId", pay)), "CmoPayDe")
+        ClickCell(cm.dgvCmoCosMa, ProgramSession.Ui(Function() cm.dgvCmoCosMa.LocateByValue("CmoCosMaId", task)), "CmoCosMaQ1")
+        Click(cm.btnPaySendToLibrary)
+        Dim libTask = Track("cmocoslib", "CmoCosLibId", CInt(Row("SELECT CmoCosLibId FROM cmocosma WHERE CmoCosMaId = @p0", task)(0)))
+        Track("worktask_resources", "WorkTaskId", libTask)
+        AssertValues(Row("SELECT * FROM cmocoslib WHERE CmoCosLibId = @p0", libTask), ("CmoCosLibQ1Hr", 10), ("CmoCosLibTde", 2))
+        AssertValues(Row("SELECT * FROM worktask_resources WHERE WorkTaskId = @p0", libTask), ("ResourceId", material), ("ParentQtyRatio", 1))
+
+        Exec("UPDATE cmocoslib SET CmoCosLibQ1Hr = 25 WHERE CmoCosLibId = @p0", libTask)
+        ClickCell(cm.dgvCmoCosMa, ProgramSession.Ui(Function() cm.dgvCmoCosMa.LocateByValue("CmoCosMaId", task)), "CmoCosMaQ1")
+        Click(cm.btnUpdateCostDBWorkTasks)
+        ' 50 CY at 25 an hour: 2 hours; the material comes back from the library at 50 x 4
+        AssertValues(Row("SELECT * FROM cmocosma WHERE CmoCosMaId = @p0", task), ("CmoCosQtyHr", 25), ("CmoCosMaHr", 2), ("CmoCosTot", 200))
+        AssertValues(Row("SELECT * FROM cmoresma WHERE CmoCosMaId = @p0", task), ("CmoResLiId", material), ("CmoResQty", 50), ("CmoResTotal", 200))
+    End Sub
+
+    ' CM-8: Assign Cost Codes on the clicked pay item: the code clicked in the project's cost codes goes to the pay item,
+    ' its task and its resource.
+    <Fact>
+    Public Sub AssignCostCodes_ToPayItem_ReachesItsTasksAndResources()
+        Dim prj = NewProject()
+        Exec("INSERT INTO cmocosacc (PrjMaId, CmoCosAccCode, CmoCosAccDesc) VALUES (@p0, '02-100', 'Earthwork')", prj)
+        Dim code = Exec("INSERT INTO cmocosacc (PrjMaId, CmoCosAccCode, CmoCosAccDesc) VALUES (@p0, '02-200', 'Aggregates')", prj)
+        Dim pay = NewPayItem(prj, 1, 0)
+        Dim task = NewTask(pay, 10)
+        Dim res = NewResource(task, 300, 0, 10, 3)
+        Dim cm = Open(prj, firstPayItem:=False)
+        ClickCell(cm.dgvCmoPayMa, ProgramSession.Ui(Function() cm.dgvCmoPayMa.LocateByValue("CmoPayId", pay)), "CmoPayDe")
+        ProgramSession.Main.BeginInvoke(Sub() cm.btnPayAccountCodes.PerformClick())
+        Dim codes = ProgramSession.Find(Of frmPrjCosAcc)()
+        Dim h = -1
+        For i = 1 To 50
+            h = ProgramSession.Ui(Function() If(codes.Visible, codes.dgvAccountCodes.LocateByValue("CmoCosAccId", code), -1))
+            If h >= 0 Then Exit For
+            ProgramSession.Pump()
+        Next
+        ClickCell(codes.dgvAccountCodes, h, "CmoCosAccDesc")
+        ProgramSession.Ui(Sub() codes.btnOK.PerformClick())
+        ProgramSession.Pump(1000)
+        Assert.Equal(code, CInt(Row("SELECT CmoCosAccId FROM cmopayma WHERE CmoPayId = @p0", pay)(0)))
+        Assert.Equal(code, CInt(Row("SELECT CmoCosAccId FROM cmocosma WHERE CmoCosMaId = @p0", task)(0)))
+        Assert.Equal(code, CInt(Row("SELECT CmoCosAccId FROM cmoresma WHERE CmoResMaId = @p0", res)(0)))
+    End Sub
+
     ' CM-8: Assign Phase on a pay item: the phase picked in the dialog goes to the pay item, its tasks and resources.
     <Fact>
     Public Sub AssignPhase_ToPayItem_ReachesItsTasksAndResources()
