@@ -257,7 +257,8 @@ Public Class ProjectTests
         End Try
     End Sub
 
-    ' P-6: "Create/Update Prj Directory" names the project's folder, makes it under the user's directory and opens it.
+    ' P-6: "Create/Update Prj Directory" names the project's folder, makes it under the user's directory with the folders
+    ' of the template (named as the folder settings) and opens it.
     <Fact>
     Public Sub Folders_CreateProjectDirectoryMakesAndOpensTheFolder()
         Dim name = "P6 folder " & Guid.NewGuid().ToString("N").Substring(0, 8)
@@ -270,6 +271,7 @@ Public Class ProjectTests
             ProgramSession.Ui(Sub() f.btnUpdatePrjDirectory.PerformClick())
             Assert.Equal(id & " " & name, CStr(Scalar("SELECT ItDirId FROM prjma WHERE PrjMaId=@p0", id)))
             Assert.True(IO.Directory.Exists(dir), dir)
+            Assert.All({"Estimate", "Proposals", "Change Orders", "Billing"}, Sub(d) Assert.True(IO.Directory.Exists(IO.Path.Combine(dir, d)), d))
             Assert.Contains("explorer.exe " & dir, WaitLines(log))
         Finally
             DropProject(id)
