@@ -677,7 +677,7 @@ CREATE TABLE IF NOT EXISTS `cmocosma` (
   `Tag08` VARCHAR(255) NULL,
   `Tag09` VARCHAR(255) NULL,
   `Tag10` VARCHAR(255) NULL,
-  `DirectCostUnit` INT NULL,
+  `DirectCostUnit` DECIMAL(20,8) NULL,
   `CmoCosResEqpHr` DECIMAL(20,8) NULL,
   `CmoPayCostLab` DECIMAL(20,8) NULL,
   `CmoPayCostEqp` DECIMAL(20,8) NULL,
@@ -856,6 +856,8 @@ CREATE TABLE IF NOT EXISTS `resourceactual` (
   `ResourceRate` DECIMAL(20,8) NULL,
   `ResourceTotal` DECIMAL(20,8) NULL,
   `Vendor` INT NULL,
+  `ResourceLibraryId` INT NULL,
+  `TimePeriodId` INT NULL,
   PRIMARY KEY (`ResourceActualUid`)
 );
 
@@ -2457,12 +2459,16 @@ CREATE OR REPLACE VIEW vwresourceaudit AS
   FROM cmoresma r LEFT JOIN cmoresli l ON l.CmoResLiUi = r.CmoResLiId;
 
 CREATE OR REPLACE VIEW vwrfqquoteanalysis AS
-  SELECT q.*, n.RfqMaCnStatus, n.RfqQteTot, n.RfqQteAward, i.AddCoNm, i.AddCnFnLn
-  FROM qtema_res q LEFT JOIN rfqmacn n ON n.RfqMaCnId = q.RfqCnId LEFT JOIN vwaddcocninfo i ON i.AddCoCnId = n.AddCoCnId;
+  SELECT q.*, n.RfqMaCnId, n.RfqMaCnStatus, n.RfqQteTot, n.RfqQteAward, i.AddCoNm, i.AddCnFnLn,
+         q.CmoResLiCode AS QteItemCode, q.CmoResLiDe AS QteItemDesc, q.CmoResLiUm AS QteItemUm, l.CmoResLiBr AS LibraryRate, t.TdeDesc
+  FROM qtema_res q LEFT JOIN rfqmacn n ON n.RfqMaCnId = q.RfqCnId LEFT JOIN vwaddcocninfo i ON i.AddCoCnId = n.AddCoCnId
+  LEFT JOIN cmoresli l ON l.CmoResLiUi = q.CmoResLiId LEFT JOIN trade t ON t.TdeId = q.QteTdeId;
 
 CREATE OR REPLACE VIEW vwrfqquoteanalysispaycost AS
-  SELECT q.*, n.RfqMaCnStatus, n.RfqQteTot, n.RfqQteAward, i.AddCoNm, i.AddCnFnLn
-  FROM qtema_pay q LEFT JOIN rfqmacn n ON n.RfqMaCnId = q.RfqCnId LEFT JOIN vwaddcocninfo i ON i.AddCoCnId = n.AddCoCnId;
+  SELECT q.*, n.RfqMaCnId, n.RfqMaCnStatus, n.RfqQteTot, n.RfqQteAward, i.AddCoNm, i.AddCnFnLn,
+         q.CmoResLiCode AS QteItemCode, q.CmoResLiDe AS QteItemDesc, q.CmoResLiUm AS QteItemUm, t.TdeDesc
+  FROM qtema_pay q LEFT JOIN rfqmacn n ON n.RfqMaCnId = q.RfqCnId LEFT JOIN vwaddcocninfo i ON i.AddCoCnId = n.AddCoCnId
+  LEFT JOIN trade t ON t.TdeId = q.QteTdeId;
 
 CREATE OR REPLACE VIEW vwrptbluestakelog AS
   SELECT b.*, p.PrjMaDe FROM bluma b LEFT JOIN prjma p ON p.PrjMaId = b.PrjMaId;
