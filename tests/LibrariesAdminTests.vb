@@ -408,8 +408,8 @@ Public Class LibrariesAdminTests
     End Sub
 
     ' AD-5: an error in a screen (here thrown once by a click on the Exceptions list's Refresh) is recorded by the program's
-    ' own handler: the user is told, the error shows in the company's Exceptions list, and one deleted there leaves the
-    ' system database.
+    ' own handler: the user is told, the error shows in the company's Exceptions list and in View Logs, and one deleted
+    ' there leaves the system database.
     <Fact>
     Public Sub Exceptions_ErrorInAScreenIsListed_DeletedInList_LeavesTheSystemDatabase()
         Dim system = CaltaBex.modPrirolio.csPrirolioSystem
@@ -429,6 +429,9 @@ Public Class LibrariesAdminTests
             id = ScalarOn(system, "SELECT AlvariaExceptionsId FROM seiexceptions WHERE AlvariaExceptionsDetail LIKE CONCAT('%', @p0, '%')", Tag)
             Assert.NotNull(id)
             Assert.Equal("Unhandled Exception Thread|1|prirolio_demo", CStr(ScalarOn(system, "SELECT CONCAT_WS('|', AlvariaExceptionsForm, AddCoNu, Instance) FROM seiexceptions WHERE AlvariaExceptionsId = @p0", id)))
+            Dim logs = Open(Of frmViewLogs)("btnViewLogs")
+            Assert.Contains(Tag, ProgramSession.Ui(Function() logs.Controls.OfType(Of DevExpress.XtraEditors.MemoEdit)().Single().Text))
+            Close(logs)
             ClickItem(exceptions.btnExceptionRefresh)
             ProgramSession.Ui(Sub()
                                   With exceptions.dgvExceptions

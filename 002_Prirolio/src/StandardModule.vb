@@ -308,6 +308,7 @@ Module StandardModule
     ''' fails, including the save, only the closing message is shown.
     ''' </summary>
     Public Sub SubmitException(frm As String, exception As Exception, Optional exceptionMessage As String = "", Optional exNotes As String = "")
+        Logger.Mark(frm, exception)
         Try
             Dim dr As DataRow = dtAlvariaExceptions.NewRow
             dr("AlvariaExceptionsForm") = frm
