@@ -100,7 +100,7 @@ Public NotInheritable Class ProgramSession
         Return Nothing
     End Function
 
-    Private Shared Iterator Function AllControls(c As Control) As IEnumerable(Of Control)
+    Public Shared Iterator Function AllControls(c As Control) As IEnumerable(Of Control)
         Yield c
         For Each child As Control In c.Controls
             For Each x In AllControls(child)
