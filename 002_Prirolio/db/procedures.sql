@@ -1240,8 +1240,9 @@ BEGIN
 END$$
 
 -- CALL Prirolio_SyncProposalItems(ProjectId, UserId) (frmProposals): every proposal of the project lists its estimate's
--- or change order's active pay items (all of them when AllPayItems = 1) at their current quantity and price; rows of
--- deleted items go; the proposal's totals follow.
+-- or change order's active pay items (all of them when AllPayItems = 1), at first at the pay item's quantity and unit
+-- price and then at the quantity and price the user gives the proposal item; rows of deleted items go; each
+-- item's total, allocated unit cost, markup and margin (a fraction) and the proposal's totals follow.
 CREATE OR REPLACE PROCEDURE Prirolio_SyncProposalItems(IN p_ProjectId INT, IN p_UserId INT)
 BEGIN
   DELETE i FROM proposal_items i LEFT JOIN cmopayma p ON p.CmoPayId = i.PayItemId
@@ -1251,10 +1252,14 @@ BEGIN
   FROM prjprocn r JOIN cmopayma p ON p.PrjMaId = r.PrjMaId AND IFNULL(p.CorMaId, 0) = IFNULL(r.CorMaId, 0)
   WHERE r.PrjMaId = p_ProjectId AND r.AllPayItems = 1 AND p.CmoPaySt = 1 AND IFNULL(p.CmoPayType, 1) <> 3
     AND NOT EXISTS (SELECT 1 FROM proposal_items x WHERE x.ProposalId = r.PrjProCnId AND x.PayItemId = p.CmoPayId);
-  UPDATE proposal_items i JOIN cmopayma p ON p.CmoPayId = i.PayItemId SET i.ItemQty = p.CmoPayQt, i.ItemPrice = p.CmoPayUp
+  UPDATE proposal_items i JOIN cmopayma p ON p.CmoPayId = i.PayItemId
+  SET i.ItemQty = IFNULL(i.ItemQty, p.CmoPayQt), i.ItemPrice = IFNULL(i.ItemPrice, p.CmoPayUp), i.ItemCostUnit = IFNULL(p.AllocatedUnitCost, p.CmoPayCostUp)
   WHERE i.ProjectId = p_ProjectId;
+  UPDATE proposal_items SET ItemTotal = ROUND(IFNULL(ItemQty, 0) * IFNULL(ItemPrice, 0), 8), MarkupUnit = IFNULL(ItemPrice, 0) - IFNULL(ItemCostUnit, 0),
+    ItemMargin = IFNULL((IFNULL(ItemPrice, 0) - IFNULL(ItemCostUnit, 0)) / NULLIF(ItemPrice, 0), 0)
+  WHERE ProjectId = p_ProjectId;
   UPDATE prjprocn r SET
-    TotalPrice = (SELECT IFNULL(SUM(IFNULL(i.ItemQty, 0) * IFNULL(i.ItemPrice, 0)), 0) FROM proposal_items i WHERE i.ProposalId = r.PrjProCnId),
+    TotalPrice = (SELECT IFNULL(SUM(i.ItemTotal), 0) FROM proposal_items i WHERE i.ProposalId = r.PrjProCnId),
     TotalCost = (SELECT IFNULL(SUM(p.CmoPayCostUp * IFNULL(i.ItemQty, 0)), 0) FROM proposal_items i JOIN cmopayma p ON p.CmoPayId = i.PayItemId
                  WHERE i.ProposalId = r.PrjProCnId),
     Margin = IFNULL((TotalPrice - TotalCost) / NULLIF(TotalPrice, 0) * 100, 0),
