@@ -150,13 +150,12 @@ Public Class LibrariesAdminTests
         ClickCell(groups.dgvWorkTaskGroup, ProgramSession.Ui(Function() groups.dgvWorkTaskGroup.LocateByValue("Id", groupId)), "GroupDescription")
         Start(Sub() groups.btnAddWorkTask.PerformClick())
         Dim picker = WaitForm(Of frmWorkTasks)(Function(f) f.formType = "Dialog")
-        ProgramSession.Ui(Sub()
-                              With picker.dgvCostItemLibrary
-                                  .SelectRow(.LocateByValue("CmoCosLibDe", Tag))
-                              End With
-                              picker.btnOk.PerformClick()
-                          End Sub)
-        ProgramSession.Pump()
+        TickRow(picker.dgvCostItemLibrary, ProgramSession.Ui(Function() picker.dgvCostItemLibrary.LocateByValue("CmoCosLibDe", Tag)))
+        ProgramSession.Ui(Sub() picker.btnDiaOk.PerformClick())
+        For i = 1 To 20
+            If Rows("SELECT 1 FROM worktask_group_tasks WHERE WorkTaskGroupId = @p0 AND WorkTaskId = @p1", groupId, taskId).Length > 0 Then Exit For
+            ProgramSession.Pump()
+        Next
         Assert.Equal(1D, CDec(Row("SELECT ParentQtyRatio FROM worktask_group_tasks WHERE WorkTaskGroupId = @p0 AND WorkTaskId = @p1", groupId, taskId)(0)))
         Close(groups)
     End Sub
