@@ -287,6 +287,15 @@ Public Class BillingTimeReportsTests
         Dim payLog = GridOf(employees.dgvHrPayLog)
         Assert.Equal({name}, ProgramSession.Ui(Function() payLog.Rows.Cast(Of DataGridViewRow)().Where(Function(r) Not r.IsNewRow).
             Select(Function(r) CStr(r.Cells.Cast(Of DataGridViewCell)().Single(Function(c) TryCast(payLog.Columns(c.ColumnIndex).Tag, DevExpress.XtraGrid.Columns.GridColumn)?.FieldName = "HrPayLogNotes").FormattedValue)).ToArray()))
+        ' Add Pay Rate Change: the resource ticked in the library gives the clicked employee a pay row at its rate.
+        Dim labour = NewLibraryResource(100, -1, 42.5D)
+        Post(Sub() employees.btnAddPayChange.PerformClick())
+        Dim picker = Shown(Of diaSelectResources)()
+        WaitFor(Function() picker.dgvSelectResources.LocateByValue("CmoResLiUi", labour) >= 0, "the resource is not offered")
+        TickRow(picker.dgvSelectResources, ProgramSession.Ui(Function() picker.dgvSelectResources.LocateByValue("CmoResLiUi", labour)))
+        ProgramSession.Ui(Sub() picker.btnOkDialog.PerformClick())
+        WaitFor(Function() Rows("SELECT 1 FROM hrpaylog WHERE AddCoCnId = @p0 AND ResourceId = @p1", worker, labour).Length > 0, "no pay rate change was written")
+        Assert.Equal(42.5D, CDec(Row("SELECT HrPayLogRate FROM hrpaylog WHERE AddCoCnId = @p0 AND ResourceId = @p1", worker, labour)(0)))
         CloseDocument(employees)
     End Sub
 
