@@ -33,6 +33,7 @@ Public NotInheritable Class ProgramSession
 
     Private Shared Sub RunProgram()
         Prirolio.My.MySettings.Default.LoginState = False
+        Prirolio.My.MySettings.Default.FormSize = Size.Empty   ' as on a first start: the window takes the screen, not a size another run saved
         Prirolio.My.MySettings.Default.LoginInstance = ""
         AddHandler Application.Idle, AddressOf OnIdle
         Prirolio.My.MyApplication.Main({})
@@ -100,7 +101,7 @@ Public NotInheritable Class ProgramSession
         Return Nothing
     End Function
 
-    Private Shared Iterator Function AllControls(c As Control) As IEnumerable(Of Control)
+    Public Shared Iterator Function AllControls(c As Control) As IEnumerable(Of Control)
         Yield c
         For Each child As Control In c.Controls
             For Each x In AllControls(child)
