@@ -412,6 +412,32 @@ Public Class CostModelTests
         AssertValues(Row("SELECT * FROM cmoresma WHERE CmoCosMaId = @p0", task), ("CmoResLiId", material), ("CmoResQty", 50), ("CmoResTotal", 200))
     End Sub
 
+    ' CM-13: Calc Route measures each located pay item from the project (the maps service answers from its address
+    ' table) and hands the minutes to the tasks timed by the route: 12 loads at 8.3 minutes are 1.66 hours.
+    <Fact>
+    Public Sub CalcRoute_StoresMilesAndMinutes_RouteTimedTaskTakesTheHours()
+        Dim table = IO.Path.GetTempFileName()
+        IO.File.WriteAllLines(table, {"40.1,-75.0" & vbTab & "40.1,-75.0", "1 Main Street, Springfield, ST 00000" & vbTab & "40.0,-75.0"})
+        Dim host As New HttpHosts.GoogleMapsHost(New Uri(CaltaBex.modPrirolio.googleMapsBaseUrl).Port, table)
+        host.Start()
+        Try
+            Dim prj = NewProject()
+            Exec("UPDATE prjma SET LocationCoordinates = '40.1,-75.0' WHERE PrjMaId = @p0", prj)
+            Dim pay = NewPayItem(prj, 12, 0)
+            Exec("UPDATE cmopayma SET CmoPayDe = 'Haul rock', LocationId = 1 WHERE CmoPayId = @p0", pay)
+            Dim task = NewTask(pay, 12)
+            Exec("UPDATE cmocosma SET ProductionSource = 'RouteDurationMinutes' WHERE CmoCosMaId = @p0", task)
+            Dim cm = Open(prj, firstPayItem:=False)
+            ClickCell(cm.dgvCmoPayMa, ProgramSession.Ui(Function() cm.dgvCmoPayMa.LocateByValue("CmoPayId", pay)), "CmoPayDe")
+            Click(cm.btnCalcRoute)
+            AssertValues(Row("SELECT * FROM cmopayma WHERE CmoPayId = @p0", pay), ("RouteMiles", 6.91D), ("RouteDurationMinutes", 8.3D))
+            AssertValues(Row("SELECT * FROM cmocosma WHERE CmoCosMaId = @p0", task), ("WorkMinutesPerQty", 8.3D), ("CmoCosMaHr", 1.66D))
+        Finally
+            host.Stop()
+            IO.File.Delete(table)
+        End Try
+    End Sub
+
     ' CM-8: Assign Cost Codes on the clicked pay item: the code clicked in the project's cost codes goes to the pay item,
     ' its task and its resource.
     <Fact>
