@@ -75,6 +75,42 @@ Public Class CostModelTests
         Assert.True(ProgramSession.Messages.Count - shown = messages, item.Caption & ": " & String.Join(" | ", ProgramSession.Messages.Skip(shown)))
     End Sub
 
+    ' An item whose dialog lists rows with check boxes: the row whose field holds the value ticked by a click, then OK.
+    Private Shared Sub TickInDialog(Of T As Form)(item As DevExpress.XtraBars.BarItem, view As Func(Of T, DevExpress.XtraGrid.Views.Base.ColumnView),
+                                                 field As String, value As Object, ok As Action(Of T))
+        ProgramSession.Main.BeginInvoke(Sub() item.PerformClick())
+        Dim d = ProgramSession.Find(Of T)()
+        Assert.True(d IsNot Nothing, "no " & GetType(T).Name & "; messages: " & String.Join(" | ", ProgramSession.Messages))
+        Dim h = -1
+        For i = 1 To 50
+            h = ProgramSession.Ui(Function() If(d.Visible, view(d).LocateByValue(field, value), -1))
+            If h >= 0 Then Exit For
+            ProgramSession.Pump()
+        Next
+        TickRow(view(d), h)
+        ProgramSession.Ui(Sub() ok(d))
+        ProgramSession.Pump()
+    End Sub
+
+    ' CM-16: Export to Excel writes the clicked grid into the project's Estimate folder and opens the workbook.
+    <Fact>
+    Public Sub ExportToExcel_WritesTheGridIntoTheEstimateFolderAndOpensIt()
+        Dim prj = NewProject()
+        Dim cm = Open(prj)
+        Dim dir = CaltaBex.modPrirolio.defDirectory & prj
+        Dim log = IO.Path.Combine(IO.Path.GetTempPath(), "cm16-" & Guid.NewGuid().ToString("N") & ".log")
+        Environment.SetEnvironmentVariable("PRIROLIO_OPEN_LOG", log)
+        Try
+            ClickCell(cm.dgvCmoPayMa, 0, "CmoPayDe")
+            Click(cm.btnExportToExcel)
+            Dim book = IO.Directory.GetFiles(IO.Path.Combine(dir, "Estimate"), "*_" & prj & "_PayItems_*.xlsx").Single()
+            ProgramSession.Pump(1000)
+            Assert.Equal({book}, IO.File.ReadAllLines(log))
+        Finally
+            If IO.Directory.Exists(dir) Then IO.Directory.Delete(dir, True)
+        End Try
+    End Sub
+
     ' CM-1/2: a pay item and a work task under it; the quantity entered in the pay item grid reaches the task.
     <Fact>
     Public Sub AddPayItem_AddTask_QuantityFlowsToTheTask()
@@ -112,7 +148,7 @@ Public Class CostModelTests
     End Sub
 
     ' CM-6: Calc Project prices the estimate from its resources: cost 500 on 10 units, +20 % = 60 a unit; the totals
-    ' the form shows follow.
+    ' the form shows follow (the header's Total Price; margins as fractions, shown as percents).
     <Fact>
     Public Sub CalcProject_PricesPayItemsAndProjectTotals()
         Dim prj = NewProject()
@@ -122,15 +158,16 @@ Public Class CostModelTests
 
         Click(cm.btnCalcProject)
 
-        AssertValues(Row("SELECT * FROM cmopayma WHERE CmoPayId = @p0", pay), ("CmoPayCostTot", 500), ("CmoPayUp", 60), ("CmoPayTot", 600))
-        AssertValues(Row("SELECT * FROM prjma WHERE PrjMaId = @p0", prj), ("PrjMaTotCost", 500), ("PrjMaEstPrice", 600))
+        AssertValues(Row("SELECT * FROM cmopayma WHERE CmoPayId = @p0", pay), ("CmoPayCostTot", 500), ("CmoPayUp", 60), ("CmoPayTot", 600), ("CmoPayCostMargin", 100D / 600D))
+        AssertValues(Row("SELECT * FROM prjma WHERE PrjMaId = @p0", prj), ("PrjMaTotCost", 500), ("PrjMaEstPrice", 600), ("PrjMaEstMargin", 100D / 600D))
+        Assert.Equal(600D, ProgramSession.Ui(Function() CDec(cm.dgvProject.GetRowCellValue(0, "PrjMaContPriceOriginal"))))
         Assert.Equal(600D, ProgramSession.Ui(Function() CDec(cm.clsCostModel.DR_PrjInfo("PrjMaEstPrice"))))
         Dim h = ProgramSession.Ui(Function() cm.dgvCmoPayMa.LocateByValue("CmoPayId", pay))
         Assert.Equal(600D, ProgramSession.Ui(Function() CDec(cm.dgvCmoPayMa.GetRowCellValue(h, "CmoPayTot"))))
     End Sub
 
     ' CM-11: the project's cost codes opened from the cost model; Calc Budget hands the pay item's code down to its
-    ' tasks and resources and sums the coded task quantities into the code's budget quantity.
+    ' tasks and resources and sums the coded task quantities and resource costs into the code's budget.
     <Fact>
     Public Sub CostCodes_CalcBudget_AssignsCodesAndSumsQuantities()
         Dim prj = NewProject()
@@ -140,17 +177,46 @@ Public Class CostModelTests
         Dim task = NewTask(pay, 120)
         Dim res = NewResource(task, 300, 0, 60, 2)
         Dim cm = Open(prj)
+        Click(cm.btnCalcProject)
 
         Click(cm.btnAccountCodes)
         Dim codes = ProgramSession.Find(Of frmPrjCosAcc)()
         Assert.NotNull(codes)
+        Dim printed As Form = Nothing
         Try
             Click(codes.btnCalcAccounts)
             Assert.Equal(code, CInt(Row("SELECT CmoCosAccId FROM cmocosma WHERE CmoCosMaId = @p0", task)(0)))
             Assert.Equal(code, CInt(Row("SELECT CmoCosAccId FROM cmoresma WHERE CmoResMaId = @p0", res)(0)))
-            AssertValues(Row("SELECT * FROM cmocosacc WHERE CmoCosAccId = @p0", code), ("CmoCosAccQty", 120))
+            AssertValues(Row("SELECT * FROM cmocosacc WHERE CmoCosAccId = @p0", code), ("CmoCosAccQty", 120), ("CmoCosAccMatEstCost", 120), ("CmoCosAccTotEstCost", 120), ("CmoCosAccTotEstUnitCost", 1))
+            ' Print-Export Grid previews the codes as printed (landscape, set by the screen's PrintInitialize)
+            Click(codes.btnPrintGrid)
+            printed = ProgramSession.Ui(Function() Application.OpenForms.Cast(Of Form)().LastOrDefault(
+                Function(f) f.Controls.OfType(Of TextBox)().Any(Function(t) t.Text.Contains("02-100"))))
+            Assert.NotNull(printed)
         Finally
-            ProgramSession.Ui(Sub() codes.Close())
+            ProgramSession.Ui(Sub()
+                                  printed?.Close()
+                                  codes.Close()
+                              End Sub)
+        End Try
+    End Sub
+
+    ' CM-5: Create Import Template writes the pay items, in the pay item grid's layout, into an xlsx in the project folder.
+    <Fact>
+    Public Sub CreateImportTemplate_WritesThePayItemsIntoAnXlsx()
+        Dim prj = NewProject()
+        Dim cm = Open(prj)
+        Dim folder = ProgramSession.Ui(Function() cm.clsCostModel.prjDirectory).Replace("\", "/")
+        ProgramSession.Answers.Enqueue(DialogResult.No)   ' "Do you want to open file?"
+        Click(cm.btnCreateTakeoffTemplate, messages:=1)
+        Dim files = IO.Directory.GetFiles(folder, "Pay Items Template - *.xlsx", IO.SearchOption.AllDirectories)
+        Try
+            Assert.Single(files)
+            Assert.True(New IO.FileInfo(files(0)).Length > 0)
+        Finally
+            For Each f In files
+                IO.File.Delete(f)
+            Next
         End Try
     End Sub
 
@@ -192,18 +258,10 @@ Public Class CostModelTests
         Exec("UPDATE cmocosma SET CmoCosMaDe = 'Pour slab', CmoCosMaQ1Um = 'SF' WHERE CmoCosMaId = @p0", task)
         Dim libRes = NewLibraryResource(1, 0, 25)
         Dim cm = Open(prj)
-        ProgramSession.Ui(Sub()
-                              cm.dgvCmoPayMa.FocusedRowHandle = cm.dgvCmoPayMa.LocateByValue("CmoPayId", pay)
-                              cm.grcPrjCmo.FocusedView = cm.dgvCmoCosMa
-                          End Sub)
-        ProgramSession.Pump()
-        ProgramSession.Ui(Sub() cm.dgvCmoCosMa.FocusedRowHandle = cm.dgvCmoCosMa.LocateByValue("CmoCosMaId", task))
+        ClickCell(cm.dgvCmoPayMa, ProgramSession.Ui(Function() cm.dgvCmoPayMa.LocateByValue("CmoPayId", pay)), "CmoPayDe")
+        ClickCell(cm.dgvCmoCosMa, ProgramSession.Ui(Function() cm.dgvCmoCosMa.LocateByValue("CmoCosMaId", task)), "CmoCosMaDe")
 
-        Dialog(Of diaSelectResources)(Sub(d)
-                                          dtResourceLibrary.Select("CmoResLiUi = " & libRes).Single()("Selected") = True
-                                          d.btnOK.PerformClick()
-                                      End Sub, Function(d) dtResourceLibrary.Columns.Contains("Selected") AndAlso dtResourceLibrary.Select("CmoResLiUi = " & libRes).Any())
-        Click(cm.btnResAddResource)
+        TickInDialog(Of diaSelectResources)(cm.btnResAddResource, Function(d) d.dgvSelectResources, "CmoResLiUi", libRes, Sub(d) d.btnOK.PerformClick())
         Assert.Single(Rows("SELECT * FROM cmoresma WHERE CmoCosMaId = @p0 AND CmoResLiId = @p1", task, libRes))
     End Sub
 
@@ -222,11 +280,7 @@ Public Class CostModelTests
         NewResource(task, 300, 0, 100, 5)  ' material 500
         Dim cm = Open(prj)
 
-        Dialog(Of frmProjectSoftCostLibrary)(Sub(d)
-                                                 d.dgvProjectSoftCostLibrary.FocusedRowHandle = d.dgvProjectSoftCostLibrary.LocateByValue("ProjectSoftCostLibId", libSoft)
-                                                 d.btnOkDialog.PerformClick()
-                                             End Sub)
-        Click(cm.btnImportSoftCost)
+        TickInDialog(Of frmProjectSoftCostLibrary)(cm.btnImportSoftCost, Function(d) d.dgvProjectSoftCostLibrary, "ProjectSoftCostLibId", libSoft, Sub(d) d.btnOkDialog.PerformClick())
 
         Dim soft = Row("SELECT * FROM projectsoftcost WHERE ProjectId = @p0", prj)
         Assert.StartsWith("Labour burden", CStr(soft("ProjectSoftCostDesc")))
@@ -331,6 +385,87 @@ Public Class CostModelTests
         AssertValues(Row("SELECT * FROM cmoresma WHERE CmoCosMaId = @p0", task("CmoCosMaId")), ("CmoResQty", 80), ("CmoResTotal", 160))
         AssertValues(copy, ("CmoPayCostTot", 160))
         Assert.True(ProgramSession.Ui(Function() into.dgvCmoPayMa.LocateByValue("CmoPayId", copy("CmoPayId")) >= 0), "the copy shows in the target's grid")
+    End Sub
+
+    ' CM-7: a work task sent to the cost database (Update Cost DB on the clicked task) becomes a library task with its
+    ' production and resources; once the library task changes, Update Cost DB Work Tasks brings the change back.
+    <Fact>
+    Public Sub WorkTask_SentToCostDb_ThenUpdatedFromIt()
+        Dim prj = NewProject()
+        Dim pay = NewPayItem(prj, 50, 0)
+        Dim task = NewTask(pay, 50, qtyPerHour:=10, hours:=5)
+        Exec("UPDATE cmocosma SET CmoCosMaDe = 'Place base', CmoCosMaQ1Um = 'CY', TdeId = 2 WHERE CmoCosMaId = @p0", task)
+        Dim material = NewLibraryResource(300, 0, 4)
+        NewResource(task, 300, 0, 50, 4, material)
+        Dim cm = Open(prj, firstPayItem:=False)
+        ClickCell(cm.dgvCmoPayMa, ProgramSession.Ui(Function() cm.dgvCmoPayMa.LocateByValue("CmoPayId", pay)), "CmoPayDe")
+        ClickCell(cm.dgvCmoCosMa, ProgramSession.Ui(Function() cm.dgvCmoCosMa.LocateByValue("CmoCosMaId", task)), "CmoCosMaQ1")
+        Click(cm.btnPaySendToLibrary)
+        Dim libTask = Track("cmocoslib", "CmoCosLibId", CInt(Row("SELECT CmoCosLibId FROM cmocosma WHERE CmoCosMaId = @p0", task)(0)))
+        Track("worktask_resources", "WorkTaskId", libTask)
+        AssertValues(Row("SELECT * FROM cmocoslib WHERE CmoCosLibId = @p0", libTask), ("CmoCosLibQ1Hr", 10), ("CmoCosLibTde", 2))
+        AssertValues(Row("SELECT * FROM worktask_resources WHERE WorkTaskId = @p0", libTask), ("ResourceId", material), ("ParentQtyRatio", 1))
+
+        Exec("UPDATE cmocoslib SET CmoCosLibQ1Hr = 25 WHERE CmoCosLibId = @p0", libTask)
+        ClickCell(cm.dgvCmoCosMa, ProgramSession.Ui(Function() cm.dgvCmoCosMa.LocateByValue("CmoCosMaId", task)), "CmoCosMaQ1")
+        Click(cm.btnUpdateCostDBWorkTasks)
+        ' 50 CY at 25 an hour: 2 hours; the material comes back from the library at 50 x 4
+        AssertValues(Row("SELECT * FROM cmocosma WHERE CmoCosMaId = @p0", task), ("CmoCosQtyHr", 25), ("CmoCosMaHr", 2), ("CmoCosTot", 200))
+        AssertValues(Row("SELECT * FROM cmoresma WHERE CmoCosMaId = @p0", task), ("CmoResLiId", material), ("CmoResQty", 50), ("CmoResTotal", 200))
+    End Sub
+
+    ' CM-13: Calc Route measures each located pay item from the project (the maps service answers from its address
+    ' table) and hands the minutes to the tasks timed by the route: 12 loads at 8.3 minutes are 1.66 hours.
+    <Fact>
+    Public Sub CalcRoute_StoresMilesAndMinutes_RouteTimedTaskTakesTheHours()
+        Dim table = IO.Path.GetTempFileName()
+        IO.File.WriteAllLines(table, {"40.1,-75.0" & vbTab & "40.1,-75.0", "1 Main Street, Springfield, ST 00000" & vbTab & "40.0,-75.0"})
+        Dim host As New HttpHosts.GoogleMapsHost(New Uri(CaltaBex.modPrirolio.googleMapsBaseUrl).Port, table)
+        host.Start()
+        Try
+            Dim prj = NewProject()
+            Exec("UPDATE prjma SET LocationCoordinates = '40.1,-75.0' WHERE PrjMaId = @p0", prj)
+            Dim pay = NewPayItem(prj, 12, 0)
+            Exec("UPDATE cmopayma SET CmoPayDe = 'Haul rock', LocationId = 1 WHERE CmoPayId = @p0", pay)
+            Dim task = NewTask(pay, 12)
+            Exec("UPDATE cmocosma SET ProductionSource = 'RouteDurationMinutes' WHERE CmoCosMaId = @p0", task)
+            Dim cm = Open(prj, firstPayItem:=False)
+            ClickCell(cm.dgvCmoPayMa, ProgramSession.Ui(Function() cm.dgvCmoPayMa.LocateByValue("CmoPayId", pay)), "CmoPayDe")
+            Click(cm.btnCalcRoute)
+            AssertValues(Row("SELECT * FROM cmopayma WHERE CmoPayId = @p0", pay), ("RouteMiles", 6.91D), ("RouteDurationMinutes", 8.3D))
+            AssertValues(Row("SELECT * FROM cmocosma WHERE CmoCosMaId = @p0", task), ("WorkMinutesPerQty", 8.3D), ("CmoCosMaHr", 1.66D))
+        Finally
+            host.Stop()
+            IO.File.Delete(table)
+        End Try
+    End Sub
+
+    ' CM-8: Assign Cost Codes on the clicked pay item: the code clicked in the project's cost codes goes to the pay item,
+    ' its task and its resource.
+    <Fact>
+    Public Sub AssignCostCodes_ToPayItem_ReachesItsTasksAndResources()
+        Dim prj = NewProject()
+        Exec("INSERT INTO cmocosacc (PrjMaId, CmoCosAccCode, CmoCosAccDesc) VALUES (@p0, '02-100', 'Earthwork')", prj)
+        Dim code = Exec("INSERT INTO cmocosacc (PrjMaId, CmoCosAccCode, CmoCosAccDesc) VALUES (@p0, '02-200', 'Aggregates')", prj)
+        Dim pay = NewPayItem(prj, 1, 0)
+        Dim task = NewTask(pay, 10)
+        Dim res = NewResource(task, 300, 0, 10, 3)
+        Dim cm = Open(prj, firstPayItem:=False)
+        ClickCell(cm.dgvCmoPayMa, ProgramSession.Ui(Function() cm.dgvCmoPayMa.LocateByValue("CmoPayId", pay)), "CmoPayDe")
+        ProgramSession.Main.BeginInvoke(Sub() cm.btnPayAccountCodes.PerformClick())
+        Dim codes = ProgramSession.Find(Of frmPrjCosAcc)()
+        Dim h = -1
+        For i = 1 To 50
+            h = ProgramSession.Ui(Function() If(codes.Visible, codes.dgvAccountCodes.LocateByValue("CmoCosAccId", code), -1))
+            If h >= 0 Then Exit For
+            ProgramSession.Pump()
+        Next
+        ClickCell(codes.dgvAccountCodes, h, "CmoCosAccDesc")
+        ProgramSession.Ui(Sub() codes.btnOK.PerformClick())
+        ProgramSession.Pump(1000)
+        Assert.Equal(code, CInt(Row("SELECT CmoCosAccId FROM cmopayma WHERE CmoPayId = @p0", pay)(0)))
+        Assert.Equal(code, CInt(Row("SELECT CmoCosAccId FROM cmocosma WHERE CmoCosMaId = @p0", task)(0)))
+        Assert.Equal(code, CInt(Row("SELECT CmoCosAccId FROM cmoresma WHERE CmoResMaId = @p0", res)(0)))
     End Sub
 
     ' CM-8: Assign Phase on a pay item: the phase picked in the dialog goes to the pay item, its tasks and resources.

@@ -150,13 +150,12 @@ Public Class LibrariesAdminTests
         ClickCell(groups.dgvWorkTaskGroup, ProgramSession.Ui(Function() groups.dgvWorkTaskGroup.LocateByValue("Id", groupId)), "GroupDescription")
         Start(Sub() groups.btnAddWorkTask.PerformClick())
         Dim picker = WaitForm(Of frmWorkTasks)(Function(f) f.formType = "Dialog")
-        ProgramSession.Ui(Sub()
-                              With picker.dgvCostItemLibrary
-                                  .SelectRow(.LocateByValue("CmoCosLibDe", Tag))
-                              End With
-                              picker.btnOk.PerformClick()
-                          End Sub)
-        ProgramSession.Pump()
+        TickRow(picker.dgvCostItemLibrary, ProgramSession.Ui(Function() picker.dgvCostItemLibrary.LocateByValue("CmoCosLibDe", Tag)))
+        ProgramSession.Ui(Sub() picker.btnDiaOk.PerformClick())
+        For i = 1 To 20
+            If Rows("SELECT 1 FROM worktask_group_tasks WHERE WorkTaskGroupId = @p0 AND WorkTaskId = @p1", groupId, taskId).Length > 0 Then Exit For
+            ProgramSession.Pump()
+        Next
         Assert.Equal(1D, CDec(Row("SELECT ParentQtyRatio FROM worktask_group_tasks WHERE WorkTaskGroupId = @p0 AND WorkTaskId = @p1", groupId, taskId)(0)))
         Close(groups)
     End Sub
@@ -211,38 +210,23 @@ Public Class LibrariesAdminTests
         Return Nothing
     End Function
 
-    ' L-7: Trades > Import Master Format: the Master Format entry picked in the dialog becomes a trade with its code.
+    ' L-7: Trades > Import Master Format: the Master Format entry picked in the dialog (one of the seed's) becomes a trade
+    ' with its code.
     <Fact>
     Public Sub Trades_ImportFromMasterFormat_AddsTheTrade()
-        Dim system = ConnectionString.Replace("Database=prirolio_demo", "Database=prirolio_system")
-        Dim id = 900000 + New Random().Next(99999)
-        Using cn As New MySqlConnector.MySqlConnection(system)
-            cn.Open()
-            Dim cmd As New MySqlConnector.MySqlCommand("INSERT INTO masterformat (MasterFormatId, MasterFormatCode, MasterFormatDesc) VALUES (@id, @code, 'Master format entry')", cn)
-            cmd.Parameters.AddWithValue("@id", id) : cmd.Parameters.AddWithValue("@code", Tag)
-            cmd.ExecuteNonQuery()
-        End Using
-        Try
-            Dim trades = Open(Of frmTdeSetup)("btnCostItemTrades")
-            Start(Sub() trades.btnImportMasterFormat.PerformClick())
-            Dim picker = WaitForm(Of frmMasterFormat)()
-            ProgramSession.Ui(Sub()
-                                  picker.tlsMasterFormat.FocusedNode = picker.tlsMasterFormat.Nodes.First(Function(n) Equals(n.GetValue("MasterFormatCode"), Tag))
-                                  picker.btnOkDialog.PerformClick()
-                              End Sub)
-            ProgramSession.Pump()
-            Dim trade = Row("SELECT TdeId, TdeDesc FROM trade WHERE TdeCode = @p0", Tag)
-            Track("trade", "TdeId", CInt(trade("TdeId")))
-            Assert.Equal("Master format entry", CStr(trade("TdeDesc")))
-            Close(trades)
-        Finally
-            Using cn As New MySqlConnector.MySqlConnection(system)
-                cn.Open()
-                Dim cmd As New MySqlConnector.MySqlCommand("DELETE FROM masterformat WHERE MasterFormatId = @id", cn)
-                cmd.Parameters.AddWithValue("@id", id)
-                cmd.ExecuteNonQuery()
-            End Using
-        End Try
+        Dim before = CInt(Row("SELECT IFNULL(MAX(TdeId), 0) FROM trade")(0))
+        Dim trades = Open(Of frmTdeSetup)("btnCostItemTrades")
+        Start(Sub() trades.btnImportMasterFormat.PerformClick())
+        Dim picker = WaitForm(Of frmMasterFormat)()
+        ProgramSession.Ui(Sub()
+                              picker.tlsMasterFormat.FocusedNode = picker.tlsMasterFormat.Nodes.Concat(picker.tlsMasterFormat.Nodes.SelectMany(Function(n) n.Nodes)).First(Function(n) Equals(n.GetValue("MasterFormatCode"), "31 23 00"))
+                              picker.btnOkDialog.PerformClick()
+                          End Sub)
+        ProgramSession.Pump()
+        Dim trade = Row("SELECT TdeId, TdeDesc FROM trade WHERE TdeCode = '31 23 00' AND TdeId > @p0", before)
+        Track("trade", "TdeId", CInt(trade("TdeId")))
+        Assert.Equal("Excavation and Fill", CStr(trade("TdeDesc")))
+        Close(trades)
     End Sub
 
     ' L-8 (and the entity lists of AD-3): a scope group added in Scope Groups, then a scope of that group in the scope
@@ -308,6 +292,27 @@ Public Class LibrariesAdminTests
         ProgramSession.Pump()
         Dim assigned = Row("SELECT CmoCosLibId, TdeId FROM cmocosma WHERE CmoCosMaId = @p0", task)
         Assert.Equal((library, 2), (CInt(assigned("CmoCosLibId")), CInt(assigned("TdeId"))))
+        Close(history)
+    End Sub
+
+    ' L-11: Work Task History > Update Cost DB: a past estimate's task goes into the library with its trade's code, and
+    ' the task is linked to that library task.
+    <Fact>
+    Public Sub WorkTaskHistory_UpdateCostDb_AddsTheTaskToTheLibraryWithItsTrade()
+        Dim task = NewTask(NewPayItem(Project(), 1, 0), 10)
+        Exec("UPDATE cmocosma SET CmoCosMaDe = @p1, TdeId = 2, CmoCosMaQ1Um = 'EA' WHERE CmoCosMaId = @p0", task, Tag & " to library")
+        Dim history = Open(Of frmCostItemHistory)("btnCostItemHistory")
+        ProgramSession.Ui(Sub()
+                              history.txtDescription.Text = Tag & " to library"
+                              history.btnLoadCostItems.PerformClick()
+                              history.dgvCostItem.FocusedRowHandle = 0
+                              history.dgvCostItem.SelectRow(0)
+                              history.btnUpdateCostDb.PerformClick()
+                          End Sub)
+        ProgramSession.Pump()
+        Dim library = Row("SELECT l.CmoCosLibId, l.CmoCosLibDe, l.TradeCode FROM cmocosma c JOIN cmocoslib l ON l.CmoCosLibId = c.CmoCosLibId WHERE c.CmoCosMaId = @p0", task)
+        Track("cmocoslib", "CmoCosLibId", CInt(library("CmoCosLibId")))
+        Assert.Equal((Tag & " to library", "31"), (CStr(library("CmoCosLibDe")), CStr(library("TradeCode"))))
         Close(history)
     End Sub
 
@@ -402,8 +407,8 @@ Public Class LibrariesAdminTests
     End Sub
 
     ' AD-5: an error in a screen (here thrown once by a click on the Exceptions list's Refresh) is recorded by the program's
-    ' own handler: the user is told, the error shows in the company's Exceptions list, and one deleted there leaves the
-    ' system database.
+    ' own handler: the user is told, the error shows in the company's Exceptions list and in View Logs, and one deleted
+    ' there leaves the system database.
     <Fact>
     Public Sub Exceptions_ErrorInAScreenIsListed_DeletedInList_LeavesTheSystemDatabase()
         Dim system = CaltaBex.modPrirolio.csPrirolioSystem
@@ -423,6 +428,9 @@ Public Class LibrariesAdminTests
             id = ScalarOn(system, "SELECT AlvariaExceptionsId FROM seiexceptions WHERE AlvariaExceptionsDetail LIKE CONCAT('%', @p0, '%')", Tag)
             Assert.NotNull(id)
             Assert.Equal("Unhandled Exception Thread|1|prirolio_demo", CStr(ScalarOn(system, "SELECT CONCAT_WS('|', AlvariaExceptionsForm, AddCoNu, Instance) FROM seiexceptions WHERE AlvariaExceptionsId = @p0", id)))
+            Dim logs = Open(Of frmViewLogs)("btnViewLogs")
+            Assert.Contains(Tag, ProgramSession.Ui(Function() logs.Controls.OfType(Of DevExpress.XtraEditors.MemoEdit)().Single().Text))
+            Close(logs)
             ClickItem(exceptions.btnExceptionRefresh)
             ProgramSession.Ui(Sub()
                                   With exceptions.dgvExceptions

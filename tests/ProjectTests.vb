@@ -220,10 +220,8 @@ Public Class ProjectTests
                 ClickLater(pick.Item1)
                 Dim who = CType(FindForm(Function(x) TypeOf x Is diaSelectContacts), diaSelectContacts)
                 WaitFor("the contacts", Function() who.dgvSelectContacts.LocateByValue("AddCoCnId", 1) >= 0)
-                ProgramSession.Ui(Sub()
-                                      who.dgvSelectContacts.FocusedRowHandle = who.dgvSelectContacts.LocateByValue("AddCoCnId", 1)
-                                      who.btnDiaOK.PerformClick()
-                                  End Sub)
+                ClickCell(who.dgvSelectContacts, ProgramSession.Ui(Function() who.dgvSelectContacts.LocateByValue("AddCoCnId", 1)), "AddCnFnLn")
+                ProgramSession.Ui(Sub() who.btnDiaOK.PerformClick())
                 ProgramSession.Pump(500)
                 Assert.Equal(1, CInt(Scalar("SELECT IFNULL(" & pick.Item2 & ",0) FROM prjma WHERE PrjMaId=@p0", id)))
             Next
@@ -257,7 +255,8 @@ Public Class ProjectTests
         End Try
     End Sub
 
-    ' P-6: "Create/Update Prj Directory" names the project's folder, makes it under the user's directory and opens it.
+    ' P-6: "Create/Update Prj Directory" names the project's folder, makes it under the user's directory with the folders
+    ' of the template (named as the folder settings) and opens it.
     <Fact>
     Public Sub Folders_CreateProjectDirectoryMakesAndOpensTheFolder()
         Dim name = "P6 folder " & Guid.NewGuid().ToString("N").Substring(0, 8)
@@ -270,6 +269,7 @@ Public Class ProjectTests
             ProgramSession.Ui(Sub() f.btnUpdatePrjDirectory.PerformClick())
             Assert.Equal(id & " " & name, CStr(Scalar("SELECT ItDirId FROM prjma WHERE PrjMaId=@p0", id)))
             Assert.True(IO.Directory.Exists(dir), dir)
+            Assert.All({"Estimate", "Proposals", "Change Orders", "Billing"}, Sub(d) Assert.True(IO.Directory.Exists(IO.Path.Combine(dir, d)), d))
             Assert.Contains("explorer.exe " & dir, WaitLines(log))
         Finally
             DropProject(id)
@@ -296,6 +296,47 @@ Public Class ProjectTests
         Finally
             DropProject(id)
         End Try
+    End Sub
+
+    ' P-7/8: "Map Link" on a project with coordinates opens the map at them.
+    <Fact>
+    Public Sub Links_MapOfProjectWithCoordinatesOpensAtThem()
+        Dim id = NewProject("P8 coordinates " & Guid.NewGuid().ToString("N").Substring(0, 8))
+        Scalar("UPDATE prjma SET LocationCoordinates='40.7608,-111.8910' WHERE PrjMaId=@p0", id)
+        Dim log = OpenLog()
+        Try
+            Dim f = OpenProjects()
+            FocusProject(f, id)
+            ClickItem(f.btnMapLink)
+            Assert.Equal({"https://www.google.com/maps?q=40.7608%2C-111.8910"}, WaitLines(log))
+        Finally
+            DropProject(id)
+        End Try
+    End Sub
+
+    ' P-11: "Pay Item Resources" of a project without folders makes them when the user agrees and exports the report
+    ' into its Estimate folder.
+    <Fact>
+    Public Sub Reports_PayItemResourcesExportsIntoTheEstimateFolder()
+        Dim id = NewProject("P11 resources " & Guid.NewGuid().ToString("N").Substring(0, 8))
+        Dim f = OpenProjects()
+        Dim dir = CaltaBex.modPrirolio.defDirectory & id
+        Try
+            FocusProject(f, id)
+            ProgramSession.Answers.Enqueue(DialogResult.Yes) ' "Could not locate Directory, Do you want to create it?"
+            ProgramSession.Ui(Sub() f.btnPayItemResources.PerformClick())
+            Assert.Single(IO.Directory.GetFiles(IO.Path.Combine(dir, "Estimate"), id & "_*.pdf"))
+        Finally
+            DropProject(id)
+            If IO.Directory.Exists(dir) Then IO.Directory.Delete(dir, True)
+        End Try
+    End Sub
+
+    ' Clicks the tab of a document (a form shown in the main window's tabs).
+    Private Shared Sub ClickTab(document As Form)
+        Dim tabs = ProgramSession.Ui(Function() ProgramSession.Main.Controls.OfType(Of TabControl)().First())
+        Dim header = ProgramSession.Ui(Function() tabs.GetTabRect(tabs.TabPages.Cast(Of TabPage)().ToList().FindIndex(Function(p) CType(p.Tag, DevExpress.XtraBars.Docking2010.Views.BaseDocument).Control Is document)))
+        UserInput.Click(tabs, New Point(header.X + header.Width \ 2, header.Y + header.Height \ 2))
     End Sub
 
     ' Enter Bid Results: the bidder picked in the address book (refreshed, the row clicked, OK); its items window opens.
@@ -329,13 +370,14 @@ Public Class ProjectTests
             TypeCell(acme.dgvPrjBidResItems, 1, "PrjBidRes_Items_Bid", "20")
             LeaveRow(acme.dgvPrjBidResItems, 0, "CmoPayDe")
             ClickItem(acme.btnCalcBidResults)
+            ClickTab(bids.FindForm())
             Dim beta = EnterBidder(bids, "P9 Beta " & tag)
             ProgramSession.Ui(Sub() Clipboard.SetText("15" & vbCrLf & "25")) ' the Unit Price column copied from Excel
             ClickItem(beta.btnPasteFromExcel)
             ClickItem(beta.btnCalcBidResults)
             Dim acmeTotal = If(typed(0) = pays(0), 12.5 * 10 + 20 * 3, 12.5 * 3 + 20 * 10)
             Assert.Equal($"{acmeTotal:0.00}|225.00", CStr(Scalar("SELECT GROUP_CONCAT(ROUND(PrjBidResBid_Ext_Total,2) ORDER BY PrjBidResAddCo SEPARATOR '|') FROM prjbidres WHERE PrjMaId=@p0", id)))
-            ProgramSession.Ui(Sub() ProgramSession.Main.tabbedView.ActivateDocument(bids.FindForm()))
+            ClickTab(bids.FindForm())
             ClickItem(bids.btnUpdatePayItemPricing)
             Dim acmeAsphalt = If(typed(0) = pays(0), 12.5, 20)
             Assert.Equal($"{(acmeAsphalt + 15) / 2:0.00}|{Math.Min(acmeAsphalt, 15):0.00}|{Math.Max(acmeAsphalt, 15):0.00}",

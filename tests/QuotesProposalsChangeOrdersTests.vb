@@ -47,15 +47,22 @@ Public Class QuotesProposalsChangeOrdersTests
     End Sub
 
     ' Add Proposal: the contact picker, contact checked, OK.
-    Private Shared Sub AddProposal(f As frmProposals)
+    Private Shared Sub AddProposal(f As frmProposals, Optional recipient As Integer = Contact)
         ClickLater(f.btnAddProposal)
         Dim dia = ProgramSession.Find(Of diaSelectContacts)()
-        ProgramSession.Ui(Sub()
-                              dia.dtSelectContacts.Select("AddCoCnId=" & Contact).Single()("Selected") = True
-                              dia.btnDiaOK.PerformClick()
-                          End Sub)
+        TickRow(dia.dgvSelectContacts, ProgramSession.Ui(Function() dia.dgvSelectContacts.LocateByValue("AddCoCnId", recipient)))
+        ProgramSession.Ui(Sub() dia.btnDiaOK.PerformClick())
         Done()
     End Sub
+
+    ' What the open handlers (stubs/shell) are given while the action runs.
+    Private Shared Function Opened(action As Action) As String()
+        Dim log = IO.Path.Combine(IO.Path.GetTempPath(), "qpco-" & Guid.NewGuid().ToString("N") & ".log")
+        Environment.SetEnvironmentVariable("PRIROLIO_OPEN_LOG", log)
+        ProgramSession.Ui(action)
+        ProgramSession.Pump(1000)
+        Return If(IO.File.Exists(log), IO.File.ReadAllLines(log), {})
+    End Function
 
     Private Shared Sub Close(f As Form)
         ProgramSession.Ui(Sub() f.Close())
@@ -110,30 +117,73 @@ Public Class QuotesProposalsChangeOrdersTests
         End Try
     End Sub
 
+    ' PR-2: two scopes typed in the new row without a type: each takes the type it is numbered for and is clicked again.
     <Fact>
-    Public Sub PR4_SendProposal_ExportsTheProposalPdfIntoTheProjectProposalsFolder()
-        Dim prj = NewBiddingProject("Proposal send")
+    Public Sub PR2_ScopesTypedWithoutAType_AreNumberedInTheirTypeAndCanBeClicked()
+        Dim prj = NewBiddingProject("Typed scopes")
         Dim f = OpenProposals(prj)
+        Try
+            Dim tabs = CType(f.tpgScopes.Parent, TabControl)
+            Dim header = ProgramSession.Ui(Function() tabs.GetTabRect(tabs.TabPages.IndexOf(f.tpgScopes)))
+            Click(tabs, New Point(header.X + header.Width \ 2, header.Y + header.Height \ 2))
+            For Each scopeText In {"Excludes traffic control", "Excludes permits"}
+                TypeCell(f.dgvPrjScopes, ProgramSession.Ui(Function() GridOf(f.dgvPrjScopes).RowCount - 1), "PrjProScopeDe", scopeText, "Return")
+                ClickCell(f.dgvPrjScopes, 0, "PrjProScopeDe")
+            Next
+            Assert.False(ProgramSession.Ui(Function() f.IsDisposed), String.Join(" | ", ProgramSession.Messages))
+            Dim typed = Rows("SELECT PrjProScopeType, PrjProScopeNu FROM prjproscopes WHERE PrjMaId = @p0 ORDER BY PrjProScopeNu", prj)
+            Assert.Equal({"0:1", "0:2"}, typed.Select(Function(r) r(0).ToString() & ":" & r(1).ToString()))
+        Finally
+            Close(f)
+            Exec("DELETE FROM prjproscopes WHERE PrjMaId = @p0", prj)
+        End Try
+    End Sub
+
+    ' PR-4: with "Project Folders" on, two recipients' proposals selected and sent: each proposal's PDF (naming its own
+    ' recipient) lies in the project's Proposals folder and each recipient gets an Outlook draft that carries it.
+    <Fact>
+    Public Sub PR4_SendProposal_TwoRecipientsEachGetTheirOwnPdfInAnOutlookDraft()
+        Dim prj = NewBiddingProject("Proposal send")
+        Dim recipients = Rows("SELECT AddCoCnId, AddCnEm, CONCAT(AddCnFn, ' ', AddCnLn) FROM addcocn WHERE AddCnEm IS NOT NULL AND AddCnEm <> '' ORDER BY AddCoCnId LIMIT 2")
+        Dim folders = CStr(Row("SELECT SettingValue FROM settings_instance WHERE SettingId = 'Project Folders'")(0))
+        Dim outbox = IO.Directory.CreateDirectory(IO.Path.Combine(IO.Path.GetTempPath(), "pr4-outbox-" & Guid.NewGuid().ToString("N"))).FullName
+        Environment.SetEnvironmentVariable("PRIROLIO_OUTLOOK_OUTBOX", outbox)
+        Exec("UPDATE settings_instance SET SettingValue = '1' WHERE SettingId = 'Project Folders'")
+        Dim f = OpenProposals(prj)
+        Exec("UPDATE settings_instance SET SettingValue = @p0 WHERE SettingId = 'Project Folders'", folders)
         Dim folder = ""
         Try
-            AddProposal(f)
+            For Each r In recipients
+                AddProposal(f, CInt(r(0)))
+            Next
             folder = ProgramSession.Ui(Function() f.ProposalDirectory).Replace("\", IO.Path.DirectorySeparatorChar)
             IO.Directory.CreateDirectory(folder)   ' with "Project Folders" on, the project's folders exist from its creation
-            ProgramSession.Ui(Sub()
-                                  f.dgvProposals.FocusedRowHandle = 0
-                                  f.dgvProposals.SelectRow(0)
-                                  f.btnSendProposal.PerformClick()   ' shown when instance setting "Project Folders" is 1
-                              End Sub)
-            ProgramSession.Pump()
-            Dim pdfs = If(IO.Directory.Exists(folder), IO.Directory.GetFiles(folder, "Proposal_*.pdf"), {})
-            Assert.True(pdfs.Length = 1, folder & ": " & String.Join(" | ", ProgramSession.Messages))
-            Dim content = IO.File.ReadAllText(pdfs(0))
-            Assert.StartsWith("%PDF", content)
-            Assert.True(content.Contains(CStr(Row("SELECT PrjMaDe FROM prjma WHERE PrjMaId = @p0", prj)(0))), content)
-            Assert.Equal(1250D, CDec(Row("SELECT PrjProTotal FROM prjprocn WHERE PrjMaId = @p0", prj)(0)))
+            ClickCell(f.dgvProposals, 0, Nothing)
+            Xdo("keydown ctrl")
+            ClickCell(f.dgvProposals, 1, Nothing)
+            Xdo("keyup ctrl")
+            ClickItem(f.btnSendProposal)
+            Dim deadline = DateTime.Now.AddSeconds(20)
+            While IO.Directory.GetFiles(outbox).Length < 2 AndAlso DateTime.Now < deadline
+                ProgramSession.Pump(500)
+            End While
+            Dim drafts = IO.Directory.GetFiles(outbox).Select(Function(d) IO.File.ReadAllText(d)).ToArray()
+            Assert.True(drafts.Length = 2, String.Join(" | ", ProgramSession.Messages))
+            For Each r In recipients
+                Dim draft = drafts.Single(Function(d) d.Contains("To: " & CStr(r(1))))
+                Dim pdf = Text.RegularExpressions.Regex.Match(draft, "Attachment: (.*\.pdf)").Groups(1).Value.Replace("\", IO.Path.DirectorySeparatorChar)
+                Assert.Equal(folder, IO.Path.GetDirectoryName(pdf) & IO.Path.DirectorySeparatorChar)
+                Dim content = IO.File.ReadAllText(pdf)
+                Assert.StartsWith("%PDF", content)
+                Assert.Contains(CStr(r(2)), content)
+                Assert.True(content.Contains(CStr(Row("SELECT PrjMaDe FROM prjma WHERE PrjMaId = @p0", prj)(0))), content)
+            Next
+            Assert.Equal({1250D, 1250D}, Rows("SELECT PrjProTotal FROM prjprocn WHERE PrjMaId = @p0", prj).Select(Function(r) CDec(r(0))))
+            Assert.Equal({"explorer.exe " & ProgramSession.Ui(Function() f.ProposalDirectory).TrimEnd("\"c)}, Opened(Sub() f.btnProposalFolder.PerformClick()))
         Finally
             Close(f)
             If IO.Directory.Exists(folder) Then IO.Directory.Delete(IO.Path.GetDirectoryName(folder.TrimEnd(IO.Path.DirectorySeparatorChar)), True)
+            IO.Directory.Delete(outbox, True)
         End Try
     End Sub
 
@@ -233,17 +283,53 @@ Public Class QuotesProposalsChangeOrdersTests
         End Try
     End Sub
 
+    ' CO-1: Add Change Order makes the change order's folder in the project's Change Orders folder.
+    <Fact>
+    Public Sub CO1_AddChangeOrder_MakesItsFolderInTheProjectsChangeOrdersFolder()
+        Dim prj = NewBiddingProject("Change order folder")
+        Dim uc = OpenChangeOrders(prj)
+        Dim dir = CaltaBex.modPrirolio.defDirectory & prj
+        Try
+            ClickLater(uc.btnAddWorkOrder)
+            Dim box As Form = Nothing
+            For i = 1 To 40
+                box = ProgramSession.Ui(Function() Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(x) x.Visible AndAlso x.Text = "New Change Order"))
+                If box IsNot Nothing Then Exit For
+                ProgramSession.Pump()
+            Next
+            ProgramSession.Ui(Sub()
+                                  box.Controls.OfType(Of DevExpress.XtraEditors.TextEdit)().Single().EditValue = "Extra footing"
+                                  box.AcceptButton.PerformClick()
+                              End Sub)
+            Dim folder = ""
+            For i = 1 To 20
+                Done()
+                folder = CStr(If(Rows("SELECT Directory FROM corma WHERE PrjMaId = @p0", prj).FirstOrDefault()?(0), ""))
+                If folder <> "" AndAlso IO.Directory.Exists(IO.Path.Combine(dir, "Change Orders", folder)) Then Exit For
+            Next
+            Assert.True(IO.Directory.Exists(IO.Path.Combine(dir, "Change Orders", folder)), folder & ": " & String.Join(" | ", ProgramSession.Messages))
+        Finally
+            CloseCostModels(CInt(Row("SELECT IFNULL(MAX(CorMaId), 0) FROM corma WHERE PrjMaId = @p0", prj)(0)))
+            Close(uc.FindForm())
+            If IO.Directory.Exists(dir) Then IO.Directory.Delete(dir, True)
+        End Try
+    End Sub
+
     <Fact>
     Public Sub CO2_CostModelButton_OpensTheChangeOrdersOwnEstimate()
         Dim prj = NewBiddingProject("Change order estimate")
         Dim co = NewChangeOrder(prj, "Added driveway", 500)
         Dim uc = OpenChangeOrders(prj)
+        Dim before = ProgramSession.Messages.Count
         Try
             FocusChangeOrder(uc, co)
             ProgramSession.Ui(Sub() uc.btnWoOpen.PerformClick())
             Dim cm = ProgramSession.Ui(Function() Application.OpenForms.OfType(Of frmPrjCmo)().SingleOrDefault(Function(x) x.woId = co))
             Assert.True(cm IsNot Nothing, String.Join(" | ", ProgramSession.Messages))
             Assert.Equal({"Extra work"}, ProgramSession.Ui(Function() cm.clsCostModel.DT_CmoPayMa.Rows.Cast(Of DataRow)().Select(Function(r) CStr(r("CmoPayDe"))).ToArray()))
+            ' The header (the change order's row) paints its Total Price without an error.
+            ProgramSession.Pump()
+            Assert.DoesNotContain(ProgramSession.Messages.Skip(before), Function(m) m.StartsWith("Exception"))
         Finally
             CloseCostModels(co)
             Close(uc.FindForm())
@@ -289,6 +375,12 @@ Public Class QuotesProposalsChangeOrdersTests
         Return ProgramSession.Ui(Function() Application.OpenForms.OfType(Of frmPrjCmo)().Single(Function(f) f.curProject = prj AndAlso f.woId = 0))
     End Function
 
+    ' The cost model's Quotes ribbon page, which shows its RFQ grid.
+    Private Shared Sub ShowQuotes(cm As frmPrjCmo)
+        ProgramSession.Ui(Sub() ProgramSession.Main.RibbonControl1.SelectedPage = cm.rpgQuotes)
+        ProgramSession.Pump()
+    End Sub
+
     <Fact>
     Public Sub Q1_NewTaskSubcontractRfq_PicksTradeAndVendor_WritesRfqNamedAfterTheTrade()
         Dim prj = NewBiddingProject("Quotes")
@@ -296,19 +388,12 @@ Public Class QuotesProposalsChangeOrdersTests
         Try
             ClickLater(cm.btnNewPayCostQuote)
             Dim trades = ProgramSession.Find(Of diaPrjQteTdeSel)()
-            ProgramSession.Ui(Sub()
-                                  Dim v = trades.dgvTradeSelection
-                                  For h = 0 To v.RowCount - 1
-                                      If CInt(v.GetDataRow(h)("TdeId")) = 2 Then v.SelectRow(h)
-                                  Next
-                                  trades.btnDiaOk.PerformClick()
-                              End Sub)
+            TickRow(trades.dgvTradeSelection, ProgramSession.Ui(Function() trades.dgvTradeSelection.LocateByValue("TdeId", 2)))
+            ProgramSession.Ui(Sub() trades.btnDiaOk.PerformClick())
             Dim vendors = ProgramSession.Find(Of diaSelectContacts)()
             Assert.True(vendors IsNot Nothing, failure & String.Join(" | ", ProgramSession.Messages))
-            ProgramSession.Ui(Sub()
-                                  vendors.dtSelectContacts.Select("AddCoCnId=" & Contact).Single()("Selected") = True
-                                  vendors.btnDiaOK.PerformClick()
-                              End Sub)
+            TickRow(vendors.dgvSelectContacts, ProgramSession.Ui(Function() vendors.dgvSelectContacts.LocateByValue("AddCoCnId", Contact)))
+            ProgramSession.Ui(Sub() vendors.btnDiaOK.PerformClick())
             Done()
             Dim rfq = Row("SELECT * FROM rfqma WHERE PrjMaId = @p0", prj)
             Dim id = CInt(rfq("RfqMaId"))
@@ -327,16 +412,16 @@ Public Class QuotesProposalsChangeOrdersTests
         Dim prj = NewBiddingProject("RFQ send")
         Dim rfq = Exec("INSERT INTO rfqma (PrjMaId, CorMaId, RfqEntityId, RfqMaDe, RfqMaDateDue) VALUES (@p0, 0, 2, 'Earthwork', '2030-01-15')", prj)
         Exec("INSERT INTO rfqtdesel (PrjMaId, CorMaId, RfqMaId, tdeid) VALUES (@p0, 0, @p1, 2)", prj, rfq)
-        Exec("INSERT INTO rfqmacn (PrjMaId, CorMaId, RfqMaId, AddCoCnId, RfqMaCnStatus, RfqQteTot) VALUES (@p0, 0, @p1, @p2, 75, 0)", prj, rfq, Contact)
+        Exec("INSERT INTO rfqmacn (PrjMaId, CorMaId, RfqMaId, AddCoCnId, RfqMaCnStatus, RfqQteTot, RfqQteAward) VALUES (@p0, 0, @p1, @p2, 75, 0, 0)", prj, rfq, Contact)
         Dim cm = OpenCostModel(prj, 2)
         Dim folder = ""
         Try
             folder = ProgramSession.Ui(Function() cm.clsCostModel.filePathRfq).Replace("\", IO.Path.DirectorySeparatorChar)
             IO.Directory.CreateDirectory(folder)   ' with "Project Folders" on, the project's folders exist from its creation
-            ProgramSession.Ui(Sub()
-                                  cm.dgvRfqMa.FocusedRowHandle = cm.dgvRfqMa.LocateByValue("RfqMaId", rfq)
-                                  cm.btnRfqSendAll.PerformClick()
-                              End Sub)
+            ShowQuotes(cm)
+            ClickCell(cm.dgvRfqMa, ProgramSession.Ui(Function() cm.dgvRfqMa.LocateByValue("RfqMaId", rfq)), "RfqMaDe")
+            ClickCell(cm.dgvRfqMaCn, 0, "RfqQteTot")   ' the vendor's row in the RFQ's detail grid
+            ProgramSession.Ui(Sub() cm.btnRfqSendAll.PerformClick())
             ProgramSession.Pump()
             Dim pdfs = IO.Directory.GetFiles(folder, prj & "_RFQ_PDC_*.pdf")
             Assert.True(pdfs.Length = 1, folder & ": " & String.Join(" | ", ProgramSession.Messages))
@@ -345,6 +430,7 @@ Public Class QuotesProposalsChangeOrdersTests
             Assert.Contains("Earthwork", content)
             Assert.Contains("01-15-2030", content)
             Assert.Contains("Prirolio Demo Company", content)
+            Assert.Equal({"explorer.exe " & ProgramSession.Ui(Function() cm.clsCostModel.filePathRfq).TrimEnd("\"c)}, Opened(Sub() cm.btnQuotesFolder.PerformClick()))
         Finally
             Close(cm)
             If IO.Directory.Exists(folder) Then IO.Directory.Delete(IO.Path.GetDirectoryName(folder.TrimEnd(IO.Path.DirectorySeparatorChar)), True)
@@ -356,19 +442,21 @@ Public Class QuotesProposalsChangeOrdersTests
         Dim prj = NewBiddingProject("Quote award")
         Dim rfq = Exec("INSERT INTO rfqma (PrjMaId, CorMaId, RfqEntityId, RfqMaDe) VALUES (@p0, 0, 2, 'Earthwork')", prj)
         Exec("INSERT INTO rfqtdesel (PrjMaId, CorMaId, RfqMaId, tdeid) VALUES (@p0, 0, @p1, 2)", prj, rfq)
-        Dim vendor = Exec("INSERT INTO rfqmacn (PrjMaId, CorMaId, RfqMaId, AddCoCnId, RfqMaCnStatus, RfqQteTot) VALUES (@p0, 0, @p1, @p2, 75, 0)", prj, rfq, Contact)
+        Dim vendor = Exec("INSERT INTO rfqmacn (PrjMaId, CorMaId, RfqMaId, AddCoCnId, RfqMaCnStatus, RfqQteTot, RfqQteAward) VALUES (@p0, 0, @p1, @p2, 75, 0, 0)", prj, rfq, Contact)
         Dim cm = OpenCostModel(prj, 2)
         Try
             Dim pay = CInt(Row("SELECT CmoPayId FROM cmopayma WHERE PrjMaId = @p0", prj)(0))
             ' the vendor's price for the pay item, as recorded on its quote line
             Exec("INSERT INTO qtema_pay (PrjMaId, CorMaId, RfqMaId, RfqCnId, AddCoCnId, CmoResLiId, QteItemType, QteTdeId, QteMaQty, QteMaUp, QteMaTot) " &
                  "VALUES (@p0, 0, @p1, @p2, @p3, @p4, 1, 2, 100, 12, 1200)", prj, rfq, vendor, Contact, pay)
-            ProgramSession.Ui(Sub()
-                                  cm.dgvRfqMa.FocusedRowHandle = cm.dgvRfqMa.LocateByValue("RfqMaId", rfq)
-                                  cm.grcQuotes.FocusedView = cm.dgvRfqMaCn
-                                  cm.dgvRfqMaCn.FocusedRowHandle = cm.dgvRfqMaCn.LocateByValue("RfqMaCnId", vendor)
-                                  cm.btnQteAward.PerformClick()
-                              End Sub)
+            ProgramSession.Ui(Sub() cm.btnRefreshData.PerformClick())   ' Project Tools > Refresh Data shows the line recorded meanwhile
+            ' the quote line clicked under its vendor, two levels below the RFQ
+            ShowQuotes(cm)
+            ClickCell(cm.dgvRfqMa, ProgramSession.Ui(Function() cm.dgvRfqMa.LocateByValue("RfqMaId", rfq)), "RfqMaDe")
+            ClickCell(cm.dgvRfqMaCn, ProgramSession.Ui(Function() cm.dgvRfqMaCn.LocateByValue("RfqMaCnId", vendor)), "RfqQteTot")
+            ShowDetailTab(cm.dgvQteMaPay)
+            ClickCell(cm.dgvQteMaPay, 0, "QteMaUp")
+            ProgramSession.Ui(Sub() cm.btnQteAward.PerformClick())
             ProgramSession.Pump()
             AssertValues(Row("SELECT * FROM cmopayma WHERE CmoPayId = @p0", pay), ("CmoPayCostQuoteSubUp", 12), ("CmoPayCostSource", 3), ("RfqCnId", vendor))
             AssertValues(Row("SELECT * FROM rfqmacn WHERE RfqMaCnId = @p0", vendor), ("RfqQteAward", 1), ("RfqMaCnStatus", 77), ("RfqQteTot", 1200))
