@@ -111,7 +111,8 @@ Public Class CostModelTests
         End Try
     End Sub
 
-    ' CM-1/2: a pay item and a work task under it; the quantity entered in the pay item grid reaches the task.
+    ' CM-1/2: a pay item and a work task under it; the quantity typed in the pay item grid reaches the task, and the units
+    ' an hour typed in the task's row give its hours (each grid's change handler posts the row once).
     <Fact>
     Public Sub AddPayItem_AddTask_QuantityFlowsToTheTask()
         Dim prj = NewProject()
@@ -127,14 +128,11 @@ Public Class CostModelTests
         Dim task = Row("SELECT * FROM cmocosma WHERE CmoPayId = @p0", pay("CmoPayId"))
         Assert.Equal("Dig trench", task("CmoCosMaDe"))
 
-        ProgramSession.Ui(Sub()
-                              cm.grcPrjCmo.FocusedView = cm.dgvCmoPayMa
-                              cm.dgvCmoPayMa.SetFocusedRowCellValue("CmoPayQt", 40)
-                              cm.dgvCmoPayMa.UpdateCurrentRow()
-                          End Sub)
-        ProgramSession.Pump()
+        TypeCell(cm.dgvCmoPayMa, ProgramSession.Ui(Function() cm.dgvCmoPayMa.LocateByValue("CmoPayId", pay("CmoPayId"))), "CmoPayQt", "40")
         Click(cm.btnCalcProject)
         AssertValues(Row("SELECT * FROM cmocosma WHERE CmoCosMaId = @p0", task("CmoCosMaId")), ("CmoCosMaQ1", 40))
+        TypeCell(cm.dgvCmoCosMa, ProgramSession.Ui(Function() cm.dgvCmoCosMa.LocateByValue("CmoCosMaId", task("CmoCosMaId"))), "CmoCosQtyHr", "8")
+        AssertValues(Row("SELECT * FROM cmocosma WHERE CmoCosMaId = @p0", task("CmoCosMaId")), ("CmoCosQtyHr", 8), ("CmoCosMaHr", 5))
     End Sub
 
     ' CM-1 on a new project: the cost model of a project without pay items opens, and its first pay item is added.
@@ -290,7 +288,8 @@ Public Class CostModelTests
     End Sub
 
     ' CM-10: Resource Pricing ▸ Materials lists each library material the project uses once; a new rate entered there
-    ' goes to every use of it in the project and reprices the estimate.
+    ' goes to every use of it in the project and reprices the estimate. A fuel rate typed in Project Fuel is saved (its
+    ' change handler posts the row once and reprices).
     <Fact>
     Public Sub ResourcePricing_NewMaterialRate_RepricesEveryUse()
         Dim material = NewLibraryResource(300, 0, 4)
@@ -314,6 +313,15 @@ Public Class CostModelTests
         AssertValues(Row("SELECT * FROM cmoresma WHERE CmoResMaId = @p0", first), ("CmoResRate", 5), ("CmoResTotal", 250))
         AssertValues(Row("SELECT * FROM cmoresma WHERE CmoResMaId = @p0", second), ("CmoResRate", 5), ("CmoResTotal", 150))
         AssertValues(Row("SELECT * FROM prjma WHERE PrjMaId = @p0", prj), ("PrjMaTotCost", 400))
+
+        ProgramSession.Main.BeginInvoke(Sub() cm.btnProjectFuel.PerformClick())
+        Dim fuel = ProgramSession.Find(Of diaProjectFuel)()
+        Dim shown = ProgramSession.Messages.Count
+        TypeCell(fuel.dgvPrjFuel, 0, "CmoResMaFuelRate", "3.9")
+        Dim fuelId = ProgramSession.Ui(Function() fuel.dgvPrjFuel.GetRowCellValue(0, "CmoResMaFuelId"))
+        AssertValues(Row("SELECT * FROM cmoresmafuel WHERE CmoResMaFuelId = @p0", fuelId), ("CmoResMaFuelRate", 3.9D))
+        Assert.Single(ProgramSession.Messages.Skip(shown), Function(m) m.StartsWith("Project Cost change"))
+        ProgramSession.Ui(Sub() fuel.btnSaveAndClose.PerformClick())
     End Sub
 
     ' CM-3: Work Task Takeoff: a trade chosen, a quantity typed against one of its library work tasks; the task comes
@@ -468,26 +476,28 @@ Public Class CostModelTests
         Assert.Equal(code, CInt(Row("SELECT CmoCosAccId FROM cmoresma WHERE CmoResMaId = @p0", res)(0)))
     End Sub
 
-    ' CM-8: Assign Phase on a pay item: the phase picked in the dialog goes to the pay item, its tasks and resources.
+    ' CM-8: Assign Phase on a pay item: a phase typed into the dialog's new-item row is saved once the row is left; picked,
+    ' it goes to the pay item, its tasks and resources.
     <Fact>
     Public Sub AssignPhase_ToPayItem_ReachesItsTasksAndResources()
         Dim prj = NewProject()
-        Dim phase = Exec("INSERT INTO prjph (PrjMaId, PrjPhDe, PrjPhSort) VALUES (@p0, 'Phase 2 - North', 20)", prj)
+        Exec("INSERT INTO prjph (PrjMaId, PrjPhDe, PrjPhSort) VALUES (@p0, 'Phase 2 - North', 20)", prj)
         Dim pay = NewPayItem(prj, 1, 0)
         Dim task = NewTask(pay, 10)
         Dim res = NewResource(task, 300, 0, 10, 3)
         Dim cm = Open(prj)
-        ProgramSession.Ui(Sub()
-                              cm.grcPrjCmo.FocusedView = cm.dgvCmoPayMa
-                              cm.dgvCmoPayMa.FocusedRowHandle = cm.dgvCmoPayMa.LocateByValue("CmoPayId", pay)
-                          End Sub)
+        ClickCell(cm.dgvCmoPayMa, ProgramSession.Ui(Function() cm.dgvCmoPayMa.LocateByValue("CmoPayId", pay)), "CmoPayDe")
 
-        Dialog(Of diaUserControl)(Sub(d)
-                                      Dim phases = d.pnlMain.Controls.OfType(Of xucPhases)().Single().dgvPrjPhases
-                                      phases.FocusedRowHandle = phases.LocateByValue("PrjPhId", phase)
-                                      d.btnOk.PerformClick()
-                                  End Sub)
-        Click(cm.btnAssignPhases)
+        ProgramSession.Main.BeginInvoke(Sub() cm.btnAssignPhases.PerformClick())
+        Dim d = ProgramSession.Find(Of diaUserControl)()
+        Dim phases = ProgramSession.Ui(Function() d.pnlMain.Controls.OfType(Of xucPhases)().Single().dgvPrjPhases)
+        Dim grid = GridOf(phases)
+        TypeCell(phases, ProgramSession.Ui(Function() grid.RowCount - 1), "PrjPhDe", "Phase 3 - South")   ' the new-item row
+        ClickCell(phases, 0, "PrjPhDe")   ' the new row left
+        Dim phase = CInt(Row("SELECT PrjPhId FROM prjph WHERE PrjMaId = @p0 AND PrjPhDe = 'Phase 3 - South'", prj)(0))
+        ClickCell(phases, ProgramSession.Ui(Function() phases.LocateByValue("PrjPhId", phase)), "PrjPhDe")
+        ProgramSession.Ui(Sub() d.btnOk.PerformClick())
+        ProgramSession.Pump(1000)
 
         Assert.Equal(phase, CInt(Row("SELECT CmoPaySuId FROM cmopayma WHERE CmoPayId = @p0", pay)(0)))
         Assert.Equal(phase, CInt(Row("SELECT PrjPhaId FROM cmocosma WHERE CmoCosMaId = @p0", task)(0)))
