@@ -937,12 +937,18 @@ Namespace DevExpress.XtraGrid.Views.Base
             Return RowRefused(rowHandle, row, e.ErrorText)
         End Function
         ' An error shown from inside the grid's events: owned by the grid's form, the keyboard back on the grid after it.
+        Private _showingError As Boolean
         Private Sub ShowError(text As String, caption As String, Optional icon As MessageBoxIcon = MessageBoxIcon.None)
             Dim f = _grid?.FindForm()
-            If f Is Nothing Then MessageBox.Show(text, caption, MessageBoxButtons.OK, icon) Else MessageBox.Show(f, text, caption, MessageBoxButtons.OK, icon)
-            If _dgv Is Nothing OrElse Not _dgv.IsHandleCreated Then Return
-            f?.Activate()
-            If _dgv.EditingControl IsNot Nothing Then _dgv.EditingControl.Focus() Else _dgv.Focus()
+            _showingError = True
+            Try
+                If f Is Nothing Then MessageBox.Show(text, caption, MessageBoxButtons.OK, icon) Else MessageBox.Show(f, text, caption, MessageBoxButtons.OK, icon)
+                If _dgv Is Nothing OrElse Not _dgv.IsHandleCreated Then Return
+                f?.Activate()
+                If _dgv.EditingControl IsNot Nothing Then _dgv.EditingControl.Focus() Else _dgv.Focus()
+            Finally
+                _showingError = False
+            End Try
         End Sub
         Private Function RowRefused(rowHandle As Integer, row As Object, errorText As String) As Boolean
             Dim ex As New InvalidRowExceptionEventArgs(rowHandle, row, errorText)
@@ -1210,7 +1216,7 @@ Namespace DevExpress.XtraGrid.Views.Base
             AddHandler _dgv.RowValidating, AddressOf Dgv_RowValidating
             ' An edited row is posted when the user clicks outside the view too (Mono's grid validates no row on leaving).
             AddHandler _dgv.Leave, Sub()
-                                       If _dgv.CurrentCell Is Nothing Then Return
+                                       If _dgv.CurrentCell Is Nothing OrElse _showingError Then Return   ' (not to the grid's own error message)
                                        _dgv.EndEdit()
                                        Dgv_RowValidating(_dgv, New DataGridViewCellCancelEventArgs(_dgv.CurrentCell.ColumnIndex, _dgv.CurrentCell.RowIndex))
                                    End Sub
