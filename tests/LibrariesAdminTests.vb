@@ -8,13 +8,15 @@ Public Class LibrariesAdminTests
     Implements IDisposable
 
     Private ReadOnly Tag As String = "j7-" & Guid.NewGuid().ToString("N").Substring(0, 8)
+    Private ReadOnly Unit As String = Tag.Substring(Tag.Length - 4).ToUpperInvariant()   ' a unit's code takes 4 characters
 
     Public Sub Dispose() Implements IDisposable.Dispose
         Cleanup()
-        Exec("DELETE FROM umid WHERE UmId = @p0", Tag)
+        Exec("DELETE FROM umid WHERE UmId = @p0", Unit)
         Exec("DELETE FROM settings_user WHERE UserId = @p0", Tag)
         Exec("DELETE FROM usersettings WHERE UserId = @p0", Tag)
         Exec("DELETE FROM settings_instance WHERE SettingId = @p0", Tag)
+        Exec("DELETE FROM settings_project WHERE SettingId = @p0", Tag)
     End Sub
 
     ' Clicks a ribbon button of the main window (some are Private there) and returns the document of type T it opens.
@@ -75,14 +77,33 @@ Public Class LibrariesAdminTests
         Assert.True(view.UpdateCurrentRow())
     End Sub
 
+    ' The grid row a user types a new row into (the empty new-item row under the data), once the grid shows it.
+    Private Shared Function NewItemRow(view As GridView) As Integer
+        Dim g = GridOf(view)
+        For i = 1 To 20
+            If ProgramSession.Ui(Function() g.RowCount > view.RowCount) Then Exit For
+            ProgramSession.Pump()
+        Next
+        Assert.True(ProgramSession.Ui(Function() g.RowCount > view.RowCount), "the grid shows no new-item row")
+        Return ProgramSession.Ui(Function() g.RowCount - 1)
+    End Function
+
     ' L-5/6/9: cost codes, soft costs, default phases, units of measure and fuel: a row entered in each library's grid is
-    ' saved at once with the id the form gives it.
+    ' saved with the id the form gives it once the row is left; typed into the new-item row, a look-up picked there (a
+    ' cost code's trade, a unit's type) keeps its item's id.
     <Fact>
     Public Sub SmallLibraries_RowEnteredInGrid_IsSavedWithItsId()
         Dim costCodes = Open(Of frmCostAccLibrary)("btnCostAccLib")
-        Dim code = AddRow(costCodes.dgvCostAccLib, ("CmoCosAccLibCode", Tag), ("CmoCosAccLibDesc", "Cost code"))
+        Dim trade = CInt(Row("SELECT TdeId FROM trade WHERE TdeCode = '31'")(0))
+        Dim r = NewItemRow(costCodes.dgvCostAccLib)
+        TypeCell(costCodes.dgvCostAccLib, r, "CmoCosAccLibCode", Tag)
+        TypeCell(costCodes.dgvCostAccLib, r, "CmoCosAccLibDesc", "Cost code")
+        PickCell(costCodes.dgvCostAccLib, r, "TdeId", ProgramSession.Ui(Function() costCodes.tlcTradeId.ColumnEdit.GetDisplayText(trade)))
+        Key("Down")
+        Dim code = Row("SELECT * FROM cmocosacclib WHERE CmoCosAccLibCode = @p0", Tag)
         Track("cmocosacclib", "CmoCosAccLibId", CInt(code("CmoCosAccLibId")))
-        Assert.Equal("Cost code", CStr(Row("SELECT CmoCosAccLibDesc FROM cmocosacclib WHERE CmoCosAccLibCode = @p0", Tag)(0)))
+        Assert.Equal("Cost code", CStr(code("CmoCosAccLibDesc")))
+        Assert.Equal(trade, CInt(code("TdeId")))
         Close(costCodes)
 
         Dim softCosts = Open(Of frmProjectSoftCostLibrary)("btnSoftCostLibrary")
@@ -92,14 +113,15 @@ Public Class LibrariesAdminTests
         Close(softCosts)
 
         Dim phases = Open(Of diaPhaseDef)("btnPhases")
-        Dim phase = AddRow(phases.dgvDefPhases, ("PrjPhDefCode", Tag), ("PrjPhDefDesc", "Phase"))
-        Track("prjphdef", "PrjPhDefId", CInt(phase("PrjPhDefId")))
-        Assert.Equal("Phase", CStr(Row("SELECT PrjPhDefDesc FROM prjphdef WHERE PrjPhDefCode = @p0", Tag)(0)))
+        TypeCell(phases.dgvDefPhases, NewItemRow(phases.dgvDefPhases), "PrjPhDefDesc", Tag, leaveWith:="Down")   ' its id given as it is validated
+        Track("prjphdef", "PrjPhDefId", CInt(Row("SELECT PrjPhDefId FROM prjphdef WHERE PrjPhDefDesc = @p0", Tag)(0)))
         Close(phases)
 
-        Dim units = Open(Of xucUmLibrary)("btnUm")
-        AddRow(units.dgvUm, ("UmId", Tag), ("UmDesc", "Unit"))
-        Assert.Equal("Unit", CStr(Row("SELECT UmDesc FROM umid WHERE UmId = @p0", Tag)(0)))
+        Dim units = Open(Of xucUmLibrary)("btnUm")   ' (it shows no new-item row)
+        AddRow(units.dgvUm, ("UmId", Unit), ("UmDesc", "Unit"))
+        PickCell(units.dgvUm, ProgramSession.Ui(Function() units.dgvUm.LocateByValue("UmId", Unit)), "UmTypeId", "Area")
+        LeaveRow(units.dgvUm, 0, "UmDesc")
+        Assert.Equal("Unit|3303", CStr(Row("SELECT CONCAT_WS('|', UmDesc, UmTypeId) FROM umid WHERE UmId = @p0", Unit)(0)))
         Close(units)
 
         Dim fuel = Open(Of frmFuelLibrary)("btnFuelLibrary")
@@ -241,12 +263,12 @@ Public Class LibrariesAdminTests
 
         Dim scopes = Open(Of frmScopes)("btnScopes")
         Track("prjproscopesstd", "PrjProScopeStdType", group)
-        ProgramSession.Ui(Sub()
-                              scopes.dgvScopes.AddNewRow()
-                              scopes.dgvScopes.SetFocusedRowCellValue("PrjProScopeStdType", group)   ' picked in the group column
-                              scopes.dgvScopes.GetFocusedDataRow()("PrjProScopeStdDe") = Tag
-                              Assert.True(scopes.dgvScopes.UpdateCurrentRow())
-                          End Sub)
+        Dim r = NewItemRow(scopes.dgvScopes)
+        Dim shown = ProgramSession.Messages.Count
+        TypeCell(scopes.dgvScopes, r, "PrjProScopeStdDe", Tag, leaveWith:="Down")   ' no group picked: the form's ValidateRow keeps the row
+        Assert.Equal({"Invalid row."}, ProgramSession.Messages.Skip(shown))
+        PickCell(scopes.dgvScopes, r, "PrjProScopeStdType", Tag)   ' the group, by its name; picked in a new row it numbers the scope
+        Key("Down")
         Dim scope = Row("SELECT PrjProScopeStdNu FROM prjproscopesstd WHERE PrjProScopeStdType = @p0 AND PrjProScopeStdDe = @p1", group, Tag)
         Assert.False(IsDBNull(scope(0)))
         Close(scopes)
@@ -393,7 +415,8 @@ Public Class LibrariesAdminTests
         Close(users)
     End Sub
 
-    ' AD-2: Company Settings lists the instance settings; a value changed in its grid is what the program reads next.
+    ' AD-2: Company Settings lists the instance settings; a value changed in its grid is what the program reads next. A
+    ' project setting typed into its new-item row from the ID column on is saved when the row is left.
     <Fact>
     Public Sub CompanySettings_ValueChangedInGrid_IsTheInstanceSetting()
         Exec("INSERT INTO settings_instance (SettingId, SettingModule, SettingValue, SettingDataType) VALUES (@p0, 'Test', 'before', 'Text')", Tag)
@@ -403,6 +426,14 @@ Public Class LibrariesAdminTests
                               EditCell(settings.dgvAttributeSettings, "SettingValue", "after")
                           End Sub)
         Assert.Equal("after", CStr(CaltaBex.modPrirolio.GetInstanceSetting(Tag)))
+
+        ProgramSession.Ui(Sub() settings.tnpInstance.SelectedPage = settings.tabProjectSettings)
+        ProgramSession.Pump()
+        Dim r = NewItemRow(settings.dgvProjectSettings)
+        TypeCell(settings.dgvProjectSettings, r, "ID", "7")
+        TypeCell(settings.dgvProjectSettings, r, "SettingId", Tag)
+        TypeCell(settings.dgvProjectSettings, r, "SettingValue", "on", leaveWith:="Down")
+        Assert.Equal("7|on", CStr(Row("SELECT CONCAT_WS('|', ID, SettingValue) FROM settings_project WHERE SettingId = @p0", Tag)(0)))
         Close(settings)
     End Sub
 
