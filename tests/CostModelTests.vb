@@ -111,7 +111,8 @@ Public Class CostModelTests
         End Try
     End Sub
 
-    ' CM-1/2: a pay item and a work task under it; the quantity entered in the pay item grid reaches the task.
+    ' CM-1/2: a pay item and a work task under it; the quantity typed in the pay item grid reaches the task, and the units
+    ' an hour typed in the task's row give its hours.
     <Fact>
     Public Sub AddPayItem_AddTask_QuantityFlowsToTheTask()
         Dim prj = NewProject()
@@ -127,14 +128,11 @@ Public Class CostModelTests
         Dim task = Row("SELECT * FROM cmocosma WHERE CmoPayId = @p0", pay("CmoPayId"))
         Assert.Equal("Dig trench", task("CmoCosMaDe"))
 
-        ProgramSession.Ui(Sub()
-                              cm.grcPrjCmo.FocusedView = cm.dgvCmoPayMa
-                              cm.dgvCmoPayMa.SetFocusedRowCellValue("CmoPayQt", 40)
-                              cm.dgvCmoPayMa.UpdateCurrentRow()
-                          End Sub)
-        ProgramSession.Pump()
+        TypeCell(cm.dgvCmoPayMa, ProgramSession.Ui(Function() cm.dgvCmoPayMa.LocateByValue("CmoPayId", pay("CmoPayId"))), "CmoPayQt", "40")
         Click(cm.btnCalcProject)
         AssertValues(Row("SELECT * FROM cmocosma WHERE CmoCosMaId = @p0", task("CmoCosMaId")), ("CmoCosMaQ1", 40))
+        TypeCell(cm.dgvCmoCosMa, ProgramSession.Ui(Function() cm.dgvCmoCosMa.LocateByValue("CmoCosMaId", task("CmoCosMaId"))), "CmoCosQtyHr", "8")
+        AssertValues(Row("SELECT * FROM cmocosma WHERE CmoCosMaId = @p0", task("CmoCosMaId")), ("CmoCosQtyHr", 8), ("CmoCosMaHr", 5))
     End Sub
 
     ' CM-1 on a new project: the cost model of a project without pay items opens, and its first pay item is added.
