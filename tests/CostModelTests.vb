@@ -438,6 +438,32 @@ Public Class CostModelTests
         End Try
     End Sub
 
+    ' Q-3 (resource quotes): the vendor's price typed on its quote line under the RFQ and the vendor awarded: the project's
+    ' resource of that library item takes the quoted rate, 100 CY at 26 = 2,600.
+    <Fact>
+    Public Sub ResourceQuote_TypedPriceAwarded_BecomesTheResourcesRate()
+        Dim material = NewLibraryResource(300, 0, 25)
+        Dim prj = NewProject()
+        Dim res = NewResource(NewTask(NewPayItem(prj, 1, 0), 100), 300, 0, 100, 25, material)
+        Dim rfq = Exec("INSERT INTO rfqma (PrjMaId, CorMaId, RfqEntityId, RfqMaDe) VALUES (@p0, 0, 3, 'Earthwork')", prj)
+        Dim vendor = Exec("INSERT INTO rfqmacn (PrjMaId, CorMaId, RfqMaId, AddCoCnId, RfqMaCnStatus, RfqQteTot, RfqQteAward) VALUES (@p0, 0, @p1, 1, 75, 0, 0)", prj, rfq)
+        Exec("INSERT INTO qtema_res (PrjMaId, CorMaId, RfqMaId, RfqCnId, AddCoCnId, CmoResLiId, CmoResLiDe, CmoResLiUm, QteItemType, QteTdeId, QteMaQty, QteMaUp, QteMaTot, QteAward, PrjPhId) " &
+             "VALUES (@p0, 0, @p1, @p2, 1, @p3, 'Crushed rock', 'CY', 3, 2, 100, 0, 0, 0, 0)", prj, rfq, vendor, material)
+        Dim cm = Open(prj, firstPayItem:=False)
+        Click(cm.btnCalcProject)
+        ProgramSession.Ui(Sub() ProgramSession.Main.RibbonControl1.SelectedPage = cm.rpgQuotes)
+        ProgramSession.Pump()
+        ClickCell(cm.dgvRfqMa, ProgramSession.Ui(Function() cm.dgvRfqMa.LocateByValue("RfqMaId", rfq)), "RfqMaDe")
+        ClickCell(cm.dgvRfqMaCn, ProgramSession.Ui(Function() cm.dgvRfqMaCn.LocateByValue("RfqMaCnId", vendor)), "RfqQteTot")
+        ShowDetailTab(cm.dgvQteMa)
+        TypeCell(cm.dgvQteMa, 0, "QteMaUp", "26")
+        ClickCell(cm.dgvRfqMaCn, ProgramSession.Ui(Function() cm.dgvRfqMaCn.LocateByValue("RfqMaCnId", vendor)), "RfqQteTot")
+        AssertValues(Row("SELECT * FROM qtema_res WHERE RfqCnId = @p0", vendor), ("QteMaUp", 26), ("QteMaTot", 2600))
+        ProgramSession.Ui(Sub() cm.btnQteAward.PerformClick())
+        ProgramSession.Pump()
+        AssertValues(Row("SELECT * FROM cmoresma WHERE CmoResMaId = @p0", res), ("CmoResRate", 26), ("CmoResTotal", 2600))
+    End Sub
+
     ' CM-8: Assign Cost Codes on the clicked pay item: the code clicked in the project's cost codes goes to the pay item,
     ' its task and its resource.
     <Fact>

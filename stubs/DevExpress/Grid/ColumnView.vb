@@ -1597,7 +1597,8 @@ Namespace DevExpress.XtraGrid.Views.Base
         End Sub
         Private Sub Dgv_CellValidating(sender As Object, e As DataGridViewCellValidatingEventArgs)
             If _sync OrElse _posting OrElse Not _editModified OrElse Not _dgv.IsCurrentCellInEditMode Then Return   ' an editor left unchanged posts nothing
-            Dim v As New DevExpress.XtraEditors.Controls.BaseContainerValidateEditorEventArgs(EditorValue(ColumnOf(e.ColumnIndex), e.FormattedValue, GetRowCellValue(HandleOf(e.RowIndex), ColumnOf(e.ColumnIndex))))
+            Dim typed = If(TypeOf _dgv.CurrentCell Is DataGridViewTextBoxCell, TryCast(_dgv.EditingControl, TextBox)?.Text, Nothing)   ' a text cell's editor holds the text typed
+            Dim v As New DevExpress.XtraEditors.Controls.BaseContainerValidateEditorEventArgs(EditorValue(ColumnOf(e.ColumnIndex), If(typed, e.FormattedValue), GetRowCellValue(HandleOf(e.RowIndex), ColumnOf(e.ColumnIndex))))
             Try
                 RaiseEvent ValidatingEditor(Me, v)
             Catch ex As Exception
