@@ -144,7 +144,9 @@ Public Class QuotesProposalsChangeOrdersTests
     <Fact>
     Public Sub PR4_SendProposal_TwoRecipientsEachGetTheirOwnPdfInAnOutlookDraft()
         Dim prj = NewBiddingProject("Proposal send")
-        Dim recipients = Rows("SELECT AddCoCnId, AddCnEm, CONCAT(AddCnFn, ' ', AddCnLn) FROM addcocn WHERE AddCnEm IS NOT NULL AND AddCnEm <> '' ORDER BY AddCoCnId LIMIT 2")
+        Dim second = Track("addcocn", "AddCoCnId", Exec("INSERT INTO addcocn (AddCoNu, AddCnFn, AddCnLn, AddCnEm, AddCnInAct) VALUES (1, 'Pat', 'Second', 'pat.second@example.com', 0)"))
+        ProgramSession.Ui(Sub() ProgramSession.Main.btnRefreshSystemData.PerformClick())   ' Help > Refresh System Data: the new contact is known
+        Dim recipients = Rows("SELECT AddCoCnId, AddCnEm, CONCAT(AddCnFn, ' ', AddCnLn) FROM addcocn WHERE AddCoCnId IN (@p0, @p1) ORDER BY AddCoCnId", Contact, second)
         Dim folders = CStr(Row("SELECT SettingValue FROM settings_instance WHERE SettingId = 'Project Folders'")(0))
         Dim outbox = IO.Directory.CreateDirectory(IO.Path.Combine(IO.Path.GetTempPath(), "pr4-outbox-" & Guid.NewGuid().ToString("N"))).FullName
         Environment.SetEnvironmentVariable("PRIROLIO_OUTLOOK_OUTBOX", outbox)
@@ -158,6 +160,10 @@ Public Class QuotesProposalsChangeOrdersTests
             Next
             folder = ProgramSession.Ui(Function() f.ProposalDirectory).Replace("\", IO.Path.DirectorySeparatorChar)
             IO.Directory.CreateDirectory(folder)   ' with "Project Folders" on, the project's folders exist from its creation
+            For i = 1 To 20
+                If ProgramSession.Ui(Function() GridOf(f.dgvProposals).RowCount) >= 2 Then Exit For
+                ProgramSession.Pump()
+            Next
             ClickCell(f.dgvProposals, 0, Nothing)
             Xdo("keydown ctrl")
             ClickCell(f.dgvProposals, 1, Nothing)
