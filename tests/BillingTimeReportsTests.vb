@@ -164,18 +164,29 @@ Public Class BillingTimeReportsTests
     Public Sub Invoice_Send_MarksSubmittedAndWritesPdfInProjectInvoiceFolder()
         Dim project = NewBillingProject()
         NewPayItem(project)
-        Dim invoiceId = NewDraftInvoice(project, 1)
+        Dim invoiceId = NewDraftInvoice(project)
         Dim folder = IO.Path.Combine(CaltaBex.modPrirolio.defDirectory.Replace("\", "/"), project.ToString(), defFolderInvoices)
         IO.Directory.CreateDirectory(folder) ' made with the project's folders when a project is created
+        Dim outbox = IO.Directory.CreateDirectory(IO.Path.Combine(IO.Path.GetTempPath(), "bi5-outbox-" & Guid.NewGuid().ToString("N"))).FullName
+        Environment.SetEnvironmentVariable("PRIROLIO_OUTLOOK_OUTBOX", outbox)
         Dim list As xucInvoices = Nothing
         Dim invoice = OpenFromList(invoiceId, list)
-        Post(Sub() invoice.btnSendInvoice.PerformClick())
+        PickCell(invoice.dgvInvoice, 0, "AriMaSubTo", "Demo Administrator - Prirolio Demo Company")   ' the seeded contact 1
+        ClickCell(invoice.dgvBilling, 0, Nothing)
+        WaitFor(Function() Not IsDBNull(Row("SELECT AriMaSubTo FROM arima WHERE AriMaId = @p0", invoiceId)(0)), "the recipient is not saved")
+        ClickItem(invoice.btnSendInvoice)
         WaitFor(Function() IO.Directory.Exists(folder) AndAlso IO.Directory.GetFiles(folder, project & " Invoice " & invoiceId & " *.pdf").Length > 0,
                 "no invoice PDF in " & folder)
         Assert.Equal(2, CInt(Row("SELECT AriMaStatus FROM arima WHERE AriMaId = @p0", invoiceId)(0)))
+        WaitFor(Function() IO.Directory.GetFiles(outbox).Length = 1, "no Outlook draft")
+        Dim draft = IO.File.ReadAllText(IO.Directory.GetFiles(outbox).Single())
+        Assert.Contains("To: admin@example.com", draft)
+        Assert.Equal(IO.Directory.GetFiles(folder, project & " Invoice " & invoiceId & " *.pdf").Single(),
+                     Text.RegularExpressions.Regex.Match(draft, "Attachment: (.*\.pdf)").Groups(1).Value.Replace("\", "/"))
         CloseDocument(invoice)
         CloseDocument(list)
         IO.Directory.Delete(IO.Path.Combine(CaltaBex.modPrirolio.defDirectory.Replace("\", "/"), project.ToString()), True)
+        IO.Directory.Delete(outbox, True)
     End Sub
 
     ' T-1: Home → My Timesheets → New Timesheet (date confirmed) writes a draft sheet; Submit Timesheet sends it (20).

@@ -378,6 +378,10 @@ Public Class ProjectTests
             Dim acmeTotal = If(typed(0) = pays(0), 12.5 * 10 + 20 * 3, 12.5 * 3 + 20 * 10)
             Assert.Equal($"{acmeTotal:0.00}|225.00", CStr(Scalar("SELECT GROUP_CONCAT(ROUND(PrjBidResBid_Ext_Total,2) ORDER BY PrjBidResAddCo SEPARATOR '|') FROM prjbidres WHERE PrjMaId=@p0", id)))
             ClickTab(bids.FindForm())
+            ClickItem(bids.btnRefresh)
+            Dim bidders = ProgramSession.Ui(Function() GridOf(bids.dgvPrjBids).Rows.Cast(Of DataGridViewRow)().Select(Function(r) CStr(r.Cells(GridOf(bids.dgvPrjBids).Columns.Cast(Of DataGridViewColumn)().
+                First(Function(c) TryCast(c.Tag, DevExpress.XtraGrid.Columns.GridColumn)?.FieldName = "PrjBidResAddCo").Index).FormattedValue)).OrderBy(Function(t) t).ToArray())
+            Assert.Equal({"P9 Acme " & tag, "P9 Beta " & tag}, bidders)   ' each bidder by its name
             ClickItem(bids.btnUpdatePayItemPricing)
             Dim acmeAsphalt = If(typed(0) = pays(0), 12.5, 20)
             Assert.Equal($"{(acmeAsphalt + 15) / 2:0.00}|{Math.Min(acmeAsphalt, 15):0.00}|{Math.Max(acmeAsphalt, 15):0.00}",

@@ -139,6 +139,53 @@ Public Class QuotesProposalsChangeOrdersTests
         End Try
     End Sub
 
+    ' PR-3 (with "Proposal Pricing" on): Select Pay Items puts the two pay items picked in its list on a proposal of chosen
+    ' items; a
+    ' proposal unit price typed for each gives each item its total and the proposal its price.
+    <Fact>
+    Public Sub PR3_SelectPayItems_TwoTypedPricesPriceTheProposal()
+        Dim prj = NewBiddingProject("Proposal pricing")
+        For Each p In {({"10", "Paving"}, 10), ({"20", "Curb"}, 4)}
+            Exec("INSERT INTO cmopayma (PrjMaId, CorMaId, CmoPayNo, CmoPayDe, CmoPayQt, CmoPayUp, PayItemType, CmoPaySt, CmoPayType) VALUES (@p0, 0, @p1, @p2, @p3, 1, 1, 1, 1)", prj, p.Item1(0), p.Item1(1), p.Item2)
+        Next
+        Dim pricing = CStr(Row("SELECT SettingValue FROM settings_instance WHERE SettingId = 'Proposal Pricing'")(0))
+        Exec("UPDATE settings_instance SET SettingValue = '1' WHERE SettingId = 'Proposal Pricing'")
+        Dim f = OpenProposals(prj)
+        Exec("UPDATE settings_instance SET SettingValue = @p0 WHERE SettingId = 'Proposal Pricing'", pricing)
+        Try
+            AddProposal(f)
+            ' A proposal that lists the pay items chosen for it, not all of them (its "All Pay Items" cleared).
+            Exec("UPDATE prjprocn SET AllPayItems = 0 WHERE PrjMaId = @p0; DELETE FROM proposal_items WHERE ProjectId = @p0", prj)
+            ClickItem(f.btnRefresh)
+            ClickItem(f.btnSelectPayItems)
+            Dim dia = ProgramSession.Find(Of diaGrid)()
+            For i = 1 To 20
+                If ProgramSession.Ui(Function() GridOf(dia.dgvGrid).RowCount) >= 2 Then Exit For
+                ProgramSession.Pump()
+            Next
+            ClickCell(dia.dgvGrid, 0, "CmoPayDe")
+            Xdo("keydown ctrl")
+            ClickCell(dia.dgvGrid, 1, "CmoPayDe")
+            Xdo("keyup ctrl")
+            ClickItem(dia.btnDiaOK)
+            Done()
+            For i = 1 To 20
+                If ProgramSession.Ui(Function() f.dgvProposalItems.RowCount) = 2 Then Exit For
+                ProgramSession.Pump()
+            Next
+            Dim descriptions = ProgramSession.Ui(Function() {CStr(f.dgvProposalItems.GetRowCellValue(0, "CmoPayDe")), CStr(f.dgvProposalItems.GetRowCellValue(1, "CmoPayDe"))})
+            TypeCell(f.dgvProposalItems, 0, "ItemPrice", "7")
+            TypeCell(f.dgvProposalItems, 1, "ItemPrice", "3")
+            LeaveRow(f.dgvProposalItems, 0, "CmoPayDe")
+            Dim expected = If(descriptions(0) = "Paving", 10 * 7 + 4 * 3, 4 * 7 + 10 * 3)
+            Assert.Equal(CDec(expected), CDec(Row("SELECT TotalPrice FROM prjprocn WHERE PrjMaId = @p0", prj)(0)))
+            Assert.Equal({"Curb", "Paving"}, Rows("SELECT p.CmoPayDe FROM proposal_items i JOIN cmopayma p ON p.CmoPayId = i.PayItemId WHERE i.ProjectId = @p0 ORDER BY p.CmoPayDe", prj).Select(Function(r) CStr(r(0))))
+        Finally
+            Close(f)
+            Exec("DELETE FROM proposal_items WHERE ProjectId = @p0", prj)
+        End Try
+    End Sub
+
     ' PR-4: with "Project Folders" on, two recipients' proposals selected and sent: each proposal's PDF (naming its own
     ' recipient) lies in the project's Proposals folder and each recipient gets an Outlook draft that carries it.
     <Fact>
@@ -336,6 +383,76 @@ Public Class QuotesProposalsChangeOrdersTests
             ' The header (the change order's row) paints its Total Price without an error.
             ProgramSession.Pump()
             Assert.DoesNotContain(ProgramSession.Messages.Skip(before), Function(m) m.StartsWith("Exception"))
+        Finally
+            CloseCostModels(co)
+            Close(uc.FindForm())
+        End Try
+    End Sub
+
+    ' A text typed into the input box a click opens (its text selected), confirmed with Return.
+    Private Shared Sub Answer(item As DevExpress.XtraBars.BarItem, text As String)
+        ClickItem(item)
+        ProgramSession.Pump(500)
+        Type(text)
+        Key("Return")
+        ProgramSession.Pump(500)
+    End Sub
+
+    ' CO-2: the change order's estimate priced as a cost model: a pay item added and its quantity typed, a work task added
+    ' under it, a library material ticked as the task's resource; Calc Project prices the item and the change order.
+    <Fact>
+    Public Sub CO2_ChangeOrderEstimate_PricedFromAPayItemATaskAndAResource()
+        Dim prj = NewBiddingProject("Change order pricing")
+        Dim co = NewChangeOrder(prj, "Added apron", 0)   ' with its first pay item, "Extra work" (no cost)
+        Dim rock = NewLibraryResource(300, 0, 27)
+        Dim uc = OpenChangeOrders(prj)
+        Try
+            Dim grid = uc.woInfo.dgvWorkOrders
+            ClickCell(grid, ProgramSession.Ui(Function() grid.LocateByValue("CorMaId", co)), "CorMaDe")
+            ClickItem(uc.btnWoOpen)
+            Dim cm As frmPrjCmo = Nothing
+            For i = 1 To 30
+                cm = ProgramSession.Ui(Function() Application.OpenForms.OfType(Of frmPrjCmo)().SingleOrDefault(Function(x) x.woId = co))
+                If cm IsNot Nothing Then Exit For
+                ProgramSession.Pump()
+            Next
+            Assert.True(cm IsNot Nothing, String.Join(" | ", ProgramSession.Messages))
+            Answer(cm.btnAddPayItem, "Concrete apron")
+            Dim pay = CInt(Row("SELECT CmoPayId FROM cmopayma WHERE CorMaId = @p0 AND CmoPayDe = 'Concrete apron'", co)(0))
+            Dim payRow = Function() ProgramSession.Ui(Function() cm.dgvCmoPayMa.LocateByValue("CmoPayId", pay))
+            For i = 1 To 20
+                If payRow() >= 0 Then Exit For
+                ProgramSession.Pump()
+            Next
+            TypeCell(cm.dgvCmoPayMa, payRow(), "CmoPayQt", "50")
+            ClickCell(cm.dgvCmoPayMa, payRow(), "CmoPayDe")
+            Answer(cm.btnCmoAddCostItem, "Pour apron")
+            Dim task = CInt(Row("SELECT CmoCosMaId FROM cmocosma WHERE CmoPayId = @p0", pay)(0))
+            ClickCell(cm.dgvCmoPayMa, If(payRow() = 0, 1, 0), "CmoPayDe")   ' the other pay item, then this one again
+            ClickCell(cm.dgvCmoPayMa, payRow(), "CmoPayDe")
+            For i = 1 To 20
+                If ProgramSession.Ui(Function() cm.dgvCmoCosMa.LocateByValue("CmoCosMaId", task)) >= 0 Then Exit For
+                ProgramSession.Pump()
+            Next
+            Assert.True(ProgramSession.Ui(Function() cm.dgvCmoCosMa.LocateByValue("CmoCosMaId", task)) >= 0, "the task is not listed: " & ProgramSession.Ui(Function() cm.dgvCmoCosMa.RowCount & " rows, " & cm.clsCostModel.DT_CmoCosMa.Rows.Count & " tasks loaded"))
+            ClickCell(cm.dgvCmoCosMa, ProgramSession.Ui(Function() cm.dgvCmoCosMa.LocateByValue("CmoCosMaId", task)), "CmoCosMaDe")
+            ClickItem(cm.btnResAddResource)
+            Dim pick = ProgramSession.Find(Of diaSelectResources)()
+            Dim h = -1
+            For i = 1 To 30
+                h = ProgramSession.Ui(Function() If(pick.Visible, pick.dgvSelectResources.LocateByValue("CmoResLiUi", rock), -1))
+                If h >= 0 Then Exit For
+                ProgramSession.Pump()
+            Next
+            TickRow(pick.dgvSelectResources, h)
+            ClickItem(pick.btnOkDialog)
+            ProgramSession.Pump(1000)
+            Assert.Equal(50D, CDec(Row("SELECT CmoResQty FROM cmoresma WHERE CmoCosMaId = @p0 AND CmoResLiId = @p1", task, rock)(0)))
+            ClickItem(cm.btnCalcProject)
+            ProgramSession.Pump(1000)
+            Dim target = CDec(Row("SELECT PrjMaTarget FROM prjma WHERE PrjMaId = @p0", prj)(0))
+            AssertValues(Row("SELECT * FROM cmopayma WHERE CmoPayId = @p0", pay), ("CmoPayQt", 50), ("CmoPayCostTot", 1350), ("CmoPayTot", 1350 * (1 + target / 100)))
+            Assert.Equal(1350 * (1 + target / 100), CDec(Row("SELECT CorMaTotal FROM corma WHERE CorMaId = @p0", co)(0)))   ' the other item is at 0
         Finally
             CloseCostModels(co)
             Close(uc.FindForm())
