@@ -98,11 +98,13 @@ Public Class ProjectTests
         Return If(IO.File.Exists(log), IO.File.ReadAllLines(log), {})
     End Function
 
-    ' P-1: the status links of the nav bar filter the project grid and recount the statuses, not the stages.
+    ' P-1: the status links of the nav bar filter the project grid and recount the statuses, not the stages. A name typed
+    ' into a project's cell is saved once another row is clicked (the grid's change handler posts the row once).
     <Fact>
     Public Sub Browse_StatusLinkShowsOnlyProjectsOfThatStatus()
         Dim name = "P1 browse " & Guid.NewGuid().ToString("N").Substring(0, 8)
         Dim id = NewProject(name, 2)
+        Dim other = NewProject(name & " b", 2)
         Try
             Dim f = OpenProjects()
             ClickNavLink(f, "In Progress")
@@ -111,8 +113,15 @@ Public Class ProjectTests
             Assert.All(rows, Sub(r) Assert.Equal(2, CInt(r("PrjStPhId"))))
             Assert.Contains(NavCaptions(f, "Status"), Function(c) c Like "In Progress (#*)")
             Assert.Equal({"Active", "On Hold"}, NavCaptions(f, "Project Stage")) ' the stages keep their names, counted or not
+
+            WaitFor("the projects listed", Function() f.dgvProjects.LocateByValue("PrjMaId", other) >= 0)
+            ClickCell(f.dgvProjects, ProgramSession.Ui(Function() f.dgvProjects.LocateByValue("PrjMaId", id)), "PrjMaDe")
+            Type(name & " renamed")   ' (F2 opens the project's dialog here)
+            ClickCell(f.dgvProjects, ProgramSession.Ui(Function() f.dgvProjects.LocateByValue("PrjMaId", other)), "PrjMaDe")
+            Assert.Equal(name & " renamed", CStr(Scalar("SELECT PrjMaDe FROM prjma WHERE PrjMaId = @p0", id)))
         Finally
             DropProject(id)
+            DropProject(other)
         End Try
     End Sub
 

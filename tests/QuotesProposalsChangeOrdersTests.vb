@@ -334,6 +334,32 @@ Public Class QuotesProposalsChangeOrdersTests
         Finally
             Close(uc.FindForm())
         End Try
+
+        ' Change Orders of all projects: Add Change Order asks for the project, the one whose row header is clicked.
+        ProgramSession.Ui(Sub() ProgramSession.Main.btnWorkOrders.PerformClick())
+        Dim all = ProgramSession.Find(Of xucWorkOrders)()
+        ClickLater(all.btnAddWorkOrder)
+        Dim picker As frmPrjUser = Nothing
+        For i = 1 To 40
+            picker = ProgramSession.Ui(Function() Application.OpenForms.OfType(Of frmPrjUser)().FirstOrDefault(Function(x) x.diaPrjSelect AndAlso x.Visible))
+            If picker IsNot Nothing AndAlso ProgramSession.Ui(Function() picker.dgvProjects.LocateByValue("PrjMaId", prj)) >= 0 Then Exit For
+            ProgramSession.Pump()
+        Next
+        ClickCell(picker.dgvProjects, ProgramSession.Ui(Function() picker.dgvProjects.LocateByValue("PrjMaId", prj)), Nothing)
+        ClickItem(picker.btnOk)
+        Dim input As Form = Nothing
+        For i = 1 To 40
+            input = ProgramSession.Ui(Function() Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(x) x.Visible AndAlso x.Text = "New Change Order"))
+            If input IsNot Nothing Then Exit For
+            ProgramSession.Pump()
+        Next
+        Key("ctrl+a")
+        Type("Added curb")
+        Key("Return")
+        Done()
+        Dim added = CInt(Row("SELECT CorMaId FROM corma WHERE PrjMaId = @p0 AND CorMaDe = 'Added curb'", prj)(0))
+        CloseCostModels(added)
+        Close(all.FindForm())
     End Sub
 
     ' CO-1: Add Change Order makes the change order's folder in the project's Change Orders folder.
