@@ -117,7 +117,7 @@ Public Class ProjectManagementTests
         End Try
     End Sub
 
-    ' PM-1 rule: choosing the status "Closed" (1) for a task stamps its completed date, and both are saved.
+    ' PM-1 rule: the user picks the status "Closed" for a task: its completed date is stamped, and both are saved.
     <Fact>
     Public Sub Tasks_ClosingTask_StampsCompletedDate()
         Dim prj = NewProject()
@@ -125,13 +125,9 @@ Public Class ProjectManagementTests
         ProgramSession.Ui(Sub() main.btnTasks.PerformClick())
         Dim f = ProgramSession.Find(Of frmTasks)()
         Try
-            ProgramSession.Ui(Sub()
-                                  Dim h = f.dgvIssMa.LocateByValue("IssMaDe", tag)
-                                  f.dgvIssMa.FocusedRowHandle = h
-                                  CType(f.dgvIssMa.GetRow(h), DataRowView).BeginEdit() ' the user opens the status cell
-                                  f.dgvIssMa.SetRowCellValue(h, f.colIssMaStId, 1)
-                                  f.dgvIssMa.UpdateCurrentRow()
-                              End Sub)
+            Dim h = ProgramSession.Ui(Function() f.dgvIssMa.LocateByValue("IssMaDe", tag))
+            PickCell(f.dgvIssMa, h, "IssMaStId", "Closed")
+            LeaveRow(f.dgvIssMa, ProgramSession.Ui(Function() GridOf(f.dgvIssMa).RowCount - 1), "IssMaDe")
             Dim r = DbFixture.Row("SELECT * FROM issma WHERE PrjMaId = @p0", prj)
             Assert.Equal(1, CInt(r!IssMaStId))
             Assert.InRange(CDate(r!IssMaDaCom), DateTime.Now.AddMinutes(-5), DateTime.Now.AddMinutes(5))
@@ -331,28 +327,35 @@ Public Class ProjectManagementTests
         End Try
     End Sub
 
-    ' PM-6: Project Home > Credentials: an account typed into the grid is saved for the project, and Account List shows
-    ' the project's accounts with the project named in the footer.
+    ' PM-6: Project Home > Credentials: an account typed into the grid for a user picked from the list is saved for the
+    ' project; Account List shows the project's accounts with the project named in the footer, User Accounts the
+    ' accounts of the clicked row's user.
     <Fact>
     Public Sub Credentials_TypedAccount_IsSavedAndListed()
         Dim prj = NewProject()
         Dim home = OpenProjectHome(prj, Function(h) h.tnpCredentials)
-        Dim preview As Form = Nothing
+        Dim previews As New List(Of Form)
         Try
             Dim gv = home.Credentials.dgvPrjITServices
             TypeCell(gv, 0, "ItAccDesc", tag)
+            PickCell(gv, 0, "ItAccUser", "Demo Administrator")
             TypeCell(gv, 0, "ItAccLogin", "site-login")
             LeaveRow(gv, 1, "ItAccDesc")
             Dim r = DbFixture.Row("SELECT * FROM itacc WHERE PrjMaId = @p0", prj)
             Assert.Equal(tag, r!ItAccDesc)
             Assert.Equal("site-login", r!ItAccLogin)
-            ProgramSession.Ui(Sub() home.Credentials.btnAccountList.PerformClick())
-            preview = ProgramSession.Find(Of DevExpress.XtraPrinting.Preview.PrintPreviewRibbonFormEx)()
-            Dim text = ProgramSession.Ui(Function() preview.Controls.OfType(Of TextBox)().Single().Text)
-            Assert.Contains(tag, text)
-            Assert.Contains("Account Info For: " & prj & " " & tag, text)
+            Assert.Equal(1, CInt(r!ItAccUser))
+            For Each item In {home.Credentials.btnAccountList, home.Credentials.btnUserAccounts}
+                ClickCell(gv, 0, "ItAccDesc")
+                ProgramSession.Ui(Sub() item.PerformClick())
+                Dim preview = ProgramSession.Ui(Function() Application.OpenForms.OfType(Of DevExpress.XtraPrinting.Preview.PrintPreviewRibbonFormEx)().LastOrDefault(Function(x) Not previews.Contains(x)))
+                Assert.True(preview IsNot Nothing, item.Caption & " showed nothing: " & String.Join(" | ", ProgramSession.Messages))
+                previews.Add(preview)
+                Assert.Contains(tag, ProgramSession.Ui(Function() preview.Controls.OfType(Of TextBox)().Single().Text))
+            Next
+            Assert.Contains("Account Info For: " & prj & " " & tag, ProgramSession.Ui(Function() previews(0).Controls.OfType(Of TextBox)().Single().Text))
         Finally
-            If preview IsNot Nothing Then Close(preview)
+            previews.ForEach(Sub(p) Close(p))
             Close(home)
         End Try
     End Sub
