@@ -2423,7 +2423,8 @@ CREATE OR REPLACE VIEW vwdocpayitems AS
   WHERE a.DocAssignTable = 'cmopayma';
 
 CREATE OR REPLACE VIEW vwitaccounts AS
-  SELECT a.*, c.AddCoNm FROM itacc a LEFT JOIN addcoma c ON c.AddCoNu = a.ItAccVendorId;
+  SELECT a.*, c.AddCoNm, u.AddCnFn, u.AddCnLn FROM itacc a LEFT JOIN addcoma c ON c.AddCoNu = a.ItAccVendorId
+  LEFT JOIN addcocn u ON u.AddCoCnId = a.ItAccUser;
 
 CREATE OR REPLACE VIEW vwprjestvsact AS
   SELECT a.PrjMaId, a.CmoCosAccId, a.CmoCosAccCode, a.CmoCosAccDesc, a.CmoCosAccUm, a.CmoCosAccQty,

@@ -1661,7 +1661,9 @@ Namespace DevExpress.XtraGrid.Views.Base
             Dim h = e.RowIndex
             Dim drv = TryCast(item, DataRowView)
             Dim old = ValueOf(item, col.FieldName)
-            Dim value = EditorValue(col, e.Value, old)
+            ' An emptied text cell is empty (Mono's grid parses "" into the type's default, 01/01/0001 for a date).
+            Dim tb = TryCast(_dgv.EditingControl, TextBox)
+            Dim value = EditorValue(col, If(tb IsNot Nothing AndAlso tb.Text = "" AndAlso Not TypeOf e.Value Is String, "", e.Value), old)
             _inGrid += 1
             Try
                 Dim began = drv IsNot Nothing AndAlso Not (drv.IsEdit OrElse drv.IsNew)
