@@ -556,7 +556,7 @@ UpdateError:
                     ' project. Project mode uses drPrjInfo as it stands.
                     drPrjInfo = GetProjectDataRow(dr("PrjMaId"))
             End Select
-            prjDirectory = drPrjInfo("ItDirId")
+            prjDirectory = If(IsDBNull(drPrjInfo("ItDirId")), drPrjInfo("PrjMaId"), drPrjInfo("ItDirId"))   ' the project folder Add names
             Dim defPathCo As String = defDirectory & prjDirectory & "\" & defFolderChangeOrder & "\" & coFolder & "\"
             GoToDirectoryFolder(defPathCo, False)
         End If
