@@ -336,7 +336,7 @@ Public Class QuotesProposalsChangeOrdersTests
         End Try
     End Sub
 
-    ' CO-1: Add Change Order makes the change order's folder in the project's Change Orders folder.
+    ' CO-1: Add Change Order makes the change order's folder in the project's Change Orders folder; Directory opens it.
     <Fact>
     Public Sub CO1_AddChangeOrder_MakesItsFolderInTheProjectsChangeOrdersFolder()
         Dim prj = NewBiddingProject("Change order folder")
@@ -361,6 +361,8 @@ Public Class QuotesProposalsChangeOrdersTests
                 If folder <> "" AndAlso IO.Directory.Exists(IO.Path.Combine(dir, "Change Orders", folder)) Then Exit For
             Next
             Assert.True(IO.Directory.Exists(IO.Path.Combine(dir, "Change Orders", folder)), folder & ": " & String.Join(" | ", ProgramSession.Messages))
+            FocusChangeOrder(uc, CInt(Row("SELECT MAX(CorMaId) FROM corma WHERE PrjMaId = @p0", prj)(0)))
+            Assert.Equal({"explorer.exe " & dir & "\Change Orders\" & folder}, Opened(Sub() uc.btnCOFolder.PerformClick()))
         Finally
             CloseCostModels(CInt(Row("SELECT IFNULL(MAX(CorMaId), 0) FROM corma WHERE PrjMaId = @p0", prj)(0)))
             Close(uc.FindForm())
