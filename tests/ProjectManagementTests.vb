@@ -258,15 +258,26 @@ Public Class ProjectManagementTests
         End Try
     End Sub
 
-    ' PM-4: Home > Submittals > Send writes the submittal's PDF into its project's Submittals folder.
+    ' PM-4: Home > Submittals > Upload File stores the file picked in the file dialog, byte for byte; Send writes the
+    ' submittal's PDF into its project's Submittals folder.
     <Fact>
     Public Sub Submittals_Send_WritesThePdfIntoTheProjectsSubmittalsFolder()
         Dim prj = NewProject()
         DbFixture.Exec("INSERT INTO subma (PrjMaId, SubStId, SubMaNu, SubMaDe, SubMaTo) VALUES (@p0, 10, 1, @p1, 1)", prj, tag)
         Dim dir = Folders(prj)
+        Dim file = IO.Path.Combine(IO.Path.GetTempPath(), tag.Replace(" ", "_") & ".pdf")
+        IO.File.WriteAllBytes(file, {37, 80, 68, 70, 45})
         ProgramSession.Ui(Sub() main.btnSubmittals.PerformClick())
         Dim f = ProgramSession.Find(Of frmPrjSubmittals)()
         Try
+            ProgramSession.Ui(Sub() f.dgvPrjSubmittals.FocusedRowHandle = f.dgvPrjSubmittals.LocateByValue("SubMaDe", tag))
+            Dim done = Click(f.btnUpload)
+            Answer(Of Form)(Function(d) d.Text = "Open", Sub(d) d.Activate())
+            ProgramSession.Pump(500)
+            Type(file)
+            Key("Return")
+            done()
+            Assert.Equal(IO.File.ReadAllBytes(file), CType(DbFixture.Row("SELECT SubMaFile FROM subma WHERE SubMaDe = @p0", tag)!SubMaFile, Byte()))
             ProgramSession.Answers.Enqueue(DialogResult.Yes) ' "No Vender has been selected, do you want to continue?"
             ProgramSession.Ui(Sub()
                                   f.dgvPrjSubmittals.FocusedRowHandle = f.dgvPrjSubmittals.LocateByValue("SubMaDe", tag)
@@ -276,6 +287,7 @@ Public Class ProjectManagementTests
         Finally
             Close(f)
             IO.Directory.Delete(dir, True)
+            IO.File.Delete(file)
         End Try
     End Sub
 

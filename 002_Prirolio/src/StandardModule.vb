@@ -706,7 +706,7 @@ Module StandardModule
         Try
             Dim myFileStream As New System.IO.FileStream(fileName, System.IO.FileMode.Open, IO.FileAccess.Read)
             picLen = myFileStream.Length
-            ReDim imageByte(picLen)
+            ReDim imageByte(picLen - 1)
             myFileStream.Read(imageByte, 0, picLen)
             myFileStream.Close()
             Return imageByte
