@@ -99,7 +99,7 @@ INSERT INTO entityitems (EntityItemId, EntityId, EntityItemDesc, EntityItemSeque
  (2501, 25, 'This Year', 1, 1, 0, NULL), (2502, 25, 'Next Year', 2, 1, 0, NULL),
  (2601, 26, 'High', 1, 1, 0, NULL), (2602, 26, 'Normal', 2, 1, 0, NULL), (2603, 26, 'Low', 3, 1, 0, NULL),
  (1, 27, 'Prirolio Database', 1, 1, 0, NULL), (2, 27, 'Stored Connection', 2, 1, 0, NULL),
- (2901, 29, 'Open', 1, 1, 0, NULL), (2902, 29, 'Approved', 2, 1, 0, NULL), (2903, 29, 'Paid', 3, 1, 0, NULL),
+ (1, 29, 'Open', 1, 1, 0, NULL), (2, 29, 'Submitted', 2, 1, 0, NULL), (3, 29, 'Approved', 3, 1, 0, NULL),
  (1, 30, 'Overhead', 1, 1, 0, NULL), (2, 30, 'Labor Burden', 2, 1, 0, NULL), (3, 30, 'Insurance', 3, 1, 0, NULL), (4, 30, 'Tax', 4, 1, 0, NULL),
  (1, 31, 'Unit Amount', 1, 1, 0, NULL), (2, 31, 'Lump Sum', 2, 1, 0, NULL), (3, 31, 'Note', 3, 1, 0, NULL), (4, 31, 'Percent of Cost', 4, 1, 0, NULL),
  (1, 32, 'Pay Items', 1, 1, 0, NULL), (2, 32, 'Project', 2, 1, 0, NULL),

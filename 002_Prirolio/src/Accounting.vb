@@ -50,8 +50,8 @@ Module Accounting
         If dtClockedIn.Rows.Count > 0 Then
             ' The open entry is closed before the new one is added. If the project or cost account
             ' selection below is cancelled, the user is left clocked out.
-            ClockOut()
             TimeSheetId = dtClockedIn.Rows(0)("TimeSheetId")
+            ClockOut()
             sql = "SELECT * FROM timesheet WHERE TimeSheetId=@TimeSheetId"
         Else
             'not clocked in logic
