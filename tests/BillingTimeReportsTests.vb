@@ -189,9 +189,11 @@ Public Class BillingTimeReportsTests
         IO.Directory.Delete(outbox, True)
     End Sub
 
-    ' T-1: Home → My Timesheets → New Timesheet (date confirmed) writes a draft sheet; Submit Timesheet sends it (20).
+    ' T-1: Home → My Timesheets → New Timesheet proposes the day after the user's latest sheet (here a Tuesday's, so the
+    ' date is confirmed in its box whatever today is) and writes a draft sheet; Submit Timesheet sends it (20).
     <Fact>
     Public Sub MyTimesheets_NewTimesheetThenSubmit_WritesSheetAndSubmitsIt()
+        Track("timesheet", "TimeSheetId", Exec("INSERT INTO timesheet (TimeSheetDate, TimeSheetResp, TimeSheetStatus) VALUES ('2090-01-03', @p0, 30)", curUser))
         Dim before = CInt(Row("SELECT IFNULL(MAX(TimeSheetId), 0) FROM timesheet")(0))
         ProgramSession.Ui(Sub() UserHome.titMyTimesheets.PerformItemClick())
         Dim sheets = Shown(Of frmTimeSheet)()
@@ -199,7 +201,8 @@ Public Class BillingTimeReportsTests
         Answer("")   ' the proposed date
         WaitFor(Function() Rows("SELECT 1 FROM timesheet WHERE TimeSheetId > @p0 AND TimeSheetResp = @p1", before, curUser).Length > 0, "no timesheet was written")
         Dim sheetId = Track("timesheet", "TimeSheetId", CInt(Row("SELECT MAX(TimeSheetId) FROM timesheet WHERE TimeSheetResp = @p0", curUser)(0)))
-        Assert.Equal(10, CInt(Row("SELECT TimeSheetStatus FROM timesheet WHERE TimeSheetId = @p0", sheetId)(0)))
+        Dim sheet = Row("SELECT TimeSheetStatus, TimeSheetDate FROM timesheet WHERE TimeSheetId = @p0", sheetId)
+        Assert.Equal((10, #1/4/2090#), (CInt(sheet(0)), CDate(sheet(1)).Date))
         Dim h = ProgramSession.Ui(Function() sheets.dgvTimeSheet.LocateByValue("TimeSheetId", sheetId))
         ClickCell(sheets.dgvTimeSheet, h, "TimeSheetDate")
         WaitFor(Function() sheets.grcTimeSheet.FocusedView Is sheets.dgvTimeSheet AndAlso sheets.dgvTimeSheet.FocusedRowHandle = h, "the clicked sheet is not focused")
@@ -247,6 +250,60 @@ Public Class BillingTimeReportsTests
             ProgramSession.Ui(Sub() CaltaBex.modPrirolio.drUser("ResourceId") = ownResource)
         End Try
         ProgramSession.Ui(Sub() Shown(Of frmTimeSheet)().Close())
+    End Sub
+
+    ' T-3 (Time Tracking on): Home, the project's row focused, Clock in, its cost code picked: an open entry on the user's
+    ' draft sheet and the Clock out tile. Clocking in on another code while clocked in closes the open entry and opens one
+    ' on the same sheet; Clock out closes that one.
+    <Fact>
+    Public Sub ClockInOut_FromHome_OpensAndClosesTheUsersEntries()
+        Dim prj = NewBillingProject()
+        Track("resourceactual", "Project", prj)
+        Dim codes = {"01-100", "01-200"}.Select(Function(c) Exec("INSERT INTO cmocosacc (PrjMaId, CmoCosAccCode, CmoCosAccDesc, CmoCosAccUm) VALUES (@p0, @p1, 'Labour', 'HR')", prj, c)).ToArray()
+        Dim sheetId = Track("timesheet", "TimeSheetId", Exec("INSERT INTO timesheet (TimeSheetDate, TimeSheetResp, TimeSheetStatus) VALUES ('2090-01-10', @p0, 10)", curUser))
+        ProgramSession.Ui(Sub() LoadMyProjects())
+        Dim h = ProgramSession.Ui(Function() UserHome.tlvMyProjects.LocateByValue("PrjMaId", prj))
+        Assert.True(h >= 0, "the project is not on the Home page")
+        ProgramSession.Ui(Sub() UserHome.tlvMyProjects.FocusedRowHandle = h)
+        Post(Sub() UserHome.titClockin.PerformItemClick())
+        Dim accounts = Shown(Of diaCostAccount)()
+        WaitFor(Function() accounts.dgvCostAccount.LocateByValue("CmoCosAccId", codes(0)) >= 0, "the cost code is not offered")
+        ClickCell(accounts.dgvCostAccount, ProgramSession.Ui(Function() accounts.dgvCostAccount.LocateByValue("CmoCosAccId", codes(0))), "CmoCosAccCode")
+        ProgramSession.Ui(Sub() accounts.btnOK.PerformClick())
+        Dim open = "SELECT CostAccount, TimeSheetId FROM resourceactual WHERE Project = @p0 AND ResourceStartTime IS NOT NULL AND ResourceEndTime IS NULL"
+        WaitFor(Function() Rows(open, prj).Length = 1, "the clock-in was not saved")
+        Assert.Equal((codes(0), sheetId), (CInt(Row(open, prj)(0)), CInt(Row(open, prj)(1))))
+        Assert.True(ProgramSession.Ui(Function() UserHome.titClockout.Visible AndAlso Not UserHome.titClockin.Visible), "Home does not offer Clock out")
+        Post(Sub() Accounting.ClockIn(prj, codes(1)))
+        WaitFor(Function() Rows(open, prj).Length = 1 AndAlso CInt(Row(open, prj)(0)) = codes(1), "clocking in again did not switch the entry")
+        Assert.Equal(sheetId, CInt(Row(open, prj)(1)))
+        Assert.Equal(1, Rows("SELECT 1 FROM resourceactual WHERE Project = @p0 AND ResourceEndTime IS NOT NULL AND TimeEndEntryType = 1", prj).Length)
+        Post(Sub() UserHome.titClockout.PerformItemClick())
+        WaitFor(Function() Rows(open, prj).Length = 0, "the clock-out was not saved")
+        Assert.Equal(2, Rows("SELECT 1 FROM resourceactual WHERE Project = @p0 AND ResourceEndTime IS NOT NULL", prj).Length)
+        Assert.True(ProgramSession.Ui(Function() UserHome.titClockin.Visible), "Home does not offer Clock in again")
+    End Sub
+
+    ' T-6: Expenses: two rows typed into the grid's new row, each committed by clicking the next: both are saved, priced.
+    <Fact>
+    Public Sub Expenses_TwoTypedRows_AreSavedWithTheirTotals()
+        ClickItem(CType(GetType(frmMaster).GetProperty("btnExpenses", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(main), DevExpress.XtraBars.BarItem))
+        Dim expenses = Shown(Of frmAccPayExpenses)()
+        Dim view = expenses.dgvExpenseItem
+        For Each item In {(name & " lumber", "2", "12.5"), (name & " fuel", "3", "4")}
+            Dim newRow = ProgramSession.Ui(Function() GridOf(view).RowCount - 1)
+            TypeCell(view, newRow, "ExpenseItemDescription", item.Item1)
+            TypeCell(view, newRow, "ExpenseItemQuantity", item.Item2)
+            TypeCell(view, newRow, "ExpenseItemUnitPrice", item.Item3)
+            LeaveRow(view, newRow + 1, "ExpenseItemDescription")
+            WaitFor(Function() Rows("SELECT 1 FROM expenseitem WHERE ExpenseItemDescription = @p0", item.Item1).Length = 1, item.Item1 & " was not saved")
+        Next
+        Dim saved = Rows("SELECT ExpenseItemId, ExpenseItemTotal, ExpenseItemStatus FROM expenseitem WHERE ExpenseItemDescription LIKE @p0 ORDER BY ExpenseItemId", name & "%")
+        For Each r In saved
+            Track("expenseitem", "ExpenseItemId", CInt(r(0)))
+        Next
+        Assert.Equal({(25D, 1), (12D, 1)}, saved.Select(Function(r) (CDec(r(1)), CInt(r(2)))).ToArray())
+        CloseDocument(expenses)
     End Sub
 
     ' T-2: Timesheet Admin lists submitted sheets with the admin group shown; Approve sets the sheet and its entries to 30.
