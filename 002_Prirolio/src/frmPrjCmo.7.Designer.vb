@@ -201,6 +201,7 @@ Partial Class frmPrjCmo
         Me.rgrSetup.ItemLinks.Add(Me.btnPayItemTakeoff)
         Me.rgrSetup.ItemLinks.Add(Me.btnMorePayItemTools)
         Me.rgrSetup.ItemLinks.Add(Me.btnPayItemImportTools)
+        Me.rgrSetup.ItemLinks.Add(Me.btnPayItemLibrary)
         Me.rgrSetup.ItemLinks.Add(Me.beiCostSource)
         Me.rgrSetup.MergeOrder = 0
         Me.rgrSetup.Name = "rgrSetup"
