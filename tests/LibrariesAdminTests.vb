@@ -210,6 +210,35 @@ Public Class LibrariesAdminTests
         Return Nothing
     End Function
 
+    ' L-4: a project's cost model > Pay Item Library opens the editable library, the pay items of the Cost DB project
+    ' (instance setting "Default Cost DB"); a description typed in its grid is saved when the row is left.
+    <Fact>
+    Public Sub PayItemLibrary_FromCostModel_TypedDescriptionIsSaved()
+        Dim library = CInt(Scalar("SELECT SettingValue FROM settings_instance WHERE SettingId = 'Default Cost DB'"))
+        Dim items = {NewPayItem(library, 1, 0), NewPayItem(library, 1, 0)}
+        For Each i In items
+            Track("cmopayma", "CmoPayId", i)
+            Exec("UPDATE cmopayma SET CmoPayDe = @p1, CmoPayUm = 'EA' WHERE CmoPayId = @p0", i, Tag & " " & i)
+        Next
+        Dim prj = Project()
+        ProgramSession.Ui(Sub() OpenCostModel(prj))
+        Dim costModel = ProgramSession.Ui(Function() Application.OpenForms.OfType(Of frmPrjCmo)().Single(Function(f) f.curProject = prj))
+        ClickItem(costModel.btnPayItemLibrary)
+        Dim libraryForm = WaitForm(Of frmCmoPayLib)()
+        Dim view = libraryForm.dgvPayLibrary
+        Dim handle = Function(i As Integer) ProgramSession.Ui(Function() view.LocateByValue("CmoPayId", i))
+        Assert.True(handle(items(0)) >= 0 AndAlso handle(items(1)) >= 0, "the library's pay items are not listed")
+        TypeCell(view, handle(items(0)), "CmoPayDe", Tag & " edited")
+        LeaveRow(view, handle(items(1)), "CmoPayDe")
+        For i = 1 To 20
+            If CStr(Row("SELECT CmoPayDe FROM cmopayma WHERE CmoPayId = @p0", items(0))(0)) = Tag & " edited" Then Exit For
+            ProgramSession.Pump()
+        Next
+        Assert.Equal(Tag & " edited", CStr(Row("SELECT CmoPayDe FROM cmopayma WHERE CmoPayId = @p0", items(0))(0)))
+        Close(libraryForm)
+        Close(costModel)
+    End Sub
+
     ' L-7: Trades > Import Master Format: the Master Format entry picked in the dialog (one of the seed's) becomes a trade
     ' with its code.
     <Fact>
