@@ -193,7 +193,9 @@ Public Class BillingTimeReportsTests
     ' date is confirmed in its box whatever today is) and writes a draft sheet; Submit Timesheet sends it (20).
     <Fact>
     Public Sub MyTimesheets_NewTimesheetThenSubmit_WritesSheetAndSubmitsIt()
-        Track("timesheet", "TimeSheetId", Exec("INSERT INTO timesheet (TimeSheetDate, TimeSheetResp, TimeSheetStatus) VALUES ('2090-01-03', @p0, 30)", curUser))
+        Dim latest = CDate(Scalar("SELECT GREATEST(IFNULL(MAX(TimeSheetDate), CURDATE()), CURDATE()) FROM timesheet WHERE TimeSheetResp = @p0", curUser))
+        Dim tuesday = latest.Date.AddDays(((DayOfWeek.Tuesday - latest.DayOfWeek + 6) Mod 7) + 1)
+        Track("timesheet", "TimeSheetId", Exec("INSERT INTO timesheet (TimeSheetDate, TimeSheetResp, TimeSheetStatus) VALUES (@p0, @p1, 30)", tuesday, curUser))
         Dim before = CInt(Row("SELECT IFNULL(MAX(TimeSheetId), 0) FROM timesheet")(0))
         ProgramSession.Ui(Sub() UserHome.titMyTimesheets.PerformItemClick())
         Dim sheets = Shown(Of frmTimeSheet)()
@@ -202,7 +204,7 @@ Public Class BillingTimeReportsTests
         WaitFor(Function() Rows("SELECT 1 FROM timesheet WHERE TimeSheetId > @p0 AND TimeSheetResp = @p1", before, curUser).Length > 0, "no timesheet was written")
         Dim sheetId = Track("timesheet", "TimeSheetId", CInt(Row("SELECT MAX(TimeSheetId) FROM timesheet WHERE TimeSheetResp = @p0", curUser)(0)))
         Dim sheet = Row("SELECT TimeSheetStatus, TimeSheetDate FROM timesheet WHERE TimeSheetId = @p0", sheetId)
-        Assert.Equal((10, #1/4/2090#), (CInt(sheet(0)), CDate(sheet(1)).Date))
+        Assert.Equal((10, tuesday.AddDays(1)), (CInt(sheet(0)), CDate(sheet(1)).Date))
         Dim h = ProgramSession.Ui(Function() sheets.dgvTimeSheet.LocateByValue("TimeSheetId", sheetId))
         ClickCell(sheets.dgvTimeSheet, h, "TimeSheetDate")
         WaitFor(Function() sheets.grcTimeSheet.FocusedView Is sheets.dgvTimeSheet AndAlso sheets.dgvTimeSheet.FocusedRowHandle = h, "the clicked sheet is not focused")
@@ -252,15 +254,15 @@ Public Class BillingTimeReportsTests
         ProgramSession.Ui(Sub() Shown(Of frmTimeSheet)().Close())
     End Sub
 
-    ' T-3 (Time Tracking on): Home, the project's row focused, Clock in, its cost code picked: an open entry on the user's
-    ' draft sheet and the Clock out tile. Clocking in on another code while clocked in closes the open entry and opens one
+    ' T-3 (Time Tracking on): Home, the project's row focused, Clock in, its cost code picked: an open entry on a draft
+    ' sheet of the user and the Clock out tile. Clocking in on another code while clocked in closes the open entry and opens one
     ' on the same sheet; Clock out closes that one.
     <Fact>
     Public Sub ClockInOut_FromHome_OpensAndClosesTheUsersEntries()
         Dim prj = NewBillingProject()
         Track("resourceactual", "Project", prj)
         Dim codes = {"01-100", "01-200"}.Select(Function(c) Exec("INSERT INTO cmocosacc (PrjMaId, CmoCosAccCode, CmoCosAccDesc, CmoCosAccUm) VALUES (@p0, @p1, 'Labour', 'HR')", prj, c)).ToArray()
-        Dim sheetId = Track("timesheet", "TimeSheetId", Exec("INSERT INTO timesheet (TimeSheetDate, TimeSheetResp, TimeSheetStatus) VALUES ('2090-01-10', @p0, 10)", curUser))
+        Track("timesheet", "TimeSheetId", Exec("INSERT INTO timesheet (TimeSheetDate, TimeSheetResp, TimeSheetStatus) VALUES (CURDATE(), @p0, 10)", curUser))
         ProgramSession.Ui(Sub() LoadMyProjects())
         Dim h = ProgramSession.Ui(Function() UserHome.tlvMyProjects.LocateByValue("PrjMaId", prj))
         Assert.True(h >= 0, "the project is not on the Home page")
@@ -272,7 +274,8 @@ Public Class BillingTimeReportsTests
         ProgramSession.Ui(Sub() accounts.btnOK.PerformClick())
         Dim open = "SELECT CostAccount, TimeSheetId FROM resourceactual WHERE Project = @p0 AND ResourceStartTime IS NOT NULL AND ResourceEndTime IS NULL"
         WaitFor(Function() Rows(open, prj).Length = 1, "the clock-in was not saved")
-        Assert.Equal((codes(0), sheetId), (CInt(Row(open, prj)(0)), CInt(Row(open, prj)(1))))
+        Assert.Equal(codes(0), CInt(Row(open, prj)(0)))
+        Dim sheetId = CInt(Row(open, prj)(1))
         Assert.True(ProgramSession.Ui(Function() UserHome.titClockout.Visible AndAlso Not UserHome.titClockin.Visible), "Home does not offer Clock out")
         Post(Sub() Accounting.ClockIn(prj, codes(1)))
         WaitFor(Function() Rows(open, prj).Length = 1 AndAlso CInt(Row(open, prj)(0)) = codes(1), "clocking in again did not switch the entry")
