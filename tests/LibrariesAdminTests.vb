@@ -406,6 +406,30 @@ Public Class LibrariesAdminTests
         Close(settings)
     End Sub
 
+    ' AD-2: a project setting typed into Company Settings > Project Settings from its ID column is saved; a wrong ID is
+    ' refused once and the row can still be typed.
+    <Fact>
+    Public Sub CompanySettings_ProjectSettingTypedFromItsIdColumn_IsSaved()
+        Dim settings = Open(Of frmCompanySettings)("btnCompanySettings")
+        Try
+            ProgramSession.Ui(Sub() settings.tnpInstance.SelectedPage = settings.tabProjectSettings)
+            ProgramSession.Pump()
+            Dim newRow = ProgramSession.Ui(Function() GridOf(settings.dgvProjectSettings).RowCount - 1)
+            ProgramSession.Messages.Clear()
+            TypeCell(settings.dgvProjectSettings, newRow, "ID", "abc")
+            ProgramSession.Pump(1000)
+            Assert.Equal({"Input string was not in a correct format."}, ProgramSession.Messages.ToArray())
+            TypeCell(settings.dgvProjectSettings, newRow, "ID", "9")
+            TypeCell(settings.dgvProjectSettings, newRow, "SettingValue", "typed")
+            TypeCell(settings.dgvProjectSettings, newRow, "SettingId", Tag)   ' last: the grid is sorted by it
+            LeaveRow(settings.dgvProjectSettings, 0, "SettingId")
+            Assert.Equal("9|typed", CStr(Row("SELECT CONCAT_WS('|', ID, SettingValue) FROM settings_project WHERE SettingId = @p0", Tag)(0)))
+        Finally
+            Exec("DELETE FROM settings_project WHERE SettingId = @p0", Tag)
+            Close(settings)
+        End Try
+    End Sub
+
     ' AD-5: an error in a screen (here thrown once by a click on the Exceptions list's Refresh) is recorded by the program's
     ' own handler: the user is told, the error shows in the company's Exceptions list and in View Logs, and one deleted
     ' there leaves the system database.

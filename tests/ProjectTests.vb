@@ -377,6 +377,8 @@ Public Class ProjectTests
             ClickItem(beta.btnCalcBidResults)
             Dim acmeTotal = If(typed(0) = pays(0), 12.5 * 10 + 20 * 3, 12.5 * 3 + 20 * 10)
             Assert.Equal($"{acmeTotal:0.00}|225.00", CStr(Scalar("SELECT GROUP_CONCAT(ROUND(PrjBidResBid_Ext_Total,2) ORDER BY PrjBidResAddCo SEPARATOR '|') FROM prjbidres WHERE PrjMaId=@p0", id)))
+            Dim low = Math.Min(acmeTotal, 225), high = Math.Max(acmeTotal, 225)   ' "Percent Back" (p2) is the share above the low bid
+            Assert.Equal($"{(high - low) / low:0.0000}", CStr(Scalar("SELECT ROUND(MAX(PrjBidResPerBack),4) FROM prjbidres WHERE PrjMaId=@p0", id)))
             ClickTab(bids.FindForm())
             ClickItem(bids.btnRefresh)
             Dim bidders = ProgramSession.Ui(Function() GridOf(bids.dgvPrjBids).Rows.Cast(Of DataGridViewRow)().Select(Function(r) CStr(r.Cells(GridOf(bids.dgvPrjBids).Columns.Cast(Of DataGridViewColumn)().

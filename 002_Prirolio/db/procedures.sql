@@ -1145,7 +1145,7 @@ BEGIN
   WHERE PrjBidResId = p_BidResultId;
   UPDATE prjbidres b JOIN (SELECT PrjBidResId, RANK() OVER (ORDER BY PrjBidResBid) rk, MIN(PrjBidResBid) OVER () low
                            FROM prjbidres WHERE PrjMaId = v_prj AND IFNULL(PrjBidResBid, 0) > 0) x ON x.PrjBidResId = b.PrjBidResId
-  SET b.PrjBidResPl = x.rk, b.PrjBidResPerBack = IFNULL((b.PrjBidResBid - x.low) / NULLIF(x.low, 0) * 100, 0);
+  SET b.PrjBidResPl = x.rk, b.PrjBidResPerBack = IFNULL((b.PrjBidResBid - x.low) / NULLIF(x.low, 0), 0);
   UPDATE prjma SET
     PrjBidLow = (SELECT MIN(PrjBidResBid) FROM prjbidres WHERE PrjMaId = v_prj AND IFNULL(PrjBidResBid, 0) > 0),
     PrjBidAvg = (SELECT AVG(PrjBidResBid) FROM prjbidres WHERE PrjMaId = v_prj AND IFNULL(PrjBidResBid, 0) > 0),

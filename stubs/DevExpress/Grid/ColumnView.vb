@@ -217,7 +217,7 @@ Namespace DevExpress.XtraGrid.Views.Base
         Private _sortLock As Integer
         Private _inGrid As Integer, _rowCountPending As Boolean
         Private _editOldValue As Object
-        Private _posting As Boolean, _discard As Boolean, _newItemRow As Boolean, _editModified As Boolean, _showingEditor As Boolean
+        Private _posting As Boolean, _discard As Boolean, _newItemRow As Boolean, _editModified As Boolean, _showingEditor As Boolean, _showingError As Boolean
         Private ReadOnly _unbound As New Dictionary(Of Object, Dictionary(Of String, Object))
         Friend _dgv As DataGridView
         Private _host As Panel, _footer As Label, _find As TextBox, _sync As Boolean
@@ -941,8 +941,13 @@ Namespace DevExpress.XtraGrid.Views.Base
             Dim f = _grid?.FindForm()
             If f Is Nothing Then MessageBox.Show(text, caption, MessageBoxButtons.OK, icon) Else MessageBox.Show(f, text, caption, MessageBoxButtons.OK, icon)
             If _dgv Is Nothing OrElse Not _dgv.IsHandleCreated Then Return
-            f?.Activate()
-            If _dgv.EditingControl IsNot Nothing Then _dgv.EditingControl.Focus() Else _dgv.Focus()
+            _showingError = True   ' the focus coming back is no leaving of the row (it would refuse it again, endlessly)
+            Try
+                f?.Activate()
+                If _dgv.EditingControl IsNot Nothing Then _dgv.EditingControl.Focus() Else _dgv.Focus()
+            Finally
+                _showingError = False
+            End Try
         End Sub
         Private Function RowRefused(rowHandle As Integer, row As Object, errorText As String) As Boolean
             Dim ex As New InvalidRowExceptionEventArgs(rowHandle, row, errorText)
@@ -1210,7 +1215,7 @@ Namespace DevExpress.XtraGrid.Views.Base
             AddHandler _dgv.RowValidating, AddressOf Dgv_RowValidating
             ' An edited row is posted when the user clicks outside the view too (Mono's grid validates no row on leaving).
             AddHandler _dgv.Leave, Sub()
-                                       If _dgv.CurrentCell Is Nothing Then Return
+                                       If _dgv.CurrentCell Is Nothing OrElse _showingError Then Return
                                        _dgv.EndEdit()
                                        Dgv_RowValidating(_dgv, New DataGridViewCellCancelEventArgs(_dgv.CurrentCell.ColumnIndex, _dgv.CurrentCell.RowIndex))
                                    End Sub
