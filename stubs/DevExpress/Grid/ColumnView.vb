@@ -217,7 +217,7 @@ Namespace DevExpress.XtraGrid.Views.Base
         Private _sortLock As Integer
         Private _inGrid As Integer, _rowCountPending As Boolean
         Private _editOldValue As Object
-        Private _posting As Boolean, _discard As Boolean, _newItemRow As Boolean, _editModified As Boolean, _showingEditor As Boolean
+        Private _posting As Boolean, _discard As Boolean, _newItemRow As Boolean, _editModified As Boolean, _showingEditor As Boolean, _showingError As Boolean
         Private ReadOnly _unbound As New Dictionary(Of Object, Dictionary(Of String, Object))
         Friend _dgv As DataGridView
         Private _host As Panel, _footer As Label, _find As TextBox, _sync As Boolean
@@ -937,10 +937,9 @@ Namespace DevExpress.XtraGrid.Views.Base
             Return RowRefused(rowHandle, row, e.ErrorText)
         End Function
         ' An error shown from inside the grid's events: owned by the grid's form, the keyboard back on the grid after it.
-        Private _showingError As Boolean
         Private Sub ShowError(text As String, caption As String, Optional icon As MessageBoxIcon = MessageBoxIcon.None)
             Dim f = _grid?.FindForm()
-            _showingError = True
+            _showingError = True   ' neither the focus leaving for the message nor coming back is a leaving of the row (it would refuse it again, endlessly)
             Try
                 If f Is Nothing Then MessageBox.Show(text, caption, MessageBoxButtons.OK, icon) Else MessageBox.Show(f, text, caption, MessageBoxButtons.OK, icon)
                 If _dgv Is Nothing OrElse Not _dgv.IsHandleCreated Then Return
@@ -1216,7 +1215,7 @@ Namespace DevExpress.XtraGrid.Views.Base
             AddHandler _dgv.RowValidating, AddressOf Dgv_RowValidating
             ' An edited row is posted when the user clicks outside the view too (Mono's grid validates no row on leaving).
             AddHandler _dgv.Leave, Sub()
-                                       If _dgv.CurrentCell Is Nothing OrElse _showingError Then Return   ' (not to the grid's own error message)
+                                       If _dgv.CurrentCell Is Nothing OrElse _showingError Then Return
                                        _dgv.EndEdit()
                                        Dgv_RowValidating(_dgv, New DataGridViewCellCancelEventArgs(_dgv.CurrentCell.ColumnIndex, _dgv.CurrentCell.RowIndex))
                                    End Sub
