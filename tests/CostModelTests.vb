@@ -101,6 +101,8 @@ Public Class CostModelTests
         Dim log = IO.Path.Combine(IO.Path.GetTempPath(), "cm16-" & Guid.NewGuid().ToString("N") & ".log")
         Environment.SetEnvironmentVariable("PRIROLIO_OPEN_LOG", log)
         Try
+            Exec("DELETE FROM cmopayma WHERE CmoPayId = @p0", NewPayItem(prj, 0, 0) + 0 * NewPayItem(prj, 0, 0))
+            Exec("DELETE FROM cmopayma WHERE PrjMaId = @p0 AND CmoPayQt = 0", prj)
             ClickCell(cm.dgvCmoPayMa, 0, "CmoPayDe")
             Click(cm.btnExportToExcel)
             Dim book = IO.Directory.GetFiles(IO.Path.Combine(dir, "Estimate"), "*_" & prj & "_PayItems_*.xlsx").Single()
@@ -199,10 +201,13 @@ Public Class CostModelTests
         End Try
     End Sub
 
-    ' CM-5: Create Import Template writes the pay items, in the pay item grid's layout, into an xlsx in the project folder.
+    ' CM-5: Create Import Template writes the two pay items, in the pay item grid's layout, into an xlsx in the project
+    ' folder; Import From Template reads it back as two new pay items, each once in the grid (the ids the database
+    ' gives them are past the ones the table proposed).
     <Fact>
-    Public Sub CreateImportTemplate_WritesThePayItemsIntoAnXlsx()
+    Public Sub CreateImportTemplate_WritesThePayItemsIntoAnXlsx_ImportAddsThemBack()
         Dim prj = NewProject()
+        Exec("UPDATE cmopayma SET CmoPayNo = 20, CmoPayDe = 'Curb' WHERE CmoPayId = @p0", NewPayItem(prj, 200, 0.1D))
         Dim cm = Open(prj)
         Dim folder = ProgramSession.Ui(Function() cm.clsCostModel.prjDirectory).Replace("\", "/")
         ProgramSession.Answers.Enqueue(DialogResult.No)   ' "Do you want to open file?"
@@ -210,7 +215,12 @@ Public Class CostModelTests
         Dim files = IO.Directory.GetFiles(folder, "Pay Items Template - *.xlsx", IO.SearchOption.AllDirectories)
         Try
             Assert.Single(files)
-            Assert.True(New IO.FileInfo(files(0)).Length > 0)
+            Exec("DELETE FROM cmopayma WHERE CmoPayId IN (@p0, @p1)", NewPayItem(prj, 0, 0), NewPayItem(prj, 0, 0))
+            ClickCell(cm.dgvCmoPayMa, 0, "CmoPayDe")
+            Click(cm.btnImportTakeoffTemplate)
+            Assert.Equal({"Curb 200", "Curb 200", "Mobilization 1", "Mobilization 1"},
+                         Rows("SELECT CONCAT(CmoPayDe, ' ', ROUND(CmoPayQt)) FROM cmopayma WHERE PrjMaId = @p0 ORDER BY 1", prj).Select(Function(r) CStr(r(0))))
+            Assert.Equal(4, ProgramSession.Ui(Function() cm.dgvCmoPayMa.RowCount))
         Finally
             For Each f In files
                 IO.File.Delete(f)

@@ -950,6 +950,7 @@ Public Module modPrirolio
         dt.Columns.Item(field).DefaultValue() = defValue
     End Sub
     Public Sub SetupAutoIncrement(ta As MySqlDataAdapter, AutoIncField As String)
+        ta.UpdateBatchSize = 1   ' one RowUpdated per inserted row (MySqlConnector batches by default)
         AddHandler ta.RowUpdated, Sub(sender, e)
                                       If e.Status = UpdateStatus.Continue AndAlso e.StatementType = StatementType.Insert Then
                                           Dim cmd As MySqlCommand = New MySqlCommand("SELECT LAST_INSERT_ID();", e.Command.Connection)
