@@ -166,14 +166,14 @@ Public Class CostModelTests
         Assert.Equal(600D, ProgramSession.Ui(Function() CDec(cm.dgvCmoPayMa.GetRowCellValue(h, "CmoPayTot"))))
     End Sub
 
-    ' CM-11: the project's cost codes opened from the cost model; Calc Budget hands the pay item's code down to its
-    ' tasks and resources and sums the coded task quantities and resource costs into the code's budget.
+    ' CM-11: the project's cost codes opened from the cost model, a code imported from the library (ticked in its
+    ' dialog); Calc Budget hands the pay item's code down to its tasks and resources and sums the coded task
+    ' quantities and resource costs into the code's budget.
     <Fact>
     Public Sub CostCodes_CalcBudget_AssignsCodesAndSumsQuantities()
         Dim prj = NewProject()
-        Dim code = Exec("INSERT INTO cmocosacc (PrjMaId, CmoCosAccCode, CmoCosAccDesc, CmoCosAccQtySource, CmoCosAccQty) VALUES (@p0, '02-100', 'Earthwork', 1, 0)", prj)
+        Dim libCode = Track("cmocosacclib", "CmoCosAccLibId", Exec("INSERT INTO cmocosacclib (CmoCosAccLibCode, CmoCosAccLibDesc, CmoCosAccLibUm, CmoCosAccQtySource) VALUES ('02-100', 'Earthwork', 'CY', 1)"))
         Dim pay = NewPayItem(prj, 10, 0)
-        Exec("UPDATE cmopayma SET CmoCosAccId = @p1 WHERE CmoPayId = @p0", pay, code)
         Dim task = NewTask(pay, 120)
         Dim res = NewResource(task, 300, 0, 60, 2)
         Dim cm = Open(prj)
@@ -184,6 +184,9 @@ Public Class CostModelTests
         Assert.NotNull(codes)
         Dim printed As Form = Nothing
         Try
+            TickInDialog(Of frmCostAccLibrary)(codes.btnImport, Function(d) d.dgvCostAccLib, "CmoCosAccLibId", libCode, Sub(d) d.btnOK.PerformClick())
+            Dim code = CInt(Row("SELECT CmoCosAccId FROM cmocosacc WHERE PrjMaId = @p0 AND CmoCosAccLibId = @p1", prj, libCode)(0))
+            Exec("UPDATE cmopayma SET CmoCosAccId = @p1 WHERE CmoPayId = @p0", pay, code)
             Click(codes.btnCalcAccounts)
             Assert.Equal(code, CInt(Row("SELECT CmoCosAccId FROM cmocosma WHERE CmoCosMaId = @p0", task)(0)))
             Assert.Equal(code, CInt(Row("SELECT CmoCosAccId FROM cmoresma WHERE CmoResMaId = @p0", res)(0)))
