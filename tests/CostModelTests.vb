@@ -231,6 +231,33 @@ Public Class CostModelTests
         End Try
     End Sub
 
+    ' CM-12: Pay Item Resource Hours previews each pay item's labor hours; asked, it exports the report into the
+    ' project's Estimate folder.
+    <Fact>
+    Public Sub PayItemResourceHours_PreviewedThenExportedIntoTheEstimateFolder()
+        Dim prj = NewProject()
+        Dim pay = NewPayItem(prj, 200, 0)
+        Exec("UPDATE cmopayma SET CmoPayNo = 20, CmoPayDe = 'Curb', CmoPayUm = 'EA' WHERE CmoPayId = @p0", pay)
+        NewResource(NewTask(pay, 200, 20, 10), 100, 1, 1, 50)
+        Dim cm = Open(prj)
+        Click(cm.btnCalcProject)
+        Dim dir = CaltaBex.modPrirolio.defDirectory & prj
+        Dim preview = ""
+        Dialogs.Enqueue((Function(f) f.Controls.OfType(Of TextBox)().Any(), Sub(f)
+                                                                                 preview = f.Controls.OfType(Of TextBox)().First().Text
+                                                                                 f.Close()
+                                                                             End Sub))
+        ProgramSession.Answers.Enqueue(DialogResult.Yes)   ' "Do you want To export report To Project Directory?"
+        IO.Directory.CreateDirectory(IO.Path.Combine(dir, "Estimate"))   ' made with the project ("Project Folders")
+        Try
+            Click(cm.btnPayItemResHours, messages:=1)
+            Assert.Matches("20 Curb +200\.00 +EA +10\.00", preview)
+            Assert.Contains("Pay Item Hours", IO.File.ReadAllText(IO.Directory.GetFiles(IO.Path.Combine(dir, "Estimate"), prj & "_*.pdf").Single()))
+        Finally
+            If IO.Directory.Exists(dir) Then IO.Directory.Delete(dir, True)
+        End Try
+    End Sub
+
     ' CM-1/2: deleting a work task (its row chosen in the task grid, the question answered Yes) deletes its
     ' resources with it and reprices the pay item from the task that is left.
     <Fact>
@@ -451,21 +478,24 @@ Public Class CostModelTests
         End Try
     End Sub
 
-    ' Q-3 (resource quotes): the vendor's price typed on its quote line under the RFQ and the vendor awarded: the project's
-    ' resource of that library item takes the quoted rate, 100 CY at 26 = 2,600.
+    ' Q-3 (resource quotes): Quote Sync writes the vendor's quote line under the RFQ (the database numbering it past the id
+    ' the program proposes); the vendor's price typed on that line and the vendor awarded: the project's resource of that
+    ' library item takes the quoted rate, 100 CY at 26 = 2,600.
     <Fact>
     Public Sub ResourceQuote_TypedPriceAwarded_BecomesTheResourcesRate()
         Dim material = NewLibraryResource(300, 0, 25)
+        Exec("UPDATE cmoresli SET CmoResLiTde = 2 WHERE CmoResLiUi = @p0", material)
         Dim prj = NewProject()
         Dim res = NewResource(NewTask(NewPayItem(prj, 1, 0), 100), 300, 0, 100, 25, material)
         Dim rfq = Exec("INSERT INTO rfqma (PrjMaId, CorMaId, RfqEntityId, RfqMaDe) VALUES (@p0, 0, 3, 'Earthwork')", prj)
+        Exec("INSERT INTO rfqtdesel (PrjMaId, CorMaId, RfqMaId, tdeid) VALUES (@p0, 0, @p1, 2)", prj, rfq)
         Dim vendor = Exec("INSERT INTO rfqmacn (PrjMaId, CorMaId, RfqMaId, AddCoCnId, RfqMaCnStatus, RfqQteTot, RfqQteAward) VALUES (@p0, 0, @p1, 1, 75, 0, 0)", prj, rfq)
-        Exec("INSERT INTO qtema_res (PrjMaId, CorMaId, RfqMaId, RfqCnId, AddCoCnId, CmoResLiId, CmoResLiDe, CmoResLiUm, QteItemType, QteTdeId, QteMaQty, QteMaUp, QteMaTot, QteAward, PrjPhId) " &
-             "VALUES (@p0, 0, @p1, @p2, 1, @p3, 'Crushed rock', 'CY', 3, 2, 100, 0, 0, 0, 0)", prj, rfq, vendor, material)
+        Exec("DELETE FROM qtema_res WHERE QteMaId = @p0", Exec("INSERT INTO qtema_res (PrjMaId, CorMaId) VALUES (@p0, 0)", prj))
         Dim cm = Open(prj, firstPayItem:=False)
         Click(cm.btnCalcProject)
         ProgramSession.Ui(Sub() ProgramSession.Main.RibbonControl1.SelectedPage = cm.rpgQuotes)
         ProgramSession.Pump()
+        Click(cm.btnQuoteSync)
         ClickCell(cm.dgvRfqMa, ProgramSession.Ui(Function() cm.dgvRfqMa.LocateByValue("RfqMaId", rfq)), "RfqMaDe")
         ClickCell(cm.dgvRfqMaCn, ProgramSession.Ui(Function() cm.dgvRfqMaCn.LocateByValue("RfqMaCnId", vendor)), "RfqQteTot")
         ShowDetailTab(cm.dgvQteMa)

@@ -952,7 +952,9 @@ Public Module modPrirolio
     Public Sub SetupAutoIncrement(ta As MySqlDataAdapter, AutoIncField As String)
         ta.UpdateBatchSize = 1   ' one RowUpdated per inserted row (MySqlConnector batches by default)
         AddHandler ta.RowUpdated, Sub(sender, e)
-                                      If e.Status = UpdateStatus.Continue AndAlso e.StatementType = StatementType.Insert Then
+                                      ' The key is the database's own when the insert left it out (an auto-increment column).
+                                      If e.Status = UpdateStatus.Continue AndAlso e.StatementType = StatementType.Insert AndAlso
+                                          e.Command.CommandText.IndexOf("`" & AutoIncField & "`", StringComparison.OrdinalIgnoreCase) < 0 Then
                                           Dim cmd As MySqlCommand = New MySqlCommand("SELECT LAST_INSERT_ID();", e.Command.Connection)
                                           Dim insertId As Long = CLng(cmd.ExecuteScalar)
                                           e.Row.Item(AutoIncField) = insertId
@@ -1055,7 +1057,7 @@ Public Module modPrirolio
 
                 ' Optional: handle autoincrement column
                 Dim PK As DataColumn = dt.PrimaryKey(0)
-                If PK.AutoIncrement Then SetupAutoIncrement(updateAdapter, PK.ColumnName)
+                SetupAutoIncrement(updateAdapter, PK.ColumnName)
 
                 ' Execute update
                 Try
