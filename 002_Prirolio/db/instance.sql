@@ -274,11 +274,12 @@ CREATE TABLE IF NOT EXISTS `docmaster` (
   PRIMARY KEY (`DocMaId`)
 );
 
+-- A document assigned to a row: DocAssignId is that row's id in the table DocAssignTable names.
 CREATE TABLE IF NOT EXISTS `docassignment` (
-  `DocAssignId` INT NOT NULL AUTO_INCREMENT,
-  `DocAssignTable` VARCHAR(255) NULL,
-  `DocMaId` INT NULL,
-  PRIMARY KEY (`DocAssignId`)
+  `DocAssignId` INT NOT NULL,
+  `DocAssignTable` VARCHAR(255) NOT NULL,
+  `DocMaId` INT NOT NULL,
+  PRIMARY KEY (`DocAssignId`, `DocAssignTable`, `DocMaId`)
 );
 
 CREATE TABLE IF NOT EXISTS `prjst` (
@@ -2074,6 +2075,7 @@ CREATE TABLE IF NOT EXISTS `rfqmacn` (
   `AlvariaMoByDa` DATETIME NULL,
   `RfqMaCnNo` VARCHAR(100) NULL,
   `RfqMaCnQteExp` VARCHAR(255) NULL,
+  `RfqMaCnDocQuote` INT NULL,
   PRIMARY KEY (`RfqMaCnId`)
 );
 
