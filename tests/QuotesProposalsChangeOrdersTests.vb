@@ -1,4 +1,4 @@
-Imports Prirolio
+﻿Imports Prirolio
 
 ' Jobs of quotes / RFQ (Q-*), proposals (PR-*) and change orders (CO-*), started through the program on a project
 ' of their own; the recipient is the seeded address-book contact 1.
@@ -46,14 +46,23 @@ Public Class QuotesProposalsChangeOrdersTests
         Assert.True(failure = "", failure)
     End Sub
 
-    ' Add Proposal: the contact picker, contact checked, OK.
-    Private Shared Sub AddProposal(f As frmProposals, Optional recipient As Integer = Contact)
+    ' Add Proposal: the contact picker, each recipient's contact ticked, OK.
+    Private Shared Sub AddProposal(f As frmProposals, ParamArray recipients As Integer())
         ClickLater(f.btnAddProposal)
         Dim dia = ProgramSession.Find(Of diaSelectContacts)()
-        TickRow(dia.dgvSelectContacts, ProgramSession.Ui(Function() dia.dgvSelectContacts.LocateByValue("AddCoCnId", recipient)))
+        For Each recipient In If(recipients.Length = 0, {Contact}, recipients)
+            TickRow(dia.dgvSelectContacts, ProgramSession.Ui(Function() dia.dgvSelectContacts.LocateByValue("AddCoCnId", recipient)))
+        Next
         ProgramSession.Ui(Sub() dia.btnDiaOK.PerformClick())
         Done()
     End Sub
+
+    ' A second recipient in the address book, known to the program (Help > Refresh System Data).
+    Private Shared Function SecondContact() As Integer
+        Dim second = Track("addcocn", "AddCoCnId", Exec("INSERT INTO addcocn (AddCoNu, AddCnFn, AddCnLn, AddCnEm, AddCnInAct) VALUES (1, 'Pat', 'Second', 'pat.second@example.com', 0)"))
+        ProgramSession.Ui(Sub() ProgramSession.Main.btnRefreshSystemData.PerformClick())
+        Return second
+    End Function
 
     ' What the open handlers (stubs/shell) are given while the action runs.
     Private Shared Function Opened(action As Action) As String()
@@ -139,9 +148,9 @@ Public Class QuotesProposalsChangeOrdersTests
         End Try
     End Sub
 
-    ' PR-3 (with "Proposal Pricing" on): Select Pay Items puts the two pay items picked in its list on a proposal of chosen
-    ' items; a
-    ' proposal unit price typed for each gives each item its total and the proposal its price.
+    ' PR-3 (with "Proposal Pricing" on): two recipients' proposals added; on the second, a proposal of chosen items
+    ' clicked, Select Pay Items puts the two pay items picked in its list; a proposal unit price typed for each gives
+    ' each item its total and that proposal its price (the first keeps its own).
     <Fact>
     Public Sub PR3_SelectPayItems_TwoTypedPricesPriceTheProposal()
         Dim prj = NewBiddingProject("Proposal pricing")
@@ -153,10 +162,18 @@ Public Class QuotesProposalsChangeOrdersTests
         Dim f = OpenProposals(prj)
         Exec("UPDATE settings_instance SET SettingValue = @p0 WHERE SettingId = 'Proposal Pricing'", pricing)
         Try
-            AddProposal(f)
-            ' A proposal that lists the pay items chosen for it, not all of them (its "All Pay Items" cleared).
-            Exec("UPDATE prjprocn SET AllPayItems = 0 WHERE PrjMaId = @p0; DELETE FROM proposal_items WHERE ProjectId = @p0", prj)
+            Dim second = SecondContact()
+            AddProposal(f, Contact, second)
+            ' The second's proposal lists the pay items chosen for it, not all of them (its "All Pay Items" cleared).
+            Dim chosen = CInt(Row("SELECT PrjProCnId FROM prjprocn WHERE PrjMaId = @p0 AND AddCoCnId = @p1", prj, second)(0))
+            Exec("UPDATE prjprocn SET AllPayItems = 0 WHERE PrjProCnId = @p0; DELETE FROM proposal_items WHERE ProposalId = @p0", chosen)
             ClickItem(f.btnRefresh)
+            Dim handle = Function() ProgramSession.Ui(Function() f.dgvProposals.LocateByValue("PrjProCnId", chosen))
+            For i = 1 To 20
+                If handle() >= 0 AndAlso GridOf(f.dgvProposals).RowCount >= 2 Then Exit For
+                ProgramSession.Pump()
+            Next
+            ClickCell(f.dgvProposals, handle(), "prjProDe")
             ClickItem(f.btnSelectPayItems)
             Dim dia = ProgramSession.Find(Of diaGrid)()
             For i = 1 To 20
@@ -178,8 +195,9 @@ Public Class QuotesProposalsChangeOrdersTests
             TypeCell(f.dgvProposalItems, 1, "ItemPrice", "3")
             LeaveRow(f.dgvProposalItems, 0, "CmoPayDe")
             Dim expected = If(descriptions(0) = "Paving", 10 * 7 + 4 * 3, 4 * 7 + 10 * 3)
-            Assert.Equal(CDec(expected), CDec(Row("SELECT TotalPrice FROM prjprocn WHERE PrjMaId = @p0", prj)(0)))
-            Assert.Equal({"Curb", "Paving"}, Rows("SELECT p.CmoPayDe FROM proposal_items i JOIN cmopayma p ON p.CmoPayId = i.PayItemId WHERE i.ProjectId = @p0 ORDER BY p.CmoPayDe", prj).Select(Function(r) CStr(r(0))))
+            Assert.Equal(CDec(expected), CDec(Row("SELECT TotalPrice FROM prjprocn WHERE PrjProCnId = @p0", chosen)(0)))
+            Assert.Equal(10D + 4D, CDec(Row("SELECT TotalPrice FROM prjprocn WHERE PrjMaId = @p0 AND PrjProCnId <> @p1", prj, chosen)(0)))   ' the first keeps its own
+            Assert.Equal({"Curb", "Paving"}, Rows("SELECT p.CmoPayDe FROM proposal_items i JOIN cmopayma p ON p.CmoPayId = i.PayItemId WHERE i.ProposalId = @p0 ORDER BY p.CmoPayDe", chosen).Select(Function(r) CStr(r(0))))
         Finally
             Close(f)
             Exec("DELETE FROM proposal_items WHERE ProjectId = @p0", prj)
@@ -191,20 +209,18 @@ Public Class QuotesProposalsChangeOrdersTests
     <Fact>
     Public Sub PR4_SendProposal_TwoRecipientsEachGetTheirOwnPdfInAnOutlookDraft()
         Dim prj = NewBiddingProject("Proposal send")
-        Dim second = Track("addcocn", "AddCoCnId", Exec("INSERT INTO addcocn (AddCoNu, AddCnFn, AddCnLn, AddCnEm, AddCnInAct) VALUES (1, 'Pat', 'Second', 'pat.second@example.com', 0)"))
-        ProgramSession.Ui(Sub() ProgramSession.Main.btnRefreshSystemData.PerformClick())   ' Help > Refresh System Data: the new contact is known
+        Dim second = SecondContact()
         Dim recipients = Rows("SELECT AddCoCnId, AddCnEm, CONCAT(AddCnFn, ' ', AddCnLn) FROM addcocn WHERE AddCoCnId IN (@p0, @p1) ORDER BY AddCoCnId", Contact, second)
         Dim folders = CStr(Row("SELECT SettingValue FROM settings_instance WHERE SettingId = 'Project Folders'")(0))
         Dim outbox = IO.Directory.CreateDirectory(IO.Path.Combine(IO.Path.GetTempPath(), "pr4-outbox-" & Guid.NewGuid().ToString("N"))).FullName
         Environment.SetEnvironmentVariable("PRIROLIO_OUTLOOK_OUTBOX", outbox)
         Exec("UPDATE settings_instance SET SettingValue = '1' WHERE SettingId = 'Project Folders'")
+        Exec("INSERT INTO prjproscopes (CorMaId, PrjMaId, PrjProScopeDe, PrjProScopeNu, PrjProScopeType) VALUES (0, @p0, 'Excludes permits', 1, 402)", prj)
         Dim f = OpenProposals(prj)
         Exec("UPDATE settings_instance SET SettingValue = @p0 WHERE SettingId = 'Project Folders'", folders)
         Dim folder = ""
         Try
-            For Each r In recipients
-                AddProposal(f, CInt(r(0)))
-            Next
+            AddProposal(f, Contact, second)
             folder = ProgramSession.Ui(Function() f.ProposalDirectory).Replace("\", IO.Path.DirectorySeparatorChar)
             IO.Directory.CreateDirectory(folder)   ' with "Project Folders" on, the project's folders exist from its creation
             For i = 1 To 20
@@ -230,6 +246,7 @@ Public Class QuotesProposalsChangeOrdersTests
                 Assert.StartsWith("%PDF", content)
                 Assert.Contains(CStr(r(2)), content)
                 Assert.True(content.Contains(CStr(Row("SELECT PrjMaDe FROM prjma WHERE PrjMaId = @p0", prj)(0))), content)
+                Assert.True(content.Contains("(Exclusions)"), content)   ' the scope's group by name
             Next
             Assert.Equal({1250D, 1250D}, Rows("SELECT PrjProTotal FROM prjprocn WHERE PrjMaId = @p0", prj).Select(Function(r) CDec(r(0))))
             Assert.Equal({"explorer.exe " & ProgramSession.Ui(Function() f.ProposalDirectory).TrimEnd("\"c)}, Opened(Sub() f.btnProposalFolder.PerformClick()))
@@ -237,6 +254,7 @@ Public Class QuotesProposalsChangeOrdersTests
             Close(f)
             If IO.Directory.Exists(folder) Then IO.Directory.Delete(IO.Path.GetDirectoryName(folder.TrimEnd(IO.Path.DirectorySeparatorChar)), True)
             IO.Directory.Delete(outbox, True)
+            Exec("DELETE FROM prjproscopes WHERE PrjMaId = @p0", prj)
         End Try
     End Sub
 
@@ -248,7 +266,7 @@ Public Class QuotesProposalsChangeOrdersTests
         Try
             Dim status = CInt(Row("SELECT SettingValue FROM settings_instance WHERE SettingId = 'Project Submit Status'")(0))
             Dim f = OpenProposals(prj)
-            ProgramSession.Ui(Sub() f.btnSaveAndSubmit.PerformClick())
+            ClickItem(f.btnSaveAndSubmit)
             Assert.Equal(status, CInt(Row("SELECT PrjStPhId FROM prjma WHERE PrjMaId = @p0", prj)(0)))
             Assert.True(ProgramSession.Ui(Function() f.IsDisposed OrElse Not f.Visible))
         Finally

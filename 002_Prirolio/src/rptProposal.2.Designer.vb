@@ -263,7 +263,7 @@ Partial Class rptProposal
         Me.XrLabel10.Name = "XrLabel10"
         Me.XrLabel10.SizeF = New System.Drawing.SizeF(750.0!, 22.0!)
         Me.XrLabel10.Text = "Scope of Work"
-        Me.XrLabel9.ExpressionBindings.AddRange(New DevExpress.XtraReports.UI.ExpressionBinding() {New DevExpress.XtraReports.UI.ExpressionBinding("BeforePrint", "Text", "[PrjProScopeType]")})
+        Me.XrLabel9.ExpressionBindings.AddRange(New DevExpress.XtraReports.UI.ExpressionBinding() {New DevExpress.XtraReports.UI.ExpressionBinding("BeforePrint", "Text", "[ScopeGroup]")})
         Me.XrLabel9.Font = New DevExpress.Drawing.DXFont("Times New Roman", 9.75!, DevExpress.Drawing.DXFontStyle.Bold)
         Me.XrLabel9.StylePriority.UseFont = False
         Me.XrLabel9.LocationFloat = New DevExpress.Utils.PointFloat(0.0!, 0.0!)
@@ -507,7 +507,7 @@ Partial Class rptProposal
         QueryParameter2_2.Type = GetType(DevExpress.DataAccess.Expression)
         QueryParameter2_2.Value = New DevExpress.DataAccess.Expression("?WorkOrderId", GetType(Integer))
         CustomSqlQuery2.Parameters.AddRange(New DevExpress.DataAccess.Sql.QueryParameter() {QueryParameter2_1, QueryParameter2_2})
-        CustomSqlQuery2.Sql = "SELECT s.PrjProScopeType, s.PrjProScopeNu, s.PrjProScopeDe, s.DocMaBlob FROM prjproscopes s WHERE s.PrjMaId = (SELECT PrjMaId FROM prjprocn WHERE PrjProCnId = @ProposalId) AND IFNULL(s.CorMaId, 0) = @WorkOrderId AND IFNULL(s.PrjProScopeExcluded, 0) = 0 ORDER BY s.PrjProScopeType, s.PrjProScopeNu"
+        CustomSqlQuery2.Sql = "SELECT s.PrjProScopeType, g.EntityItemDesc AS ScopeGroup, s.PrjProScopeNu, s.PrjProScopeDe, s.DocMaBlob FROM prjproscopes s LEFT JOIN entityitems g ON g.EntityItemId = s.PrjProScopeType WHERE s.PrjMaId = (SELECT PrjMaId FROM prjprocn WHERE PrjProCnId = @ProposalId) AND IFNULL(s.CorMaId, 0) = @WorkOrderId AND IFNULL(s.PrjProScopeExcluded, 0) = 0 ORDER BY s.PrjProScopeType, s.PrjProScopeNu"
         CustomSqlQuery3.Name = "Items"
         Dim QueryParameter3_1 As DevExpress.DataAccess.Sql.QueryParameter = New DevExpress.DataAccess.Sql.QueryParameter()
         QueryParameter3_1.Name = "ProposalId"

@@ -327,6 +327,11 @@ Namespace DevExpress.XtraGrid.Views.Base
                 End Try
                 If _cm IsNot Nothing Then AddHandler _cm.PositionChanged, AddressOf OnCurrencyPosition
             End If
+            If _parentCm IsNot Nothing Then RemoveHandler _parentCm.PositionChanged, AddressOf OnParentPosition
+            _childBs = TryCast(src, BindingSource)
+            If _childBs IsNot Nothing AndAlso (_childBs.DataMember = "" OrElse Not TypeOf _childBs.DataSource Is BindingSource) Then _childBs = Nothing
+            _parentCm = If(_childBs Is Nothing, Nothing, DirectCast(_childBs.DataSource, BindingSource).CurrencyManager)
+            If _parentCm IsNot Nothing Then AddHandler _parentCm.PositionChanged, AddressOf OnParentPosition
             If TypeOf _list Is IBindingList Then RemoveHandler DirectCast(_list, IBindingList).ListChanged, AddressOf OnListChanged
             _srcList = lst
             _baseFilter = ""
@@ -351,6 +356,20 @@ Namespace DevExpress.XtraGrid.Views.Base
         ' The focused row follows the form's currency manager of the data source, and the other way round,
         ' so controls bound to the same source show the focused row.
         Private _cm As CurrencyManager, _cmSync As Boolean
+        ' Mono's BindingSource on a parent BindingSource and a relation (a detail grid) follows the parent's current
+        ' row only now and then: it is bound to the relation anew at each move of the parent, so it lists that row's children.
+        Private _parentCm As CurrencyManager, _childBs As BindingSource, _rebinding As Boolean
+        Private Sub OnParentPosition(sender As Object, e As EventArgs)
+            If _parentCm.Position < 0 OrElse _parentCm.Position >= _parentCm.Count Then Return   ' no parent row (its table refilled)
+            Dim member = _childBs.DataMember, sort = _childBs.Sort
+            _rebinding = True   ' the view waits for the relation's rows
+            Try
+                _childBs.Sort = Nothing : _childBs.DataMember = "" : _childBs.DataMember = member : _childBs.Sort = sort
+            Finally
+                _rebinding = False
+            End Try
+            OnListChanged(_childBs, New ListChangedEventArgs(ListChangedType.Reset, -1))
+        End Sub
         Private Sub OnCurrencyPosition(sender As Object, e As EventArgs)
             If _cmSync OrElse _cm.Position < 0 OrElse _cm.Position >= _cm.Count Then Return
             Dim h = IndexOfItem(_cm.List(_cm.Position))
@@ -363,6 +382,13 @@ Namespace DevExpress.XtraGrid.Views.Base
             End Try
         End Sub
         Private Sub SyncCurrency()
+            Dim bs = TryCast(_list, BindingSource)   ' a BindingSource under a member it lacks has no currency manager of the form's
+            If _cm Is Nothing AndAlso bs IsNot Nothing AndAlso bs.IndexOf(GetRow(_focused)) >= 0 Then
+                Try
+                    bs.Position = bs.IndexOf(GetRow(_focused))
+                Catch ex As IndexOutOfRangeException   ' (Mono: a BindingSource chained under it finds no current row of its own parent)
+                End Try
+            End If
             If _cm Is Nothing OrElse _cmSync Then Return
             Dim row = GetDataRow(_focused)
             Dim item = GetRow(_focused)
@@ -381,6 +407,7 @@ Namespace DevExpress.XtraGrid.Views.Base
             Next
         End Sub
         Private Sub OnListChanged(sender As Object, e As ListChangedEventArgs)
+            If _rebinding Then Return
             If e.ListChangedType = ListChangedType.PropertyDescriptorAdded OrElse e.ListChangedType = ListChangedType.PropertyDescriptorDeleted Then
                 If _dgv IsNot Nothing Then SyncColumns()
             End If

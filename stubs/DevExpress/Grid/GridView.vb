@@ -444,6 +444,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
             RaiseEvent MasterRowExpanding(Me, ce)
             If Not ce.Allow Then Return
             FocusedRowHandle = rowHandle
+            GridControl?.ShowDetail(Me)   ' the row's details as they are now (a task just added under it)
             RaiseEvent MasterRowExpanded(Me, New CustomMasterRowEventArgs(rowHandle, relationIndex))
         End Sub
         Public Sub ExpandMasterRow(rowHandle As Integer)
