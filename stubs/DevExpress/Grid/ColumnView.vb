@@ -217,7 +217,7 @@ Namespace DevExpress.XtraGrid.Views.Base
         Private _sortLock As Integer
         Private _inGrid As Integer, _rowCountPending As Boolean
         Private _editOldValue As Object
-        Private _posting As Boolean, _discard As Boolean, _newItemRow As Boolean, _editModified As Boolean, _showingEditor As Boolean
+        Private _posting As Boolean, _discard As Boolean, _newItemRow As Boolean, _editModified As Boolean, _showingEditor As Boolean, _showingError As Boolean
         Private ReadOnly _unbound As New Dictionary(Of Object, Dictionary(Of String, Object))
         Friend _dgv As DataGridView
         Private _host As Panel, _footer As Label, _find As TextBox, _sync As Boolean
@@ -968,8 +968,13 @@ Namespace DevExpress.XtraGrid.Views.Base
             Dim f = _grid?.FindForm()
             If f Is Nothing Then MessageBox.Show(text, caption, MessageBoxButtons.OK, icon) Else MessageBox.Show(f, text, caption, MessageBoxButtons.OK, icon)
             If _dgv Is Nothing OrElse Not _dgv.IsHandleCreated Then Return
-            f?.Activate()
-            If _dgv.EditingControl IsNot Nothing Then _dgv.EditingControl.Focus() Else _dgv.Focus()
+            _showingError = True   ' the focus coming back is no leaving of the row (it would refuse it again, endlessly)
+            Try
+                f?.Activate()
+                If _dgv.EditingControl IsNot Nothing Then _dgv.EditingControl.Focus() Else _dgv.Focus()
+            Finally
+                _showingError = False
+            End Try
         End Sub
         Private Function RowRefused(rowHandle As Integer, row As Object, errorText As String) As Boolean
             Dim ex As New InvalidRowExceptionEventArgs(rowHandle, row, errorText)
@@ -1237,7 +1242,7 @@ Namespace DevExpress.XtraGrid.Views.Base
             AddHandler _dgv.RowValidating, AddressOf Dgv_RowValidating
             ' An edited row is posted when the user clicks outside the view too (Mono's grid validates no row on leaving).
             AddHandler _dgv.Leave, Sub()
-                                       If _dgv.CurrentCell Is Nothing Then Return
+                                       If _dgv.CurrentCell Is Nothing OrElse _showingError Then Return
                                        _dgv.EndEdit()
                                        Dgv_RowValidating(_dgv, New DataGridViewCellCancelEventArgs(_dgv.CurrentCell.ColumnIndex, _dgv.CurrentCell.RowIndex))
                                    End Sub
@@ -1689,7 +1694,9 @@ Namespace DevExpress.XtraGrid.Views.Base
             Dim h = e.RowIndex
             Dim drv = TryCast(item, DataRowView)
             Dim old = ValueOf(item, col.FieldName)
-            Dim value = EditorValue(col, e.Value, old)
+            ' An emptied text cell is empty (Mono's grid parses "" into the type's default, 01/01/0001 for a date).
+            Dim tb = TryCast(_dgv.EditingControl, TextBox)
+            Dim value = EditorValue(col, If(tb IsNot Nothing AndAlso tb.Text = "" AndAlso Not TypeOf e.Value Is String, "", e.Value), old)
             _inGrid += 1
             Try
                 Dim began = drv IsNot Nothing AndAlso Not (drv.IsEdit OrElse drv.IsNew)
