@@ -210,6 +210,35 @@ Public Class LibrariesAdminTests
         Return Nothing
     End Function
 
+    ' L-4: a project's cost model > Pay Item Library opens the editable library, the pay items of the Cost DB project
+    ' (instance setting "Default Cost DB"); a description typed in its grid is saved when the row is left.
+    <Fact>
+    Public Sub PayItemLibrary_FromCostModel_TypedDescriptionIsSaved()
+        Dim library = CInt(Scalar("SELECT SettingValue FROM settings_instance WHERE SettingId = 'Default Cost DB'"))
+        Dim items = {NewPayItem(library, 1, 0), NewPayItem(library, 1, 0)}
+        For Each i In items
+            Track("cmopayma", "CmoPayId", i)
+            Exec("UPDATE cmopayma SET CmoPayDe = @p1, CmoPayUm = 'EA' WHERE CmoPayId = @p0", i, Tag & " " & i)
+        Next
+        Dim prj = Project()
+        ProgramSession.Ui(Sub() OpenCostModel(prj))
+        Dim costModel = ProgramSession.Ui(Function() Application.OpenForms.OfType(Of frmPrjCmo)().Single(Function(f) f.curProject = prj))
+        ClickItem(costModel.btnPayItemLibrary)
+        Dim libraryForm = WaitForm(Of frmCmoPayLib)()
+        Dim view = libraryForm.dgvPayLibrary
+        Dim handle = Function(i As Integer) ProgramSession.Ui(Function() view.LocateByValue("CmoPayId", i))
+        Assert.True(handle(items(0)) >= 0 AndAlso handle(items(1)) >= 0, "the library's pay items are not listed")
+        TypeCell(view, handle(items(0)), "CmoPayDe", Tag & " edited")
+        LeaveRow(view, handle(items(1)), "CmoPayDe")
+        For i = 1 To 20
+            If CStr(Row("SELECT CmoPayDe FROM cmopayma WHERE CmoPayId = @p0", items(0))(0)) = Tag & " edited" Then Exit For
+            ProgramSession.Pump()
+        Next
+        Assert.Equal(Tag & " edited", CStr(Row("SELECT CmoPayDe FROM cmopayma WHERE CmoPayId = @p0", items(0))(0)))
+        Close(libraryForm)
+        Close(costModel)
+    End Sub
+
     ' L-7: Trades > Import Master Format: the Master Format entry picked in the dialog (one of the seed's) becomes a trade
     ' with its code.
     <Fact>
@@ -404,6 +433,30 @@ Public Class LibrariesAdminTests
                           End Sub)
         Assert.Equal("after", CStr(CaltaBex.modPrirolio.GetInstanceSetting(Tag)))
         Close(settings)
+    End Sub
+
+    ' AD-2: a project setting typed into Company Settings > Project Settings from its ID column is saved; a wrong ID is
+    ' refused once and the row can still be typed.
+    <Fact>
+    Public Sub CompanySettings_ProjectSettingTypedFromItsIdColumn_IsSaved()
+        Dim settings = Open(Of frmCompanySettings)("btnCompanySettings")
+        Try
+            ProgramSession.Ui(Sub() settings.tnpInstance.SelectedPage = settings.tabProjectSettings)
+            ProgramSession.Pump()
+            Dim newRow = ProgramSession.Ui(Function() GridOf(settings.dgvProjectSettings).RowCount - 1)
+            ProgramSession.Messages.Clear()
+            TypeCell(settings.dgvProjectSettings, newRow, "ID", "abc")
+            ProgramSession.Pump(1000)
+            Assert.Equal({"Input string was not in a correct format."}, ProgramSession.Messages.ToArray())
+            TypeCell(settings.dgvProjectSettings, newRow, "ID", "9")
+            TypeCell(settings.dgvProjectSettings, newRow, "SettingValue", "typed")
+            TypeCell(settings.dgvProjectSettings, newRow, "SettingId", Tag)   ' last: the grid is sorted by it
+            LeaveRow(settings.dgvProjectSettings, 0, "SettingId")
+            Assert.Equal("9|typed", CStr(Row("SELECT CONCAT_WS('|', ID, SettingValue) FROM settings_project WHERE SettingId = @p0", Tag)(0)))
+        Finally
+            Exec("DELETE FROM settings_project WHERE SettingId = @p0", Tag)
+            Close(settings)
+        End Try
     End Sub
 
     ' AD-5: an error in a screen (here thrown once by a click on the Exceptions list's Refresh) is recorded by the program's
