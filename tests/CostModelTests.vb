@@ -101,6 +101,8 @@ Public Class CostModelTests
         Dim log = IO.Path.Combine(IO.Path.GetTempPath(), "cm16-" & Guid.NewGuid().ToString("N") & ".log")
         Environment.SetEnvironmentVariable("PRIROLIO_OPEN_LOG", log)
         Try
+            Exec("DELETE FROM cmopayma WHERE CmoPayId = @p0", NewPayItem(prj, 0, 0) + 0 * NewPayItem(prj, 0, 0))
+            Exec("DELETE FROM cmopayma WHERE PrjMaId = @p0 AND CmoPayQt = 0", prj)
             ClickCell(cm.dgvCmoPayMa, 0, "CmoPayDe")
             Click(cm.btnExportToExcel)
             Dim book = IO.Directory.GetFiles(IO.Path.Combine(dir, "Estimate"), "*_" & prj & "_PayItems_*.xlsx").Single()
@@ -164,14 +166,14 @@ Public Class CostModelTests
         Assert.Equal(600D, ProgramSession.Ui(Function() CDec(cm.dgvCmoPayMa.GetRowCellValue(h, "CmoPayTot"))))
     End Sub
 
-    ' CM-11: the project's cost codes opened from the cost model; Calc Budget hands the pay item's code down to its
-    ' tasks and resources and sums the coded task quantities and resource costs into the code's budget.
+    ' CM-11: the project's cost codes opened from the cost model, a code imported from the library (ticked in its
+    ' dialog); Calc Budget hands the pay item's code down to its tasks and resources and sums the coded task
+    ' quantities and resource costs into the code's budget.
     <Fact>
     Public Sub CostCodes_CalcBudget_AssignsCodesAndSumsQuantities()
         Dim prj = NewProject()
-        Dim code = Exec("INSERT INTO cmocosacc (PrjMaId, CmoCosAccCode, CmoCosAccDesc, CmoCosAccQtySource, CmoCosAccQty) VALUES (@p0, '02-100', 'Earthwork', 1, 0)", prj)
+        Dim libCode = Track("cmocosacclib", "CmoCosAccLibId", Exec("INSERT INTO cmocosacclib (CmoCosAccLibCode, CmoCosAccLibDesc, CmoCosAccLibUm, CmoCosAccQtySource) VALUES ('02-100', 'Earthwork', 'CY', 1)"))
         Dim pay = NewPayItem(prj, 10, 0)
-        Exec("UPDATE cmopayma SET CmoCosAccId = @p1 WHERE CmoPayId = @p0", pay, code)
         Dim task = NewTask(pay, 120)
         Dim res = NewResource(task, 300, 0, 60, 2)
         Dim cm = Open(prj)
@@ -182,6 +184,9 @@ Public Class CostModelTests
         Assert.NotNull(codes)
         Dim printed As Form = Nothing
         Try
+            TickInDialog(Of frmCostAccLibrary)(codes.btnImport, Function(d) d.dgvCostAccLib, "CmoCosAccLibId", libCode, Sub(d) d.btnOK.PerformClick())
+            Dim code = CInt(Row("SELECT CmoCosAccId FROM cmocosacc WHERE PrjMaId = @p0 AND CmoCosAccLibId = @p1", prj, libCode)(0))
+            Exec("UPDATE cmopayma SET CmoCosAccId = @p1 WHERE CmoPayId = @p0", pay, code)
             Click(codes.btnCalcAccounts)
             Assert.Equal(code, CInt(Row("SELECT CmoCosAccId FROM cmocosma WHERE CmoCosMaId = @p0", task)(0)))
             Assert.Equal(code, CInt(Row("SELECT CmoCosAccId FROM cmoresma WHERE CmoResMaId = @p0", res)(0)))
@@ -199,10 +204,13 @@ Public Class CostModelTests
         End Try
     End Sub
 
-    ' CM-5: Create Import Template writes the pay items, in the pay item grid's layout, into an xlsx in the project folder.
+    ' CM-5: Create Import Template writes the two pay items, in the pay item grid's layout, into an xlsx in the project
+    ' folder; Import From Template reads it back as two new pay items, each once in the grid (the ids the database
+    ' gives them are past the ones the table proposed).
     <Fact>
-    Public Sub CreateImportTemplate_WritesThePayItemsIntoAnXlsx()
+    Public Sub CreateImportTemplate_WritesThePayItemsIntoAnXlsx_ImportAddsThemBack()
         Dim prj = NewProject()
+        Exec("UPDATE cmopayma SET CmoPayNo = 20, CmoPayDe = 'Curb' WHERE CmoPayId = @p0", NewPayItem(prj, 200, 0.1D))
         Dim cm = Open(prj)
         Dim folder = ProgramSession.Ui(Function() cm.clsCostModel.prjDirectory).Replace("\", "/")
         ProgramSession.Answers.Enqueue(DialogResult.No)   ' "Do you want to open file?"
@@ -210,11 +218,43 @@ Public Class CostModelTests
         Dim files = IO.Directory.GetFiles(folder, "Pay Items Template - *.xlsx", IO.SearchOption.AllDirectories)
         Try
             Assert.Single(files)
-            Assert.True(New IO.FileInfo(files(0)).Length > 0)
+            Exec("DELETE FROM cmopayma WHERE CmoPayId IN (@p0, @p1)", NewPayItem(prj, 0, 0), NewPayItem(prj, 0, 0))
+            ClickCell(cm.dgvCmoPayMa, 0, "CmoPayDe")
+            Click(cm.btnImportTakeoffTemplate)
+            Assert.Equal({"Curb 200", "Curb 200", "Mobilization 1", "Mobilization 1"},
+                         Rows("SELECT CONCAT(CmoPayDe, ' ', ROUND(CmoPayQt)) FROM cmopayma WHERE PrjMaId = @p0 ORDER BY 1", prj).Select(Function(r) CStr(r(0))))
+            Assert.Equal(4, ProgramSession.Ui(Function() cm.dgvCmoPayMa.RowCount))
         Finally
             For Each f In files
                 IO.File.Delete(f)
             Next
+        End Try
+    End Sub
+
+    ' CM-12: Pay Item Resource Hours previews each pay item's labor hours; asked, it exports the report into the
+    ' project's Estimate folder.
+    <Fact>
+    Public Sub PayItemResourceHours_PreviewedThenExportedIntoTheEstimateFolder()
+        Dim prj = NewProject()
+        Dim pay = NewPayItem(prj, 200, 0)
+        Exec("UPDATE cmopayma SET CmoPayNo = 20, CmoPayDe = 'Curb', CmoPayUm = 'EA' WHERE CmoPayId = @p0", pay)
+        NewResource(NewTask(pay, 200, 20, 10), 100, 1, 1, 50)
+        Dim cm = Open(prj)
+        Click(cm.btnCalcProject)
+        Dim dir = CaltaBex.modPrirolio.defDirectory & prj
+        Dim preview = ""
+        Dialogs.Enqueue((Function(f) f.Controls.OfType(Of TextBox)().Any(), Sub(f)
+                                                                                 preview = f.Controls.OfType(Of TextBox)().First().Text
+                                                                                 f.Close()
+                                                                             End Sub))
+        ProgramSession.Answers.Enqueue(DialogResult.Yes)   ' "Do you want To export report To Project Directory?"
+        IO.Directory.CreateDirectory(IO.Path.Combine(dir, "Estimate"))   ' made with the project ("Project Folders")
+        Try
+            Click(cm.btnPayItemResHours, messages:=1)
+            Assert.Matches("20 Curb +200\.00 +EA +10\.00", preview)
+            Assert.Contains("Pay Item Hours", IO.File.ReadAllText(IO.Directory.GetFiles(IO.Path.Combine(dir, "Estimate"), prj & "_*.pdf").Single()))
+        Finally
+            If IO.Directory.Exists(dir) Then IO.Directory.Delete(dir, True)
         End Try
     End Sub
 
@@ -448,21 +488,24 @@ Public Class CostModelTests
         End Try
     End Sub
 
-    ' Q-3 (resource quotes): the vendor's price typed on its quote line under the RFQ and the vendor awarded: the project's
-    ' resource of that library item takes the quoted rate, 100 CY at 26 = 2,600.
+    ' Q-3 (resource quotes): Quote Sync writes the vendor's quote line under the RFQ (the database numbering it past the id
+    ' the program proposes); the vendor's price typed on that line and the vendor awarded: the project's resource of that
+    ' library item takes the quoted rate, 100 CY at 26 = 2,600.
     <Fact>
     Public Sub ResourceQuote_TypedPriceAwarded_BecomesTheResourcesRate()
         Dim material = NewLibraryResource(300, 0, 25)
+        Exec("UPDATE cmoresli SET CmoResLiTde = 2 WHERE CmoResLiUi = @p0", material)
         Dim prj = NewProject()
         Dim res = NewResource(NewTask(NewPayItem(prj, 1, 0), 100), 300, 0, 100, 25, material)
         Dim rfq = Exec("INSERT INTO rfqma (PrjMaId, CorMaId, RfqEntityId, RfqMaDe) VALUES (@p0, 0, 3, 'Earthwork')", prj)
+        Exec("INSERT INTO rfqtdesel (PrjMaId, CorMaId, RfqMaId, tdeid) VALUES (@p0, 0, @p1, 2)", prj, rfq)
         Dim vendor = Exec("INSERT INTO rfqmacn (PrjMaId, CorMaId, RfqMaId, AddCoCnId, RfqMaCnStatus, RfqQteTot, RfqQteAward) VALUES (@p0, 0, @p1, 1, 75, 0, 0)", prj, rfq)
-        Exec("INSERT INTO qtema_res (PrjMaId, CorMaId, RfqMaId, RfqCnId, AddCoCnId, CmoResLiId, CmoResLiDe, CmoResLiUm, QteItemType, QteTdeId, QteMaQty, QteMaUp, QteMaTot, QteAward, PrjPhId) " &
-             "VALUES (@p0, 0, @p1, @p2, 1, @p3, 'Crushed rock', 'CY', 3, 2, 100, 0, 0, 0, 0)", prj, rfq, vendor, material)
+        Exec("DELETE FROM qtema_res WHERE QteMaId = @p0", Exec("INSERT INTO qtema_res (PrjMaId, CorMaId) VALUES (@p0, 0)", prj))
         Dim cm = Open(prj, firstPayItem:=False)
         Click(cm.btnCalcProject)
         ProgramSession.Ui(Sub() ProgramSession.Main.RibbonControl1.SelectedPage = cm.rpgQuotes)
         ProgramSession.Pump()
+        Click(cm.btnQuoteSync)
         ClickCell(cm.dgvRfqMa, ProgramSession.Ui(Function() cm.dgvRfqMa.LocateByValue("RfqMaId", rfq)), "RfqMaDe")
         ClickCell(cm.dgvRfqMaCn, ProgramSession.Ui(Function() cm.dgvRfqMaCn.LocateByValue("RfqMaCnId", vendor)), "RfqQteTot")
         ShowDetailTab(cm.dgvQteMa)
