@@ -454,7 +454,7 @@ Namespace DevExpress.XtraGrid.Views.Base
         Friend Sub OnColumnChanged(dataRelated As Boolean)
             If Initializing OrElse UpdateCount > 0 OrElse _sortLock > 0 Then Return
             If dataRelated Then ApplyFilterAndSort()
-            If _dgv IsNot Nothing Then SyncColumns()
+            If _dgv IsNot Nothing Then SyncColumns() : SyncRowCount()   ' (the grid drops its rows with its last column)
         End Sub
 
         ' The view's own DataView gets the filters (data source's, view's, columns', find panel's) and the sort.
