@@ -177,7 +177,7 @@ Namespace DevExpress.XtraGrid
                 Dim selected = If(i >= 0 AndAlso i < tabs.TabPages.Count, tabs.TabPages(i), Nothing)
                 tabs.TabPages.Clear()
                 tabs.TabPages.AddRange(pages.ToArray())
-                If pages.Count > 0 Then tabs.SelectedIndex = Math.Max(0, pages.IndexOf(selected))
+                If pages.Count > 0 Then tabs.SelectedIndex = -1 : tabs.SelectedIndex = Math.Max(0, pages.IndexOf(selected))   ' (Mono shows a page selected anew)
             End If
             If pages.Count = 0 Then
                 split.Panel2Collapsed = True
