@@ -2518,3 +2518,6 @@ DELIMITER ;
 -- list of Add Contact (modAddressBook.vb) keeps working.
 CREATE OR REPLACE TRIGGER project_team_ins BEFORE INSERT ON project_team FOR EACH ROW SET NEW.ContactId = IFNULL(NEW.ContactId, 0);
 CREATE OR REPLACE TRIGGER project_team_upd BEFORE UPDATE ON project_team FOR EACH ROW SET NEW.ContactId = IFNULL(NEW.ContactId, 0);
+
+-- An invoice deleted from the invoice list (xucInvoices Delete) takes its items with it.
+CREATE OR REPLACE TRIGGER arima_ad AFTER DELETE ON arima FOR EACH ROW DELETE FROM ariitems WHERE AriMaId = OLD.AriMaId;

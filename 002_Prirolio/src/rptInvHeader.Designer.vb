@@ -49,7 +49,7 @@ Partial Class rptInvHeader
         Me.lblCap0.SizeF = New System.Drawing.SizeF(110.0!, 16.0!)
         Me.lblCap0.StylePriority.UseFont = False
         Me.lblCap0.Text = "Invoice No.:"
-        Me.lblInv0.ExpressionBindings.AddRange(New DevExpress.XtraReports.UI.ExpressionBinding() {New DevExpress.XtraReports.UI.ExpressionBinding("BeforePrint", "Text", "[AriMaNu]")})
+        Me.lblInv0.ExpressionBindings.AddRange(New DevExpress.XtraReports.UI.ExpressionBinding() {New DevExpress.XtraReports.UI.ExpressionBinding("BeforePrint", "Text", "[AriMaId]")})
         Me.lblInv0.LocationFloat = New DevExpress.Utils.PointFloat(110.0!, 0.0!)
         Me.lblInv0.Name = "lblInv0"
         Me.lblInv0.SizeF = New System.Drawing.SizeF(260.0!, 16.0!)

@@ -183,11 +183,23 @@ Namespace DevExpress.XtraGrid
                 split.Panel2Collapsed = True
             ElseIf split.Panel2Collapsed Then
                 split.Panel2Collapsed = False
-                Try
-                    split.SplitterDistance = Math.Max(1, split.Height * 3 \ 5)
-                Catch ex As InvalidOperationException
-                End Try
+                ShowMasterRows(split)
             End If
+        End Sub
+        ' The master keeps three fifths of the height, also when the grid is laid out only after its detail showed.
+        Private Sub ShowMasterRows(split As SplitContainer)
+            Try
+                split.SplitterDistance = Math.Max(1, split.Height * 3 \ 5)
+            Catch ex As InvalidOperationException
+            End Try
+            If split.Height >= 100 Then Return
+            Dim later As EventHandler = Nothing
+            later = Sub(sender, e)
+                        If split.Height < 100 Then Return
+                        RemoveHandler split.SizeChanged, later
+                        ShowMasterRows(split)
+                    End Sub
+            AddHandler split.SizeChanged, later
         End Sub
         ' A detail view with levels of its own: the view above, its detail tabs below.
         Private Function SplitOf(view As ColumnView) As SplitContainer
