@@ -183,6 +183,7 @@ Public Class BillingTimeReportsTests
         Assert.Contains("To: admin@example.com", draft)
         Assert.Equal(IO.Directory.GetFiles(folder, project & " Invoice " & invoiceId & " *.pdf").Single(),
                      Text.RegularExpressions.Regex.Match(draft, "Attachment: (.*\.pdf)").Groups(1).Value.Replace("\", "/"))
+        Assert.Contains("(" & invoiceId & ")", IO.File.ReadAllText(IO.Directory.GetFiles(folder, project & " Invoice " & invoiceId & " *.pdf").Single()))   ' its number
         CloseDocument(invoice)
         CloseDocument(list)
         IO.Directory.Delete(IO.Path.Combine(CaltaBex.modPrirolio.defDirectory.Replace("\", "/"), project.ToString()), True)
