@@ -454,7 +454,7 @@ Namespace DevExpress.XtraGrid.Views.Base
         Friend Sub OnColumnChanged(dataRelated As Boolean)
             If Initializing OrElse UpdateCount > 0 OrElse _sortLock > 0 Then Return
             If dataRelated Then ApplyFilterAndSort()
-            If _dgv IsNot Nothing Then SyncColumns()
+            If _dgv IsNot Nothing Then SyncColumns() : SyncRowCount()   ' (the grid drops its rows with its last column)
         End Sub
 
         ' The view's own DataView gets the filters (data source's, view's, columns', find panel's) and the sort.
@@ -966,10 +966,10 @@ Namespace DevExpress.XtraGrid.Views.Base
         ' An error shown from inside the grid's events: owned by the grid's form, the keyboard back on the grid after it.
         Private Sub ShowError(text As String, caption As String, Optional icon As MessageBoxIcon = MessageBoxIcon.None)
             Dim f = _grid?.FindForm()
-            If f Is Nothing Then MessageBox.Show(text, caption, MessageBoxButtons.OK, icon) Else MessageBox.Show(f, text, caption, MessageBoxButtons.OK, icon)
-            If _dgv Is Nothing OrElse Not _dgv.IsHandleCreated Then Return
-            _showingError = True   ' the focus coming back is no leaving of the row (it would refuse it again, endlessly)
+            _showingError = True   ' neither the focus leaving for the message nor coming back is a leaving of the row (it would refuse it again, endlessly)
             Try
+                If f Is Nothing Then MessageBox.Show(text, caption, MessageBoxButtons.OK, icon) Else MessageBox.Show(f, text, caption, MessageBoxButtons.OK, icon)
+                If _dgv Is Nothing OrElse Not _dgv.IsHandleCreated Then Return
                 f?.Activate()
                 If _dgv.EditingControl IsNot Nothing Then _dgv.EditingControl.Focus() Else _dgv.Focus()
             Finally
