@@ -175,9 +175,11 @@ Namespace DevExpress.XtraGrid
             If Not pages.SequenceEqual(tabs.TabPages.Cast(Of TabPage)()) Then
                 Dim i = tabs.SelectedIndex
                 Dim selected = If(i >= 0 AndAlso i < tabs.TabPages.Count, tabs.TabPages(i), Nothing)
+                If tabs.ContainsFocus Then tabs.Tag = True   ' (Mono shows no page emptied with the focus in it, once refilled, unless selected anew)
                 tabs.TabPages.Clear()
                 tabs.TabPages.AddRange(pages.ToArray())
-                If pages.Count > 0 Then tabs.SelectedIndex = -1 : tabs.SelectedIndex = Math.Max(0, pages.IndexOf(selected))   ' (Mono shows a page selected anew)
+                If pages.Count > 0 AndAlso tabs.Tag IsNot Nothing Then tabs.SelectedIndex = -1 : tabs.Tag = Nothing
+                If pages.Count > 0 Then tabs.SelectedIndex = Math.Max(0, pages.IndexOf(selected))
             End If
             If pages.Count = 0 Then
                 split.Panel2Collapsed = True
