@@ -328,10 +328,13 @@ Namespace DevExpress.XtraGrid.Views.Base
                 If _cm IsNot Nothing Then AddHandler _cm.PositionChanged, AddressOf OnCurrencyPosition
             End If
             If _parentCm IsNot Nothing Then RemoveHandler _parentCm.PositionChanged, AddressOf OnParentPosition
+            If _parentTable IsNot Nothing Then RemoveHandler _parentTable.RowChanged, AddressOf OnParentRow
             _childBs = TryCast(src, BindingSource)
             If _childBs IsNot Nothing AndAlso (_childBs.DataMember = "" OrElse Not TypeOf _childBs.DataSource Is BindingSource) Then _childBs = Nothing
             _parentCm = If(_childBs Is Nothing, Nothing, DirectCast(_childBs.DataSource, BindingSource).CurrencyManager)
             If _parentCm IsNot Nothing Then AddHandler _parentCm.PositionChanged, AddressOf OnParentPosition
+            _parentTable = If(_childBs Is Nothing, Nothing, TryCast(DirectCast(_childBs.DataSource, BindingSource).List, DataView)?.Table)
+            If _parentTable IsNot Nothing Then AddHandler _parentTable.RowChanged, AddressOf OnParentRow
             If TypeOf _list Is IBindingList Then RemoveHandler DirectCast(_list, IBindingList).ListChanged, AddressOf OnListChanged
             _srcList = lst
             _baseFilter = ""
@@ -359,6 +362,10 @@ Namespace DevExpress.XtraGrid.Views.Base
         ' Mono's BindingSource on a parent BindingSource and a relation (a detail grid) follows the parent's current
         ' row only now and then: it is bound to the relation anew at each move of the parent, so it lists that row's children.
         Private _parentCm As CurrencyManager, _childBs As BindingSource, _rebinding As Boolean
+        Private _parentTable As DataTable
+        Private Sub OnParentRow(sender As Object, e As DataRowChangeEventArgs)   ' the current parent row's key given by the database
+            If _parentCm.Position >= 0 AndAlso _parentCm.Position < _parentCm.Count AndAlso TryCast(_parentCm.Current, DataRowView)?.Row Is e.Row Then OnParentPosition(sender, e)
+        End Sub
         Private Sub OnParentPosition(sender As Object, e As EventArgs)
             If _parentCm.Position < 0 OrElse _parentCm.Position >= _parentCm.Count Then Return   ' no parent row (its table refilled)
             Dim member = _childBs.DataMember, sort = _childBs.Sort
