@@ -550,6 +550,24 @@ Public Class QuotesProposalsChangeOrdersTests
         End Try
     End Sub
 
+    ' Q-1: a new RFQ cancelled at its trade list is deleted again, also when the database numbers it past the id the
+    ' program proposed.
+    <Fact>
+    Public Sub Q1_NewRfqCancelledAtItsTrades_LeavesNoRfq()
+        Dim prj = NewBiddingProject("Quotes cancel")
+        Exec("DELETE FROM rfqma WHERE RfqMaId = @p0", Exec("INSERT INTO rfqma (PrjMaId, CorMaId) VALUES (@p0, 0)", prj))
+        Dim cm = OpenCostModel(prj, 2)
+        Try
+            ClickLater(cm.btnNewPayCostQuote)
+            Dim trades = ProgramSession.Find(Of diaPrjQteTdeSel)()
+            ProgramSession.Ui(Sub() trades.btnDiaCancel.PerformClick())
+            Done()
+            Assert.Empty(Rows("SELECT RfqMaId FROM rfqma WHERE PrjMaId = @p0", prj))
+        Finally
+            Close(cm)
+        End Try
+    End Sub
+
     <Fact>
     Public Sub Q2_SendAll_ExportsEachVendorsRfqPdfIntoTheProjectRfqFolder()
         Dim prj = NewBiddingProject("RFQ send")

@@ -799,7 +799,7 @@ Public Class ClsPrjCmo
 
             SelectTrades(dr_RfqMa, diaResult, rfqName)
             If diaResult = Windows.Forms.DialogResult.Cancel Then
-                .dtPrjRfq.Rows.Find(NewId).Delete()
+                dr_RfqMa.Delete()   ' saved under the id the database gave it
                 .UpdateRfq()
             Else
                 SelectRfqVendors(dr_RfqMa)
