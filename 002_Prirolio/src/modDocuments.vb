@@ -421,6 +421,7 @@ Module modDocuments
                         dr("DocMaBlob") = byteArrayOfFileBytes
                         ' This overwrites the description set by the caller with the file name.
                         dr("DocMaDe") = strFileName
+                        dr("DocumentFileExtension") = IO.Path.GetExtension(strFileName).ToLower()   ' what OpenDoc opens it by
                     End If
                 Catch ex As Exception
                     MessageBox.Show("Cannot read file from disk. Original error: " & ex.Message)
