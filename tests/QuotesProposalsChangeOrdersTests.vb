@@ -73,6 +73,17 @@ Public Class QuotesProposalsChangeOrdersTests
         Return If(IO.File.Exists(log), IO.File.ReadAllLines(log), {})
     End Function
 
+    ' The input box Add Change Order asks its description in, once it shows.
+    Private Shared Function NewChangeOrderBox() As Form
+        Dim box As Form = Nothing
+        For i = 1 To 40
+            box = ProgramSession.Ui(Function() Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(x) x.Visible AndAlso x.Text = "New Change Order"))
+            If box IsNot Nothing Then Exit For
+            ProgramSession.Pump()
+        Next
+        Return box
+    End Function
+
     Private Shared Sub Close(f As Form)
         ProgramSession.Ui(Sub() f.Close())
     End Sub
@@ -365,12 +376,7 @@ Public Class QuotesProposalsChangeOrdersTests
         Next
         ClickCell(picker.dgvProjects, ProgramSession.Ui(Function() picker.dgvProjects.LocateByValue("PrjMaId", prj)), Nothing)
         ClickItem(picker.btnOk)
-        Dim input As Form = Nothing
-        For i = 1 To 40
-            input = ProgramSession.Ui(Function() Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(x) x.Visible AndAlso x.Text = "New Change Order"))
-            If input IsNot Nothing Then Exit For
-            ProgramSession.Pump()
-        Next
+        NewChangeOrderBox()
         Key("ctrl+a")
         Type("Added curb")
         Key("Return")
@@ -388,12 +394,7 @@ Public Class QuotesProposalsChangeOrdersTests
         Dim dir = CaltaBex.modPrirolio.defDirectory & prj
         Try
             ClickLater(uc.btnAddWorkOrder)
-            Dim box As Form = Nothing
-            For i = 1 To 40
-                box = ProgramSession.Ui(Function() Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(x) x.Visible AndAlso x.Text = "New Change Order"))
-                If box IsNot Nothing Then Exit For
-                ProgramSession.Pump()
-            Next
+            Dim box = NewChangeOrderBox()
             ProgramSession.Ui(Sub()
                                   box.Controls.OfType(Of DevExpress.XtraEditors.TextEdit)().Single().EditValue = "Extra footing"
                                   box.AcceptButton.PerformClick()
