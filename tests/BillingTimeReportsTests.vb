@@ -403,16 +403,7 @@ Public Class BillingTimeReportsTests
 
     ' The text a report viewer shows.
     Private Shared Function ViewerText(viewer As Control) As String
-        Return ProgramSession.Ui(Function() String.Join(vbLf, AllOf(viewer).OfType(Of TextBox)().Select(Function(t) t.Text)))
-    End Function
-
-    Private Shared Iterator Function AllOf(c As Control) As IEnumerable(Of Control)
-        Yield c
-        For Each child As Control In c.Controls
-            For Each x In AllOf(child)
-                Yield x
-            Next
-        Next
+        Return ProgramSession.Ui(Function() String.Join(vbLf, ProgramSession.AllControls(viewer).OfType(Of TextBox)().Select(Function(t) t.Text)))
     End Function
 
     ' R-1: Reports, the stored report's row clicked: Run shows it, Run and Email puts it in an Outlook draft, Run and Export

@@ -81,13 +81,7 @@ Public Class CostModelTests
         ProgramSession.Main.BeginInvoke(Sub() item.PerformClick())
         Dim d = ProgramSession.Find(Of T)()
         Assert.True(d IsNot Nothing, "no " & GetType(T).Name & "; messages: " & String.Join(" | ", ProgramSession.Messages))
-        Dim h = -1
-        For i = 1 To 50
-            h = ProgramSession.Ui(Function() If(d.Visible, view(d).LocateByValue(field, value), -1))
-            If h >= 0 Then Exit For
-            ProgramSession.Pump()
-        Next
-        TickRow(view(d), h)
+        TickRow(view(d), RowInDialog(d, view(d), field, value))
         ProgramSession.Ui(Sub() ok(d))
         ProgramSession.Pump()
     End Sub
@@ -531,13 +525,7 @@ Public Class CostModelTests
         ClickCell(cm.dgvCmoPayMa, ProgramSession.Ui(Function() cm.dgvCmoPayMa.LocateByValue("CmoPayId", pay)), "CmoPayDe")
         ProgramSession.Main.BeginInvoke(Sub() cm.btnPayAccountCodes.PerformClick())
         Dim codes = ProgramSession.Find(Of frmPrjCosAcc)()
-        Dim h = -1
-        For i = 1 To 50
-            h = ProgramSession.Ui(Function() If(codes.Visible, codes.dgvAccountCodes.LocateByValue("CmoCosAccId", code), -1))
-            If h >= 0 Then Exit For
-            ProgramSession.Pump()
-        Next
-        ClickCell(codes.dgvAccountCodes, h, "CmoCosAccDesc")
+        ClickCell(codes.dgvAccountCodes, RowInDialog(codes, codes.dgvAccountCodes, "CmoCosAccId", code), "CmoCosAccDesc")
         ProgramSession.Ui(Sub() codes.btnOK.PerformClick())
         ProgramSession.Pump(1000)
         Assert.Equal(code, CInt(Row("SELECT CmoCosAccId FROM cmopayma WHERE CmoPayId = @p0", pay)(0)))

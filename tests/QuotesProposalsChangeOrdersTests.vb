@@ -485,13 +485,7 @@ Public Class QuotesProposalsChangeOrdersTests
             ClickCell(cm.dgvCmoCosMa, ProgramSession.Ui(Function() cm.dgvCmoCosMa.LocateByValue("CmoCosMaId", task)), "CmoCosMaDe")
             ClickItem(cm.btnResAddResource)
             Dim pick = ProgramSession.Find(Of diaSelectResources)()
-            Dim h = -1
-            For i = 1 To 30
-                h = ProgramSession.Ui(Function() If(pick.Visible, pick.dgvSelectResources.LocateByValue("CmoResLiUi", rock), -1))
-                If h >= 0 Then Exit For
-                ProgramSession.Pump()
-            Next
-            TickRow(pick.dgvSelectResources, h)
+            TickRow(pick.dgvSelectResources, RowInDialog(pick, pick.dgvSelectResources, "CmoResLiUi", rock, tries:=30))
             ClickItem(pick.btnOkDialog)
             ProgramSession.Pump(1000)
             Assert.Equal(50D, CDec(Row("SELECT CmoResQty FROM cmoresma WHERE CmoCosMaId = @p0 AND CmoResLiId = @p1", task, rock)(0)))
