@@ -310,20 +310,20 @@ Public Class BillingTimeReportsTests
         CloseDocument(expenses)
     End Sub
 
-    ' T-2: Timesheet Admin lists submitted sheets with the admin group shown; Approve sets the sheet and its entries to 30.
+    ' T-2: Timesheet Admin lists submitted sheets with the admin group shown; a sheet clicked shows its entries on its
+    ' Resources tab; Approve sets the sheet and its entries to 30.
     <Fact>
     Public Sub TimesheetAdmin_ApproveSubmittedSheet_ApprovesSheetAndEntries()
         Dim sheetId = Track("timesheet", "TimeSheetId", Exec("INSERT INTO timesheet (TimeSheetDate, TimeSheetResp, TimeSheetStatus) VALUES ('2026-11-02', @p0, 20)", curUser))
         Track("resourceactual", "TimeSheetId", sheetId)
-        Exec("INSERT INTO resourceactual (TimeSheetId, ResourceActualStatus) VALUES (@p0, 20)", sheetId)
+        Dim entry = Exec("INSERT INTO resourceactual (TimeSheetId, ResourceActualStatus) VALUES (@p0, 20)", sheetId)
         ProgramSession.Ui(Sub() main.btnTimeSheetAdmin.PerformClick())
         Dim admin = Shown(Of frmTimeSheet)()
         WaitFor(Function() admin.dgvTimeSheet.LocateByValue("TimeSheetId", sheetId) >= 0, "the submitted sheet is not listed")
         Assert.True(ProgramSession.Ui(Function() admin.pgrAdmin.Visible), "the Approve/Reject group is hidden")
-        ProgramSession.Ui(Sub()
-                              admin.dgvTimeSheet.FocusedRowHandle = admin.dgvTimeSheet.LocateByValue("TimeSheetId", sheetId)
-                              admin.btnApprove.PerformClick()
-                          End Sub)
+        ClickCell(admin.dgvTimeSheet, ProgramSession.Ui(Function() admin.dgvTimeSheet.LocateByValue("TimeSheetId", sheetId)), "TimeSheetDate")
+        WaitFor(Function() admin.dgvActual.RowCount = 1 AndAlso admin.dgvActual.LocateByValue("ResourceActualUid", entry) = 0, "the sheet's entry is not on its Resources tab")
+        ProgramSession.Ui(Sub() admin.btnApprove.PerformClick())
         Dim sheet = Row("SELECT TimeSheetStatus, TimeSheetAppBy FROM timesheet WHERE TimeSheetId = @p0", sheetId)
         Assert.Equal(30, CInt(sheet("TimeSheetStatus")))
         Assert.Equal(CInt(curUser), CInt(sheet("TimeSheetAppBy")))

@@ -134,15 +134,20 @@ Namespace DevExpress.XtraGrid
         End Function
 
         ' A view's focused row changed: below the view, one tab per level under it shows that row's detail rows
-        ' (the level's relation), and each detail view shows its own levels below it in turn.
+        ' (the level's relation), and each detail view shows its own levels below it in turn. A row shown anew is
+        ' expanded as a master row: MasterRowExpanding before each of its details, MasterRowExpanded after.
         Private ReadOnly _detailTabs As New Dictionary(Of BaseView, TabControl)
         Private ReadOnly _detailSplits As New Dictionary(Of BaseView, SplitContainer)
+        Private ReadOnly _expandedRows As New Dictionary(Of BaseView, DataRow)
         Friend Sub ShowDetail(master As ColumnView)
             Dim node = NodeOf(master)
             If node Is Nothing OrElse node.Nodes.Count = 0 Then Return
             Dim split = If(master Is _mainView, _split, SplitOf(master))
             Dim drv = TryCast(master.GetRow(master.FocusedRowHandle), DataRowView)
             If drv IsNot Nothing AndAlso (drv.Row.RowState = DataRowState.Detached OrElse drv.Row.RowState = DataRowState.Deleted) Then drv = Nothing
+            Dim gv = TryCast(master, DevExpress.XtraGrid.Views.Grid.GridView), shownRow As DataRow = Nothing, expanded As New List(Of Integer)
+            Dim expanding = gv IsNot Nothing AndAlso drv IsNot Nothing AndAlso Not (_expandedRows.TryGetValue(master, shownRow) AndAlso shownRow Is drv.Row)
+            _expandedRows(master) = drv?.Row
             Dim tabs As TabControl = Nothing
             If Not _detailTabs.TryGetValue(master, tabs) Then
                 tabs = New TabControl With {.Dock = DockStyle.Fill}
@@ -157,7 +162,13 @@ Namespace DevExpress.XtraGrid
                 If drv IsNot Nothing Then
                     Dim relName = n.RelationName
                     If Not drv.Row.Table.ChildRelations.Contains(relName) AndAlso node.Nodes.Count = 1 AndAlso drv.Row.Table.ChildRelations.Count > 0 Then relName = drv.Row.Table.ChildRelations(0).RelationName
-                    If drv.Row.Table.ChildRelations.Contains(relName) Then child = drv.CreateChildView(relName)
+                    Dim ri = drv.Row.Table.ChildRelations.IndexOf(relName)
+                    If ri >= 0 AndAlso expanding AndAlso Not gv.OnMasterRowExpanding(master.FocusedRowHandle, ri) Then
+                        _expandedRows(master) = Nothing   ' refused: asked again when shown next
+                    ElseIf ri >= 0 Then
+                        child = drv.CreateChildView(relName)
+                        If expanding Then expanded.Add(ri)
+                    End If
                 End If
                 detail.GridControl = Me
                 detail.SetDetailSource(child, master, master.FocusedRowHandle)
@@ -187,6 +198,9 @@ Namespace DevExpress.XtraGrid
                 split.Panel2Collapsed = False
                 ShowMasterRows(split)
             End If
+            For Each ri In expanded
+                gv.OnMasterRowExpanded(master.FocusedRowHandle, ri)
+            Next
         End Sub
         ' The master keeps three fifths of the height, also when the grid is laid out only after its detail showed.
         Private Sub ShowMasterRows(split As SplitContainer)

@@ -440,11 +440,16 @@ Namespace DevExpress.XtraGrid.Views.Grid
         End Sub
         Public Sub SetMasterRowExpanded(rowHandle As Integer, relationIndex As Integer, expand As Boolean)
             If Not expand OrElse Level() Is Nothing Then Return
-            Dim ce As New MasterRowCanExpandEventArgs(rowHandle, relationIndex)
-            RaiseEvent MasterRowExpanding(Me, ce)
-            If Not ce.Allow Then Return
             FocusedRowHandle = rowHandle
             GridControl?.ShowDetail(Me)   ' the row's details as they are now (a task just added under it)
+        End Sub
+        ' The grid shows a row's detail: MasterRowExpanding before, MasterRowExpanded after.
+        Friend Function OnMasterRowExpanding(rowHandle As Integer, relationIndex As Integer) As Boolean
+            Dim ce As New MasterRowCanExpandEventArgs(rowHandle, relationIndex)
+            RaiseEvent MasterRowExpanding(Me, ce)
+            Return ce.Allow
+        End Function
+        Friend Sub OnMasterRowExpanded(rowHandle As Integer, relationIndex As Integer)
             RaiseEvent MasterRowExpanded(Me, New CustomMasterRowEventArgs(rowHandle, relationIndex))
         End Sub
         Public Sub ExpandMasterRow(rowHandle As Integer)
