@@ -1,6 +1,6 @@
 #!/bin/bash
 # Starts Prirolio here: MariaDB (started, and its databases made, when needed), then the program under Mono,
-# under xvfb-run when there is no display. Log in as prirolio / demo.
+# under xvfb-run when there is no display. Log in as admin@example.com / demo.
 set -euo pipefail
 cd "$(dirname "$0")"
 export MONO_IOMAP=all PATH="$PWD/stubs/shell:$PATH"

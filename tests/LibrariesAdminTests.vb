@@ -384,12 +384,21 @@ Public Class LibrariesAdminTests
     End Sub
 
     ' AD-3: the project lookup lists: a project status, a project type, a project folder and a project stage (an entity
-    ' list) entered in their grids are saved with the ids the forms give them.
+    ' list) entered in their grids are saved with the ids the forms give them. A status that a project uses is not
+    ' deleted: the database refuses, the save says why (UpdateDatatable's message for a referenced row) and the row stays.
     <Fact>
     Public Sub ProjectLookupLists_RowsEnteredInGrids_AreSaved()
+        Dim prj = Project()
         Dim statuses = Open(Of frmPrjStatus)("btnPrjStatus")
-        Track("prjstph", "PrjStPhId", CInt(AddRow(statuses.gvwPrjStatus, ("PrjStPhDe", Tag))("PrjStPhId")))
+        Dim status = Track("prjstph", "PrjStPhId", CInt(AddRow(statuses.gvwPrjStatus, ("PrjStPhDe", Tag))("PrjStPhId")))
         Assert.Equal(1000, CInt(Row("SELECT PrjStId FROM prjstph WHERE PrjStPhDe = @p0", Tag)(0)))
+        Exec("UPDATE prjma SET PrjStPhId = @p1 WHERE PrjMaId = @p0", prj, status)
+        ClickCell(statuses.gvwPrjStatus, ProgramSession.Ui(Function() statuses.gvwPrjStatus.LocateByValue("PrjStPhId", status)), "PrjStPhDe")
+        Dim shown = ProgramSession.Messages.Count
+        ClickItem(statuses.btnDelete)
+        Assert.Equal({"Cannot delete this row because related records exist."}, ProgramSession.Messages.Skip(shown))
+        Assert.Single(Rows("SELECT 1 FROM prjstph WHERE PrjStPhId = @p0", status))
+        Assert.True(ProgramSession.Ui(Function() statuses.gvwPrjStatus.LocateByValue("PrjStPhId", status)) >= 0, "the kept status is not listed")
         Close(statuses)
 
         Dim types = Open(Of frmPrjType)("btnPrjTypes")

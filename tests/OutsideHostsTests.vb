@@ -6,14 +6,9 @@ Imports MimeKit
 Imports Prirolio
 
 ' Jobs that end in an outside host, run through the program against the stand-ins (stubs/): Outlook, SMTP, the
-' vendor web API, Google Maps and PlanSwift. The session logs in as a user whose login is an e-mail address (the
-' program mails to and signs in with the login), made for this class (MailUser).
+' vendor web API, Google Maps and PlanSwift. The session logs in as README's user, whose login is its e-mail address
+' (the program mails to and signs in with the login).
 Public Class OutsideHostsTests
-    Implements IClassFixture(Of MailUser)
-
-    Public Sub New(user As MailUser)
-    End Sub
-
     Private Shared Function TempFolder() As String
         Dim d = Path.Combine(Path.GetTempPath(), "prirolio-hosts-" & Guid.NewGuid().ToString("N"))
         Directory.CreateDirectory(d)
@@ -100,7 +95,7 @@ Public Class OutsideHostsTests
         Assert.Contains("X-Tls: yes", text)
         Assert.Contains("X-Auth-User: " & CStr(DbFixture.Scalar("SELECT SettingValue FROM settings_instance WHERE SettingId = 'SMTP Username'")), text)
         Dim msg = MimeMessage.Load(stored)
-        Assert.Equal({MailUser.Login, "tasks@notify.example"}, msg.To.Mailboxes.Select(Function(m) m.Address))
+        Assert.Equal({ProgramSession.LoginName, "tasks@notify.example"}, msg.To.Mailboxes.Select(Function(m) m.Address))
         Assert.Equal("Prirolio Task Update - Status: Open", msg.Subject)
         Assert.Contains(task, msg.HtmlBody)
     End Sub
@@ -115,13 +110,14 @@ Public Class OutsideHostsTests
         Dim host As New HttpHosts.MicrosoftGraphHost(New Uri(ConfigurationManager.AppSettings("MicrosoftGraphBaseUrl")).Port, dir)
         host.Start()
         DbFixture.Exec("INSERT INTO settings_user (UserId, SettingId, SettingValue, SettingType, SettingModule) VALUES (@p0, 'New Outlook', '1', 1, 'User') " &
-                       "ON DUPLICATE KEY UPDATE SettingValue = '1'", MailUser.Login)
+                       "ON DUPLICATE KEY UPDATE SettingValue = '1'", ProgramSession.LoginName)
+        Dim other = DbFixture.Exec("INSERT INTO addcocn (AddCoNu, AddCnFn, AddCnLn, AddCnEm, AddCnInAct) VALUES (1, 'Mail', 'Tester', 'mail.tester@example.com', 0)")
         Dim before = ProgramSession.Messages.Count
         Dim f As frmContacts = Nothing
         Try
             main.BeginInvoke(Sub() MainItem("btnContacts").PerformClick())
             f = ProgramSession.Find(Of frmContacts)()
-            Dim rows = ProgramSession.Ui(Function() {f.dgvContacts.LocateByValue("AddCnEm", "admin@example.com"), f.dgvContacts.LocateByValue("AddCnEm", MailUser.Login)})
+            Dim rows = ProgramSession.Ui(Function() {f.dgvContacts.LocateByValue("AddCnEm", "admin@example.com"), f.dgvContacts.LocateByValue("AddCnEm", "mail.tester@example.com")})
             ClickCell(f.dgvContacts, rows(0), "AddCnLn")
             ProgramSession.Ui(Sub() MainItem("btnMultiSelectRow").PerformClick()) ' Appearance > Layout Options > Multi Select Row
             ClickCell(f.dgvContacts, rows(0), Nothing)
@@ -131,11 +127,11 @@ Public Class OutsideHostsTests
             Assert.True(WaitFor(Function() NewMessages(before).Contains("Email sent successfully!"), 60), String.Join(" | ", NewMessages(before)))
         Finally
             host.Stop()
-            DbFixture.Exec("UPDATE settings_user SET SettingValue = '0' WHERE UserId = @p0 AND SettingId = 'New Outlook'", MailUser.Login)
+            DbFixture.Exec("UPDATE settings_user SET SettingValue = '0' WHERE UserId = @p0 AND SettingId = 'New Outlook'; DELETE FROM addcocn WHERE AddCoCnId = @p1", ProgramSession.LoginName, other)
             ProgramSession.Ui(Sub() f?.FindForm()?.Close())
         End Try
         Dim sent = Newtonsoft.Json.Linq.JObject.Parse(File.ReadAllText(Directory.GetFiles(dir, "*.json").Single()))
-        Assert.Equal({"admin@example.com", MailUser.Login}, sent("message")("toRecipients").Select(Function(t) CStr(t("emailAddress")("address"))))
+        Assert.Equal({"admin@example.com", "mail.tester@example.com"}, sent("message")("toRecipients").Select(Function(t) CStr(t("emailAddress")("address"))))
     End Sub
 
     ' EM-1: with "New Outlook", answering No to the Microsoft sign-in opens a mailto link to the picked contact instead.
@@ -145,7 +141,7 @@ Public Class OutsideHostsTests
         Dim log = Path.Combine(TempFolder(), "opened.log")
         Environment.SetEnvironmentVariable("PRIROLIO_OPEN_LOG", log)
         DbFixture.Exec("INSERT INTO settings_user (UserId, SettingId, SettingValue, SettingType, SettingModule) VALUES (@p0, 'New Outlook', '1', 1, 'User') " &
-                       "ON DUPLICATE KEY UPDATE SettingValue = '1'", MailUser.Login)
+                       "ON DUPLICATE KEY UPDATE SettingValue = '1'", ProgramSession.LoginName)
         Dim f As frmContacts = Nothing
         Try
             main.BeginInvoke(Sub() MainItem("btnContacts").PerformClick())
@@ -156,7 +152,7 @@ Public Class OutsideHostsTests
             Assert.True(WaitFor(Function() File.Exists(log)), String.Join(" | ", ProgramSession.Messages))
             Assert.Equal({"mailto:admin%40example.com?subject="}, File.ReadAllLines(log))
         Finally
-            DbFixture.Exec("UPDATE settings_user SET SettingValue = '0' WHERE UserId = @p0 AND SettingId = 'New Outlook'", MailUser.Login)
+            DbFixture.Exec("UPDATE settings_user SET SettingValue = '0' WHERE UserId = @p0 AND SettingId = 'New Outlook'", ProgramSession.LoginName)
             ProgramSession.Ui(Sub() f?.FindForm()?.Close())
         End Try
     End Sub
@@ -178,7 +174,7 @@ Public Class OutsideHostsTests
         Assert.StartsWith("Health: ", shown(0))
         Assert.Contains("healthy", shown(0))
         Assert.StartsWith("Me: ", shown(1))
-        Assert.Contains("""userId"":""prirolio""", shown(1))
+        Assert.Contains("""userId"":""" & ProgramSession.LoginName & """""", shown(1))
     End Sub
 
     <Fact>
@@ -187,7 +183,7 @@ Public Class OutsideHostsTests
         host.Start()
         Try
             Dim api As New PrirolioApiClient(host.BaseUrl)
-            Dim ex = Assert.ThrowsAny(Of Exception)(Sub() api.LoginAsync("prirolio_demo", "prirolio", "wrong").GetAwaiter().GetResult())
+            Dim ex = Assert.ThrowsAny(Of Exception)(Sub() api.LoginAsync("prirolio_demo", ProgramSession.LoginName, "wrong").GetAwaiter().GetResult())
             Assert.StartsWith("Login failed (401)", ex.Message)
             Assert.Null(api.AccessToken)
         Finally
@@ -387,32 +383,5 @@ Public Class OutsideHostsTests
                               End Sub)
             DbFixture.Exec("DELETE FROM docmaster WHERE DocMaId = @p0", id)
         End Try
-    End Sub
-End Class
-
-' The user the outside-host jobs log in as: a contact of the seeded company whose login is its e-mail address, with the
-' seeded admin's profile and settings. Made before the session logs in (each test class runs in a process of its own)
-' and removed after the class.
-Public Class MailUser
-    Implements IDisposable
-    Public Const Login As String = "mail.tester@example.com"
-
-    Public Sub New()
-        Dim system = CaltaBex.modPrirolio.csPrirolioSystem
-        DbFixture.ScalarOn(system, "INSERT IGNORE INTO User (UserId, UserPw, UserStatus, UserDefInstance) VALUES (@p0, 'demo', 100, 'prirolio_demo'); " &
-                           "INSERT IGNORE INTO userinstance (UserId, InstanceId, CompanyId) VALUES (@p0, 'prirolio_demo', 1)", Login)
-        If DbFixture.Scalar("SELECT COUNT(*) FROM usersettings WHERE UserId = @p0", Login) = 0 Then
-            Dim contact = DbFixture.Exec("INSERT INTO addcocn (AddCoNu, AddCnFn, AddCnLn, AddCnEm, AddCnInAct, AlvariaUser) VALUES (1, 'Mail', 'Tester', @p0, 0, 1)", Login)
-            DbFixture.Exec("CREATE TEMPORARY TABLE mailuser AS SELECT * FROM usersettings WHERE UserId = 'prirolio'; " &
-                           "UPDATE mailuser SET UserId = @p0, AlvariaUserName = @p0, ContactId = @p1; INSERT INTO usersettings SELECT * FROM mailuser; " &
-                           "INSERT INTO settings_user (UserId, SettingId, SettingValue, SettingType, SettingModule, SettingDataType, SettingNote) " &
-                           "SELECT @p0, SettingId, SettingValue, SettingType, SettingModule, SettingDataType, SettingNote FROM settings_user WHERE UserId = 'prirolio'", Login, contact)
-        End If
-        ProgramSession.LoginName = Login
-    End Sub
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        DbFixture.Exec("DELETE FROM settings_user WHERE UserId = @p0; DELETE FROM usersettings WHERE UserId = @p0; DELETE FROM addcocn WHERE AddCnEm = @p0", Login)
-        DbFixture.ScalarOn(CaltaBex.modPrirolio.csPrirolioSystem, "DELETE FROM userinstance WHERE UserId = @p0; DELETE FROM User WHERE UserId = @p0", Login)
     End Sub
 End Class

@@ -13,7 +13,7 @@ Public NotInheritable Class ProgramSession
     ' The log-in offers the user's instances (S-1): the session records their descriptions and chooses Instance.
     Public Shared Instance As String = "prirolio_demo"
     ' The login the session answers with; a test class may set another before its first Main.
-    Public Shared LoginName As String = "prirolio"
+    Public Shared LoginName As String = "admin@example.com"
     Public Shared ReadOnly InstancesOffered As New List(Of String)
 
     ' The main window after log-in; the first call starts the program.

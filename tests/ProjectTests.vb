@@ -125,7 +125,8 @@ Public Class ProjectTests
         End Try
     End Sub
 
-    ' P-2: "Add New Project" opens the project dialog; Save and Close writes the project.
+    ' P-2: "Add New Project" opens the project dialog; Save and Close writes the project and, with the seeded "Project
+    ' Folders" on, makes its folders under the user's directory (where RFI, Submittals and the cost model write).
     <Fact>
     Public Sub Create_AddNewProjectSavesTheProject()
         Dim name = "P2 new " & Guid.NewGuid().ToString("N").Substring(0, 8)
@@ -145,12 +146,15 @@ Public Class ProjectTests
         Dim id = Scalar("SELECT PrjMaId FROM prjma WHERE PrjMaDe=@p0", name)
         Assert.NotNull(id)
         Assert.Contains("Do you want to open the new Project?", ProgramSession.Messages)
+        Dim dir = CaltaBex.modPrirolio.defDirectory & id & " " & name
         Try
             Assert.Equal("Springfield", CStr(Scalar("SELECT PrjMaLocCity FROM prjma WHERE PrjMaId=@p0", id)))
-            Assert.NotNull(Scalar("SELECT ItDirId FROM prjma WHERE PrjMaId=@p0", id))
+            Assert.Equal(id & " " & name, CStr(Scalar("SELECT ItDirId FROM prjma WHERE PrjMaId=@p0", id)))
+            Assert.All({"RFI", "Submittals", "Estimate"}, Sub(d) Assert.True(IO.Directory.Exists(IO.Path.Combine(dir, d)), d))
             Assert.Equal(1L, CLng(Scalar("SELECT COUNT(*) FROM event_history WHERE EventType='Add Project' AND ProjectId=@p0", id)))
         Finally
             DropProject(CInt(id))
+            If IO.Directory.Exists(dir) Then IO.Directory.Delete(dir, True)
         End Try
     End Sub
 

@@ -38,7 +38,7 @@ Public Class VendorAdminTests
             Dim before = ProgramSession.Messages.Count
             ProgramSession.Ui(Sub() f.btnCreateNewClient.PerformClick())
             Assert.Equal({instance}, ProgramSession.Messages.Skip(before))
-            Assert.Equal(1092, CInt(DbFixture.ScalarOn(system, "SELECT CompanyId FROM userinstance WHERE UserId = 'prirolio' AND InstanceId = @p0", instance)))
+            Assert.Equal(1092, CInt(DbFixture.ScalarOn(system, "SELECT CompanyId FROM userinstance WHERE UserId = @p0 AND InstanceId = @p1", ProgramSession.LoginName, instance)))
 
             ClickCell(f.dgvContacts, ProgramSession.Ui(Function() f.dgvContacts.LocateByValue("AddCnLn", tag)), "AddCnLn")
             main.BeginInvoke(Sub() f.btnAddUserToInstance.PerformClick())
@@ -47,7 +47,7 @@ Public Class VendorAdminTests
                                                                 list = Application.OpenForms.OfType(Of frmAlvariaUserList)().FirstOrDefault(Function(x) x.Visible)
                                                                 Return list IsNot Nothing
                                                             End Function)), "no user list: " & String.Join(" | ", ProgramSession.Messages.Skip(before)))
-            ClickCell(list.dgvUsers, ProgramSession.Ui(Function() list.dgvUsers.LocateByValue("UserId", "prirolio")), "UserId") ' the template user
+            ClickCell(list.dgvUsers, ProgramSession.Ui(Function() list.dgvUsers.LocateByValue("UserId", ProgramSession.LoginName)), "UserId") ' the template user
             ProgramSession.Ui(Sub() list.btnDiaOK.PerformClick())
             Assert.True(Wait(Function() ProgramSession.Messages.Contains("User added successfully.")), String.Join(" | ", ProgramSession.Messages.Skip(before)))
             Assert.Equal("prirolio_1092|" & company, CStr(DbFixture.ScalarOn(system, "SELECT CONCAT_WS('|', InstanceId, CompanyId) FROM userinstance WHERE UserId = @p0", login)))

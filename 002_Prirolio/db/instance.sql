@@ -448,7 +448,9 @@ CREATE TABLE IF NOT EXISTS `prjma` (
   `PrjPriority` INT NULL,
   `PrjSoftCost` DECIMAL(20,8) NULL,
   `PrjMaEstPrice` DECIMAL(20,8) NULL,
-  PRIMARY KEY (`PrjMaId`)
+  PRIMARY KEY (`PrjMaId`),
+  -- A status that projects use can't be deleted: the save is refused (Project Status, frmPrjStatus).
+  CONSTRAINT `fk_prjma_prjstph` FOREIGN KEY (`PrjStPhId`) REFERENCES `prjstph` (`PrjStPhId`)
 );
 
 CREATE TABLE IF NOT EXISTS `cmopayma` (

@@ -6,8 +6,12 @@ INSERT INTO addcocn (AddCoCnId, AddCoNu, AddCnFn, AddCnLn, AddCnEm, AddCnPhMob, 
 VALUES (1, 1, 'Demo', 'Administrator', 'admin@example.com', '555-0101', 'Administrator', 0, 0, 1, 1, NOW());
 INSERT INTO usersettings (UserId, ContactId, AlvariaUserName, UserDirectory, CostModelTemplate, EmailApplication, ProposalUnitPrice,
   ProposalHideTotals, ProposalSendHtml, PayItemIncrement, CostItemCostSource, PayItemCostSource, CostModelUnit, LoadProjectStatus, NewProjectStatus,
-  CostModelViewMode, UserDefInstance, Admin)
-VALUES ('prirolio', 1, 'prirolio', '/tmp/prirolio/', 1000, 1, 0, 0, 0, 10, 1, 1, 'EA', '%', 1, 0, 'prirolio_demo', 1);
+  CostModelViewMode, UserDefInstance, Admin, ResourceId)
+VALUES ('admin@example.com', 1, 'admin@example.com', '/tmp/prirolio/', 1000, 1, 0, 0, 0, 10, 1, 1, 'EA', '%', 1, 0, 'prirolio_demo', 1, 1);
+-- The user's own labour resource, as Contacts > Create Resource makes it for the contact and My Settings > Resource
+-- picks it (Enter Time books the user's hours on it).
+INSERT INTO cmoresli (CmoResLiUi, CmoResLiDe, CmoResLiTy, CmoResLiUm, CmoResLiBr, ProductionBased, InActive, Actual, Contact)
+VALUES (1, 'Demo Administrator', 100, 'HR', 40, 0, 0, 1, 1);
 
 INSERT INTO settings_instance (SettingId, SettingValue, SettingModule, SettingDataType, SettingNote) VALUES
  ('Company Abbreviation', 'PDC', 'Company', 'Text', NULL),
@@ -16,7 +20,7 @@ INSERT INTO settings_instance (SettingId, SettingValue, SettingModule, SettingDa
  ('Defaualt Cost DB', '1000', 'Cost Model', 'Integer', 'Template project used as the cost database'),
  ('Time Tracking', '0', 'Module', 'Boolean', NULL),
  ('Project Mask', '', 'Projects', 'Text', NULL),
- ('Project Folders', '0', 'Projects', 'Boolean', NULL),
+ ('Project Folders', '1', 'Projects', 'Boolean', 'A new project gets its folders under the user''s directory'),
  ('Proposal Expiration Days', '30', 'Proposals', 'Integer', NULL),
  ('Proposal Folder', 'Proposals', 'Folders', 'Text', NULL),
  ('Dig Notification Folder', 'Dig Notices', 'Folders', 'Text', NULL),
@@ -45,17 +49,17 @@ INSERT INTO settings_instance (SettingId, SettingValue, SettingModule, SettingDa
 -- The user settings the code reads (GetUserSetting, and the ribbon pages and groups of SetModulePermissions), at the
 -- program's own defaults: an admin switches them in Edit User.
 INSERT INTO settings_user (UserId, SettingId, SettingValue, SettingType, SettingModule, SettingDataType) VALUES
- ('prirolio', 'Admin', '1', 0, 'User', 'Boolean'),
- ('prirolio', 'Prirolio Home', '1', 1, 'User', 'Boolean'),
- ('prirolio', 'Projects', '1', 1, 'User', 'Boolean'),
- ('prirolio', 'Time Tracking', '0', 1, 'User', 'Boolean'),
- ('prirolio', 'Employees', '0', 0, 'Module', 'Boolean'), ('prirolio', 'Cost DB', '1', 0, 'Module', 'Boolean'),
- ('prirolio', 'PriroLio Global Libraries', '0', 0, 'Module', 'Boolean'),
- ('prirolio', 'New Outlook', '0', 1, 'User', 'Boolean'), ('prirolio', 'VOIP Service', '', 1, 'User', 'Text'),
- ('prirolio', 'Default Um', '', 1, 'User', 'Text'), ('prirolio', 'Default Project Type', '', 1, 'User', 'Text'),
- ('prirolio', 'Default State', '', 1, 'User', 'Text'), ('prirolio', 'Project Template Folder', '', 1, 'User', 'Text'),
- ('prirolio', 'Load All Pay Items', '0', 1, 'User', 'Boolean'), ('prirolio', 'Load All Work Tasks', '0', 1, 'User', 'Boolean'),
- ('prirolio', 'Create OH Pay Item', '0', 1, 'User', 'Boolean'), ('prirolio', 'Default OH Pay Item', '', 1, 'User', 'Text');
+ ('admin@example.com', 'Admin', '1', 0, 'User', 'Boolean'),
+ ('admin@example.com', 'Prirolio Home', '1', 1, 'User', 'Boolean'),
+ ('admin@example.com', 'Projects', '1', 1, 'User', 'Boolean'),
+ ('admin@example.com', 'Time Tracking', '0', 1, 'User', 'Boolean'),
+ ('admin@example.com', 'Employees', '0', 0, 'Module', 'Boolean'), ('admin@example.com', 'Cost DB', '1', 0, 'Module', 'Boolean'),
+ ('admin@example.com', 'PriroLio Global Libraries', '0', 0, 'Module', 'Boolean'),
+ ('admin@example.com', 'New Outlook', '0', 1, 'User', 'Boolean'), ('admin@example.com', 'VOIP Service', '', 1, 'User', 'Text'),
+ ('admin@example.com', 'Default Um', '', 1, 'User', 'Text'), ('admin@example.com', 'Default Project Type', '', 1, 'User', 'Text'),
+ ('admin@example.com', 'Default State', '', 1, 'User', 'Text'), ('admin@example.com', 'Project Template Folder', '', 1, 'User', 'Text'),
+ ('admin@example.com', 'Load All Pay Items', '0', 1, 'User', 'Boolean'), ('admin@example.com', 'Load All Work Tasks', '0', 1, 'User', 'Boolean'),
+ ('admin@example.com', 'Create OH Pay Item', '0', 1, 'User', 'Boolean'), ('admin@example.com', 'Default OH Pay Item', '', 1, 'User', 'Text');
 
 INSERT INTO entity (EntityId, EntityCode, EntityDescription, EntitySystem, EntityTable) VALUES
  (1, 'rfqtype', 'RFQ Type', 1, 'entityitems'), (2, 'qteitemtype', 'Quote Item Type', 1, 'entityitems'),
