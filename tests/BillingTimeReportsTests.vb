@@ -223,6 +223,8 @@ Public Class BillingTimeReportsTests
         Dim labour = NewLibraryResource(100, -1, 40)
         Dim sheetId = Track("timesheet", "TimeSheetId", Exec("INSERT INTO timesheet (TimeSheetDate, TimeSheetResp, TimeSheetStatus) VALUES (CURDATE(), @p0, 10)", curUser))
         Track("resourceactual", "TimeSheetId", sheetId)
+        ' T-3/T-5: the user's pay log says "Use Resource Rate": the entry (no rate of its own) is priced at the resource's 40
+        Track("hrpaylog", "HrPayLogId", Exec("INSERT INTO hrpaylog (AddCoCnId, HrPayLogStatus, HrPayLogStart, HrPayLogRate, ResourceId, ResourceRate) VALUES (@p0, 1, NOW(), 30, @p1, 1)", curUser, labour))
         Dim ownResource = ProgramSession.Ui(Function() CaltaBex.modPrirolio.drUser("ResourceId"))
         ProgramSession.Ui(Sub() CaltaBex.modPrirolio.drUser("ResourceId") = labour)
         Try
@@ -248,7 +250,8 @@ Public Class BillingTimeReportsTests
             WaitFor(Function() Rows("SELECT 1 FROM resourceactual WHERE TimeSheetId = @p0", sheetId).Length > 0, "no time was booked")
             Dim booked = Row("SELECT * FROM resourceactual WHERE TimeSheetId = @p0", sheetId)
             Assert.Equal((prj, code, labour, CInt(curUser)), (CInt(booked("Project")), CInt(booked("CostAccount")), CInt(booked("ResourceLibraryId")), CInt(booked("Resource"))))
-            Assert.Equal(8D, CDec(booked("ResourceQty")))
+            Assert.Equal((8D, 40D), (CDec(booked("ResourceQty")), CDec(booked("ResourceRate"))))
+            Assert.Equal(320D, CDec(Row("SELECT PrjMaActCostLab FROM prjma WHERE PrjMaId = @p0", prj)(0)))
         Finally
             ProgramSession.Ui(Sub() CaltaBex.modPrirolio.drUser("ResourceId") = ownResource)
         End Try

@@ -154,7 +154,7 @@ Public Class LibrariesAdminTests
         Dim pay = NewPayItem(Project(), 4, 0)
         Exec("UPDATE cmopayma SET CmoPayDe = @p1, CmoPayUm = 'EA', TdeId = 2 WHERE CmoPayId = @p0", pay, Tag)
         Dim dig = NewTask(pay, 8)
-        Exec("UPDATE cmocosma SET CmoCosMaDe = 'Dig', CmoCosMaQ1Um = 'CY', TdeId = 2 WHERE CmoCosMaId = @p0", dig)
+        Exec("UPDATE cmocosma SET CmoCosMaDe = 'Dig', CmoCosMaQ1Um = 'CY' WHERE CmoCosMaId = @p0", dig)   ' no trade of its own
         Dim history = Open(Of frmPayHist)("btnPayItemHistory")
         Click(history.txtDescription)
         Type(Tag)
@@ -163,7 +163,8 @@ Public Class LibrariesAdminTests
         ProgramSession.Ui(Sub() history.btnSendToLibrary.PerformClick())
         Dim groupId = Track("worktask_group", "Id", CInt(Row("SELECT CmoPayLibId FROM cmopayma WHERE CmoPayId = @p0", pay)(0)))
         Track("worktask_group_tasks", "WorkTaskGroupId", groupId)
-        Track("cmocoslib", "CmoCosLibId", CInt(Row("SELECT WorkTaskId FROM worktask_group_tasks WHERE WorkTaskGroupId = @p0", groupId)(0)))
+        Dim digTask = Track("cmocoslib", "CmoCosLibId", CInt(Row("SELECT WorkTaskId FROM worktask_group_tasks WHERE WorkTaskGroupId = @p0", groupId)(0)))
+        Assert.Equal(2, CInt(Row("SELECT CmoCosLibTde FROM cmocoslib WHERE CmoCosLibId = @p0", digTask)(0)))   ' CM-3: its pay item's trade
         Assert.Equal(Tag, CStr(Row("SELECT GroupDescription FROM worktask_group WHERE Id = @p0", groupId)(0)))
         Close(history)
 

@@ -6,7 +6,8 @@
 --  resource types: 100 labour, 200 equipment, 210 rented equipment, 300 material, 400 subcontract, 500 other.
 --  A production-based resource (ProductionBased non-zero: 1, or -1 where the program writes True; when NULL, types
 --    100/200/210) is a crew count priced per task hour: total = qty x rate x task hours, labour man-hours = qty x task
---    hours. Other resources: total = qty x rate, and their qty follows the task quantity (qty = task qty x ParentQtyRatio).
+--    hours. Other resources: total = qty x rate, and their qty follows the task quantity (qty = task qty x ParentQtyRatio,
+--    which each calculation keeps at their current qty over the task's, so a typed qty keeps its share).
 --  Task hours = qty / production rate (CmoCosQtyHr), days = hours / shift hours (8 when unset), qty per day = qty / days.
 --  Cost source (CmoCosSource, CmoPayCostSource): 1 detail (resources), 2 plug (unit plug costs x qty), 3 quote.
 --  Task total CmoCosTot = direct cost (DirectCostTotal) + soft costs; unit values = total / qty.
@@ -31,7 +32,8 @@ BEGIN
   UPDATE cmoresma SET
     CmoResManHr = IF(CmoResMaTy = 100 AND IFNULL(ProductionBased, CmoResMaTy IN (100, 200, 210)) <> 0, IFNULL(CmoResQty, 0) * v_hr, 0),
     CmoResTotal = IFNULL(CmoResQty, 0) * IFNULL(CmoResRate, 0) * IF(IFNULL(ProductionBased, CmoResMaTy IN (100, 200, 210)) <> 0, v_hr, 1),
-    CmoResLiEqpFuelConsTotal = IF(CmoResMaTy IN (200, 210), IFNULL(CmoResLiEqpFuelCons, 0) * IFNULL(CmoResQty, 0) * v_hr, 0)
+    CmoResLiEqpFuelConsTotal = IF(CmoResMaTy IN (200, 210), IFNULL(CmoResLiEqpFuelCons, 0) * IFNULL(CmoResQty, 0) * v_hr, 0),
+    ParentQtyRatio = IF(IFNULL(ProductionBased, CmoResMaTy IN (100, 200, 210)) <> 0, ParentQtyRatio, IFNULL(CmoResQty / NULLIF(v_q1, 0), ParentQtyRatio))
   WHERE CmoCosMaId = p_CostItemId;
 
   SELECT IFNULL(SUM(IF(CmoResMaTy = 100, CmoResTotal, 0)), 0), IFNULL(SUM(IF(CmoResMaTy IN (200, 210), CmoResTotal, 0)), 0),
@@ -468,6 +470,7 @@ END$$
 
 -- Internal: a project task into the cost database (cmocoslib + worktask_resources), overwriting the library task it
 -- came from; returns the library id. Quote-sourced tasks go in as plug (source 2) with the quoted costs (modCostDB).
+-- A quantity resource goes in per task unit (its qty over the task's); a task without a trade takes its pay item's.
 CREATE OR REPLACE PROCEDURE Prirolio_TaskToLibrary(IN p_ItemId INT, OUT p_LibId INT)
 BEGIN
   DECLARE v_q1 DECIMAL(20,8);
@@ -481,8 +484,8 @@ BEGIN
     SET p_LibId = LAST_INSERT_ID();
     UPDATE cmocosma SET CmoCosLibId = p_LibId WHERE CmoCosMaId = p_ItemId;
   END IF;
-  UPDATE cmocoslib l JOIN cmocosma c ON c.CmoCosMaId = p_ItemId SET
-    l.CmoCosLibDe = c.CmoCosMaDe, l.CmoCosLibUm = c.CmoCosMaQ1Um, l.CmoCosLibQ1Hr = c.CmoCosQtyHr, l.CmoCosLibTde = c.TdeId,
+  UPDATE cmocoslib l JOIN cmocosma c ON c.CmoCosMaId = p_ItemId LEFT JOIN cmopayma p ON p.CmoPayId = c.CmoPayId SET
+    l.CmoCosLibDe = c.CmoCosMaDe, l.CmoCosLibUm = c.CmoCosMaQ1Um, l.CmoCosLibQ1Hr = c.CmoCosQtyHr, l.CmoCosLibTde = IFNULL(NULLIF(c.TdeId, 0), p.TdeId),
     l.CmoCostLibCrew = c.CmoCosLabCount,
     l.CmoCosSource = IF(IFNULL(c.CmoCosSource, 1) = 3, 2, c.CmoCosSource),
     l.CmoCostPlugLabUp = c.CmoCostPlugLabUp, l.CmoCostPlugEqpUp = c.CmoCostPlugEqpUp, l.CmoCostPlugOthUp = c.CmoCostPlugOthUp,
@@ -493,8 +496,8 @@ BEGIN
   DELETE FROM worktask_resources WHERE WorkTaskId = p_LibId;
   INSERT INTO worktask_resources (WorkTaskId, ResourceId, ResourceQty, ParentQtyRatio, Notes)
   SELECT p_LibId, CmoResLiId,
-    IF(IFNULL(ProductionBased, CmoResMaTy IN (100, 200, 210)) <> 0, CmoResQty, IFNULL(ParentQtyRatio, IFNULL(CmoResQty / NULLIF(v_q1, 0), 0))),
-    IFNULL(ParentQtyRatio, IFNULL(CmoResQty / NULLIF(v_q1, 0), 0)), Notes
+    IF(IFNULL(ProductionBased, CmoResMaTy IN (100, 200, 210)) <> 0, CmoResQty, IFNULL(CmoResQty / NULLIF(v_q1, 0), IFNULL(ParentQtyRatio, 0))),
+    IFNULL(CmoResQty / NULLIF(v_q1, 0), IFNULL(ParentQtyRatio, 0)), Notes
   FROM cmoresma WHERE CmoCosMaId = p_ItemId AND CmoResLiId IS NOT NULL;
 END$$
 
@@ -1100,13 +1103,14 @@ BEGIN
 END$$
 
 -- CALL Prirolio_CalcProjectActualCost(@ProjectId) (frmTimeEntry): actual cost of the time and resource entries at their
--- rate (labour: the employee's pay rate, others: the library rate, when the entry has none), by resource type.
+-- rate (when the entry has none, 0 or NULL: labour at the employee's pay rate, or at its resource's library rate where
+-- the pay log ticks Use Resource Rate (hrpaylog.ResourceRate); others at the library rate), by resource type.
 CREATE OR REPLACE PROCEDURE Prirolio_CalcProjectActualCost(IN p_ProjectId INT)
 BEGIN
   DECLARE v_lab, v_eqp, v_mat, v_sub, v_oth, v_hr DECIMAL(20,8) DEFAULT 0;
   UPDATE resourceactual a SET
-    ResourceRate = IFNULL(ResourceRate, IF(ResourceType = 100,
-      (SELECT IFNULL(h.ResourceRate, h.HrPayLogRate) FROM hrpaylog h WHERE h.AddCoCnId = a.Resource AND IFNULL(h.HrPayLogStatus, 1) = 1
+    ResourceRate = IF(IFNULL(ResourceRate, 0) <> 0, ResourceRate, IF(ResourceType = 100,
+      (SELECT IF(IFNULL(h.ResourceRate, 0) <> 0, (SELECT l.CmoResLiBr FROM cmoresli l WHERE l.CmoResLiUi = h.ResourceId), h.HrPayLogRate) FROM hrpaylog h WHERE h.AddCoCnId = a.Resource AND IFNULL(h.HrPayLogStatus, 1) = 1
        ORDER BY h.HrPayLogStart DESC, h.HrPayLogId DESC LIMIT 1),
       (SELECT l.CmoResLiBr FROM cmoresli l WHERE l.CmoResLiUi = a.Resource))),
     ResourceTotal = IFNULL(ResourceQty, 0) * IFNULL(ResourceRate, 0)
