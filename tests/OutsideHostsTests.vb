@@ -115,6 +115,12 @@ Public Class OutsideHostsTests
         Dim before = ProgramSession.Messages.Count
         Dim f As frmContacts = Nothing
         Try
+            ProgramSession.Ui(Sub() MainItem("btnAddressBook").PerformClick())   ' a contact added since the start: Address Book > Refresh reads it
+            Dim book = ProgramSession.Find(Of frmAddressBook)()
+            ProgramSession.Ui(Sub()
+                                  book.btnRefreshAddBook.PerformClick()
+                                  book.Close()
+                              End Sub)
             main.BeginInvoke(Sub() MainItem("btnContacts").PerformClick())
             f = ProgramSession.Find(Of frmContacts)()
             Dim rows = ProgramSession.Ui(Function() {f.dgvContacts.LocateByValue("AddCnEm", "admin@example.com"), f.dgvContacts.LocateByValue("AddCnEm", "mail.tester@example.com")})
@@ -174,7 +180,7 @@ Public Class OutsideHostsTests
         Assert.StartsWith("Health: ", shown(0))
         Assert.Contains("healthy", shown(0))
         Assert.StartsWith("Me: ", shown(1))
-        Assert.Contains("""userId"":""" & ProgramSession.LoginName & """""", shown(1))
+        Assert.Contains("""userId"":""" & ProgramSession.LoginName & """", shown(1))
     End Sub
 
     <Fact>
