@@ -154,7 +154,7 @@ Public Class LibrariesAdminTests
         Dim pay = NewPayItem(Project(), 4, 0)
         Exec("UPDATE cmopayma SET CmoPayDe = @p1, CmoPayUm = 'EA', TdeId = 2 WHERE CmoPayId = @p0", pay, Tag)
         Dim dig = NewTask(pay, 8)
-        Exec("UPDATE cmocosma SET CmoCosMaDe = 'Dig', CmoCosMaQ1Um = 'CY', TdeId = 2 WHERE CmoCosMaId = @p0", dig)
+        Exec("UPDATE cmocosma SET CmoCosMaDe = 'Dig', CmoCosMaQ1Um = 'CY' WHERE CmoCosMaId = @p0", dig)   ' no trade of its own
         Dim history = Open(Of frmPayHist)("btnPayItemHistory")
         Click(history.txtDescription)
         Type(Tag)
@@ -163,7 +163,8 @@ Public Class LibrariesAdminTests
         ProgramSession.Ui(Sub() history.btnSendToLibrary.PerformClick())
         Dim groupId = Track("worktask_group", "Id", CInt(Row("SELECT CmoPayLibId FROM cmopayma WHERE CmoPayId = @p0", pay)(0)))
         Track("worktask_group_tasks", "WorkTaskGroupId", groupId)
-        Track("cmocoslib", "CmoCosLibId", CInt(Row("SELECT WorkTaskId FROM worktask_group_tasks WHERE WorkTaskGroupId = @p0", groupId)(0)))
+        Dim digTask = Track("cmocoslib", "CmoCosLibId", CInt(Row("SELECT WorkTaskId FROM worktask_group_tasks WHERE WorkTaskGroupId = @p0", groupId)(0)))
+        Assert.Equal(2, CInt(Row("SELECT CmoCosLibTde FROM cmocoslib WHERE CmoCosLibId = @p0", digTask)(0)))   ' CM-3: its pay item's trade
         Assert.Equal(Tag, CStr(Row("SELECT GroupDescription FROM worktask_group WHERE Id = @p0", groupId)(0)))
         Close(history)
 
@@ -384,12 +385,21 @@ Public Class LibrariesAdminTests
     End Sub
 
     ' AD-3: the project lookup lists: a project status, a project type, a project folder and a project stage (an entity
-    ' list) entered in their grids are saved with the ids the forms give them.
+    ' list) entered in their grids are saved with the ids the forms give them. A status that a project uses is not
+    ' deleted: the database refuses, the save says why (UpdateDatatable's message for a referenced row) and the row stays.
     <Fact>
     Public Sub ProjectLookupLists_RowsEnteredInGrids_AreSaved()
+        Dim prj = Project()
         Dim statuses = Open(Of frmPrjStatus)("btnPrjStatus")
-        Track("prjstph", "PrjStPhId", CInt(AddRow(statuses.gvwPrjStatus, ("PrjStPhDe", Tag))("PrjStPhId")))
+        Dim status = Track("prjstph", "PrjStPhId", CInt(AddRow(statuses.gvwPrjStatus, ("PrjStPhDe", Tag))("PrjStPhId")))
         Assert.Equal(1000, CInt(Row("SELECT PrjStId FROM prjstph WHERE PrjStPhDe = @p0", Tag)(0)))
+        Exec("UPDATE prjma SET PrjStPhId = @p1 WHERE PrjMaId = @p0", prj, status)
+        ClickCell(statuses.gvwPrjStatus, ProgramSession.Ui(Function() statuses.gvwPrjStatus.LocateByValue("PrjStPhId", status)), "PrjStPhDe")
+        Dim shown = ProgramSession.Messages.Count
+        ClickItem(statuses.btnDelete)
+        Assert.Equal({"Cannot delete this row because related records exist."}, ProgramSession.Messages.Skip(shown))
+        Assert.Single(Rows("SELECT 1 FROM prjstph WHERE PrjStPhId = @p0", status))
+        Assert.True(ProgramSession.Ui(Function() statuses.gvwPrjStatus.LocateByValue("PrjStPhId", status)) >= 0, "the kept status is not listed")
         Close(statuses)
 
         Dim types = Open(Of frmPrjType)("btnPrjTypes")
