@@ -545,9 +545,11 @@ Public Class QuotesProposalsChangeOrdersTests
         ProgramSession.Pump()
     End Sub
 
+    ' Q-1: the database numbers the new RFQ past the id the program proposed; its Vendors and Trades tabs show the picks at once.
     <Fact>
     Public Sub Q1_NewTaskSubcontractRfq_PicksTradeAndVendor_WritesRfqNamedAfterTheTrade()
         Dim prj = NewBiddingProject("Quotes")
+        Exec("DELETE FROM rfqma WHERE RfqMaId = @p0", Exec("INSERT INTO rfqma (PrjMaId, CorMaId) VALUES (@p0, 0)", prj))
         Dim cm = OpenCostModel(prj, 2)
         Try
             ClickLater(cm.btnNewPayCostQuote)
@@ -566,6 +568,9 @@ Public Class QuotesProposalsChangeOrdersTests
             Assert.False(IsDBNull(rfq("RfqMaDateDue")))
             Assert.Equal(2, CInt(Row("SELECT tdeid FROM rfqtdesel WHERE rfqmaid = @p0", id)(0)))
             Assert.Equal(Contact, CInt(Row("SELECT AddCoCnId FROM rfqmacn WHERE RfqMaId = @p0", id)(0)))
+            ShowQuotes(cm)
+            Assert.True(ProgramSession.Ui(Function() cm.dgvRfqMaCn.LocateByValue("AddCoCnId", Contact) >= 0 AndAlso cm.dgvRfqTdeSel.LocateByValue("tdeid", 2) >= 0),
+                        "the new RFQ's vendor and trade are not on its tabs")
         Finally
             Close(cm)
         End Try

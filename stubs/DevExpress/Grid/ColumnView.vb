@@ -422,6 +422,7 @@ Namespace DevExpress.XtraGrid.Views.Base
             _ruleRows.Clear()
             If _focused <> GridControl.InvalidRowHandle AndAlso _focused >= _list.Count Then MoveFocus(If(_list.Count = 0, GridControl.InvalidRowHandle, _list.Count - 1), True, False)
             If _focused = GridControl.InvalidRowHandle AndAlso _list.Count > 0 Then MoveFocus(0, True, False)
+            If _grid IsNot Nothing AndAlso _grid.DetailKeyChanged(Me) Then ShowDetail()   ' (a new row numbered by the database)
             UpdateFooter()
         End Sub
         Public Sub PopulateColumns()
@@ -865,6 +866,9 @@ Namespace DevExpress.XtraGrid.Views.Base
             If moveGrid Then MoveGridToFocus()
             RaiseEvent FocusedRowChanged(Me, New FocusedRowChangedEventArgs(PublicHandle(handle)))
             SyncCurrency()
+            ShowDetail()
+        End Sub
+        Private Sub ShowDetail()
             If _grid Is Nothing Then Return
             ' Inside the grid's own row update the detail is shown afterwards (its layout must not change midway).
             If (_sync OrElse _inGrid > 0) AndAlso _grid.IsHandleCreated Then

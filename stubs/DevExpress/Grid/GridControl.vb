@@ -139,6 +139,16 @@ Namespace DevExpress.XtraGrid
         Private ReadOnly _detailTabs As New Dictionary(Of BaseView, TabControl)
         Private ReadOnly _detailSplits As New Dictionary(Of BaseView, SplitContainer)
         Private ReadOnly _expandedRows As New Dictionary(Of BaseView, DataRow)
+        Private ReadOnly _detailKeys As New Dictionary(Of BaseView, KeyValuePair(Of DataRow, String))
+        ' The shown row's key is no longer the one its detail rows were taken for: rows added under the new key show once shown anew.
+        Friend Function DetailKeyChanged(master As ColumnView) As Boolean
+            Dim k As KeyValuePair(Of DataRow, String) = Nothing
+            Return _detailKeys.TryGetValue(master, k) AndAlso k.Key IsNot Nothing AndAlso KeyOf(k.Key) <> k.Value
+        End Function
+        Private Shared Function KeyOf(row As DataRow) As String
+            If row.RowState = DataRowState.Detached OrElse row.RowState = DataRowState.Deleted Then Return Nothing
+            Return String.Join(vbTab, row.Table.ChildRelations.Cast(Of DataRelation)().SelectMany(Function(r) r.ParentColumns).Select(Function(c) Convert.ToString(row(c))))
+        End Function
         Friend Sub ShowDetail(master As ColumnView)
             Dim node = NodeOf(master)
             If node Is Nothing OrElse node.Nodes.Count = 0 Then Return
@@ -148,6 +158,7 @@ Namespace DevExpress.XtraGrid
             Dim gv = TryCast(master, DevExpress.XtraGrid.Views.Grid.GridView), shownRow As DataRow = Nothing, expanded As New List(Of Integer)
             Dim expanding = gv IsNot Nothing AndAlso drv IsNot Nothing AndAlso Not (_expandedRows.TryGetValue(master, shownRow) AndAlso shownRow Is drv.Row)
             _expandedRows(master) = drv?.Row
+            _detailKeys(master) = New KeyValuePair(Of DataRow, String)(drv?.Row, If(drv Is Nothing, Nothing, KeyOf(drv.Row)))
             Dim tabs As TabControl = Nothing
             If Not _detailTabs.TryGetValue(master, tabs) Then
                 tabs = New TabControl With {.Dock = DockStyle.Fill}
