@@ -331,13 +331,16 @@ Public Class BillingTimeReportsTests
         ProgramSession.Ui(Sub() admin.Close())
     End Sub
 
-    ' T-5: Admin → Employees lists the contacts tracked as resources (not the others), and a click on one shows its pay log.
+    ' T-5: Admin → Employees (opened a second time in the session) lists the contacts tracked as resources (not the others),
+    ' and a click on one shows its pay log.
     <Fact>
     Public Sub Employees_ListsTheContactsTrackedAsResources_WithTheirPayLog()
         Dim worker = Track("addcocn", "AddCoCnId", Exec("INSERT INTO addcocn (AddCnFn, AddCnLn, AddCoNu, AddCnInAct, ResourceTracking) VALUES (@p0, 'Field', 1, 0, 1)", name))
         Dim office = Track("addcocn", "AddCoCnId", Exec("INSERT INTO addcocn (AddCnFn, AddCnLn, AddCoNu, AddCnInAct, ResourceTracking) VALUES (@p0, 'Office', 1, 0, 0)", name))
         Track("hrpaylog", "AddCoCnId", worker)
         Exec("INSERT INTO hrpaylog (AddCoCnId, HrPayLogStatus, HrPayLogType, HrPayLogRate, HrPayLogNotes) VALUES (@p0, 1, 1, 31.5, @p1)", worker, name)
+        ProgramSession.Ui(Sub() main.btnEmployees.PerformClick())
+        CloseDocument(Shown(Of frmEmployees)())
         ProgramSession.Ui(Sub() main.btnEmployees.PerformClick())
         Dim employees = Shown(Of frmEmployees)()
         Dim h = ProgramSession.Ui(Function() employees.dgvEmployees.LocateByValue("AddCoCnId", worker))

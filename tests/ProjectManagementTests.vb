@@ -95,23 +95,25 @@ Public Class ProjectManagementTests
         Return dir
     End Function
 
-    ' PM-1: Home > Tasks lists every project's open tasks; a task typed into the grid is saved as an open task of the user.
+    ' PM-1: Home > Tasks lists every project's open tasks; a task typed into the grid is saved as an open task of the user,
+    ' without a project, and Refresh still lists it.
     <Fact>
     Public Sub Tasks_NewTaskInGrid_IsSavedOpenForUser()
-        Dim prj = NewProject()
         ProgramSession.Ui(Sub() main.btnTasks.PerformClick())
         Dim f = ProgramSession.Find(Of frmTasks)()
         Try
             ProgramSession.Ui(Sub()
                                   f.dgvIssMa.AddNewRow()
-                                  f.dgvIssMa.SetFocusedRowCellValue("PrjMaId", prj)
                                   f.dgvIssMa.SetFocusedRowCellValue(f.colIssMaDe, tag)
                                   f.dgvIssMa.UpdateCurrentRow()
                               End Sub)
-            Dim r = DbFixture.Row("SELECT * FROM issma WHERE PrjMaId = @p0", prj)
-            Assert.Equal(tag, r!IssMaDe)
+            Dim r = DbFixture.Row("SELECT * FROM issma WHERE IssMaDe = @p0", tag)
+            DbFixture.Track("issma", "IssMaId", CInt(r!IssMaId))
+            Assert.True(IsDBNull(r!PrjMaId))
             Assert.Equal(701, CInt(r!IssMaStId))
             Assert.Equal(CInt(modUsers.curUser), CInt(r!IssMaRes))
+            ClickItem(f.btnRefresh)
+            Assert.True(ProgramSession.Ui(Function() f.dgvIssMa.LocateByValue("IssMaDe", tag)) >= 0, "Refresh dropped the task")
         Finally
             Close(f)
         End Try

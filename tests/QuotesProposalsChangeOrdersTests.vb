@@ -216,7 +216,8 @@ Public Class QuotesProposalsChangeOrdersTests
     End Sub
 
     ' PR-4: with "Project Folders" on, two recipients' proposals selected and sent: each proposal's PDF (naming its own
-    ' recipient) lies in the project's Proposals folder and each recipient gets an Outlook draft that carries it.
+    ' recipient) lies in the project's Proposals folder and each recipient gets an Outlook draft that carries it; with
+    ' "Proposal Pricing" on it prints each phase's total once, after the phase's items.
     <Fact>
     Public Sub PR4_SendProposal_TwoRecipientsEachGetTheirOwnPdfInAnOutlookDraft()
         Dim prj = NewBiddingProject("Proposal send")
@@ -225,10 +226,15 @@ Public Class QuotesProposalsChangeOrdersTests
         Dim folders = CStr(Row("SELECT SettingValue FROM settings_instance WHERE SettingId = 'Project Folders'")(0))
         Dim outbox = IO.Directory.CreateDirectory(IO.Path.Combine(IO.Path.GetTempPath(), "pr4-outbox-" & Guid.NewGuid().ToString("N"))).FullName
         Environment.SetEnvironmentVariable("PRIROLIO_OUTLOOK_OUTBOX", outbox)
-        Exec("UPDATE settings_instance SET SettingValue = '1' WHERE SettingId = 'Project Folders'")
+        Dim pricing = CStr(Row("SELECT SettingValue FROM settings_instance WHERE SettingId = 'Proposal Pricing'")(0))
+        Exec("UPDATE settings_instance SET SettingValue = '1' WHERE SettingId IN ('Project Folders', 'Proposal Pricing')")
         Exec("INSERT INTO prjproscopes (CorMaId, PrjMaId, PrjProScopeDe, PrjProScopeNu, PrjProScopeType) VALUES (0, @p0, 'Excludes permits', 1, 402)", prj)
+        For Each p In {("Phase A", "10", 2), ("Phase A", "20", 3), ("Phase B", "30", 5), ("Phase B", "40", 7)}
+            Exec("INSERT INTO cmopayma (PrjMaId, CorMaId, CmoPayCl, CmoPayNo, CmoPayDe, CmoPayQt, CmoPayUp, PayItemType, CmoPaySt, CmoPayType) VALUES (@p0, 0, @p1, @p2, @p3, 1, @p4, 1, 1, 1)", prj, p.Item1, p.Item2, "Item " & p.Item2, p.Item3)
+        Next
         Dim f = OpenProposals(prj)
         Exec("UPDATE settings_instance SET SettingValue = @p0 WHERE SettingId = 'Project Folders'", folders)
+        Exec("UPDATE settings_instance SET SettingValue = @p0 WHERE SettingId = 'Proposal Pricing'", pricing)
         Dim folder = ""
         Try
             AddProposal(f, Contact, second)
@@ -258,6 +264,13 @@ Public Class QuotesProposalsChangeOrdersTests
                 Assert.Contains(CStr(r(2)), content)
                 Assert.True(content.Contains(CStr(Row("SELECT PrjMaDe FROM prjma WHERE PrjMaId = @p0", prj)(0))), content)
                 Assert.True(content.Contains("(Exclusions)"), content)   ' the scope's group by name
+                Dim texts = Text.RegularExpressions.Regex.Matches(content, "\(((?:\\.|[^\\)])*)\) Tj").Cast(Of Text.RegularExpressions.Match)().Select(Function(m) m.Groups(1).Value).ToList()
+                For Each phase In {("Phase A", "Item 20", 5D, "Item 30"), ("Phase B", "Item 40", 12D, Nothing)}
+                    Dim total = texts.IndexOf("Total " & phase.Item1)
+                    Assert.True(total > texts.IndexOf(phase.Item2) AndAlso texts.LastIndexOf("Total " & phase.Item1) = total, content)
+                    Assert.True(phase.Item4 Is Nothing OrElse total < texts.IndexOf(phase.Item4), content)
+                    Assert.Equal(phase.Item3.ToString("c2"), texts(total + 1))
+                Next
             Next
             Assert.Equal({1250D, 1250D}, Rows("SELECT PrjProTotal FROM prjprocn WHERE PrjMaId = @p0", prj).Select(Function(r) CDec(r(0))))
             Assert.Equal({"explorer.exe " & ProgramSession.Ui(Function() f.ProposalDirectory).TrimEnd("\"c)}, Opened(Sub() f.btnProposalFolder.PerformClick()))
@@ -265,7 +278,7 @@ Public Class QuotesProposalsChangeOrdersTests
             Close(f)
             If IO.Directory.Exists(folder) Then IO.Directory.Delete(IO.Path.GetDirectoryName(folder.TrimEnd(IO.Path.DirectorySeparatorChar)), True)
             IO.Directory.Delete(outbox, True)
-            Exec("DELETE FROM prjproscopes WHERE PrjMaId = @p0", prj)
+            Exec("DELETE FROM prjproscopes WHERE PrjMaId = @p0; DELETE FROM proposal_items WHERE ProjectId = @p0", prj)
         End Try
     End Sub
 

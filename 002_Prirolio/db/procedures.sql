@@ -1119,7 +1119,7 @@ BEGIN
   FROM resourceactual WHERE Project = p_ProjectId;
   UPDATE prjma SET PrjMaActCostLab = v_lab, PrjMaActCostEqp = v_eqp, PrjMaActCostMat = v_mat, PrjMaActCostSub = v_sub, PrjMaActCostOth = v_oth,
     PrjMaActCostLabHr = v_hr, PrjMaActCost = v_lab + v_eqp + v_mat + v_sub + v_oth,
-    PrjMaActMargin = IFNULL((IFNULL(PrjMaContPrice, 0) - PrjMaActCost) / NULLIF(PrjMaContPrice, 0) * 100, 0)
+    PrjMaActMargin = IFNULL((IFNULL(PrjMaContPrice, 0) - PrjMaActCost) / NULLIF(PrjMaContPrice, 0), 0)
   WHERE PrjMaId = p_ProjectId;
 END$$
 

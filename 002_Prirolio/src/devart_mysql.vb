@@ -11,7 +11,7 @@ Module devart_mysql
         Using cn = New MySqlConnection(csPrirolio)
             cn.Open()
             ' The schema and adapter are built only on the first call. Later calls reuse TA and
-            ' its original command, so sql is ignored.
+            ' its original command on this connection, so sql is ignored.
             If DT.Columns.Count = 0 Then
                 Dim cmd = New MySqlCommand(sql, cn)
                 TA = New MySqlDataAdapter(cmd)
@@ -24,6 +24,7 @@ Module devart_mysql
                 TA.FillSchema(DT, SchemaType.Source)
                 If LoadData Then TA.Fill(DT)
             Else
+                TA.SelectCommand.Connection = cn
                 If LoadData Then TA.Fill(DT)
 
             End If

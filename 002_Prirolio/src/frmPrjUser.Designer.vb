@@ -1158,7 +1158,7 @@ Partial Class frmPrjUser
         ' colPrjMaActMargin
         ' 
         colPrjMaActMargin.Caption = "Actual Margin"
-        colPrjMaActMargin.DisplayFormat.FormatString = "{0:n2} %"
+        colPrjMaActMargin.DisplayFormat.FormatString = "{0:p2}"
         colPrjMaActMargin.DisplayFormat.FormatType = DevExpress.Utils.FormatType.Numeric
         colPrjMaActMargin.FieldName = "PrjMaActMargin"
         colPrjMaActMargin.MinWidth = 23
@@ -1509,7 +1509,7 @@ Partial Class frmPrjUser
         ' colPrjMaEstMargin
         ' 
         colPrjMaEstMargin.Caption = "Estimated Margin"
-        colPrjMaEstMargin.DisplayFormat.FormatString = "{0:n2} %"
+        colPrjMaEstMargin.DisplayFormat.FormatString = "{0:p2}"
         colPrjMaEstMargin.DisplayFormat.FormatType = DevExpress.Utils.FormatType.Numeric
         colPrjMaEstMargin.FieldName = "PrjMaEstMargin"
         colPrjMaEstMargin.MinWidth = 23

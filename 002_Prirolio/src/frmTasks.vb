@@ -432,7 +432,7 @@ Public Class frmTasks
     ''' refill with these parameters; grid edits and deletes are saved at once.
     ''' </summary>
     Private Sub LoadPrjTasks()
-        sqlIssMaPar = " WHERE PrjMaId LIKE @PrjMaId AND IssMaStId LIKE @IssMaSt AND IFNULL(CmoPayMaId, '') LIKE @PayItem" & If(frmType = "Work Order", " AND CorMaId = @CorMaId", "")
+        sqlIssMaPar = " WHERE IFNULL(PrjMaId, '') LIKE @PrjMaId AND IssMaStId LIKE @IssMaSt AND IFNULL(CmoPayMaId, '') LIKE @PayItem" & If(frmType = "Work Order", " AND CorMaId = @CorMaId", "")
         sqlIssMaActive = "SELECT * FROM issma" & sqlIssMaPar
         sqlIssItemPar = " WHERE IssMaId = @IssMaId"
         sqlIssItemActive = "SELECT * FROM issitem" & sqlIssItemPar

@@ -410,7 +410,7 @@ Partial Class frmTemplates
         'colPrjMaActMargin
         '
         Me.colPrjMaActMargin.Caption = "Actual Margin"
-        Me.colPrjMaActMargin.DisplayFormat.FormatString = "{0:n2} %"
+        Me.colPrjMaActMargin.DisplayFormat.FormatString = "{0:p2}"
         Me.colPrjMaActMargin.DisplayFormat.FormatType = DevExpress.Utils.FormatType.Numeric
         Me.colPrjMaActMargin.FieldName = "PrjMaActMargin"
         Me.colPrjMaActMargin.MinWidth = 23
@@ -751,7 +751,7 @@ Partial Class frmTemplates
         'colPrjMaEstMargin
         '
         Me.colPrjMaEstMargin.Caption = "Estimated Margin"
-        Me.colPrjMaEstMargin.DisplayFormat.FormatString = "{0:n2} %"
+        Me.colPrjMaEstMargin.DisplayFormat.FormatString = "{0:p2}"
         Me.colPrjMaEstMargin.DisplayFormat.FormatType = DevExpress.Utils.FormatType.Numeric
         Me.colPrjMaEstMargin.FieldName = "PrjMaEstMargin"
         Me.colPrjMaEstMargin.MinWidth = 23

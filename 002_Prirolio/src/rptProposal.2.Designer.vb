@@ -372,6 +372,7 @@ Partial Class rptProposal
         Me.XrTableCell14.StylePriority.UseFont = False
         Me.XrTableCell14.Name = "XrTableCell14"
         Me.XrTableCell14.TextFormatString = "{0:c2}"
+        Me.XrTableCell14.Summary = New DevExpress.XtraReports.UI.XRSummary() With {.Running = DevExpress.XtraReports.UI.SummaryRunning.Group}
         Me.XrTableCell14.Weight = 1.0R
         Me.XrTableCell14.Summary = New DevExpress.XtraReports.UI.XRSummary() With {.Running = DevExpress.XtraReports.UI.SummaryRunning.Group}
         '
@@ -469,6 +470,7 @@ Partial Class rptProposal
         'grfPhase
         '
         Me.grfPhase.Controls.AddRange(New DevExpress.XtraReports.UI.XRControl() {Me.XrTable3})
+        Me.grfPhase.Level = 1
         Me.grfPhase.HeightF = 20.0!
         Me.grfPhase.Name = "grfPhase"
         '

@@ -548,7 +548,7 @@ Partial Class xucWorkOrderInfo
         ' colPrjMaEstMargin
         ' 
         colPrjMaEstMargin.Caption = "Estimated Margin"
-        colPrjMaEstMargin.DisplayFormat.FormatString = "{0:n2} %"
+        colPrjMaEstMargin.DisplayFormat.FormatString = "{0:p2}"
         colPrjMaEstMargin.DisplayFormat.FormatType = DevExpress.Utils.FormatType.Numeric
         colPrjMaEstMargin.FieldName = "PrjMaEstMargin"
         colPrjMaEstMargin.MinWidth = 23
