@@ -98,12 +98,14 @@ Public Class ProjectTests
         Return If(IO.File.Exists(log), IO.File.ReadAllLines(log), {})
     End Function
 
-    ' P-1: the status links of the nav bar filter the project grid and recount the statuses, not the stages. A name typed
-    ' into a project's cell is saved once another row is clicked (the grid's change handler posts the row once).
+    ' P-1: the status links of the nav bar filter the project grid and recount the statuses, not the stages; the margin,
+    ' stored as a share, shows as a percentage. A name typed into a project's cell is saved once another row is clicked
+    ' (the grid's change handler posts the row once).
     <Fact>
     Public Sub Browse_StatusLinkShowsOnlyProjectsOfThatStatus()
         Dim name = "P1 browse " & Guid.NewGuid().ToString("N").Substring(0, 8)
         Dim id = NewProject(name, 2)
+        Scalar("UPDATE prjma SET PrjMaEstMargin = 0.0909 WHERE PrjMaId = @p0", id)
         Dim other = NewProject(name & " b", 2)
         Try
             Dim f = OpenProjects()
@@ -115,6 +117,7 @@ Public Class ProjectTests
             Assert.Equal({"Active", "On Hold"}, NavCaptions(f, "Project Stage")) ' the stages keep their names, counted or not
 
             WaitFor("the projects listed", Function() f.dgvProjects.LocateByValue("PrjMaId", other) >= 0)
+            Assert.Equal((0.0909D).ToString("p2"), ProgramSession.Ui(Function() f.dgvProjects.GetRowCellDisplayText(f.dgvProjects.LocateByValue("PrjMaId", id), "PrjMaEstMargin")))
             ClickCell(f.dgvProjects, ProgramSession.Ui(Function() f.dgvProjects.LocateByValue("PrjMaId", id)), "PrjMaDe")
             Type(name & " renamed")   ' (F2 opens the project's dialog here)
             ClickCell(f.dgvProjects, ProgramSession.Ui(Function() f.dgvProjects.LocateByValue("PrjMaId", other)), "PrjMaDe")

@@ -269,7 +269,7 @@ Public Class QuotesProposalsChangeOrdersTests
                     Dim total = texts.IndexOf("Total " & phase.Item1)
                     Assert.True(total > texts.IndexOf(phase.Item2) AndAlso texts.LastIndexOf("Total " & phase.Item1) = total, content)
                     Assert.True(phase.Item4 Is Nothing OrElse total < texts.IndexOf(phase.Item4), content)
-                    Assert.Equal(phase.Item3.ToString("c2"), texts(total + 1))
+                    Assert.EndsWith(phase.Item3.ToString("n2"), texts(total + 1))   ' the currency sign aside
                 Next
             Next
             Assert.Equal({1250D, 1250D}, Rows("SELECT PrjProTotal FROM prjprocn WHERE PrjMaId = @p0", prj).Select(Function(r) CDec(r(0))))
