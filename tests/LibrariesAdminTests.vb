@@ -233,30 +233,42 @@ Public Class LibrariesAdminTests
     End Function
 
     ' L-4: a project's cost model > Pay Item Library opens the editable library, the pay items of the Cost DB project
-    ' (instance setting "Default Cost DB"); a description typed in its grid is saved when the row is left.
+    ' (instance setting "Default Cost DB"); Import from Excel fills it from a workbook's LibraryPayItems sheet, a
+    ' description typed in its grid is saved when the row is left, and Delete takes the selected row from the database.
     <Fact>
-    Public Sub PayItemLibrary_FromCostModel_TypedDescriptionIsSaved()
+    Public Sub PayItemLibrary_FromCostModel_ImportedTypedAndDeleted()
         Dim library = CInt(Scalar("SELECT SettingValue FROM settings_instance WHERE SettingId = 'Default Cost DB'"))
-        Dim items = {NewPayItem(library, 1, 0), NewPayItem(library, 1, 0)}
-        For Each i In items
-            Track("cmopayma", "CmoPayId", i)
-            Exec("UPDATE cmopayma SET CmoPayDe = @p1, CmoPayUm = 'EA' WHERE CmoPayId = @p0", i, Tag & " " & i)
-        Next
+        Dim book = IO.Path.Combine(IO.Path.GetTempPath(), Tag & ".xlsx")
+        Using wb As New ClosedXML.Excel.XLWorkbook()
+            Dim ws = wb.Worksheets.Add("LibraryPayItems")
+            For Each c In {(1, 1, "Pay Item Id"), (1, 2, "Description"), (1, 3, "UM"), (1, 4, "Unit Price"), (1, 5, "Notes"),
+                           (2, 2, Tag & " curb"), (2, 3, "LF"), (3, 2, Tag & " walk"), (3, 3, "SF")}
+                ws.Cell(c.Item1, c.Item2).Value = c.Item3
+            Next
+            ws.Cell(2, 4).Value = 12.5 : ws.Cell(3, 4).Value = 4.25
+            wb.SaveAs(book)
+        End Using
         Dim prj = Project()
         ProgramSession.Ui(Sub() OpenCostModel(prj))
         Dim costModel = ProgramSession.Ui(Function() Application.OpenForms.OfType(Of frmPrjCmo)().Single(Function(f) f.curProject = prj))
         ClickItem(costModel.btnPayItemLibrary)
         Dim libraryForm = WaitForm(Of frmCmoPayLib)()
         Dim view = libraryForm.dgvPayLibrary
+        ClickItem(libraryForm.btnImportExcel)
+        Dim dialog = WaitForm(Of Form)(Function(f) f.Text = "Open")
+        Click(ProgramSession.Ui(Function() ProgramSession.AllControls(dialog).OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown)))   ' its file name
+        Type(book)
+        Key("Return")
+        IO.File.Delete(book)
+        Dim items = Rows("SELECT CmoPayId FROM cmopayma WHERE PrjMaId = @p0 AND CmoPayDe LIKE @p1 ORDER BY CmoPayDe", library, Tag & "%").Select(Function(r) Track("cmopayma", "CmoPayId", CInt(r(0)))).ToArray()
+        Assert.Equal(2, items.Length)
         Dim handle = Function(i As Integer) ProgramSession.Ui(Function() view.LocateByValue("CmoPayId", i))
         Assert.True(handle(items(0)) >= 0 AndAlso handle(items(1)) >= 0, "the library's pay items are not listed")
         TypeCell(view, handle(items(0)), "CmoPayDe", Tag & " edited")
         LeaveRow(view, handle(items(1)), "CmoPayDe")
-        For i = 1 To 20
-            If CStr(Row("SELECT CmoPayDe FROM cmopayma WHERE CmoPayId = @p0", items(0))(0)) = Tag & " edited" Then Exit For
-            ProgramSession.Pump()
-        Next
-        Assert.Equal(Tag & " edited", CStr(Row("SELECT CmoPayDe FROM cmopayma WHERE CmoPayId = @p0", items(0))(0)))
+        ProgramSession.Answers.Enqueue(DialogResult.Yes)   ' "Are you sure you want to Delete all the selected rows?"
+        ClickItem(libraryForm.btnDeletRows)
+        Assert.Equal({Tag & " edited"}, Rows("SELECT CmoPayDe FROM cmopayma WHERE CmoPayId IN (@p0, @p1)", items(0), items(1)).Select(Function(r) CStr(r(0))))
         Close(libraryForm)
         Close(costModel)
     End Sub
