@@ -86,7 +86,8 @@ Public Class CostModelTests
         ProgramSession.Pump()
     End Sub
 
-    ' CM-16: Export to Excel writes the clicked grid into the project's Estimate folder and opens the workbook.
+    ' CM-16: Export to Excel writes the clicked grid into the project's Estimate folder and opens the workbook; Find/Replace
+    ' replaces the text of a task's Description picked with Layout Options > Multi-Cell Select, on screen and saved.
     <Fact>
     Public Sub ExportToExcel_WritesTheGridIntoTheEstimateFolderAndOpensIt()
         Dim prj = NewProject()
@@ -102,6 +103,16 @@ Public Class CostModelTests
             Dim book = IO.Directory.GetFiles(IO.Path.Combine(dir, "Estimate"), "*_" & prj & "_PayItems_*.xlsx").Single()
             ProgramSession.Pump(1000)
             Assert.Equal({book}, IO.File.ReadAllLines(log))
+            Exec("UPDATE cmocosma SET CmoCosMaDe = 'Excavation haul' WHERE CmoCosMaId = @p0", NewTask(CInt(Row("SELECT CmoPayId FROM cmopayma WHERE PrjMaId = @p0", prj)(0)), 1))
+            Click(cm.btnRefreshData)
+            ClickCell(cm.dgvCmoCosMa, 0, "CmoCosMaDe")
+            ProgramSession.Ui(Sub() ProgramSession.Main.RibbonControl1.Items.Cast(Of DevExpress.XtraBars.BarItem)().Single(Function(i) i.Caption = "Multi-Cell Select").PerformClick())
+            ClickCell(cm.dgvCmoCosMa, 0, "CmoCosMaDe")
+            Input("Find and Replace", "Excavation")
+            Input("Find and Replace", "Digging")
+            Click(cm.btnFindReplace)
+            Assert.Equal("Digging haul", ProgramSession.Ui(Function() cm.dgvCmoCosMa.GetRowCellValue(0, "CmoCosMaDe")))
+            Assert.Equal("Digging haul", Row("SELECT CmoCosMaDe FROM cmocosma WHERE PrjMaId = @p0", prj)(0))
         Finally
             If IO.Directory.Exists(dir) Then IO.Directory.Delete(dir, True)
         End Try

@@ -800,7 +800,8 @@ Namespace DevExpress.XtraGrid.Views.Base
             If item Is Nothing Then Return
             Dim old = ValueOf(item, column.FieldName)
             StoreValue(item, column.FieldName, value)
-            If IsNewItemRow(rowHandle) OrElse TypeOf item Is DataRowView AndAlso DirectCast(item, DataRowView).IsEdit Then _dirty = True
+            ' a value set in the focused row marks it modified, so UpdateCurrentRow (or leaving it) validates and posts it (RowUpdated)
+            If IsNewItemRow(rowHandle) OrElse item Is GetRow(_focused) OrElse TypeOf item Is DataRowView AndAlso DirectCast(item, DataRowView).IsEdit Then _dirty = True
             RefreshRow(rowHandle)
             RaiseEvent CellValueChanged(Me, New CellValueChangedEventArgs(PublicHandle(rowHandle), column, value, old))
         End Sub

@@ -489,8 +489,9 @@ Namespace DevExpress.XtraGrid.Views.Grid
         Public Sub HideCustomization()
             _customization?.Close()
         End Sub
+        ' Cells are selected only in cell selection (MultiSelect with CellSelect); a row selection selects none.
         Public Function GetSelectedCells() As GridCell()
-            If _dgv Is Nothing Then Return If(FocusedRowHandle >= 0, {New GridCell(FocusedRowHandle, FocusedColumn)}, New GridCell() {})
+            If _dgv Is Nothing OrElse Not (OptionsSelection.MultiSelect AndAlso OptionsSelection.MultiSelectMode = GridMultiSelectMode.CellSelect) Then Return New GridCell() {}
             Return _dgv.SelectedCells.Cast(Of DataGridViewCell).Where(Function(c) TypeOf _dgv.Columns(c.ColumnIndex).Tag Is GridColumn).
                 Select(Function(c) New GridCell(c.RowIndex, DirectCast(_dgv.Columns(c.ColumnIndex).Tag, GridColumn))).ToArray()
         End Function
