@@ -19,7 +19,7 @@ Namespace DevExpress.XtraGrid
         Friend Function GetField(item As Object, fieldName As String) As Object
             If item Is Nothing OrElse String.IsNullOrEmpty(fieldName) Then Return Nothing
             Dim row = RowOf(item)
-            If row IsNot Nothing Then Return If(row.Table.Columns.Contains(fieldName) AndAlso row.RowState <> DataRowState.Deleted, row(fieldName), Nothing)
+            If row IsNot Nothing Then Return If(row.Table.Columns.Contains(fieldName) AndAlso row.HasVersion(DataRowVersion.Default), row(fieldName), Nothing)
             Dim pd = TypeDescriptor.GetProperties(item).Find(fieldName, True)
             Return pd?.GetValue(item)
         End Function

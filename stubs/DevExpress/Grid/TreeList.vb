@@ -39,8 +39,24 @@ Namespace DevExpress.XtraTreeList
         Public ReadOnly Property OptionsFind As New TreeListOptionsFind()
         Public ReadOnly Property OptionsSelection As New TreeListOptionsSelection()
         Public ReadOnly Property ActiveFilter As New TreeListFilter(Me)
-        Public Property KeyFieldName As String = "ID"
-        Public Property ParentFieldName As String = "ParentID"
+        Private _keyField As String = "ID", _parentField As String = "ParentID"
+        ' The nodes are built anew by the key and parent fields they are given (also after DataSource).
+        Public Property KeyFieldName As String
+            Get
+                Return _keyField
+            End Get
+            Set(value As String)
+                _keyField = value : RefreshDataSource()
+            End Set
+        End Property
+        Public Property ParentFieldName As String
+            Get
+                Return _parentField
+            End Get
+            Set(value As String)
+                _parentField = value : RefreshDataSource()
+            End Set
+        End Property
         Public Property RootValue As Object = 0
         Public Property HierarchyColumn As TreeListColumn
         Public Property TreeLevelWidth As Integer = 18
@@ -216,8 +232,19 @@ Namespace DevExpress.XtraTreeList
                 Return s
             End Get
         End Property
+        ' A deleted parent's child nodes are deleted with it.
         Public Sub DeleteSelectedNodes()
-            For Each n In Selection
+            Dim doomed As New List(Of TreeListNode)
+            Dim take As Action(Of TreeListNode) = Nothing
+            take = Sub(n)
+                       If doomed.Contains(n) Then Return
+                       doomed.Add(n)
+                       For Each c In n.Nodes
+                           take(c)
+                       Next
+                   End Sub
+            Selection.ForEach(take)
+            For Each n In doomed
                 Dim drv = TryCast(n.DataItem, DataRowView)
                 If drv IsNot Nothing Then drv.Delete() Else GridData.RowOf(n.DataItem)?.Delete()
             Next

@@ -98,28 +98,36 @@ Namespace DevExpress.XtraVerticalGrid
             If _record >= _list.Count Then _record = 0
             ShowRecord()
         End Sub
-        ' One grid row per visible row of the tree (category rows as headers, editor rows with their value).
+        ' One grid row per visible row of the tree (category rows as headers, editor rows with their value). The same
+        ' rows are updated in place: the grid may still be handling a key in one of them (Return after an edit).
         Friend Sub ShowRecord()
             If _init Then Return
             _sync = True
-            _dgv.Rows.Clear()
-            _rowsShown.Clear()
-            _dgv.Columns(0).Width = RowHeaderWidth
+            Dim shown As New List(Of BaseRow)
             Dim add As Action(Of IEnumerable(Of BaseRow)) = Nothing
             add = Sub(rows)
-                      For Each r In rows
-                          If Not r.Visible Then Continue For
-                          _rowsShown.Add(r)
-                          Dim i = _dgv.Rows.Add(r.Properties.Caption, If(TypeOf r Is CategoryRow, "", CellText(r)))
-                          If TypeOf r Is CategoryRow Then
-                              _dgv.Rows(i).DefaultCellStyle.Font = New Font(_dgv.Font, FontStyle.Bold)
-                              _dgv.Rows(i).ReadOnly = True
-                          End If
-                          If r.AppearanceCell.Options.UseFont Then _dgv.Rows(i).Cells(1).Style.Font = r.AppearanceCell.Font
+                      For Each r In rows.Where(Function(x) x.Visible)
+                          shown.Add(r)
                           add(r.ChildRows)
                       Next
                   End Sub
             add(Rows)
+            If Not shown.SequenceEqual(_rowsShown) OrElse _dgv.RowCount <> shown.Count Then
+                _dgv.Rows.Clear()
+                _rowsShown.Clear()
+                _rowsShown.AddRange(shown)
+                If shown.Count > 0 Then _dgv.Rows.Add(shown.Count)
+            End If
+            _dgv.Columns(0).Width = RowHeaderWidth
+            For i = 0 To shown.Count - 1
+                Dim r = shown(i)
+                _dgv.Rows(i).SetValues(r.Properties.Caption, If(TypeOf r Is CategoryRow, "", CellText(r)))
+                If TypeOf r Is CategoryRow Then
+                    _dgv.Rows(i).DefaultCellStyle.Font = New Font(_dgv.Font, FontStyle.Bold)
+                    _dgv.Rows(i).ReadOnly = True
+                End If
+                If r.AppearanceCell.Options.UseFont Then _dgv.Rows(i).Cells(1).Style.Font = r.AppearanceCell.Font
+            Next
             _sync = False
         End Sub
         Private Function CellText(r As BaseRow) As String
