@@ -315,7 +315,7 @@ Public Class BillingTimeReportsTests
     Public Sub TimesheetAdmin_ApproveSubmittedSheet_ApprovesSheetAndEntries()
         Dim sheetId = Track("timesheet", "TimeSheetId", Exec("INSERT INTO timesheet (TimeSheetDate, TimeSheetResp, TimeSheetStatus) VALUES ('2026-11-02', @p0, 20)", curUser))
         Track("resourceactual", "TimeSheetId", sheetId)
-        Exec("INSERT INTO resourceactual (TimeSheetId, ResourceActualStatus) VALUES (@p0, 20)", sheetId)
+        Exec("INSERT INTO resourceactual (TimeSheetId, ResourceActualStatus, Resource, ResourceDescription) VALUES (@p0, 20, @p1, @p2)", sheetId, curUser, name)
         ProgramSession.Ui(Sub() main.btnTimeSheetAdmin.PerformClick())
         Dim admin = Shown(Of frmTimeSheet)()
         WaitFor(Function() admin.dgvTimeSheet.LocateByValue("TimeSheetId", sheetId) >= 0, "the submitted sheet is not listed")
@@ -328,6 +328,15 @@ Public Class BillingTimeReportsTests
         Assert.Equal(30, CInt(sheet("TimeSheetStatus")))
         Assert.Equal(CInt(curUser), CInt(sheet("TimeSheetAppBy")))
         Assert.Equal(30, CInt(Row("SELECT ResourceActualStatus FROM resourceactual WHERE TimeSheetId = @p0", sheetId)(0)))
+        ' Timesheet Report: the employee typed into the viewer's Employee box, Submit prints that employee's entries.
+        ProgramSession.Ui(Sub() admin.btnTimesheetReport.PerformClick())
+        Dim viewer = Shown(Of frmRptViewer)()
+        Click(ProgramSession.Ui(Function() ProgramSession.AllControls(viewer).OfType(Of TextBox)().Single(Function(t) t.Name = "parResource")))
+        Key("ctrl+a")
+        Type(CStr(curUser))
+        Click(ProgramSession.Ui(Function() ProgramSession.AllControls(viewer).OfType(Of Button)().Single(Function(b) b.Text = "Submit")))
+        Assert.Contains(name, ViewerText(viewer))
+        ProgramSession.Ui(Sub() viewer.Close())
         ProgramSession.Ui(Sub() admin.Close())
     End Sub
 

@@ -277,6 +277,24 @@ Public Class LibrariesAdminTests
         Track("trade", "TdeId", CInt(trade("TdeId")))
         Assert.Equal("Excavation and Fill", CStr(trade("TdeDesc")))
         Close(trades)
+        ' Delete in the reopened tab: the imported trade, then a parent (its child goes with it); Refresh still shows the table.
+        Dim parent = Track("trade", "TdeId", Exec("INSERT INTO trade (TdeCode, TdeDesc, TradeParent) VALUES ('P', @p0, 0)", Tag & " parent"))
+        Track("trade", "TdeId", Exec("INSERT INTO trade (TdeCode, TdeDesc, TradeParent) VALUES ('C', @p0, @p1)", Tag & " child", parent))
+        trades = Open(Of frmTdeSetup)("btnCostItemTrades")
+        ClickItem(trades.btnRefresh)
+        Dim list = ProgramSession.Ui(Function() trades.tlsTrades.Controls.OfType(Of DataGridView)().Single())
+        Dim shownTexts = Function() ProgramSession.Ui(Function() list.Rows.Cast(Of DataGridViewRow)().SelectMany(Function(r) r.Cells.Cast(Of DataGridViewCell)()).Select(Function(c) CStr(c.FormattedValue)).ToList())
+        For Each desc In {"Excavation and Fill", Tag & " parent"}
+            Dim cell = ProgramSession.Ui(Function() list.Rows.Cast(Of DataGridViewRow)().SelectMany(Function(r) r.Cells.Cast(Of DataGridViewCell)()).Single(Function(c) desc.Equals(c.FormattedValue)))
+            Click(list, ProgramSession.Ui(Function() list.GetCellDisplayRectangle(cell.ColumnIndex, cell.RowIndex, False).Location + New Size(10, 5)))
+            ClickItem(trades.btnDelete)
+            Assert.DoesNotContain(desc, shownTexts())
+        Next
+        Assert.Empty(Rows("SELECT 1 FROM trade WHERE TdeId = @p0 OR TdeDesc LIKE @p1", trade("TdeId"), Tag & "%"))
+        Track("trade", "TdeId", Exec("INSERT INTO trade (TdeCode, TdeDesc, TradeParent) VALUES ('L', @p0, 0)", Tag & " later"))
+        ClickItem(trades.btnRefresh)
+        Assert.Contains(Tag & " later", shownTexts())
+        Close(trades)
     End Sub
 
     ' L-8 (and the entity lists of AD-3): a scope group added in Scope Groups, then a scope of that group in the scope

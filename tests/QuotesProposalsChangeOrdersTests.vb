@@ -494,6 +494,19 @@ Public Class QuotesProposalsChangeOrdersTests
             Dim target = CDec(Row("SELECT PrjMaTarget FROM prjma WHERE PrjMaId = @p0", prj)(0))
             AssertValues(Row("SELECT * FROM cmopayma WHERE CmoPayId = @p0", pay), ("CmoPayQt", 50), ("CmoPayCostTot", 1350), ("CmoPayTot", 1350 * (1 + target / 100)))
             Assert.Equal(1350 * (1 + target / 100), CDec(Row("SELECT CorMaTotal FROM corma WHERE CorMaId = @p0", co)(0)))   ' the other item is at 0
+            ' Edit Pay Item: a plug cost typed into its vertical grid and committed with Return is saved, and the program goes on.
+            ClickCell(cm.dgvCmoPayMa, payRow(), "CmoPayDe")
+            ClickItem(cm.btnEditPayItem)
+            Dim editor = ProgramSession.Find(Of frmEditPayItem)()
+            Dim plug = ProgramSession.Ui(Function() editor.vgcPlugValues.Controls.OfType(Of DataGridView)().Single())
+            Dim cell = ProgramSession.Ui(Function() plug.GetCellDisplayRectangle(1, plug.Rows.Cast(Of DataGridViewRow)().First(Function(r) CStr(r.Cells(0).Value) = "Labor Unit").Index, False))
+            Dim shown = ProgramSession.Messages.Count
+            Click(plug, New Point(cell.X + 20, cell.Y + cell.Height \ 2))
+            Type("12")
+            Key("Return")
+            Assert.Empty(ProgramSession.Messages.Skip(shown))
+            Assert.Equal(12D, CDec(Row("SELECT CmoPayCostPlugLabUp FROM cmopayma WHERE CmoPayId = @p0", pay)(0)))
+            ProgramSession.Ui(Sub() editor.Close())
         Finally
             CloseCostModels(co)
             Close(uc.FindForm())
