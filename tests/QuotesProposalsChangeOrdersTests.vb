@@ -495,6 +495,7 @@ Public Class QuotesProposalsChangeOrdersTests
             AssertValues(Row("SELECT * FROM cmopayma WHERE CmoPayId = @p0", pay), ("CmoPayQt", 50), ("CmoPayCostTot", 1350), ("CmoPayTot", 1350 * (1 + target / 100)))
             Assert.Equal(1350 * (1 + target / 100), CDec(Row("SELECT CorMaTotal FROM corma WHERE CorMaId = @p0", co)(0)))   ' the other item is at 0
             ' Edit Pay Item: a plug cost typed into its vertical grid and committed with Return is saved, and the program goes on.
+            Exec("UPDATE corma SET PrjMaTarget = @p1 WHERE CorMaId = @p0", co, target)   ' the editor reads the change order's target
             ClickCell(cm.dgvCmoPayMa, payRow(), "CmoPayDe")
             ClickItem(cm.btnEditPayItem)
             Dim editor = ProgramSession.Find(Of frmEditPayItem)()
