@@ -223,7 +223,7 @@ Public Class BillingTimeReportsTests
         Dim labour = CInt(Row("SELECT ResourceId FROM usersettings WHERE UserId = @p0", ProgramSession.LoginName)(0))   ' the seeded user's own
         Dim sheetId = Track("timesheet", "TimeSheetId", Exec("INSERT INTO timesheet (TimeSheetDate, TimeSheetResp, TimeSheetStatus) VALUES (CURDATE(), @p0, 10)", curUser))
         Track("resourceactual", "TimeSheetId", sheetId)
-        ' T-3/T-5: the user's pay log says "Use Resource Rate": the entry (no rate of its own) is priced at the resource's 40
+        ' T-3/T-5: the user's pay log says "Use Resource Rate": the entry (no rate of its own) is priced at the resource's 40 (the seeded rate)
         Track("hrpaylog", "HrPayLogId", Exec("INSERT INTO hrpaylog (AddCoCnId, HrPayLogStatus, HrPayLogStart, HrPayLogRate, ResourceId, ResourceRate) VALUES (@p0, 1, NOW(), 30, @p1, 1)", curUser, labour))
         ProgramSession.Ui(Sub() UserHome.titMyTimesheets.PerformItemClick())
         Dim sheets = Shown(Of frmTimeSheet)()
