@@ -223,7 +223,7 @@ Public Class BillingTimeReportsTests
         Dim labour = CInt(Row("SELECT ResourceId FROM usersettings WHERE UserId = @p0", ProgramSession.LoginName)(0))   ' the seeded user's own
         Dim sheetId = Track("timesheet", "TimeSheetId", Exec("INSERT INTO timesheet (TimeSheetDate, TimeSheetResp, TimeSheetStatus) VALUES (CURDATE(), @p0, 10)", curUser))
         Track("resourceactual", "TimeSheetId", sheetId)
-        ' T-3/T-5: the user's pay log says "Use Resource Rate": the entry (no rate of its own) is priced at the resource's 40
+        ' T-3/T-5: the user's pay log says "Use Resource Rate": the entry (no rate of its own) is priced at the resource's 40 (the seeded rate)
         Track("hrpaylog", "HrPayLogId", Exec("INSERT INTO hrpaylog (AddCoCnId, HrPayLogStatus, HrPayLogStart, HrPayLogRate, ResourceId, ResourceRate) VALUES (@p0, 1, NOW(), 30, @p1, 1)", curUser, labour))
         ProgramSession.Ui(Sub() UserHome.titMyTimesheets.PerformItemClick())
         Dim sheets = Shown(Of frmTimeSheet)()
@@ -307,20 +307,20 @@ Public Class BillingTimeReportsTests
         CloseDocument(expenses)
     End Sub
 
-    ' T-2: Timesheet Admin lists submitted sheets with the admin group shown; Approve sets the sheet and its entries to 30.
+    ' T-2: Timesheet Admin lists submitted sheets with the admin group shown; a sheet clicked shows its entries on its
+    ' Resources tab; Approve sets the sheet and its entries to 30.
     <Fact>
     Public Sub TimesheetAdmin_ApproveSubmittedSheet_ApprovesSheetAndEntries()
         Dim sheetId = Track("timesheet", "TimeSheetId", Exec("INSERT INTO timesheet (TimeSheetDate, TimeSheetResp, TimeSheetStatus) VALUES ('2026-11-02', @p0, 20)", curUser))
         Track("resourceactual", "TimeSheetId", sheetId)
-        Exec("INSERT INTO resourceactual (TimeSheetId, ResourceActualStatus, Resource, ResourceDescription) VALUES (@p0, 20, @p1, @p2)", sheetId, curUser, name)
+        Dim entry = Exec("INSERT INTO resourceactual (TimeSheetId, ResourceActualStatus, Resource, ResourceDescription) VALUES (@p0, 20, @p1, @p2)", sheetId, curUser, name)
         ProgramSession.Ui(Sub() main.btnTimeSheetAdmin.PerformClick())
         Dim admin = Shown(Of frmTimeSheet)()
         WaitFor(Function() admin.dgvTimeSheet.LocateByValue("TimeSheetId", sheetId) >= 0, "the submitted sheet is not listed")
         Assert.True(ProgramSession.Ui(Function() admin.pgrAdmin.Visible), "the Approve/Reject group is hidden")
-        ProgramSession.Ui(Sub()
-                              admin.dgvTimeSheet.FocusedRowHandle = admin.dgvTimeSheet.LocateByValue("TimeSheetId", sheetId)
-                              admin.btnApprove.PerformClick()
-                          End Sub)
+        ClickCell(admin.dgvTimeSheet, ProgramSession.Ui(Function() admin.dgvTimeSheet.LocateByValue("TimeSheetId", sheetId)), "TimeSheetDate")
+        WaitFor(Function() admin.dgvActual.RowCount = 1 AndAlso admin.dgvActual.LocateByValue("ResourceActualUid", entry) = 0, "the sheet's entry is not on its Resources tab")
+        ProgramSession.Ui(Sub() admin.btnApprove.PerformClick())
         Dim sheet = Row("SELECT TimeSheetStatus, TimeSheetAppBy FROM timesheet WHERE TimeSheetId = @p0", sheetId)
         Assert.Equal(30, CInt(sheet("TimeSheetStatus")))
         Assert.Equal(CInt(curUser), CInt(sheet("TimeSheetAppBy")))
@@ -337,13 +337,16 @@ Public Class BillingTimeReportsTests
         ProgramSession.Ui(Sub() admin.Close())
     End Sub
 
-    ' T-5: Admin → Employees lists the contacts tracked as resources (not the others), and a click on one shows its pay log.
+    ' T-5: Admin → Employees (opened a second time in the session) lists the contacts tracked as resources (not the others),
+    ' and a click on one shows its pay log.
     <Fact>
     Public Sub Employees_ListsTheContactsTrackedAsResources_WithTheirPayLog()
         Dim worker = Track("addcocn", "AddCoCnId", Exec("INSERT INTO addcocn (AddCnFn, AddCnLn, AddCoNu, AddCnInAct, ResourceTracking) VALUES (@p0, 'Field', 1, 0, 1)", name))
         Dim office = Track("addcocn", "AddCoCnId", Exec("INSERT INTO addcocn (AddCnFn, AddCnLn, AddCoNu, AddCnInAct, ResourceTracking) VALUES (@p0, 'Office', 1, 0, 0)", name))
         Track("hrpaylog", "AddCoCnId", worker)
         Exec("INSERT INTO hrpaylog (AddCoCnId, HrPayLogStatus, HrPayLogType, HrPayLogRate, HrPayLogNotes) VALUES (@p0, 1, 1, 31.5, @p1)", worker, name)
+        ProgramSession.Ui(Sub() main.btnEmployees.PerformClick())
+        CloseDocument(Shown(Of frmEmployees)())
         ProgramSession.Ui(Sub() main.btnEmployees.PerformClick())
         Dim employees = Shown(Of frmEmployees)()
         Dim h = ProgramSession.Ui(Function() employees.dgvEmployees.LocateByValue("AddCoCnId", worker))
