@@ -208,6 +208,7 @@ Public Class QuotesProposalsChangeOrdersTests
             Dim expected = If(descriptions(0) = "Paving", 10 * 7 + 4 * 3, 4 * 7 + 10 * 3)
             Assert.Equal(CDec(expected), CDec(Row("SELECT TotalPrice FROM prjprocn WHERE PrjProCnId = @p0", chosen)(0)))
             Assert.Equal(10D + 4D, CDec(Row("SELECT TotalPrice FROM prjprocn WHERE PrjMaId = @p0 AND PrjProCnId <> @p1", prj, chosen)(0)))   ' the first keeps its own
+            Assert.Equal(1D, CDec(Row("SELECT Margin FROM prjprocn WHERE PrjProCnId = @p0", chosen)(0)))   ' no cost: all of the price, a share as its p2 column shows it
             Assert.Equal({"Curb", "Paving"}, Rows("SELECT p.CmoPayDe FROM proposal_items i JOIN cmopayma p ON p.CmoPayId = i.PayItemId WHERE i.ProposalId = @p0 ORDER BY p.CmoPayDe", chosen).Select(Function(r) CStr(r(0))))
         Finally
             Close(f)

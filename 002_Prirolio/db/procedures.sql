@@ -1266,7 +1266,7 @@ BEGIN
     TotalPrice = (SELECT IFNULL(SUM(i.ItemTotal), 0) FROM proposal_items i WHERE i.ProposalId = r.PrjProCnId),
     TotalCost = (SELECT IFNULL(SUM(p.CmoPayCostUp * IFNULL(i.ItemQty, 0)), 0) FROM proposal_items i JOIN cmopayma p ON p.CmoPayId = i.PayItemId
                  WHERE i.ProposalId = r.PrjProCnId),
-    Margin = IFNULL((TotalPrice - TotalCost) / NULLIF(TotalPrice, 0) * 100, 0),
+    Margin = IFNULL((TotalPrice - TotalCost) / NULLIF(TotalPrice, 0), 0),
     AlvariaMoBy = p_UserId, AlvariaMoByDa = NOW()
   WHERE r.PrjMaId = p_ProjectId;
 END$$
