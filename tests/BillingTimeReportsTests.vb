@@ -223,7 +223,7 @@ Public Class BillingTimeReportsTests
         Dim labour = CInt(Row("SELECT ResourceId FROM usersettings WHERE UserId = @p0", ProgramSession.LoginName)(0))   ' the seeded user's own
         Dim sheetId = Track("timesheet", "TimeSheetId", Exec("INSERT INTO timesheet (TimeSheetDate, TimeSheetResp, TimeSheetStatus) VALUES (CURDATE(), @p0, 10)", curUser))
         Track("resourceactual", "TimeSheetId", sheetId)
-        ' T-3/T-5: the user's pay log says "Use Resource Rate": the entry (no rate of its own) is priced at the resource's 40
+        ' T-3/T-5: the user's pay log says "Use Resource Rate": the entry (no rate of its own) is priced at the resource's 40 (the seeded rate)
         Track("hrpaylog", "HrPayLogId", Exec("INSERT INTO hrpaylog (AddCoCnId, HrPayLogStatus, HrPayLogStart, HrPayLogRate, ResourceId, ResourceRate) VALUES (@p0, 1, NOW(), 30, @p1, 1)", curUser, labour))
         ProgramSession.Ui(Sub() UserHome.titMyTimesheets.PerformItemClick())
         Dim sheets = Shown(Of frmTimeSheet)()
@@ -313,7 +313,7 @@ Public Class BillingTimeReportsTests
     Public Sub TimesheetAdmin_ApproveSubmittedSheet_ApprovesSheetAndEntries()
         Dim sheetId = Track("timesheet", "TimeSheetId", Exec("INSERT INTO timesheet (TimeSheetDate, TimeSheetResp, TimeSheetStatus) VALUES ('2026-11-02', @p0, 20)", curUser))
         Track("resourceactual", "TimeSheetId", sheetId)
-        Dim entry = Exec("INSERT INTO resourceactual (TimeSheetId, ResourceActualStatus) VALUES (@p0, 20)", sheetId)
+        Dim entry = Exec("INSERT INTO resourceactual (TimeSheetId, ResourceActualStatus, Resource, ResourceDescription) VALUES (@p0, 20, @p1, @p2)", sheetId, curUser, name)
         ProgramSession.Ui(Sub() main.btnTimeSheetAdmin.PerformClick())
         Dim admin = Shown(Of frmTimeSheet)()
         WaitFor(Function() admin.dgvTimeSheet.LocateByValue("TimeSheetId", sheetId) >= 0, "the submitted sheet is not listed")
@@ -325,6 +325,15 @@ Public Class BillingTimeReportsTests
         Assert.Equal(30, CInt(sheet("TimeSheetStatus")))
         Assert.Equal(CInt(curUser), CInt(sheet("TimeSheetAppBy")))
         Assert.Equal(30, CInt(Row("SELECT ResourceActualStatus FROM resourceactual WHERE TimeSheetId = @p0", sheetId)(0)))
+        ' Timesheet Report: the employee typed into the viewer's Employee box, Submit prints that employee's entries.
+        ProgramSession.Ui(Sub() admin.btnTimesheetReport.PerformClick())
+        Dim viewer = Shown(Of frmRptViewer)()
+        Click(ProgramSession.Ui(Function() ProgramSession.AllControls(viewer).OfType(Of TextBox)().Single(Function(t) t.Name = "parResource")))
+        Key("ctrl+a")
+        Type(CStr(curUser))
+        Click(ProgramSession.Ui(Function() ProgramSession.AllControls(viewer).OfType(Of Button)().Single(Function(b) b.Text = "Submit")))
+        Assert.Contains(name, ViewerText(viewer))
+        ProgramSession.Ui(Sub() viewer.Close())
         ProgramSession.Ui(Sub() admin.Close())
     End Sub
 

@@ -208,6 +208,7 @@ Public Class QuotesProposalsChangeOrdersTests
             Dim expected = If(descriptions(0) = "Paving", 10 * 7 + 4 * 3, 4 * 7 + 10 * 3)
             Assert.Equal(CDec(expected), CDec(Row("SELECT TotalPrice FROM prjprocn WHERE PrjProCnId = @p0", chosen)(0)))
             Assert.Equal(10D + 4D, CDec(Row("SELECT TotalPrice FROM prjprocn WHERE PrjMaId = @p0 AND PrjProCnId <> @p1", prj, chosen)(0)))   ' the first keeps its own
+            Assert.Equal(1D, CDec(Row("SELECT Margin FROM prjprocn WHERE PrjProCnId = @p0", chosen)(0)))   ' no cost: all of the price, a share as its p2 column shows it
             Assert.Equal({"Curb", "Paving"}, Rows("SELECT p.CmoPayDe FROM proposal_items i JOIN cmopayma p ON p.CmoPayId = i.PayItemId WHERE i.ProposalId = @p0 ORDER BY p.CmoPayDe", chosen).Select(Function(r) CStr(r(0))))
         Finally
             Close(f)
@@ -507,6 +508,20 @@ Public Class QuotesProposalsChangeOrdersTests
             Dim target = CDec(Row("SELECT PrjMaTarget FROM prjma WHERE PrjMaId = @p0", prj)(0))
             AssertValues(Row("SELECT * FROM cmopayma WHERE CmoPayId = @p0", pay), ("CmoPayQt", 50), ("CmoPayCostTot", 1350), ("CmoPayTot", 1350 * (1 + target / 100)))
             Assert.Equal(1350 * (1 + target / 100), CDec(Row("SELECT CorMaTotal FROM corma WHERE CorMaId = @p0", co)(0)))   ' the other item is at 0
+            ' Edit Pay Item: a plug cost typed into its vertical grid and committed with Return is saved, and the program goes on.
+            Exec("UPDATE corma SET PrjMaTarget = @p1 WHERE CorMaId = @p0", co, target)   ' the editor reads the change order's target
+            ClickCell(cm.dgvCmoPayMa, payRow(), "CmoPayDe")
+            ClickItem(cm.btnEditPayItem)
+            Dim editor = ProgramSession.Find(Of frmEditPayItem)()
+            Dim plug = ProgramSession.Ui(Function() editor.vgcPlugValues.Controls.OfType(Of DataGridView)().Single())
+            Dim cell = ProgramSession.Ui(Function() plug.GetCellDisplayRectangle(1, plug.Rows.Cast(Of DataGridViewRow)().First(Function(r) CStr(r.Cells(0).Value) = "Labor Unit").Index, False))
+            Dim shown = ProgramSession.Messages.Count
+            Click(plug, New Point(cell.X + 20, cell.Y + cell.Height \ 2))
+            Type("12")
+            Key("Return")
+            Assert.Empty(ProgramSession.Messages.Skip(shown))
+            Assert.Equal(12D, CDec(Row("SELECT CmoPayCostPlugLabUp FROM cmopayma WHERE CmoPayId = @p0", pay)(0)))
+            ProgramSession.Ui(Sub() editor.Close())
         Finally
             CloseCostModels(co)
             Close(uc.FindForm())
