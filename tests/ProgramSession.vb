@@ -26,7 +26,7 @@ Public NotInheritable Class ProgramSession
                     uiThread.Start()
                 End If
             End SyncLock
-            Assert.True(started.Wait(TimeSpan.FromMinutes(3)), "the main window did not show: " & String.Join(" | ", Messages))
+            Assert.True(started.Wait(TimeSpan.FromMinutes(3)), "the main window did not show: " & String.Join(" | ", Messages.ToArray()))
             Return StandardModule.mainForm
         End Get
     End Property
@@ -84,10 +84,16 @@ Public NotInheritable Class ProgramSession
         Main.Invoke(a)
     End Sub
 
-    ' Lets the program's message loop run (queued events, timers) for a while.
+    ' Lets the program's message loop run (queued events, timers) for a while. A message box that the program shows
+    ' inside this DoEvents (an awaited call going on) gets no Idle in its modal loop: it is answered from here.
     Public Shared Sub Pump(Optional milliseconds As Integer = 300)
         Thread.Sleep(milliseconds)
-        Ui(Sub() Application.DoEvents())
+        Dim m = Main
+        Dim done = m.BeginInvoke(New Action(AddressOf Application.DoEvents))
+        Do Until done.AsyncWaitHandle.WaitOne(1000)
+            m.BeginInvoke(New EventHandler(AddressOf OnIdle), Nothing, EventArgs.Empty)
+        Loop
+        m.EndInvoke(done)
     End Sub
 
     ' The open form or document of the given type, once the program has shown it.

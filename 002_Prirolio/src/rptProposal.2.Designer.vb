@@ -372,7 +372,6 @@ Partial Class rptProposal
         Me.XrTableCell14.StylePriority.UseFont = False
         Me.XrTableCell14.Name = "XrTableCell14"
         Me.XrTableCell14.TextFormatString = "{0:c2}"
-        Me.XrTableCell14.Summary = New DevExpress.XtraReports.UI.XRSummary() With {.Running = DevExpress.XtraReports.UI.SummaryRunning.Group}
         Me.XrTableCell14.Weight = 1.0R
         Me.XrTableCell14.Summary = New DevExpress.XtraReports.UI.XRSummary() With {.Running = DevExpress.XtraReports.UI.SummaryRunning.Group}
         '
