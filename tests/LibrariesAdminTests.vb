@@ -296,9 +296,10 @@ Public Class LibrariesAdminTests
         trades = Open(Of frmTdeSetup)("btnCostItemTrades")
         ClickItem(trades.btnRefresh)
         Dim list = ProgramSession.Ui(Function() trades.tlsTrades.Controls.OfType(Of DataGridView)().Single())
-        Dim shownTexts = Function() ProgramSession.Ui(Function() list.Rows.Cast(Of DataGridViewRow)().SelectMany(Function(r) r.Cells.Cast(Of DataGridViewCell)()).Select(Function(c) CStr(c.FormattedValue)).ToList())
+        Dim cells = Function() list.Rows.Cast(Of DataGridViewRow)().SelectMany(Function(r) r.Cells.Cast(Of DataGridViewCell)())
+        Dim shownTexts = Function() ProgramSession.Ui(Function() cells().Select(Function(c) CStr(c.FormattedValue)).ToList())
         For Each desc In {"Excavation and Fill", Tag & " parent"}
-            Dim cell = ProgramSession.Ui(Function() list.Rows.Cast(Of DataGridViewRow)().SelectMany(Function(r) r.Cells.Cast(Of DataGridViewCell)()).Single(Function(c) desc.Equals(c.FormattedValue)))
+            Dim cell = ProgramSession.Ui(Function() cells().Single(Function(c) desc.Equals(c.FormattedValue)))
             Click(list, ProgramSession.Ui(Function() list.GetCellDisplayRectangle(cell.ColumnIndex, cell.RowIndex, False).Location + New Size(10, 5)))
             ClickItem(trades.btnDelete)
             Assert.DoesNotContain(desc, shownTexts())
