@@ -24,6 +24,7 @@ Public NotInheritable Class ProgramSession
                     uiThread = New Thread(AddressOf RunProgram) With {.IsBackground = True}
                     uiThread.SetApartmentState(ApartmentState.STA)
                     uiThread.Start()
+                    AddHandler AppDomain.CurrentDomain.ProcessExit, AddressOf EndProgram
                 End If
             End SyncLock
             Assert.True(started.Wait(TimeSpan.FromMinutes(3)), "the main window did not show: " & String.Join(" | ", Messages.ToArray()))
@@ -37,6 +38,16 @@ Public NotInheritable Class ProgramSession
         Prirolio.My.MySettings.Default.LoginInstance = ""
         AddHandler Application.Idle, AddressOf OnIdle
         Prirolio.My.MyApplication.Main({})
+    End Sub
+
+    ' At the end of the run the program's thread is ended as a user ends it, its windows closed, before the runtime
+    ' aborts it: an abort taken in the middle of a paint reached the program's own exception handler, the thread went
+    ' on, and the run never ended.
+    Private Shared Sub EndProgram(sender As Object, e As EventArgs)
+        Dim m = StandardModule.mainForm
+        If m Is Nothing OrElse Not m.IsHandleCreated Then Return
+        m.BeginInvoke(New MethodInvoker(AddressOf Application.ExitThread))
+        uiThread.Join(TimeSpan.FromSeconds(30))
     End Sub
 
     Private Shared Sub OnIdle(sender As Object, e As EventArgs)

@@ -469,7 +469,8 @@ Public Class ProjectTests
             WaitFor("the project details", Function() home.dgvProjectDetails.RowCount = 1)
             TypeCell(home.dgvProjectDetails, 0, "PrjMaDe", "P12 renamed")
             ClickCell(home.dgvProjectCostSummary, 0, "PrjMaDirCost")
-            Assert.Equal("P12 renamed", CStr(Scalar("SELECT PrjMaDe FROM prjma WHERE PrjMaId=@p0", id)))
+            ' the click reaches the program through its message loop, so the save may come a little later
+            WaitFor("the renamed project saved", Function() CStr(Scalar("SELECT PrjMaDe FROM prjma WHERE PrjMaId=@p0", id)) = "P12 renamed")
             ProgramSession.Ui(Sub() home.Close())
         Finally
             DropProject(id)
