@@ -37,6 +37,7 @@ Public NotInheritable Class ProgramSession
         Prirolio.My.MySettings.Default.FormSize = Size.Empty   ' as on a first start: the window takes the screen, not a size another run saved
         Prirolio.My.MySettings.Default.LoginInstance = ""
         AddHandler Application.Idle, AddressOf OnIdle
+        Application.AddMessageFilter(New ButtonUps())
         Prirolio.My.MyApplication.Main({})
     End Sub
 
