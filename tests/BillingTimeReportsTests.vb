@@ -137,7 +137,7 @@ Public Class BillingTimeReportsTests
     End Sub
 
     ' BI-3, BI-4: open a draft invoice from the list, Bill Remaining bills each pay item's open quantity; Receive Payment
-    ' marks it paid.
+    ' marks it paid, and the list shows it under Paid.
     <Fact>
     Public Sub Invoice_BillRemaining_BillsOpenQuantity_ReceivePaymentMarksPaid()
         Dim project = NewBillingProject()
@@ -155,6 +155,9 @@ Public Class BillingTimeReportsTests
         Answer("Recieve Payment")   ' amount: the invoice total
         WaitFor(Function() CInt(Row("SELECT AriMaStatus FROM arima WHERE AriMaId = @p0", invoiceId)(0)) = 4, "the invoice is not marked paid")
         Assert.Equal(Today, CDate(Row("SELECT AriMaDatePaid FROM arima WHERE AriMaId = @p0", invoiceId)(0)).Date)
+        ' The Invoices list's "Paid" status lists it.
+        ProgramSession.Ui(Sub() ClickNode(list.nbcInvoices, list.nbcInvoices.Nodes.Cast(Of TreeNode)().SelectMany(Function(g) g.Nodes.Cast(Of TreeNode)()).Single(Function(n) n.Text = "Paid")))
+        WaitFor(Function() list.dgvInvoices.LocateByValue("AriMaId", invoiceId) >= 0, "the paid invoice is not listed under Paid")
         CloseDocument(invoice)
         CloseDocument(list)
     End Sub
@@ -191,7 +194,8 @@ Public Class BillingTimeReportsTests
     End Sub
 
     ' T-1: Home → My Timesheets → New Timesheet proposes the day after the user's latest sheet (here a Tuesday's, so the
-    ' date is confirmed in its box whatever today is) and writes a draft sheet; Submit Timesheet sends it (20).
+    ' date is confirmed in its box whatever today is) and writes a draft sheet; Enter Time on it, clicked, books the time on
+    ' it; Submit Timesheet sends it (20).
     <Fact>
     Public Sub MyTimesheets_NewTimesheetThenSubmit_WritesSheetAndSubmitsIt()
         Dim latest = CDate(Scalar("SELECT GREATEST(IFNULL(MAX(TimeSheetDate), CURDATE()), CURDATE()) FROM timesheet WHERE TimeSheetResp = @p0", curUser))
@@ -209,9 +213,32 @@ Public Class BillingTimeReportsTests
         Dim h = ProgramSession.Ui(Function() sheets.dgvTimeSheet.LocateByValue("TimeSheetId", sheetId))
         ClickCell(sheets.dgvTimeSheet, h, "TimeSheetDate")
         WaitFor(Function() sheets.grcTimeSheet.FocusedView Is sheets.dgvTimeSheet AndAlso sheets.dgvTimeSheet.FocusedRowHandle = h, "the clicked sheet is not focused")
+        ' Enter Time books the hours on the new sheet, which lists them.
+        Dim prj = NewBillingProject()
+        Track("resourceactual", "TimeSheetId", sheetId)
+        EnterTime(sheets, prj, Exec("INSERT INTO cmocosacc (PrjMaId, CmoCosAccCode, CmoCosAccDesc, CmoCosAccUm) VALUES (@p0, '02-100', 'Earthwork', 'EA')", prj))
+        WaitFor(Function() Rows("SELECT 1 FROM resourceactual WHERE TimeSheetId = @p0 AND Project = @p1", sheetId, prj).Length > 0, "the time is not booked on the new sheet")
+        WaitFor(Function() sheets.dgvTimeSheet.GetDataRow(h).GetChildRows("Timesheet_Actual").Length > 0, "the new sheet does not list its time")
         ProgramSession.Ui(Sub() sheets.btnSubmit.PerformClick())
         Assert.Equal(20, CInt(Row("SELECT TimeSheetStatus FROM timesheet WHERE TimeSheetId = @p0", sheetId)(0)))
         ProgramSession.Ui(Sub() sheets.Close())
+    End Sub
+
+    ' Enter Time on the focused sheet: the project and its cost code picked in their dialogs, the user's own crew row
+    ' (the resource set in My Settings) submitted.
+    Private Sub EnterTime(sheets As frmTimeSheet, prj As Integer, code As Integer)
+        Post(Sub() sheets.btnEnterTime.PerformClick())
+        Dim projects = Shown(Of xucPrjInfo)()
+        WaitFor(Function() projects.dgvProjects.LocateByValue("PrjMaId", prj) >= 0, "the project is not offered")
+        ClickCell(projects.dgvProjects, ProgramSession.Ui(Function() projects.dgvProjects.LocateByValue("PrjMaId", prj)), "PrjMaDe")
+        ProgramSession.Ui(Sub() DirectCast(projects.FindForm(), diaUserControl).btnDialogOK.PerformClick())
+        Dim accounts = Shown(Of diaCostAccount)()
+        WaitFor(Function() accounts.dgvCostAccount.LocateByValue("CmoCosAccId", code) >= 0, "the cost code is not offered")
+        ClickCell(accounts.dgvCostAccount, ProgramSession.Ui(Function() accounts.dgvCostAccount.LocateByValue("CmoCosAccId", code)), "CmoCosAccCode")
+        ProgramSession.Ui(Sub() accounts.btnOK.PerformClick())
+        Dim entry = Shown(Of frmTimeEntry)()
+        WaitFor(Function() entry.drTimeDetails IsNot Nothing AndAlso prj.Equals(entry.drTimeDetails("PrjMaId")), "the picked project is not the entry's")
+        ProgramSession.Ui(Sub() entry.btnSubmit.PerformClick())
     End Sub
 
     ' T-1: My Timesheets → a sheet clicked → Enter Time: the project and its cost code picked in their dialogs, the user's
@@ -232,18 +259,7 @@ Public Class BillingTimeReportsTests
         Dim h = ProgramSession.Ui(Function() sheets.dgvTimeSheet.LocateByValue("TimeSheetId", sheetId))
         ClickCell(sheets.dgvTimeSheet, h, "TimeSheetDate")
         WaitFor(Function() sheets.dgvTimeSheet.FocusedRowHandle = h, "the clicked sheet is not focused")
-        Post(Sub() sheets.btnEnterTime.PerformClick())
-        Dim projects = Shown(Of xucPrjInfo)()
-        WaitFor(Function() projects.dgvProjects.LocateByValue("PrjMaId", prj) >= 0, "the project is not offered")
-        ClickCell(projects.dgvProjects, ProgramSession.Ui(Function() projects.dgvProjects.LocateByValue("PrjMaId", prj)), "PrjMaDe")
-        ProgramSession.Ui(Sub() DirectCast(projects.FindForm(), diaUserControl).btnDialogOK.PerformClick())
-        Dim accounts = Shown(Of diaCostAccount)()
-        WaitFor(Function() accounts.dgvCostAccount.LocateByValue("CmoCosAccId", code) >= 0, "the cost code is not offered")
-        ClickCell(accounts.dgvCostAccount, ProgramSession.Ui(Function() accounts.dgvCostAccount.LocateByValue("CmoCosAccId", code)), "CmoCosAccCode")
-        ProgramSession.Ui(Sub() accounts.btnOK.PerformClick())
-        Dim entry = Shown(Of frmTimeEntry)()
-        WaitFor(Function() entry.drTimeDetails IsNot Nothing AndAlso prj.Equals(entry.drTimeDetails("PrjMaId")), "the picked project is not the entry's")
-        ProgramSession.Ui(Sub() entry.btnSubmit.PerformClick())
+        EnterTime(sheets, prj, code)
         WaitFor(Function() Rows("SELECT 1 FROM resourceactual WHERE TimeSheetId = @p0", sheetId).Length > 0, "no time was booked")
         Dim booked = Row("SELECT * FROM resourceactual WHERE TimeSheetId = @p0", sheetId)
         Assert.Equal((prj, code, labour, CInt(curUser)), (CInt(booked("Project")), CInt(booked("CostAccount")), CInt(booked("ResourceLibraryId")), CInt(booked("Resource"))))
@@ -338,13 +354,14 @@ Public Class BillingTimeReportsTests
     End Sub
 
     ' T-5: Admin → Employees (opened a second time in the session) lists the contacts tracked as resources (not the others),
-    ' and a click on one shows its pay log.
+    ' and a click on one shows its pay log; a pay rate change is added and set to use its resource's rate.
     <Fact>
     Public Sub Employees_ListsTheContactsTrackedAsResources_WithTheirPayLog()
         Dim worker = Track("addcocn", "AddCoCnId", Exec("INSERT INTO addcocn (AddCnFn, AddCnLn, AddCoNu, AddCnInAct, ResourceTracking) VALUES (@p0, 'Field', 1, 0, 1)", name))
         Dim office = Track("addcocn", "AddCoCnId", Exec("INSERT INTO addcocn (AddCnFn, AddCnLn, AddCoNu, AddCnInAct, ResourceTracking) VALUES (@p0, 'Office', 1, 0, 0)", name))
         Track("hrpaylog", "AddCoCnId", worker)
         Exec("INSERT INTO hrpaylog (AddCoCnId, HrPayLogStatus, HrPayLogType, HrPayLogRate, HrPayLogNotes) VALUES (@p0, 1, 1, 31.5, @p1)", worker, name)
+        Dim labour = NewLibraryResource(100, -1, 42.5D)
         ProgramSession.Ui(Sub() main.btnEmployees.PerformClick())
         CloseDocument(Shown(Of frmEmployees)())
         ProgramSession.Ui(Sub() main.btnEmployees.PerformClick())
@@ -358,7 +375,6 @@ Public Class BillingTimeReportsTests
         Assert.Equal({name}, ProgramSession.Ui(Function() payLog.Rows.Cast(Of DataGridViewRow)().Where(Function(r) Not r.IsNewRow).
             Select(Function(r) CStr(r.Cells.Cast(Of DataGridViewCell)().Single(Function(c) TryCast(payLog.Columns(c.ColumnIndex).Tag, DevExpress.XtraGrid.Columns.GridColumn)?.FieldName = "HrPayLogNotes").FormattedValue)).ToArray()))
         ' Add Pay Rate Change: the resource ticked in the library gives the clicked employee a pay row at its rate.
-        Dim labour = NewLibraryResource(100, -1, 42.5D)
         Post(Sub() employees.btnAddPayChange.PerformClick())
         Dim picker = Shown(Of diaSelectResources)()
         WaitFor(Function() picker.dgvSelectResources.LocateByValue("CmoResLiUi", labour) >= 0, "the resource is not offered")
@@ -366,6 +382,21 @@ Public Class BillingTimeReportsTests
         ProgramSession.Ui(Sub() picker.btnOkDialog.PerformClick())
         WaitFor(Function() Rows("SELECT 1 FROM hrpaylog WHERE AddCoCnId = @p0 AND ResourceId = @p1", worker, labour).Length > 0, "no pay rate change was written")
         Assert.Equal(42.5D, CDec(Row("SELECT HrPayLogRate FROM hrpaylog WHERE AddCoCnId = @p0 AND ResourceId = @p1", worker, labour)(0)))
+        ' Its rate typed over, "Use Resource Rate" ticked and the row left with Return: the tick is saved with the resource's
+        ' rate, and shows when Employees is opened again.
+        Dim payRow = ProgramSession.Ui(Function() employees.dgvHrPayLog.LocateByValue("ResourceId", labour))
+        TypeCell(employees.dgvHrPayLog, payRow, "HrPayLogRate", "30")
+        Dim box = ProgramSession.Ui(Function() payLog.GetCellDisplayRectangle(payLog.Columns.Cast(Of DataGridViewColumn)().First(Function(c) TryCast(c.Tag, DevExpress.XtraGrid.Columns.GridColumn)?.FieldName = "ResourceRate").Index, payRow, False))
+        Click(payLog, New Point(box.X + box.Width \ 2, box.Y + box.Height \ 2))
+        Key("Return")
+        WaitFor(Function() Rows("SELECT 1 FROM hrpaylog WHERE AddCoCnId = @p0 AND ResourceId = @p1 AND ResourceRate = 1 AND HrPayLogRate = 42.5", worker, labour).Length > 0, "the tick is not saved with the resource's rate")
+        CloseDocument(employees)
+        ProgramSession.Ui(Sub() main.btnEmployees.PerformClick())
+        employees = Shown(Of frmEmployees)()
+        ClickCell(employees.dgvEmployees, ProgramSession.Ui(Function() employees.dgvEmployees.LocateByValue("AddCoCnId", worker)), "AddCnLn")
+        payLog = GridOf(employees.dgvHrPayLog)
+        payRow = ProgramSession.Ui(Function() employees.dgvHrPayLog.LocateByValue("ResourceId", labour))
+        Assert.True(ProgramSession.Ui(Function() CBool(payLog.Rows(payRow).Cells.Cast(Of DataGridViewCell)().Single(Function(c) TryCast(payLog.Columns(c.ColumnIndex).Tag, DevExpress.XtraGrid.Columns.GridColumn)?.FieldName = "ResourceRate").FormattedValue)), "the tick does not show")
         CloseDocument(employees)
     End Sub
 

@@ -331,17 +331,18 @@ Public Class ProjectTests
     End Sub
 
     ' P-11: "Pay Item Resources" of a project without folders makes them when the user agrees and exports the report
-    ' into its Estimate folder.
+    ' into its Estimate folder; its pricing part prints the estimate's margin (a share) as a percentage.
     <Fact>
     Public Sub Reports_PayItemResourcesExportsIntoTheEstimateFolder()
         Dim id = NewProject("P11 resources " & Guid.NewGuid().ToString("N").Substring(0, 8))
+        Exec("UPDATE prjma SET PrjMaEstMargin = 0.0909 WHERE PrjMaId = @p0", id)
         Dim f = OpenProjects()
         Dim dir = CaltaBex.modPrirolio.defDirectory & id
         Try
             FocusProject(f, id)
             ProgramSession.Answers.Enqueue(DialogResult.Yes) ' "Could not locate Directory, Do you want to create it?"
             ProgramSession.Ui(Sub() f.btnPayItemResources.PerformClick())
-            Assert.Single(IO.Directory.GetFiles(IO.Path.Combine(dir, "Estimate"), id & "_*.pdf"))
+            Assert.Contains("Margin: 9.09", IO.File.ReadAllText(Assert.Single(IO.Directory.GetFiles(IO.Path.Combine(dir, "Estimate"), id & "_*.pdf"))))
         Finally
             DropProject(id)
             If IO.Directory.Exists(dir) Then IO.Directory.Delete(dir, True)

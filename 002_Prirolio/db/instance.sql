@@ -1362,7 +1362,7 @@ CREATE TABLE IF NOT EXISTS `hrpaylog` (
   `HrPayLogStop` DATETIME NULL,
   `HrPayLogSupv` INT NULL,
   `ResourceId` INT NULL,
-  `ResourceRate` DECIMAL(20,8) NULL,
+  `ResourceRate` INT NULL,
   PRIMARY KEY (`HrPayLogId`)
 );
 

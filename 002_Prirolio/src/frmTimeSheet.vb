@@ -270,8 +270,8 @@ Public Class frmTimeSheet
 
     ''' <summary>
     ''' Statuses below 20 may take entries. 20 is refused as submitted and 30 or more as approved.
-    ''' The dialog receives ExpenseReportId, which is set on focus change, not the id of the row
-    ''' read here.
+    ''' ExpenseReportId and the entries' parameter take the id of the row read here: the dialog
+    ''' books to that sheet, and the entries it reloads are that sheet's.
     ''' </summary>
     Private Sub btnEnterTime_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnEnterTime.ItemClick
 
@@ -298,6 +298,8 @@ Public Class frmTimeSheet
             DevExpress.XtraEditors.XtraMessageBox.Show("Expense Report Approved, no updating allowed.", "Enter Resources")
             Exit Sub
         End If
+        ExpenseReportId = expenseReport("TimeSheetId")
+        parTimesheetLabActual.Value = ExpenseReportId
         EnterExpenses(ExpenseReportId)
 
     End Sub

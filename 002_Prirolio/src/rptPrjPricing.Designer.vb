@@ -57,7 +57,7 @@ Partial Class rptPrjPricing
         Me.lblEstFee.LocationFloat = New DevExpress.Utils.PointFloat(250.0!, 16.0!)
         Me.lblEstFee.Name = "lblEstFee"
         Me.lblEstFee.SizeF = New System.Drawing.SizeF(250.0!, 16.0!)
-        Me.lblEstMargin.ExpressionBindings.AddRange(New DevExpress.XtraReports.UI.ExpressionBinding() {New DevExpress.XtraReports.UI.ExpressionBinding("BeforePrint", "Text", "Concat('Margin %: ', FormatString('{0:n2}', [PrjMaEstMargin]))")})
+        Me.lblEstMargin.ExpressionBindings.AddRange(New DevExpress.XtraReports.UI.ExpressionBinding() {New DevExpress.XtraReports.UI.ExpressionBinding("BeforePrint", "Text", "Concat('Margin: ', FormatString('{0:p2}', [PrjMaEstMargin]))")})
         Me.lblEstMargin.LocationFloat = New DevExpress.Utils.PointFloat(250.0!, 32.0!)
         Me.lblEstMargin.Name = "lblEstMargin"
         Me.lblEstMargin.SizeF = New System.Drawing.SizeF(250.0!, 16.0!)

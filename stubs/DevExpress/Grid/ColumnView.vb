@@ -1245,6 +1245,11 @@ Namespace DevExpress.XtraGrid.Views.Base
             AddHandler _dgv.EditingControlShowing, AddressOf Dgv_EditingControlShowing
             AddHandler _dgv.CellEndEdit, Sub() CloseActiveEditor()
             AddHandler _dgv.CurrentCellDirtyStateChanged, AddressOf Dgv_DirtyStateChanged
+            ' Mono's check box cell takes a click into its edit without marking the cell dirty: the check is posted here.
+            AddHandler _dgv.CellContentClick, Sub(o, e)
+                                                  If TypeOf _dgv.CurrentCell Is DataGridViewCheckBoxCell AndAlso _dgv.IsCurrentCellInEditMode AndAlso ColumnOf(e.ColumnIndex) IsNot Nothing AndAlso
+                                                      Not Equals(_dgv.CurrentCell.EditedFormattedValue, _dgv.CurrentCell.FormattedValue) Then PostCheck()
+                                              End Sub
             AddHandler _dgv.CellValidating, AddressOf Dgv_CellValidating
             AddHandler _dgv.CellValueNeeded, AddressOf Dgv_CellValueNeeded
             AddHandler _dgv.CellValuePushed, AddressOf Dgv_CellValuePushed
@@ -1629,15 +1634,15 @@ Namespace DevExpress.XtraGrid.Views.Base
             RaiseEvent CellValueChanging(Me, New CellValueChangedEventArgs(PublicHandle(HandleOf(_dgv.CurrentCell.RowIndex)), ColumnOf(_dgv.CurrentCell.ColumnIndex), DirectCast(sender, Control).Text, _editOldValue))
         End Sub
         Private Sub Dgv_DirtyStateChanged(sender As Object, e As EventArgs)
-            ' Check boxes post at once, as the grid's check editor does.
-            If _dgv.IsCurrentCellDirty Then
-                If TypeOf _dgv.CurrentCell Is DataGridViewCheckBoxCell Then _showingEditor = False
-                EditChanged()
-            End If
-            If _dgv.IsCurrentCellDirty AndAlso TypeOf _dgv.CurrentCell Is DataGridViewCheckBoxCell Then
-                RaiseEvent CellValueChanging(Me, New CellValueChangedEventArgs(PublicHandle(HandleOf(_dgv.CurrentCell.RowIndex)), ColumnOf(_dgv.CurrentCell.ColumnIndex), _dgv.CurrentCell.EditedFormattedValue, _editOldValue))
-                _dgv.CommitEdit(DataGridViewDataErrorContexts.Commit)
-            End If
+            If Not _dgv.IsCurrentCellDirty Then Return
+            If TypeOf _dgv.CurrentCell Is DataGridViewCheckBoxCell Then PostCheck() Else EditChanged()
+        End Sub
+        ' Check boxes post at once, as the grid's check editor does.
+        Private Sub PostCheck()
+            _showingEditor = False
+            EditChanged()
+            RaiseEvent CellValueChanging(Me, New CellValueChangedEventArgs(PublicHandle(HandleOf(_dgv.CurrentCell.RowIndex)), ColumnOf(_dgv.CurrentCell.ColumnIndex), _dgv.CurrentCell.EditedFormattedValue, _editOldValue))
+            _dgv.CommitEdit(DataGridViewDataErrorContexts.Commit)
         End Sub
         Private Sub Dgv_CellValidating(sender As Object, e As DataGridViewCellValidatingEventArgs)
             If _sync OrElse _posting OrElse Not _editModified OrElse Not _dgv.IsCurrentCellInEditMode Then Return   ' an editor left unchanged posts nothing
