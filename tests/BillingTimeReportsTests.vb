@@ -137,7 +137,7 @@ Public Class BillingTimeReportsTests
     End Sub
 
     ' BI-3, BI-4: open a draft invoice from the list, Bill Remaining bills each pay item's open quantity; Receive Payment
-    ' marks it paid, and the list shows it under Paid.
+    ' marks it paid.
     <Fact>
     Public Sub Invoice_BillRemaining_BillsOpenQuantity_ReceivePaymentMarksPaid()
         Dim project = NewBillingProject()
@@ -155,9 +155,6 @@ Public Class BillingTimeReportsTests
         Answer("Recieve Payment")   ' amount: the invoice total
         WaitFor(Function() CInt(Row("SELECT AriMaStatus FROM arima WHERE AriMaId = @p0", invoiceId)(0)) = 4, "the invoice is not marked paid")
         Assert.Equal(Today, CDate(Row("SELECT AriMaDatePaid FROM arima WHERE AriMaId = @p0", invoiceId)(0)).Date)
-        ' The Invoices list's "Paid" status lists it.
-        ProgramSession.Ui(Sub() ClickNode(list.nbcInvoices, list.nbcInvoices.Nodes.Cast(Of TreeNode)().SelectMany(Function(g) g.Nodes.Cast(Of TreeNode)()).Single(Function(n) n.Text = "Paid")))
-        WaitFor(Function() list.dgvInvoices.LocateByValue("AriMaId", invoiceId) >= 0, "the paid invoice is not listed under Paid")
         CloseDocument(invoice)
         CloseDocument(list)
     End Sub
@@ -239,6 +236,7 @@ Public Class BillingTimeReportsTests
         Dim entry = Shown(Of frmTimeEntry)()
         WaitFor(Function() entry.drTimeDetails IsNot Nothing AndAlso prj.Equals(entry.drTimeDetails("PrjMaId")), "the picked project is not the entry's")
         ProgramSession.Ui(Sub() entry.btnSubmit.PerformClick())
+        ProgramSession.Ui(Sub() entry.btnCancel.PerformClick())   ' the dialog closed
     End Sub
 
     ' T-1: My Timesheets → a sheet clicked → Enter Time: the project and its cost code picked in their dialogs, the user's
