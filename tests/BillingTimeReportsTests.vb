@@ -91,6 +91,10 @@ Public Class BillingTimeReportsTests
         End Using
     End Function
 
+    Private Shared Function StatusLink(list As xucInvoices, text As String) As TreeNode
+        Return list.nbcInvoices.Nodes.Cast(Of TreeNode)().SelectMany(Function(g) g.Nodes.Cast(Of TreeNode)()).Single(Function(n) n.Text = text)
+    End Function
+
     ' A mouse click on a tree node (nav bar links, tree lists).
     Private Shared Sub ClickNode(tree As TreeView, node As TreeNode)
         GetType(TreeView).GetMethod("OnNodeMouseClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).
@@ -160,6 +164,7 @@ Public Class BillingTimeReportsTests
     End Sub
 
     ' BI-5: Send Invoice marks the invoice submitted and writes its PDF into the project's Invoices folder before the mail.
+    ' BI-1: the list's Reject Invoice on it (listed under All Invoices): it is listed under "Rejected", with that status name.
     <Fact>
     Public Sub Invoice_Send_MarksSubmittedAndWritesPdfInProjectInvoiceFolder()
         Dim project = NewBillingProject()
@@ -185,6 +190,15 @@ Public Class BillingTimeReportsTests
                      Text.RegularExpressions.Regex.Match(draft, "Attachment: (.*\.pdf)").Groups(1).Value.Replace("\", "/"))
         Assert.Contains("(" & invoiceId & ")", IO.File.ReadAllText(IO.Directory.GetFiles(folder, project & " Invoice " & invoiceId & " *.pdf").Single()))   ' its number
         CloseDocument(invoice)
+        ProgramSession.Ui(Sub() ClickNode(list.nbcInvoices, StatusLink(list, "All Invoices")))
+        WaitFor(Function() list.dgvInvoices.LocateByValue("AriMaId", invoiceId) >= 0, "the invoice is not listed under All Invoices")
+        ProgramSession.Ui(Sub() list.dgvInvoices.FocusedRowHandle = list.dgvInvoices.LocateByValue("AriMaId", invoiceId))
+        ClickItem(list.btnReject)
+        WaitFor(Function() CInt(Row("SELECT AriMaStatus FROM arima WHERE AriMaId = @p0", invoiceId)(0)) = 6, "the invoice is not rejected")
+        ProgramSession.Ui(Sub() ClickNode(list.nbcInvoices, StatusLink(list, "Rejected")))
+        WaitFor(Function() list.dgvInvoices.LocateByValue("AriMaId", invoiceId) >= 0 AndAlso list.dgvInvoices.RowCount = CInt(Scalar("SELECT COUNT(*) FROM arima WHERE AriMaStatus = 6")),
+                "the rejected invoice is not listed under Rejected")
+        Assert.Equal("Rejected", ProgramSession.Ui(Function() CellOf(GridOf(list.dgvInvoices), list.dgvInvoices.LocateByValue("AriMaId", invoiceId), "AriMaStatus").FormattedValue))
         CloseDocument(list)
         IO.Directory.Delete(IO.Path.Combine(CaltaBex.modPrirolio.defDirectory.Replace("\", "/"), project.ToString()), True)
         IO.Directory.Delete(outbox, True)
@@ -381,22 +395,39 @@ Public Class BillingTimeReportsTests
         WaitFor(Function() Rows("SELECT 1 FROM hrpaylog WHERE AddCoCnId = @p0 AND ResourceId = @p1", worker, labour).Length > 0, "no pay rate change was written")
         Assert.Equal(42.5D, CDec(Row("SELECT HrPayLogRate FROM hrpaylog WHERE AddCoCnId = @p0 AND ResourceId = @p1", worker, labour)(0)))
         ' Its rate typed over, "Use Resource Rate" ticked and the row left with Return: the tick is saved with the resource's
-        ' rate, and shows when Employees is opened again.
+        ' rate and shows in the grid, and again when Employees is opened again; a second click unticks it (0 saved).
         Dim payRow = ProgramSession.Ui(Function() employees.dgvHrPayLog.LocateByValue("ResourceId", labour))
         TypeCell(employees.dgvHrPayLog, payRow, "HrPayLogRate", "30")
-        Dim box = ProgramSession.Ui(Function() payLog.GetCellDisplayRectangle(payLog.Columns.Cast(Of DataGridViewColumn)().First(Function(c) TryCast(c.Tag, DevExpress.XtraGrid.Columns.GridColumn)?.FieldName = "ResourceRate").Index, payRow, False))
-        Click(payLog, New Point(box.X + box.Width \ 2, box.Y + box.Height \ 2))
-        Key("Return")
+        ClickTick(payLog, payRow)
         WaitFor(Function() Rows("SELECT 1 FROM hrpaylog WHERE AddCoCnId = @p0 AND ResourceId = @p1 AND ResourceRate = 1 AND HrPayLogRate = 42.5", worker, labour).Length > 0, "the tick is not saved with the resource's rate")
+        Assert.Equal(True, TickShown(payLog, payRow))
         CloseDocument(employees)
         ProgramSession.Ui(Sub() main.btnEmployees.PerformClick())
         employees = Shown(Of frmEmployees)()
         ClickCell(employees.dgvEmployees, ProgramSession.Ui(Function() employees.dgvEmployees.LocateByValue("AddCoCnId", worker)), "AddCnLn")
         payLog = GridOf(employees.dgvHrPayLog)
         payRow = ProgramSession.Ui(Function() employees.dgvHrPayLog.LocateByValue("ResourceId", labour))
-        Assert.True(ProgramSession.Ui(Function() CBool(payLog.Rows(payRow).Cells.Cast(Of DataGridViewCell)().Single(Function(c) TryCast(payLog.Columns(c.ColumnIndex).Tag, DevExpress.XtraGrid.Columns.GridColumn)?.FieldName = "ResourceRate").FormattedValue)), "the tick does not show")
+        Assert.Equal(True, TickShown(payLog, payRow))
+        ClickTick(payLog, payRow)
+        WaitFor(Function() Rows("SELECT 1 FROM hrpaylog WHERE AddCoCnId = @p0 AND ResourceId = @p1 AND ResourceRate = 0", worker, labour).Length > 0, "the untick is not saved")
+        Assert.Equal(False, TickShown(payLog, payRow))
         CloseDocument(employees)
     End Sub
+
+    ' The pay log's "Use Resource Rate" box clicked in its centre, the row left with Return.
+    Private Sub ClickTick(grid As DataGridView, row As Integer)
+        Dim box = ProgramSession.Ui(Function() grid.GetCellDisplayRectangle(CellOf(grid, row, "ResourceRate").ColumnIndex, row, False))
+        Click(grid, New Point(box.X + box.Width \ 2, box.Y + box.Height \ 2))
+        Key("Return")
+    End Sub
+    ' The tick as the grid draws it: its check box cell's formatted value (a Boolean when it is a checked state).
+    Private Function TickShown(grid As DataGridView, row As Integer) As Object
+        Return ProgramSession.Ui(Function() CellOf(grid, row, "ResourceRate").FormattedValue)
+    End Function
+    ' A grid row's cell as the grid draws it, by its column's field.
+    Private Shared Function CellOf(grid As DataGridView, row As Integer, field As String) As DataGridViewCell
+        Return grid.Rows(row).Cells.Cast(Of DataGridViewCell)().Single(Function(c) TryCast(grid.Columns(c.ColumnIndex).Tag, DevExpress.XtraGrid.Columns.GridColumn)?.FieldName = field)
+    End Function
 
     ' A project report (a "Project" parameter, as the Projects and Cost Model buttons set it) or a project dashboard of a
     ' module: the project's pay items.

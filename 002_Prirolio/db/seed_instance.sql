@@ -125,7 +125,7 @@ INSERT INTO cmoresty (CmoResTyId, CmoResTyDe) VALUES (100, 'Labor'), (200, 'Equi
 INSERT INTO cmopayty (CmoPayTyId, CmoPayTyDe, CmoPayType) VALUES (1, 'Contract', 1), (2, 'Change Order', 2), (3, 'Overhead', 3), (4, 'Alternate', 4);
 INSERT INTO cmopayst (CmoPayStId, CmoPayStDesc) VALUES (1, 'Active'), (2, 'Alternate'), (3, 'Excluded');
 INSERT INTO cmopayrvw (CmoPayRvwId, CmoPayRvwDesc) VALUES (1, 'Not Reviewed'), (2, 'Reviewed');
-INSERT INTO arimastatus (AriMaStatusId, AriMaStatusDe) VALUES (1, 'Draft'), (2, 'Submitted'), (3, 'Approved'), (4, 'Paid');
+INSERT INTO arimastatus (AriMaStatusId, AriMaStatusDe) VALUES (1, 'Draft'), (2, 'Submitted'), (3, 'Approved'), (4, 'Paid'), (6, 'Rejected');
 INSERT INTO corst (CorStId, CorStDe, CorStSeq, CmoPaySt) VALUES (10, 'Pending', 1, 2), (15, 'Reviewing', 2, 3), (20, 'Estimating', 3, 2), (30, 'Approved', 4, 1), (31, 'Denied', 5, 3), (40, 'Archived', 6, 1);
 INSERT INTO cmoreslifuel (CmoResLiFuelId, CmoResLiFuelDesc, CmoResLiFuelRate, CmoResLiFuelUm) VALUES
  (1, 'Off-road Diesel', 3.50, 'GAL'), (2, 'Gasoline', 3.75, 'GAL'), (3, 'Highway Diesel', 4.10, 'GAL');

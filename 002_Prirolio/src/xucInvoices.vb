@@ -37,6 +37,8 @@ Public Class xucInvoices
                 ' fills and saves here act on those same objects.
                 dtInvoicesLocal = dtInvoices
                 taInvoicesLocal = taInvoices
+                ' A list opened again finds them loaded: its status links set the adapter's own parameter.
+                parInvStatusLocal = taInvoices.SelectCommand.Parameters("@StatusId")
             Case "Project"
 
                 ' projectId must be set before the control loads, because the project filter is

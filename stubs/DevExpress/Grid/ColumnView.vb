@@ -1419,7 +1419,7 @@ Namespace DevExpress.XtraGrid.Views.Base
             Dim chk = TryCast(c.ColumnEdit, RepositoryItemCheckEdit)
             Dim lookup = LookupOf(c)
             If chk IsNot Nothing Then
-                dc = New DataGridViewCheckBoxColumn With {.TrueValue = chk.ValueChecked, .FalseValue = chk.ValueUnchecked}
+                dc = New DataGridViewCheckBoxColumn()   ' its cells hold the tick (Mono's cell draws a Boolean only); EditorValue gives the row the editor's value
             ElseIf lookup IsNot Nothing Then
                 dc = New DataGridViewComboBoxColumn With {.CellTemplate = New LookupCell(), .DataSource = GridData.ListOf(lookup.DataSource, ""), .ValueMember = lookup.ValueMember,
                     .DisplayMember = If(lookup.DisplayMember <> "", lookup.DisplayMember, lookup.ValueMember), .DisplayStyle = DataGridViewComboBoxDisplayStyle.Nothing}
@@ -1493,7 +1493,7 @@ Namespace DevExpress.XtraGrid.Views.Base
                     Dim v = GetRowCellValue(h, c)
                     Dim ed As Control
                     If TypeOf c.ColumnEdit Is RepositoryItemCheckEdit Then
-                        ed = New CheckBox With {.Checked = Equals(v, DirectCast(c.ColumnEdit, RepositoryItemCheckEdit).ValueChecked) OrElse (TypeOf v Is Boolean AndAlso CBool(v))}
+                        ed = New CheckBox With {.Checked = IsChecked(DirectCast(c.ColumnEdit, RepositoryItemCheckEdit), v)}
                     ElseIf TypeOf c.ColumnEdit Is RepositoryItemLookUpEditBase AndAlso DirectCast(c.ColumnEdit, RepositoryItemLookUpEditBase).ValueMember <> "" Then
                         Dim lk = DirectCast(c.ColumnEdit, RepositoryItemLookUpEditBase)
                         Dim cb As New ComboBox With {.DropDownStyle = ComboBoxStyle.DropDownList, .DataSource = GridData.ListOf(lk.DataSource, ""),
@@ -1641,7 +1641,8 @@ Namespace DevExpress.XtraGrid.Views.Base
         Private Sub PostCheck()
             _showingEditor = False
             EditChanged()
-            RaiseEvent CellValueChanging(Me, New CellValueChangedEventArgs(PublicHandle(HandleOf(_dgv.CurrentCell.RowIndex)), ColumnOf(_dgv.CurrentCell.ColumnIndex), _dgv.CurrentCell.EditedFormattedValue, _editOldValue))
+            RaiseEvent CellValueChanging(Me, New CellValueChangedEventArgs(PublicHandle(HandleOf(_dgv.CurrentCell.RowIndex)), ColumnOf(_dgv.CurrentCell.ColumnIndex),
+                EditorValue(ColumnOf(_dgv.CurrentCell.ColumnIndex), _dgv.CurrentCell.EditedFormattedValue, Nothing), _editOldValue))
             _dgv.CommitEdit(DataGridViewDataErrorContexts.Commit)
         End Sub
         Private Sub Dgv_CellValidating(sender As Object, e As DataGridViewCellValidatingEventArgs)
@@ -1674,6 +1675,8 @@ Namespace DevExpress.XtraGrid.Views.Base
         End Sub
         ' The value the cell's editor holds: for a look-up, the ValueMember of the item picked (the list shows its text).
         Private Function EditorValue(col As GridColumn, shown As Object, current As Object) As Object
+            Dim chk = TryCast(col?.ColumnEdit, RepositoryItemCheckEdit)
+            If chk IsNot Nothing AndAlso TypeOf shown Is Boolean Then Return If(CBool(shown), chk.ValueChecked, chk.ValueUnchecked)
             Dim lookup = If(col Is Nothing, Nothing, LookupOf(col))
             If lookup Is Nothing Then Return shown
             Dim cb = TryCast(_dgv.EditingControl, ComboBox)
@@ -1686,6 +1689,9 @@ Namespace DevExpress.XtraGrid.Views.Base
             Next
             Return shown
         End Function
+        Private Shared Function IsChecked(chk As RepositoryItemCheckEdit, v As Object) As Boolean
+            Return If(TypeOf v Is Boolean, CBool(v), RepositoryItemLookUpEditBase.ValuesEqual(v, chk.ValueChecked))
+        End Function
         Private Sub Dgv_CellParsing(sender As Object, e As DataGridViewCellParsingEventArgs)
             If TypeOf e.Value Is String AndAlso CStr(e.Value) = "" AndAlso e.DesiredType IsNot GetType(String) Then e.Value = DBNull.Value : e.ParsingApplied = True
         End Sub
@@ -1696,6 +1702,7 @@ Namespace DevExpress.XtraGrid.Views.Base
             e.Value = GetRowCellValue(e.RowIndex, col)
             ' a look-up's list cell holds the item's text (the text the user picks; the value is the item's)
             If TypeOf _dgv.Columns(e.ColumnIndex) Is DataGridViewComboBoxColumn Then e.Value = LookupOf(col)?.GetDisplayText(e.Value)
+            If TypeOf col.ColumnEdit Is RepositoryItemCheckEdit Then e.Value = IsChecked(DirectCast(col.ColumnEdit, RepositoryItemCheckEdit), e.Value)
         End Sub
         ' An edited cell: the value goes to the row at once (the row stays in edit until it is left or updated).
         ' CellValueChanged follows once per posted value: a handler's PostEditor, CloseEditor or UpdateCurrentRow does not
