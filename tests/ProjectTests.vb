@@ -77,7 +77,7 @@ Public Class ProjectTests
     Private Shared Sub WaitFor(what As String, cond As Func(Of Boolean))
         Dim deadline = DateTime.Now.AddSeconds(15)
         While Not ProgramSession.Ui(cond)
-            If DateTime.Now > deadline Then Assert.Fail("timed out waiting for " & what)
+            If DateTime.Now > deadline Then Assert.Fail("timed out waiting for " & what & ": " & String.Join(" | ", ProgramSession.Messages))
             ProgramSession.Pump(300)
         End While
     End Sub
