@@ -385,7 +385,7 @@ Public Class BillingTimeReportsTests
         WaitFor(Function() employees.dgvEmployees.FocusedRowHandle = h, "the clicked employee is not focused")
         Dim payLog = GridOf(employees.dgvHrPayLog)
         Assert.Equal({name}, ProgramSession.Ui(Function() payLog.Rows.Cast(Of DataGridViewRow)().Where(Function(r) Not r.IsNewRow).
-            Select(Function(r) CStr(r.Cells.Cast(Of DataGridViewCell)().Single(Function(c) TryCast(payLog.Columns(c.ColumnIndex).Tag, DevExpress.XtraGrid.Columns.GridColumn)?.FieldName = "HrPayLogNotes").FormattedValue)).ToArray()))
+            Select(Function(r) CStr(CellOf(payLog, r.Index, "HrPayLogNotes").FormattedValue)).ToArray()))
         ' Add Pay Rate Change: the resource ticked in the library gives the clicked employee a pay row at its rate.
         Post(Sub() employees.btnAddPayChange.PerformClick())
         Dim picker = Shown(Of diaSelectResources)()

@@ -1673,7 +1673,8 @@ Namespace DevExpress.XtraGrid.Views.Base
             e.ThrowException = False
             If (e.Context And DataGridViewDataErrorContexts.Commit) <> 0 AndAlso _dgv.IsCurrentCellInEditMode Then InvalidValue(e.Exception.Message, _dgv.CurrentCell.EditedFormattedValue)
         End Sub
-        ' The value the cell's editor holds: for a look-up, the ValueMember of the item picked (the list shows its text).
+        ' The value the cell's editor holds: for a check box, the editor's ValueChecked or ValueUnchecked (the cell holds the
+        ' tick); for a look-up, the ValueMember of the item picked (the list shows its text).
         Private Function EditorValue(col As GridColumn, shown As Object, current As Object) As Object
             Dim chk = TryCast(col?.ColumnEdit, RepositoryItemCheckEdit)
             If chk IsNot Nothing AndAlso TypeOf shown Is Boolean Then Return If(CBool(shown), chk.ValueChecked, chk.ValueUnchecked)
