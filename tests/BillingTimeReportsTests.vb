@@ -398,7 +398,7 @@ Public Class BillingTimeReportsTests
         ' rate and shows in the grid, and again when Employees is opened again; a second click unticks it (0 saved).
         Dim payRow = ProgramSession.Ui(Function() employees.dgvHrPayLog.LocateByValue("ResourceId", labour))
         TypeCell(employees.dgvHrPayLog, payRow, "HrPayLogRate", "30")
-        ClickTick(payLog, payRow)
+        ClickTick(payLog, payRow, "ResourceRate")
         WaitFor(Function() Rows("SELECT 1 FROM hrpaylog WHERE AddCoCnId = @p0 AND ResourceId = @p1 AND ResourceRate = 1 AND HrPayLogRate = 42.5", worker, labour).Length > 0, "the tick is not saved with the resource's rate")
         Assert.Equal(True, TickShown(payLog, payRow))
         CloseDocument(employees)
@@ -408,25 +408,15 @@ Public Class BillingTimeReportsTests
         payLog = GridOf(employees.dgvHrPayLog)
         payRow = ProgramSession.Ui(Function() employees.dgvHrPayLog.LocateByValue("ResourceId", labour))
         Assert.Equal(True, TickShown(payLog, payRow))
-        ClickTick(payLog, payRow)
+        ClickTick(payLog, payRow, "ResourceRate")
         WaitFor(Function() Rows("SELECT 1 FROM hrpaylog WHERE AddCoCnId = @p0 AND ResourceId = @p1 AND ResourceRate = 0", worker, labour).Length > 0, "the untick is not saved")
         Assert.Equal(False, TickShown(payLog, payRow))
         CloseDocument(employees)
     End Sub
 
-    ' The pay log's "Use Resource Rate" box clicked in its centre, the row left with Return.
-    Private Sub ClickTick(grid As DataGridView, row As Integer)
-        Dim box = ProgramSession.Ui(Function() grid.GetCellDisplayRectangle(CellOf(grid, row, "ResourceRate").ColumnIndex, row, False))
-        Click(grid, New Point(box.X + box.Width \ 2, box.Y + box.Height \ 2))
-        Key("Return")
-    End Sub
     ' The tick as the grid draws it: its check box cell's formatted value (a Boolean when it is a checked state).
     Private Function TickShown(grid As DataGridView, row As Integer) As Object
         Return ProgramSession.Ui(Function() CellOf(grid, row, "ResourceRate").FormattedValue)
-    End Function
-    ' A grid row's cell as the grid draws it, by its column's field.
-    Private Shared Function CellOf(grid As DataGridView, row As Integer, field As String) As DataGridViewCell
-        Return grid.Rows(row).Cells.Cast(Of DataGridViewCell)().Single(Function(c) TryCast(grid.Columns(c.ColumnIndex).Tag, DevExpress.XtraGrid.Columns.GridColumn)?.FieldName = field)
     End Function
 
     ' A project report (a "Project" parameter, as the Projects and Cost Model buttons set it) or a project dashboard of a

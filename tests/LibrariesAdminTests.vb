@@ -497,6 +497,42 @@ Public Class LibrariesAdminTests
         Close(settings)
     End Sub
 
+    ' AD-2: each setting of Company Settings edits in the editor the screen picks for its row: a Boolean setting in a check
+    ' box ticked for "1" that stores "1" or "0", Project Submit Status in a list of the project statuses by name that
+    ' stores the status's id.
+    <Fact>
+    Public Sub CompanySettings_BooleanAndStatusSettings_EditInTheirOwnEditors()
+        Dim saved = Rows("SELECT SettingId, SettingValue FROM settings_instance WHERE SettingId IN ('Time Tracking', 'Project Submit Status')")
+        Dim stored = Function(id As String) CStr(Row("SELECT SettingValue FROM settings_instance WHERE SettingId = @p0", id)(0))
+        Dim settings = Open(Of frmCompanySettings)("btnCompanySettings")
+        Try
+            Dim view = settings.dgvAttributeSettings
+            Dim grid = GridOf(view)
+            Dim rowOf = Function(id As String) ProgramSession.Ui(Function() view.LocateByValue("SettingId", id))
+            Dim shown = Function(id As String) ProgramSession.Ui(Function() CellOf(grid, rowOf(id), "SettingValue").FormattedValue)
+            ProgramSession.Pump()
+
+            Dim tracking = stored("Time Tracking")
+            Assert.Equal(tracking = "1", shown("Time Tracking"))
+            ClickTick(grid, rowOf("Time Tracking"), "SettingValue")
+            Assert.Equal(If(tracking = "1", "0", "1"), stored("Time Tracking"))
+            Assert.Equal(tracking <> "1", shown("Time Tracking"))
+
+            Dim statuses = Rows("SELECT PrjStPhId, PrjStPhDe FROM prjstph ORDER BY PrjStPhId")
+            Dim status = stored("Project Submit Status")
+            Assert.Equal(CStr(statuses.Single(Function(r) CStr(r(0)) = status)(1)), shown("Project Submit Status"))
+            Dim other = statuses.First(Function(r) CStr(r(0)) <> status)
+            PickCell(view, rowOf("Project Submit Status"), "SettingValue", CStr(other(1)))
+            LeaveRow(view, rowOf("Logging Days"), "SettingId")
+            Assert.Equal(CStr(other(0)), stored("Project Submit Status"))
+        Finally
+            Close(settings)
+            For Each r In saved
+                Exec("UPDATE settings_instance SET SettingValue = @p1 WHERE SettingId = @p0", r(0), r(1))
+            Next
+        End Try
+    End Sub
+
     ' AD-2: a project setting typed into Company Settings > Project Settings from its ID column is saved; a wrong ID is
     ' refused once and the row can still be typed.
     <Fact>

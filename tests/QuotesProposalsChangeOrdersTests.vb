@@ -429,6 +429,36 @@ Public Class QuotesProposalsChangeOrdersTests
         End Try
     End Sub
 
+    ' CO-1: a change order set to the status named "Paid" keeps it: its status cell opens no editor, while another change
+    ' order's still opens its list.
+    <Fact>
+    Public Sub CO1_PaidChangeOrder_StatusCellCanNotBeEdited()
+        Exec("INSERT INTO corst (CorStId, CorStDe, CorStSeq, CmoPaySt) VALUES (90, 'Paid', 90, 1)")
+        Track("corst", "CorStId", 90)
+        Dim prj = NewBiddingProject("Paid change order")
+        Dim paid = NewChangeOrder(prj, "Paid curb", 100)
+        Dim other = NewChangeOrder(prj, "Open fence", 50)
+        Dim uc = OpenChangeOrders(prj)
+        Try
+            Dim view = uc.woInfo.dgvWorkOrders
+            Dim rowOf = Function(co As Integer) ProgramSession.Ui(Function() view.LocateByValue("CorMaId", co))
+            Dim opensEditor = Function(co As Integer)
+                                  ClickCell(view, rowOf(co), "CorMaStId")
+                                  Key("F2")
+                                  Dim editing = ProgramSession.Ui(Function() GridOf(view).IsCurrentCellInEditMode)
+                                  Key("Escape")
+                                  Return editing
+                              End Function
+            PickCell(view, rowOf(paid), "CorMaStId", "Paid")
+            ClickCell(view, rowOf(other), "CorMaDe")
+            Assert.Equal(90, CInt(Row("SELECT CorMaStId FROM corma WHERE CorMaId = @p0", paid)(0)))
+            Assert.False(opensEditor(paid))
+            Assert.True(opensEditor(other))
+        Finally
+            Close(uc.FindForm())
+        End Try
+    End Sub
+
     <Fact>
     Public Sub CO2_CostModelButton_OpensTheChangeOrdersOwnEstimate()
         Dim prj = NewBiddingProject("Change order estimate")

@@ -779,11 +779,12 @@ Namespace DevExpress.XtraGrid.Views.Base
         Public Function GetFocusedRowCellDisplayText(fieldName As String) As String
             Return GetRowCellDisplayText(_focused, fieldName)
         End Function
-        ' Text of a cell: the column's editor (lookups give the display member), its format, then CustomColumnDisplayText.
+        ' Text of a cell: the cell's editor (lookups give the display member), its format, then CustomColumnDisplayText.
         Friend Function DisplayText(rowHandle As Integer, column As GridColumn, value As Object) As String
             Dim t As String
-            If column.ColumnEdit IsNot Nothing Then
-                t = column.ColumnEdit.GetDisplayText(value)
+            Dim editor = CellEditor(rowHandle, column)
+            If editor IsNot Nothing Then
+                t = editor.GetDisplayText(value)
             ElseIf column.DisplayFormat.FormatType <> FormatType.None OrElse column.DisplayFormat.FormatString <> "" Then
                 t = column.DisplayFormat.GetDisplayText(value)
             Else
@@ -1043,16 +1044,16 @@ Namespace DevExpress.XtraGrid.Views.Base
                 Return _activeEditor
             End Get
         End Property
-        Private Sub OpenEditor(col As GridColumn, value As Object)
+        Private Sub OpenEditor(item As RepositoryItem, value As Object)
             Dim ed As DevExpress.XtraEditors.BaseEdit
-            If TypeOf col.ColumnEdit Is RepositoryItemGridLookUpEdit Then
+            If TypeOf item Is RepositoryItemGridLookUpEdit Then
                 ed = New DevExpress.XtraEditors.GridLookUpEdit()
-            ElseIf TypeOf col.ColumnEdit Is RepositoryItemLookUpEdit Then
+            ElseIf TypeOf item Is RepositoryItemLookUpEdit Then
                 ed = New DevExpress.XtraEditors.LookUpEdit()
             Else
                 ed = New DevExpress.XtraEditors.TextEdit()
             End If
-            If col.ColumnEdit IsNot Nothing Then ed.Properties.Assign(col.ColumnEdit)
+            If item IsNot Nothing Then ed.Properties.Assign(item)
             ed.EditValue = value
             ed.OldEditValue = value
             _activeEditor = ed
@@ -1255,6 +1256,7 @@ Namespace DevExpress.XtraGrid.Views.Base
             AddHandler _dgv.CellValuePushed, AddressOf Dgv_CellValuePushed
             AddHandler _dgv.CancelRowEdit, AddressOf Dgv_CancelRowEdit
             AddHandler _dgv.CellFormatting, AddressOf Dgv_CellFormatting
+            AddHandler _dgv.RowPrePaint, AddressOf Dgv_RowPrePaint
             AddHandler _dgv.CellParsing, AddressOf Dgv_CellParsing
             AddHandler _dgv.RowValidating, AddressOf Dgv_RowValidating
             ' An edited row is posted when the user clicks outside the view too (Mono's grid validates no row on leaving).
@@ -1407,22 +1409,50 @@ Namespace DevExpress.XtraGrid.Views.Base
         End Function
         Private Function SameKind(dc As DataGridViewColumn, c As GridColumn) As Boolean
             Return TypeOf dc Is DataGridViewCheckBoxColumn = TypeOf c.ColumnEdit Is RepositoryItemCheckEdit AndAlso
-                TypeOf dc Is DataGridViewComboBoxColumn = (LookupOf(c) IsNot Nothing)
+                TypeOf dc Is DataGridViewComboBoxColumn = (LookupOf(c.ColumnEdit) IsNot Nothing)
         End Function
-        ' A lookup column with a data source edits in a combo box of its display texts.
-        Private Shared Function LookupOf(c As GridColumn) As RepositoryItemLookUpEditBase
-            Dim lookup = TryCast(c.ColumnEdit, RepositoryItemLookUpEditBase)
+        ' The editor of one cell: the column's (a GridView lets the code pick one per row).
+        Friend Overridable Function CellEditor(rowHandle As Integer, column As GridColumn) As RepositoryItem
+            Return column.ColumnEdit
+        End Function
+        Private Function EditorAt(dgvRowIndex As Integer, col As GridColumn) As RepositoryItem
+            Return If(col Is Nothing, Nothing, CellEditor(HandleOf(dgvRowIndex), col))
+        End Function
+        ' A row's cells are of their editors' kinds before they are drawn (a check box, a look-up's list, or text).
+        Private Sub Dgv_RowPrePaint(sender As Object, e As DataGridViewRowPrePaintEventArgs)
+            If e.RowIndex >= _list.Count Then Return
+            Dim cells = _dgv.Rows(e.RowIndex).Cells
+            For i = 0 To cells.Count - 1
+                Dim col = ColumnOf(i)
+                If col Is Nothing OrElse (_dgv.IsCurrentCellInEditMode AndAlso _dgv.CurrentCell Is cells(i)) Then Continue For
+                Dim editor = CellEditor(e.RowIndex, col)
+                If If(cells(i).Tag, col.ColumnEdit) Is editor Then Continue For
+                cells.RemoveAt(i)   ' (Mono's cells(i) = ... inserts the cell without taking the old one out)
+                cells.Insert(i, NewCell(editor))
+                cells(i).Tag = editor
+            Next
+        End Sub
+        ' A cell of the kind its editor edits in: a check box, a look-up's list (of the items' texts), or text.
+        Private Shared Function NewCell(item As RepositoryItem) As DataGridViewCell
+            Dim lookup = LookupOf(item)
+            If TypeOf item Is RepositoryItemCheckEdit Then Return New DataGridViewCheckBoxCell With {.ValueType = GetType(Boolean)}
+            If lookup Is Nothing Then Return New DataGridViewTextBoxCell()
+            Return New LookupCell With {.DataSource = GridData.ListOf(lookup.DataSource, ""), .ValueMember = lookup.ValueMember,
+                .DisplayMember = If(lookup.DisplayMember <> "", lookup.DisplayMember, lookup.ValueMember), .DisplayStyle = DataGridViewComboBoxDisplayStyle.Nothing}
+        End Function
+        ' A lookup with a data source edits in a combo box of its display texts.
+        Private Shared Function LookupOf(item As RepositoryItem) As RepositoryItemLookUpEditBase
+            Dim lookup = TryCast(item, RepositoryItemLookUpEditBase)
             Return If(lookup IsNot Nothing AndAlso lookup.DataSource IsNot Nothing AndAlso lookup.ValueMember <> "", lookup, Nothing)
         End Function
         Private Function MakeColumn(c As GridColumn) As DataGridViewColumn
             Dim dc As DataGridViewColumn
             Dim chk = TryCast(c.ColumnEdit, RepositoryItemCheckEdit)
-            Dim lookup = LookupOf(c)
+            Dim lookup = LookupOf(c.ColumnEdit)
             If chk IsNot Nothing Then
                 dc = New DataGridViewCheckBoxColumn()   ' its cells hold the tick (Mono's cell draws a Boolean only); EditorValue gives the row the editor's value
             ElseIf lookup IsNot Nothing Then
-                dc = New DataGridViewComboBoxColumn With {.CellTemplate = New LookupCell(), .DataSource = GridData.ListOf(lookup.DataSource, ""), .ValueMember = lookup.ValueMember,
-                    .DisplayMember = If(lookup.DisplayMember <> "", lookup.DisplayMember, lookup.ValueMember), .DisplayStyle = DataGridViewComboBoxDisplayStyle.Nothing}
+                dc = New DataGridViewComboBoxColumn With {.CellTemplate = NewCell(lookup)}
             Else
                 dc = New DataGridViewTextBoxColumn()
             End If
@@ -1557,7 +1587,8 @@ Namespace DevExpress.XtraGrid.Views.Base
         Private Function CanEdit(rowHandle As Integer, col As GridColumn) As Boolean
             If Not OptionsBehavior.Editable OrElse OptionsBehavior.ReadOnly OrElse UsesEditForm Then Return False
             If col Is Nothing OrElse Not col.OptionsColumn.AllowEdit OrElse col.OptionsColumn.ReadOnly Then Return False
-            Return True
+            Dim editor = CellEditor(rowHandle, col)
+            Return editor Is Nothing OrElse Not editor.ReadOnly
         End Function
         Private Sub Dgv_CellBeginEdit(sender As Object, e As DataGridViewCellCancelEventArgs)
             Dim col = ColumnOf(e.ColumnIndex)
@@ -1567,12 +1598,13 @@ Namespace DevExpress.XtraGrid.Views.Base
             e.Cancel = ce.Cancel
             _showingEditor = Not e.Cancel
             _editOldValue = GetRowCellValue(HandleOf(e.RowIndex), col)
-            If Not e.Cancel Then OpenEditor(col, _editOldValue)
+            If Not e.Cancel Then OpenEditor(EditorAt(e.RowIndex, col), _editOldValue)
         End Sub
         Private Sub Dgv_EditingControlShowing(sender As Object, e As DataGridViewEditingControlShowingEventArgs)
             Dim tb = TryCast(e.Control, TextBox)
             Dim col = ColumnOf(_dgv.CurrentCell.ColumnIndex)
-            If tb IsNot Nothing AndAlso col IsNot Nothing AndAlso col.ColumnEdit Is Nothing Then
+            Dim editor = EditorAt(_dgv.CurrentCell.RowIndex, col)
+            If tb IsNot Nothing AndAlso col IsNot Nothing AndAlso editor Is Nothing Then
                 Dim v = GetRowCellValue(_dgv.CurrentCell.RowIndex, col)
                 tb.Text = If(v Is Nothing OrElse TypeOf v Is DBNull, "", Convert.ToString(v))
             End If
@@ -1583,7 +1615,7 @@ Namespace DevExpress.XtraGrid.Views.Base
                 AddHandler tb.KeyDown, AddressOf Editor_KeyDown
             End If
             Dim cb = TryCast(e.Control, ComboBox)
-            Dim lookup = If(col Is Nothing, Nothing, LookupOf(col))
+            Dim lookup = LookupOf(editor)
             If cb IsNot Nothing AndAlso lookup IsNot Nothing Then
                 ' the list shows the item of the cell's value
                 Dim v = GetRowCellValue(_dgv.CurrentCell.RowIndex, col)
@@ -1642,13 +1674,13 @@ Namespace DevExpress.XtraGrid.Views.Base
             _showingEditor = False
             EditChanged()
             RaiseEvent CellValueChanging(Me, New CellValueChangedEventArgs(PublicHandle(HandleOf(_dgv.CurrentCell.RowIndex)), ColumnOf(_dgv.CurrentCell.ColumnIndex),
-                EditorValue(ColumnOf(_dgv.CurrentCell.ColumnIndex), _dgv.CurrentCell.EditedFormattedValue, Nothing), _editOldValue))
+                EditorValue(EditorAt(_dgv.CurrentCell.RowIndex, ColumnOf(_dgv.CurrentCell.ColumnIndex)), _dgv.CurrentCell.EditedFormattedValue, Nothing), _editOldValue))
             _dgv.CommitEdit(DataGridViewDataErrorContexts.Commit)
         End Sub
         Private Sub Dgv_CellValidating(sender As Object, e As DataGridViewCellValidatingEventArgs)
             If _sync OrElse _posting OrElse Not _editModified OrElse Not _dgv.IsCurrentCellInEditMode Then Return   ' an editor left unchanged posts nothing
             Dim typed = If(TypeOf _dgv.CurrentCell Is DataGridViewTextBoxCell, TryCast(_dgv.EditingControl, TextBox)?.Text, Nothing)   ' a text cell's editor holds the text typed
-            Dim v As New DevExpress.XtraEditors.Controls.BaseContainerValidateEditorEventArgs(EditorValue(ColumnOf(e.ColumnIndex), If(typed, e.FormattedValue), GetRowCellValue(HandleOf(e.RowIndex), ColumnOf(e.ColumnIndex))))
+            Dim v As New DevExpress.XtraEditors.Controls.BaseContainerValidateEditorEventArgs(EditorValue(EditorAt(e.RowIndex, ColumnOf(e.ColumnIndex)), If(typed, e.FormattedValue), GetRowCellValue(HandleOf(e.RowIndex), ColumnOf(e.ColumnIndex))))
             Try
                 RaiseEvent ValidatingEditor(Me, v)
             Catch ex As Exception
@@ -1675,10 +1707,10 @@ Namespace DevExpress.XtraGrid.Views.Base
         End Sub
         ' The value the cell's editor holds: for a check box, the editor's ValueChecked or ValueUnchecked (the cell holds the
         ' tick); for a look-up, the ValueMember of the item picked (the list shows its text).
-        Private Function EditorValue(col As GridColumn, shown As Object, current As Object) As Object
-            Dim chk = TryCast(col?.ColumnEdit, RepositoryItemCheckEdit)
+        Private Function EditorValue(editor As RepositoryItem, shown As Object, current As Object) As Object
+            Dim chk = TryCast(editor, RepositoryItemCheckEdit)
             If chk IsNot Nothing AndAlso TypeOf shown Is Boolean Then Return If(CBool(shown), chk.ValueChecked, chk.ValueUnchecked)
-            Dim lookup = If(col Is Nothing, Nothing, LookupOf(col))
+            Dim lookup = LookupOf(editor)
             If lookup Is Nothing Then Return shown
             Dim cb = TryCast(_dgv.EditingControl, ComboBox)
             If cb IsNot Nothing AndAlso cb.SelectedIndex >= 0 Then Return lookup.GetItemValue(cb.SelectedItem)
@@ -1701,9 +1733,10 @@ Namespace DevExpress.XtraGrid.Views.Base
             Dim col = ColumnOf(e.ColumnIndex)
             If col Is Nothing Then Return
             e.Value = GetRowCellValue(e.RowIndex, col)
+            Dim editor = CellEditor(e.RowIndex, col)
             ' a look-up's list cell holds the item's text (the text the user picks; the value is the item's)
-            If TypeOf _dgv.Columns(e.ColumnIndex) Is DataGridViewComboBoxColumn Then e.Value = LookupOf(col)?.GetDisplayText(e.Value)
-            If TypeOf col.ColumnEdit Is RepositoryItemCheckEdit Then e.Value = IsChecked(DirectCast(col.ColumnEdit, RepositoryItemCheckEdit), e.Value)
+            If LookupOf(editor) IsNot Nothing Then e.Value = LookupOf(editor).GetDisplayText(e.Value)
+            If TypeOf editor Is RepositoryItemCheckEdit Then e.Value = IsChecked(DirectCast(editor, RepositoryItemCheckEdit), e.Value)
         End Sub
         ' An edited cell: the value goes to the row at once (the row stays in edit until it is left or updated).
         ' CellValueChanged follows once per posted value: a handler's PostEditor, CloseEditor or UpdateCurrentRow does not
@@ -1721,7 +1754,7 @@ Namespace DevExpress.XtraGrid.Views.Base
             Dim old = ValueOf(item, col.FieldName)
             ' An emptied text cell is empty (Mono's grid parses "" into the type's default, 01/01/0001 for a date).
             Dim tb = TryCast(_dgv.EditingControl, TextBox)
-            Dim value = EditorValue(col, If(tb IsNot Nothing AndAlso tb.Text = "" AndAlso Not TypeOf e.Value Is String, "", e.Value), old)
+            Dim value = EditorValue(EditorAt(h, col), If(tb IsNot Nothing AndAlso tb.Text = "" AndAlso Not TypeOf e.Value Is String, "", e.Value), old)
             _inGrid += 1
             Try
                 Dim began = drv IsNot Nothing AndAlso Not (drv.IsEdit OrElse drv.IsNew)
@@ -1770,9 +1803,8 @@ Namespace DevExpress.XtraGrid.Views.Base
             If e.RowIndex < 0 OrElse e.RowIndex >= _list.Count Then Return
             Dim col = ColumnOf(e.ColumnIndex)
             If col Is Nothing Then Return
-            Dim dc = _dgv.Columns(e.ColumnIndex)
             Dim value = GetRowCellValue(e.RowIndex, col)
-            If Not TypeOf dc Is DataGridViewCheckBoxColumn Then   ' a look-up's cell shows its item's text
+            If Not TypeOf _dgv.Rows(e.RowIndex).Cells(e.ColumnIndex) Is DataGridViewCheckBoxCell Then   ' a look-up's cell shows its item's text
                 Dim cd As New RowCellCustomDrawEventArgs(e.RowIndex, col, value, DisplayText(e.RowIndex, col, value))
                 RaiseEvent CustomDrawCell(Me, cd)
                 e.Value = cd.DisplayText

@@ -605,8 +605,8 @@ Namespace DevExpress.XtraGrid.Views.Grid
                 m.Show(_dgv, location)
             End If
         End Sub
-        ' Lets the code pick the editor of one cell (applied when the cell is edited).
-        Friend Function CellEditor(rowHandle As Integer, column As GridColumn) As DevExpress.XtraEditors.Repository.RepositoryItem
+        ' Lets the code pick the editor of one cell.
+        Friend Overrides Function CellEditor(rowHandle As Integer, column As GridColumn) As DevExpress.XtraEditors.Repository.RepositoryItem
             Dim e As New CustomRowCellEditEventArgs(rowHandle, column, column.ColumnEdit)
             RaiseEvent CustomRowCellEdit(Me, e)
             Return e.RepositoryItem
