@@ -1424,7 +1424,7 @@ Namespace DevExpress.XtraGrid.Views.Base
             Dim cells = _dgv.Rows(e.RowIndex).Cells
             For i = 0 To cells.Count - 1
                 Dim col = ColumnOf(i)
-                If col Is Nothing OrElse (_dgv.IsCurrentCellInEditMode AndAlso _dgv.CurrentCell Is cells(i)) Then Continue For
+                If col Is Nothing OrElse _dgv.CurrentCell Is cells(i) Then Continue For   ' (the grid would go on with the old current cell)
                 Dim editor = CellEditor(e.RowIndex, col)
                 If If(cells(i).Tag, col.ColumnEdit) Is editor Then Continue For
                 cells.RemoveAt(i)   ' (Mono's cells(i) = ... inserts the cell without taking the old one out)
