@@ -1734,8 +1734,9 @@ Namespace DevExpress.XtraGrid.Views.Base
             If col Is Nothing Then Return
             e.Value = GetRowCellValue(e.RowIndex, col)
             Dim editor = CellEditor(e.RowIndex, col)
+            Dim lookup = LookupOf(editor)
             ' a look-up's list cell holds the item's text (the text the user picks; the value is the item's)
-            If LookupOf(editor) IsNot Nothing Then e.Value = LookupOf(editor).GetDisplayText(e.Value)
+            If lookup IsNot Nothing Then e.Value = lookup.GetDisplayText(e.Value)
             If TypeOf editor Is RepositoryItemCheckEdit Then e.Value = IsChecked(DirectCast(editor, RepositoryItemCheckEdit), e.Value)
         End Sub
         ' An edited cell: the value goes to the row at once (the row stays in edit until it is left or updated).
