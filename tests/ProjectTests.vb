@@ -205,6 +205,57 @@ Public Class ProjectTests
         End Try
     End Sub
 
+    ' The project dialog's Project Settings tab, clicked open; the grid and row of the test's setting 9913 (asserted
+    ' listed, as a ticked check box).
+    Private Shared Function TickedSetting(dlg As frmEditProject) As (Grid As DataGridView, Row As Integer)
+        Dim tabs = dlg.XtraTabControl1
+        Dim header = ProgramSession.Ui(Function() tabs.GetTabRect(tabs.TabPages.IndexOf(dlg.tpgProjectSettings)))
+        UserInput.Click(tabs, New Point(header.X + header.Width \ 2, header.Y + header.Height \ 2))
+        ProgramSession.Pump(500)
+        Dim grid = GridOf(dlg.dgvProjectSettings)
+        Dim row = ProgramSession.Ui(Function() dlg.dgvProjectSettings.LocateByValue("SettingId", "9913"))
+        Assert.True(row >= 0, "the setting is not listed")
+        Assert.Equal(True, ProgramSession.Ui(Function() CellOf(grid, row, "SettingValue").FormattedValue))
+        Return (grid, row)
+    End Function
+
+    ' P-3b: "Edit Project" lists the project's settings on its Project Settings tab (the value rows the sync writes for
+    ' each project setting); a Boolean setting is a check box, and a click stores the other value for the project once
+    ' Save and Close posts the row. A new project's settings, reloaded after its first Save, show the same way.
+    <Fact>
+    Public Sub Edit_ProjectSettingsTabListsABooleanSettingAsACheckBox()
+        Dim id = NewProject("P3b settings " & Guid.NewGuid().ToString("N").Substring(0, 8))
+        Dim name = "P3b new " & Guid.NewGuid().ToString("N").Substring(0, 8)
+        Scalar("INSERT INTO settings_project (SettingId, ID, SettingDataType, SettingModule, SettingValue) VALUES ('P3b Tax Exempt', 9913, 'Boolean', 'Project', '1')")
+        Try
+            Dim f = OpenProjects()
+            FocusProject(f, id)
+            ClickLater(f.btnEditProject)
+            Dim dlg = CType(FindForm(Function(x) TypeOf x Is frmEditProject), frmEditProject)
+            Dim setting = TickedSetting(dlg)
+            ClickTick(setting.Grid, setting.Row, "SettingValue")
+            ProgramSession.Ui(Sub() dlg.btnSaveAndClose.PerformClick())
+            ProgramSession.Pump(500)
+            Assert.Equal("0", CStr(Scalar("SELECT SettingValue FROM settings_project_values WHERE ProjectId=@p0 AND SettingId='9913'", id)))
+
+            ClickLater(f.btnPrjAddNew)
+            dlg = CType(FindForm(Function(x) TypeOf x Is frmEditProject), frmEditProject)
+            ProgramSession.Ui(Sub() ProgramSession.Find(Of xucProjectEdit)().txtProjectName.EditValue = name)
+            ProgramSession.Ui(Sub() dlg.btnSave.PerformClick())
+            TickedSetting(dlg)
+            ProgramSession.Ui(Sub() dlg.btnCancel.PerformClick())
+        Finally
+            Scalar("DELETE FROM settings_project_values WHERE SettingId IN ('9913', 'P3b Tax Exempt'); DELETE FROM settings_project WHERE ID=9913")
+            DropProject(id)
+            Dim added = Scalar("SELECT PrjMaId FROM prjma WHERE PrjMaDe=@p0", name)
+            If added IsNot Nothing Then
+                DropProject(CInt(added))
+                Dim dir = CaltaBex.modPrirolio.defDirectory & added & " " & name
+                If IO.Directory.Exists(dir) Then IO.Directory.Delete(dir, True)
+            End If
+        End Try
+    End Sub
+
     ' P-4: Project Tools updates status, stage, lead estimator and project manager of the selected projects.
     <Fact>
     Public Sub BulkUpdate_StatusStageEstimatorAndManagerAreWrittenToSelectedProjects()

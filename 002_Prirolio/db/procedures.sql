@@ -1272,13 +1272,13 @@ BEGIN
 END$$
 
 -- CALL Prirolio_SyncProjectSettings(ProjectId): the project gets a value row, with the default value, for every
--- project setting it lacks.
+-- project setting it lacks. The value row keeps the setting's ID, which frmEditProject joins on and updates by.
 CREATE OR REPLACE PROCEDURE Prirolio_SyncProjectSettings(IN p_ProjectId INT)
 BEGIN
   INSERT INTO settings_project_values (ProjectId, SettingId, SettingModule, SettingNote, SettingValue)
-  SELECT p_ProjectId, s.SettingId, s.SettingModule, s.SettingNote, s.SettingValue
+  SELECT p_ProjectId, s.ID, s.SettingModule, s.SettingNote, s.SettingValue
   FROM settings_project s
-  WHERE NOT EXISTS (SELECT 1 FROM settings_project_values v WHERE v.ProjectId = p_ProjectId AND v.SettingId = s.SettingId);
+  WHERE s.ID IS NOT NULL AND NOT EXISTS (SELECT 1 FROM settings_project_values v WHERE v.ProjectId = p_ProjectId AND v.SettingId = CAST(s.ID AS CHAR));
 END$$
 
 -- CALL Prirolio_SyncInstanceSettings(@p_result) (every login, admin connection): the instance settings the start reads

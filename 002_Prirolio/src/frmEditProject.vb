@@ -272,7 +272,7 @@ Public Class frmEditProject
             ' loaded.
             SyncProjectSettings(p_Project)
 
-            Dim sqlSettingValues As String = "SELECT spv.ProjectId,spv.SettingId,spv.SettingValue,spv.SettingModule,spv.SettingType,spv.SettingNote
+            Dim sqlSettingValues As String = "SELECT spv.ProjectId,spv.SettingId,spv.SettingValue,spv.SettingModule,spv.SettingType,spv.SettingNote,SettingDataType
                                             ,sp.SettingName,sp.SettingNote AS HelpNote
 
                                              FROM settings_project_values spv
