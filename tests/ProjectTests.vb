@@ -208,9 +208,7 @@ Public Class ProjectTests
     ' The project dialog's Project Settings tab, clicked open; the grid and row of the test's setting 9913 (asserted
     ' listed, as a ticked check box).
     Private Shared Function TickedSetting(dlg As frmEditProject) As (Grid As DataGridView, Row As Integer)
-        Dim tabs = dlg.XtraTabControl1
-        Dim header = ProgramSession.Ui(Function() tabs.GetTabRect(tabs.TabPages.IndexOf(dlg.tpgProjectSettings)))
-        UserInput.Click(tabs, New Point(header.X + header.Width \ 2, header.Y + header.Height \ 2))
+        ClickTabPage(dlg.tpgProjectSettings)
         ProgramSession.Pump(500)
         Dim grid = GridOf(dlg.dgvProjectSettings)
         Dim row = ProgramSession.Ui(Function() dlg.dgvProjectSettings.LocateByValue("SettingId", "9913"))
@@ -402,9 +400,8 @@ Public Class ProjectTests
 
     ' Clicks the tab of a document (a form shown in the main window's tabs).
     Private Shared Sub ClickTab(document As Form)
-        Dim tabs = ProgramSession.Ui(Function() ProgramSession.Main.Controls.OfType(Of TabControl)().First())
-        Dim header = ProgramSession.Ui(Function() tabs.GetTabRect(tabs.TabPages.Cast(Of TabPage)().ToList().FindIndex(Function(p) CType(p.Tag, DevExpress.XtraBars.Docking2010.Views.BaseDocument).Control Is document)))
-        UserInput.Click(tabs, New Point(header.X + header.Width \ 2, header.Y + header.Height \ 2))
+        ClickTabPage(ProgramSession.Ui(Function() ProgramSession.Main.Controls.OfType(Of TabControl)().First().TabPages.Cast(Of TabPage)().
+            First(Function(p) CType(p.Tag, DevExpress.XtraBars.Docking2010.Views.BaseDocument).Control Is document)))
     End Sub
 
     ' Enter Bid Results: the bidder picked in the address book (refreshed, the row clicked, OK); its items window opens.

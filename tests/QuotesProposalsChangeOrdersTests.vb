@@ -143,9 +143,7 @@ Public Class QuotesProposalsChangeOrdersTests
         Dim prj = NewBiddingProject("Typed scopes")
         Dim f = OpenProposals(prj)
         Try
-            Dim tabs = CType(f.tpgScopes.Parent, TabControl)
-            Dim header = ProgramSession.Ui(Function() tabs.GetTabRect(tabs.TabPages.IndexOf(f.tpgScopes)))
-            Click(tabs, New Point(header.X + header.Width \ 2, header.Y + header.Height \ 2))
+            ClickTabPage(f.tpgScopes)
             For Each scopeText In {"Excludes traffic control", "Excludes permits"}
                 TypeCell(f.dgvPrjScopes, ProgramSession.Ui(Function() GridOf(f.dgvPrjScopes).RowCount - 1), "PrjProScopeDe", scopeText, "Return")
                 ClickCell(f.dgvPrjScopes, 0, "PrjProScopeDe")
