@@ -695,6 +695,8 @@ Public Module modPrirolio
             cb.ConflictOption = ConflictOption.OverwriteChanges
             ta.FillSchema(dt, SchemaType.Source)
             If FillData Then ta.Fill(dt)
+            ' connection is disposed at End Using: later updates go through a connection of the adapter's own.
+            ta.SelectCommand.Connection = New MySqlConnection(csPrirolio)
         End Using
     End Sub
 
@@ -728,7 +730,7 @@ Public Module modPrirolio
 
         If CreateUpdateStatement Then
             Sb = New System.Text.StringBuilder()
-            Sb.Append("UPDATE " & table & "SET ")
+            Sb.Append("UPDATE " & table & " SET ")
             c = 0
 
             For Each col In DT.Columns
@@ -738,16 +740,19 @@ Public Module modPrirolio
                     Sb.Append(",")
                 End If
             Next
-            Sb.Append("WHERE " & pk(0).ColumnName & "=?old" & pk(0).ColumnName)
+            Sb.Append(" WHERE " & pk(0).ColumnName & "=?old" & pk(0).ColumnName)
 
             connectionString = csPrirolio
             Using connection2 As New MySqlConnection(connectionString)
                 connection2.Open()
-                Dim IDCommand As MySqlCommand = New MySqlCommand("", connection2)
+                Dim IDCommand As MySqlCommand = New MySqlCommand("", connection)
+                For Each col In DT.Columns
+                    IDCommand.Parameters.Add(New MySqlParameter() With {.ParameterName = "?" & col.ColumnName, .SourceColumn = col.ColumnName})
+                Next
 
                 Dim par As New MySqlParameter
                 par.ParameterName = "?old" & pk(0).ColumnName
-                par.DbType = DbType.Boolean
+                par.DbType = DbType.Int32
                 par.Value = 11
                 par.SourceColumn = pk(0).ColumnName
                 IDCommand.Parameters.Add(par)
@@ -755,7 +760,7 @@ Public Module modPrirolio
                 For Each ColumnName As String In keyColumns
                     If ColumnName = pk(0).ColumnName Then Continue For
                     Sb.Append(" AND " & ColumnName & "=?old" & ColumnName)
-                    IDCommand.Parameters.Add("?old" & ColumnName, MySqlDbType.Int32, 11)
+                    IDCommand.Parameters.Add(New MySqlParameter() With {.ParameterName = "?old" & ColumnName, .MySqlDbType = MySqlDbType.Int32, .SourceColumn = ColumnName, .SourceVersion = DataRowVersion.Original})
                 Next
                 Dim UpdateStatement As String = Sb.ToString
 
@@ -763,6 +768,7 @@ Public Module modPrirolio
                 IDCommand.CommandTimeout = 1920
                 Dim builder As MySqlCommandBuilder = New MySqlCommandBuilder(TA)
                 par.SourceVersion = DataRowVersion.Original
+                TA.UpdateCommand = IDCommand
             End Using
         End If
     End Sub
@@ -1131,14 +1137,13 @@ Public Module modPrirolio
 #End Region
     Public Sub RunPrirolioSqlScript(sql As String)
 
-        Using connection As New MySqlConnection(csPrirolioMySqlAdmin)
-            connection.Open()
-            Dim CommandText As String = sql
-            Dim command As New MySqlCommand(CommandText, connection)
-            command.ExecuteNonQuery()
-        End Using
         Try
-
+            Using connection As New MySqlConnection(csPrirolioMySqlAdmin)
+                connection.Open()
+                Dim CommandText As String = sql
+                Dim command As New MySqlCommand(CommandText, connection)
+                command.ExecuteNonQuery()
+            End Using
         Catch ex As Exception
             XtraMessageBox.Show("Could not update database, please try again.", "Update")
         End Try
@@ -1318,7 +1323,7 @@ Public Module modPrirolio
 
             End If
         Catch ex As Exception
-
+            XtraMessageBox.Show("Could not create project folders. Message: " & ex.Message, "Project Folders", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
 
 
@@ -1413,7 +1418,7 @@ Public Module modPrirolio
                     cmd.Parameters.AddWithValue("@newValue", newValue)
                     cmd.Parameters.AddWithValue("@whereValue", whereValue)
 
-                    Return cmd.ExecuteScalar()
+                    Return cmd.ExecuteNonQuery()
                 End Using
             End Using
 
