@@ -96,9 +96,12 @@ Public Class clsCostModel
                     ' omits them.
                     dbCmd.Parameters.AddWithValue("@opt_RouteMiles", RouteMiles)
                     dbCmd.Parameters.AddWithValue("@opt_RouteDurationMinutes", RouteDurationMinutes)
-                    ' The value returned is the affected-row count that ExecuteNonQuery reports,
-                    ' not a key read back from the procedure. It stays 0 when the call throws.
-                    _FirstInsertedId = dbCmd.ExecuteNonQuery()
+                    ' The value returned is the key that the procedure selects back, read with
+                    ' ExecuteScalar. It stays 0 when the call throws or no key comes back.
+                    Dim firstIdResult As Object = dbCmd.ExecuteScalar()
+                    If firstIdResult IsNot Nothing AndAlso Not IsDBNull(firstIdResult) Then
+                        _FirstInsertedId = Convert.ToInt32(firstIdResult)
+                    End If
 
                 End Using
 
