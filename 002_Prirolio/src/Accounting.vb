@@ -149,6 +149,7 @@ Module Accounting
             mainForm.txtClockInProject.Caption = prjDesc
             mainForm.txtClockInAccount.Caption = CostAccountCodeDesc
         Catch ex As Exception
+            XtraMessageBox.Show("Could not clock in: " & ex.Message, "Clock In", MessageBoxButtons.OK, MessageBoxIcon.Error)
 
         End Try
 
@@ -236,6 +237,9 @@ Module Accounting
             For Each dr In dtClockedIn.Rows
                 Dim ResourceStartTime As TimeSpan = dr("ResourceStartTime")
                 Dim TimeDiff As TimeSpan = Now.TimeOfDay - ResourceStartTime
+                If TimeDiff < TimeSpan.Zero Then
+                    TimeDiff = TimeDiff.Add(TimeSpan.FromDays(1))
+                End If
 
                 ' Rounds to the nearest quarter hour: 2 h 10 min is 2.167 h, times 4 is 8.67,
                 ' rounded to 9, divided by 4 gives 2.25. Math.Round rounds exact midpoints to
@@ -414,8 +418,9 @@ Module Accounting
 
         DT_GenLedEntries.Clear()
         Dim sql As String = "SELECT * FROM gen_led_ent" & " WHERE Source=" & sourceModule & " AND SourceId=" & SourceId
+        TA_GenLedEntries.SelectCommand.CommandText = sql
 
-        ' Refills through the adapter's existing select command.
+        ' Refills through the adapter's select command, now set to the query above.
         FillDatatable(DT_GenLedEntries, TA_GenLedEntries, False)
 
         ' Every loaded entry gets the same amount and date.
