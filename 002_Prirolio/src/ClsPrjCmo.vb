@@ -411,6 +411,7 @@ Public Class ClsPrjCmo
         diaSelectContacts.ShowDialog()
 
         If diaSelectContacts.DialogResult = Windows.Forms.DialogResult.Cancel Then
+            diaSelectContacts.Dispose()
             Exit Sub
         End If
 
@@ -435,7 +436,7 @@ Public Class ClsPrjCmo
 
     Public Sub SelectTrades(drRfqMa As DataRow, ByRef diaResult As DialogResult, Optional ByRef RfqName As String = "")
         Dim PrjMaId As Integer = curProject
-        Dim CorMaId As Integer = CorMaId
+        Dim CorMaId As Integer = WoId
         Dim RfqMaId As Integer = drRfqMa("RfqMaId")
 
         Dim ds As New DataSet
@@ -878,6 +879,11 @@ Public Class ClsPrjCmo
             drCostItem("TdeId") = dr_CosLib("CmoCosLibTde")
         End If
 
+        For Each drOldRes As DataRow In drCostItem.GetChildRows("cmocosma_cmoresma")
+            drOldRes.Delete()
+        Next
+        UpdateResources()
+
         ' Each resource row is saved as it is added. The task rows are saved after the loop.
         For Each dr_Res As DataRow In dr_CosLib.GetChildRows("cmocoslib_cmoresma_lib")
             Dim cmoResLiId As Integer = dr_Res("CmoResLiId")
@@ -1302,14 +1308,17 @@ Public Class ClsPrjCmo
         ' AfterCost is read after the refill, so it is the value the database calculation wrote.
         ' Example: 100,000 before and 103,500 after shows $3,500.00.
         FillCostModelTables(ClearData)
+        If costModelType = prjType.ChangeOrders Then
+            FillDatatable(DT_prjma, TA_prjma, False)
+        End If
         Dim AfterCost As Decimal = DR_PrjInfo("PrjMaTotCost") 'Project costs after Execute
         Dim CostAdjustment As Decimal = AfterCost - BeforeCost
         If ShowCostAdjustment Then
             XtraMessageBox.Show("Project cost was adjusted by: " & CostAdjustment.ToString("c"), EventDescription, MessageBoxButtons.OK)
         End If
 
-        EventNewValue = BeforeCost
-        EventOldValue = AfterCost
+        EventNewValue = AfterCost
+        EventOldValue = BeforeCost
         AddEventHistory("Data Update", EventDescription, "Project", curProject, curProject, "", "", False)
         StopWaitForm()
     End Sub
@@ -1566,7 +1575,7 @@ Public Class ClsPrjCmo
             resRep = DR_resLib("CmoResLiEqpRepCost")
             resWear = DR_resLib("CmoResLiEqpWearCost")
             resFuel = DR_resLib("CmoResLiEqpFuelCons")
-            fuelRate = (resFuel * fuelRate)
+            fuelRate = (resFuel * CDec(dr_PrjFuel("CmoResMaFuelRate")))
             fuelUnitPrice = fuelRate + resMaint + resOwn + resRep + resWear
 
             If cmoResRate > fuelUnitPrice Then
@@ -1645,6 +1654,13 @@ Public Class ClsPrjCmo
             SubmitException("Update - Project", ex, ChangeItem & " have been updated by others, New changes will be uploaded.", curPrjNuDesc)
             DT_prjma.Clear()
             FillProject()
+            If costModelType = prjType.ChangeOrders Then
+                FillDatatable(DT_prjma, TA_prjma, False)
+            End If
+            DR_PrjInfo = DT_prjma.Rows.Find(curProject)
+            If clsProjectSoftCost IsNot Nothing Then
+                clsProjectSoftCost.drProject = DR_PrjInfo
+            End If
         End Try
     End Sub
 
@@ -1713,6 +1729,9 @@ Public Class ClsPrjCmo
         ' Fuel is recalculated in the database, and the tables are refilled so PrjMaTotCost
         ' reflects it. SetBeforeCalcCost must run first for the difference to mean anything.
         FillCostModelTables(False)
+        If costModelType = prjType.ChangeOrders Then
+            FillDatatable(DT_prjma, TA_prjma, False)
+        End If
 
         If ShowDifference = True Then
             SetAfterCalcCost(ShowDifference)
