@@ -1071,9 +1071,11 @@ Module CostModel
             DT_CopiedResItems.Clear()
             LoadCopiedResItems(drCost("CmoCosMaId"))
             For Each drRes In DT_CopiedResItems.Rows
-                Dim resQtyRatio As Decimal = drRes("CmoResQty") / drCost("CmoCosMaQ1")
+                Dim resQtyRatio As Decimal = If(CDec(drCost("CmoCosMaQ1")) = 0, 0D, CDec(drRes("CmoResQty")) / CDec(drCost("CmoCosMaQ1")))
                 Dim drNewRes As DataRow = clsEstLibCostModel.DT_CmoResMa.NewRow
+                Dim newResId As Integer = drNewRes("CmoResMaId")
                 drNewRes.ItemArray = drRes.ItemArray
+                drNewRes("CmoResMaId") = newResId
                 drNewRes("CmoCosMaId") = newCostId
                 drNewRes("CmoPayId") = PayItemId
                 drNewRes("PrjMaId") = ProjectId
@@ -1092,7 +1094,10 @@ Module CostModel
         clsEstLibCostModel.FillCostModelTables(True)
         Dim TradeId As Integer = 0
         Dim drTrade As DataRow = Nothing
-        If DT_CopiedPayItems.Rows.Count = 0 Then Exit Sub
+        If DT_CopiedPayItems.Rows.Count = 0 Then
+            bidcrm.StopWaitForm()
+            Exit Sub
+        End If
         For Each drCopied As DataRow In DT_CopiedPayItems.Rows
             Dim addToLibrary As Boolean = True
             Dim newLibItem As Boolean = False
@@ -1223,12 +1228,17 @@ Module CostModel
                     Exit Sub
                 End If
             Catch ex As Exception
+                bidcrm.StopWaitForm()
                 XtraMessageBox.Show("Could not load Estimate Template", "Cost Database", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                Exit Sub
             End Try
         End If
         TradeId = 0
         drTrade = Nothing
-        If DT_CopiedPayItems.Rows.Count = 0 Then Exit Sub
+        If DT_CopiedPayItems.Rows.Count = 0 Then
+            bidcrm.StopWaitForm()
+            Exit Sub
+        End If
         taPayItem = New MySqlDataAdapter
         dtPayItem = New DataTable
         ' One parameterized command is reused, and each copied pay item is fetched by changing
@@ -1266,6 +1276,7 @@ Module CostModel
                             End Using
                         End If
                         drPayItem("TdeId") = TradeId
+                        UpdateDatatable(dtPayItem, taPayItem, "SELECT * FROM cmopayma")
                     Else
                         TradeId = drCopied("TdeId")
                         drTrade = dtTrades.Rows.Find(TradeId)
