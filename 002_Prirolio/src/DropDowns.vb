@@ -339,7 +339,7 @@ Module DropDowns
         FillDatatable(dtResourceLibrary, taResourceLibrary, ClearData)
     End Sub
     Public Sub SetupModules()
-        If dtCostAccLib.Columns.Count = 0 Then
+        If dtModules.Columns.Count = 0 Then
             LoadDataTable(dtModules, taModules, "SELECT * FROM settings_instance WHERE SettingModule ='Module' AND SettingValue ='1'", True)
             rilModule.DataSource = dtModules
             DefaultRepGridItemLookup(rilModule, False)
@@ -1336,6 +1336,7 @@ Module DropDowns
         Else
             sql = "SELECT cmopayma.CmoPayId,cmopayma.CmoPayCl,cmopayma.CmoPayDe,cmopayma.CmoPayQt,cmopayma.CmoPayUm FROM cmopayma WHERE cmopayma.CmoPaySuId=" & phaseId
         End If
+        TA_PrjPayItems.SelectCommand = New MySqlCommand(sql, New MySqlConnection(csPrirolio))
         FillDatatable(DT_PrjPayItems, TA_PrjPayItems, False)
     End Sub
     Public Sub SetupPrjDropDown()
