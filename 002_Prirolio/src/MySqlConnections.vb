@@ -194,6 +194,7 @@ Module MySqlConnections
         End If
 
         StartWaitForm("Creating staging table...", "Loading...")
+        Try
 
         ' This runs on its own connection and outside the transaction, so an existing table with
         ' this name is gone even if the create step fails.
@@ -249,7 +250,9 @@ Module MySqlConnections
             End Using
         End Using
 
-        StopWaitForm()
+        Finally
+            StopWaitForm()
+        End Try
 
         DevExpress.XtraEditors.XtraMessageBox.Show("Created MySQL staging table " & tableName & ".",
                                                    "Create Staging Table", MessageBoxButtons.OK, MessageBoxIcon.Information)
@@ -333,13 +336,21 @@ Module MySqlConnections
                 Else
                     Return "TEXT"
                 End If
-            Case GetType(Integer), GetType(UInteger)
+            Case GetType(Integer)
                 Return "INT"
-            Case GetType(Long), GetType(ULong)
+            Case GetType(UInteger)
+                Return "INT UNSIGNED"
+            Case GetType(Long)
                 Return "BIGINT"
-            Case GetType(Short), GetType(UShort)
+            Case GetType(ULong)
+                Return "BIGINT UNSIGNED"
+            Case GetType(Short)
                 Return "SMALLINT"
-            Case GetType(Byte), GetType(SByte)
+            Case GetType(UShort)
+                Return "SMALLINT UNSIGNED"
+            Case GetType(Byte)
+                Return "TINYINT UNSIGNED"
+            Case GetType(SByte)
                 Return "TINYINT"
             Case GetType(Decimal)
                 ' Values are stored with 4 decimal places and at most 14 digits before the point.
@@ -398,13 +409,21 @@ Module MySqlConnections
 
     Private Function GetMySqlParameterType(column As DataColumn) As MySqlConnector.MySqlDbType
         Select Case column.DataType
-            Case GetType(Integer), GetType(UInteger)
+            Case GetType(Integer)
                 Return MySqlConnector.MySqlDbType.Int32
-            Case GetType(Long), GetType(ULong)
+            Case GetType(UInteger)
+                Return MySqlConnector.MySqlDbType.UInt32
+            Case GetType(Long)
                 Return MySqlConnector.MySqlDbType.Int64
-            Case GetType(Short), GetType(UShort)
+            Case GetType(ULong)
+                Return MySqlConnector.MySqlDbType.UInt64
+            Case GetType(Short)
                 Return MySqlConnector.MySqlDbType.Int16
-            Case GetType(Byte), GetType(SByte)
+            Case GetType(UShort)
+                Return MySqlConnector.MySqlDbType.UInt16
+            Case GetType(Byte)
+                Return MySqlConnector.MySqlDbType.UByte
+            Case GetType(SByte)
                 Return MySqlConnector.MySqlDbType.Byte
             Case GetType(Decimal)
                 Return MySqlConnector.MySqlDbType.Decimal
