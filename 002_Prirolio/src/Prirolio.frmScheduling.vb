@@ -17,7 +17,7 @@ Public Class frmScheduling
     Dim taResourceSchedule As New MySqlConnector.MySqlDataAdapter
     Dim sqlResourceSchedule As String = "SELECT *,GetResourceDesc(Resource) 'ResourceDesc',GetProjectNoDesc(Project) 'ProjectNoDesc',GetCostAccount(CostAccount) 'CostAccountCodeDesc' " & _
                                         "FROM resourceschedule " & _
-                                        "WHERE ( ResourceDate + INTERVAL (-( weekday( ResourceDate)) - 1 ) DAY )>=@DateStart AND ResourceDate<=@DateEnd AND ResourceType LIKE @Type AND Project LIKE @Project "
+                                        "WHERE ( ResourceDate + INTERVAL (-( dayofweek( ResourceDate)) + 1 ) DAY )>=@DateStart AND ResourceDate<=@DateEnd AND ResourceType LIKE @Type AND Project LIKE @Project "
     Dim dtResourcesUtilized As New DataTable
     Dim taResourcesUtilized As New MySqlConnector.MySqlDataAdapter
     Dim sqlResourcesUtilized As String = ""
@@ -268,6 +268,9 @@ Public Class frmScheduling
 
     Private Sub btnSchedule_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnSchedule.ItemClick
 
+        Dim msg = e.Item.Caption
+
+        If CheckForForm(msg) = True Then Exit Sub
         TimeEntry = New frmTimeEntry
         TimeEntry.Text = e.Item.Caption
         TimeEntry.EntryType = "Scheduled"
@@ -292,12 +295,9 @@ Public Class frmScheduling
         End If
 
         TimeEntry.Scheduler = Me
-        TimeEntry.Show()
 
-        Dim msg = e.Item.Caption
-
-        If CheckForForm(msg) = True Then Exit Sub
         OpenForm(TimeEntry, e.Item.Caption) 'Open form, if it is not already open.
+        TimeEntry.Show()
 
     End Sub
     Private Sub nbcScheduling_SelectedLinkChanged(sender As Object, e As DevExpress.XtraNavBar.ViewInfo.NavBarSelectedLinkChangedEventArgs) Handles nbcScheduling.SelectedLinkChanged
@@ -427,7 +427,7 @@ Public Class frmScheduling
         prjid = dgvResource.GetRowCellValue(dgvResource.FocusedRowHandle, colProject)
 
         ' Limits cost accounts to the focused row's project, e.g. project 12 gives "[PrjMaId]=12".
-        DropDowns.rilPrjCostAccounts.View.ActiveFilterString = "[PrjMaId]=" & prjid
+        rilSchedCostAccounts.View.ActiveFilterString = "[PrjMaId]=" & prjid
 
     End Sub
 End Class
