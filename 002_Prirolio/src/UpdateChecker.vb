@@ -30,6 +30,7 @@ Public Class UpdateChecker
                 Using cmd As New MySqlConnector.MySqlCommand("SELECT MinimumVersion FROM Instance WHERE InstanceId=@Instance", conn)
                     cmd.Parameters.AddWithValue("@Instance", curInstance)
                     Dim result = cmd.ExecuteScalar()
+                    If result Is Nothing Then Return Nothing
                     Return result.ToString()
                 End Using
             End Using
