@@ -407,7 +407,7 @@ Public Class ResourceQuoteHistory
         queryParameter1.Value = New DevExpress.DataAccess.Expression("?parResource", GetType(Integer))
         queryParameter2.Name = "DateFrom"
         queryParameter2.Type = GetType(DevExpress.DataAccess.Expression)
-        queryParameter2.Value = New DevExpress.DataAccess.Expression("?parDateFrom", GetType(Integer))
+        queryParameter2.Value = New DevExpress.DataAccess.Expression("?parDateFrom", GetType(Date))
         customSqlQuery1.Parameters.AddRange(New DevExpress.DataAccess.Sql.QueryParameter() {queryParameter1, queryParameter2})
         customSqlQuery1.Sql = resources.GetString("CustomSqlQuery1.Sql")
         Me.dashboardSqlDataSource1.Queries.AddRange(New DevExpress.DataAccess.Sql.SqlQuery() {customSqlQuery1})
