@@ -274,7 +274,7 @@ Module bidcrm
         Catch ex As Exception
             ' The wait form is closed before reporting, so it is not left open after a failure.
             StopWaitForm()
-            SubmitException("Cost Accounts", ex.InnerException, "Could not load Project, please contact support.", "Load Project")
+            SubmitException("Cost Accounts", ex, "Could not load Project, please contact support.", "Load Project")
         End Try
 
 
@@ -328,7 +328,8 @@ Module bidcrm
         End If
 
         Try
-            Using conn = New MySqlConnector.MySqlConnection(csPrirolio)
+            Using conn = New MySqlConnector.MySqlConnection(MySqlConnStr.ConnectionString)
+                conn.Open()
             End Using
         Catch ex As MySqlConnector.MySqlException
             ' 1045 is MySQL's access-denied error. Error numbers other than 0 and 1045 are
@@ -387,6 +388,8 @@ Module bidcrm
                     MessageBox.Show("Cannot connect to server. Contact administrator")
                 Case 1045
                     MessageBox.Show("Invalid username/password, please try again")
+                Case Else
+                    Throw
             End Select
         End Try
     End Sub
@@ -422,7 +425,7 @@ Module bidcrm
             .Columns("IssItemAct").DefaultValue = 0
             .Columns("IssItemSt").DefaultValue = 0
             .Columns("PrjMaId").DefaultValue = prj
-            DefALVARIAValues(dt_issues)
+            DefALVARIAValues(dt_issue_items)
             .Columns("CorMaId").DefaultValue = CorMaId
         End With
     End Sub
