@@ -149,11 +149,11 @@ Public Class clsProjectSoftCost
                 SoftCostBasisTotal += CostOtherBasis
                 SoftCostItemOth = CostOtherBasis * SoftCostValue
             End If
-            SoftCostLab = SoftCostItemLab
-            SoftCostEqp = SoftCostItemEqp
-            SoftCostMat = SoftCostItemMat
-            SoftCostSub = SoftCostItemSub
-            SoftCostOth = SoftCostItemOth
+            SoftCostLab += SoftCostItemLab
+            SoftCostEqp += SoftCostItemEqp
+            SoftCostMat += SoftCostItemMat
+            SoftCostSub += SoftCostItemSub
+            SoftCostOth += SoftCostItemOth
             ThisSoftCostItem = SoftCostItemLab + SoftCostItemEqp + SoftCostItemMat + SoftCostItemSub + SoftCostItemOth
             '------------------------------------------------------------------------------------------------
             TotalSoftCostItem = TotalSoftCostItem + ThisSoftCostItem
@@ -225,6 +225,11 @@ Public Class clsProjectSoftCost
         Dim PayItemSoftCostSub As Decimal = 0
         Dim PayItemSoftCostOth As Decimal = 0
         Dim PayItemSoftCostAmount As Decimal = 0
+        Dim PayTotalSoftCostLab As Decimal = 0
+        Dim PayTotalSoftCostEqp As Decimal = 0
+        Dim PayTotalSoftCostMat As Decimal = 0
+        Dim PayTotalSoftCostSub As Decimal = 0
+        Dim PayTotalSoftCostOth As Decimal = 0
 
         Dim PayItemId As Integer
         PayItemId = drPayItem("CmoPayId")
@@ -333,6 +338,11 @@ Public Class clsProjectSoftCost
                         PayItemSoftCostMat = SoftCostItemMat
                         PayItemSoftCostSub = SoftCostItemSub
                         PayItemSoftCostOth = SoftCostItemOth
+                        PayTotalSoftCostLab += SoftCostItemLab
+                        PayTotalSoftCostEqp += SoftCostItemEqp
+                        PayTotalSoftCostMat += SoftCostItemMat
+                        PayTotalSoftCostSub += SoftCostItemSub
+                        PayTotalSoftCostOth += SoftCostItemOth
                     End If
                     ' The stored item amount is always the sum of the five category amounts,
                     ' whichever branch produced them.
@@ -346,6 +356,14 @@ Public Class clsProjectSoftCost
                     '------------------------------------------------------------------------------------------------
                 End If
             Next
+        End If
+        If drPayItem("CmoPayCostSource") <> 1 Then
+            PayItemSoftCostLab = PayTotalSoftCostLab
+            PayItemSoftCostEqp = PayTotalSoftCostEqp
+            PayItemSoftCostMat = PayTotalSoftCostMat
+            PayItemSoftCostSub = PayTotalSoftCostSub
+            PayItemSoftCostOth = PayTotalSoftCostOth
+            PayItemSoftCostAmount = TotalSoftCostAmount
         End If
         drPayItem("SoftCostLab") = Math.Round(PayItemSoftCostLab, 8)
         drPayItem("SoftCostEqp") = Math.Round(PayItemSoftCostEqp, 8)
@@ -385,9 +403,12 @@ Public Class clsProjectSoftCost
     ''' </summary>
     Public Sub CalculateSoftCost()
         bidcrm.StartWaitForm("Calculating", "Soft Costs")
-        CaltaBex.clsCostModel.ExecuteCalcSoftCosts(ProjectId)
-        FillDatatable(dtProjectSoftCost, taProjectSoftCost, False)
-        bidcrm.StopWaitForm()
+        Try
+            CaltaBex.clsCostModel.ExecuteCalcSoftCosts(ProjectId)
+            FillDatatable(dtProjectSoftCost, taProjectSoftCost, False)
+        Finally
+            bidcrm.StopWaitForm()
+        End Try
     End Sub
     ''' <summary>
     ''' Adds a type 2 (cost item) row keyed by the cost item id in the PayItemId column. Rows.Add
