@@ -28,10 +28,10 @@ Public Class clsWorkOrders
         sqlWo = "SELECT * FROM corma WHERE CorMaId=" & woId
         devart_mysql.LoadData(ds_Wo, dt_Wo, ta_Wo, sqlWo, "corma", True)
         dr_wo = dt_Wo.Rows.Find(woId)
+        prjNu = dr_wo("PrjMaId")
         woInfo = New xucWorkOrderInfo(2, woId, prjNu, status)
         woInfo.grcWorkOrders.DataSource = dt_Wo
         woInfo.dr_woInfo = dr_wo
-        prjNu = dr_wo("PrjMaId")
     End Sub
     Private Sub LoadWoIssues()
         Dim strWOIsspen As String, strWoIssAop As Object, strWoIssItemPen, strWoIssItemAop As String
