@@ -3,6 +3,7 @@ Public Class diaCmoCalcPaving
     Public depth As Decimal
     Public weight As Decimal
     Public totTon As Decimal
+    Private inputValid As Boolean
     Private Sub diaCmoCalcPaving_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
     End Sub
@@ -11,10 +12,12 @@ Public Class diaCmoCalcPaving
         CalculateTons()
     End Sub
     Public Sub CalculateTons()
-        ' Text converts implicitly to Decimal, so empty or non-numeric input throws
-        ' InvalidCastException.
-        weight = txtWeight.Text
-        depth = txtDepth.Text
+        ' Empty or non-numeric input is reported and the calculation is skipped.
+        inputValid = Decimal.TryParse(txtWeight.Text, weight) AndAlso Decimal.TryParse(txtDepth.Text, depth)
+        If Not inputValid Then
+            MessageBox.Show("Please enter numeric values for weight and depth.")
+            Exit Sub
+        End If
 
         ' Cubic yards 1 = l * w * d / 27
         ' If feet 3 inches = .25
@@ -28,6 +31,6 @@ Public Class diaCmoCalcPaving
     Private Sub btnUpdate_Click(sender As Object, e As EventArgs) Handles btnUpdate.Click
         CalculateTons()
         ' Hide, not Close, so the caller can still read totTon.
-        Me.Hide()
+        If inputValid Then Me.Hide()
     End Sub
 End Class
