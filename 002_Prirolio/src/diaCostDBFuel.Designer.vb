@@ -136,7 +136,7 @@ Partial Class diaCostDBFuel
         ' colRateUm
         ' 
         colRateUm.Caption = "UM"
-        colRateUm.FieldName = "CmoiResLiFuelUm"
+        colRateUm.FieldName = "CmoResLiFuelUm"
         colRateUm.Name = "colRateUm"
         colRateUm.Visible = True
         colRateUm.VisibleIndex = 2
