@@ -56,6 +56,7 @@ Public Class diaCostDBFuel
             bidcrm.StartWaitForm("Updating Fuel", "Loading...")
             .UpdateCurrentRow()
         End With
+        bidcrm.StopWaitForm()
         Me.Close()
     End Sub
 End Class
