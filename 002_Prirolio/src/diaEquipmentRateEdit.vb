@@ -141,6 +141,7 @@ rl.CmoResLiUi,rl.CmoResLiDe
         dt = New DataTable("ResourceRates")
         FillDatatable(dt, ta, False)
         grcEquipRates.DataSource = dt
+        ConfigureColumns()
 
     End Sub
     ''' <summary>
@@ -162,8 +163,8 @@ rl.CmoResLiUi,rl.CmoResLiDe
             For Each col As GridColumn In .Columns
                 col.OptionsColumn.AllowEdit = False
             Next
-            If .Columns("CmoResLiId") IsNot Nothing Then
-                With .Columns("CmoResLiId")
+            If .Columns("CmoResLiUi") IsNot Nothing Then
+                With .Columns("CmoResLiUi")
                     .Caption = "Resource Id"
                     .Visible = False
                 End With
