@@ -21,7 +21,7 @@ Public Class diaGrid
     Private Sub diaGrid_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ProcessGridColumns(dtColumnsVisible, dgvGrid)
         With dgvGrid
-            .BestFitColumns()
+            If dtColumnsVisible.Rows.Count = 0 Then .BestFitColumns()
             .OptionsView.ColumnAutoWidth = False
         End With
         dgvGrid.OptionsBehavior.ReadOnly = True
