@@ -188,7 +188,7 @@ Partial Class diaImportTemplate
         Me.dgvImportTemplate.Columns.AddRange(New DevExpress.XtraGrid.Columns.GridColumn() {Me.colCmoPayCostLab_Cost, Me.colCmoPayCostEqp_Cost, Me.colCmoPayCostMat_Cost, Me.colCmoPayCostSub_Cost, Me.colCmoPayCostOth_Cost, Me.colSoftCostAmount, Me.colCmoCostPlugLabUp, Me.colCmoCostPlugLabTot, Me.colCmoCostPlugEqpUp, Me.colCmoCostPlugEqpTot, Me.colCmoCostPlugMatUp, Me.colCmoCostPlugMatTot, Me.colCmoCostPlugSubUp, Me.colCmoCostPlugSubTot, Me.colCmoCostPlugOthUp, Me.colCmoCostPlugOthTot, Me.colCmoCostQuoteMatUp, Me.colCmoCostQuoteMatTot, Me.colCmoCostQuoteSubUp, Me.colCmoCostQuoteSubTot, Me.colCmoCosMaId, Me.colCmoCosLibId, Me.colCmoCosMaDe, Me.colCmoCosMaQ1, Me.colCmoCosMaQ1Um, Me.colCmoCosMaQ2, Me.colCmoCosMaQ2Um, Me.colCmoCosMaQ3, Me.colCmoCosMaQ3Um, Me.colCmoCosQtyHr, Me.colCmoCosQtyDay, Me.colCmoCosQtyMH, Me.colCmoCosMHQty, Me.colCmoCosDay, Me.colCmoCosMaHr, Me.colCmoCosResLabHr, Me.colCmoCosResUp, Me.colCmoCosPlugUp, Me.colCmoCosPlug, Me.colCmoCosQuoteUp, Me.colCmoCosQuote, Me.colCmoCosSource, Me.colCmoCosUp, Me.colCmoCosTot, Me.colCmoCosResTot, Me.colCmoCosResLab, Me.colCmoCosLabCount, Me.colCmoCosResEqp, Me.colCmoCosEqpCount, Me.colCmoCosResMat, Me.colCmoCosResSub, Me.colCmoCosResOth, Me.colCmoCosMaNo, Me.colCmoCosMaCal, Me.colPrjMaId_Cos, Me.colCorMaId_Cos, Me.colCmoPayId_Cos, Me.colCmoPaySt_Cos, Me.colPrjPhaId, Me.colAlvariaCrBy_Cos, Me.colAlvariaCrByDa_Cos, Me.colAlvariaMoBy_Cos, Me.colAlvariaMoByDa_Cos, Me.colCmoCosAccId_Cos, Me.colRfqCnId_CmoCos, Me.colCmoCosMaSeq, Me.colCmoCosDiameter, Me.colCmoCosWidth, Me.colCmoCosThickness, Me.colTag01, Me.colTag02, Me.colTag03, Me.colTag04, Me.colTag05, Me.colTag06, Me.colTag07, Me.colTag08, Me.colTag09, Me.colTag10, Me.colCmoCosPriceUp, Me.colCmoCosPriceTot, Me.colCmoCosMarkUp, Me.colTdeId_Cos, Me.colSoftCostLab, Me.colSoftCostMat, Me.colSoftCostEqp, Me.colSoftCostSub, Me.colSoftCostOth, Me.colDirectCostUnit, Me.colDirectCostTotal})
         Me.dgvImportTemplate.DetailHeight = 1500
         Me.dgvImportTemplate.GridControl = Me.grcImportTemplate
-        Me.dgvImportTemplate.GroupSummary.AddRange(New DevExpress.XtraGrid.GridSummaryItem() {New DevExpress.XtraGrid.GridGroupSummaryItem(DevExpress.Data.SummaryItemType.Sum, "CmoCosTot", Me.colCmoCosTot, "{0:c2}"), New DevExpress.XtraGrid.GridGroupSummaryItem(DevExpress.Data.SummaryItemType.Sum, "CmoCosMaHr", Me.colCmoCosQtyHr, "{0:n2}")})
+        Me.dgvImportTemplate.GroupSummary.AddRange(New DevExpress.XtraGrid.GridSummaryItem() {New DevExpress.XtraGrid.GridGroupSummaryItem(DevExpress.Data.SummaryItemType.Sum, "CmoCosTot", Me.colCmoCosTot, "{0:c2}"), New DevExpress.XtraGrid.GridGroupSummaryItem(DevExpress.Data.SummaryItemType.Sum, "CmoCosMaHr", Me.colCmoCosMaHr, "{0:n2}")})
         Me.dgvImportTemplate.Name = "dgvImportTemplate"
         Me.dgvImportTemplate.OptionsBehavior.AllowAddRows = DevExpress.Utils.DefaultBoolean.[False]
         Me.dgvImportTemplate.OptionsBehavior.AllowDeleteRows = DevExpress.Utils.DefaultBoolean.[True]
@@ -1044,7 +1044,7 @@ Partial Class diaImportTemplate
         'colTag10
         '
         Me.colTag10.Caption = "Tag 10"
-        Me.colTag10.FieldName = "Tag0"
+        Me.colTag10.FieldName = "Tag10"
         Me.colTag10.Name = "colTag10"
         '
         'colCmoCosPriceUp
