@@ -25,7 +25,7 @@ Public Class diaInstance
     Private Sub btnSelectInstance_Click(sender As Object, e As EventArgs) Handles btnSelectInstance.Click
 
         'Prevent from logging in if no instance is selected.
-        If IsDBNull(lueUserCompanies.EditValue) Then
+        If lueUserCompanies.EditValue Is Nothing OrElse IsDBNull(lueUserCompanies.EditValue) Then
             XtraMessageBox.Show("No Instance selected, please select an instance and try again.")
             ' This ends the whole application with exit code 1, not just this dialog.
             Environment.Exit(1)
