@@ -132,7 +132,7 @@ Partial Class diaPayItemSelection
         GridFormatRule4.Column = Me.colCmoPayUp
         GridFormatRule4.ColumnApplyTo = Me.colCmoPayUp
         GridFormatRule4.Name = "Format0"
-        FormatConditionRuleValue4.Condition = DevExpress.XtraEditors.FormatCondition.Equal
+        FormatConditionRuleValue4.Condition = DevExpress.XtraEditors.FormatCondition.Expression
         FormatConditionRuleValue4.Expression = "[CmoPayUp] <= 0"
         FormatConditionRuleValue4.PredefinedName = "Red Bold Text"
         GridFormatRule4.Rule = FormatConditionRuleValue4
