@@ -177,12 +177,30 @@ Public Class diaResourceRates
             EventOldValue = CurrentRate.ToString("c4")
             Try
                 UpdateCmoResRate(ResLibId, ProjectId, EstimateId, NewRate, CurrentRate, note)
+                Dim dr As DataRow = CType(row, DataRow)
+                If Not Equals(dr("Vendor"), dr("Vendor", DataRowVersion.Original)) Then
+                    UpdateVendor(ResLibId, NewRate, dr("Vendor", DataRowVersion.Original), dr("Vendor"))
+                End If
                 AddEventHistory("Data Update", $"{description} Rate Update", "Resource", ResLibId, ProjectId, "", "", False)
             Catch ex As Exception
                 XtraMessageBox.Show("An error occurred while updating resource rates: " & ex.Message, "Error",
                                 MessageBoxButtons.OK, MessageBoxIcon.Error)
             End Try
         Next
+    End Sub
+    Private Sub UpdateVendor(ResLibId As Integer, Rate As Decimal, OldVendor As Object, NewVendor As Object)
+        Using conn As New MySqlConnection(csPrirolio)
+            Using cmd As New MySqlCommand("UPDATE cmoresma SET VendorId = @VendorId WHERE PrjMaId = @PrjMaId AND CorMaId = @CorMaId AND CmoResLiId = @CmoResLiId AND CmoResRate = @CmoResRate AND VendorId <=> @OldVendorId", conn)
+                cmd.Parameters.AddWithValue("@VendorId", NewVendor)
+                cmd.Parameters.AddWithValue("@PrjMaId", ProjectId)
+                cmd.Parameters.AddWithValue("@CorMaId", EstimateId)
+                cmd.Parameters.AddWithValue("@CmoResLiId", ResLibId)
+                cmd.Parameters.AddWithValue("@CmoResRate", Rate)
+                cmd.Parameters.AddWithValue("@OldVendorId", OldVendor)
+                conn.Open()
+                cmd.ExecuteNonQuery()
+            End Using
+        End Using
     End Sub
     Private Sub btnSaveAndClose_ItemClick(sender As Object, e As ItemClickEventArgs) Handles btnSaveAndClose.ItemClick
         ' Commit any pending edits
