@@ -112,7 +112,7 @@ Public Class diaSelectResources
                 dgvSelectResources.ViewCaption = "Resources - Utilization"
             Case "ProjectUtilization"
                 'Setup Project Resource Utilization
-                Dim sql = "SELECT l.* FROM cmoresli l WHERE l.CmoResLiTy LIKE " & ResourceType & " AND l.CmoResLiUi IN (SELECT r.CmoResLiId FROM cmoresma r WHERE r.PrjMaId=" & ProjectId & " GROUP BY r.PrjMaId)"
+                Dim sql = "SELECT l.* FROM cmoresli l WHERE l.CmoResLiTy LIKE '" & ResourceType & "' AND l.CmoResLiUi IN (SELECT r.CmoResLiId FROM cmoresma r WHERE r.PrjMaId=" & ProjectId & " GROUP BY r.CmoResLiId)"
                 LoadDataTable(dt_resutilization, ta_resutilization, sql, True)
                 grcSelectResources.DataSource = dt_resutilization
                 AddHandler dgvSelectResources.RowUpdated, AddressOf UpdateLibResourcesUtilization
@@ -285,6 +285,7 @@ Public Class diaSelectResources
             Case "Global"
                 'Resources for Global
         End Select
+        StopWaitForm()
     End Sub
     ''' <summary>
     ''' A parameterless wrapper so RowDeleted can save through UpdateLibResources. Deletes have
@@ -336,7 +337,7 @@ Public Class diaSelectResources
         Dim newResourceRow As Integer
         Using wizardNewLibResource As New wizNewLibResource With {.resourceFormType = formType}
             With wizardNewLibResource
-                If IsDBNull(LastTradeId) Then
+                If LastTradeDesc Is Nothing Then
                 Else
                     .txtTrade.Tag = LastTradeId
                     .txtTrade.Text = LastTradeDesc
@@ -636,8 +637,10 @@ Public Class diaSelectResources
     End Sub
 
     Private Sub RibbonControl_SelectedPageChanged(sender As Object, e As EventArgs) Handles ribResource.SelectedPageChanged
-        If mainForm.RibbonControl1.SelectedPage.Text = "Editing" Then
+        If ribResource.SelectedPage.Text = "Editing" Then
             dgvSelectResources.OptionsSelection.MultiSelectMode = GridMultiSelectMode.CellSelect
+        ElseIf formType = "Select" OrElse formType = "ProjectUtilization" Then
+            dgvSelectResources.OptionsSelection.MultiSelectMode = GridMultiSelectMode.CheckBoxRowSelect
         Else
             dgvSelectResources.OptionsSelection.MultiSelectMode = GridMultiSelectMode.RowSelect
         End If
@@ -713,8 +716,6 @@ Public Class diaSelectResources
         'Clear Resource Library views
         Select Case formType
             Case "Select"
-                'Get final copy of library for utilization
-                dtResourceLibrary.Columns.Remove(dcSelected)
                 'Clear Filter from current datatable
                 dgvSelectResources.ActiveFilter.Clear()
                 'Save Layout
@@ -783,7 +784,7 @@ Public Class diaSelectResources
                 Select Case myGridView.FocusedColumn.Name
                     Case colCmoResLiBr.Name
                         XtraMessageBox.Show("Equipment Resouces must be edited with Equipment edit form.", "Update Rate")
-                        Dim EquipForm As New diaEditEquipment
+                        Dim EquipForm As New diaEditEquipment With {.equipmentId = CInt(myGridView.GetRowCellValue(myGridView.FocusedRowHandle, colCmoResLiUi)), .FormType = "Library"}
                         Dim Drow = CType(myGridView.GetDataRow(myGridView.FocusedRowHandle), DataRow)
                         EquipForm.ShowDialog()
                         If EquipForm.DialogResult = DialogResult.OK Then
