@@ -306,7 +306,7 @@ Partial Class diaWorkTaskGroupTakeoff
         Me.dgvTakeoffTemplate.Columns.AddRange(New DevExpress.XtraGrid.Columns.GridColumn() {Me.colId, Me.colTdeId, Me.colCmoPayLibId, Me.colTakeoffQuantity, Me.colUm, Me.colDistance, Me.colRouteDuration, Me.colMaterialCost})
         Me.dgvTakeoffTemplate.DetailHeight = 1500
         GridFormatRule2.Name = "Format0"
-        FormatConditionRuleValue2.Condition = DevExpress.XtraEditors.FormatCondition.Equal
+        FormatConditionRuleValue2.Condition = DevExpress.XtraEditors.FormatCondition.Expression
         FormatConditionRuleValue2.Expression = "[CmoPayUp] <= 0"
         FormatConditionRuleValue2.PredefinedName = "Red Bold Text"
         GridFormatRule2.Rule = FormatConditionRuleValue2
