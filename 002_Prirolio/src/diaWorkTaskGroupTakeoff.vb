@@ -286,7 +286,7 @@ WHERE wg.Active=1
         Dim dataRows As New List(Of DataRow)
         ' Only rows passing the current grid filter get routes. Filtered-out rows keep their old
         ' distance and duration.
-        For i As Integer = 0 To gvItems.DataRowCount - 1
+        For i As Integer = 0 To gvItems.RowCount - 1
             Dim rh As Integer = gvItems.GetVisibleRowHandle(i)
             If Not gvItems.IsGroupRow(rh) Then
                 Dim dataRow As DataRow = gvItems.GetDataRow(rh)
