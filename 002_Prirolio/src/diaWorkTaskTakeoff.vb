@@ -311,10 +311,11 @@ WHERE wt.Active = 1 AND CmoCosLibTde IN(" & strTradeCostItems & ")"
                 ' On failure the project details are recalculated for this project and change
                 ' order.
                 ExecuteCalcProjectDetails(intProjectId, intChangeOrderId, "%")
+                Return
             End Try
 
 
-            ' Library quantities are cleared whether or not the procedure succeeded.
+            ' Library quantities are cleared once the procedure has succeeded.
             SetQtyToZero(dtCostItemLibrary, "TakeoffQty")
 
             'Update Cost Item Library
