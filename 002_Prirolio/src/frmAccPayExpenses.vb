@@ -124,10 +124,12 @@ Public Class frmAccPayExpenses
             Case colExpenseItemTotal.FieldName
                 dblTotal = e.Value
                 dblQty = GV.GetRowCellValue(e.RowHandle, colExpenseItemQuantity)
-                ' Decimal division, so a quantity of 0 raises DivideByZeroException here. For
+                ' Decimal division, skipped when the quantity is 0 so the unit price stays as it is. For
                 ' example, a total of 10 over a quantity of 4 gives a unit price of 2.5000.
-                dblUnitPrice = dblTotal / dblQty
-                drDetail(colExpenseItemUnitPrice.FieldName) = dblUnitPrice.ToString("n4")
+                If dblQty <> 0 Then
+                    dblUnitPrice = dblTotal / dblQty
+                    drDetail(colExpenseItemUnitPrice.FieldName) = dblUnitPrice.ToString("n4")
+                End If
         End Select
         GV.EndDataUpdate()
     End Sub
