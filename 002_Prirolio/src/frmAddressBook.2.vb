@@ -189,9 +189,10 @@ Partial Public Class frmAddressBook
         '' make a data table
         Dim DtCon As New DataTable
         ' CopyToDataTable throws when no row matches, so a company with no contacts in
-        ' dtAddCoCnInfo raises an error here instead of showing an empty report. The copy also
+        ' dtAddCoCnInfo gets an empty table with the same columns and shows an empty report. The copy also
         ' keeps the report from touching the dropdown table.
-        DtCon = DropDowns.dtAddCoCnInfo.Select("AddCoNu=" & companyId).CopyToDataTable
+        Dim foundRows() As DataRow = DropDowns.dtAddCoCnInfo.Select("AddCoNu=" & companyId)
+        If foundRows.Length > 0 Then DtCon = foundRows.CopyToDataTable Else DtCon = DropDowns.dtAddCoCnInfo.Clone()
 
         '' make the report
 
