@@ -197,8 +197,9 @@ Partial Public Class frmAddressBook
 
     Private Sub btnShowLocations_ItemClick(sender As Object, e As ItemClickEventArgs) Handles btnShowLocations.ItemClick
 
-        Dim myFrmLocations As New frmLocations
-        myFrmLocations.ShowDialog()
+        Using myFrmLocations As New frmLocations
+            myFrmLocations.ShowDialog()
+        End Using
     End Sub
 
     Private Async Sub btnGetCoordinates_ItemClick(sender As Object, e As ItemClickEventArgs) Handles btnGetCoordinates.ItemClick
