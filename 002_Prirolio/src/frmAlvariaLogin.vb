@@ -50,7 +50,12 @@ Public Class frmAlvariaLogin
             MySqlConnections.AlvariaTunnel = CheckState.Unchecked
         End If
 
+        Dim typedPassword As String = My.Settings.alvariaPassword
+        If Not cbxPassword.Checked Then
+            My.Settings.alvariaPassword = ""
+        End If
         My.Settings.Save()
+        My.Settings.alvariaPassword = typedPassword
 
     End Sub
 
