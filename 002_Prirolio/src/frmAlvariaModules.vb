@@ -29,7 +29,7 @@ Public Class frmAlvariaModules
                 ' Copy so the added column stays out of dtAlvariaModules.
                 dtImport = dtAlvariaModules.Copy()
                 pgrDialog.Visible = True
-                dcSelected = New DataColumn("Selected", System.Type.GetType("System.Int32"))
+                dcSelected = New DataColumn("Selected", System.Type.GetType("System.Boolean"))
                 dcSelected.DefaultValue = False
                 dcSelected.AllowDBNull = False
                 dtImport.Columns.Add(dcSelected)
@@ -66,7 +66,7 @@ Public Class frmAlvariaModules
             Case "Dialog"
                 ' Find needs dtDiaUserPerm keyed on module id then user id, in that order; a match
                 ' hides the module already granted.
-                If IsNothing(dtDiaUserPerm.Rows.Find({dgvAlvariaModules.GetRowCellValue(e.ListSourceRow, colAlvariaModId), diaUserId})) Then
+                If IsNothing(dtDiaUserPerm.Rows.Find({dgvAlvariaModules.GetListSourceRowCellValue(e.ListSourceRow, colAlvariaModId), diaUserId})) Then
                     Exit Sub
                 End If
                 e.Visible = False
