@@ -17,6 +17,7 @@ Public Class frmAssetTree
     Public curAssetIdDesc As String = ""
     Public curAssetId As String = 0
     Public curAssetGrid As DevExpress.XtraGrid.Views.Grid.GridView
+    Dim boldRowFont As Font
     '
     Private Sub frmAssetTree_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         '   take care of the data sources and relations
@@ -126,8 +127,17 @@ Public Class frmAssetTree
         Dim dr As DataRow = gv.GetDataRow(e.RowHandle)
         ' Rows that have children under the first relation are drawn in bold.
         Dim relName As String = gv.GetRelationName(e.RowHandle, 0)
+        If String.IsNullOrEmpty(relName) Then Exit Sub
         If dr.GetChildRows(relName).Count > 0 Then
-            e.Appearance.Font = New Font(e.Appearance.Font.FontFamily, e.Appearance.Font.Size, System.Drawing.FontStyle.Bold)
+            If boldRowFont Is Nothing Then boldRowFont = New Font(e.Appearance.Font.FontFamily, e.Appearance.Font.Size, System.Drawing.FontStyle.Bold)
+            e.Appearance.Font = boldRowFont
+        End If
+    End Sub
+    '
+    Private Sub frmAssetTree_FormClosed(sender As Object, e As FormClosedEventArgs) Handles MyBase.FormClosed
+        If boldRowFont IsNot Nothing Then
+            boldRowFont.Dispose()
+            boldRowFont = Nothing
         End If
     End Sub
     '
@@ -142,11 +152,11 @@ Public Class frmAssetTree
                     gv.SetRowCellValue(e.RowHandle, colAssetMaRate, myRate)
                 End If
             Case colResourceRate.Name
-                Dim resid As Integer = gv.GetRowCellValue(e.RowHandle, colResourceId)
+                Dim resid As Object = gv.GetRowCellValue(e.RowHandle, colResourceId)
                 Dim myDr As DataRow = dtResourceLibrary.Rows.Find(resid)
                 ' Checking the box copies the rate again. Unchecking it leaves the current rate
                 ' unchanged.
-                If e.Value = 1 Then
+                If myDr IsNot Nothing AndAlso e.Value = 1 Then
                     Dim myRate As Decimal = myDr("CmoResLiBr")
                     gv.SetRowCellValue(e.RowHandle, colAssetMaRate, myRate)
                 End If
