@@ -64,6 +64,8 @@ Public Class frmBluestake
                     If ValidateGridRow(fPrjUser.dgvProjects, "Select Valid Project", True) Then
                         Dim curRow = .GetFocusedDataRow
                         PrjMaId = curRow("PrjMaId")
+                    Else
+                        PrjMaId = "0"
                     End If
                 End With
 
