@@ -59,7 +59,7 @@ Public Class frmCompanySettings
         ' Get the settings ID for the defaults directory
         Dim strSettingsID As String = CStr(dgvAttributeSettings.GetFocusedRowCellValue(colSettingId))
         Dim folder As New XtraFolderBrowserDialog
-        folder.ShowDialog()
+        If folder.ShowDialog() <> Windows.Forms.DialogResult.OK Then Exit Sub
         Dim strFolder As String = folder.SelectedPath
 
         ' Save the selected folder to the database
