@@ -33,7 +33,9 @@ Public Class frmContacts
     Private Sub btnCreateResource_ItemClick(sender As Object, e As ItemClickEventArgs) Handles btnCreateResource.ItemClick
         Dim iCoCnId As Integer = dgvContacts.GetFocusedRowCellValue(colAddCoCnId)
         ' Rows.Find needs dtAddCoCnInfo to have a primary key on the contact id.
-        Dim cCoCnFnLn As String = DropDowns.dtAddCoCnInfo.Rows.Find(iCoCnId).Item("AddCnFnLn")
+        Dim drCoCn As DataRow = DropDowns.dtAddCoCnInfo.Rows.Find(iCoCnId)
+        If drCoCn Is Nothing Then Exit Sub
+        Dim cCoCnFnLn As String = drCoCn.Item("AddCnFnLn")
 
         Using loc As New diaSelectResources
             loc.formType = "Replace"
