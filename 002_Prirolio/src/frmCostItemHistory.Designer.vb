@@ -1207,7 +1207,7 @@ Partial Class frmCostItemHistory
         'colTag10
         '
         Me.colTag10.Caption = "Tag 10"
-        Me.colTag10.FieldName = "Tag0"
+        Me.colTag10.FieldName = "Tag10"
         Me.colTag10.Name = "colTag10"
         Me.colTag10.OptionsColumn.AllowEdit = False
         Me.colTag10.OptionsColumn.ReadOnly = True
