@@ -51,6 +51,7 @@ Public Class frmCostItemHistory
         AddSummaryItemAvgMinMax(colCmoCosMHQty)
         AddSummaryItemAvgMinMax(colCmoCostPlugLabUp)
         AddSummaryItemAvgMinMax(colCmoCostPlugEqpUp)
+        StopWaitForm()
     End Sub
     ''' <summary>
     ''' Adds AVG, MIN and MAX footer summaries to a column. Each call adds three more items, so
@@ -68,7 +69,7 @@ Public Class frmCostItemHistory
 
     Private Sub btnAssignTrade_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnAssignTrade.ItemClick
         Dim dgv As GridView = dgvCostItem
-        Dim frmtrades As New frmTdeSetup
+        Using frmtrades As New frmTdeSetup
         frmtrades.formType = "Dialog"
         frmtrades.tlsTrades.OptionsSelection.MultiSelect = False
         frmtrades.ShowDialog()
@@ -96,12 +97,13 @@ Public Class frmCostItemHistory
                     BatchUpdateField(cmdUpdate, Id, ide)
                 Next
             Finally
+                dgv.EndUpdate()
+                FillCostItemHistory(False)
             End Try
-            dgv.EndUpdate()
-            FillCostItemHistory(False)
         Else
             Exit Sub
         End If
+        End Using
     End Sub
     Public Sub BatchUpdateField(cmdUpdate As MySqlCommand, UpdateValue As Object, IdValue As Integer)
         Using con As New MySqlConnection(csPrirolio)
@@ -166,9 +168,9 @@ Public Class frmCostItemHistory
                         BatchUpdateField(cmdUpdateTde, Id, ide)
                     Next
                 Finally
+                    dgv.EndUpdate()
+                    FillCostItemHistory(False)
                 End Try
-                dgv.EndUpdate()
-                FillCostItemHistory(False)
             Else
                 Exit Sub
             End If
