@@ -52,7 +52,7 @@ Public Class frmDashBoardList
                 ' make filestream to read the file
                 Dim fstream As New FileStream(strFileName, FileMode.Open, FileAccess.Read)
                 FLen = fstream.Length
-                fileByteArray = New Byte(FLen) {}
+                fileByteArray = New Byte(CInt(FLen) - 1) {}
                 fstream.Read(fileByteArray, 0, FLen)
                 fstream.Close()
                 drDashboard.Item("DashboardFile") = fileByteArray
@@ -186,7 +186,9 @@ Public Class frmDashBoardList
         Dim drDash As DataRow = gridView.GetFocusedDataRow
         ' The new document id is stored in DocumentId. Edit Dashboard reads it later to find the
         ' dashboard file.
-        drDash.Item("DocumentId") = intNewDocumentId
+        If drDash IsNot Nothing Then
+            drDash.Item("DocumentId") = intNewDocumentId
+        End If
         UpdateDatatable(dtDashboard, taDashboard, "")
     End Sub
 
