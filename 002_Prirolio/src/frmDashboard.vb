@@ -70,7 +70,7 @@ Public Class frmDashboard
     Private Sub dbvMaster_DashboardItemDoubleClick(sender As Object, e As DevExpress.DashboardWin.DashboardItemMouseActionEventArgs) Handles dbvMaster.DashboardItemDoubleClick
         Try
             ' Only items whose name starts with lowercase "prj" open a cost model; a name shorter
-            ' than three characters throws here and is swallowed below.
+            ' than three characters throws here and is reported below.
             Dim dabType As String = e.DashboardItemName.Substring(0, 3)
             Select Case dabType
                 Case "prj"
@@ -82,7 +82,7 @@ Public Class frmDashboard
                     OpenCostModel(CInt(strTest), 0, 0)
             End Select
         Catch ex As Exception
-
+            XtraMessageBox.Show(ex.Message)
         End Try
     End Sub
 
@@ -108,7 +108,9 @@ Public Class frmDashboard
         Try
             dbvMaster.ReloadData()
         Catch ex As Exception
-
+            ' The activation that follows closing the message only sets the flag again.
+            formLoaded = False
+            XtraMessageBox.Show(ex.Message)
         End Try
         ' Runs after the catch, so the wait form closes even when the reload fails.
         bidcrm.StopWaitForm()
