@@ -51,8 +51,9 @@ Public Class frmDataConnections
             strConnection = builder.ConnectionString
 
 
-            Dim sqlCon = New SqlClient.SqlConnection(strConnection)
-            sqlCon.Open()
+            Using sqlCon = New SqlClient.SqlConnection(strConnection)
+                sqlCon.Open()
+            End Using
             XtraMessageBox.Show("Connection successful", "Test Connection")
             ' The row's ConnectionString is overwritten only after Open succeeds, and a save
             ' failure is swallowed here so it is not reported as a failed connection.
@@ -146,6 +147,7 @@ Public Class frmDataConnections
     ' View Data
     Private Sub btnViewData_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnViewData.ItemClick
         Dim selectedRow As DataRow = dgvDataConn.GetFocusedDataRow()
+        If selectedRow Is Nothing Then Return
         Dim connectionString As String = selectedRow("ConnectionString").ToString()
 
         Dim resultsTable As New DataTable()
@@ -214,7 +216,8 @@ Public Class frmDataConnections
         If result Then
             ' The string is read from the application configuration by the name the wizard chose;
             ' nothing is added to dtDataConn here.
-            Dim connString As String = ConfigurationManager.ConnectionStrings(sqlDataSource1.ConnectionName).ConnectionString
+            Dim connSettings As ConnectionStringSettings = ConfigurationManager.ConnectionStrings(sqlDataSource1.ConnectionName)
+            Dim connString As String = If(connSettings Is Nothing, String.Empty, connSettings.ConnectionString)
             XtraMessageBox.Show("Connection configured successfully. Connection String: " & connString, "Success")
         End If
     End Sub
