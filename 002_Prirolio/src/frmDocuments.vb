@@ -56,8 +56,11 @@ Public Class frmDocuments
     End Sub
     Private Sub btnOpenDoc_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnOpenDoc.ItemClick
         Dim row As DataRow
-        ' A data row must be focused; with none, row is Nothing and the DocMaId lookup throws.
+        ' A data row must be focused; with none, row is Nothing and nothing is opened.
         row = dgvPrjDocs.GetFocusedDataRow
+        If row Is Nothing Then
+            Exit Sub
+        End If
         Dim fileId As Integer
         fileId = row("DocMaId")
 
@@ -166,21 +169,25 @@ Public Class frmDocuments
         '1 .capture image
         Dim NewBlobrow = dtDocBlob.NewRow
 
-        Dim dialog As New TakePictureDialog()
-        dialog.ResolutionMode = ResolutionMode.High
-        If dialog.ShowDialog() = DialogResult.OK Then
-            Dim newImage As Image = dialog.Image
-            Dim converter As New ImageConverter()
-            Dim imageBytes As Byte() = DirectCast(converter.ConvertTo(newImage, GetType(Byte())), Byte())
+        Using dialog As New TakePictureDialog()
+            dialog.ResolutionMode = ResolutionMode.High
+            If dialog.ShowDialog() = DialogResult.OK Then
+                Dim imageBytes As Byte()
+                Using newImage As Image = dialog.Image
+                    Dim converter As New ImageConverter()
+                    imageBytes = DirectCast(converter.ConvertTo(newImage, GetType(Byte())), Byte())
+                End Using
 
-            NewBlobrow.Item("DocMaBlob") = imageBytes
-            NewBlobrow.Item("DocMaDe") = "New Image"
-            NewBlobrow.Item("DocMaTyId") = 2
-            UpdateDocBlob()
-            FillDatatable(dtDocuments, taDocuments, True)
-        Else
-            Exit Sub
-        End If
+                NewBlobrow.Item("DocMaBlob") = imageBytes
+                NewBlobrow.Item("DocMaDe") = "New Image"
+                NewBlobrow.Item("DocMaTyId") = 2
+                dtDocBlob.Rows.Add(NewBlobrow)
+                UpdateDocBlob()
+                FillDatatable(dtDocuments, taDocuments, True)
+            Else
+                Exit Sub
+            End If
+        End Using
     End Sub
 
 
