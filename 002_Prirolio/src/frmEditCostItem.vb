@@ -272,7 +272,7 @@ Public Class frmEditCostItem
                     Dim ManHoursDec As Decimal = .Item("CmoCosLabCount")
                     Dim QtyDec As Decimal = e.Value
 
-                    If QtyDec = 0 Then
+                    If QtyDec = 0 OrElse ManHoursDec = 0 Then
                         .Item("CmoCosMaHr") = 0
                         .Item("CmoCosDay") = 0
                         .Item("CmoCosQtyDay") = 0
@@ -283,7 +283,7 @@ Public Class frmEditCostItem
 
                     Else
                         ' Hours = manhours / labor count, e.g. 48 / 3 = 16. A labor count of zero
-                        ' makes this Decimal division throw.
+                        ' clears the fields above instead.
                         resDec = QtyDec / ManHoursDec
                         .Item("CmoCosMaHr") = (resDec.ToString("n8"))
                     End If
@@ -293,7 +293,7 @@ Public Class frmEditCostItem
                     Dim QtyManHoursDec As Decimal = e.Value
                     Dim NewQtyAsManhour As Decimal = QtyManHoursDec * QtyAsManhour
 
-                    If QtyManHoursDec = 0 Then
+                    If QtyManHoursDec = 0 OrElse QtyAsManHoursDec = 0 Then
                         .Item("CmoCosMaHr") = 0
                         .Item("CmoCosDay") = 0
                         .Item("CmoCosQtyDay") = 0
@@ -314,7 +314,7 @@ Public Class frmEditCostItem
                     Dim QtyManHoursDec As Decimal = e.Value
                     Dim NewQtyAsManhour As Decimal
 
-                    If QtyManHoursDec = 0 Then
+                    If QtyManHoursDec = 0 OrElse QtyAsManHoursDec = 0 Then
                         .Item("CmoCosMaHr") = 0
                         .Item("CmoCosDay") = 0
                         .Item("CmoCosQtyDay") = 0
