@@ -327,7 +327,7 @@ Partial Public Class frmEditPayItem
             strTitle = TruncateString(strTitle, 50)
 
             Me.Text = strTitle
-            Me.Tag = strTitle
+            Me.Tag = ProjectId & "PayItem-" & PayItemId.ToString
 
         End If
 
