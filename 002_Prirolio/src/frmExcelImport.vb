@@ -20,9 +20,13 @@ Public Class frmExcelImport
         excelDataSource.Name = "Excel Data Source"
 
         If FilePath = "" Then
-            Dim dlgNewCasei As New DevExpress.XtraEditors.XtraOpenFileDialog
-            dlgNewCasei.ShowDialog()
-            FilePath = dlgNewCasei.FileName
+            Using dlgNewCasei As New DevExpress.XtraEditors.XtraOpenFileDialog
+                If dlgNewCasei.ShowDialog() <> System.Windows.Forms.DialogResult.OK OrElse dlgNewCasei.FileName = "" Then
+                    Me.Close()
+                    Return
+                End If
+                FilePath = dlgNewCasei.FileName
+            End Using
         Else
 
         End If
