@@ -4,11 +4,10 @@ Public Class frmFileDirectory
 
     Private Sub frmFileDirectory_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
-        Using newBinding = New DevExpress.XtraDialogs.NavigationBinding
-            newBinding.Source = GridControlExtension1
-            newBinding.Target = BreadCrumbExtension1
-            FileExplorerAssistant1.NavigationBindings.Add(newBinding)
-        End Using
+        Dim newBinding = New DevExpress.XtraDialogs.NavigationBinding
+        newBinding.Source = GridControlExtension1
+        newBinding.Target = BreadCrumbExtension1
+        FileExplorerAssistant1.NavigationBindings.Add(newBinding)
 
         ' filepath must be set before the form loads; the grid's bindings pass this path to the
         ' tree and path bar.
