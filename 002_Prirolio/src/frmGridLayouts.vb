@@ -129,6 +129,8 @@ Public Class frmGridLayouts
 
         End If
 
+        frmLayout.Dispose()
+
     End Sub
 
     Private Sub btnImport_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnImport.ItemClick
