@@ -49,6 +49,7 @@ Public Class frmImport
     Private Sub btnImportData_ItemClick(sender As Object, e As ItemClickEventArgs) Handles btnImportData.ItemClick
 
         StartWaitForm("Prirolio", "Loading...")
+        Try
 
         Dim dataset As New DataSet
         Dim dataTable As New DataTable
@@ -63,7 +64,9 @@ Public Class frmImport
         dtImportData = dataTable
         grcImportData.DataSource = dtImportData
 
-        StopWaitForm()
+        Finally
+            StopWaitForm()
+        End Try
 
     End Sub
 
