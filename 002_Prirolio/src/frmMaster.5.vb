@@ -456,6 +456,7 @@ Partial Public Class frmMaster
     Private Sub btnPrintGrid_ItemClick(sender As Object, e As ItemClickEventArgs) Handles btnPrintGrid.ItemClick
         ' PrintDetails stays on for this view after the preview closes, so later prints of the
         ' same view include detail views too.
+        If IsNothing(Global.Prirolio.ActiveGridView) Then Exit Sub
         ActiveGridView.OptionsPrint.PrintDetails = True
         ActiveGridView.ShowRibbonPrintPreview()
     End Sub
