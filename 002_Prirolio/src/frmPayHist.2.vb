@@ -111,6 +111,7 @@ Partial Public Class frmPayHist
 #Region "Fill Bid Results"
         Dim view As GridView = CType(grcPayItemHist.FocusedView, GridView)
         Dim dr As DataRow = view.GetFocusedDataRow
+        If dr Is Nothing Then Exit Sub
         Dim PayId As Integer = dr.Item("CmoPayId")
         ' The parameter is kept in step with the pay item whose bid results are loaded.
         Me.parBidResItems_CmoPayId.Value = PayId
@@ -228,7 +229,10 @@ Partial Public Class frmPayHist
         Dim dia As New frmPrjUser
         dia.diaPrjSelect = True
         dia.ShowDialog()
-        If dia.DialogResult = Windows.Forms.DialogResult.Cancel Then Exit Sub
+        If dia.DialogResult = Windows.Forms.DialogResult.Cancel Then
+            Call StopWaitForm()
+            Exit Sub
+        End If
 
 #Region "Fill Pay Items with Selected Project"
         Call StartWaitForm("Loading Project Pay Items...", "Loading...")
@@ -370,10 +374,14 @@ Partial Public Class frmPayHist
             dia.tlsTrades.OptionsSelection.MultiSelect = False
             dia.ShowDialog()
 
-            If dia.DialogResult <> Windows.Forms.DialogResult.OK Then Exit Sub
+            If dia.DialogResult <> Windows.Forms.DialogResult.OK Then
+                dia.Dispose()
+                Exit Sub
+            End If
 
 #Region "Assign Trade Code"
             Dim tdeId As Integer = dia.tlsTrades.GetFocusedRowCellValue(dia.tlcTradeId)
+            dia.Dispose()
             Call StartWaitForm("Prirolio", "Loading...")
             ' The new trade is written to the selected rows first, then saved in one update.
             UpdateSelectedRows(dgvPayItemHist, colTdeId_Pay.FieldName, tdeId, False, True)
@@ -413,6 +421,7 @@ Partial Public Class frmPayHist
         ' Rows.Find searches by primary key, so DT_CmoPayMa must have one set and the focused row
         ' must carry a CmoPayLibId.
         Dim drupdatePayLibUp As DataRow = clsEstLibCostModel.DT_CmoPayMa.Rows.Find(dgvPayItemHist.GetFocusedRowCellValue(colCmoPayLibId))
+        If drupdatePayLibUp Is Nothing Then Exit Sub
         drupdatePayLibUp.Item("CmoPayLibUp") = estAvgUp
 
         UpdatePayLibrary()
