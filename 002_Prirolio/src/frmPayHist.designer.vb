@@ -253,7 +253,7 @@ Partial Class frmPayHist
         GridFormatRule1.Column = Me.colCmoPayUp
         GridFormatRule1.ColumnApplyTo = Me.colCmoPayUp
         GridFormatRule1.Name = "Format0"
-        FormatConditionRuleValue1.Condition = DevExpress.XtraEditors.FormatCondition.Equal
+        FormatConditionRuleValue1.Condition = DevExpress.XtraEditors.FormatCondition.Expression
         FormatConditionRuleValue1.Expression = "[CmoPayUp] <= 0"
         FormatConditionRuleValue1.PredefinedName = "Red Bold Text"
         GridFormatRule1.Rule = FormatConditionRuleValue1
