@@ -127,7 +127,7 @@ Public Class frmPdfMeasurementTool
     Private Sub InitializeLayout()
         splitMain.Dock = DockStyle.Fill
         splitMain.SplitterPosition = 320
-        splitMain.Horizontal = False
+        splitMain.Horizontal = True
 
         splitRight.Dock = DockStyle.Fill
         splitRight.Horizontal = True
