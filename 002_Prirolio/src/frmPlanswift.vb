@@ -23,6 +23,9 @@ Public Class frmPlanswift
 
 
     Private Sub btnGetItems_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnGetItems.ItemClick
+        Dim psToFind As String
+        psToFind = DevExpress.XtraEditors.XtraInputBox.Show("Planswift Tab", "Import Template", "PriroLio")
+        If String.IsNullOrEmpty(psToFind) Then Exit Sub
         ' Every stored row is marked deleted and saved first, so the table holds only the template
         ' about to be imported.
         For Each dr In dtPlanswiftTemplate.Rows
@@ -31,15 +34,16 @@ Public Class frmPlanswift
         UpdateDatatable(dtPlanswiftTemplate, taPlanswiftTemplate, "")
 
         Dim ps As New PlanSwift9.PlanSwift
-        Dim psToFind As String
-        psToFind = DevExpress.XtraEditors.XtraInputBox.Show("Planswift Tab", "Import Template", "PriroLio")
         ' Rows created during the import take this template name through the column default.
         dtPlanswiftTemplate.Columns("Template").DefaultValue = psToFind
 
         Call StartWaitForm("Importing Planswift Items", "Loading...")
-        Call ImportTemplateItemsFromPS(ps, psToFind, dtPlanswiftTemplate, "Template")
-        UpdatePlanswiftTable()
-        Call StopWaitForm()
+        Try
+            Call ImportTemplateItemsFromPS(ps, psToFind, dtPlanswiftTemplate, "Template")
+            UpdatePlanswiftTable()
+        Finally
+            Call StopWaitForm()
+        End Try
     End Sub
 
     Private Sub UpdatePlanswiftTable()
@@ -56,7 +60,13 @@ Public Class frmPlanswift
         Dim newPath As String
         ' The leading backslash keeps the match at the start of a path segment, e.g. "\Walls\Old
         ' Wall" becomes "\Walls\New Wall" when Name is "New Wall".
-        newPath = originalPath.Replace(originalName, newName)
+        Dim itemPath As String = dr.Item("ItemPath")
+        Dim namePos As Integer = itemPath.LastIndexOf(originalName)
+        If namePos >= 0 Then
+            newPath = itemPath.Remove(namePos, originalName.Length).Insert(namePos, newName)
+        Else
+            newPath = itemPath
+        End If
         ' The PlanSwift item is fetched by its original path before the stored ItemPath is
         ' rewritten to the new name.
         UpdatePlanswiftItem(dr, psItem)
