@@ -143,6 +143,8 @@ Partial Public Class frmPrjCmo
         ' run.
         Try : clsCostModel.CalcPrjMaster(False, "", False)
         Catch ex As Exception
+            bidcrm.StopWaitForm()
+            XtraMessageBox.Show("Could not calculate the project, totals may be incomplete." & vbCrLf & ex.Message)
         End Try
         dgvCmoPayMa.EndUpdate()
         If FocusedRowPayId IsNot Nothing Then
@@ -290,7 +292,7 @@ Partial Public Class frmPrjCmo
             CostModel.CalcPayItemDataRow(RowUpdated, ColumnUpdated.FieldName, ColumnUpdated.Tag, clsCostModel.DT_CmoPayMa, clsCostModel.TA_CmoPayMa, clsCostModel.dtPrjQuantity)
         Else
             Dim valUpdated As Object = If(e.Value Is Nothing, DBNull.Value, e.Value)
-            UpdateProductionSources(RowUpdated, valUpdated)
+            If Not IsDBNull(valUpdated) Then UpdateProductionSources(RowUpdated, valUpdated)
         End If
         ' The whole project is recalculated after every cell edit.
         clsCostModel.CalcPrjMaster(False, "", False)
