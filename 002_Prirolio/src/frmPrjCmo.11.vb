@@ -82,9 +82,9 @@ Partial Public Class frmPrjCmo
                     StopWaitForm()
                     XtraMessageBox.Show("Prj Quantity UM does Not match Pay Item UM, Quanitity will Not be updated!", "Prj Quantity", MessageBoxButtons.OK, MessageBoxIcon.Error)
                     ' A mismatch clears the link instead of keeping the wrong quantity, and the
-                    ' pay items are saved with that cleared value.
+                    ' work tasks are saved with that cleared value.
                     dr("PrjQuantity") = DBNull.Value
-                    clsCostModel.UpdatePayItems()
+                    clsCostModel.UpdateCostItems()
                     ' Quanitity update fails.  Restore the view and exit.
                     gv.EndDataUpdate()
                     Exit Sub
@@ -229,14 +229,14 @@ Partial Public Class frmPrjCmo
 
                                 ' Crew hours come from total man-hours divided by crew size. For
                                 ' example, 0.5 MH per unit times 120 units is 60 MH, and a crew of
-                                ' 4 gives 15 hours. CmoCosLabCount must not be zero, because
-                                ' Decimal division by zero raises an exception.
+                                ' 4 gives 15 hours. A crew size of zero clears the fields
+                                ' instead.
                                 Case colCmoCosMHQty.FieldName
 
                                     Dim LaborCount As Decimal = dr("CmoCosLabCount")
                                     Dim MHPerUnit As Decimal = e.Value
                                     Dim TotalMH As Decimal = MHPerUnit * qty
-                                    If MHPerUnit = 0 Then
+                                    If MHPerUnit = 0 OrElse LaborCount = 0 Then
                                         ' clear all fields the value.
                                         dr("CmoCosMaHr") = 0
                                         dr("CmoCosDay") = 0
@@ -256,7 +256,7 @@ Partial Public Class frmPrjCmo
                                     Dim LaborCount As Decimal = dr("CmoCosLabCount")
                                     Dim UnitPerMH As Decimal = e.Value
                                     Dim MHPerUnit As Decimal
-                                    If UnitPerMH = 0 Then
+                                    If UnitPerMH = 0 OrElse LaborCount = 0 Then
                                         dr("CmoCosMaHr") = 0
                                         dr("CmoCosDay") = 0
                                         dr("CmoCosQtyDay") = 0
@@ -268,7 +268,6 @@ Partial Public Class frmPrjCmo
                                         ' Units per man-hour is turned into total man-hours and
                                         ' then into crew hours. For example, 120 units at 2 units
                                         ' per MH is 60 MH, and a crew of 4 gives 15 hours.
-                                        ' CmoCosLabCount must not be zero.
                                         MHPerUnit = qty / UnitPerMH
                                         Dim newHrResource As Decimal = MHPerUnit / LaborCount
 
@@ -307,7 +306,8 @@ Partial Public Class frmPrjCmo
 
 
         ' The lock is read from the grandparent pay item, two relations up from the resource row.
-        Dim PayItemLocked As Integer = CInt(dr.GetParentRow("cmocosma_cmoresma").GetParentRow("cmopayma_cmocosma").Item(colCmoPayUpLock.FieldName))
+        Dim payLockValue As Object = dr.GetParentRow("cmocosma_cmoresma").GetParentRow("cmopayma_cmocosma").Item(colCmoPayUpLock.FieldName)
+        Dim PayItemLocked As Integer = If(IsDBNull(payLockValue), 0, Convert.ToInt32(payLockValue))
 
         ' A locked pay item stops the save and the recalculation. The edited cell value stays in
         ' the row.
