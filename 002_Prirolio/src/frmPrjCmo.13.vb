@@ -221,7 +221,7 @@ Partial Public Class frmPrjCmo
             Call OpenForm(newQuo, strFrmName)
             Exit Sub
         Catch ex As Exception
-            XtraMessageBox.Show(Me, "No RFQ Selected, please select RFQ and try again.", "Quote Analysis", MessageBoxButtons.OK)
+            XtraMessageBox.Show(Me, "Could not open the quote analysis: " & ex.Message, "Quote Analysis", MessageBoxButtons.OK)
         End Try
 
     End Sub
