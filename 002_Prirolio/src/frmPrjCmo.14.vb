@@ -56,12 +56,12 @@ Partial Public Class frmPrjCmo
             Select Case emailApplication
                 Case 1
                     SendOutlookEmail(strSubject, EmlBody)
+                    ' Once the email has been sent, the vendor's status is updated and saved at once.
+                    curRfqRow("RfqMaCnStatus") = 76
+                    clsCostModel.UpdateRfqCn()
                 Case 2
                 Case 3
             End Select
-            ' Once the send step has run, the vendor's status is updated and saved at once.
-            curRfqRow("RfqMaCnStatus") = 76
-            clsCostModel.UpdateRfqCn()
 
         End If
     End Sub
@@ -94,8 +94,10 @@ Partial Public Class frmPrjCmo
             Case colQteMaTot_Pay.Name
                 Dim deTot As Decimal = e.Value
                 Dim deUp As Decimal = 0
-                deUp = deTot / deQty
-                curRow("QteMaUp") = deUp.ToString("n8")
+                If deQty <> 0 Then
+                    deUp = deTot / deQty
+                    curRow("QteMaUp") = deUp.ToString("n8")
+                End If
                 Dim deRfqQteTot As Decimal = clsCostModel.dtPrjPayCostQuotes.Compute("Sum(QteMaTot)", "RfqCnId=" & intCnId)
                 curRow.GetParentRow("rfqmacn_qtemapay")("RfqQteTot") = deRfqQteTot
                 clsCostModel.UpdateRfqCn()
@@ -312,7 +314,7 @@ Partial Public Class frmPrjCmo
                 ' A zero price is shown in bold red to mark a pay item that still has no price.
                 If e.CellValue = 0 Then
                     e.Appearance.ForeColor = Color.Red
-                    e.Appearance.Font = New Font(e.Appearance.Font.FontFamily, e.Appearance.Font.Size, FontStyle.Bold)
+                    e.Appearance.FontStyleDelta = FontStyle.Bold
                 End If
             End If
         End If
@@ -322,7 +324,7 @@ Partial Public Class frmPrjCmo
             Else
                 If e.CellValue = 0 Then
                     e.Appearance.ForeColor = Color.Red
-                    e.Appearance.Font = New Font(e.Appearance.Font.FontFamily, e.Appearance.Font.Size, FontStyle.Bold)
+                    e.Appearance.FontStyleDelta = FontStyle.Bold
                 End If
             End If
         End If
