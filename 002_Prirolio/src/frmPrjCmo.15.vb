@@ -45,12 +45,13 @@ Partial Public Class frmPrjCmo
             cmoPayExpanded = dgvCmoPayMa.GetMasterRowExpanded(dgvCmoPayMa.FocusedRowHandle)  ' Capture expansion state
         End If
         dgvCmoPayMa.BeginUpdate()
+        Dim reloadError As Exception = Nothing
         ' Any exception from the reload is caught here, so EndUpdate is always reached and the
         ' view is never left in update mode.
         Try
             clsCostModel.FillCostModelTables(True)
         Catch ex As Exception
-
+            reloadError = ex
         End Try
         dgvCmoPayMa.EndUpdate()
         If activeCmoPayId IsNot Nothing Then
@@ -70,6 +71,9 @@ Partial Public Class frmPrjCmo
         FillDatatable(dtCmoLayoutDevGrid, taCmoLayoutDevGrid, True)
         dgvCmoCosMa.ViewCaption = "Work Tasks"
         bidcrm.StopWaitForm()
+        If reloadError IsNot Nothing Then
+            XtraMessageBox.Show("The cost model data could not be reloaded: " & reloadError.Message, "Loading Data", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End If
         ' This runs after every reload, so the main form always points at the most recently
         ' activated cost model and its class instance.
         mainForm.ActiveCostModel = Me
@@ -85,7 +89,8 @@ Partial Public Class frmPrjCmo
         End If
         ' A locked row sets Valid to False but does not exit. The column checks below still run,
         ' and a later case can replace this ErrorText.
-        Dim currentLock As Integer = view.GetFocusedRowCellValue(colCmoPayUpLock)
+        Dim currentLockValue As Object = view.GetFocusedRowCellValue(colCmoPayUpLock)
+        Dim currentLock As Integer = If(IsDBNull(currentLockValue), 0, Convert.ToInt32(currentLockValue))
         If currentLock = "1" Then
             e.ErrorText = "Pay Item Is Locked, unlock And Try again."
             e.Valid = False
@@ -95,10 +100,10 @@ Partial Public Class frmPrjCmo
                 ' No ErrorText is set for empty values, so InvalidValueException supplies its
                 ' generic message.
                 If IsDBNull(e.Value) Then e.Valid = False
-                If e.Value = "" Then e.Valid = False
+                If Not IsDBNull(e.Value) AndAlso e.Value = "" Then e.Valid = False
             Case "colCmoPayUm"
                 If IsDBNull(e.Value) Then e.Valid = False
-                If e.Value = "" Then e.Valid = False
+                If Not IsDBNull(e.Value) AndAlso e.Value = "" Then e.Valid = False
                 ' The unit of measure is limited to 4 characters. For example, "EACH" passes and
                 ' "EACHS" is rejected.
                 If e.Value.ToString.Length > 4 Then e.Valid = False
@@ -240,7 +245,7 @@ Partial Public Class frmPrjCmo
         Dim value = e.Value
         ' This check applies to every column of the quote grid, so no quote cell may be DBNull or
         ' an empty string.
-        If IsDBNull(e.Value) Then e.Valid = False
+        If IsDBNull(e.Value) Then e.Valid = False : Exit Sub
         Select Case value
             Case ""
                 e.Valid = False
