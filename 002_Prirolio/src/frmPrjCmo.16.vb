@@ -22,7 +22,7 @@ Partial Public Class frmPrjCmo
         End If
         ' Rejects this row handle value and the auto-filter row before any row data is read. The
         ' same two checks guard the sync and copy actions.
-        If n = -2147483647 Then
+        If n = -2147483647 OrElse n = DevExpress.XtraGrid.GridControl.InvalidRowHandle Then
             XtraMessageBox.Show("Please Select a valid row And Try again.")
         ElseIf gv.IsFilterRow(n) Then
             XtraMessageBox.Show("Please Select a valid row And Try again.")
@@ -230,7 +230,7 @@ Partial Public Class frmPrjCmo
 
         If gv.Name = "dgvCmoCosMa" Then
             Dim n As Integer = gv.FocusedRowHandle
-            If n = -2147483647 Then
+            If n = -2147483647 OrElse n = DevExpress.XtraGrid.GridControl.InvalidRowHandle Then
                 XtraMessageBox.Show("Please Select a valid row And Try again.")
             ElseIf gv.IsFilterRow(n) Then
                 XtraMessageBox.Show("Please Select a valid row And Try again.")
@@ -344,8 +344,9 @@ Partial Public Class frmPrjCmo
             ''//Assign Default Resources associated with record in Cost Model Resources Library
             Dim ChildCnt As DataRow() = drCosLibrary.GetChildRows("cmocoslib_cmoresma_lib")
             ' CopyToDataTable throws on an empty set. By this point the old resources are already
-            ' deleted, and this exit skips the final recalculation.
+            ' deleted, so this exit recalculates the project before returning.
             If ChildCnt.Count = 0 Then
+                clsCostModel.CalcPrjMaster(False, "", False)
                 StopWaitForm()
                 XtraMessageBox.Show("Work Task has no resources.", "Copy from Library", MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Exit Sub
