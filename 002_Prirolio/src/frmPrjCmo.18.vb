@@ -89,7 +89,12 @@ Partial Public Class frmPrjCmo
                 Return
             End If
 
-            Dim resLiId = CInt(dgv.GetRowCellValue(dgv.FocusedRowHandle, colCmoResLiId))
+            Dim resLiIdValue = dgv.GetRowCellValue(dgv.FocusedRowHandle, colCmoResLiId)
+            If resLiIdValue Is Nothing OrElse IsDBNull(resLiIdValue) Then
+                XtraMessageBox.Show("The selected resource is missing a library id and cannot be synchronized.", "Sync Resource", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+                Return
+            End If
+            Dim resLiId = CInt(resLiIdValue)
 
             SyncResourceSelectedWithLibrary(resLiId)
         End If
@@ -193,7 +198,7 @@ Partial Public Class frmPrjCmo
         Dim rowHandle As Integer = gridView.LocateByValue(keyField, keyValue)
         If rowHandle = DevExpress.XtraGrid.GridControl.InvalidRowHandle Then Exit Sub
         gridView.FocusedRowHandle = rowHandle
-        gridView.TopRowIndex = rowHandle
+        gridView.TopRowIndex = gridView.GetVisibleIndex(rowHandle)
     End Sub
 
     ''' <summary>
@@ -443,9 +448,11 @@ Partial Public Class frmPrjCmo
         Dim focusedRowHandle As Integer
         focusedRowHandle = gvm.FocusedRowHandle
         If focusedRowHandle = -2147483647 Then
+            StopWaitForm()
             XtraMessageBox.Show("Please select a valid row and try again.")
             Exit Sub
         ElseIf gvm.IsFilterRow(focusedRowHandle) Then
+            StopWaitForm()
             XtraMessageBox.Show("Please select a valid row and try again.")
             Exit Sub
         End If
@@ -478,7 +485,7 @@ Partial Public Class frmPrjCmo
 
     ''' <summary>
     ''' Creates a PlanSwift takeoff item for a pay item and links it back to CmoPayId. Any
-    ''' exception, including a unit code not found in dtUm, is caught and nothing is reported.
+    ''' exception, including a unit code not found in dtUm, is caught and its message is shown.
     ''' </summary>
     Public Sub PayItemPlanswiftTakeoff(drPayItem As DataRow)
 
@@ -560,7 +567,7 @@ Partial Public Class frmPrjCmo
             taskItem.DoRecord()
 
         Catch ex As Exception
-
+            XtraMessageBox.Show(ex.Message, "PlanSwift Takeoff", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
 
     End Sub
@@ -574,7 +581,7 @@ Partial Public Class frmPrjCmo
             Dim costId = CInt(drCostItem("CmoCosMaId"))
             Dim costDe As String = drCostItem("CmoCosMaDe")
             ' The parent pay item is reached through the cmopayma_cmocosma relation. If there is
-            ' no parent, the exception is caught and nothing is reported.
+            ' no parent, the exception is caught and its message is shown.
             Dim drPayItem = drCostItem.GetParentRow("cmopayma_cmocosma")
             Dim payId = CInt(drPayItem("CmoPayId"))
             Dim payDe As String = drPayItem("CmoPayDe")
@@ -655,7 +662,7 @@ Partial Public Class frmPrjCmo
             taskItem.DoRecord()
 
         Catch ex As Exception
-
+            XtraMessageBox.Show(ex.Message, "PlanSwift Takeoff", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 

@@ -634,6 +634,9 @@ Namespace DevExpress.XtraGrid.Views.Base
         Public Function GetVisibleRowHandle(rowVisibleIndex As Integer) As Integer
             Return If(rowVisibleIndex >= 0 AndAlso rowVisibleIndex < RowCount, rowVisibleIndex, GridControl.InvalidRowHandle)
         End Function
+        Public Function GetVisibleIndex(rowHandle As Integer) As Integer
+            Return If(rowHandle >= 0 AndAlso rowHandle < RowCount, rowHandle, -1)
+        End Function
         ' The row being added answers to NewItemRowHandle, as the grid's new-item row does.
         Private Function PublicHandle(index As Integer) As Integer
             Return If(index >= 0 AndAlso index = PendingNewIndex(), GridControl.NewItemRowHandle, index)
