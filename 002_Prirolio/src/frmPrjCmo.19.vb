@@ -151,7 +151,7 @@ Partial Public Class frmPrjCmo
         dgvCmoPayMa.ExpandMasterRow(dgvCmoPayMa.FocusedRowHandle)
         Dim dgvPJ As GridView = dgvCmoPayMa.GetDetailView(dgvCmoPayMa.FocusedRowHandle, 0)
 
-        If dgvPJ.RowCount > 0 Then
+        If dgvPJ IsNot Nothing AndAlso dgvPJ.RowCount > 0 Then
 
             Using frmMi As New frmImportGrid
                 With frmMi
@@ -193,17 +193,20 @@ Partial Public Class frmPrjCmo
                 column.DefaultValue = False
                 column.AllowDBNull = False
                 dtTrades.Columns.Add(column)
-                .tlsTrades.OptionsSelection.MultiSelectMode = DevExpress.XtraTreeList.TreeListMultiSelectMode.RowSelect
+                Try
+                    .tlsTrades.OptionsSelection.MultiSelectMode = DevExpress.XtraTreeList.TreeListMultiSelectMode.RowSelect
 
-                .ShowDialog()
+                    .ShowDialog()
 
-                If .DialogResult = DialogResult.OK Then
-                    Dim TradeId As Integer = .tlsTrades.FocusedNode("TdeId")
-                    CreateItemsFromTrade("PayItem", TradeId)
-                End If
+                    If .DialogResult = DialogResult.OK Then
+                        Dim TradeId As Integer = .tlsTrades.FocusedNode("TdeId")
+                        CreateItemsFromTrade("PayItem", TradeId)
+                    End If
 
-                'cleanup datatable
-                dtTrades.Columns.Remove("Selected")
+                Finally
+                    'cleanup datatable
+                    dtTrades.Columns.Remove("Selected")
+                End Try
 
             End With 'frmTdeSetup
         End Using 'frmTdeSetup
@@ -346,17 +349,20 @@ Partial Public Class frmPrjCmo
                 column.DefaultValue = False
                 column.AllowDBNull = False
                 dtTrades.Columns.Add(column)
-                .tlsTrades.OptionsSelection.MultiSelectMode = DevExpress.XtraTreeList.TreeListMultiSelectMode.CheckBoxRowSelect
+                Try
+                    .tlsTrades.OptionsSelection.MultiSelectMode = DevExpress.XtraTreeList.TreeListMultiSelectMode.CheckBoxRowSelect
 
-                .ShowDialog()
+                    .ShowDialog()
 
-                If .DialogResult = DialogResult.OK Then
-                    Dim TradeId As Integer = .tlsTrades.FocusedNode("TdeId")
-                    CreateItemsFromTrade("CostItem", TradeId)
-                End If
+                    If .DialogResult = DialogResult.OK Then
+                        Dim TradeId As Integer = .tlsTrades.FocusedNode("TdeId")
+                        CreateItemsFromTrade("CostItem", TradeId)
+                    End If
 
-                'cleanup datatable
-                dtTrades.Columns.Remove("Selected")
+                Finally
+                    'cleanup datatable
+                    dtTrades.Columns.Remove("Selected")
+                End Try
 
             End With 'frmTdeSetup
         End Using 'frmTdeSetup
@@ -465,7 +471,7 @@ Partial Public Class frmPrjCmo
         Dim drQteMaPay As DataRow = dgv.GetDataRow(e.RowHandle)
         Dim PayLiId As Integer = drQteMaPay("CmoResLiId")
         ' The relations are walked upward from the quote line, through the contact, to its RFQ.
-        Dim drRfqMa As DataRow = drQteMaPay.GetParentRow("rfqmacn_qtemapay").GetParentRow("rfama_rfqmacn")
+        Dim drRfqMa As DataRow = drQteMaPay.GetParentRow("rfqmacn_qtemapay").GetParentRow("rfqma_rfqmacn")
 
 
         'remove qtes as resource if award
@@ -523,7 +529,7 @@ Partial Public Class frmPrjCmo
                     ' A fee typed into the grid becomes a markup percentage of total cost. For
                     ' example, a fee of 15,000 on a cost of 100,000 gives 15.
                     Dim newMarkup As Decimal = (e.Value / dgv.GetRowCellValue(dgv.FocusedRowHandle, colPrjMaTotCost)) * 100
-                    clsCostModel.targetMarkup = newMarkup
+                    clsCostModel.targetMarkup = newMarkup / 100
                     Dim newPrice As Decimal = e.Value + dgv.GetRowCellValue(dgv.FocusedRowHandle, colPrjMaTotCost)
                     dr("PrjMaTarget") = newMarkup.ToString("n8")
 
