@@ -166,7 +166,7 @@ Partial Class frmPrjCmo
         Me.dgvCmoCosMa.FooterPanelHeight = 0
         Me.dgvCmoCosMa.GridControl = Me.grcPrjCmo
         Me.dgvCmoCosMa.GroupRowHeight = 0
-        Me.dgvCmoCosMa.GroupSummary.AddRange(New DevExpress.XtraGrid.GridSummaryItem() {New DevExpress.XtraGrid.GridGroupSummaryItem(DevExpress.Data.SummaryItemType.Sum, "CmoCosTot", Me.colCmoCosTot, "{0:c2}"), New DevExpress.XtraGrid.GridGroupSummaryItem(DevExpress.Data.SummaryItemType.Sum, "CmoCosMaHr", Me.colCmoCosQtyHr, "{0:n2}")})
+        Me.dgvCmoCosMa.GroupSummary.AddRange(New DevExpress.XtraGrid.GridSummaryItem() {New DevExpress.XtraGrid.GridGroupSummaryItem(DevExpress.Data.SummaryItemType.Sum, "CmoCosTot", Me.colCmoCosTot, "{0:c2}"), New DevExpress.XtraGrid.GridGroupSummaryItem(DevExpress.Data.SummaryItemType.Sum, "CmoCosMaHr", Me.colCmoCosMaHr, "{0:n2}")})
         Me.dgvCmoCosMa.LevelIndent = 0
         Me.dgvCmoCosMa.Name = "dgvCmoCosMa"
         Me.dgvCmoCosMa.OptionsBehavior.AllowAddRows = DevExpress.Utils.DefaultBoolean.[False]
