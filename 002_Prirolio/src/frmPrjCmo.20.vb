@@ -421,41 +421,42 @@ Partial Public Class frmPrjCmo
     End Sub
 
     Private Sub btnPayItemTakeoff_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnPayItemTakeoff.ItemClick
-        Dim frm As New diaWorkTaskGroupTakeoff(curProject, woId)
-        Dim takeoffInPlanswift As Boolean = False
-        With frm
-            .TakeoffInPlanswift = takeoffInPlanswift
-            .ShowDialog()
-        End With
+        Using frm As New diaWorkTaskGroupTakeoff(curProject, woId)
+            Dim takeoffInPlanswift As Boolean = False
+            With frm
+                .TakeoffInPlanswift = takeoffInPlanswift
+                .ShowDialog()
+            End With
 
-        ' The flag is read back from the dialog because the user can change it there.
-        takeoffInPlanswift = frm.TakeoffInPlanswift
+            ' The flag is read back from the dialog because the user can change it there.
+            takeoffInPlanswift = frm.TakeoffInPlanswift
 
-        If frm.DialogResult = DialogResult.OK Then
+            If frm.DialogResult = DialogResult.OK Then
 
-            clsCostModel.CalcPrjMaster(False, "", False)
+                clsCostModel.CalcPrjMaster(False, "", False)
 
-            If takeoffInPlanswift Then
-                Dim intPayItemId As Integer = frm.NewPayItemId
-                ' Find needs CmoPayId as the primary key of DT_CmoPayMa. If the new id is not
-                ' found, the PlanSwift takeoff is skipped without a message.
-                Dim drPayItem As DataRow = clsCostModel.DT_CmoPayMa.Rows.Find(intPayItemId)
-                If drPayItem IsNot Nothing Then
-                    PayItemPlanswiftTakeoff(drPayItem)
-                    ' The message box is modal, so the import waits until the user confirms the
-                    ' takeoff is done.
-                    XtraMessageBox.Show(Me, "Takeoff in Progress", "PlanSwift", MessageBoxButtons.OK)
+                If takeoffInPlanswift Then
+                    Dim intPayItemId As Integer = frm.NewPayItemId
+                    ' Find needs CmoPayId as the primary key of DT_CmoPayMa. If the new id is not
+                    ' found, the PlanSwift takeoff is skipped without a message.
+                    Dim drPayItem As DataRow = clsCostModel.DT_CmoPayMa.Rows.Find(intPayItemId)
+                    If drPayItem IsNot Nothing Then
+                        PayItemPlanswiftTakeoff(drPayItem)
+                        ' The message box is modal, so the import waits until the user confirms the
+                        ' takeoff is done.
+                        XtraMessageBox.Show(Me, "Takeoff in Progress", "PlanSwift", MessageBoxButtons.OK)
 
-                    ImportFromPlanswiftPayItem(intPayItemId)
+                        ImportFromPlanswiftPayItem(intPayItemId)
+                    End If
+
                 End If
 
+                ' Totals are recalculated again after any PlanSwift import so they include it.
+                clsCostModel.CalcPrjMaster(False, "", False)
+                CostModel.SetLastRow(dgvCmoPayMa, 20)
+                FocusLastRow()
             End If
-
-            ' Totals are recalculated again after any PlanSwift import so they include it.
-            clsCostModel.CalcPrjMaster(False, "", False)
-            CostModel.SetLastRow(dgvCmoPayMa, 20)
-            FocusLastRow()
-        End If
+        End Using
 
     End Sub
 
