@@ -220,7 +220,7 @@ Partial Public Class frmPrjCmo
         With dgvCmoPayMa
             Dim dataRows As New List(Of DataRow)
             For i As Integer = 0 To .DataRowCount - 1
-                Dim rowHandle As Integer = .GetVisibleRowHandle(i)
+                Dim rowHandle As Integer = i
                 ' Include all rows including totals and children
                 If Not .IsGroupRow(rowHandle) Then ' Exclude group rows (if applicable)
                     Dim dataRow As DataRow = .GetDataRow(rowHandle)
@@ -300,6 +300,7 @@ Partial Public Class frmPrjCmo
             clsCostModel.CalcPrjMaster(False, "Project Resource Pricing Updated", False)
             StopWaitForm()
         End If
+        f.Dispose()
     End Sub
 
     Private Sub btnLaborPricing_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnLaborPricing.ItemClick
