@@ -318,7 +318,7 @@ Partial Class frmPrjCmo
         colTag10.AppearanceHeader.Options.UseTextOptions = True
         colTag10.AppearanceHeader.TextOptions.WordWrap = DevExpress.Utils.WordWrap.Wrap
         colTag10.Caption = "Tag 10"
-        colTag10.FieldName = "Tag0"
+        colTag10.FieldName = "Tag10"
         colTag10.Name = "colTag10"
         colTag10.OptionsEditForm.Visible = DevExpress.Utils.DefaultBoolean.False
         colCmoCosPriceUp.AppearanceHeader.Options.UseTextOptions = True
@@ -667,7 +667,7 @@ Partial Class frmPrjCmo
         GridFormatRule1.Column = colCmoPayUp
         GridFormatRule1.ColumnApplyTo = colCmoPayUp
         GridFormatRule1.Name = "Format0"
-        FormatConditionRuleValue1.Condition = DevExpress.XtraEditors.FormatCondition.Equal
+        FormatConditionRuleValue1.Condition = DevExpress.XtraEditors.FormatCondition.Expression
         FormatConditionRuleValue1.Expression = "[CmoPayUp] <= 0"
         FormatConditionRuleValue1.PredefinedName = "Red Bold Text"
         GridFormatRule1.Rule = FormatConditionRuleValue1
