@@ -115,6 +115,7 @@ Partial Public Class frmPrjCmo
         Dim rowHandles() As Integer = dgv.GetSelectedRows
         For rowIndex As Integer = 0 To dgv.GetSelectedRows.Count - 1
             Dim selectedRow As DataRow = dgv.GetDataRow(rowHandles(rowIndex))
+            If selectedRow Is Nothing Then Continue For
             ' The status cascades down to every work task and resource under each selected pay
             ' item.
             selectedRow("CmoPaySt") = newStatus
@@ -134,6 +135,7 @@ Partial Public Class frmPrjCmo
             Dim rowHandles() As Integer = .GetSelectedRows
             For rowIndex As Integer = 0 To .GetSelectedRows.Count - 1
                 Dim selectedRow As DataRow = .GetDataRow(rowHandles(rowIndex))
+                If selectedRow Is Nothing Then Continue For
                 selectedRow("CmoPaySt") = newStatus
                 ' The status cascades to the resources of each selected work task.
                 Dim childResRows() As DataRow = selectedRow.GetChildRows("cmocosma_cmoresma")
@@ -152,6 +154,7 @@ Partial Public Class frmPrjCmo
                     Dim rowHandles() As Integer = .GetSelectedRows
                     For rowIndex As Integer = 0 To .GetSelectedRows.Count - 1
                         Dim selectedRow As DataRow = .GetDataRow(rowHandles(rowIndex))
+                        If selectedRow Is Nothing Then Continue For
                         Dim resId As Integer = selectedRow("CmoResLiId")
                         ' Yes applies the status to every resource row in the project that shares
                         ' this CmoResLiId, not only the selected rows.
@@ -169,6 +172,7 @@ Partial Public Class frmPrjCmo
                     Dim rowHandles() As Integer = .GetSelectedRows
                     For rowIndex As Integer = 0 To .GetSelectedRows.Count - 1
                         Dim selectedRow As DataRow = .GetDataRow(rowHandles(rowIndex))
+                        If selectedRow Is Nothing Then Continue For
                         selectedRow("CmoPaySt") = newStatus
                     Next
                 End With
@@ -256,10 +260,11 @@ Partial Public Class frmPrjCmo
                 ' line runs, the relation would return the target pay item instead of the source.
                 Dim currentPayRow As DataRow = selectedRow.GetParentRow("cmopayma_cmocosma")
                 selectedRow("CmoPayId") = PayItemIdLKUP
-                ' The source pay item is deleted once for each selected task.
-                If KeepPayItems = True Then currentPayRow.Delete()
+                ' The source pay item is deleted once it has no work tasks left.
+                If KeepPayItems = True AndAlso currentPayRow.GetChildRows("cmopayma_cmocosma").Length = 0 Then currentPayRow.Delete()
             Next
             clsCostModel.UpdateCostItems()
+            clsCostModel.UpdatePayItems()
             clsCostModel.CalcPrjMaster(False, "", False)
         Else
             XtraMessageBox.Show("Please Select a Work Task", "Move Work Tasks", MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -289,8 +294,8 @@ Partial Public Class frmPrjCmo
                             'get price
                             If IsDBNull(payRow("CmoPayLibId")) Then
                             Else
-                                ' The library row is found by this pay item's own CmoPayId.
-                                Dim LibPayRow As DataRow = clsEstLibCostModel.DT_CmoPayMa.Rows.Find(payRow("CmoPayId"))
+                                ' The library row is found by this pay item's CmoPayLibId.
+                                Dim LibPayRow As DataRow = clsEstLibCostModel.DT_CmoPayMa.Rows.Find(payRow("CmoPayLibId"))
                                 If IsNothing(LibPayRow) Then
                                 Else
                                     librarypayUp = LibPayRow("CmoPayUp")
@@ -304,10 +309,12 @@ Partial Public Class frmPrjCmo
                             End If
                             'check for copied pay items
                             dt.Clear()
-                            da.SelectCommand.CommandText = sqlMarkups
+                            da.SelectCommand.CommandText = sqlMarkups & " AND CmoPayCl=@CmoPayCl"
+                            da.SelectCommand.Parameters.Clear()
+                            da.SelectCommand.Parameters.AddWithValue("@CmoPayCl", payRow("CmoPayCl"))
                             FillDatatable(dt, da, False)
-                            ' Only exactly one or exactly two library rows are handled; any other
-                            ' count leaves this pay item as it is.
+                            ' Exactly one library row is synced; two or more are reported; no
+                            ' matching row leaves this pay item as it is.
                             Select Case dt.Rows.Count
                                 Case 0
                                 Case 1
@@ -321,7 +328,7 @@ Partial Public Class frmPrjCmo
                                     'paste work items (Cost Items and resources to payrow)
                                     CostModel.LoadCopiedCostItemsByPayItem(copiedPayRow("CmoPayId"))
                                     clsCostModel.PastePayCostItems(copiedPayRow, payRow)
-                                Case 2
+                                Case Is >= 2
                                     ' The wait form is stopped before the message box and started
                                     ' again afterwards, so the wait form and the message box are
                                     ' not on screen together.
@@ -371,7 +378,9 @@ Partial Public Class frmPrjCmo
                                     clsCostModel.UpdateCostItems()
                                 End If
                                 dt.Clear()
-                                da.SelectCommand.CommandText = sqlMarkups
+                                da.SelectCommand.CommandText = sqlMarkups & " AND CmoPayCl=@CmoPayCl"
+                                da.SelectCommand.Parameters.Clear()
+                                da.SelectCommand.Parameters.AddWithValue("@CmoPayCl", selectedRow("CmoPayCl"))
                                 FillDatatable(dt, da, False)
                                 Select Case dt.Rows.Count
                                     Case 0
@@ -383,7 +392,7 @@ Partial Public Class frmPrjCmo
                                         'paste work items (Cost Items and resources to payrow)
                                         CostModel.LoadCopiedCostItemsByPayItem(copiedPayRow("CmoPayId"))
                                         clsCostModel.PastePayCostItems(copiedPayRow, selectedRow)
-                                    Case 2
+                                    Case Is >= 2
                                         StopWaitForm()
                                         XtraMessageBox.Show("More than one Pay Item with the Client No.: " & selectedRow("CmoPayCl") & " exists in Library, Unable to Sync the row.", "Pay Item Sync", MessageBoxButtons.OK, MessageBoxIcon.Error)
                                         StartWaitForm("Prirolio", "Loading...")
@@ -458,6 +467,7 @@ Partial Public Class frmPrjCmo
 
                 Try
                     cmd.ExecuteNonQuery()
+                    Call StopWaitForm()
                 Catch ex As Exception
 					' On failure the wait form is closed before the error is shown; the next task
 					' starts the wait form again.
