@@ -71,13 +71,13 @@ Partial Public Class frmPrjCmo
                             newPrice = RoundToValue(bal, round_by, True)
                         Case bal < value_10000
                             newPrice = RoundToValue(bal, round_less, True)
-                        Case bal > value_10000
+                        Case bal >= value_10000
                             newPrice = RoundToValue(bal, round_less, True)
                     End Select
                     dr("CmoPayUp") = newPrice
                     Dim tot As Decimal = newPrice * qty
                     dr("CmoPayTot") = tot
-                    Dim costMargin As Decimal
+                    Dim costMargin As Decimal = 0
                     ' With a zero balance the margin is left at 0 instead of dividing.
                     If bal = 0 Then
                     Else
@@ -125,7 +125,7 @@ Partial Public Class frmPrjCmo
         ' opened detail.
         dgvCmoPayMa.ExpandMasterRow(payRowHandle, "cmopayma_cmocosma")
         Dim dgvCosts As GridView = dgvCmoPayMa.GetDetailView(payRowHandle, 0)
-        dgvCosts.FocusedRowHandle = dgvCosts.GetRowHandle(dr_costItem("CmoCosMaId"))
+        dgvCosts.FocusedRowHandle = dgvCosts.LocateByValue("CmoCosMaId", dr_costItem("CmoCosMaId"))
         dgvCosts.ExpandMasterRow(dgvCosts.FocusedRowHandle)
 
     End Sub
@@ -367,8 +367,9 @@ Partial Public Class frmPrjCmo
                 dia.Text = costItemDesc
                 dia.lblUm.Text = payItemUm
                 dia.qty = qty
-                ' 6 is only the suggested depth shown in the prompt.
-                dia.depth = InputBox("Depth Of Section?", costItemDesc, 6)
+                ' 6 is only the suggested depth shown in the prompt. An empty, cancelled or
+                ' non-numeric answer leaves depth 0 for the user to correct in the dialog.
+                Decimal.TryParse(InputBox("Depth Of Section?", costItemDesc, 6), dia.depth)
                 dia.txtDepth.Text = dia.depth
                 dia.lblQty.Text = dia.qty.ToString("n8")
                 dia.CalculateTons()
@@ -392,7 +393,11 @@ Partial Public Class frmPrjCmo
         Dim sClippedData As String = iod.GetData(DataFormats.Text)
 
         'Split the string into lines
-        Dim sLines() As String = sClippedData.Split(lineSeparators, StringSplitOptions.RemoveEmptyEntries)
+        Dim sLines() As String = If(sClippedData, "").Split(lineSeparators, StringSplitOptions.RemoveEmptyEntries)
+        If sLines.Length = 0 Then
+            StopWaitForm()
+            Exit Sub
+        End If
         Dim mLine As Integer = 0
         Dim nContract As Integer = NextCmoPayNo(clsCostModel.curProject, clsCostModel.WoId)
         ' Only the first line's column count is checked. A later line with fewer than 4 columns
@@ -441,6 +446,7 @@ Partial Public Class frmPrjCmo
                     Else
                         XtraMessageBox.Show("UM was not selected, UM is set to LS.", "Excel Import")
                     End If
+                    diaBase.Dispose()
                 Else
                     dr_new("CmoPayUm") = straightUm
                 End If
@@ -465,7 +471,8 @@ Partial Public Class frmPrjCmo
         Dim sClippedData As String = iod.GetData(DataFormats.Text)
 
         'Split the string into lines
-        Dim sLines() As String = sClippedData.Split(lineSeparators, StringSplitOptions.RemoveEmptyEntries)
+        Dim sLines() As String = If(sClippedData, "").Split(lineSeparators, StringSplitOptions.RemoveEmptyEntries)
+        If sLines.Length = 0 Then Exit Sub
         Dim mLine As Integer = 0
         Dim nContract As Integer = NextCmoPayNo(clsCostModel.curProject, clsCostModel.WoId)
         ' Column layout is 0 cost library id, 2 description, 3 quantity, 4 UM and 5 number; column
@@ -511,7 +518,9 @@ Partial Public Class frmPrjCmo
 
                         Else
                             XtraMessageBox.Show("UM was not selected, UM is set to LS.", "Excel Import")
+                            straightUm = "LS"
                         End If
+                        diaBase.Dispose()
                     End If
                     dr_new("CmoCosMaQ1Um") = straightUm
 
