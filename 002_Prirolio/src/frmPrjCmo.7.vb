@@ -181,10 +181,9 @@ Partial Public Class frmPrjCmo
                     If DR_CmoPayMa!CmoPayUpLock = True Then
                         Call PayItemLockCheck(DR_CmoPayMa, clsCostModel.DR_PrjInfo, "")
                         If DR_CmoPayMa!CmoPayUpLock = True Then Exit Sub
-                    Else
-                        PasteResourceItems(DR_ResMa)
-                        gv.ExpandMasterRow(selectedRows(selR))
                     End If
+                    PasteResourceItems(DR_ResMa)
+                    gv.ExpandMasterRow(selectedRows(selR))
                 Next
 
             Case "dgvCmoResMa"
@@ -196,9 +195,8 @@ Partial Public Class frmPrjCmo
                 If DR_CmoPayMa!CmoPayUpLock = True Then
                     Call PayItemLockCheck(DR_CmoPayMa, clsCostModel.DR_PrjInfo, "")
                     If DR_CmoPayMa!CmoPayUpLock = True Then Exit Sub
-                Else
-                    PasteResourceItems(DR_CostMa)
                 End If
+                PasteResourceItems(DR_CostMa)
         End Select
     End Sub
 
@@ -323,7 +321,7 @@ Partial Public Class frmPrjCmo
             ' 2 days and 200 per day.
             cmoCosMaHr = costMaQty / q1hr
             cmoCosDay = cmoCosMaHr / dayhr
-            cmoCosQtyDay = costMaQty / cmoCosDay
+            If cmoCosDay <> 0 Then cmoCosQtyDay = costMaQty / cmoCosDay
 
         End If
 
