@@ -28,9 +28,8 @@ Partial Public Class frmPrjCmo
         rptCostAccount.lblUnitCost.DataBindings.Add("Text", clsCostModel.dtCmoCosAcc, "CmoCosAccLabEstUnitCost", "{0:c}")
 
         With rptCostAccount.lblPhTotTotal
-            ' The sum runs per page, so each page footer totals only the rows on that page and the
-            ' totals restart on the next page.
-            .Summary.Running = SummaryRunning.Page
+            ' The sum runs over the whole report, so the report footer totals every row.
+            .Summary.Running = SummaryRunning.Report
             .Summary.Func = SummaryFunc.Sum
             ' The binding format applies to the bound value, and Summary.FormatString applies to
             ' the summed footer text.
@@ -38,37 +37,37 @@ Partial Public Class frmPrjCmo
             .Summary.FormatString = "{0:c}"
         End With
         With rptCostAccount.lblPhTotLab
-            .Summary.Running = SummaryRunning.Page
+            .Summary.Running = SummaryRunning.Report
             .Summary.Func = SummaryFunc.Sum
             .DataBindings.Add("Text", clsCostModel.dtCmoCosAcc, "CmoCosAccLabEstCost", "{0:c}")
             .Summary.FormatString = "{0:c}"
         End With
         With rptCostAccount.lblMHTotal
-            .Summary.Running = SummaryRunning.Page
+            .Summary.Running = SummaryRunning.Report
             .Summary.Func = SummaryFunc.Sum
             .DataBindings.Add("Text", clsCostModel.dtCmoCosAcc, "CmoCosAccLabHrEst", "{0:n2}")
             .Summary.FormatString = "{0:n2}"
         End With
         With rptCostAccount.lblPhTotMat
-            .Summary.Running = SummaryRunning.Page
+            .Summary.Running = SummaryRunning.Report
             .Summary.Func = SummaryFunc.Sum
             .DataBindings.Add("Text", clsCostModel.dtCmoCosAcc, "CmoCosAccMatEstCost", "{0:c}")
             .Summary.FormatString = "{0:c}"
         End With
         With rptCostAccount.lblPhTotEqp
-            .Summary.Running = SummaryRunning.Page
+            .Summary.Running = SummaryRunning.Report
             .Summary.Func = SummaryFunc.Sum
             .DataBindings.Add("Text", clsCostModel.dtCmoCosAcc, "CmoCosAccEqpEstCost", "{0:c}")
             .Summary.FormatString = "{0:c}"
         End With
         With rptCostAccount.lblPhTotSub
-            .Summary.Running = SummaryRunning.Page
+            .Summary.Running = SummaryRunning.Report
             .Summary.Func = SummaryFunc.Sum
             .DataBindings.Add("Text", clsCostModel.dtCmoCosAcc, "CmoCosAccSubEstCost", "{0:c}")
             .Summary.FormatString = "{0:c}"
         End With
         With rptCostAccount.lblPhTotOth
-            .Summary.Running = SummaryRunning.Page
+            .Summary.Running = SummaryRunning.Report
             .Summary.Func = SummaryFunc.Sum
             .DataBindings.Add("Text", clsCostModel.dtCmoCosAcc, "CmoCosAccOthEstCost", "{0:c}")
             .Summary.FormatString = "{0:c}"
@@ -83,6 +82,7 @@ Partial Public Class frmPrjCmo
         Dim selectedRows As Integer() = dgv.GetSelectedRows()
         For index As Integer = 0 To dgv.GetSelectedRows().Count - 1
             Dim row As DataRow = dgv.GetDataRow(selectedRows(index))
+            If row Is Nothing Then Continue For
             If row.Item("CmoPayUpLock") = "1" Then
 
                 ' With no project password, the row unlocks with no prompt.
@@ -185,6 +185,7 @@ Partial Public Class frmPrjCmo
         dia_PsItemsImport.Width = 1200
         StopWaitForm()
         dia_PsItemsImport.ShowDialog()
+        dia_PsItemsImport.Dispose()
 
         Select Case importType
             Case "Pay Item"
@@ -198,7 +199,7 @@ Partial Public Class frmPrjCmo
         Try
             clsCostModel.CalcPrjMaster(False, "", False)
         Catch ex As Exception
-
+            XtraMessageBox.Show("Project totals could not be recalculated: " & ex.Message, "Takeoff Import", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
         dgvCmoPayMa.EndUpdate()
     End Sub
@@ -244,7 +245,7 @@ Partial Public Class frmPrjCmo
         Try
             clsCostModel.CalcPrjMaster(False, "", False)
         Catch ex As Exception
-
+            XtraMessageBox.Show("Project totals could not be recalculated: " & ex.Message, "Takeoff Import", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
         dgvCmoPayMa.EndUpdate()
 
@@ -300,7 +301,7 @@ Partial Public Class frmPrjCmo
         Try
             clsCostModel.CalcPrjMaster(False, "", False)
         Catch ex As Exception
-
+            XtraMessageBox.Show("Project totals could not be recalculated: " & ex.Message, "Takeoff Import", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
         dgvCmoPayMa.EndUpdate()
 
@@ -407,9 +408,12 @@ Partial Public Class frmPrjCmo
                 row("CmoResUm") = rowLibrary.Item("CmoResLiUm")
                 row("CmoResMaNotes") = rowLibrary.Item("CmoResLiNotes")
 
-                ' Both the created and the modified stamps are set to the current user and time.
-                row("AlvariaCrBy") = curUser
-                row("AlvariaCrByDa") = MySqlConnections.DateTimeMySqlFormat(Now())
+                ' The modified stamps are set to the current user and time. The created stamps are
+                ' only filled when they are empty.
+                If IsDBNull(row("AlvariaCrBy")) Then
+                    row("AlvariaCrBy") = curUser
+                    row("AlvariaCrByDa") = MySqlConnections.DateTimeMySqlFormat(Now())
+                End If
                 row("AlvariaMoBy") = curUser
                 row("AlvariaMoByDa") = MySqlConnections.DateTimeMySqlFormat(Now())
 
