@@ -120,7 +120,7 @@ Partial Class frmPrjCmo
         Me.dgvQteMaPay.FooterPanelHeight = 0
         Me.dgvQteMaPay.GridControl = Me.grcQuotes
         Me.dgvQteMaPay.GroupRowHeight = 0
-        Me.dgvQteMaPay.GroupSummary.AddRange(New DevExpress.XtraGrid.GridSummaryItem() {New DevExpress.XtraGrid.GridGroupSummaryItem(DevExpress.Data.SummaryItemType.Sum, "QteMaTot", Nothing, "{0:c2}"), New DevExpress.XtraGrid.GridGroupSummaryItem(DevExpress.Data.SummaryItemType.Sum, "PrjPhId", Nothing, "{0:c2}")})
+        Me.dgvQteMaPay.GroupSummary.AddRange(New DevExpress.XtraGrid.GridSummaryItem() {New DevExpress.XtraGrid.GridGroupSummaryItem(DevExpress.Data.SummaryItemType.Sum, "QteMaTot", Nothing, "{0:c2}"), New DevExpress.XtraGrid.GridGroupSummaryItem(DevExpress.Data.SummaryItemType.None, "PrjPhId", Nothing, "{0:c2}")})
         Me.dgvQteMaPay.LevelIndent = 0
         Me.dgvQteMaPay.Name = "dgvQteMaPay"
         Me.dgvQteMaPay.OptionsBehavior.AllowAddRows = DevExpress.Utils.DefaultBoolean.[False]
@@ -643,7 +643,7 @@ Partial Class frmPrjCmo
         '
         Me.rowLaborHours.Name = "rowLaborHours"
         Me.rowLaborHours.Properties.Caption = "Labor Hours"
-        Me.rowLaborHours.Properties.DisplayFormat.FormatString = "c2"
+        Me.rowLaborHours.Properties.DisplayFormat.FormatString = "n2"
         Me.rowLaborHours.Properties.DisplayFormat.FormatType = DevExpress.Utils.FormatType.Numeric
         Me.rowLaborHours.Properties.FieldName = "PrjMaDirCostLabHr"
         '
