@@ -78,10 +78,12 @@ Partial Public Class frmPrjCmo
                     row.Item("CmoResUm") = dr.Item("CmoResLiUm")
 
                     row.Item("CmoResMaNotes") = dr.Item("CmoResLiNotes")
-                    ' Both the created and the modified stamps are overwritten with the current
-                    ' user and time, not just the modified ones.
-                    row.Item("AlvariaCrBy") = curUser
-                    row.Item("AlvariaCrByDa") = MySqlConnections.DateTimeMySqlFormat(Now)
+                    ' The modified stamps are set to the current user and time. The created
+                    ' stamps are only filled when they are empty.
+                    If IsDBNull(row.Item("AlvariaCrBy")) Then
+                        row.Item("AlvariaCrBy") = curUser
+                        row.Item("AlvariaCrByDa") = MySqlConnections.DateTimeMySqlFormat(Now)
+                    End If
                     row.Item("AlvariaMoBy") = curUser
                     row.Item("AlvariaMoByDa") = MySqlConnections.DateTimeMySqlFormat(Now)
 
@@ -138,8 +140,10 @@ Partial Public Class frmPrjCmo
                 row.Item("CmoResUm") = dr.Item("CmoResLiUm")
 
                 row.Item("CmoResMaNotes") = dr.Item("CmoResLiNotes")
-                row.Item("AlvariaCrBy") = curUser
-                row.Item("AlvariaCrByDa") = MySqlConnections.DateTimeMySqlFormat(Now)
+                If IsDBNull(row.Item("AlvariaCrBy")) Then
+                    row.Item("AlvariaCrBy") = curUser
+                    row.Item("AlvariaCrByDa") = MySqlConnections.DateTimeMySqlFormat(Now)
+                End If
                 row.Item("AlvariaMoBy") = curUser
                 row.Item("AlvariaMoByDa") = MySqlConnections.DateTimeMySqlFormat(Now)
 
@@ -472,6 +476,10 @@ Partial Public Class frmPrjCmo
 
         Dim iRow As Integer = dgv.FocusedRowHandle
         Dim dr As DataRow = dgv.GetFocusedDataRow
+        If IsNothing(dr) Then
+            XtraMessageBox.Show("Please Select a resource!", "Resource Total", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+            Exit Sub
+        End If
         ' The report is keyed by the library id, not by the project resource row.
         Dim resLiId As Integer = dr.Item("CmoResLiId")
 
@@ -482,7 +490,7 @@ Partial Public Class frmPrjCmo
         '
         Dim dgv As GridView = grcPrjCmo.FocusedView
 
-        If DirectCast(dgv, GridView).Name = "dgvCmoResMa" Then
+        If DirectCast(dgv, GridView).Name = "dgvCmoResMa" AndAlso dgv.GetFocusedDataRow() IsNot Nothing Then
 
             Dim dr As DataRow = dgv.GetFocusedDataRow()
 
