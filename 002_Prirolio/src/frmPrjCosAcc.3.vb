@@ -154,7 +154,9 @@ Partial Public Class frmPrjCosAcc
         Select Case currentView.Name
             Case dgvAccountCodes.Name
                 Dim dr As DataRow = CType(currentView, DevExpress.XtraGrid.Views.Grid.GridView).GetFocusedDataRow
-                If dr.GetChildRows("Resources_Est").Count > 0 Then
+                If dr Is Nothing Then
+                    Exit Sub
+                ElseIf dr.GetChildRows("Resources_Est").Count > 0 Then
                     modMessageBoxes.xmbDeleteCostAccounts()
                 Else
                     If dr.GetChildRows("Resources_Act").Count > 0 Then
