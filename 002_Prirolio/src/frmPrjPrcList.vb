@@ -40,10 +40,14 @@ Public Class frmPrjPrcList
         keyfields(0) = "PrjMaId"
         keyfields(1) = "PrcMaId"
         keyfields(2) = "PrcStepSeq"
+        LoadDataTable(dt_prcsteps, ta_prcsteps, strsql_steps, True)
         LoadDataTable(dt_prcins, ta_prcins, strsql_instructions, True)
         LoadDataTable(dt_prcins_image, ta_prcins_image, strsql_prcinsimage, True)
         LoadDataTable(dt_prcstepsrespassign, ta_prcstepsrespassign, strsql_prcstepsrespassign, True)
+        ds_prcma.Tables.Add(dt_prcsteps)
         ds_prcma.Tables.Add(dt_prcins)
+        ds_prcma.Tables.Add(dt_prcins_image)
+        ds_prcma.Tables.Add(dt_prcstepsrespassign)
 
         ' Relation names must match the RelationName values of the grid's level tree. A renamed
         ' relation no longer feeds its detail level. With constraints on, each parent key must be
@@ -187,9 +191,13 @@ Public Class frmPrjPrcList
 
 
     Private Sub btnProcessRefresh_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnProcessRefresh.ItemClick
+        ' Child tables are cleared first, because an enforced relation refuses to clear a parent
+        ' table that still has child rows.
+        dt_prcstepsrespassign.Clear() : dt_prcins.Clear() : dt_prcsteps.Clear()
         FillDatatable(dt_prcma, ta_prcma, True)
         FillDatatable(dt_prcsteps, ta_prcsteps, True)
         FillDatatable(dt_prcins, ta_prcins, True)
+        FillDatatable(dt_prcstepsrespassign, ta_prcstepsrespassign, True)
     End Sub
 
     ''' <summary>
