@@ -78,6 +78,7 @@ Partial Class frmPrjQuantity
         '
         'pgrDialog
         '
+        Me.pgrDialog.ItemLinks.Add(Me.btnDiaOk)
         Me.pgrDialog.ItemLinks.Add(Me.btnDiaCancel)
         Me.pgrDialog.Name = "pgrDialog"
         Me.pgrDialog.Text = "Dialog"
