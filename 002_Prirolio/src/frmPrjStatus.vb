@@ -71,13 +71,14 @@ Public Class frmPrjStatus
     End Sub
     Private Sub UpdateData()
         Try
-            UpdateDatatable((DropDowns.DT_PrjStPh), DropDowns.TA_PrjStPh, "")
+            If Not UpdateDatatable((DropDowns.DT_PrjStPh), DropDowns.TA_PrjStPh, "") Then DropDowns.DT_PrjStPh.RejectChanges()
 
         Catch ex As Exception
 
             ' Any exception from the save shows this message, whether it came from a delete or
             ' from an edit.
-            XtraMessageBox.Show("Could not Delete Status, Projects are assigned to it.", "Delete Status")
+            DropDowns.DT_PrjStPh.RejectChanges()
+            XtraMessageBox.Show("Could not save the status changes, for example because projects are assigned to it." & vbCrLf & ex.Message, "Delete Status")
         End Try
 
 
