@@ -258,6 +258,9 @@ Public Class frmPrjSubmittals
         ' Example: project 2301, number part 1_50 and description "Door Hardware" give
         ' 2301_1_50_Door_Hardware.pdf.
         filesubma = filesubma.Replace(" ", "_")
+        For Each badChar As Char In System.IO.Path.GetInvalidFileNameChars()
+            filesubma = filesubma.Replace(badChar, "_"c)
+        Next
 
         'Set Report Logo, Project Logo and Project Info (Labels and Values)
         'Project Number are now assigned in the report designer (via definition)
@@ -268,14 +271,6 @@ Public Class frmPrjSubmittals
         'Set Report Criteria (Labels and Values) that are now pulled from the record
         ' That are not defined vai report view
         Dim curPrjDesc As String = Me.prjDesc
-
-        ' *** Check for BlANK : Date Sent, subMaDaSen
-        If IsDBNull(dr_subma("SubMaDaSen")) Then
-            ' The sent date is stamped and saved before the vendor prompt, so answering No still
-            ' keeps it.
-            dr_subma("SubMaDaSen") = Now()
-            UpdatePrjSubmittals()
-        End If
 
         'Purpose: Insert PrjMaNu (if not null ,else )
         'Value Flow:SubMaNu = 1*, or nothing .toString, SubMaNumberDesc = SubMaNu & SubMaNumber
@@ -339,6 +334,11 @@ Public Class frmPrjSubmittals
                 Select Case emailApplication
                     Case 1
                         SendOutlookEmail(subject, body)
+                        ' *** Check for BlANK : Date Sent, subMaDaSen
+                        If IsDBNull(dr_subma("SubMaDaSen")) Then
+                            dr_subma("SubMaDaSen") = Now()
+                            UpdatePrjSubmittals()
+                        End If
                     Case 2
                     Case 3
                 End Select
@@ -380,7 +380,7 @@ Public Class frmPrjSubmittals
                 frmUser.diaPrjSelect = True
                 frmUser.ShowDialog()
                 If frmUser.DialogResult = DialogResult.Cancel Then
-                    Exit Select
+                    Exit Sub
                 End If
 
                 Dim dgv As DevExpress.XtraGrid.Views.Grid.GridView = frmUser.dgvProjects
@@ -392,6 +392,8 @@ Public Class frmPrjSubmittals
                         XtraMessageBox.Show("Please Select a Valid Project and try again.", "New Submittal")
                         Exit Sub
                     End If
+                Else
+                    Exit Sub
                 End If
         End Select
 
