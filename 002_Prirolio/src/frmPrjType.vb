@@ -11,7 +11,8 @@ Public Class frmPrjType
             AddHandler .KeyDown, AddressOf modGridView.devGridDeleteKey
             ' Every edited or deleted row is written to the database at once.
             AddHandler .RowUpdated, Sub() UpdateData()
-            AddHandler .RowDeleted, Sub() UpdateData()
+            AddHandler .RowDeleting, Sub(s As Object, args As DevExpress.Data.RowDeletingEventArgs) ALVARIAValues(dgvPrjTypes.GetDataRow(args.RowHandle), False)
+            AddHandler .RowDeleted, Sub() UpdateDatatable(DT_PrjType, TA_PrjType, "")
         End With
     End Sub
     Private Sub UpdateData()
