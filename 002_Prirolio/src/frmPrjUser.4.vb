@@ -348,7 +348,7 @@ Partial Public Class frmPrjUser
             End If
 
         Catch ex As Exception
-
+            XtraMessageBox.Show(ex.Message, e.Item.Caption, MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
 
     End Sub
@@ -528,6 +528,8 @@ Partial Public Class frmPrjUser
             .FormType = "Dialog"
         End With
         selectForm.ShowDialog()
+
+        If selectForm.DialogResult = DialogResult.Cancel Then Exit Sub
 
         Dim selState As Integer = selectForm.dgvEntityItems.GetFocusedRowCellValue(selectForm.colEntityItemId)
         UpdatePrjectState(dgvProjects, selState)
