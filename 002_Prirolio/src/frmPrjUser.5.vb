@@ -342,7 +342,7 @@ Partial Public Class frmPrjUser
                 rptInfo.ExportToPdf(filePath & fileName)
 
             Catch ex As Exception
-
+                XtraMessageBox.Show(ex.Message, "Export to PDF", MessageBoxButtons.OK, MessageBoxIcon.Error)
             End Try
         End If
 
@@ -368,7 +368,7 @@ Partial Public Class frmPrjUser
 
         Dim row As DataRow = dgvProjects.GetFocusedDataRow()
 
-        strSql = "SELECT prjprocn.PrjMaId,addcoma.AddCoNm,CONCAT_WS('',addcoma.AddCoNm,'-',addcocn.AddCnFn,' ',addcocn.AddCnLn, CASE IFNULL(addcocn.addcnphmob,0) WHEN 0 THEN '' ELSE CONCAT(
+        strSql = "SELECT prjprocn.PrjMaId,addcoma.AddCoNm,CONCAT_WS('',addcoma.AddCoNm,'-',addcocn.AddCnFn,' ',addcocn.AddCnLn, CASE IFNULL(addcoma.AddCoPh,0) WHEN 0 THEN '' ELSE CONCAT(
         ' O: (',LEFT(addcoma.AddCoPh,3),') ',MID(addcoma.AddCoPh,4,3),'-',MID(addcoma.AddCoPh,7,4)) END ,
 
         CASE IFNULL(addcocn.addcnphmob,0) WHEN 0 THEN '' ELSE CONCAT(' M:(',LEFT(addcocn.AddCnPhMob,3),') ',MID(addcocn.AddCnPhMob,4,3),'-',MID(addcocn.AddCnPhMob,7,4)) END) AS AddCoCnNmPh,prjma.PrjStPhId FROM addcocn INNER JOIN addcoma ON addcocn.AddCoNu = addcoma.AddCoNu INNER JOIN prjprocn ON prjprocn.AddCoCnId = addcocn.AddCoCnId INNER JOIN prjma ON prjprocn.PrjMaId = prjma.PrjMaId WHERE prjma.PrjStPhId=" & defProjectStatus & " GROUP BY prjprocn.PrjMaId,addcoma.AddCoNu ORDER BY prjprocn.PrjMaId "
