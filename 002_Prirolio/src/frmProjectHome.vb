@@ -50,7 +50,7 @@ Public Class frmProjectHome
             ' this record must be set before them.
             drProject = dtProjectHome.Rows(0)
         Catch ex As Exception
-
+            Throw New InvalidOperationException("Project record " & ProjectId & " was not found.", ex)
         End Try
 
         'Set Project Description
