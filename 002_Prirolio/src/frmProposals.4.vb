@@ -193,17 +193,22 @@ Partial Public Class frmProposals
         End If
 
         Try
-            Dim frm As New frmImageEdit
-            frm.dr = dr
-            ' Shows DocMaBlob, the full-size image, not the scaled copy in PrjProScopeImage.
-            Dim base64 As Byte() = CType(dr("DocMaBlob"), Byte())
+            Using frm As New frmImageEdit
+                frm.dr = dr
+                ' Shows DocMaBlob, the full-size image, not the scaled copy in PrjProScopeImage.
+                Dim base64 As Byte() = CType(dr("DocMaBlob"), Byte())
 
-            Dim streamBitmap As New MemoryStream(base64)
-            frm.picEditor.Image = Image.FromStream(streamBitmap)
+                Using streamBitmap As New MemoryStream(base64)
+                    Using loadedImage As Image = Image.FromStream(streamBitmap)
+                        frm.picEditor.Image = loadedImage
 
-            frm.Text = prjNu & " " & dr("PrjProScopeDe")
-            frm.Tag = dr("PrjProScopeId")
-            frm.ShowDialog()
+                        frm.Text = prjNu & " " & dr("PrjProScopeDe")
+                        frm.Tag = dr("PrjProScopeId")
+                        frm.ShowDialog()
+                        frm.picEditor.Image = Nothing
+                    End Using
+                End Using
+            End Using
         Catch ex As Exception
             XtraMessageBox.Show("Unable to open image: " & ex.Message, "View Image")
         End Try
@@ -482,7 +487,7 @@ Partial Public Class frmProposals
 
     Private Sub btnCall_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnCall.ItemClick
         Try
-            ' A missing contact or phone makes this throw. The catch below ignores the error, so
+            ' A missing contact or phone makes this throw. The catch below shows the error, and
             ' neither a call nor a log entry is made.
             Dim cnRow As DataRow = DropDowns.dtAddCoCnInfo.Rows.Find(dgvProposals.GetFocusedRowCellValue(colAddCoCnId))
             Dim phone As String = cnRow("AddCnPhMob").ToString
@@ -499,7 +504,7 @@ Partial Public Class frmProposals
             End Select
             AddEventHistory("Phone Call Initiated", "Phone call initiated to " & cnName & " for proposal: " & GetPrjDesc(dgvProposals.GetFocusedRowCellValue(colPrjMaId), False), "Proposal", dgvProposals.GetFocusedRowCellValue(colPrjProCnId), prjNu, "", "", True)
         Catch ex As Exception
-            'Do nothing
+            XtraMessageBox.Show("Unable to start call: " & ex.Message, "Call")
         End Try
     End Sub
 
