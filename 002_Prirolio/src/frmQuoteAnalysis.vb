@@ -58,9 +58,8 @@ Public Class frmQuoteAnalysis
     Private Sub pvgQuoteAnalysis_CellClick(sender As Object, e As PivotCellEventArgs) Handles pvgQuoteAnalysis.CellClick
 
         Dim columnFields As PivotGridField() = e.GetColumnFields()
-        e.GetFieldValue(pgfRfqMaCnId)
 
-        ' A failed read leaves the previous selection and the Award button state unchanged.
+        ' A failed read disables the Award button so the previous selection cannot be awarded.
         Try
             'Get the rfc id of the quote that is clicked
             SelectedRfqMaCnId = e.GetFieldValue(pgfRfqMaCnId)
@@ -68,7 +67,7 @@ Public Class frmQuoteAnalysis
             'Enable the Award button
             btnAward.Enabled = True
         Catch ex As Exception
-
+            btnAward.Enabled = False
         End Try
     End Sub
 
