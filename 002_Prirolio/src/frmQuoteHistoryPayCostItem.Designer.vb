@@ -75,7 +75,7 @@ Partial Class frmQuoteHistoryPayCostItem
         '
         'grcQuoteResource
         '
-        Me.grcQuoteResource.Cursor = System.Windows.Forms.Cursors.WaitCursor
+        Me.grcQuoteResource.Cursor = System.Windows.Forms.Cursors.Default
         Me.grcQuoteResource.Dock = System.Windows.Forms.DockStyle.Bottom
         Me.grcQuoteResource.Location = New System.Drawing.Point(0, 168)
         Me.grcQuoteResource.MainView = Me.dgvQuoteResource
