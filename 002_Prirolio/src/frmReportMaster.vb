@@ -28,7 +28,7 @@ Public Class frmReportMaster
         Try
 
 
-            ' Any exception in this block ends loading silently, and the steps after it, such as
+            ' Any exception in this block ends loading with an error message, and the steps after it, such as
             ' the lookup editors, are skipped.
             Call FillDatatable(dtReportMaster, taReportMaster, True)
 
@@ -46,6 +46,7 @@ Public Class frmReportMaster
             colReportModule.ColumnEdit = rilModule
 
         Catch ex As Exception
+            XtraMessageBox.Show("Could not load Reports. " & ex.Message, "Report Master")
         End Try
     End Sub
 
@@ -91,8 +92,13 @@ Public Class frmReportMaster
 
         End Using
 
-        ' The row is read before the Try below, so only layout loading failures reach the "Could
-        ' not load Report" message.
+        ' The row is read before the Try below, so a missing row is checked here and gets the same
+        ' "Could not load Report" message.
+        If dt.Rows.Count = 0 Then
+            StopWaitForm()
+            XtraMessageBox.Show("Could not load Report, Make sure one has been saved to Database and try again.", "Edit Report")
+            Exit Sub
+        End If
         oRow = dt.Rows(0)
 
         Dim MyReport As New XtraReport()
