@@ -558,7 +558,7 @@ Partial Class frmRfq
         Me.dgvQtePayCost.Columns.AddRange(New DevExpress.XtraGrid.Columns.GridColumn() {Me.colCmoPayNo_QtePay, Me.colCmoPayCl_QtePay, Me.colCmoResLiCode_Pay, Me.colCmoResLiDe_Pay, Me.colQteMaQty_Pay, Me.colCmoResLiUm_Pay, Me.colQteMaUp_Pay, Me.colQteMaTot_Pay, Me.colQteMaAward, Me.colQteNo_Pay, Me.colQteTdeId_Pay})
         Me.dgvQtePayCost.DetailHeight = 1500
         Me.dgvQtePayCost.GridControl = Me.grcRfqMa
-        Me.dgvQtePayCost.GroupSummary.AddRange(New DevExpress.XtraGrid.GridSummaryItem() {New DevExpress.XtraGrid.GridGroupSummaryItem(DevExpress.Data.SummaryItemType.Sum, "QteMaTot", Nothing, "{0:c2}"), New DevExpress.XtraGrid.GridGroupSummaryItem(DevExpress.Data.SummaryItemType.Sum, "PrjPhId", Nothing, "{0:c2}")})
+        Me.dgvQtePayCost.GroupSummary.AddRange(New DevExpress.XtraGrid.GridSummaryItem() {New DevExpress.XtraGrid.GridGroupSummaryItem(DevExpress.Data.SummaryItemType.Sum, "QteMaTot", Nothing, "{0:c2}"), New DevExpress.XtraGrid.GridGroupSummaryItem(DevExpress.Data.SummaryItemType.None, "PrjPhId", Nothing, "{0:c2}")})
         Me.dgvQtePayCost.Name = "dgvQtePayCost"
         Me.dgvQtePayCost.OptionsBehavior.AllowAddRows = DevExpress.Utils.DefaultBoolean.[False]
         Me.dgvQtePayCost.OptionsSelection.MultiSelect = True
