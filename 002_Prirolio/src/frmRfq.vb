@@ -111,11 +111,15 @@ Public Class frmRfq
                     .Value = curStatusId
                 End With
 
-                FillDatatable(dtRfqCn, taRfqCn, False)
+                taRfqMa.SelectCommand.Parameters.Add(parStatusRfq)
+                FillDatatable(dtRfqMa, taRfqMa, False)
 
             Case "Project"
                 sqlRfqMa = "SELECT * FROM rfqma WHERE PrjMaId=" & CInt(PrjId)
                 sqlRfqCn = "SELECT * FROM rfqmacn WHERE RfqMaId=@Rfq"
+
+                LoadData(dsRfq, dtRfqMa, taRfqMa, sqlRfqMa, "rfqma", True)
+                LoadData(dsRfq, dtRfqCn, taRfqCn, sqlRfqCn, "rfqmacn", True)
         End Select
 
         ' The vendor query in every branch uses @Rfq, so the parameter is added once after the
@@ -157,7 +161,7 @@ Public Class frmRfq
 
             Case "Resource"
 
-                Dim sqlSelQteMaCn As String = "SELECT * FROM qtema_res WHERE RfqCnId=" & "@Rfq"
+                Dim sqlSelQteMaCn As String = "SELECT * FROM qtema_res WHERE RfqCnId IN (SELECT RfqMaCnId FROM rfqmacn WHERE RfqMaId=@Rfq)"
 
                 LoadData(dsRfq, dtQtema, taQtema, sqlSelQteMaCn, "qtema", False)
 
@@ -168,7 +172,7 @@ Public Class frmRfq
 
             Case "Pay-Cost"
 
-                Dim sqlSelQtePayMa As String = "SELECT * FROM qtema_pay WHERE RfqCnId=" & "@Rfq"
+                Dim sqlSelQtePayMa As String = "SELECT * FROM qtema_pay WHERE RfqCnId IN (SELECT RfqMaCnId FROM rfqmacn WHERE RfqMaId=@Rfq)"
 
                 LoadData(dsRfq, dtQtemapay, taQtemapay, sqlSelQtePayMa, "qtemapay", False)
 
@@ -186,7 +190,7 @@ Public Class frmRfq
         ' The link Tag holds the status id, or "%" for all statuses.
         curStatusId = nbcStatus.SelectedLink.Item.Tag
         parStatusRfq.Value = curStatusId
-        dtRfqCn.Clear()
+        dtQtema.Clear() : dtQtemapay.Clear() : dtRfqCn.Clear()
 
         Select Case RfqType
 
@@ -210,7 +214,7 @@ Public Class frmRfq
 
     Private Sub btnUpdateStatus_ItemClick(sender As Object, e As ItemClickEventArgs) Handles btnUpdateStatus.ItemClick
         Dim newStatus As Integer
-        Dim frm As New diaStatusUpdate
+        Using frm As New diaStatusUpdate
         With frm
             With .gluStatus.Properties
                 .DataSource = dtRfqCnStatus
@@ -227,10 +231,11 @@ Public Class frmRfq
                 End With
             End With
 
-            .ShowDialog()
+            If .ShowDialog() = DialogResult.Cancel Then Exit Sub
 
             newStatus = .newStatus
         End With
+        End Using
 
         ' Every selected row gets the same status. All of them are then saved in one UpdateRfq
         ' call.
