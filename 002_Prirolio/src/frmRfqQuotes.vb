@@ -131,8 +131,10 @@ Public Class frmRfqQuotes
                 .Visible = True
             End With
         End With
-        diaUpdateStatus.ShowDialog()
+        Dim result As DialogResult = diaUpdateStatus.ShowDialog()
         Dim status As Integer = diaUpdateStatus.newStatus
+        diaUpdateStatus.Dispose()
+        If result = DialogResult.Cancel Then Exit Sub
 
         ' Cycle through selected rows and update status
         For Each row As Integer In dgvRfqCn.GetSelectedRows
