@@ -33,6 +33,7 @@ Public Class frmSagePhase
 
         StartWaitForm("Prirolio", "Loading...")
 
+        Try
         Dim dgv As GridView = dgvSagePhase
         Dim iSelectedRows = dgvSagePhase.GetSelectedRows
 
@@ -70,7 +71,9 @@ Public Class frmSagePhase
             End If
         Next
 
-        StopWaitForm()
+        Finally
+            StopWaitForm()
+        End Try
 
     End Sub
 
