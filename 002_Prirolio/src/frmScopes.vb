@@ -118,6 +118,11 @@ Public Class frmScopes
 
     Private Sub UpdateScopes()
         Try
+            If formType = "Dialog" Then
+                ' In dialog mode the grid edits the copy, so its changes are carried into dtDefScopes first.
+                dtDefScopes.Merge(dtDefScopesImport, False, MissingSchemaAction.Ignore)
+                dtDefScopesImport.AcceptChanges()
+            End If
             UpdateDatatable(dtDefScopes, taDefScopes, "")
         Catch ex As Exception
             XtraMessageBox.Show("Could not Update Scope, refreshing data.", "Scope Update")
