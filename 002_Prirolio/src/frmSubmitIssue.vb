@@ -12,6 +12,7 @@ Public Class frmSubmitIssue
 
     Private Sub btnSubmit_Click(sender As Object, e As EventArgs) Handles btnSubmit.Click
         bidcrm.StartWaitForm("Prirolio", "Loading...")
+        Try
         Dim dsIssReq As New DataSet
         Dim dtIssRec As New DataTable, daIssRec As New MySqlConnector.MySqlDataAdapter
         Dim dtIssOper As New DataTable, daIssOper As New MySqlConnector.MySqlDataAdapter
@@ -70,12 +71,12 @@ Public Class frmSubmitIssue
         issId = drNew("IssMaId")
 
 
-        alvariaBuildWo = 0
-
-
         Me.Close()
 
+        Finally
+        alvariaBuildWo = 0
         bidcrm.StopWaitForm()
+        End Try
     End Sub
 
     Private Sub btnCancel_Click(sender As Object, e As EventArgs) Handles btnCancel.Click
