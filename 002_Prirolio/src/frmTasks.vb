@@ -132,7 +132,7 @@ Public Class frmTasks
             ucl.PrjMaId = projectId
             ucl.ribPrjWorkOrders.Visible = False
             ucl.Parent = dia.pnlMain
-            dia.ShowDialog()
+            If dia.ShowDialog() = DialogResult.Cancel Then Exit Sub
             ' This local woId shadows the form field of the same name, so the field keeps its
             ' value.
             Dim woId As Integer = ucl.woInfo.dgvWorkOrders.GetFocusedDataRow()("CorMaId")
@@ -165,11 +165,13 @@ Public Class frmTasks
                 mdiDispImage.dr = dr
                 mdiDispImage.picEditor.Image = Image.FromStream(pic)
                 mdiDispImage.fieldNameBlob = "IssMaImage"
-                mdiDispImage.Show()
-                If mdiDispImage.DialogResult = DialogResult.OK Then
+                mdiDispImage.ShowDialog()
+                ' Save and Close writes the edited image into dr but closes without an OK result.
+                If mdiDispImage.DialogResult = DialogResult.OK OrElse dr.RowState = DataRowState.Modified Then
                     dr = mdiDispImage.dr
                     UpdateTasks()
                 End If
+                mdiDispImage.Dispose()
             End If
         End If
     End Sub
@@ -277,7 +279,7 @@ Public Class frmTasks
         Try
             modPrirolio.FillDatatable(dtTaskGrids, taTaskGrids, True)
         Catch ex As Exception
-
+            XtraMessageBox.Show(ex.Message)
         End Try
     End Sub
 
@@ -295,16 +297,18 @@ Public Class frmTasks
     Private Sub btnTakeImage_ItemClick(sender As Object, e As ItemClickEventArgs) Handles btnTakeImage.ItemClick
         Dim dr As DataRow = dgvIssMa.GetFocusedDataRow
         Dim photobyteToDisplay As Byte()
-        Dim tpd As New TakePictureDialog
-        ' WVGA keeps captured photos at a fixed, modest size before they are stored as a blob.
-        tpd.ResolutionMode = ResolutionMode.WVGA
-        If tpd.ShowDialog = DialogResult.OK Then
-            Dim src As Image = tpd.Image
-            Dim ic As New ImageConverter()
-            photobyteToDisplay = ic.ConvertTo(src, GetType(Byte()))
-            dr!IssMaImage = photobyteToDisplay
-            UpdateTasks()
-        End If
+        Using tpd As New TakePictureDialog
+            ' WVGA keeps captured photos at a fixed, modest size before they are stored as a blob.
+            tpd.ResolutionMode = ResolutionMode.WVGA
+            If tpd.ShowDialog = DialogResult.OK Then
+                Using src As Image = tpd.Image
+                    Dim ic As New ImageConverter()
+                    photobyteToDisplay = ic.ConvertTo(src, GetType(Byte()))
+                End Using
+                dr!IssMaImage = photobyteToDisplay
+                UpdateTasks()
+            End If
+        End Using
     End Sub
 
     Private Sub btnUpdateDueDates_ItemClick(sender As Object, e As ItemClickEventArgs) Handles btnUpdateDueDates.ItemClick
