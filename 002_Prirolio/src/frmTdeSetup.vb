@@ -112,10 +112,15 @@ Public Class frmTdeSetup
 
         Dim f As New frmSagePhase
         Dim frmDC As New frmDataConnections
-        frmDC.ShowDialog()
+        If frmDC.ShowDialog() = DialogResult.Cancel Then
+            frmDC.Dispose()
+            f.Dispose()
+            Exit Sub
+        End If
         ' The connection string comes from whichever row was focused when the connections dialog
         ' closed.
         Dim Connstring = frmDC.dgvDataConn.GetFocusedRowCellValue(frmDC.dgvDataConn.Columns("ConnectionString"))
+        frmDC.Dispose()
         f.dcSage = New SqlConnection(CStr(Connstring))
 
         OpenForm(f, e.Item.Caption)
@@ -189,7 +194,7 @@ Public Class frmTdeSetup
             Dim NodeList As List(Of DevExpress.XtraTreeList.Nodes.TreeListNode) = tlsTrades.Selection.ToList
 
 
-            ' Redrawing waits until EndUpdate, which runs whether the picker was cancelled or not.
+            ' Redrawing waits until EndUpdate, which runs once the loop and save are done.
             tlsTrades.BeginUpdate()
             For Each Node In NodeList
                 ' A trade is never made its own parent, so choosing a selected trade as the target
@@ -206,11 +211,14 @@ Public Class frmTdeSetup
                 UpdateTrades()
             Catch ex As Exception
                 StopWaitForm()
+                MessageBox.Show(ex.Message)
             End Try
+
+            tlsTrades.EndUpdate()
+            StopWaitForm()
         End If
 
-        tlsTrades.EndUpdate()
-        StopWaitForm()
+        frmImport.Dispose()
     End Sub
 
 
