@@ -16,6 +16,7 @@ Public Class frmTimeEntry
     Dim selPrj As Integer
     Dim lastPayItem As Integer
     Dim lastCostItem As Integer
+    Dim submitOk As Boolean
     Public dtTimeDetails As New DataTable
     Public resSheetDate As Date
     Public TimePeriodId As Integer
@@ -343,6 +344,7 @@ Public Class frmTimeEntry
     Private Sub bbtSubmitTime_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles bbtSubmitTime.ItemClick
 
         SubmitTime()
+        If Not submitOk Then Exit Sub
 
         Me.DialogResult = DialogResult.OK
         Me.Close()
@@ -351,6 +353,7 @@ Public Class frmTimeEntry
     Private Sub btnClockIn_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnClockIn.ItemClick
 
         ClockIn()
+        If IsDBNull(drTimeDetails("PrjMaId")) Then Exit Sub
         Me.DialogResult = DialogResult.OK
         Me.Close()
 
@@ -362,6 +365,7 @@ Public Class frmTimeEntry
     ''' </summary>
     Private Sub SubmitTime()
         StartWaitForm("Submitting entries", "Loading...")
+        submitOk = False
 
         'Validate
         dgvTimeDetails.PostEditor()
@@ -382,9 +386,11 @@ Public Class frmTimeEntry
             Dim iProject As Integer = drTimeDetails("PrjMaId")
             Try
                 SubmitLabor(drTimeDetails, dtCrew, dtL, taL, TimeSheetId, EntryType)
+                submitOk = True
             Catch ex As Exception
                 DevExpress.XtraEditors.XtraMessageBox.Show($"An error occurred while submitting labor entries: {ex.Message}", "Submit Labor", MessageBoxButtons.OK, MessageBoxIcon.Error)
-                Exit Try
+                StopWaitForm()
+                Exit Sub
             End Try
 
             CalcProjectActualCosts(iProject)
@@ -478,7 +484,7 @@ Public Class frmTimeEntry
         Dim dr As System.Windows.Forms.DialogResult
         SelectProjectCostAccount(iPrj, iCca, dr)
         If dr = DialogResult.Cancel Then Exit Sub
-        If IsDBNull(iCca) Then
+        If iCca = 0 Then
         Else
             drTimeDetails("PrjMaId") = iPrj
             drTimeDetails("PrjMaDe") = GetPrjDesc(iPrj, False)
@@ -499,7 +505,7 @@ Public Class frmTimeEntry
             Dim iPrj As Integer = dgvTimeDetails.GetFocusedRowCellValue(colPrjMaId_Details)
             Dim iCa As Integer
             SelectCostAccount(iPrj, iCa)
-            If IsDBNull(iCa) Then
+            If iCa = 0 Then
             Else
                 drTimeDetails("CmoCosAccId") = iCa
                 drTimeDetails("CmoCosAccDe") = GetCostAccountCodeDesc(iCa, False)
@@ -527,7 +533,7 @@ Public Class frmTimeEntry
         If formType = "Admin" Then
             SelectLabor()
         End If
-        If IsDBNull(iCca) Then
+        If iCca = 0 Then
         Else
             drTimeDetails("PrjMaId") = iPrj
             drTimeDetails("PrjMaDe") = GetPrjDesc(iPrj, False)
@@ -547,9 +553,10 @@ Public Class frmTimeEntry
             Dim iPrj As Integer = dgvTimeDetails.GetFocusedRowCellValue(colPrjMaId_Details)
             Dim iCa As Integer
             SelectCostAccount(iPrj, iCa)
-            If IsDBNull(iCa) Then
+            If iCa = 0 Then
             Else
                 drTimeDetails("CmoCosAccId") = iCa
+                drTimeDetails("CmoCosAccDe") = GetCostAccountCodeDesc(iCa, False)
             End If
         End If
         StopWaitForm()
