@@ -131,9 +131,9 @@ Public Class frmTimeSheet
     ''' </summary>
     Private Sub TimePeriodCheck()
 
-        ' Both bounds are strict. A sheet dated exactly on a period's start or end matches no row,
-        ' so a new period is created for it.
-        sqlTimePeriod = "SELECT * FROM timeperiod WHERE TimePeriodStart<'" & DateTimeMySqlFormat(ResSheetDate) & "' AND TimePeriodEnd>'" & DateTimeMySqlFormat(ResSheetDate) & "'"
+        ' The start bound is inclusive and the end bound strict. A sheet dated exactly on a
+        ' period's end belongs to the next period.
+        sqlTimePeriod = "SELECT * FROM timeperiod WHERE TimePeriodStart<='" & DateTimeMySqlFormat(ResSheetDate) & "' AND TimePeriodEnd>'" & DateTimeMySqlFormat(ResSheetDate) & "'"
         taTimePeriod.SelectCommand.CommandText = sqlTimePeriod
         FillDatatable(dtTimePeriod, taTimePeriod, True)
 
@@ -188,11 +188,11 @@ Public Class frmTimeSheet
     End Sub
 
     ''' <summary>
-    ''' The detail parameter takes the id stored on the last focus change before dtActual is
-    ''' refilled. The expanded sheet therefore shows the focused sheet's entries.
+    ''' The detail parameter takes the id of the expanded row before dtActual is
+    ''' refilled. The expanded sheet therefore shows its own entries.
     ''' </summary>
     Private Sub dgvTimeSheet_MasterRowExpanding(sender As Object, e As DevExpress.XtraGrid.Views.Grid.MasterRowCanExpandEventArgs) Handles dgvTimeSheet.MasterRowExpanding
-        parTimesheetLabActual.Value = ExpenseReportId
+        parTimesheetLabActual.Value = dgvTimeSheet.GetRowCellValue(e.RowHandle, colResourceSheetId)
         RefreshResources()
     End Sub
 
@@ -365,7 +365,7 @@ Public Class frmTimeSheet
         If IsNothing(dgvL) Then
             Exit Sub
         End If
-        Dim timesheetStatus As Integer = dgv.GetFocusedRowCellValue(colTimeSheetStatus)
+        Dim timesheetStatus As Integer = dgv.GetRowCellValue(iRow, colTimeSheetStatus)
         If timesheetStatus <= 10 Then
             dgvL.OptionsBehavior.ReadOnly = False
         Else
@@ -414,7 +414,7 @@ Public Class frmTimeSheet
             Else
                 dgvParent = dgv
             End If
-            Dim drTimesheet As DataRow = dgv.GetFocusedDataRow
+            Dim drTimesheet As DataRow = dgvParent.GetFocusedDataRow
             Dim timesheetId As Integer = drTimesheet.Item("TimeSheetId")
             Dim dtTimestart As New DataTable
             Dim taTimeStart As New MySqlConnector.MySqlDataAdapter
@@ -704,9 +704,9 @@ ValidDate:
         Else
             dgvParent = dgv
         End If
-        Dim timesheetId As Integer = dgv.GetFocusedRowCellValue("TimeSheetId")
+        Dim timesheetId As Integer = dgvParent.GetFocusedRowCellValue("TimeSheetId")
         Dim newTimesheetStatus As Integer = 10
-        UpdateSelectedRows(dgv, colTimeSheetStatus.FieldName, newTimesheetStatus, True, True)
+        UpdateSelectedRows(dgvParent, colTimeSheetStatus.FieldName, newTimesheetStatus, True, True)
         UpdateResourceStatus(timesheetId, newTimesheetStatus)
         UpdateTimesheet()
         FillTimesheets()
@@ -838,7 +838,7 @@ ValidDate:
             Dim optionalParent As Integer = dgv.GetFocusedRowCellValue(colProject)
             Dim selectedCostAccount As Integer
             Accounting.SelectCostAccount(optionalParent, selectedCostAccount)
-            If IsDBNull(selectedCostAccount) Then
+            If selectedCostAccount = 0 Then
             Else
                 drActual.Item("CostAccount") = selectedCostAccount
             End If
@@ -859,14 +859,15 @@ ValidDate:
         PostGridChanges(dgv)
         Dim drActual As DataRow = dgv.GetFocusedDataRow
 
-        Dim optionalParent As Integer = dgv.GetFocusedRowCellValue(colProject)
+        Dim optionalParent As Integer
+        If Not IsDBNull(dgv.GetFocusedRowCellValue(colProject)) Then optionalParent = dgv.GetFocusedRowCellValue(colProject)
         Dim selectedCostAccount As Integer
         Dim selectDialog As DialogResult
         Accounting.SelectProjectCostAccount(optionalParent, selectedCostAccount, selectDialog)
         If selectDialog = DialogResult.Cancel Then
             Exit Sub
         End If
-        If IsDBNull(selectedCostAccount) Then
+        If selectedCostAccount = 0 Then
         Else
             drActual.Item("Project") = optionalParent
             drActual.Item("CostAccount") = selectedCostAccount
