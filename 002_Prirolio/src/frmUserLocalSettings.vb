@@ -111,7 +111,7 @@ Public Class frmUserLocalSettings
 
     Private Sub btnSetDefInstance_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) _
         Handles btnSetDefInstance.ItemClick
-        drUser.Item("UserDefInstance") = curInstance
+        drEditUser.Item("UserDefInstance") = curInstance
         UpdateEditUser()
     End Sub
 
