@@ -68,6 +68,12 @@ Public Class frmWhsReceiving
             XtraMessageBox.Show("No Items Entered, Please enter items and try again", "Receiving", MessageBoxButtons.OK)
             Exit Sub
         End If
+        For Each dr_check As DataRow In dt_WhsTransItems.Rows
+            If storeMaster.dt_whsstoreitems.Rows.Find(New Object() {warehouseId, CInt(dr_check.Item("WhsTransItemPart"))}) Is Nothing Then
+                XtraMessageBox.Show("Could not find Item, Please try again", "Receiving", MessageBoxButtons.OK)
+                Exit Sub
+            End If
+        Next
         ' The ticket id is assigned before the ticket is saved and before any item copies it.
         Dim newTicketId As Integer = CInt(MySqlConnections.GetMaxValue("whsticket", "WhsTicketId", 10000))
         dr_NewTicket.Item("WhsTicketId") = newTicketId
@@ -95,8 +101,8 @@ Public Class frmWhsReceiving
         Me.Close()
     End Sub
     Private Sub UpdateInventory(ByVal partId As Integer, ByVal itemQty As Decimal)
-        ' Find needs a key of (store, part) in that order. A missing item only shows a message,
-        ' and the loop still posts the other items.
+        ' Find needs a key of (store, part) in that order. btnReceiveOrder refuses a missing item
+        ' before anything is saved.
         Dim whsStoreItem As DataRow = storeMaster.dt_whsstoreitems.Rows.Find(New Object() {warehouseId, partId})
         If whsStoreItem Is Nothing Then
             XtraMessageBox.Show("Could not find Item, Please try again", "Receiving", MessageBoxButtons.OK)
