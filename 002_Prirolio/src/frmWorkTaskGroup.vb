@@ -70,10 +70,12 @@ JOIN cmocoslib wt ON wt.CmoCosLibId=wgt.WorkTaskId"
         frm.ShowDialog()
         ' Only Cancel aborts. Any other result applies the focused trade to every selected group.
         If frm.DialogResult = System.Windows.Forms.DialogResult.Cancel Then
+            frm.Dispose()
             Exit Sub
         End If
         Dim dr As DataRow = frm.tlsTrades.GetFocusedDataRow
         Dim id As Integer = dr.Item("TdeId")
+        frm.Dispose()
         ' Writes the trade's TdeId into TradeId on each selected group row, then saves all groups.
         UpdateSelectedRows(dgvWorkTaskGroup, "TradeId", id, False, True)
 
@@ -284,7 +286,8 @@ JOIN cmocoslib wt ON wt.CmoCosLibId=wgt.WorkTaskId"
             dtWorkTaskGroup.DefaultView.Sort = "GroupDescription ASC"
             Dim p As String = psApp.Root.FullPath & sStorage & "\Templates\" & PFolder
             Dim i As PlanSwift9.Item = psApp.GetItem(p)
-            For Each r In dtWorkTaskGroup.Rows
+            For Each drv As DataRowView In dtWorkTaskGroup.DefaultView
+                Dim r As DataRow = drv.Row
                 Dim itmName As String = ""
                 Try
                     If Not i Is Nothing Then
@@ -364,7 +367,9 @@ JOIN cmocoslib wt ON wt.CmoCosLibId=wgt.WorkTaskId"
                             modPlanswift.SyncPlanswiftPayItem(r, itm1, True)
                         End If
                     Else
+                        StopWaitForm()
                         XtraMessageBox.Show("Could not locate Planswift Storage, sync failed.", "Planswift Sync")
+                        Exit Sub
                     End If
                 Catch ex As Exception
                     StopWaitForm()
