@@ -314,7 +314,7 @@ Public Class frmWorkTasks
         Try
             UpdateCosLibrary()
         Catch ex As Exception
-
+            XtraMessageBox.Show("The trades could not be saved: " & ex.Message, "Update Trade", MessageBoxButtons.OK, MessageBoxIcon.Warning)
         End Try
 
     End Sub
@@ -323,7 +323,7 @@ Public Class frmWorkTasks
     ''' </summary>
     Private Function GetTradeIdFromDialog() As Int32
         Dim TradeId As Int32 = 0
-        Dim tradeSetup As New frmTdeSetup
+        Using tradeSetup As New frmTdeSetup
         With tradeSetup
             .Text = "Trade Setup"
             .formType = "Dialog"
@@ -336,6 +336,7 @@ Public Class frmWorkTasks
             Dim focusedRow As DataRow = .tlsTrades.GetFocusedDataRow
             TradeId = focusedRow("TdeId")
         End With
+        End Using
         Return TradeId
     End Function
 
@@ -506,6 +507,7 @@ Public Class frmWorkTasks
                                             Clipboard.SetText(strTdeCode)
                                             TdeSetup.ShowDialog()
                                         End Using
+                                        TdeId = cmdTdeId.ExecuteScalar
                                     Else
                                         ' Answering No skips this pasted row entirely; nothing is
                                         ' added for it.
@@ -529,7 +531,7 @@ Public Class frmWorkTasks
                 ' with its id as description and type 0.
                 If strUmId.Length > 4 Then
                     XtraMessageBox.Show("UM is not valid, please select a UM from PriroLio.", "Excel Import")
-                    Dim formUm As New diaUserControl
+                    Using formUm As New diaUserControl
                     Dim pnlUm As New xucUmLibrary
                     pnlUm.Parent = formUm.pnlMain
                     pnlUm.Dock = DockStyle.Fill
@@ -541,6 +543,7 @@ Public Class frmWorkTasks
                         XtraMessageBox.Show("UM was not selected, UM is set to LS.", "Excel Import")
                         strUmId = "LS"
                     End If
+                    End Using
                 Else
                     ' Rows.Find needs a primary key on dtUm.
                     If IsNothing(dtUm.Rows.Find(strUmId)) Then
@@ -631,6 +634,7 @@ Public Class frmWorkTasks
         Catch ex As Exception
             ' Any failure ends the import at that row, and earlier rows are kept. The same message
             ' covers wrong column order and bad values.
+            bidcrm.StopWaitForm()
             XtraMessageBox.Show("Columns were not in the correct order or have data issues!", "Paste Error", MessageBoxButtons.OK, MessageBoxIcon.Warning)
         End Try
     End Sub
@@ -691,7 +695,7 @@ Public Class frmWorkTasks
     End Sub
     Private Sub ExpandViewRecursive(view As DevExpress.XtraGrid.Views.Grid.GridView)
         ' GetVisibleRowHandle gives a negative handle for group rows, and those are skipped.
-        For rowIndex As Integer = 0 To view.DataRowCount - 1
+        For rowIndex As Integer = 0 To view.RowCount - 1
             Dim rowHandle As Integer = view.GetVisibleRowHandle(rowIndex)
             If rowHandle >= 0 AndAlso view.IsMasterRow(rowHandle) Then
                 ' A detail view exists only once its row is expanded, so expanding comes before
@@ -733,7 +737,7 @@ Public Class frmWorkTasks
         End Try
     End Sub
     Private Sub CollapseViewRecursive(view As DevExpress.XtraGrid.Views.Grid.GridView)
-        For rowIndex As Integer = 0 To view.DataRowCount - 1
+        For rowIndex As Integer = 0 To view.RowCount - 1
             Dim rowHandle As Integer = view.GetVisibleRowHandle(rowIndex)
             If rowHandle >= 0 AndAlso view.IsMasterRow(rowHandle) Then
                 ' Collapse nested detail views first
