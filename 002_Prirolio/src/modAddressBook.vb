@@ -290,12 +290,13 @@ Module modAddressBook
                         DT_PrjCn.Rows.Add(dr)
                         ' Each contact is saved on its own, so one failing insert does not stop
                         ' the ones after it.
-                        UpdateDatatable(DT_PrjCn, TA_PrjCn, "")
+                        If Not UpdateDatatable(DT_PrjCn, TA_PrjCn, "") Then DT_PrjCn.RejectChanges()
 
 
                     Catch ex As Exception
 
                         XtraMessageBox.Show("Contact Is already assigned To project.", "Add Contacts")
+                        DT_PrjCn.RejectChanges()
 
                     End Try
 
@@ -425,6 +426,7 @@ Module modAddressBook
         DS_AddMaster.Tables.Add(dtVendorResources)
 
         FillVendorLocations(0)
+        dtVendorLocations.Clear()
         dtVendorLocations.TableName = "vendorlocations"
         DS_AddMaster.Tables.Add(dtVendorLocations)
 
@@ -561,6 +563,7 @@ ORDER BY h.Path;"
         frm.ShowDialog()
         ' The dropdowns are refreshed whether or not the dialog was cancelled.
         RefreshAddBookDropdowns()
+        frm.Dispose()
 
     End Sub
 
