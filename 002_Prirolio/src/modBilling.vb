@@ -258,6 +258,7 @@ Module modBilling
         For Each doc As DevExpress.XtraBars.Docking2010.Views.BaseDocument In mainForm.tabbedView.FloatDocuments
             If doc.Control.Tag.ToString = formName Then
                 mainForm.tabbedView.ActivateDocument(doc.Control)
+                StopWaitForm()
                 Exit Sub
             End If
         Next
@@ -267,6 +268,7 @@ Module modBilling
             End If
             If doc.Control.Tag.ToString = formName Then
                 mainForm.tabbedView.ActivateDocument(doc.Control)
+                StopWaitForm()
                 Exit Sub
             End If
         Next
@@ -278,6 +280,7 @@ Module modBilling
         End With
         ' If the invoice control reports it is not valid, no document is added.
         If Not invoice.valid Then
+            StopWaitForm()
             Exit Sub
         End If
         Dim doc3 As DevExpress.XtraBars.Docking2010.Views.BaseDocument = mainForm.documentManager.View.AddDocument(invoice, Nothing)
