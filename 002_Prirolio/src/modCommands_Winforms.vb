@@ -106,7 +106,7 @@ WHERE f.name=@formName AND cb.is_enabled=1
         Dim frm As Form = rib.FindForm
         ' Returns one row per enabled command on the button, in ca.sort_order. A command with no
         ' itdataconn row gets a null ConnectionType. If the button is assigned to several forms,
-        ' the joins return each command once per form.
+        ' only the form with the lowest id is joined, so each command is returned once.
         Dim sql As String = "
 SELECT c.id,c.name AS commandname,f.name AS formname,
 cb.ribbon_page,cb.ribbon_page_group,cb.button_display_text,
@@ -121,6 +121,7 @@ JOIN forms f ON cba.form_id = f.id
 LEFT JOIN itdataconn dc ON c.connection_id=dc.ConnectionId
 
 WHERE cb.Id=@buttonId AND c.is_enabled=1
+AND cba.form_id = (SELECT MIN(cba2.form_id) FROM command_button_assignments cba2 WHERE cba2.command_button_id = cb.id)
 
 ORDER BY 
 ca.sort_order ASC
@@ -211,7 +212,9 @@ ca.sort_order ASC
                                         End Using
                                     End Using
                                 End Using
-                                InsertAccessFromDataTable(cinsert, dtInsert, New OleDbConnection(cconn))
+                                Using accCn As New OleDbConnection(cconn)
+                                    InsertAccessFromDataTable(cinsert, dtInsert, accCn)
+                                End Using
                             Case 4
                                 Dim dtResult As New DataTable
                                 Using cn As New OleDbConnection(cconn)
@@ -240,7 +243,7 @@ ca.sort_order ASC
                                 ExecuteMySqlCommand(cconn, ctext)
                             Case 4 'select grid
                                 Dim dtResult As New DataTable
-                                Using cn As New MySqlConnector.MySqlConnection(csPrirolio)
+                                Using cn As New MySqlConnector.MySqlConnection(cconn)
                                     Using cmd As New MySqlConnector.MySqlCommand(ctext, cn)
                                         cn.Open()
                                         Using dr = cmd.ExecuteReader
@@ -457,7 +460,7 @@ ca.sort_order ASC
     ''' prefix, such as "db.orders o", do not match and give an empty string.
     ''' </summary>
     Public Function GetTableAlias(sql As String) As String
-        Dim pattern = "FROM\s+[A-Za-z0-9_]+\s+(?:AS\s+)?([A-Za-z0-9_]+)"
+        Dim pattern = "FROM\s+[A-Za-z0-9_]+\s+(?:AS\s+)?(?!(?:WHERE|JOIN|INNER|LEFT|RIGHT|FULL|CROSS|OUTER|ON|GROUP|ORDER|HAVING|LIMIT|UNION)\b)([A-Za-z0-9_]+)"
         Dim match = Regex.Match(sql, pattern, RegexOptions.IgnoreCase)
 
         If match.Success Then
