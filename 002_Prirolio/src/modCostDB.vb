@@ -161,9 +161,8 @@ Module modCostDB
 
                 LoadDataTable(cosMoDt, cosMoAd, cosMoStr, True)
 
-                ' Rows(0) expects the cost model query to return the task; an empty result throws
-                ' here.
-                Dim drx As DataRow = cosMoDt.Rows(0)
+                ' An empty result from the cost model query leaves drx as Nothing.
+                Dim drx As DataRow = If(cosMoDt.Rows.Count = 0, Nothing, cosMoDt.Rows(0))
                 If IsNothing(drx) Then
                     StopWaitForm()
                     XtraMessageBox.Show("Work Task not found in Cost Model, please check.", "Add Work Task To Library", MessageBoxButtons.OK, MessageBoxIcon.Warning)
@@ -188,9 +187,9 @@ Module modCostDB
                     drx("CmoCosLIbId") = DBNull.Value
                     CaltaBex.modPrirolio.UpdateDatatable(cosMoDt, cosMoAd, "")
 
-                    ' newTradeId and drTrade are set once and kept across loop passes, so after
-                    ' the first new task gets its trade, later new tasks reuse that trade without
-                    ' asking or looking it up again.
+                    ' newTradeId is reset for each new task, so each task gets its own trade,
+                    ' asked for or looked up.
+                    newTradeId = 0
                     If newTradeId = 0 Then
                         If IsDBNull(drx.Item("TdeId")) Then 'Not associated with a Trade
                             'prompt for trade assignmnet
@@ -220,7 +219,6 @@ Module modCostDB
                             ' saved, and the batch stops so the user can assign a trade first.
                             If IsNothing(drTrade) Then
                                 drx("TdeId") = DBNull.Value
-                                dgv.EndDataUpdate()
                                 modPrirolio.UpdateDatatable(cosMoDt, cosMoAd, "")
 
                                 StopWaitForm()
@@ -323,7 +321,7 @@ Module modCostDB
                         Dim RQty As Decimal = row.Item("CmoResQty")
                         ' The resource quantity divided by the task's CmoCosMaQ1 quantity, e.g. 12
                         ' / 4 = 3 per unit.
-                        Dim RParentQtyRatio As Decimal = row.Item("CmoResQty") / drx.Item("CmoCosMaQ1")
+                        Dim RParentQtyRatio As Decimal = If(drx.Item("CmoCosMaQ1") = 0, 0D, row.Item("CmoResQty") / drx.Item("CmoCosMaQ1"))
 
                         ' When ProductionBased is 0, ResourceQty takes the ParentQtyRatio value
                         ' (e.g. 0.5), so ResourceQty and ParentQtyRatio are inserted equal;
@@ -360,11 +358,10 @@ Module modCostDB
                 UpdateDatatable(cosMoDt, cosMoAd, "")
             Next
 
-            dgv.EndDataUpdate()
         Finally
-
+            dgv.EndDataUpdate()
+            StopWaitForm()
         End Try
-        StopWaitForm()
     End Sub
 
 
@@ -533,7 +530,7 @@ Module modCostDB
                     drserv.Item("CmoCosLibId") = DBNull.Value
                     UpdateDatatable(dtCostItem, taCostItem, "")
 
-                    If newTradeId = 0 Then
+                    If newTradeId = 0 OrElse IsNothing(dtTrades.Rows.Find(newTradeId)) Then
                         If IsDBNull(drserv.Item("TdeId")) Then 'Not associated with a Trade
                             'prompt for trade assignmnet
                             StopWaitForm()
@@ -595,9 +592,8 @@ Module modCostDB
             FillDatatable(dtCostItem, taCostItem, False)
 
         Finally
-
+            StopWaitForm()
         End Try
-        StopWaitForm()
     End Sub
 
 
