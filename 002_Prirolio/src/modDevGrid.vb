@@ -342,9 +342,9 @@ Module modDevGrid
     Public Sub EnableAdminColumns(dgv As GridView)
         If Not UserAdmin Then Exit Sub
         For Each col As GridColumn In dgv.Columns
-            ' This overwrites every column's Tag, including the "DynamicSetting" marker that
+            ' This overwrites every column's Tag except the "DynamicSetting" marker that
             ' AddSettingColumns and dgv_CellValueChanged look for.
-            col.Tag = 1
+            If col.Tag Is Nothing OrElse col.Tag.ToString() <> "DynamicSetting" Then col.Tag = 1
             col.OptionsColumn.ReadOnly = False
         Next
     End Sub
@@ -466,6 +466,7 @@ Module modDevGrid
 
     Public Sub dgvFillDown(dgv As GridView)
         Dim val As Object = XtraInputBox.Show("Fill Value:", "Fill Down", "")
+        If val Is Nothing Then Exit Sub
         bidcrm.StartWaitForm("Prirolio", "Loading...")
         dgv.BeginDataUpdate()
 
@@ -652,11 +653,16 @@ Module modDevGrid
             If UserQatCostModel = 0 Then Exit Sub
             Dim strLayout As String = ""
             Dim tempFile As String = System.IO.Path.GetTempFileName()
-            Dim writer = New StreamWriter(tempFile)
-            Dim dr = bidcrm.GetLayoutRow(UserQatCostModel)
-            strLayout = dr("AlvariaLayoutFile")
-            writer.Write(strLayout)
-            writer.Close()
+            Try
+                Using writer = New StreamWriter(tempFile)
+                    Dim dr = bidcrm.GetLayoutRow(UserQatCostModel)
+                    strLayout = dr("AlvariaLayoutFile")
+                    writer.Write(strLayout)
+                    writer.Close()
+                End Using
+            Finally
+                System.IO.File.Delete(tempFile)
+            End Try
             ' The layout text is read back as UTF-8 bytes. Any failure is swallowed and leaves
             ' the toolbar unchanged.
             Dim Stream As Stream = New MemoryStream(System.Text.Encoding.UTF8.GetBytes(strLayout))
@@ -708,10 +714,8 @@ Module modDevGrid
         ' reads nothing.
         writer.Flush()
         stream.Position = 0
-        grc.FocusedView.RestoreLayoutFromStream(stream)
-
         Try
-
+            grc.FocusedView.RestoreLayoutFromStream(stream)
         Catch ex As System.Exception
             Dim stackTrace As New StackTrace(ex, True)
             SubmitException("modGridView", ex, "Layout could not be loaded.  Please contact support.", "")
