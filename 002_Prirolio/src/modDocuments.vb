@@ -145,19 +145,21 @@ Module modDocuments
                 drBlob("DocMaDe") = DocDesc
                 UploadPdf(drBlob)
             Case "Camera"
-                Dim dialog As Camera.TakePictureDialog = New Camera.TakePictureDialog
-                dialog.ResolutionMode = Camera.ResolutionMode.High
-                If dialog.ShowDialog() = DialogResult.OK Then
-                    Dim Img As Image = dialog.Image
-                    Dim converter As New ImageConverter
-                    Dim ImgInByte As Byte()
-                    ImgInByte = CType(converter.ConvertTo(Img, GetType(Byte())), Byte())
-                    drBlob("DocMaBlob") = ImgInByte
-                    drBlob("DocMaDe") = DocDesc
-                    drBlob("DocMaTyId") = 2
-                Else
-                    Exit Sub
-                End If
+                Using dialog As Camera.TakePictureDialog = New Camera.TakePictureDialog
+                    dialog.ResolutionMode = Camera.ResolutionMode.High
+                    If dialog.ShowDialog() = DialogResult.OK Then
+                        Dim ImgInByte As Byte()
+                        Using Img As Image = dialog.Image
+                            Dim converter As New ImageConverter
+                            ImgInByte = CType(converter.ConvertTo(Img, GetType(Byte())), Byte())
+                        End Using
+                        drBlob("DocMaBlob") = ImgInByte
+                        drBlob("DocMaDe") = DocDesc
+                        drBlob("DocMaTyId") = 2
+                    Else
+                        Exit Sub
+                    End If
+                End Using
             Case "File"
                 drBlob("DocMaTyId") = 3
                 drBlob("DocMaDe") = DocDesc
@@ -347,8 +349,10 @@ Module modDocuments
                     ' Read the file and convert it to Byte Array
                     Dim FileBinReader As IO.BinaryReader = New IO.BinaryReader(IO.File.OpenRead(strPath))
                     rawBuffer = FileBinReader.ReadBytes(FileBinReader.BaseStream.Length)
-                    Dim ms As IO.MemoryStream = New IO.MemoryStream(rawBuffer, 0, rawBuffer.Length)
+                    FileBinReader.Close()
+                    Dim ms As IO.MemoryStream = New IO.MemoryStream()
                     ms.Write(rawBuffer, 0, rawBuffer.Length)
+                    ms.Position = 0
                     Dim imageBytes As Byte() = ms.ToArray
 
                     dr("DocMaBlob") = imageBytes
