@@ -120,7 +120,7 @@ Module modExcel
     Public Sub ExcelImportPayItemLibrary()
         Dim dialog As New OpenFileDialog()
 
-        dialog.ShowDialog()
+        If dialog.ShowDialog() <> DialogResult.OK Then Exit Sub
         Dim strPath As String = dialog.FileName
 
         Dim excelDataSource As ExcelDataSource = New ExcelDataSource()
@@ -175,6 +175,7 @@ Module modExcel
                         XtraMessageBox.Show("UM was not selected, UM is set to LS.", "Excel Import")
                         sUm = "LS"
                     End If
+                    dialogseluser.Dispose()
                 End If
                 drCmoPay("CmoPayUm") = sUm
                 Dim dUnitPrice As Decimal = 0.0
