@@ -140,7 +140,7 @@ Module modGridView
         End With
     End Sub
     Public Sub FormatGridColumn(col As GridColumn, formatType As FormatType, formatString As String)
-        col.DisplayFormat.FormatType = DevExpress.Utils.FormatType.DateTime
+        col.DisplayFormat.FormatType = formatType
         col.DisplayFormat.FormatString = formatString
     End Sub
     ''' <summary>
