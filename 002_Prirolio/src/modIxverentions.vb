@@ -19,9 +19,11 @@ Module modIxverentions
         Dim Sep() As Char = {Chr(9)}
         Dim iData As IDataObject = Clipboard.GetDataObject()
         Dim stringClipBoard As String = iData.GetData(DataFormats.Text)
+        If stringClipBoard Is Nothing Then Exit Sub
         ' Splitting on CR and LF separately with empties removed keeps CRLF line ends from
         ' producing blank rows.
         Dim rows() As String = stringClipBoard.Split(Newline, StringSplitOptions.RemoveEmptyEntries)
+        If rows.Length = 0 Then Exit Sub
         Dim i As Integer = 0
 
         Dim itemsClipboard() As String = rows(i).Split(Sep)
@@ -65,13 +67,15 @@ Module modIxverentions
         Dim Sep() As Char = {Chr(9)}
         Dim iData As IDataObject = Clipboard.GetDataObject()
         Dim stringClipBoard As String = iData.GetData(DataFormats.Text)
+        If stringClipBoard Is Nothing Then Exit Sub
         Dim rows() As String = stringClipBoard.Split(Newline, StringSplitOptions.RemoveEmptyEntries)
+        If rows.Length = 0 Then Exit Sub
         Dim i As Integer = 0
 
         Dim itemsClipboard() As String = rows(i).Split(Sep)
 
-        If itemsClipboard.Length <> 2 Then
-            XtraMessageBox.Show("You have copied too many Columns, you can only paste 2 columns: Resource Code and Resource Rate, Please re-copy and try again", "Paste Error", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+        If itemsClipboard.Length <> 6 Then
+            XtraMessageBox.Show("You have copied the wrong number of Columns, you need to paste 6 columns, Please re-copy and try again", "Paste Error", MessageBoxButtons.OK, MessageBoxIcon.Warning)
             Exit Sub
         End If
 
@@ -104,6 +108,7 @@ Module modIxverentions
                         resType = 500
                     Case Else
                         XtraMessageBox.Show(resDesc & " could not be imported, incorrect Resource Type: " & itemsClipboard(5))
+                        i += 1
                         Continue Do
                 End Select
 
@@ -119,6 +124,7 @@ Module modIxverentions
                     newResRow("CmoResLiUm") = resUnit
                     newResRow("CmoResLiTy") = resType
                     dtResourceLibrary.Rows.Add(newResRow)
+                    resLib = New DataRow() {newResRow}
                     ' Saved at once, so each added resource is stored even if a later row fails.
                     UpdateLibResources()
                 Else
@@ -130,10 +136,10 @@ Module modIxverentions
                 If resType = 200 Then
                     ' not equipment update
                 Else
-                    resRate = itemsClipboard(1)
+                    resRate = itemsClipboard(4)
                     resLib(0)("CmoResLiBr") = resRate
-                    i += 1
                 End If
+                i += 1
             Loop
 
         Catch ex As Exception
