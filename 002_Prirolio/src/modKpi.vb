@@ -105,18 +105,17 @@ Module modKpi
 #End Region
 
     Public Sub SetupUpdateCommand()
-        Using con As New MySqlConnector.MySqlConnection(CaltaBex.modPrirolio.csPrirolio)
-            con.Open()
-            Dim cmd As New MySqlConnector.MySqlCommand("UPDATE rfqmacn " &
-                        "SET RfqMaCnBid=?RfqMaCnBid " &
-                        "WHERE RfqMaCnId=?RfqMaCnId", con)
-            cmd.Parameters.Add("?RfqMaCnBid", MySqlDbType.Bit, 0)
-            Dim par1 As MySqlConnector.MySqlParameter = cmd.Parameters.Add("?RfqMaCnId", MySqlDbType.Int32, 11)
-            ' The WHERE uses the id as loaded, so the update targets the original row even if the
-            ' id cell was edited.
-            par1.SourceVersion = DataRowVersion.Original
-            ta_rfqdue.UpdateCommand = cmd
-        End Using
+        Dim con As New MySqlConnector.MySqlConnection(CaltaBex.modPrirolio.csPrirolio)
+        Dim cmd As New MySqlConnector.MySqlCommand("UPDATE rfqmacn " &
+                    "SET RfqMaCnBid=?RfqMaCnBid " &
+                    "WHERE RfqMaCnId=?RfqMaCnId", con)
+        cmd.Parameters.Add("?RfqMaCnBid", MySqlDbType.Bit, 0).SourceColumn = "RfqMaCnBid"
+        Dim par1 As MySqlConnector.MySqlParameter = cmd.Parameters.Add("?RfqMaCnId", MySqlDbType.Int32, 11)
+        par1.SourceColumn = "RfqMaCnId"
+        ' The WHERE uses the id as loaded, so the update targets the original row even if the
+        ' id cell was edited.
+        par1.SourceVersion = DataRowVersion.Original
+        ta_rfqdue.UpdateCommand = cmd
     End Sub
 
 #Region "Bluestake"
