@@ -11,13 +11,14 @@ Module modMessageBoxes
     ''' and untrimmed.
     ''' </summary>
     Public Function ShowNotesDialog(Optional ByVal dialogTitle As String = "Enter Notes", Optional ByVal initialNotes As String = "") As String
-        Dim dialog As New diaAddNote
-        dialog.Text = dialogTitle
-        dialog.txtNotes.Text = initialNotes
+        Using dialog As New diaAddNote
+            dialog.Text = dialogTitle
+            dialog.txtNotes.Text = initialNotes
 
-        If dialog.ShowDialog() = DialogResult.OK Then
-            initialNotes = dialog.txtNotes.Text.Trim()
-        End If
+            If dialog.ShowDialog() = DialogResult.OK Then
+                initialNotes = dialog.txtNotes.Text.Trim()
+            End If
+        End Using
         Return initialNotes
     End Function
 
