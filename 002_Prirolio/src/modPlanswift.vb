@@ -180,27 +180,35 @@ Module modPlanswift
         End With
 
         Dim psCode As PlanSwift9.PropertyObject = ps.GetProperty(psPath, "PriroLio Code")
-        With psCode
-            .IsInput = True
-            .Group = "PriroLio Items"
-        End With
+        If psCode IsNot Nothing Then
+            With psCode
+                .IsInput = True
+                .Group = "PriroLio Items"
+            End With
+        End If
 
         Dim psType As PlanSwift9.PropertyObject = ps.GetProperty(psPath, "PriroLio Type")
-        With psType
-            .IsInput = True
-            .Group = "PriroLio Items"
-        End With
+        If psType IsNot Nothing Then
+            With psType
+                .IsInput = True
+                .Group = "PriroLio Items"
+            End With
+        End If
 
         Dim psUm As PlanSwift9.PropertyObject = ps.GetProperty(psPath, "PriroLio UM")
-        With psUm
-            .IsInput = True
-            .Group = "PriroLio Items"
-        End With
+        If psUm IsNot Nothing Then
+            With psUm
+                .IsInput = True
+                .Group = "PriroLio Items"
+            End With
+        End If
 
         Dim psTRnd As PlanSwift9.PropertyObject = ps.GetProperty(psPath, "PriroLio Takeoff Rounding")
-        With psTRnd
-            .Group = "PriroLio Items"
-        End With
+        If psTRnd IsNot Nothing Then
+            With psTRnd
+                .Group = "PriroLio Items"
+            End With
+        End If
 
 
     End Sub
@@ -425,7 +433,7 @@ Module modPlanswift
                 End If
             Case "Work Item"
                 If itemQty = 0 Then Exit Sub
-                If ItmType = "Work Task" Then
+                If ItmType = "Work Item" OrElse ItmType = "Work Task" Then
                     Dim nRow = dt.NewRow()
                     nRow("CmoCosMaQ1") = Math.Round(itemQty, 0)
                     nRow("CmoCosMaQ1Um") = umDesc
@@ -437,6 +445,7 @@ Module modPlanswift
                     nRow("CmoCosLibId") = itmLibId
                     Dim itmDgts As Integer = aitm.GetPropertyResult("PriroLio Takeoff Rounding")
                     itemQty = Math.Round(itemQty, itmDgts)
+                    nRow("CmoCosMaQ1") = itemQty
                     ' For library work tasks, the drawing note is what goes into the cost code
                     ' column.
                     Dim itmCode As String = itmComment
@@ -455,6 +464,7 @@ Module modPlanswift
                     Dim itmCode As String = aitm.GetPropertyResult("Prirolio Client No.")
                     Dim itmDgts As Integer = aitm.GetPropertyResult("PriroLio Takeoff Rounding")
                     itemQty = Math.Round(itemQty, itmDgts)
+                    nRow("CmoCosMaQ1") = itemQty
                     nRow("CmoCosLibCostCode") = itmCode
                     nRow("ItemType") = "Non - Cost DB Items"
                     dt.Rows.Add(nRow)
@@ -539,6 +549,7 @@ Module modPlanswift
         StopWaitForm()
 
         f.ShowDialog()
+        f.Dispose()
 
     End Sub
     Public Sub AddToPlanswift_TemplatePayItems(ByVal TemplateId As Integer, ByVal ItemType As String)
