@@ -39,6 +39,7 @@ Module modPriroLioSystem
             StopWaitForm()
             XtraMessageBox.Show("Could not find instance.")
             Logout()
+            Exit Sub
         End If
 
         drInstance = dtInstance.Rows(0)
