@@ -769,7 +769,7 @@ Module modProjects
 
         Catch ex As Exception
             SubmitException("Proposals",
-                            ex.InnerException,
+                            ex,
                             "Could not load Project, please contact support.",
                             "Load Project")
         End Try
@@ -824,7 +824,7 @@ Module modProjects
             ' screen.
             StopWaitForm()
             SubmitException("Change Orders",
-                            ex.InnerException, "Could not load Change Order, please contact support.", "Load Change Order")
+                            ex, "Could not load Change Order, please contact support.", "Load Change Order")
         End Try
     End Sub
 
@@ -873,9 +873,10 @@ Module modProjects
         ' The resource name must match the embedded resource name exactly, including the "Prirolio."
         ' prefix and the file extension. GetManifestResourceStream returns Nothing when no
         ' resource has that name.
-        Dim fileStream As Stream = sAssembly.GetManifestResourceStream("Prirolio." & fileName)
+        Using fileStream As Stream = sAssembly.GetManifestResourceStream("Prirolio." & fileName)
 
-        dgv.RestoreLayoutFromStream(fileStream)
+            dgv.RestoreLayoutFromStream(fileStream)
+        End Using
 
         Try
 
