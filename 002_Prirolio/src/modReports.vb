@@ -383,9 +383,13 @@ Module modReports
             newReport.LoadLayoutFromXml(stream)
 
             If InsertHeaderReport = True Then
-                ' The layout needs a ReportHeader band. Without one, adding the subreport fails
-                ' into the Catch and the user sees the generic load message.
+                ' The header subreport goes into the ReportHeader band. A layout without one is
+                ' given a new band first.
                 Dim rptHeader As ReportHeaderBand = newReport.Bands(BandKind.ReportHeader)
+                If rptHeader Is Nothing Then
+                    rptHeader = New ReportHeaderBand()
+                    newReport.Bands.Add(rptHeader)
+                End If
                 Dim headerSubreport As New XRSubreport()
                 headerSubreport.ReportSource = CType(GetPrirolioHeaderReport, XtraReport)
                 rptHeader.Controls.Add(headerSubreport)
