@@ -48,7 +48,7 @@ Module modTrades
 
         ' Add the node's ID to the list if it's not nothing
         Dim nodeId = node.GetValue(FieldName)
-        If nodeId IsNot Nothing Then
+        If nodeId IsNot Nothing AndAlso Not IsDBNull(nodeId) Then
             ids.Add(nodeId.ToString())
         End If
 
@@ -71,6 +71,7 @@ Module modTrades
         Try
             dtTrades.Rows.Add(dr)
             UpdateTrades()
+            TradeId = dr("TdeId")
         Catch ex As Exception
             XtraMessageBox.Show("Could not import new trade.", "Import from Master Format")
             Exit Sub
@@ -124,26 +125,26 @@ Module modTrades
             ' under this code.
             If NewTrade = DialogResult.No Then
                 ' Enable user to handle the trade creation
-                Dim frmTde As New frmTdeSetup()
-                frmTde.ShowDialog()
-                If frmTde.DialogResult = DialogResult.OK Then
-                    ' With no focused row or the new item row focused, TdeId keeps the value it
-                    ' came in with.
-                    If IsNothing(frmTde.tlsTrades.GetFocusedDataRow) Then
-                        Exit Sub
-                    ElseIf frmTde.tlsTrades.IsNewItemRow(frmTde.tlsTrades.FocusedNode) Then
-                        Exit Sub
+                Using frmTde As New frmTdeSetup()
+                    frmTde.ShowDialog()
+                    If frmTde.DialogResult = DialogResult.OK Then
+                        ' With no focused row or the new item row focused, TdeId keeps the value it
+                        ' came in with.
+                        If IsNothing(frmTde.tlsTrades.GetFocusedDataRow) Then
+                            Exit Sub
+                        ElseIf frmTde.tlsTrades.IsNewItemRow(frmTde.tlsTrades.FocusedNode) Then
+                            Exit Sub
+                        Else
+                            ' Selected this line
+                            Dim drSelectedTrade As DataRow
+                            drSelectedTrade = frmTde.tlsTrades.GetFocusedDataRow
+                            TdeId = drSelectedTrade("TdeId")
+                        End If
                     Else
-                        ' Selected this line
-                        Dim drSelectedTrade As DataRow
-                        drSelectedTrade = frmTde.tlsTrades.GetFocusedDataRow
-                        TdeId = drSelectedTrade("TdeId")
+                        'Escape didn't add cost item
+                        Exit Sub
                     End If
-                Else
-                    'Escape didn't add cost item
-                    Exit Sub
-                End If
-                frmTde.Dispose()
+                End Using
             Else
                 Dim drNewTrade As DataRow
                 drNewTrade = dtTrades.NewRow
@@ -151,7 +152,7 @@ Module modTrades
                 drNewTrade("TdeCode") = TdeCode
                 ' The ID is taken from GetMaxValue and written into the row rather than left to
                 ' the auto-increment.
-                TdeId = GetMaxValue("tdema", "TdeId")
+                TdeId = GetMaxValue("trade", "TdeId")
                 drNewTrade("TdeId") = TdeId
                 dtTrades.Rows.Add(drNewTrade)
                 UpdateTrades()
