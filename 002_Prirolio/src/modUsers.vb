@@ -179,6 +179,7 @@ Module modUsers
             bidcrm.StopWaitForm()
             XtraMessageBox.Show("No Contact info for user, please contact your administrator.")
             bidcrm.Logout()
+            Exit Sub
         End If
 
         curUserFullName = drUserContact("AddCnFn") & " " & drUserContact("AddCnLn")
