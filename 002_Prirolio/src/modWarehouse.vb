@@ -36,17 +36,12 @@ Module modWarehouse
             e_x = Screen.PrimaryScreen.WorkingArea.Width / 2
             dia.Location = New Point(0, 0)
         End If
+        dia.WindowState = FormWindowState.Maximized
         dia.ShowDialog()
 
         If dia.DialogResult = DialogResult.Cancel Then
             Exit Sub
         Else
-            dia.WindowState = FormWindowState.Maximized
-            dia.ShowDialog()
-            If dia.DialogResult = DialogResult.Cancel Then
-                Exit Sub
-            End If
-
             Dim rowView As DataRow
             For Each rowView In dtSelectedResources.Rows
                 Dim addPartId As Integer = rowView("CmoResLiUi")
@@ -73,8 +68,11 @@ Module modWarehouse
                     dt_storeItems.Rows.Add(newStoreItem)
                     UpdateDatatable(dt_storeItems, ta_storeItems, "")
 
-                Catch ex As Exception
+                Catch ex As ConstraintException
                     XtraMessageBox.Show(addPartDe & " Item already in this Warehouse", "Add Item to Warehouse", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                Catch ex As Exception
+                    XtraMessageBox.Show(ex.Message, "Add Item to Warehouse", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                    Exit Sub
                 End Try
             Next
         End If
