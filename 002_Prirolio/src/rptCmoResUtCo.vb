@@ -15,13 +15,13 @@ Public Class rptCmoResUtCo
             ' Only rows whose CmoPaySt is 1 count. IFNULL counts a resource with no order items as
             ' 0 shipped, so its remaining quantity equals its total; 10 ordered with 4 shipped
             ' shows 6.
-            sqlResourceSummary = "SELECT cmoresli.CmoResLiUi,cmoresli.CmoResLiId,cmoresli.CmoResLiTy,cmopayma.CmoPaySt,tdema.TdeId,tdema.TdeCode,tdema.TdeDesc,cmoresli.CmoResLiDe,cmoresma.CmoResUm,Sum(cmoresma.CmoResQty) AS CmoResQtySum,prjma.PrjStPhId,Sum(IFNULL(orditem.OrdItemQty,0)) AS OrdItemQtySum,Sum(cmoresma.CmoResQty)- Sum(IFNULL(orditem.OrdItemQty,0)) AS CmoResQtyRem FROM cmoresma INNER JOIN cmoresli ON cmoresma.CmoResLiId = cmoresli.CmoResLiUi INNER JOIN prjma ON cmoresma.PrjMaId = prjma.PrjMaId LEFT OUTER JOIN orditem ON cmoresma.CmoResLiId = orditem.CmoResMaId AND prjma.PrjMaId = orditem.PrjMaId INNER JOIN tdema ON cmoresli.CmoResLiTde = tdema.TdeId INNER JOIN cmopayma ON cmoresma.CmoPayId = cmopayma.CmoPayId " &
+            sqlResourceSummary = "SELECT cmoresli.CmoResLiUi,cmoresli.CmoResLiId,cmoresli.CmoResLiTy,cmopayma.CmoPaySt,tdema.TdeId,tdema.TdeCode,tdema.TdeDesc,cmoresli.CmoResLiDe,cmoresma.CmoResUm,Sum(cmoresma.CmoResQty) AS CmoResQtySum,prjma.PrjStPhId,Sum(IFNULL(orditem.OrdItemQty,0)) AS OrdItemQtySum,Sum(cmoresma.CmoResQty)- Sum(IFNULL(orditem.OrdItemQty,0)) AS CmoResQtyRem FROM cmoresma INNER JOIN cmoresli ON cmoresma.CmoResLiId = cmoresli.CmoResLiUi INNER JOIN prjma ON cmoresma.PrjMaId = prjma.PrjMaId LEFT OUTER JOIN (SELECT CmoResMaId, PrjMaId, Sum(OrdItemQty) AS OrdItemQty FROM orditem GROUP BY CmoResMaId, PrjMaId) AS orditem ON cmoresma.CmoResLiId = orditem.CmoResMaId AND prjma.PrjMaId = orditem.PrjMaId INNER JOIN tdema ON cmoresli.CmoResLiTde = tdema.TdeId INNER JOIN cmopayma ON cmoresma.CmoPayId = cmopayma.CmoPayId " &
                 "WHERE cmoresli.CmoResLiTy =" & resType & " AND prjma.PrjStPhId =" & prjStatus & " AND cmopayma.CmoPaySt = 1 GROUP BY cmoresli.CmoResLiUi"
             ' Rows.Find needs a primary key on the lookup table and returns Nothing for an unknown
             ' key, which makes Item throw.
             pageHeaderLabel = DropDowns.DT_ResType.Rows.Find(resType).Item("CmoResTyDe") & " Resources for " & DropDowns.DT_PrjStPh.Rows.Find(prjStatus).Item("PrjStPhDe") & " Projects"
         Else
-            sqlResourceSummary = "SELECT cmoresli.CmoResLiUi,cmoresli.CmoResLiId,cmoresli.CmoResLiTy,cmopayma.CmoPaySt,tdema.TdeId,tdema.TdeCode,tdema.TdeDesc,cmoresli.CmoResLiDe,cmoresma.CmoResUm,Sum(cmoresma.CmoResQty) AS CmoResQtySum,prjma.PrjStPhId,Sum(IFNULL(orditem.OrdItemQty,0)) AS OrdItemQtySum,Sum(cmoresma.CmoResQty)- Sum(IFNULL(orditem.OrdItemQty,0)) AS CmoResQtyRem FROM cmoresma INNER JOIN cmoresli ON cmoresma.CmoResLiId = cmoresli.CmoResLiUi INNER JOIN prjma ON cmoresma.PrjMaId = prjma.PrjMaId LEFT OUTER JOIN orditem ON cmoresma.CmoResLiId = orditem.CmoResMaId AND prjma.PrjMaId = orditem.PrjMaId INNER JOIN tdema ON cmoresli.CmoResLiTde = tdema.TdeId INNER JOIN cmopayma ON cmoresma.CmoPayId = cmopayma.CmoPayId " &
+            sqlResourceSummary = "SELECT cmoresli.CmoResLiUi,cmoresli.CmoResLiId,cmoresli.CmoResLiTy,cmopayma.CmoPaySt,tdema.TdeId,tdema.TdeCode,tdema.TdeDesc,cmoresli.CmoResLiDe,cmoresma.CmoResUm,Sum(cmoresma.CmoResQty) AS CmoResQtySum,prjma.PrjStPhId,Sum(IFNULL(orditem.OrdItemQty,0)) AS OrdItemQtySum,Sum(cmoresma.CmoResQty)- Sum(IFNULL(orditem.OrdItemQty,0)) AS CmoResQtyRem FROM cmoresma INNER JOIN cmoresli ON cmoresma.CmoResLiId = cmoresli.CmoResLiUi INNER JOIN prjma ON cmoresma.PrjMaId = prjma.PrjMaId LEFT OUTER JOIN (SELECT CmoResMaId, PrjMaId, Sum(OrdItemQty) AS OrdItemQty FROM orditem GROUP BY CmoResMaId, PrjMaId) AS orditem ON cmoresma.CmoResLiId = orditem.CmoResMaId AND prjma.PrjMaId = orditem.PrjMaId INNER JOIN tdema ON cmoresli.CmoResLiTde = tdema.TdeId INNER JOIN cmopayma ON cmoresma.CmoPayId = cmopayma.CmoPayId " &
                 "WHERE cmoresli.CmoResLiTy =" & resType & " AND prjma.PrjMaId =" & prjNu & " AND cmopayma.CmoPaySt = 1 GROUP BY cmoresli.CmoResLiUi"
             ' dt_prj must be set and keyed on project number before printing.
             pageHeaderLabel = DropDowns.DT_ResType.Rows.Find(resType).Item("CmoResTyDe") & " Resources for " & dt_prj.Rows.Find(prjNu).Item("PrjMaDe")
@@ -35,6 +35,13 @@ Public Class rptCmoResUtCo
 
         Me.DataSource = dt
 
+        ' A document created again (a refreshed preview) binds again, so the earlier bindings go.
+        Me.lblCmoResLiId.DataBindings.Clear()
+        Me.lblCmoResLiDe.DataBindings.Clear()
+        Me.lblCmoResQtySum.DataBindings.Clear()
+        Me.lblCmoResQtyRem.DataBindings.Clear()
+        Me.lblOrdItemQtySum.DataBindings.Clear()
+        Me.lblCmoResUm.DataBindings.Clear()
         Me.lblCmoResLiId.DataBindings.Add("Text", dt, "CmoResLiId")
         Me.lblCmoResLiDe.DataBindings.Add("Text", dt, "CmoResLiDe")
         ' n2 gives two decimals, so 1234.5 prints as 1,234.50 in an en-US culture.
