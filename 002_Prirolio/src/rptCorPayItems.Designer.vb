@@ -351,7 +351,7 @@ Partial Class rptCorPayItems
         Me.lblPrjTotal.StylePriority.UseFont = False
         Me.lblPrjTotal.StylePriority.UseTextAlignment = False
         XrSummary2.FormatString = "{0:c}"
-        XrSummary2.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary2.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.lblPrjTotal.Summary = XrSummary2
         Me.lblPrjTotal.Text = "lblPrjTotal"
         Me.lblPrjTotal.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleRight
