@@ -13,7 +13,7 @@ Public Class rptOrders
     Public selectStatement = ""
     Private Sub rptOrders_BeforePrint(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles Me.BeforePrint
         Dim selectStatement As String = "SELECT OrdItemId,OrdMaId,OrdItemDesc,OrdItemNotes,OrdItemSchDate,OrdItemQty,OrdItemUm,CmoCosMaId,OrdMaId,OrdItemVendor, OrdItemVenNum,PrjMaDe,AddCoNm,CONCAT(AddCnFn,' ',AddCnLn) AS ReqBy,orditem.PrjMaId FROM " + table + " INNER JOIN prjma ON orditem.PrjMaId=prjma.PrjMaId LEFT JOIN addcocn ON orditem.OrdItemReqBy=addcocn.AddCoCnId LEFT JOIN addcoma ON orditem.OrdItemVendor=addcoma.AddCoNu " + whereClause + " ORDER BY " + ordByField + " ASC"
-        devart_mysql.LoadData(DS_OrdMaRpt, DT_OrdMaRpt, TA_OrdMaRpt, selectStatement, table, CBool(key))
+        devart_mysql.LoadData(DS_OrdMaRpt, DT_OrdMaRpt, TA_OrdMaRpt, selectStatement, table, True)
         Me.DataSource = DT_OrdMaRpt
         Dim PrjMap As DevExpress.XtraReports.UI.GroupField = New DevExpress.XtraReports.UI.GroupField("PrjMaId")
         Me.hdrPrj.GroupFields.Add(PrjMap)
