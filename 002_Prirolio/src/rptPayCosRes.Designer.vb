@@ -2067,7 +2067,7 @@ Partial Class rptPayCosRes
         Me.costLabSum.StylePriority.UseTextAlignment = False
         XrSummary11.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.costLabSum.Summary = XrSummary11
-        Me.costLabSum.Text = "[CmoCosResLab]!c0]"
+        Me.costLabSum.Text = "[CmoCosResLab!c0]"
         Me.costLabSum.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
         '
         'costEqpSum
