@@ -277,7 +277,7 @@ Partial Class rptPrjBillAIA
         '
         XrLabel41.Borders = DevExpress.XtraPrinting.BorderSide.All
         XrLabel41.CanGrow = False
-        XrLabel41.ExpressionBindings.AddRange(New DevExpress.XtraReports.UI.ExpressionBinding() {New DevExpress.XtraReports.UI.ExpressionBinding("BeforePrint", "Text", "[AriMaInvTot]")})
+        XrLabel41.ExpressionBindings.AddRange(New DevExpress.XtraReports.UI.ExpressionBinding() {New DevExpress.XtraReports.UI.ExpressionBinding("BeforePrint", "Text", "[AriMaPrjTot]-([AriMaRetTot]+[AriMaPrevRetTot])")})
         XrLabel41.LocationFloat = New DevExpress.Utils.PointFloat(349.9998!, 472.3922!)
         XrLabel41.Multiline = True
         XrLabel41.Name = "XrLabel41"
