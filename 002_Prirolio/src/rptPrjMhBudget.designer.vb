@@ -180,7 +180,7 @@ Partial Class rptPrjMhBudget
         Me.XrLabel1.SizeF = New System.Drawing.SizeF(99.99997!, 22.99999!)
         Me.XrLabel1.StylePriority.UseFont = False
         Me.XrLabel1.StylePriority.UseTextAlignment = False
-        XrSummary1.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary1.Running = DevExpress.XtraReports.UI.SummaryRunning.Group
         Me.XrLabel1.Summary = XrSummary1
         Me.XrLabel1.Text = "[CmoPayCostLabHr]"
         Me.XrLabel1.TextAlignment = DevExpress.XtraPrinting.TextAlignment.BottomRight
