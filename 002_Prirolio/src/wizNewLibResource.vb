@@ -13,6 +13,11 @@ Public Class wizNewLibResource
                 ' Fires on entering the trade page, so the type picked on the first page sets up
                 ' the detail fields before they are shown. Type codes: 100 Labor, 200 Operated
                 ' Equipment, 210 Misc Equipment, 300 Materials, 400 Subcontractor, 500 Other.
+                cboUm.Visible = True
+                txtRate.Visible = True
+                lblRate.Visible = True
+                lblUM.Visible = True
+                lblUM.Text = "UM"
                 If radResType.EditValue = 100 Then      'Select Labor
                     cboUm.Visible = False
                     lblUM.Text = "Per Hour"
@@ -146,7 +151,7 @@ Public Class wizNewLibResource
         Dim dr As DataRow = drv.Row
     End Sub
     Private Sub btnAddTrade_Click(sender As Object, e As EventArgs) Handles btnAddTrade.Click
-        Dim frm As New frmTdeSetup
+        Using frm As New frmTdeSetup
         frm.Text = "Trade Setup"
         frm.Width = 900
         frm.Height = 600
@@ -165,6 +170,7 @@ Public Class wizNewLibResource
             WizardControl1.SetNextPage()
 
         End If
+        End Using
     End Sub
     Private Sub btnAddCompany_Click(sender As Object, e As EventArgs) Handles btnAddCompany.Click
         Using frm As New frmAddressBook
