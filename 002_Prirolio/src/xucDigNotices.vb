@@ -75,6 +75,7 @@ Public Class xucDigNotices
                 frmSel.ShowDialog()
                 If frmSel.DialogResult = Windows.Forms.DialogResult.Cancel Then Exit Sub
                 Dim gvSel As GridView = frmSel.dgvProjects
+                PrjMaId = "0"
                 If ValidateGridRow(gvSel, "Select Valid Project", True) Then
                     Dim drSel As DataRow = gvSel.GetFocusedDataRow
                     PrjMaId = drSel.Item("PrjMaId")
