@@ -29,7 +29,7 @@ Public Class xucExceptions
 
             Select Case PrirolioSystem
                 Case "Prirolio"
-                    Dim strSQL = "SELECT * FROM seiexceptions"
+                    Dim strSQL = "SELECT * FROM seiexceptions WHERE AlvariaExceptionsStatusId=@StatusId"
 
                     Dim strCmd As MySqlCommand
 
@@ -38,7 +38,7 @@ Public Class xucExceptions
 
                     LoadDataTableCmd(ta_exceptions, strCmd, dt_exceptions, True)
                 Case "Local"
-                    Dim strSQL = "SELECT * FROM seiexceptions WHERE AddCoNu=@AddCoNu"
+                    Dim strSQL = "SELECT * FROM seiexceptions WHERE AddCoNu=@AddCoNu AND AlvariaExceptionsStatusId=@StatusId"
                     Dim strCmd As MySqlCommand
 
                     strCmd = New MySqlCommand(strSQL, strPrirolioCon)
@@ -88,7 +88,7 @@ Public Class xucExceptions
 
     Private Sub dgvExceptions_FocusedRowChanged(sender As Object, e As DevExpress.XtraGrid.Views.Base.FocusedRowChangedEventArgs) Handles dgvExceptions.FocusedRowChanged
         ' The detail column is hidden in the grid, so the focused row's full text is shown here.
-        mdeException.Text = dgvExceptions.GetFocusedRowCellValue(colAlvariaExceptionsDetail)
+        mdeException.Text = Convert.ToString(dgvExceptions.GetFocusedRowCellValue(colAlvariaExceptionsDetail))
 
     End Sub
 
