@@ -8,11 +8,10 @@ Public Class xucFileDirectory
   ''' </summary>
   Public filepath As String
   Private Sub frmFileDirectory_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-    Using binding As NavigationBinding = New NavigationBinding()
-      binding.Source = GridControlExtension1 ' Where data comes from
-      binding.Target = BreadCrumbExtension1  ' Where data goes
-      FileExplorerAssistant1.NavigationBindings.Add(binding)
-    End Using
+    Dim binding As NavigationBinding = New NavigationBinding()
+    binding.Source = GridControlExtension1 ' Where data comes from
+    binding.Target = BreadCrumbExtension1  ' Where data goes
+    FileExplorerAssistant1.NavigationBindings.Add(binding)
     ' Setting the grid's path is enough, because the navigation bindings carry it to the folder
     ' tree and breadcrumb.
     GridControlExtension1.CurrentPath = filepath
