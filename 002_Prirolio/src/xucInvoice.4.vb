@@ -40,18 +40,16 @@ Partial Public Class xucInvoice
                 calcType = 1
             Case colAriItemTot.Name
                 If IsDBNull(dr_Cmo!AriCalcType) Then dr_Cmo!AriCalcType = 2
-                ' Quantity is derived from the total, so a zero unit price would raise a division
-                ' by zero. Example: 1,500 / 250 = 6.
-                ariItemQty = billedTotal / cmoPayUp
+                ' Quantity is derived from the total; a zero unit price leaves it at 0. Example:
+                ' 1,500 / 250 = 6.
+                If cmoPayUp <> 0 Then ariItemQty = billedTotal / cmoPayUp
                 calcType = 2
             Case colAriItemTotStoredMat.Name
-                ariItemQty = billedTotal / cmoPayUp
+                If cmoPayUp <> 0 Then ariItemQty = billedTotal / cmoPayUp
                 calcType = 2
         End Select
         If IsDBNull(dr_Cmo!CmoPayRetPer) Then
             dr_Cmo!CmoPayRetPer = drPrj!PrjMaRetDef
-        Else
-            dr_Cmo!CmoPayRetPer = 0
         End If
         Dim cmoPayRetPct As Decimal = dr_Cmo!CmoPayRetPer
         ' Retention is taken from billedTotal before the next lines recompute it from quantity.
@@ -123,8 +121,6 @@ Partial Public Class xucInvoice
 
             If IsDBNull(dr_Cmo!CmoPayRetPer) Then
                 dr_Cmo!CmoPayRetPer = drPrj!PrjMaRetDef
-            Else
-                dr_Cmo!CmoPayRetPer = 0
             End If
 
             dr_ariIt!AriItemQty = ariItemQty.ToString("n8")
