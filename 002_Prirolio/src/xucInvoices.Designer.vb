@@ -148,7 +148,7 @@ Partial Class xucInvoices
         '
         Me.dgvInvoices.Columns.AddRange(New DevExpress.XtraGrid.Columns.GridColumn() {Me.colAriMaId, Me.colAriMaDate, Me.colAriMaStatus, Me.colAriMaSubTo, Me.colAriMaDesc, Me.colAriMaNotes, Me.colAriMaNu, Me.colAriMaPayPeriod, Me.colAriMaDateThru, Me.colAriMaSubBy, Me.colAriMaTot, Me.colAriMaTotStoredMat, Me.colAriMaRetPer, Me.colAriMaRetTot, Me.colAriMaPrjRem, Me.colAriMaInvTot, Me.colAriMaPrjContract, Me.colAriMaRetTotStoredMat, Me.colAriMaPrjTot, Me.colAriMaDateBegin, Me.colAriMaDatePaid, Me.colPrjMaId})
         Me.dgvInvoices.GridControl = Me.grcInvoices
-        Me.dgvInvoices.GroupSummary.AddRange(New DevExpress.XtraGrid.GridSummaryItem() {New DevExpress.XtraGrid.GridGroupSummaryItem(DevExpress.Data.SummaryItemType.Sum, "AriMaInvTot", Me.colAriMaTot, "")})
+        Me.dgvInvoices.GroupSummary.AddRange(New DevExpress.XtraGrid.GridSummaryItem() {New DevExpress.XtraGrid.GridGroupSummaryItem(DevExpress.Data.SummaryItemType.Sum, "AriMaTot", Me.colAriMaTot, "")})
         Me.dgvInvoices.Name = "dgvInvoices"
         Me.dgvInvoices.OptionsView.ColumnAutoWidth = False
         Me.dgvInvoices.OptionsView.ShowFooter = True
