@@ -129,7 +129,7 @@ Partial Public Class xucPrjInfo
 							Exit Sub
 						End If
 						Dim m As Decimal = (e.Value / grdView.GetRowCellValue(grdView.FocusedRowHandle, colPrjMaTotCost)) * 100
-						clsCostModel.targetMarkup = m
+						clsCostModel.targetMarkup = m / 100
 						Dim p As Decimal = e.Value + grdView.GetRowCellValue(grdView.FocusedRowHandle, colPrjMaTotCost)
 
 						drTarget.Item("PrjMaTarget") = m.ToString("n4")
