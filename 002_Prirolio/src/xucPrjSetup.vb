@@ -80,6 +80,7 @@ Public Class xucPrjSetup
         Catch ex As Exception
             ' The wait form is closed on both paths so a failed export never leaves it showing.
             bidcrm.StopWaitForm()
+            DevExpress.XtraEditors.XtraMessageBox.Show("Could not export the email list to " & xlFn & ":" & vbCrLf & ex.Message, "Email List", MessageBoxButtons.OK, MessageBoxIcon.Warning)
         End Try
 
 
