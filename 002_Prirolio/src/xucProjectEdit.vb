@@ -176,6 +176,11 @@ Public Class xucProjectEdit
         If newProjectExistingNumber Then
             ' Without newProjectExistingNumber, the id editor is read-only and its value is never
             ' copied back.
+            If String.IsNullOrEmpty(txtProjectId.Text) Then
+                XtraMessageBox.Show("Project Number cannot be empty.", "Validation Error", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+                updateResult = False
+                Return
+            End If
             If drProject.Table.Columns.Contains("PrjMaId") Then drProject("PrjMaId") = txtProjectId.EditValue
         End If
         If drProject.Table.Columns.Contains("PrjMaDe") Then drProject("PrjMaDe") = txtProjectName.Text
@@ -213,6 +218,7 @@ Public Class xucProjectEdit
         ' Clear out all controls
         txtProjectName.EditValue = String.Empty
         gluProjectStatus.EditValue = Nothing
+        gluProjectType.EditValue = Nothing
         dteBidDateTime.EditValue = Nothing
         dtePreBidDateTime.EditValue = Nothing
         dteContractDate.EditValue = Nothing
