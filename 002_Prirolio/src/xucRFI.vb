@@ -78,7 +78,7 @@ Public Class xucRFI
         With diaRfiDescResponse
             .prjRfi = Me
             .dr_rfi = drRfi
-            .medRfiDesc.Text = drRfi("RfimaDe")
+            .medRfiDesc.Text = If(IsDBNull(drRfi("RfimaDe")), "", drRfi("RfimaDe").ToString())
             If IsDBNull(drRfi("RfimaResponse")) Then
                 .medRfiResponse.Text = ""
             Else
@@ -139,13 +139,19 @@ Public Class xucRFI
         ' Rows.Find needs a primary key on dtAddCoCnInfo and returns Nothing when no contact
         ' matches the id.
         drCoCn = dtAddCoCnInfo.Rows.Find(drRfi("RfimaSentTo"))
+        If drCoCn Is Nothing Then
+            XtraMessageBox.Show("Please select a Sent To Recipient and try again.")
+            Exit Sub
+        End If
 
         prjDesc = GetPrjDesc(prjId, True)
         prjHdr = prjId & " " & prjDesc
         fileName = prjId & "_" & drRfi("RfimaNu") & "_" & drRfi("RfimaNu") & "_" & drRfi("RfimaSj") & ".pdf"
-        ' Only spaces are replaced; other characters in the subject go into the file name
-        ' unchanged.
+        ' Spaces and characters that file names do not allow are replaced with underscores.
         fileName = fileName.Replace(" ", "_")
+        For Each c As Char In System.IO.Path.GetInvalidFileNameChars()
+            fileName = fileName.Replace(c, "_"c)
+        Next
 
         '#### Bring in System and Project Header Packet
         rptMangRfi.rptAlvariaSysHdr.ReportSource = GetPrirolioHeaderReport()
@@ -171,9 +177,15 @@ Public Class xucRFI
         rptMangRfi.lblRfiRef.Text = rfiRef
         rptMangRfi.lblRfiDesc.Text = rfiDesc
 
-        sigBoxFrmCn = dtAddCoCnInfo.Rows.Find(drRfi("RfimaSentBy"))("AddCnFnLn")
+        Dim drFrmCn As DataRow = Nothing
+        If Not IsDBNull(drRfi("RfimaSentBy")) Then drFrmCn = dtAddCoCnInfo.Rows.Find(drRfi("RfimaSentBy"))
+        If drFrmCn Is Nothing Then
+            XtraMessageBox.Show("Please select a Sent By contact and try again.")
+            Exit Sub
+        End If
+        sigBoxFrmCn = drFrmCn("AddCnFnLn")
         rptMangRfi.lblSigBoxFromCn.Text = sigBoxFrmCn
-        rptMangRfi.lblSigBoxFromCo.Text = dtAddCoCnInfo.Rows.Find(drRfi("RfimaSentBy"))("AddCoNm")
+        rptMangRfi.lblSigBoxFromCo.Text = drFrmCn("AddCoNm")
 
         'Provide Recipient address information
         Dim lblSubToCo As String
@@ -347,6 +359,8 @@ Public Class xucRFI
                 If ValidateGridRow(dgv, "Select Valid Project", True) Then
                     dr = dgv.GetFocusedDataRow
                     PrjMaId = dr("PrjMaId")
+                Else
+                    PrjMaId = 0
                 End If
                 ' Zero means no project has been chosen.
                 If PrjMaId = 0 Then
