@@ -299,17 +299,14 @@ Public Class xucSubmittals
         ' P100_3_10_Door_Hardware.pdf.
         Submittal = PrjMaId + "_" + SubmittalId + "_" & dr_subma("SubMaDe") & ".pdf"
         Submittal = Submittal.Replace(" ", "_")
+        For Each c As Char In IO.Path.GetInvalidFileNameChars()
+            Submittal = Submittal.Replace(c, "_"c)
+        Next
 
         rpt.rptAlvariaSysHdr.ReportSource = GetPrirolioHeaderReport()
         rpt.rptPrjHdr.ReportSource = PrjHdrReport(PrjMaId)
 
         Dim Description = prjDesc
-
-        'Set Sent Date
-        If IsDBNull(dr_subma("SubMaDaSen")) Then
-            dr_subma("SubMaDaSen") = Now
-            UpdatePrjSubmittals()
-        End If
 
         'Set a Subject for Sent Email
         Dim emlNU As String = ""
@@ -383,6 +380,12 @@ Public Class xucSubmittals
                 Select Case emailApplication
                     Case ClientApp.iOutlook
                         SendOutlookEmail(emlSUB, emlBO)
+
+                        'Set Sent Date
+                        If IsDBNull(dr_subma("SubMaDaSen")) Then
+                            dr_subma("SubMaDaSen") = Now
+                            UpdatePrjSubmittals()
+                        End If
                     Case ClientApp.iThunderbird
 
 
@@ -449,10 +452,11 @@ Public Class xucSubmittals
                 prjForm.ShowDialog()
 
                 If prjForm.DialogResult = DialogResult.Cancel Then
+                    Exit Sub
                 Else
 
-                    ' A row is only taken when the grid validates. Otherwise PrjMaId keeps its
-                    ' earlier value.
+                    ' A row is only taken when the grid validates. Otherwise no submittal is
+                    ' added.
                     If ValidateGridRow(prjForm.dgvProjects, "Select Valid Project", True) Then
                         Dim row As DataRow = prjForm.dgvProjects.GetFocusedDataRow
                         PrjMaId = row("PrjMaId")
@@ -464,6 +468,8 @@ Public Class xucSubmittals
 
                         End If
 
+                    Else
+                        Exit Sub
                     End If
 
                 End If
