@@ -35,8 +35,8 @@ Public Class xucTaskBoard
         Dim view As TileView = TryCast(sender, TileView)
         ' Set the target group first so that the copied row carries it.
         view.SetRowCellValue(e.RowHandle, view.ColumnSet.GroupColumn, e.NewGroupColumnValue)
-        Dim bs As BindingSource = CType(view.DataSource, BindingSource)
-        Dim dv As DataView = CType(bs.List, DataView)
+        Dim bs As BindingSource = TryCast(view.DataSource, BindingSource)
+        Dim dv As DataView = If(bs IsNot Nothing, CType(bs.List, DataView), dtTasks.DefaultView)
 
         Dim oldRow As DataRow = view.GetDataRow(e.RowHandle)
 
