@@ -56,7 +56,7 @@ Partial Class xucUmLibrary
         Me.dgvUm.Columns.AddRange(New DevExpress.XtraGrid.Columns.GridColumn() {Me.colUmId, Me.colUmDesc, Me.colAlvariaCrBy, Me.colAlvariaMoBy, Me.colUmTypeId, Me.colUmPsType, Me.colPsConversion})
         Me.dgvUm.GridControl = Me.grcUm
         Me.dgvUm.Name = "dgvUm"
-        Me.dgvUm.OptionsBehavior.AllowAddRows = DevExpress.Utils.DefaultBoolean.[False]
+        Me.dgvUm.OptionsBehavior.AllowAddRows = DevExpress.Utils.DefaultBoolean.[True]
         Me.dgvUm.OptionsBehavior.AllowDeleteRows = DevExpress.Utils.DefaultBoolean.[True]
         Me.dgvUm.OptionsView.ColumnAutoWidth = False
         Me.dgvUm.OptionsView.NewItemRowPosition = DevExpress.XtraGrid.Views.Grid.NewItemRowPosition.Top
