@@ -176,6 +176,7 @@ Public Class xucWorkOrderInfo
     Private Sub dgvWorkOrders_CellValueChanged(sender As Object, e As CellValueChangedEventArgs) Handles dgvWorkOrders.CellValueChanged
         Dim view = CType(sender, GridView)
         Dim dr As DataRow = view.GetFocusedDataRow
+        If IsNothing(dr) Then Exit Sub
         Dim coId As Integer = dr("CorMaId")
         Select Case e.Column.Name
             Case colCorMaStId.Name
