@@ -170,7 +170,7 @@ Partial Class frmDocuments
         Me.dgvPrjDocs.OptionsView.ColumnAutoWidth = False
         Me.dgvPrjDocs.OptionsView.ShowDetailButtons = False
         Me.dgvPrjDocs.OptionsView.ShowGroupPanel = False
-        Me.dgvPrjDocs.SortInfo.AddRange(New DevExpress.XtraGrid.Columns.GridColumnSortInfo() {New DevExpress.XtraGrid.Columns.GridColumnSortInfo(Me.colAlvariaMoBy_Doc, DevExpress.Data.ColumnSortOrder.Descending)})
+        Me.dgvPrjDocs.SortInfo.AddRange(New DevExpress.XtraGrid.Columns.GridColumnSortInfo() {New DevExpress.XtraGrid.Columns.GridColumnSortInfo(Me.colAlvariaMoByDa_Doc, DevExpress.Data.ColumnSortOrder.Descending)})
         '
         'colDocMaId
         '

@@ -285,7 +285,7 @@ Partial Class frmQuotes
         Me.dgvDocPayItems.OptionsView.ColumnAutoWidth = False
         Me.dgvDocPayItems.OptionsView.ShowDetailButtons = False
         Me.dgvDocPayItems.OptionsView.ShowGroupPanel = False
-        Me.dgvDocPayItems.SortInfo.AddRange(New DevExpress.XtraGrid.Columns.GridColumnSortInfo() {New DevExpress.XtraGrid.Columns.GridColumnSortInfo(Me.colAlvariaMoBy_Doc, DevExpress.Data.ColumnSortOrder.Descending)})
+        Me.dgvDocPayItems.SortInfo.AddRange(New DevExpress.XtraGrid.Columns.GridColumnSortInfo() {New DevExpress.XtraGrid.Columns.GridColumnSortInfo(Me.colAlvariaMoByDa_Doc, DevExpress.Data.ColumnSortOrder.Descending)})
         '
         'colDocMaId
         '
