@@ -103,7 +103,7 @@ Partial Class frmPurchaseOrders
         '
         'grcDisOrd
         '
-        Me.grcDisOrd.Cursor = System.Windows.Forms.Cursors.WaitCursor
+        Me.grcDisOrd.Cursor = System.Windows.Forms.Cursors.Default
         Me.grcDisOrd.Dock = System.Windows.Forms.DockStyle.Fill
         Me.grcDisOrd.Location = New System.Drawing.Point(152, 168)
         Me.grcDisOrd.MainView = Me.dgvDisOrd

@@ -95,7 +95,7 @@ Partial Class frmSageDbAssy
         '
         'grcSageDbAssy
         '
-        Me.grcSageDbAssy.Cursor = System.Windows.Forms.Cursors.WaitCursor
+        Me.grcSageDbAssy.Cursor = System.Windows.Forms.Cursors.Default
         Me.grcSageDbAssy.Dock = System.Windows.Forms.DockStyle.Fill
         GridLevelNode8.LevelTemplate = Me.dgvItems
         GridLevelNode8.RelationName = "AssyItems"
