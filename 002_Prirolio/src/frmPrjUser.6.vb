@@ -43,30 +43,31 @@ Partial Public Class frmPrjUser
     ''' touched.
     ''' </summary>
     Private Sub UpdateStatus(dgv As GridView)
-        Dim frm As New diaStatusUpdate
-        frm.Text = "Update Project Status"
+        Using frm As New diaStatusUpdate
+            frm.Text = "Update Project Status"
 
-        With frm.gluStatus.Properties
-            .DataSource = DropDowns.DT_PrjStPh
-            .ValueMember = "PrjStPhId"
-            .DisplayMember = "PrjStPhDe"
-        End With
-        DefaultGridItemLookup(frm.gluStatus, False)
-
-        With frm.gluStatus.Properties.View
-            With .Columns("PrjStPhDe")
-                .Caption = "Status"
-                .Visible = True
+            With frm.gluStatus.Properties
+                .DataSource = DropDowns.DT_PrjStPh
+                .ValueMember = "PrjStPhId"
+                .DisplayMember = "PrjStPhDe"
             End With
-        End With
+            DefaultGridItemLookup(frm.gluStatus, False)
 
-        frm.gluStatus.Properties.NullText = 0
-        frm.ShowDialog()
-        If frm.newStatus = 0 Then
-            Exit Sub
-        Else
-            UpdatePrjectColumn(dgv, frm.newStatus, "PrjStPhId")
-        End If
+            With frm.gluStatus.Properties.View
+                With .Columns("PrjStPhDe")
+                    .Caption = "Status"
+                    .Visible = True
+                End With
+            End With
+
+            frm.gluStatus.Properties.NullText = 0
+            frm.ShowDialog()
+            If frm.newStatus = 0 Then
+                Exit Sub
+            Else
+                UpdatePrjectColumn(dgv, frm.newStatus, "PrjStPhId")
+            End If
+        End Using
     End Sub
     Private Sub dgvProjects_FocusedRowChanged(sender As Object, e As FocusedRowChangedEventArgs) Handles dgvProjects.FocusedRowChanged
         Dim dgv As GridView, drow As DataRow

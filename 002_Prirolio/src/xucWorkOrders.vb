@@ -442,7 +442,9 @@ Public Class xucWorkOrders
 
             If diaStatus.DialogResult = DialogResult.OK Then
                 newStatusId = diaStatus.gluStatus.EditValue
+                diaStatus.Dispose()
             Else
+                diaStatus.Dispose()
                 Exit Sub
             End If
 
