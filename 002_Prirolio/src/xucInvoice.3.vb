@@ -293,8 +293,8 @@ Partial Public Class xucInvoice
 
                 decCurrTot = ValidateDecimal(dt_ariitems.Compute("Sum(AriItemTot)", "CmoPayId=" & intPayItemId))
                 ' Quantity follows from the billed amount, e.g. 500 at unit price 25 is 20. A unit
-                ' price of zero throws DivideByZeroException.
-                decQty = decCurrTot / decUnitPrice
+                ' price of zero leaves it at 0.
+                If decUnitPrice <> 0 Then decQty = decCurrTot / decUnitPrice
                 decToBillTot = decPrevQty + decQty
                 decSchTot = decCurrTot + decPrevBilledTot
 
