@@ -417,7 +417,8 @@ Partial Public Class frmPrjCmo
         Dim clipBoardData As String = CType(iData.GetData(DataFormats.Text), String)
 
         ' Split the data into lines
-        Dim lines() As String = clipBoardData.Split(lineDelimiter, StringSplitOptions.RemoveEmptyEntries)
+        Dim lines() As String = If(clipBoardData, "").Split(lineDelimiter, StringSplitOptions.RemoveEmptyEntries)
+        If lines.Length = 0 Then Exit Sub
         Dim lineNumber As Integer = 0
         Dim payNoInc As Integer = NextCmoPayNo(clsCostModel.curProject, clsCostModel.WoId)
 
@@ -483,6 +484,7 @@ Partial Public Class frmPrjCmo
                         XtraMessageBox.Show("UM was not selected, UM is set to LS.", "Excel Import")
                         drNewRow("CmoPayUm") = "LS"
                     End If
+                    diaUM.Dispose()
                 Else
                     drNewRow("CmoPayUm") = um
                 End If
