@@ -140,12 +140,13 @@ Public Class BillingTimeReportsTests
         CloseDocument(list)
     End Sub
 
-    ' BI-3, BI-4: open a draft invoice from the list, Bill Remaining bills each pay item's open quantity; Receive Payment
-    ' marks it paid.
+    ' Open a draft invoice from the list, Bill Remaining bills each pay item's open quantity and keeps its retention
+    ' percent (its Retention Total shows it); Receive Payment marks it paid.
     <Fact>
     Public Sub Invoice_BillRemaining_BillsOpenQuantity_ReceivePaymentMarksPaid()
         Dim project = NewBillingProject()
         Dim payItem = NewPayItem(project)
+        Exec("UPDATE cmopayma SET CmoPayRetPer = 5 WHERE CmoPayId = @p0", payItem)
         Dim invoiceId = NewDraftInvoice(project)
         Dim list As xucInvoices = Nothing
         Dim invoice = OpenFromList(invoiceId, list)
@@ -154,6 +155,8 @@ Public Class BillingTimeReportsTests
         Dim item = Row("SELECT AriItemQty, AriItemTot, CmoPayId FROM ariitems WHERE AriMaId = @p0", invoiceId)
         AssertValues(item, ("AriItemQty", 10D), ("AriItemTot", 1000D))
         Assert.Equal(payItem, CInt(item("CmoPayId")))
+        AssertValues(Row("SELECT CmoPayRetPer FROM cmopayma WHERE CmoPayId = @p0", payItem), ("CmoPayRetPer", 5D))
+        Assert.Equal(50D, ProgramSession.Ui(Function() CDec(CellOf(GridOf(invoice.dgvBilling), invoice.dgvBilling.LocateByValue("CmoPayId", payItem), "CmoPayRetTot").Value)))
         Post(Sub() invoice.btnInvPayment.PerformClick())
         Answer("Recieve Payment")   ' payment date: today
         Answer("Recieve Payment")   ' amount: the invoice total
@@ -206,7 +209,7 @@ Public Class BillingTimeReportsTests
 
     ' T-1: Home → My Timesheets → New Timesheet proposes the day after the user's latest sheet (here a Tuesday's, so the
     ' date is confirmed in its box whatever today is) and writes a draft sheet; Enter Time on it, clicked, books the time on
-    ' it; Submit Timesheet sends it (20).
+    ' it; Submit Timesheet, clicked with its entry row focused, sends it and its entry (20).
     <Fact>
     Public Sub MyTimesheets_NewTimesheetThenSubmit_WritesSheetAndSubmitsIt()
         Dim latest = CDate(Scalar("SELECT GREATEST(IFNULL(MAX(TimeSheetDate), CURDATE()), CURDATE()) FROM timesheet WHERE TimeSheetResp = @p0", curUser))
@@ -230,8 +233,12 @@ Public Class BillingTimeReportsTests
         EnterTime(sheets, prj, Exec("INSERT INTO cmocosacc (PrjMaId, CmoCosAccCode, CmoCosAccDesc, CmoCosAccUm) VALUES (@p0, '02-100', 'Earthwork', 'EA')", prj))
         WaitFor(Function() Rows("SELECT 1 FROM resourceactual WHERE TimeSheetId = @p0 AND Project = @p1", sheetId, prj).Length > 0, "the time is not booked on the new sheet")
         WaitFor(Function() sheets.dgvTimeSheet.GetDataRow(h).GetChildRows("Timesheet_Actual").Length > 0, "the new sheet does not list its time")
+        WaitFor(Function() sheets.dgvActual.RowCount = 1, "the sheet's entry is not shown under it")
+        ClickCell(sheets.dgvActual, 0, "ResourceDescription")
+        WaitFor(Function() sheets.grcTimeSheet.FocusedView Is sheets.dgvActual, "the clicked entry is not focused")
         ProgramSession.Ui(Sub() sheets.btnSubmit.PerformClick())
-        Assert.Equal(20, CInt(Row("SELECT TimeSheetStatus FROM timesheet WHERE TimeSheetId = @p0", sheetId)(0)))
+        Assert.True(CInt(Row("SELECT TimeSheetStatus FROM timesheet WHERE TimeSheetId = @p0", sheetId)(0)) = 20, "the sheet is not submitted: " & String.Join(" | ", ProgramSession.Messages))
+        Assert.Equal(20, CInt(Row("SELECT ResourceActualStatus FROM resourceactual WHERE TimeSheetId = @p0", sheetId)(0)))
         ProgramSession.Ui(Sub() sheets.Close())
     End Sub
 

@@ -116,7 +116,7 @@ Public Class LibrariesAdminTests
         Track("prjphdef", "PrjPhDefId", CInt(Row("SELECT PrjPhDefId FROM prjphdef WHERE PrjPhDefDesc = @p0", Tag)(0)))
         Close(phases)
 
-        Dim units = Open(Of xucUmLibrary)("btnUm")   ' (it shows no new-item row)
+        Dim units = Open(Of xucUmLibrary)("btnUm")
         AddRow(units.dgvUm, ("UmId", Unit), ("UmDesc", "Unit"))
         PickCell(units.dgvUm, ProgramSession.Ui(Function() units.dgvUm.LocateByValue("UmId", Unit)), "UmTypeId", "Area")
         LeaveRow(units.dgvUm, 0, "UmDesc")

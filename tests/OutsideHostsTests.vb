@@ -272,24 +272,28 @@ Public Class OutsideHostsTests
         End Try
     End Sub
 
-    ' I-2: admin-defined command buttons whose commands run on MS Access and on SQL Server, neither reachable
-    ' here: each click ends in the program's error message and the program goes on.
+    ' Admin-defined command buttons whose commands run on MS Access and on SQL Server, neither reachable
+    ' here: each click ends in the program's error message and the program goes on. A button also assigned to a
+    ' second form runs its commands once: its MySQL insert adds one row.
     <Fact>
     Public Sub CommandButton_UnreachableAccessAndSqlServer_ShowErrorAndProgramGoesOn()
         Dim main = ProgramSession.Main
         Dim tag = "j8-" & Guid.NewGuid().ToString("N").Substring(0, 8)
-        Dim targets = {("Access", "Provider=Microsoft.ACE.OLEDB.16.0;Data Source=" & Path.Combine(TempFolder(), "none.accdb") & ";"),
-                       ("SQL", "Data Source=127.0.0.1,1;Initial Catalog=EosDev;User ID=sa;Password=x;Connect Timeout=2")}
+        Dim targets = {("Access", "Provider=Microsoft.ACE.OLEDB.16.0;Data Source=" & Path.Combine(TempFolder(), "none.accdb") & ";", "SELECT * FROM Items", 4),
+                       ("SQL", "Data Source=127.0.0.1,1;Initial Catalog=EosDev;User ID=sa;Password=x;Connect Timeout=2", "SELECT * FROM Items", 4),
+                       ("MySQL", DbFixture.ConnectionString, "INSERT INTO itdataconn (ConnectionDescription) VALUES ('" & tag & "-ran')", 2)}
+        Dim otherForm = DbFixture.Exec("INSERT INTO forms (name) VALUES (@p0)", tag)
         Dim made As New List(Of (Conn As Integer, Cmd As Integer, Btn As Integer))
         For Each t In targets
             Dim conn = DbFixture.Exec("INSERT INTO itdataconn (ConnectionDescription, ConnectionString, ConnectionType) VALUES (@p0, @p1, @p2)", tag, t.Item2, t.Item1)
-            Dim cmd = DbFixture.Exec("INSERT INTO commands (command_text, command_type_id, connection_id, display_text, is_enabled, name, show_grid) VALUES ('SELECT * FROM Items', 4, @p0, 'Items', 1, @p1, 0)", conn, tag)
+            Dim cmd = DbFixture.Exec("INSERT INTO commands (command_text, command_type_id, connection_id, display_text, is_enabled, name, show_grid) VALUES (@p2, @p3, @p0, 'Items', 1, @p1, 0)", conn, tag, t.Item3, t.Item4)
             Dim btn = DbFixture.Exec("INSERT INTO command_buttons (button_display_text, is_enabled, ribbon_page, ribbon_page_group) VALUES (@p0, 1, @p1, 'Outside')", t.Item1 & " items", tag)
             DbFixture.Exec("INSERT INTO command_assignments (command_id, command_button_id, sort_order) VALUES (@p0, @p1, 1)", cmd, btn)
-            DbFixture.Exec("INSERT INTO command_button_assignments (command_button_id, form_id) SELECT @p0, id FROM forms WHERE name = 'frmMaster'", btn)
+            DbFixture.Exec("INSERT INTO command_button_assignments (command_button_id, form_id) SELECT @p0, id FROM forms WHERE name = 'frmMaster' OR id = @p1", btn, otherForm)
             made.Add((conn, cmd, btn))
         Next
         Dim before = ProgramSession.Messages.Count
+        Dim ran As Long
         Try
             ProgramSession.Ui(Sub() SetupPrirolioCommands(main.Name, main.RibbonControl1))
             For Each m In made
@@ -311,7 +315,11 @@ Public Class OutsideHostsTests
                 DbFixture.Exec("DELETE FROM commands WHERE id = @p0", m.Cmd)
                 DbFixture.Exec("DELETE FROM itdataconn WHERE ConnectionId = @p0", m.Conn)
             Next
+            DbFixture.Exec("DELETE FROM forms WHERE id = @p0", otherForm)
+            ran = CLng(DbFixture.Scalar("SELECT COUNT(*) FROM itdataconn WHERE ConnectionDescription = @p0", tag & "-ran"))
+            DbFixture.Exec("DELETE FROM itdataconn WHERE ConnectionDescription = @p0", tag & "-ran")
         End Try
+        Assert.Equal(1L, ran)
         Dim shown = NewMessages(before)
         Assert.Equal(2, shown.Count)
         Assert.All(shown, Sub(m) Assert.StartsWith("Error executing command: ", m))

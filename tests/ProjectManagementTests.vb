@@ -260,8 +260,8 @@ Public Class ProjectManagementTests
         End Try
     End Sub
 
-    ' PM-4: Home > Submittals > Upload File stores the file picked in the file dialog, byte for byte; Send writes the
-    ' submittal's PDF into its project's Submittals folder.
+    ' Home > Submittals > Upload File stores the file picked in the file dialog, byte for byte; Preview leaves the
+    ' sent date empty; Send writes the submittal's PDF into its project's Submittals folder.
     <Fact>
     Public Sub Submittals_Send_WritesThePdfIntoTheProjectsSubmittalsFolder()
         Dim prj = NewProject()
@@ -280,6 +280,13 @@ Public Class ProjectManagementTests
             Key("Return")
             done()
             Assert.Equal(IO.File.ReadAllBytes(file), CType(DbFixture.Row("SELECT SubMaFile FROM subma WHERE SubMaDe = @p0", tag)!SubMaFile, Byte()))
+            ProgramSession.Answers.Enqueue(DialogResult.Yes) ' "No Vender has been selected, do you want to continue?"
+            ProgramSession.Ui(Sub()
+                                  f.dgvPrjSubmittals.FocusedRowHandle = f.dgvPrjSubmittals.LocateByValue("SubMaDe", tag)
+                                  f.btnPreview.PerformClick()
+                              End Sub)
+            Close(ProgramSession.Ui(Function() Application.OpenForms.OfType(Of DevExpress.XtraPrinting.Preview.PrintPreviewRibbonFormEx)().Last()))
+            Assert.IsType(Of DBNull)(DbFixture.Row("SELECT SubMaDaSen FROM subma WHERE SubMaDe = @p0", tag)!SubMaDaSen)
             ProgramSession.Answers.Enqueue(DialogResult.Yes) ' "No Vender has been selected, do you want to continue?"
             ProgramSession.Ui(Sub()
                                   f.dgvPrjSubmittals.FocusedRowHandle = f.dgvPrjSubmittals.LocateByValue("SubMaDe", tag)
@@ -312,15 +319,15 @@ Public Class ProjectManagementTests
         End Try
     End Sub
 
-    ' PM-3/4/5 on Project Home: the RFI, Submittals and Dig Notices tabs list only this project's rows (a notice with
-    ' its damage incidents), not those of other projects.
+    ' On Project Home: the RFI, Submittals and Dig Notices tabs list only this project's rows (a notice with
+    ' its damage incidents), not those of other projects; Preview on the Submittals tab leaves the sent date empty.
     <Fact>
     Public Sub ProjectHome_RfiSubmittalAndDigNoticeTabs_ListOnlyThisProject()
         Dim prj = NewProject()
         Dim other = NewProject()
         For Each p In {prj, other}
             DbFixture.Exec("INSERT INTO rfimaster (PrjMaId, RfimaStId, RfimaSj) VALUES (@p0, '1', @p1)", p, tag)
-            DbFixture.Exec("INSERT INTO subma (PrjMaId, SubStId, SubMaDe) VALUES (@p0, 10, @p1)", p, tag)
+            DbFixture.Exec("INSERT INTO subma (PrjMaId, SubStId, SubMaDe, SubMaTo) VALUES (@p0, 10, @p1, 1)", p, tag)
             Dim blu = DbFixture.Row("SELECT IFNULL(MAX(BluMaId), 10000) + 1 FROM bluma")(0)
             DbFixture.Exec("INSERT INTO bluma (BluMaId, PrjMaId, BluMaStatus, BluMaDe) VALUES (@p0, @p1, '1', @p2)", blu, p, tag)
             DbFixture.Exec("INSERT INTO bludam (BluMaId, PrjMaId, BluDamDe) VALUES (@p0, @p1, @p2)", blu, p, tag)
@@ -336,6 +343,13 @@ Public Class ProjectManagementTests
                 Assert.Equal({prj}, ProgramSession.Ui(Function() Enumerable.Range(0, gv.RowCount).Select(Function(h) CInt(gv.GetRowCellValue(h, "PrjMaId"))).ToArray()))
             Next
             Assert.Single(ProgramSession.Ui(Function() home.DigNotices.dgvPrjBluestake.GetDataRow(0).GetChildRows("blumabludam")))
+            ProgramSession.Answers.Enqueue(DialogResult.Yes) ' "No Vender has been selected, do you want to continue?"
+            ProgramSession.Ui(Sub()
+                                  home.Submittals.dgvPrjSubmittals.FocusedRowHandle = 0
+                                  home.Submittals.btnPreview.PerformClick()
+                              End Sub)
+            Close(ProgramSession.Ui(Function() Application.OpenForms.OfType(Of DevExpress.XtraPrinting.Preview.PrintPreviewRibbonFormEx)().Last()))
+            Assert.IsType(Of DBNull)(DbFixture.Row("SELECT SubMaDaSen FROM subma WHERE PrjMaId = @p0", prj)!SubMaDaSen)
         Finally
             Close(home)
         End Try
