@@ -118,8 +118,9 @@ Public Class CostModelTests
         End Try
     End Sub
 
-    ' CM-1/2: a pay item and a work task under it; the quantity typed in the pay item grid reaches the task, and the units
-    ' an hour typed in the task's row give its hours (each grid's change handler posts the row once).
+    ' A pay item and a work task under it; the quantity typed in the pay item grid reaches the task, and the units
+    ' an hour typed in the task's row give its hours (each grid's change handler posts the row once); man-hours a
+    ' unit, shown with the Column Chooser, typed on the new task (no crew yet) clear its hours without an error.
     <Fact>
     Public Sub AddPayItem_AddTask_QuantityFlowsToTheTask()
         Dim prj = NewProject()
@@ -140,6 +141,24 @@ Public Class CostModelTests
         AssertValues(Row("SELECT * FROM cmocosma WHERE CmoCosMaId = @p0", task("CmoCosMaId")), ("CmoCosMaQ1", 40))
         TypeCell(cm.dgvCmoCosMa, ProgramSession.Ui(Function() cm.dgvCmoCosMa.LocateByValue("CmoCosMaId", task("CmoCosMaId"))), "CmoCosQtyHr", "8")
         AssertValues(Row("SELECT * FROM cmocosma WHERE CmoCosMaId = @p0", task("CmoCosMaId")), ("CmoCosQtyHr", 8), ("CmoCosMaHr", 5))
+
+        ProgramSession.Ui(Sub() ProgramSession.Main.RibbonControl1.SelectedPage = ProgramSession.Main.rpgAppearance)
+        ClickItem(ProgramSession.Main.btnColumnChooser)
+        Dim chooser = ProgramSession.Ui(Function() Application.OpenForms.Cast(Of Form)().Single(Function(f) f.Visible AndAlso f.Text = "Customization"))
+        Dim columns = ProgramSession.Ui(Function() chooser.Controls.OfType(Of CheckedListBox)().Single())
+        Dim item = ProgramSession.Ui(Function()
+                                         columns.TopIndex = columns.Items.IndexOf("Man-hours/Unit")   ' scrolled into sight
+                                         Return columns.GetItemRectangle(columns.TopIndex)
+                                     End Function)
+        UserInput.Click(columns, New Point(item.X + item.Width \ 2, item.Y + item.Height \ 2))
+        ProgramSession.Ui(Sub() chooser.Close())
+        Dim shown = ProgramSession.Messages.Count
+        Dim h = ProgramSession.Ui(Function() cm.dgvCmoCosMa.LocateByValue("CmoCosMaId", task("CmoCosMaId")))
+        ClickCell(cm.dgvCmoCosMa, h, "CmoCosMaDe")
+        Key("End")   ' the row's last cell, the column just shown, scrolled into sight
+        TypeCell(cm.dgvCmoCosMa, h, "CmoCosMHQty", "0.5")
+        Assert.Empty(ProgramSession.Messages.Skip(shown))
+        AssertValues(Row("SELECT * FROM cmocosma WHERE CmoCosMaId = @p0", task("CmoCosMaId")), ("CmoCosLabCount", 0), ("CmoCosMaHr", 0))
     End Sub
 
     ' CM-1 on a new project: the cost model of a project without pay items opens, and its first pay item is added.
@@ -369,7 +388,37 @@ Public Class CostModelTests
         ProgramSession.Ui(Sub() fuel.btnSaveAndClose.PerformClick())
     End Sub
 
-    ' CM-3: Work Task Takeoff: a trade chosen, a quantity typed against one of its library work tasks; the task comes
+    ' Move on one of a pay item's two work tasks, the pay items not kept, the other pay item picked in the dialog: the
+    ' task goes to it, and the pay item it left stays with its other task.
+    <Fact>
+    Public Sub MoveWorkTask_PayItemsNotKept_TheOtherTaskStaysUnderItsPayItem()
+        Dim prj = NewProject()
+        Dim source = NewPayItem(prj, 10, 0)
+        Dim target = NewPayItem(prj, 5, 0)
+        Exec("UPDATE cmopayma SET CmoPayDe = 'Trench', CmoPayUpLock = 0 WHERE CmoPayId = @p0", source)
+        Exec("UPDATE cmopayma SET CmoPayDe = CONCAT('Backfill ', PrjMaId), CmoPayUpLock = 0 WHERE CmoPayId = @p0", target)
+        Dim moved = NewTask(source, 10)
+        Dim other = NewTask(source, 10)
+        Dim cm = Open(prj, firstPayItem:=False)
+        ClickCell(cm.dgvCmoPayMa, ProgramSession.Ui(Function() cm.dgvCmoPayMa.LocateByValue("CmoPayId", source)), "CmoPayDe")
+        ClickCell(cm.dgvCmoCosMa, ProgramSession.Ui(Function() cm.dgvCmoCosMa.LocateByValue("CmoCosMaId", moved)), "CmoCosMaQ1")
+
+        ProgramSession.Answers.Enqueue(DialogResult.No)   ' "Do you want to keep Pay Items?"
+        ProgramSession.Main.BeginInvoke(Sub() cm.btnCosMove.PerformClick())
+        Dim d = ProgramSession.Find(Of frmPayHist)()
+        Assert.True(d IsNot Nothing, "no pay item dialog; messages: " & String.Join(" | ", ProgramSession.Messages))
+        UserInput.Click(d.txtDescription)
+        Type("Backfill " & prj)
+        UserInput.Click(d.btnLoadPayItems)
+        ClickCell(d.dgvPayItemHist, RowInDialog(d, d.dgvPayItemHist, "CmoPayId", target), "CmoPayDe")
+        ProgramSession.Ui(Sub() d.btnOk1.PerformClick())
+        ProgramSession.Pump(1000)
+
+        Assert.Equal({target}, Rows("SELECT CmoPayId FROM cmocosma WHERE CmoCosMaId = @p0", moved).Select(Function(r) CInt(r(0))))
+        Assert.Equal({source}, Rows("SELECT CmoPayId FROM cmocosma WHERE CmoCosMaId = @p0", other).Select(Function(r) CInt(r(0))))
+    End Sub
+
+    ' Work Task Takeoff: a trade chosen, a quantity typed against one of its library work tasks; the task comes
     ' into the pay item with its library crew and material, priced.
     <Fact>
     Public Sub WorkTaskTakeoff_FromTradeLibrary_AddsThePricedTask()
