@@ -1,6 +1,6 @@
 Imports Prirolio
 
-' Billing (BI), time entry / HR / expenses (T) and reports & dashboards (R) jobs, run through the program as a user.
+' Billing, time entry / HR / expenses and reports & dashboards jobs, run through the program as a user.
 Public Class BillingTimeReportsTests
     Implements IDisposable
 
@@ -112,7 +112,7 @@ Public Class BillingTimeReportsTests
                           End Sub)
     End Sub
 
-    ' BI-1, BI-2: Invoices → New Invoice, pick the project and the billing period; a draft invoice is written and opens.
+    ' Invoices → New Invoice, pick the project and the billing period; a draft invoice is written and opens.
     <Fact>
     Public Sub Invoices_NewInvoice_PicksProjectAndPeriod_WritesDraftAndOpensIt()
         Dim project = NewBillingProject()
@@ -166,8 +166,8 @@ Public Class BillingTimeReportsTests
         CloseDocument(list)
     End Sub
 
-    ' BI-5: Send Invoice marks the invoice submitted and writes its PDF into the project's Invoices folder before the mail.
-    ' BI-1: the list's Reject Invoice on it (listed under All Invoices): it is listed under "Rejected", with that status name.
+    ' Send Invoice marks the invoice submitted and writes its PDF into the project's Invoices folder before the mail.
+    ' The list's Reject Invoice on it (listed under All Invoices): it is listed under "Rejected", with that status name.
     <Fact>
     Public Sub Invoice_Send_MarksSubmittedAndWritesPdfInProjectInvoiceFolder()
         Dim project = NewBillingProject()
@@ -207,7 +207,7 @@ Public Class BillingTimeReportsTests
         IO.Directory.Delete(outbox, True)
     End Sub
 
-    ' T-1: Home → My Timesheets → New Timesheet proposes the day after the user's latest sheet (here a Tuesday's, so the
+    ' Home → My Timesheets → New Timesheet proposes the day after the user's latest sheet (here a Tuesday's, so the
     ' date is confirmed in its box whatever today is) and writes a draft sheet; Enter Time on it, clicked, books the time on
     ' it; Submit Timesheet, clicked with its entry row focused, sends it and its entry (20).
     <Fact>
@@ -260,7 +260,7 @@ Public Class BillingTimeReportsTests
         ProgramSession.Ui(Sub() entry.btnCancel.PerformClick())   ' the dialog closed
     End Sub
 
-    ' T-1: My Timesheets → a sheet clicked → Enter Time: the project and its cost code picked in their dialogs, the user's
+    ' My Timesheets → a sheet clicked → Enter Time: the project and its cost code picked in their dialogs, the user's
     ' own crew row (the resource set in My Settings) submitted: the hours land on the sheet, the project and the cost code.
     <Fact>
     Public Sub MyTimesheets_EnterTime_BooksTheUsersHoursOnTheProjectsCostCode()
@@ -269,7 +269,7 @@ Public Class BillingTimeReportsTests
         Dim labour = CInt(Row("SELECT ResourceId FROM usersettings WHERE UserId = @p0", ProgramSession.LoginName)(0))   ' the seeded user's own
         Dim sheetId = Track("timesheet", "TimeSheetId", Exec("INSERT INTO timesheet (TimeSheetDate, TimeSheetResp, TimeSheetStatus) VALUES (CURDATE(), @p0, 10)", curUser))
         Track("resourceactual", "TimeSheetId", sheetId)
-        ' T-3/T-5: the user's pay log says "Use Resource Rate": the entry (no rate of its own) is priced at the resource's 40 (the seeded rate)
+        ' The user's pay log says "Use Resource Rate": the entry (no rate of its own) is priced at the resource's 40 (the seeded rate)
         Track("hrpaylog", "HrPayLogId", Exec("INSERT INTO hrpaylog (AddCoCnId, HrPayLogStatus, HrPayLogStart, HrPayLogRate, ResourceId, ResourceRate) VALUES (@p0, 1, NOW(), 30, @p1, 1)", curUser, labour))
         ProgramSession.Ui(Sub() UserHome.titMyTimesheets.PerformItemClick())
         Dim sheets = Shown(Of frmTimeSheet)()
@@ -287,7 +287,7 @@ Public Class BillingTimeReportsTests
         ProgramSession.Ui(Sub() Shown(Of frmTimeSheet)().Close())
     End Sub
 
-    ' T-3 (Time Tracking on): Home, the project's row focused, Clock in, its cost code picked: an open entry on a draft
+    ' With Time Tracking on: Home, the project's row focused, Clock in, its cost code picked: an open entry on a draft
     ' sheet of the user and the Clock out tile. Clocking in on another code while clocked in closes the open entry and opens one
     ' on the same sheet; Clock out closes that one.
     <Fact>
@@ -320,7 +320,7 @@ Public Class BillingTimeReportsTests
         Assert.True(ProgramSession.Ui(Function() UserHome.titClockin.Visible), "Home does not offer Clock in again")
     End Sub
 
-    ' T-6: Expenses: two rows typed into the grid's new row, each committed by clicking the next: both are saved, priced.
+    ' Expenses: two rows typed into the grid's new row, each committed by clicking the next: both are saved, priced.
     <Fact>
     Public Sub Expenses_TwoTypedRows_AreSavedWithTheirTotals()
         ClickItem(CType(GetType(frmMaster).GetProperty("btnExpenses", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(main), DevExpress.XtraBars.BarItem))
@@ -342,7 +342,7 @@ Public Class BillingTimeReportsTests
         CloseDocument(expenses)
     End Sub
 
-    ' T-2: Timesheet Admin lists submitted sheets with the admin group shown; a sheet clicked shows its entries on its
+    ' Timesheet Admin lists submitted sheets with the admin group shown; a sheet clicked shows its entries on its
     ' Resources tab; Approve sets the sheet and its entries to 30.
     <Fact>
     Public Sub TimesheetAdmin_ApproveSubmittedSheet_ApprovesSheetAndEntries()
@@ -372,7 +372,7 @@ Public Class BillingTimeReportsTests
         ProgramSession.Ui(Sub() admin.Close())
     End Sub
 
-    ' T-5: Admin → Employees (opened a second time in the session) lists the contacts tracked as resources (not the others),
+    ' Admin → Employees (opened a second time in the session) lists the contacts tracked as resources (not the others),
     ' and a click on one shows its pay log; a pay rate change is added and set to use its resource's rate.
     <Fact>
     Public Sub Employees_ListsTheContactsTrackedAsResources_WithTheirPayLog()
@@ -472,7 +472,7 @@ Public Class BillingTimeReportsTests
         Return ProgramSession.Ui(Function() String.Join(vbLf, ProgramSession.AllControls(viewer).OfType(Of TextBox)().Select(Function(t) t.Text)))
     End Function
 
-    ' R-1: Reports, the stored report's row clicked: Run shows it, Run and Email puts it in an Outlook draft, Run and Export
+    ' Reports, the stored report's row clicked: Run shows it, Run and Email puts it in an Outlook draft, Run and Export
     ' writes its workbook into Exports and opens it, Edit Report opens its layout and Save to Database writes it back.
     <Fact>
     Public Sub ReportManager_RunEmailExportAndEditTheStoredReport()
@@ -517,7 +517,7 @@ Public Class BillingTimeReportsTests
         IO.Directory.Delete(outbox, True)
     End Sub
 
-    ' R-3: Dashboards, the stored dashboard's row clicked: View shows its data in a tab, Export PDF writes them, Edit opens it
+    ' Dashboards, the stored dashboard's row clicked: View shows its data in a tab, Export PDF writes them, Edit opens it
     ' in the designer, Set My Default makes it the dashboard the start shows.
     <Fact>
     Public Sub Dashboards_ViewExportEditAndSetMyDefault()
@@ -558,7 +558,7 @@ Public Class BillingTimeReportsTests
         ProgramSession.Ui(Sub() list.Close())
     End Sub
 
-    ' R-2: a report put on "Projects" and a dashboard put on "Cost Model" are buttons there that run for the project;
+    ' A report put on "Projects" and a dashboard put on "Cost Model" are buttons there that run for the project;
     ' the cost model's own "Cost Model" report button runs the report it names (none here).
     <Fact>
     Public Sub ModuleButtons_ProjectsReportAndCostModelDashboardRunForTheProject()
@@ -597,7 +597,7 @@ Public Class BillingTimeReportsTests
         CloseDocument(projects)
     End Sub
 
-    ' R-2: Home → Reports lists the Home module's reports and dashboards as tiles; a report tile runs the report, a dashboard
+    ' Home → Reports lists the Home module's reports and dashboards as tiles; a report tile runs the report, a dashboard
     ' tile opens the dashboard.
     <Fact>
     Public Sub HomeReportsTiles_RunTheModulesReportAndDashboard()

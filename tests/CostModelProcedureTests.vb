@@ -21,7 +21,7 @@ Public Class CostModelProcedureTests
         Dim labour = NewResource(task, 100, -1, 2, 40)    ' crew of 2 at 40/h; -1 is how the program's wizard stores True
         Dim equipment = NewResource(task, 200, 1, 1, 100)
         Dim material = NewResource(task, 300, 0, 30, 3)
-        ' CM-1: its quantity typed in the grid (saved, then the project calculated) to 0.5 per task unit
+        ' Its quantity typed in the grid (saved, then the project calculated) to 0.5 per task unit
         Exec("UPDATE cmoresma SET CmoResQty = 150 WHERE CmoResMaId = @p0", material)
         Run(Sub() clsCostModel.ExecuteCalcProjectDetails(prj, 0))
         Exec("UPDATE cmocosma SET CmoCosMaQ1 = @p1 WHERE CmoCosMaId = @p0", task, 400)
@@ -111,7 +111,7 @@ Public Class CostModelProcedureTests
                      ("CmoCosAccLabActCost", 240), ("CmoCosAccTotActCost", 240), ("CmoCosAccLabHrAct", 8))
     End Sub
 
-    ' PM-1 Import from Project (modTasks.ImportTasks): the source project's tasks come over open (701), a closed one too.
+    ' Import from Project (modTasks.ImportTasks): the source project's tasks come over open (701), a closed one too.
     <Fact>
     Public Sub ImportProjectTasks_CopiesTheTasksOpen()
         Dim source = NewProject()
@@ -210,7 +210,7 @@ Public Class CostModelProcedureTests
         Exec("UPDATE cmopayma SET CmoPayDe = 'Pipe run', CmoPayUm = 'LF' WHERE CmoPayId = @p0", sourcePay)
         Dim sourceTask = NewTask(sourcePay, 100, qtyPerHour:=25, hours:=4)
         NewResource(sourceTask, 100, -1, 3, 30, labour)
-        ' CM-2: the material typed to 0.5 per task unit; its stored ratio (0.1) is not what the library gets
+        ' The material typed to 0.5 per task unit; its stored ratio (0.1) is not what the library gets
         Exec("UPDATE cmoresma SET CmoResQty = 50 WHERE CmoResMaId = @p0", NewResource(sourceTask, 300, 0, 10, 4, material))
 
         ' as modCostDB.CreateWorkTaskGroup calls it (002_Prirolio/src/modCostDB.vb:455-470)

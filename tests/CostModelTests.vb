@@ -1,7 +1,7 @@
 Imports DevExpress.XtraEditors
 Imports Prirolio
 
-' The cost model jobs (jobs.md B.5) as a user runs them: a project's cost model opened from the program, its ribbon
+' The cost model jobs as a user runs them: a project's cost model opened from the program, its ribbon
 ' buttons clicked, the dialogs they show answered; the estimate read back from the instance database.
 Public Class CostModelTests
     Implements IDisposable
@@ -86,7 +86,7 @@ Public Class CostModelTests
         ProgramSession.Pump()
     End Sub
 
-    ' CM-16: Export to Excel writes the clicked grid into the project's Estimate folder and opens the workbook; Find/Replace
+    ' Export to Excel writes the clicked grid into the project's Estimate folder and opens the workbook; Find/Replace
     ' replaces the text of a task's Description picked with Layout Options > Multi-Cell Select, on screen and saved.
     <Fact>
     Public Sub ExportToExcel_WritesTheGridIntoTheEstimateFolderAndOpensIt()
@@ -161,7 +161,7 @@ Public Class CostModelTests
         AssertValues(Row("SELECT * FROM cmocosma WHERE CmoCosMaId = @p0", task("CmoCosMaId")), ("CmoCosLabCount", 0), ("CmoCosMaHr", 0))
     End Sub
 
-    ' CM-1 on a new project: the cost model of a project without pay items opens, and its first pay item is added.
+    ' On a new project: the cost model of a project without pay items opens, and its first pay item is added.
     <Fact>
     Public Sub EmptyProject_OpensCostModel_AddsTheFirstPayItem()
         Dim prj = NewProject()
@@ -171,7 +171,7 @@ Public Class CostModelTests
         Assert.Equal("Site clearing", Row("SELECT CmoPayDe FROM cmopayma WHERE PrjMaId = @p0", prj)(0))
     End Sub
 
-    ' CM-6: Calc Project prices the estimate from its resources: cost 500 on 10 units, +20 % = 60 a unit; the totals
+    ' Calc Project prices the estimate from its resources: cost 500 on 10 units, +20 % = 60 a unit; the totals
     ' the form shows follow (the header's Total Price; margins as fractions, shown as percents).
     <Fact>
     Public Sub CalcProject_PricesPayItemsAndProjectTotals()
@@ -190,7 +190,7 @@ Public Class CostModelTests
         Assert.Equal(600D, ProgramSession.Ui(Function() CDec(cm.dgvCmoPayMa.GetRowCellValue(h, "CmoPayTot"))))
     End Sub
 
-    ' CM-11: the project's cost codes opened from the cost model, a code imported from the library (ticked in its
+    ' The project's cost codes opened from the cost model, a code imported from the library (ticked in its
     ' dialog); Calc Budget hands the pay item's code down to its tasks and resources and sums the coded task
     ' quantities and resource costs into the code's budget.
     <Fact>
@@ -228,7 +228,7 @@ Public Class CostModelTests
         End Try
     End Sub
 
-    ' CM-5: Create Import Template writes the two pay items, in the pay item grid's layout, into an xlsx in the project
+    ' Create Import Template writes the two pay items, in the pay item grid's layout, into an xlsx in the project
     ' folder; Import From Template reads it back as two new pay items, each once in the grid (the ids the database
     ' gives them are past the ones the table proposed).
     <Fact>
@@ -255,7 +255,7 @@ Public Class CostModelTests
         End Try
     End Sub
 
-    ' CM-12: Pay Item Resource Hours previews each pay item's labor hours; asked, it exports the report into the
+    ' Pay Item Resource Hours previews each pay item's labor hours; asked, it exports the report into the
     ' project's Estimate folder.
     <Fact>
     Public Sub PayItemResourceHours_PreviewedThenExportedIntoTheEstimateFolder()
@@ -282,7 +282,7 @@ Public Class CostModelTests
         End Try
     End Sub
 
-    ' CM-1/2: deleting a work task (its row chosen in the task grid, the question answered Yes) deletes its
+    ' Deleting a work task (its row chosen in the task grid, the question answered Yes) deletes its
     ' resources with it and reprices the pay item from the task that is left.
     <Fact>
     Public Sub DeleteWorkTask_TakesItsResources_RepricesThePayItem()
@@ -311,7 +311,7 @@ Public Class CostModelTests
         AssertValues(Row("SELECT * FROM cmopayma WHERE CmoPayId = @p0", pay), ("CmoPayCostTot", 30))
     End Sub
 
-    ' CM-1/2: Add Resources on a work task: the library resource ticked in the dialog becomes a resource of the task.
+    ' Add Resources on a work task: the library resource ticked in the dialog becomes a resource of the task.
     <Fact>
     Public Sub AddResources_TickedInTheLibrary_AddsThemToTheTask()
         Dim prj = NewProject()
@@ -327,7 +327,7 @@ Public Class CostModelTests
         Assert.Single(Rows("SELECT * FROM cmoresma WHERE CmoCosMaId = @p0 AND CmoResLiId = @p1", task, libRes))
     End Sub
 
-    ' CM-9: a soft cost taken from the library (Import Soft Cost) is priced at once: 10 % of the labour, added to the
+    ' A soft cost taken from the library (Import Soft Cost) is priced at once: 10 % of the labour, added to the
     ' task, the pay item and the project cost.
     <Fact>
     Public Sub ImportSoftCost_FromLibrary_AddsItsShareToTheEstimate()
@@ -351,7 +351,7 @@ Public Class CostModelTests
         AssertValues(Row("SELECT * FROM prjma WHERE PrjMaId = @p0", prj), ("PrjSoftCost", 100), ("PrjMaTotCost", 1600))
     End Sub
 
-    ' CM-10: Resource Pricing ▸ Materials lists each library material the project uses once; a new rate entered there
+    ' Resource Pricing ▸ Materials lists each library material the project uses once; a new rate entered there
     ' goes to every use of it in the project and reprices the estimate. A fuel rate typed in Project Fuel is saved (its
     ' change handler posts the row once and reprices).
     <Fact>
@@ -461,7 +461,7 @@ Public Class CostModelTests
         Next
     End Function
 
-    ' CM-1: a pay item copied in one project's cost model and pasted into another's comes over with its tasks and
+    ' A pay item copied in one project's cost model and pasted into another's comes over with its tasks and
     ' resources, renumbered after the target's items and priced.
     <Fact>
     Public Sub CopyPayItem_PasteIntoAnotherProject_CopiesTasksAndResources()
@@ -489,7 +489,7 @@ Public Class CostModelTests
         Assert.True(ProgramSession.Ui(Function() into.dgvCmoPayMa.LocateByValue("CmoPayId", copy("CmoPayId")) >= 0), "the copy shows in the target's grid")
     End Sub
 
-    ' CM-7: a work task sent to the cost database (Update Cost DB on the clicked task) becomes a library task with its
+    ' A work task sent to the cost database (Update Cost DB on the clicked task) becomes a library task with its
     ' production and resources; once the library task changes, Update Cost DB Work Tasks brings the change back.
     <Fact>
     Public Sub WorkTask_SentToCostDb_ThenUpdatedFromIt()
@@ -516,7 +516,7 @@ Public Class CostModelTests
         AssertValues(Row("SELECT * FROM cmoresma WHERE CmoCosMaId = @p0", task), ("CmoResLiId", material), ("CmoResQty", 50), ("CmoResTotal", 200))
     End Sub
 
-    ' CM-13: Calc Route measures each located pay item from the project (the maps service answers from its address
+    ' Calc Route measures each located pay item from the project (the maps service answers from its address
     ' table) and hands the minutes to the tasks timed by the route: 12 loads at 8.3 minutes are 1.66 hours.
     <Fact>
     Public Sub CalcRoute_StoresMilesAndMinutes_RouteTimedTaskTakesTheHours()
@@ -542,7 +542,7 @@ Public Class CostModelTests
         End Try
     End Sub
 
-    ' Q-3 (resource quotes): Quote Sync writes the vendor's quote line under the RFQ (the database numbering it past the id
+    ' Resource quotes: Quote Sync writes the vendor's quote line under the RFQ (the database numbering it past the id
     ' the program proposes); the vendor's price typed on that line and the vendor awarded: the project's resource of that
     ' library item takes the quoted rate, 100 CY at 26 = 2,600.
     <Fact>
@@ -571,7 +571,7 @@ Public Class CostModelTests
         AssertValues(Row("SELECT * FROM cmoresma WHERE CmoResMaId = @p0", res), ("CmoResRate", 26), ("CmoResTotal", 2600))
     End Sub
 
-    ' CM-8: Assign Cost Codes on the clicked pay item: the code clicked in the project's cost codes goes to the pay item,
+    ' Assign Cost Codes on the clicked pay item: the code clicked in the project's cost codes goes to the pay item,
     ' its task and its resource.
     <Fact>
     Public Sub AssignCostCodes_ToPayItem_ReachesItsTasksAndResources()
@@ -593,7 +593,7 @@ Public Class CostModelTests
         Assert.Equal(code, CInt(Row("SELECT CmoCosAccId FROM cmoresma WHERE CmoResMaId = @p0", res)(0)))
     End Sub
 
-    ' CM-8: Assign Phase on a pay item: a phase typed into the dialog's new-item row is saved once the row is left; picked,
+    ' Assign Phase on a pay item: a phase typed into the dialog's new-item row is saved once the row is left; picked,
     ' it goes to the pay item, its tasks and resources.
     <Fact>
     Public Sub AssignPhase_ToPayItem_ReachesItsTasksAndResources()

@@ -2,7 +2,7 @@ Imports Prirolio
 Imports DevExpress.XtraBars
 Imports DevExpress.XtraGrid.Views.Grid
 
-' B.11 Cost DB libraries & historical data, B.12 Admin settings & lookup lists (notes/jobs.md): each job started from
+' Cost DB libraries & historical data, Admin settings & lookup lists: each job started from
 ' frmMaster's ribbon as a user starts it, rows entered in the program's grids, what they wrote read back.
 Public Class LibrariesAdminTests
     Implements IDisposable
@@ -87,7 +87,7 @@ Public Class LibrariesAdminTests
         Return ProgramSession.Ui(Function() g.RowCount - 1)
     End Function
 
-    ' L-5/6/9: cost codes, soft costs, default phases, units of measure and fuel: a row entered in each library's grid is
+    ' Cost codes, soft costs, default phases, units of measure and fuel: a row entered in each library's grid is
     ' saved with the id the form gives it once the row is left; typed into the new-item row, a look-up picked there (a
     ' cost code's trade, a unit's type) keeps its item's id.
     <Fact>
@@ -130,7 +130,7 @@ Public Class LibrariesAdminTests
         Close(fuel)
     End Sub
 
-    ' L-2 and L-3: a new work task entered through New Work Task (its edit form) goes into the library. A work task group
+    ' A new work task entered through New Work Task (its edit form) goes into the library. A work task group
     ' is made as the program makes one: a past pay item sent to the cost database (Pay Item History > Update Cost DB);
     ' the group, listed under Work Task Groups, takes the new task through Add Work Task (the library as a dialog).
     <Fact>
@@ -164,7 +164,7 @@ Public Class LibrariesAdminTests
         Dim groupId = Track("worktask_group", "Id", CInt(Row("SELECT CmoPayLibId FROM cmopayma WHERE CmoPayId = @p0", pay)(0)))
         Track("worktask_group_tasks", "WorkTaskGroupId", groupId)
         Dim digTask = Track("cmocoslib", "CmoCosLibId", CInt(Row("SELECT WorkTaskId FROM worktask_group_tasks WHERE WorkTaskGroupId = @p0", groupId)(0)))
-        Assert.Equal(2, CInt(Row("SELECT CmoCosLibTde FROM cmocoslib WHERE CmoCosLibId = @p0", digTask)(0)))   ' CM-3: its pay item's trade
+        Assert.Equal(2, CInt(Row("SELECT CmoCosLibTde FROM cmocoslib WHERE CmoCosLibId = @p0", digTask)(0)))   ' its pay item's trade
         Assert.Equal(Tag, CStr(Row("SELECT GroupDescription FROM worktask_group WHERE Id = @p0", groupId)(0)))
         Close(history)
 
@@ -182,7 +182,7 @@ Public Class LibrariesAdminTests
         Close(groups)
     End Sub
 
-    ' L-1: New Resource, filled in as a user does: the type ticked, the trade picked in its dialog, Finish without a
+    ' New Resource, filled in as a user does: the type ticked, the trade picked in its dialog, Finish without a
     ' description refused with the program's message; the description, rate and unit typed, Finish adds the resource.
     <Fact>
     Public Sub ResourceLibrary_NewResourceWizard_RefusesNoDescription_ThenAddsTheResource()
@@ -232,7 +232,7 @@ Public Class LibrariesAdminTests
         Return Nothing
     End Function
 
-    ' L-4: a project's cost model > Pay Item Library opens the editable library, the pay items of the Cost DB project
+    ' A project's cost model > Pay Item Library opens the editable library, the pay items of the Cost DB project
     ' (instance setting "Default Cost DB"); Import from Excel fills it from a workbook's LibraryPayItems sheet, a
     ' description typed in its grid is saved when the row is left, and Delete takes the selected row from the database.
     <Fact>
@@ -273,7 +273,7 @@ Public Class LibrariesAdminTests
         Close(costModel)
     End Sub
 
-    ' L-7: Trades > Import Master Format: the Master Format entry picked in the dialog (one of the seed's) becomes a trade
+    ' Trades > Import Master Format: the Master Format entry picked in the dialog (one of the seed's) becomes a trade
     ' with its code.
     <Fact>
     Public Sub Trades_ImportFromMasterFormat_AddsTheTrade()
@@ -311,7 +311,7 @@ Public Class LibrariesAdminTests
         Close(trades)
     End Sub
 
-    ' L-8 (and the entity lists of AD-3): a scope group added in Scope Groups, then a scope of that group in the scope
+    ' A scope group added in Scope Groups, then a scope of that group in the scope
     ' library, numbered within its group.
     <Fact>
     Public Sub Scopes_NewGroupThenScopeOfThatGroup_IsNumberedAndSaved()
@@ -334,7 +334,7 @@ Public Class LibrariesAdminTests
         Close(scopes)
     End Sub
 
-    ' L-10: Pay Item History: a search by description lists the matching pay items of past estimates with their project.
+    ' Pay Item History: a search by description lists the matching pay items of past estimates with their project.
     <Fact>
     Public Sub PayItemHistory_SearchByDescription_ListsPastPayItems()
         Dim pay = NewPayItem(Project(), 5, 0)
@@ -350,7 +350,7 @@ Public Class LibrariesAdminTests
         Close(history)
     End Sub
 
-    ' L-11: Work Task History: a past estimate's task found by description and assigned to a library work task takes the
+    ' Work Task History: a past estimate's task found by description and assigned to a library work task takes the
     ' library task's id and trade.
     <Fact>
     Public Sub WorkTaskHistory_AssignToLibraryTask_SetsLibraryIdAndTrade()
@@ -377,7 +377,7 @@ Public Class LibrariesAdminTests
         Close(history)
     End Sub
 
-    ' L-11: Work Task History > Update Cost DB: a past estimate's task goes into the library with its trade's code, and
+    ' Work Task History > Update Cost DB: a past estimate's task goes into the library with its trade's code, and
     ' the task is linked to that library task.
     <Fact>
     Public Sub WorkTaskHistory_UpdateCostDb_AddsTheTaskToTheLibraryWithItsTrade()
@@ -398,7 +398,7 @@ Public Class LibrariesAdminTests
         Close(history)
     End Sub
 
-    ' L-12: Resource Quote History lists the vendor quotes a library resource got, found by the resource's description.
+    ' Resource Quote History lists the vendor quotes a library resource got, found by the resource's description.
     <Fact>
     Public Sub ResourceQuoteHistory_SearchByResource_ListsItsQuotes()
         Dim prj = Project()
@@ -415,7 +415,7 @@ Public Class LibrariesAdminTests
         Close(history)
     End Sub
 
-    ' AD-3: the project lookup lists: a project status, a project type, a project folder and a project stage (an entity
+    ' The project lookup lists: a project status, a project type, a project folder and a project stage (an entity
     ' list) entered in their grids are saved with the ids the forms give them. A status that a project uses is not
     ' deleted: the database refuses, the save says why (UpdateDatatable's message for a referenced row) and the row stays.
     <Fact>
@@ -449,7 +449,7 @@ Public Class LibrariesAdminTests
         Close(stages)
     End Sub
 
-    ' AD-1: Users > Edit User opens the user's settings; a setting changed in its grid is saved for that user.
+    ' Users > Edit User opens the user's settings; a setting changed in its grid is saved for that user.
     <Fact>
     Public Sub Users_EditUser_SettingChangedIsSavedForThatUser()
         Dim contact = Track("addcocn", "AddCoCnId", Exec("INSERT INTO addcocn (AddCnFn, AddCnLn) VALUES ('Test', @p0)", Tag))
@@ -484,7 +484,7 @@ Public Class LibrariesAdminTests
         Close(users)
     End Sub
 
-    ' AD-2: Company Settings lists the instance settings; a value changed in its grid is what the program reads next.
+    ' Company Settings lists the instance settings; a value changed in its grid is what the program reads next.
     <Fact>
     Public Sub CompanySettings_ValueChangedInGrid_IsTheInstanceSetting()
         Exec("INSERT INTO settings_instance (SettingId, SettingModule, SettingValue, SettingDataType) VALUES (@p0, 'Test', 'before', 'Text')", Tag)
@@ -497,7 +497,7 @@ Public Class LibrariesAdminTests
         Close(settings)
     End Sub
 
-    ' AD-2: each setting of Company Settings edits in the editor the screen picks for its row: a Boolean setting in a check
+    ' Each setting of Company Settings edits in the editor the screen picks for its row: a Boolean setting in a check
     ' box ticked for "1" that stores "1" or "0", Project Submit Status in a list of the project statuses by name that
     ' stores the status's id.
     <Fact>
@@ -533,7 +533,7 @@ Public Class LibrariesAdminTests
         End Try
     End Sub
 
-    ' AD-2: a project setting typed into Company Settings > Project Settings from its ID column is saved; a wrong ID is
+    ' A project setting typed into Company Settings > Project Settings from its ID column is saved; a wrong ID is
     ' refused once and the row can still be typed.
     <Fact>
     Public Sub CompanySettings_ProjectSettingTypedFromItsIdColumn_IsSaved()
@@ -557,7 +557,7 @@ Public Class LibrariesAdminTests
         End Try
     End Sub
 
-    ' AD-5: an error in a screen (here thrown once by a click on the Exceptions list's Refresh) is recorded by the program's
+    ' An error in a screen (here thrown once by a click on the Exceptions list's Refresh) is recorded by the program's
     ' own handler: the user is told, the error shows in the company's Exceptions list and in View Logs, and one deleted
     ' there leaves the system database.
     <Fact>
@@ -604,7 +604,7 @@ Public Class LibrariesAdminTests
         Throw New InvalidOperationException(message)
     End Sub
 
-    ' AD-6: the hidden Prirolio Admin page (Ctrl+Shift+P, 2, 6) > SQL Updates: a statement typed in as a new row runs on
+    ' The hidden Prirolio Admin page (Ctrl+Shift+P, 2, 6) > SQL Updates: a statement typed in as a new row runs on
     ' Run SQL Update, and its result is recorded for the company and instance.
     <Fact>
     Public Sub SqlUpdates_StatementTypedIn_RunsAndItsResultIsRecorded()
@@ -634,7 +634,7 @@ Public Class LibrariesAdminTests
         End Try
     End Sub
 
-    ' AD-8: a grid's layout (here a column hidden in Cost Codes) is saved with the grid's layout row on closing, comes back
+    ' A grid's layout (here a column hidden in Cost Codes) is saved with the grid's layout row on closing, comes back
     ' on the next opening, and the layout is listed in Grid Layouts.
     <Fact>
     Public Sub GridLayout_SavedOnClosing_IsRestoredOnOpening()

@@ -35,7 +35,7 @@ Public Class OutsideHostsTests
         Return condition()
     End Function
 
-    ' EM-1: a send fills the shared recipient and attachment tables and calls SendOutlookEmail; classic Outlook
+    ' A send fills the shared recipient and attachment tables and calls SendOutlookEmail; classic Outlook
     ' shows the draft with its attachments.
     <Fact>
     Public Sub SendOutlookEmail_ShowsDraftWithRecipientsAndAttachments()
@@ -60,7 +60,7 @@ Public Class OutsideHostsTests
         Assert.Equal(0, ProgramSession.Ui(Function() dtEmailTo.Rows.Count + dtEmailAttList.Rows.Count))
     End Sub
 
-    ' PM-1 / EM-2: Tasks > Send Summary mails the summary of the task the user clicked to the user and the notify
+    ' Tasks > Send Summary mails the summary of the task the user clicked to the user and the notify
     ' address, over the connection SmtpSetup makes from the instance's SMTP settings (STARTTLS, AUTH).
     <Fact>
     Public Sub Tasks_SendSummary_MailsClickedTaskOverSmtp()
@@ -100,7 +100,7 @@ Public Class OutsideHostsTests
         Assert.Contains(task, msg.HtmlBody)
     End Sub
 
-    ' EM-1: with the user setting "New Outlook", Contacts > Send Email to the picked contacts signs in to Microsoft (the
+    ' With the user setting "New Outlook", Contacts > Send Email to the picked contacts signs in to Microsoft (the
     ' browser's part: the open handler follows the sign-in page, whose redirect brings the code to the program's
     ' listener) and sends the mail through Graph's me/sendMail.
     <Fact>
@@ -140,7 +140,7 @@ Public Class OutsideHostsTests
         Assert.Equal({"admin@example.com", "mail.tester@example.com"}, sent("message")("toRecipients").Select(Function(t) CStr(t("emailAddress")("address"))))
     End Sub
 
-    ' EM-1: with "New Outlook", answering No to the Microsoft sign-in opens a mailto link to the picked contact instead.
+    ' With "New Outlook", answering No to the Microsoft sign-in opens a mailto link to the picked contact instead.
     <Fact>
     Public Sub NewOutlook_SendEmailByMailto_OpensTheMailLink()
         Dim main = ProgramSession.Main
@@ -163,7 +163,7 @@ Public Class OutsideHostsTests
         End Try
     End Sub
 
-    ' I-4: Test Connection on the main window reads health, logs in with the configured credentials and reads "me".
+    ' Test Connection on the main window reads health, logs in with the configured credentials and reads "me".
     <Fact>
     Public Sub TestConnection_ReadsHealthLogsInAndReadsMe()
         Dim main = ProgramSession.Main
@@ -197,7 +197,7 @@ Public Class OutsideHostsTests
         End Try
     End Sub
 
-    ' P-7/CM-13: distance and travel time between two addresses, each geocoded first; the address book's
+    ' Distance and travel time between two addresses, each geocoded first; the address book's
     ' coordinates go through GoogleGeocodingService.
     <Fact>
     Public Sub GoogleMaps_GeocodesAddressesAndMeasuresDistance()
@@ -222,7 +222,7 @@ Public Class OutsideHostsTests
         End Try
     End Sub
 
-    ' CM-3/CM-4: the takeoff import screen lists the items of PlanSwift's open job (folders walked, zero
+    ' The takeoff import screen lists the items of PlanSwift's open job (folders walked, zero
     ' quantities left out) as pay items or as work items.
     <Theory>
     <InlineData("Pay Item", "CmoPayDe", "CmoPayQt", "CmoPayUm")>
@@ -326,7 +326,7 @@ Public Class OutsideHostsTests
         Assert.True(ProgramSession.Ui(Function() main.Visible))
     End Sub
 
-    ' I-1: Sage assemblies: pick a SQL Server connection in the data connections dialog; the server is not there, so
+    ' Sage assemblies: pick a SQL Server connection in the data connections dialog; the server is not there, so
     ' the screen says it could not connect and stays usable.
     <Fact>
     Public Sub SageAssemblies_UnreachableServer_SaysCouldNotConnect()
@@ -369,7 +369,7 @@ Public Class OutsideHostsTests
         End Using
     End Sub
 
-    ' D-1: the company document library opens a stored PDF in the program's PDF viewer.
+    ' The company document library opens a stored PDF in the program's PDF viewer.
     <Fact>
     Public Sub Documents_OpenStoredPdf_ShowsItAsDocument()
         Dim main = ProgramSession.Main

@@ -10,7 +10,7 @@ Public NotInheritable Class ProgramSession
     Private Shared hooked As Boolean
     Public Shared ReadOnly Messages As New List(Of String)
     Public Shared ReadOnly Answers As New Queue(Of DialogResult)
-    ' The log-in offers the user's instances (S-1): the session records their descriptions and chooses Instance.
+    ' The log-in offers the user's instances: the session records their descriptions and chooses Instance.
     Public Shared Instance As String = "prirolio_demo"
     ' The login the session answers with; a test class may set another before its first Main.
     Public Shared LoginName As String = "admin@example.com"

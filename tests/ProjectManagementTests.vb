@@ -95,7 +95,7 @@ Public Class ProjectManagementTests
         Return dir
     End Function
 
-    ' PM-1: Home > Tasks lists every project's open tasks; a task typed into the grid is saved as an open task of the user,
+    ' Home > Tasks lists every project's open tasks; a task typed into the grid is saved as an open task of the user,
     ' without a project, and Refresh still lists it.
     <Fact>
     Public Sub Tasks_NewTaskInGrid_IsSavedOpenForUser()
@@ -119,7 +119,7 @@ Public Class ProjectManagementTests
         End Try
     End Sub
 
-    ' PM-1 rule: the user picks the status "Closed" for a task: its completed date is stamped, and both are saved.
+    ' Rule: the user picks the status "Closed" for a task: its completed date is stamped, and both are saved.
     <Fact>
     Public Sub Tasks_ClosingTask_StampsCompletedDate()
         Dim prj = NewProject()
@@ -138,7 +138,7 @@ Public Class ProjectManagementTests
         End Try
     End Sub
 
-    ' PM-1: Tasks > Preview Task Summary shows the summary of the task the user clicked (its status in the header).
+    ' Tasks > Preview Task Summary shows the summary of the task the user clicked (its status in the header).
     <Fact>
     Public Sub Tasks_PreviewTaskSummary_ShowsClickedTask()
         Dim prj = NewProject()
@@ -159,7 +159,7 @@ Public Class ProjectManagementTests
         End Try
     End Sub
 
-    ' PM-2: Project Home > Contacts > Add Contact puts the picked contact on the project team, also after a company
+    ' Project Home > Contacts > Add Contact puts the picked contact on the project team, also after a company
     ' (a team row without a contact, as Add Company leaves it).
     <Fact>
     Public Sub ProjectTeam_AddContact_SavesTeamMember()
@@ -180,7 +180,7 @@ Public Class ProjectManagementTests
         End Try
     End Sub
 
-    ' PM-2: Contacts > Export Emails writes the team's e-mail list into the project's Setup folder and opens the folder.
+    ' Contacts > Export Emails writes the team's e-mail list into the project's Setup folder and opens the folder.
     <Fact>
     Public Sub ProjectTeam_ExportEmails_WritesTheListIntoTheSetupFolder()
         Dim prj = NewProject()
@@ -200,7 +200,7 @@ Public Class ProjectManagementTests
         End Try
     End Sub
 
-    ' PM-3: Home > RFI > New RFI asks for the project, subject and description and saves the RFI.
+    ' Home > RFI > New RFI asks for the project, subject and description and saves the RFI.
     <Fact>
     Public Sub Rfi_NewRfi_SavesSubjectDescriptionForPickedProject()
         Dim prj = NewProject()
@@ -221,7 +221,7 @@ Public Class ProjectManagementTests
         End Try
     End Sub
 
-    ' PM-3: RFI > Send on Project Home writes the RFI's PDF into the project's RFI folder for the draft.
+    ' RFI > Send on Project Home writes the RFI's PDF into the project's RFI folder for the draft.
     <Fact>
     Public Sub Rfi_Send_WritesThePdfIntoTheProjectsRfiFolder()
         Dim prj = NewProject()
@@ -240,7 +240,7 @@ Public Class ProjectManagementTests
         End Try
     End Sub
 
-    ' PM-4: Home > Submittals > New Submittal asks for the project and description and saves a submittal due now.
+    ' Home > Submittals > New Submittal asks for the project and description and saves a submittal due now.
     <Fact>
     Public Sub Submittals_NewSubmittal_SavesForPickedProject()
         Dim prj = NewProject()
@@ -300,7 +300,7 @@ Public Class ProjectManagementTests
         End Try
     End Sub
 
-    ' PM-5: Home > Dig Notices (811) > New Bluestake asks for the project and description and saves the notice.
+    ' Home > Dig Notices (811) > New Bluestake asks for the project and description and saves the notice.
     <Fact>
     Public Sub DigNotices_NewNotice_SavesForPickedProject()
         Dim prj = NewProject()
@@ -355,7 +355,7 @@ Public Class ProjectManagementTests
         End Try
     End Sub
 
-    ' PM-6: Project Home > Credentials: an account typed into the grid for a user picked from the list is saved for the
+    ' Project Home > Credentials: an account typed into the grid for a user picked from the list is saved for the
     ' project; Account List shows the project's accounts with the project named in the footer, User Accounts the
     ' accounts of the clicked row's user.
     <Fact>
@@ -388,7 +388,7 @@ Public Class ProjectManagementTests
         End Try
     End Sub
 
-    ' W-1: Home > Asset Tree: two assets typed one after the other are saved at the top level, and an edit of the first
+    ' Home > Asset Tree: two assets typed one after the other are saved at the top level, and an edit of the first
     ' is saved too (each save on its own connection, under the id the program gave the row).
     <Fact>
     Public Sub AssetTree_TwoTypedAssetsAndAnEdit_AreSaved()
@@ -411,7 +411,7 @@ Public Class ProjectManagementTests
         End Try
     End Sub
 
-    ' W-1: the tree shows a level-2 asset under its parent (AssetMaParent).
+    ' The tree shows a level-2 asset under its parent (AssetMaParent).
     <Fact>
     Public Sub AssetTree_ChildAsset_ShowsUnderItsParent()
         Dim parent = DbFixture.Track("asset_ma", "AssetMaId", CInt(DbFixture.Scalar("SELECT IFNULL(MAX(AssetMaId), 10000) + 1 FROM asset_ma")))

@@ -2,7 +2,7 @@ Imports System.Reflection
 Imports MySqlConnector
 Imports Prirolio
 
-' B.3 Projects: the Projects tab (frmPrjUser) and what its ribbon starts, driven as a user drives it.
+' Projects: the Projects tab (frmPrjUser) and what its ribbon starts, driven as a user drives it.
 Public Class ProjectTests
     ' A project row of the test's own, with the given status.
     Private Shared Function NewProject(name As String, Optional status As Integer = 1) As Integer
@@ -98,7 +98,7 @@ Public Class ProjectTests
         Return If(IO.File.Exists(log), IO.File.ReadAllLines(log), {})
     End Function
 
-    ' P-1: the status links of the nav bar filter the project grid and recount the statuses, not the stages; the margin,
+    ' The status links of the nav bar filter the project grid and recount the statuses, not the stages; the margin,
     ' stored as a share, shows as a percentage. A name typed into a project's cell is saved once another row is clicked
     ' (the grid's change handler posts the row once).
     <Fact>
@@ -128,7 +128,7 @@ Public Class ProjectTests
         End Try
     End Sub
 
-    ' P-2: "Add New Project" opens the project dialog; Save and Close writes the project and, with the seeded "Project
+    ' "Add New Project" opens the project dialog; Save and Close writes the project and, with the seeded "Project
     ' Folders" on, makes its folders under the user's directory (where RFI, Submittals and the cost model write).
     <Fact>
     Public Sub Create_AddNewProjectSavesTheProject()
@@ -161,7 +161,7 @@ Public Class ProjectTests
         End Try
     End Sub
 
-    ' P-2: "New Prj w/Old No." keeps the number the user types for the new project.
+    ' "New Prj w/Old No." keeps the number the user types for the new project.
     <Fact>
     Public Sub Create_NewProjectWithOldNumberKeepsTheTypedNumber()
         Dim number = 800000 + New Random().Next(99999)
@@ -185,7 +185,7 @@ Public Class ProjectTests
         End Try
     End Sub
 
-    ' P-3: "Edit Project" opens the focused project in the dialog; Save and Close writes the change.
+    ' "Edit Project" opens the focused project in the dialog; Save and Close writes the change.
     <Fact>
     Public Sub Edit_EditProjectSavesTheChangedFields()
         Dim id = NewProject("P3 edit " & Guid.NewGuid().ToString("N").Substring(0, 8))
@@ -217,7 +217,7 @@ Public Class ProjectTests
         Return (grid, row)
     End Function
 
-    ' P-3b: "Edit Project" lists the project's settings on its Project Settings tab (the value rows the sync writes for
+    ' "Edit Project" lists the project's settings on its Project Settings tab (the value rows the sync writes for
     ' each project setting); a Boolean setting is a check box, and a click stores the other value for the project once
     ' Save and Close posts the row. A new project's settings, reloaded after its first Save, show the same way.
     <Fact>
@@ -254,7 +254,7 @@ Public Class ProjectTests
         End Try
     End Sub
 
-    ' P-4: Project Tools updates status, stage, lead estimator and project manager of the selected projects.
+    ' Project Tools updates status, stage, lead estimator and project manager of the selected projects.
     <Fact>
     Public Sub BulkUpdate_StatusStageEstimatorAndManagerAreWrittenToSelectedProjects()
         Dim id = NewProject("P4 bulk " & Guid.NewGuid().ToString("N").Substring(0, 8))
@@ -295,7 +295,7 @@ Public Class ProjectTests
         End Try
     End Sub
 
-    ' P-5: "Delete Project" asks for the project's password (its number unless one is set); a wrong one keeps the project.
+    ' "Delete Project" asks for the project's password (its number unless one is set); a wrong one keeps the project.
     <Fact>
     Public Sub Delete_NeedsTheProjectPassword()
         Dim id = NewProject("P5 delete " & Guid.NewGuid().ToString("N").Substring(0, 8))
@@ -320,7 +320,7 @@ Public Class ProjectTests
         End Try
     End Sub
 
-    ' P-6: "Create/Update Prj Directory" names the project's folder, makes it under the user's directory with the folders
+    ' "Create/Update Prj Directory" names the project's folder, makes it under the user's directory with the folders
     ' of the template (named as the folder settings) and opens it.
     <Fact>
     Public Sub Folders_CreateProjectDirectoryMakesAndOpensTheFolder()
@@ -342,7 +342,7 @@ Public Class ProjectTests
         End Try
     End Sub
 
-    ' P-7/8: "Plan Room" and "Map Link" open the project's plan room link and a map of its address in the browser.
+    ' "Plan Room" and "Map Link" open the project's plan room link and a map of its address in the browser.
     <Fact>
     Public Sub Links_PlanRoomAndMapOpenInTheBrowser()
         Dim id = NewProject("P7 links " & Guid.NewGuid().ToString("N").Substring(0, 8))
@@ -363,7 +363,7 @@ Public Class ProjectTests
         End Try
     End Sub
 
-    ' P-7/8: "Map Link" on a project with coordinates opens the map at them.
+    ' "Map Link" on a project with coordinates opens the map at them.
     <Fact>
     Public Sub Links_MapOfProjectWithCoordinatesOpensAtThem()
         Dim id = NewProject("P8 coordinates " & Guid.NewGuid().ToString("N").Substring(0, 8))
@@ -379,7 +379,7 @@ Public Class ProjectTests
         End Try
     End Sub
 
-    ' P-11: "Pay Item Resources" of a project without folders makes them when the user agrees and exports the report
+    ' "Pay Item Resources" of a project without folders makes them when the user agrees and exports the report
     ' into its Estimate folder; its pricing part prints the estimate's margin (a share) as a percentage.
     <Fact>
     Public Sub Reports_PayItemResourcesExportsIntoTheEstimateFolder()
@@ -414,7 +414,7 @@ Public Class ProjectTests
         Return CType(FindForm(Function(x) TypeOf x Is frmPrjBidResults AndAlso x.Text.EndsWith(company)), frmPrjBidResults)
     End Function
 
-    ' P-9: "Bid Results": each new bidder gets an item for each pay item; one bidder's prices typed, the other's pasted
+    ' "Bid Results": each new bidder gets an item for each pay item; one bidder's prices typed, the other's pasted
     ' from Excel, each bid calculated; "Process Bid Results" sets each pay item's average, lowest and highest bid.
     <Fact>
     Public Sub BidResults_TwoBiddersPricedThenProcessed()
@@ -465,7 +465,7 @@ Public Class ProjectTests
         End Try
     End Sub
 
-    ' P-10: "Clean" removes the project's work tasks whose pay item is gone, and resources whose work task is gone.
+    ' "Clean" removes the project's work tasks whose pay item is gone, and resources whose work task is gone.
     <Fact>
     Public Sub Clean_RemovesCostRowsWhoseParentIsGone()
         Dim id = NewProject("P10 clean " & Guid.NewGuid().ToString("N").Substring(0, 8))
@@ -487,7 +487,7 @@ Public Class ProjectTests
         End Try
     End Sub
 
-    ' P-11: "Prj Info" previews the project's information report.
+    ' "Prj Info" previews the project's information report.
     <Fact>
     Public Sub Reports_PrjInfoPreviewsTheProject()
         Dim name = "P11 report " & Guid.NewGuid().ToString("N").Substring(0, 8)
@@ -505,7 +505,7 @@ Public Class ProjectTests
         End Try
     End Sub
 
-    ' P-12: "Project Management" opens the project's home; a name typed in its details is saved to the project once the
+    ' "Project Management" opens the project's home; a name typed in its details is saved to the project once the
     ' user clicks outside the details.
     <Fact>
     Public Sub ProjectManagement_OpensProjectHomeAndSavesDetails()

@@ -1,6 +1,6 @@
 ﻿Imports Prirolio
 
-' Jobs of quotes / RFQ (Q-*), proposals (PR-*) and change orders (CO-*), started through the program on a project
+' Jobs of quotes / RFQ, proposals and change orders, started through the program on a project
 ' of their own; the recipient is the seeded address-book contact 1.
 Public Class QuotesProposalsChangeOrdersTests
     Implements IDisposable
@@ -89,7 +89,7 @@ Public Class QuotesProposalsChangeOrdersTests
     End Sub
 
     <Fact>
-    Public Sub PR1_AddProposal_WritesRecipientRow_DeleteRemovesOnlyTheSelectedOne()
+    Public Sub AddProposal_WritesRecipientRow_DeleteRemovesOnlyTheSelectedOne()
         Dim prj = NewBiddingProject("Proposal recipients")
         Dim f = OpenProposals(prj)
         Try
@@ -110,7 +110,7 @@ Public Class QuotesProposalsChangeOrdersTests
     End Sub
 
     <Fact>
-    Public Sub PR2_ImportScopes_CopiesTheCheckedLibraryScopeNumbered()
+    Public Sub ImportScopes_CopiesTheCheckedLibraryScopeNumbered()
         Dim prj = NewBiddingProject("Proposal scopes")
         Dim text = "Test exclusion " & Guid.NewGuid().ToString("N")
         Exec("INSERT INTO prjproscopesstd (PrjProScopeStdId, PrjProScopeStdDe, PrjProScopeStdDefault, PrjProScopeStdType) " &
@@ -137,9 +137,9 @@ Public Class QuotesProposalsChangeOrdersTests
         End Try
     End Sub
 
-    ' PR-2: two scopes typed in the new row without a type: each takes the type it is numbered for and is clicked again.
+    ' Two scopes typed in the new row without a type: each takes the type it is numbered for and is clicked again.
     <Fact>
-    Public Sub PR2_ScopesTypedWithoutAType_AreNumberedInTheirTypeAndCanBeClicked()
+    Public Sub ScopesTypedWithoutAType_AreNumberedInTheirTypeAndCanBeClicked()
         Dim prj = NewBiddingProject("Typed scopes")
         Dim f = OpenProposals(prj)
         Try
@@ -157,11 +157,11 @@ Public Class QuotesProposalsChangeOrdersTests
         End Try
     End Sub
 
-    ' PR-3 (with "Proposal Pricing" on): two recipients' proposals added; on the second, a proposal of chosen items
+    ' With "Proposal Pricing" on: two recipients' proposals added; on the second, a proposal of chosen items
     ' clicked, Select Pay Items puts the two pay items picked in its list; a proposal unit price typed for each gives
     ' each item its total and that proposal its price (the first keeps its own).
     <Fact>
-    Public Sub PR3_SelectPayItems_TwoTypedPricesPriceTheProposal()
+    Public Sub SelectPayItems_TwoTypedPricesPriceTheProposal()
         Dim prj = NewBiddingProject("Proposal pricing")
         For Each p In {({"10", "Paving"}, 10), ({"20", "Curb"}, 4)}
             Exec("INSERT INTO cmopayma (PrjMaId, CorMaId, CmoPayNo, CmoPayDe, CmoPayQt, CmoPayUp, PayItemType, CmoPaySt, CmoPayType) VALUES (@p0, 0, @p1, @p2, @p3, 1, 1, 1, 1)", prj, p.Item1(0), p.Item1(1), p.Item2)
@@ -214,11 +214,11 @@ Public Class QuotesProposalsChangeOrdersTests
         End Try
     End Sub
 
-    ' PR-4: with "Project Folders" on, two recipients' proposals selected and sent: each proposal's PDF (naming its own
+    ' With "Project Folders" on, two recipients' proposals selected and sent: each proposal's PDF (naming its own
     ' recipient) lies in the project's Proposals folder and each recipient gets an Outlook draft that carries it; with
     ' "Proposal Pricing" on it prints each phase's total once, after the phase's items.
     <Fact>
-    Public Sub PR4_SendProposal_TwoRecipientsEachGetTheirOwnPdfInAnOutlookDraft()
+    Public Sub SendProposal_TwoRecipientsEachGetTheirOwnPdfInAnOutlookDraft()
         Dim prj = NewBiddingProject("Proposal send")
         Dim second = SecondContact()
         Dim recipients = Rows("SELECT AddCoCnId, AddCnEm, CONCAT(AddCnFn, ' ', AddCnLn) FROM addcocn WHERE AddCoCnId IN (@p0, @p1) ORDER BY AddCoCnId", Contact, second)
@@ -282,7 +282,7 @@ Public Class QuotesProposalsChangeOrdersTests
     End Sub
 
     <Fact>
-    Public Sub PR5_SaveAndSubmit_SetsTheProjectToTheSubmitStatusAndCloses()
+    Public Sub SaveAndSubmit_SetsTheProjectToTheSubmitStatusAndCloses()
         Dim prj = NewBiddingProject("Proposal submit")
         Dim own = Rows("SELECT 1 FROM settings_instance WHERE SettingId = 'Project Submit Status'").Length = 0
         If own Then Exec("INSERT INTO settings_instance (SettingId, SettingModule, SettingValue, SettingDataType) VALUES ('Project Submit Status', 'Proposals', '2', 'Integer')")
@@ -346,7 +346,7 @@ Public Class QuotesProposalsChangeOrdersTests
     End Sub
 
     <Fact>
-    Public Sub CO1_ApproveLocksPayItemsAndRaisesTheContractPrice_DeleteRemovesTheSelectedOne()
+    Public Sub ApproveLocksPayItemsAndRaisesTheContractPrice_DeleteRemovesTheSelectedOne()
         Dim prj = NewBiddingProject("Change orders")
         Dim co = NewChangeOrder(prj, "Extra footing", 300)
         Dim dropped = NewChangeOrder(prj, "Dropped fence", 200)
@@ -398,9 +398,9 @@ Public Class QuotesProposalsChangeOrdersTests
         Close(all.FindForm())
     End Sub
 
-    ' CO-1: Add Change Order makes the change order's folder in the project's Change Orders folder; Directory opens it.
+    ' Add Change Order makes the change order's folder in the project's Change Orders folder; Directory opens it.
     <Fact>
-    Public Sub CO1_AddChangeOrder_MakesItsFolderInTheProjectsChangeOrdersFolder()
+    Public Sub AddChangeOrder_MakesItsFolderInTheProjectsChangeOrdersFolder()
         Dim prj = NewBiddingProject("Change order folder")
         Dim uc = OpenChangeOrders(prj)
         Dim dir = CaltaBex.modPrirolio.defDirectory & prj
@@ -427,10 +427,10 @@ Public Class QuotesProposalsChangeOrdersTests
         End Try
     End Sub
 
-    ' CO-1: a change order set to the status named "Paid" keeps it: its status cell opens no editor, while another change
+    ' A change order set to the status named "Paid" keeps it: its status cell opens no editor, while another change
     ' order's still opens its list.
     <Fact>
-    Public Sub CO1_PaidChangeOrder_StatusCellCanNotBeEdited()
+    Public Sub PaidChangeOrder_StatusCellCanNotBeEdited()
         Exec("INSERT INTO corst (CorStId, CorStDe, CorStSeq, CmoPaySt) VALUES (90, 'Paid', 90, 1)")
         Track("corst", "CorStId", 90)
         Dim prj = NewBiddingProject("Paid change order")
@@ -458,7 +458,7 @@ Public Class QuotesProposalsChangeOrdersTests
     End Sub
 
     <Fact>
-    Public Sub CO2_CostModelButton_OpensTheChangeOrdersOwnEstimate()
+    Public Sub CostModelButton_OpensTheChangeOrdersOwnEstimate()
         Dim prj = NewBiddingProject("Change order estimate")
         Dim co = NewChangeOrder(prj, "Added driveway", 500)
         Dim uc = OpenChangeOrders(prj)
@@ -487,10 +487,10 @@ Public Class QuotesProposalsChangeOrdersTests
         ProgramSession.Pump(500)
     End Sub
 
-    ' CO-2: the change order's estimate priced as a cost model: a pay item added and its quantity typed, a work task added
+    ' The change order's estimate priced as a cost model: a pay item added and its quantity typed, a work task added
     ' under it, a library material ticked as the task's resource; Calc Project prices the item and the change order.
     <Fact>
-    Public Sub CO2_ChangeOrderEstimate_PricedFromAPayItemATaskAndAResource()
+    Public Sub ChangeOrderEstimate_PricedFromAPayItemATaskAndAResource()
         Dim prj = NewBiddingProject("Change order pricing")
         Dim co = NewChangeOrder(prj, "Added apron", 0)   ' with its first pay item, "Extra work" (no cost)
         Dim rock = NewLibraryResource(300, 0, 27)
@@ -557,7 +557,7 @@ Public Class QuotesProposalsChangeOrdersTests
     End Sub
 
     <Fact>
-    Public Sub CO4_CreateInvoice_OnAnApprovedChangeOrderWritesTheProjectsInvoice()
+    Public Sub CreateInvoice_OnAnApprovedChangeOrderWritesTheProjectsInvoice()
         Dim prj = NewBiddingProject("Change order invoice")
         Dim co = NewChangeOrder(prj, "Approved curb", 400)
         Exec("UPDATE corma SET CorMaStId = 30, CorMaDaApp = NOW() WHERE CorMaId = @p0", co)
@@ -601,9 +601,9 @@ Public Class QuotesProposalsChangeOrdersTests
         ProgramSession.Pump()
     End Sub
 
-    ' Q-1: the database numbers the new RFQ past the id the program proposed; its Vendors and Trades tabs show the picks at once.
+    ' The database numbers the new RFQ past the id the program proposed; its Vendors and Trades tabs show the picks at once.
     <Fact>
-    Public Sub Q1_NewTaskSubcontractRfq_PicksTradeAndVendor_WritesRfqNamedAfterTheTrade()
+    Public Sub NewTaskSubcontractRfq_PicksTradeAndVendor_WritesRfqNamedAfterTheTrade()
         Dim prj = NewBiddingProject("Quotes")
         Exec("DELETE FROM rfqma WHERE RfqMaId = @p0", Exec("INSERT INTO rfqma (PrjMaId, CorMaId) VALUES (@p0, 0)", prj))
         Dim cm = OpenCostModel(prj, 2)
@@ -632,10 +632,10 @@ Public Class QuotesProposalsChangeOrdersTests
         End Try
     End Sub
 
-    ' Q-1: a new RFQ cancelled at its trade list is deleted again, also when the database numbers it past the id the
+    ' A new RFQ cancelled at its trade list is deleted again, also when the database numbers it past the id the
     ' program proposed.
     <Fact>
-    Public Sub Q1_NewRfqCancelledAtItsTrades_LeavesNoRfq()
+    Public Sub NewRfqCancelledAtItsTrades_LeavesNoRfq()
         Dim prj = NewBiddingProject("Quotes cancel")
         Exec("DELETE FROM rfqma WHERE RfqMaId = @p0", Exec("INSERT INTO rfqma (PrjMaId, CorMaId) VALUES (@p0, 0)", prj))
         Dim cm = OpenCostModel(prj, 2)
@@ -651,7 +651,7 @@ Public Class QuotesProposalsChangeOrdersTests
     End Sub
 
     <Fact>
-    Public Sub Q2_SendAll_ExportsEachVendorsRfqPdfIntoTheProjectRfqFolder()
+    Public Sub SendAll_ExportsEachVendorsRfqPdfIntoTheProjectRfqFolder()
         Dim prj = NewBiddingProject("RFQ send")
         Dim rfq = Exec("INSERT INTO rfqma (PrjMaId, CorMaId, RfqEntityId, RfqMaDe, RfqMaDateDue) VALUES (@p0, 0, 2, 'Earthwork', '2030-01-15')", prj)
         Exec("INSERT INTO rfqtdesel (PrjMaId, CorMaId, RfqMaId, tdeid) VALUES (@p0, 0, @p1, 2)", prj, rfq)
@@ -681,7 +681,7 @@ Public Class QuotesProposalsChangeOrdersTests
     End Sub
 
     <Fact>
-    Public Sub Q3_AwardVendor_MakesItsQuotedPriceThePayItemsSubcontractCost()
+    Public Sub AwardVendor_MakesItsQuotedPriceThePayItemsSubcontractCost()
         Dim prj = NewBiddingProject("Quote award")
         Dim rfq = Exec("INSERT INTO rfqma (PrjMaId, CorMaId, RfqEntityId, RfqMaDe) VALUES (@p0, 0, 2, 'Earthwork')", prj)
         Exec("INSERT INTO rfqtdesel (PrjMaId, CorMaId, RfqMaId, tdeid) VALUES (@p0, 0, @p1, 2)", prj, rfq)
@@ -710,7 +710,7 @@ Public Class QuotesProposalsChangeOrdersTests
     End Sub
 
     <Fact>
-    Public Sub CO3_EstimateTasks_PreviewsTheChangeOrderSummaryReport()
+    Public Sub EstimateTasks_PreviewsTheChangeOrderSummaryReport()
         Dim prj = NewBiddingProject("Change order report")
         Dim co = NewChangeOrder(prj, "Storm drain reroute", 900)
         Dim uc = OpenChangeOrders(prj)

@@ -3,7 +3,7 @@ Imports System.Reflection
 Imports MySqlConnector
 Imports Prirolio
 
-' B.1 Session, shell, home and B.2 Address book & contacts, driven through the program as a user drives them.
+' Session, shell, home and Address book & contacts, driven through the program as a user drives them.
 Public Class SessionAddressBookTests
 
     Private Shared Function Db(sql As String, ParamArray values() As Object) As Object
@@ -37,7 +37,7 @@ Public Class SessionAddressBookTests
         Return File.ReadAllLines(log).Single()
     End Function
 
-    ' S-1 (error path): a wrong password ends in the program's own "Invalid Credentials" message and Logout
+    ' Error path: a wrong password ends in the program's own "Invalid Credentials" message and Logout
     ' (Environment.Exit), so it runs in a child Prirolio.exe with a clean HOME (the login form shows the saved defaults).
     <Fact>
     Public Sub LogIn_WrongPassword_ShowsInvalidCredentialsAndEndsWithoutMainWindow()
@@ -84,7 +84,7 @@ Public Class SessionAddressBookTests
         End Using
     End Sub
 
-    ' S-2: the Home tab lists the user's projects (Prirolio_MyProjects) grouped by status.
+    ' The Home tab lists the user's projects (Prirolio_MyProjects) grouped by status.
     <Fact>
     Public Sub Home_MyProjectsShowsTheUsersProjectUnderItsStatus()
         Dim name = Unique("S2 mine")
@@ -104,7 +104,7 @@ Public Class SessionAddressBookTests
         End Try
     End Sub
 
-    ' S-3/4: Help opens the vendor's support site in the browser.
+    ' Help opens the vendor's support site in the browser.
     <Fact>
     Public Sub Help_OpensSupportSite()
         Dim log = OpenLog()
@@ -112,7 +112,7 @@ Public Class SessionAddressBookTests
         Assert.Equal("https://support.vendor.example/", Opened(log))
     End Sub
 
-    ' S-5: Issue-Idea submits the text as a support ticket to the operations database.
+    ' Issue-Idea submits the text as a support ticket to the operations database.
     <Fact>
     Public Sub SubmitIssue_WritesTicketToOperationsDatabase()
         Dim text = Unique("S5 issue")
@@ -154,7 +154,7 @@ Public Class SessionAddressBookTests
         Next
     End Function
 
-    ' AB-1: a company added in the address book is saved, an edit of it is saved, a delete removes it.
+    ' A company added in the address book is saved, an edit of it is saved, a delete removes it.
     <Fact>
     Public Sub AddressBook_AddEditDeleteCompanySavesToAddcoma()
         Dim name = Unique("AB1 Co")
@@ -181,7 +181,7 @@ Public Class SessionAddressBookTests
         End Try
     End Sub
 
-    ' AB-4: Map Link opens the company's address, or its coordinates, in Google Maps.
+    ' Map Link opens the company's address, or its coordinates, in Google Maps.
     <Fact>
     Public Sub AddressBook_MapLinkOpensCompanyAddress()
         Dim name = Unique("AB4 Co")
@@ -240,7 +240,7 @@ Public Class SessionAddressBookTests
         Db("DELETE FROM addcocn WHERE AddCnLn=@p0", last)
     End Sub
 
-    ' AB-2: a contact added in the Contacts list is saved to addcocn.
+    ' A contact added in the Contacts list is saved to addcocn.
     <Fact>
     Public Sub Contacts_AddContactSavesToAddcocn()
         Dim last = Unique("AB2")
@@ -253,7 +253,7 @@ Public Class SessionAddressBookTests
         End Try
     End Sub
 
-    ' AB-3: Send Email (Outlook) opens a draft addressed to the selected contacts.
+    ' Send Email (Outlook) opens a draft addressed to the selected contacts.
     <Fact>
     Public Sub Contacts_SendEmailAddressesDraftToSelectedContacts()
         Dim last = Unique("AB3")

@@ -1,6 +1,6 @@
 Imports Prirolio
 
-' S-1: the seeded user logs in through the program's own start, chooses one of the two instances offered and reaches
+' The seeded user logs in through the program's own start, chooses one of the two instances offered and reaches
 ' the main window.
 Public Class StartTests
     <Fact>

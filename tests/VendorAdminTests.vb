@@ -1,6 +1,6 @@
 Imports Prirolio
 
-' AB-5: in the vendor's own instance (company 1092) the Address Book shows the Prirolio Admin page, where its admin
+' In the vendor's own instance (company 1092) the Address Book shows the Prirolio Admin page, where its admin
 ' registers a company as a new client (Create New Client) and makes a contact a user (Add User to Instance). The
 ' session opens the vendor's instance (the log-in's instance choice).
 Public Class VendorAdminTests

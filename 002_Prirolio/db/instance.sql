@@ -1,4 +1,4 @@
--- Prirolio instance (company) database: tables, views and functions the code names (notes/database.md).
+-- Prirolio instance (company) database: tables, views and functions the code names.
 -- The database name is the Instance row's InstanceId. Procedures are in procedures.sql.
 -- Flags are INT (the code compares them with = 1); keys and the columns joined to them are INT.
 CREATE TABLE IF NOT EXISTS `usersettings` (
@@ -2336,7 +2336,7 @@ CREATE TABLE IF NOT EXISTS `bludam` (
 );
 
 
--- Views (what the callers filter on and read; database.md 4.4).
+-- Views (what the callers filter on and read).
 CREATE OR REPLACE VIEW vwdocumentassignment AS
   SELECT a.DocAssignId, a.DocAssignTable, a.DocMaId, d.DocMaDe, d.DocMaDa, d.DocMaHy, d.DocMaLoc, d.DocMaTyId,
          d.DocumentFileExtension, d.PrjMaId, d.AlvariaCrBy, d.AlvariaCrByDa
@@ -2496,7 +2496,7 @@ CREATE OR REPLACE VIEW vwtradeutilizedres AS
   SELECT DISTINCT r.PrjMaId, r.CorMaId, l.CmoResLiTde AS TdeId, t.TdeCode, t.TdeDesc
   FROM cmoresma r JOIN cmoresli l ON l.CmoResLiUi = r.CmoResLiId JOIN trade t ON t.TdeId = l.CmoResLiTde;
 
--- Stored functions used inside SELECTs (database.md 4.3).
+-- Stored functions used inside SELECTs.
 DELIMITER $$
 CREATE OR REPLACE FUNCTION GetChangeOrderNoDesc(pId INT) RETURNS VARCHAR(500) READS SQL DATA
 BEGIN

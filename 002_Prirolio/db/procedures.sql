@@ -1,4 +1,4 @@
--- Prirolio instance database: the stored procedures the program calls (notes/database.md 4.2), plus seven internal
+-- Prirolio instance database: the stored procedures the program calls, plus seven internal
 -- helpers (Prirolio_CalcCostItemValues, Prirolio_CalcPayItemValues, Prirolio_CalcProjectTotals, Prirolio_AddLibraryResources,
 -- Prirolio_AddLibraryTask, Prirolio_CopyCostItem, Prirolio_TaskToLibrary). Reloaded on every start (start-db.sh); CREATE OR REPLACE keeps it repeatable.
 --
