@@ -40,7 +40,7 @@ Public Class frmDataConnections
                 builder.InitialCatalog = objSelDataRow("DefaultDatabase")
             End If
             builder.DataSource = objSelDataRow("Server")
-            ' Only the exact text "Windows Auth" selects ixverented security; any other value uses
+            ' Only the exact text "Windows Auth" selects integrated security; any other value uses
             ' the stored User and Password.
             If objSelDataRow("AuthenticationMode") = "Windows Auth" Then
                 builder.IntegratedSecurity = True
