@@ -89,12 +89,12 @@ Public Class frmDocuments
     Public Sub AddDocument()
         Dim fn As String = ""
         Dim sn As String = ""
-        Dim xx As New OpenFileDialog
-        xx.DefaultExt = ".pdf"
+        Dim openDialog As New OpenFileDialog
+        openDialog.DefaultExt = ".pdf"
 
-        If xx.ShowDialog = DialogResult.OK Then
-            sn = xx.SafeFileName
-            fn = xx.FileName
+        If openDialog.ShowDialog = DialogResult.OK Then
+            sn = openDialog.SafeFileName
+            fn = openDialog.FileName
             Dim myExtension As String = Path.GetExtension(fn)
             ' File uploads are stored with type 1; camera images use type 2.
             Dim myDocTypeId As Integer = 1

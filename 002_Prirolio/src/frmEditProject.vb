@@ -430,11 +430,11 @@ Public Class frmEditProject
         If e.RowHandle < 0 Then Exit Sub
 
         ' The per-row data type comes from the "SettingDataType" field
-        Dim youtypeObj = view.GetRowCellValue(e.RowHandle, "SettingDataType")
-        Dim youtype As String = If(youtypeObj Is Nothing, "", youtypeObj.ToString())
+        Dim dataTypeValue = view.GetRowCellValue(e.RowHandle, "SettingDataType")
+        Dim dataType As String = If(dataTypeValue Is Nothing, "", dataTypeValue.ToString())
 
         ' Choose editor by the type string
-        Select Case youtype
+        Select Case dataType
             Case "Boolean"
                 e.RepositoryItem = repoBoolean
                 Exit Sub

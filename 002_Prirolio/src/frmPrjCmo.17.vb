@@ -283,9 +283,9 @@ Partial Public Class frmPrjCmo
             ' Once the resource's quote is awarded, the quote contact column is frozen. A DBNull
             ' award value counts as not awarded.
             If column.Name = colRfqMaCnId_CmoRes.Name Then
-                Dim xx As Object = grv.GetRowCellValue(grv.FocusedRowHandle, colQteAward_Resource)
+                Dim awarded As Object = grv.GetRowCellValue(grv.FocusedRowHandle, colQteAward_Resource)
 
-                If Not IsDBNull(xx) AndAlso Convert.ToBoolean(xx) = True Then
+                If Not IsDBNull(awarded) AndAlso Convert.ToBoolean(awarded) = True Then
                     e.Valid = False
                     e.ErrorText = String.Empty
                     grv.HideEditor()

@@ -503,9 +503,9 @@ Partial Public Class frmPrjCmo
 
             Dim taskItem As PlanSwift9.IItem
             Dim ps As New PlanSwift9.PlanSwift()
-            Dim DespatchPath As String = ps.Root.FullPath()
+            Dim rootPath As String = ps.Root.FullPath()
             ' New items are always placed under Job\Takeoff beneath the PlanSwift root.
-            Dim parentPath = DespatchPath & "\Job\Takeoff"
+            Dim parentPath = rootPath & "\Job\Takeoff"
             taskItem = ps.NewItemEx(parentPath, psUm, payDe, True)
 
             ' The item's path is stored and saved right after creation, before its properties are
@@ -597,8 +597,8 @@ Partial Public Class frmPrjCmo
 
             Dim taskItem As PlanSwift9.IItem
             Dim ps As New PlanSwift9.PlanSwift()
-            Dim DespatchPath As String = ps.Root.FullPath()
-            Dim parentPath = DespatchPath & "\Job\Takeoff"
+            Dim rootPath As String = ps.Root.FullPath()
+            Dim parentPath = rootPath & "\Job\Takeoff"
             taskItem = ps.NewItemEx(parentPath, psUm, costDe, True)
 
             drCostItem("PlanswiftPath") = taskItem.FullPath()

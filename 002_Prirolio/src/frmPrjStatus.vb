@@ -94,14 +94,14 @@ Public Class frmPrjStatus
     End Sub
 
     Private Sub gvwPrjStatus_CellValueChanged(sender As Object, e As CellValueChangedEventArgs) Handles gvwPrjStatus.CellValueChanged
-        Dim dgrndView = CType(grcPrjStatus.FocusedView, DevExpress.XtraGrid.Views.Grid.GridView)
-        Dim var = dgrndView.ActiveEditor.OldEditValue
+        Dim view = CType(grcPrjStatus.FocusedView, DevExpress.XtraGrid.Views.Grid.GridView)
+        Dim oldValue = view.ActiveEditor.OldEditValue
 
     End Sub
 
     Private Sub gvwPrjStatus_CellValueChanging(sender As Object, e As CellValueChangedEventArgs) Handles gvwPrjStatus.CellValueChanging
-        Dim dgrndView = CType(grcPrjStatus.FocusedView, DevExpress.XtraGrid.Views.Grid.GridView)
-        Dim var = dgrndView.ActiveEditor.OldEditValue
+        Dim view = CType(grcPrjStatus.FocusedView, DevExpress.XtraGrid.Views.Grid.GridView)
+        Dim oldValue = view.ActiveEditor.OldEditValue
     End Sub
 
     Private Sub gvwPrjStatus_RowDeleted(sender As Object, e As RowDeletedEventArgs) Handles gvwPrjStatus.RowDeleted

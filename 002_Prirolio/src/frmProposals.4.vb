@@ -196,9 +196,9 @@ Partial Public Class frmProposals
             Using frm As New frmImageEdit
                 frm.dr = dr
                 ' Shows DocMaBlob, the full-size image, not the scaled copy in PrjProScopeImage.
-                Dim base64 As Byte() = CType(dr("DocMaBlob"), Byte())
+                Dim imageBytes As Byte() = CType(dr("DocMaBlob"), Byte())
 
-                Using streamBitmap As New MemoryStream(base64)
+                Using streamBitmap As New MemoryStream(imageBytes)
                     Using loadedImage As Image = Image.FromStream(streamBitmap)
                         frm.picEditor.Image = loadedImage
 

@@ -37,12 +37,12 @@ Public sqlPayItemHist As String
 
 	Sub OpenPayItemHistory()
 		StartWaitForm("Loading Pay Items", "Loading...")
-		Dim f3 As New frmPayHist(1, 0)	 ' All
-		f3.MdiParent = mainForm
-		f3.diaType = "Historical"
-		f3.Text = "Pay Item History"
-		f3.WindowState = FormWindowState.Maximized
-		f3.Show()
+		Dim payHistory As New frmPayHist(1, 0)	 ' All
+		payHistory.MdiParent = mainForm
+		payHistory.diaType = "Historical"
+		payHistory.Text = "Pay Item History"
+		payHistory.WindowState = FormWindowState.Maximized
+		payHistory.Show()
 	End Sub
 
 	Sub SetQtyToZero(ByVal dt As DataTable, ByVal FieldName As String)

@@ -311,7 +311,7 @@ Namespace DevExpress.XtraBars.Docking2010.Views
                 Dim d = TryCast(_tabs.TabPages(i).Tag, BaseDocument)
                 If d Is Nothing OrElse Not CanClose(d) Then Return
                 If e.Button = MouseButtons.Middle OrElse (e.Button = MouseButtons.Left AndAlso e.X > r.Right - 18) Then
-                    Controller0.Close(d)
+                    ViewController.Close(d)
                 End If
                 Return
             Next
@@ -320,7 +320,7 @@ Namespace DevExpress.XtraBars.Docking2010.Views
             Return d.Properties.AllowClose <> DevExpress.Utils.DefaultBoolean.False
         End Function
 
-        Private ReadOnly Property Controller0 As BaseViewController
+        Private ReadOnly Property ViewController As BaseViewController
             Get
                 Return GetController()
             End Get
