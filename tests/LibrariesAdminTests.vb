@@ -106,8 +106,7 @@ Public Class LibrariesAdminTests
         Close(costCodes)
 
         Dim softCosts = Open(Of frmProjectSoftCostLibrary)("btnSoftCostLibrary")
-        Dim soft = AddRow(softCosts.dgvProjectSoftCostLibrary, ("ProjectSoftCostDesc", Tag), ("ProjectSoftCostValue", 2.5D))
-        Track("projectsoftcostlibrary", "ProjectSoftCostLibId", CInt(soft("ProjectSoftCostLibId")))
+        Track("projectsoftcostlibrary", "ProjectSoftCostLibId", CInt(AddRow(softCosts.dgvProjectSoftCostLibrary, ("ProjectSoftCostDesc", Tag), ("ProjectSoftCostValue", 2.5D))("ProjectSoftCostLibId")))
         Assert.Equal(2.5D, CDec(Row("SELECT ProjectSoftCostValue FROM projectsoftcostlibrary WHERE ProjectSoftCostDesc = @p0", Tag)(0)))
         Close(softCosts)
 
@@ -124,8 +123,7 @@ Public Class LibrariesAdminTests
         Close(units)
 
         Dim fuel = Open(Of frmFuelLibrary)("btnFuelLibrary")
-        Dim fuelRow = AddRow(fuel.dgvFuelLibrary, ("CmoResLiFuelDesc", Tag), ("CmoResLiFuelRate", 3.25D))
-        Track("cmoreslifuel", "CmoResLiFuelId", CInt(fuelRow("CmoResLiFuelId")))
+        Track("cmoreslifuel", "CmoResLiFuelId", CInt(AddRow(fuel.dgvFuelLibrary, ("CmoResLiFuelDesc", Tag), ("CmoResLiFuelRate", 3.25D))("CmoResLiFuelId")))
         Assert.Equal(3.25D, CDec(Row("SELECT CmoResLiFuelRate FROM cmoreslifuel WHERE CmoResLiFuelDesc = @p0", Tag)(0)))
         Close(fuel)
     End Sub

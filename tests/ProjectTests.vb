@@ -514,7 +514,7 @@ Public Class ProjectTests
             Dim f = OpenProjects()
             FocusProject(f, id)
             ProgramSession.Ui(Sub() f.btnOpenProject.PerformClick())
-            Dim home = CType(FindForm(Function(x) TypeOf x Is frmProjectHome AndAlso CInt(CType(x, frmProjectHome).ProjectId) = id), frmProjectHome)
+            Dim home = CType(FindForm(Function(x) TypeOf x Is frmProjectHome AndAlso CType(x, frmProjectHome).ProjectId = id), frmProjectHome)
             WaitFor("the project details", Function() home.dgvProjectDetails.RowCount = 1)
             TypeCell(home.dgvProjectDetails, 0, "PrjMaDe", "P12 renamed")
             ClickCell(home.dgvProjectCostSummary, 0, "PrjMaDirCost")

@@ -393,8 +393,7 @@ Public Class QuotesProposalsChangeOrdersTests
         Type("Added curb")
         Key("Return")
         Done()
-        Dim added = CInt(Row("SELECT CorMaId FROM corma WHERE PrjMaId = @p0 AND CorMaDe = 'Added curb'", prj)(0))
-        CloseCostModels(added)
+        CloseCostModels(CInt(Row("SELECT CorMaId FROM corma WHERE PrjMaId = @p0 AND CorMaDe = 'Added curb'", prj)(0)))
         Close(all.FindForm())
     End Sub
 

@@ -1140,8 +1140,7 @@ Public Module modPrirolio
         Try
             Using connection As New MySqlConnection(csPrirolioMySqlAdmin)
                 connection.Open()
-                Dim CommandText As String = sql
-                Dim command As New MySqlCommand(CommandText, connection)
+                Dim command As New MySqlCommand(sql, connection)
                 command.ExecuteNonQuery()
             End Using
         Catch ex As Exception

@@ -37,7 +37,7 @@ Partial Public Class frmPrjCmo
 
     Private Sub btnCosUnSupress_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnCosUnSupress.ItemClick
         Dim grd_view As GridView = modGridView.ActiveGridView
-        Select Case DirectCast(grd_view, GridView).Name
+        Select Case grd_view.Name
             Case "dgvCmoPayMa"
                 ' Each level also saves the tables below it, because a status change on a pay item
                 ' reaches its cost items and resources. Totals are recalculated for any view, even
@@ -190,9 +190,9 @@ Partial Public Class frmPrjCmo
     End Sub
     Private Sub btnAssignCostCodes_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnAssignCostCodes.ItemClick
         Dim grd_view As GridView = modGridView.ActiveGridView
-        If DirectCast(grd_view, GridView).Name = dgvCmoCosMa.Name Then
+        If grd_view.Name = dgvCmoCosMa.Name Then
             ' The filter row has a focused handle but no data to assign to.
-            If DirectCast(grd_view, GridView).IsFilterRow(grd_view.FocusedRowHandle) Then
+            If grd_view.IsFilterRow(grd_view.FocusedRowHandle) Then
                 XtraMessageBox.Show("This is a Filter Row, please select a grid row and try again.", "Assign Cost Codes") : Exit Sub
             End If
             If IsNothing(grd_view.GetFocusedDataRow()) Then

@@ -91,7 +91,7 @@ Partial Public Class frmPrjCmo
         ' and a later case can replace this ErrorText.
         Dim currentLockValue As Object = view.GetFocusedRowCellValue(colCmoPayUpLock)
         Dim currentLock As Integer = If(IsDBNull(currentLockValue), 0, Convert.ToInt32(currentLockValue))
-        If currentLock = "1" Then
+        If currentLock = 1 Then
             e.ErrorText = "Pay Item Is Locked, unlock And Try again."
             e.Valid = False
         End If

@@ -94,9 +94,8 @@ Partial Public Class frmPrjCmo
                 XtraMessageBox.Show("The selected resource is missing a library id and cannot be synchronized.", "Sync Resource", MessageBoxButtons.OK, MessageBoxIcon.Warning)
                 Return
             End If
-            Dim resLiId = CInt(resLiIdValue)
 
-            SyncResourceSelectedWithLibrary(resLiId)
+            SyncResourceSelectedWithLibrary(CInt(resLiIdValue))
         End If
     End Sub
 
@@ -503,9 +502,8 @@ Partial Public Class frmPrjCmo
 
             Dim taskItem As PlanSwift9.IItem
             Dim ps As New PlanSwift9.PlanSwift()
-            Dim rootPath As String = ps.Root.FullPath()
             ' New items are always placed under Job\Takeoff beneath the PlanSwift root.
-            Dim parentPath = rootPath & "\Job\Takeoff"
+            Dim parentPath = ps.Root.FullPath() & "\Job\Takeoff"
             taskItem = ps.NewItemEx(parentPath, psUm, payDe, True)
 
             ' The item's path is stored and saved right after creation, before its properties are
@@ -597,8 +595,7 @@ Partial Public Class frmPrjCmo
 
             Dim taskItem As PlanSwift9.IItem
             Dim ps As New PlanSwift9.PlanSwift()
-            Dim rootPath As String = ps.Root.FullPath()
-            Dim parentPath = rootPath & "\Job\Takeoff"
+            Dim parentPath = ps.Root.FullPath() & "\Job\Takeoff"
             taskItem = ps.NewItemEx(parentPath, psUm, costDe, True)
 
             drCostItem("PlanswiftPath") = taskItem.FullPath()

@@ -98,7 +98,6 @@ Partial Public Class frmPrjCmo
         StopWaitForm()
     End Sub
     Function RoundToValue(nValue As Double, nCeiling As Double, Optional RoundUp As Boolean = True) As Object
-        nValue = CDbl(nValue)
         Dim nResult As Integer
         ' Adding 0.5 and then taking the whole part plus CInt of the fraction rounds up to the
         ' next multiple of nCeiling, and an exact multiple stays put. For 2.37 with 0.5: 4.74 +

@@ -52,18 +52,18 @@ Partial Public Class frmPrjCmo
             .lblFtrRptTitle.Text = "Cost Report: " & GetPrjNuDesc(clsCostModel.DR_PrjInfo)
 
 
-            .lblPrjMaContPrice.Text = CType(contPrice, Decimal).ToString("c0")
-            .lblPrjMaTotCost.Text = CType(totalCost, Decimal).ToString("c0")
-            .lblPrjMaDirCost.Text = CType(estCost, Decimal).ToString("c0")
-            .lblPrjMaOhCost.Text = CType(estOhCost, Decimal).ToString("c0")
-            .lblPrjMaEstMargin.Text = CType(prjMargin, Decimal).ToString("p2")
-            .lblPrjMaEstFee.Text = CType(estFee, Decimal).ToString("c0")
-            .lblPrjMaDirCostLab.Text = CType(laborCost, Decimal).ToString("c0")
-            .lblPrjMaDirCostLabHr.Text = CType(prjMaDirCostLabHr, Decimal).ToString("n0")
-            .lblPrjDirCostEqp.Text = CType(eqpCost, Decimal).ToString("c0")
-            .lblPrjDirCostMat.Text = CType(matCost, Decimal).ToString("c0")
-            .lblPrjDirCostSub.Text = CType(subCost, Decimal).ToString("c0")
-            .lblPrjMaDirCostOth.Text = CType(othCost, Decimal).ToString("c0")
+            .lblPrjMaContPrice.Text = contPrice.ToString("c0")
+            .lblPrjMaTotCost.Text = totalCost.ToString("c0")
+            .lblPrjMaDirCost.Text = estCost.ToString("c0")
+            .lblPrjMaOhCost.Text = estOhCost.ToString("c0")
+            .lblPrjMaEstMargin.Text = prjMargin.ToString("p2")
+            .lblPrjMaEstFee.Text = estFee.ToString("c0")
+            .lblPrjMaDirCostLab.Text = laborCost.ToString("c0")
+            .lblPrjMaDirCostLabHr.Text = prjMaDirCostLabHr.ToString("n0")
+            .lblPrjDirCostEqp.Text = eqpCost.ToString("c0")
+            .lblPrjDirCostMat.Text = matCost.ToString("c0")
+            .lblPrjDirCostSub.Text = subCost.ToString("c0")
+            .lblPrjMaDirCostOth.Text = othCost.ToString("c0")
 
             .lblFtrRptTitle.Text = "Cost Report: " & GetPrjNuDesc(clsCostModel.DR_PrjInfo)
             .lblFtrUser.Text = "Run by: " & curUserFullName
@@ -326,10 +326,10 @@ Partial Public Class frmPrjCmo
         End If
 
         newCostRow!CmoCosLibId = cosLibId
-        newCostRow!CmoCosMaHr = CType(cmoCosMaHr, Decimal).ToString("n8")
+        newCostRow!CmoCosMaHr = cmoCosMaHr.ToString("n8")
         newCostRow!CmoCosMaCal = cmoCosCal
-        newCostRow!CmoCosDay = CType(cmoCosDay, Decimal).ToString("n8")
-        newCostRow!CmoCosQtyDay = CType(cmoCosQtyDay, Decimal).ToString("n8")
+        newCostRow!CmoCosDay = cmoCosDay.ToString("n8")
+        newCostRow!CmoCosQtyDay = cmoCosQtyDay.ToString("n8")
         newCostRow!CmoCosQtyHr = cosLibRow!CmoCosLibQ1Hr
         newCostRow!CorMaId = woId
         newCostRow!CmoPayId = payRow!CmoPayId
@@ -400,8 +400,8 @@ Partial Public Class frmPrjCmo
             newResMaRow!PrjMaId = curProject
             newResMaRow!CmoResLiId = resLibRow!CmoResLiUi
             newResMaRow!CmoResRate = resLibRow!CmoResLiBr
-            newResMaRow!CmoResQty = CType(cmoResQty, Decimal).ToString("n8")
-            newResMaRow!CmoResTotal = CType(cmoResTotal, Decimal).ToString("n8")
+            newResMaRow!CmoResQty = cmoResQty.ToString("n8")
+            newResMaRow!CmoResTotal = cmoResTotal.ToString("n8")
             newResMaRow!AlvariaCrBy = curUser
             newResMaRow!AlvariaCrByDa = DateTimeMySqlFormat(Now)
             newResMaRow!AlvariaMoBy = curUser
@@ -409,7 +409,7 @@ Partial Public Class frmPrjCmo
             newResMaRow!CmoResMaDefDesc = resDfDesc
             newResMaRow!CorMaId = woId
             newResMaRow!CmoPayFactor = 0
-            newResMaRow!CmoResManHr = CType(cmoResManHr, Decimal).ToString("n8")
+            newResMaRow!CmoResManHr = cmoResManHr.ToString("n8")
             newResMaRow!CmoResQtyBilled = 0
             newResMaRow!CmoResUm = resUi
             newResMaRow!CmoResMaTy = resLibRow!CmoResLiTy
@@ -427,7 +427,7 @@ Partial Public Class frmPrjCmo
 
         ' The labour hours summed over all type-100 resources are written back to the task, and
         ' then the task and project totals are saved and recalculated once.
-        newCostRow!CmoCosResLabHr = CType(totalLabourHours, Decimal).ToString("n8")
+        newCostRow!CmoCosResLabHr = totalLabourHours.ToString("n8")
 
         clsCostModel.UpdateCostItems()
         clsCostModel.CalcPrjMaster(False, "", False)

@@ -246,7 +246,7 @@ Partial Public Class frmPrjCmo
         '
         Dim dgv As GridView = grcPrjCmo.FocusedView
         '
-        Select Case DirectCast(dgv, GridView).Name
+        Select Case dgv.Name
             Case "dgvCmoPayMa"
                 copyMode = "Pay"
             Case "dgvCmoCosMa"
@@ -334,7 +334,7 @@ Partial Public Class frmPrjCmo
     Private Sub btnPaySendToLibrary_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnPaySendToLibrary.ItemClick
         Dim dgv As GridView = grcPrjCmo.FocusedView
         '
-        Select Case DirectCast(dgv, GridView).Name
+        Select Case dgv.Name
             Case "dgvCmoPayMa"
                 '
                 Dim rowHandlers() As Integer = dgv.GetSelectedRows()
@@ -430,11 +430,11 @@ Partial Public Class frmPrjCmo
             Dim selectedTasks As List(Of DataRow)
             Dim targetView As GridView = dgv
 
-            Select Case DirectCast(dgv, GridView).Name
+            Select Case dgv.Name
 
                 Case "dgvCmoResMa"
                     ' If on Resource row, get parent Work Task view
-                    targetView = TryCast(DirectCast(dgv, GridView).ParentView, GridView)
+                    targetView = TryCast(dgv.ParentView, GridView)
                 Case "dgvCmoCosMa"
                     ' If on Work Task row, use current view
                     targetView = dgv
@@ -490,7 +490,7 @@ Partial Public Class frmPrjCmo
         '
         Dim dgv As GridView = grcPrjCmo.FocusedView
 
-        If DirectCast(dgv, GridView).Name = "dgvCmoResMa" AndAlso dgv.GetFocusedDataRow() IsNot Nothing Then
+        If dgv.Name = "dgvCmoResMa" AndAlso dgv.GetFocusedDataRow() IsNot Nothing Then
 
             Dim dr As DataRow = dgv.GetFocusedDataRow()
 

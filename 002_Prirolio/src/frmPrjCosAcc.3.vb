@@ -153,7 +153,7 @@ Partial Public Class frmPrjCosAcc
 
         Select Case currentView.Name
             Case dgvAccountCodes.Name
-                Dim dr As DataRow = CType(currentView, DevExpress.XtraGrid.Views.Grid.GridView).GetFocusedDataRow
+                Dim dr As DataRow = currentView.GetFocusedDataRow
                 If dr Is Nothing Then
                     Exit Sub
                 ElseIf dr.GetChildRows("Resources_Est").Count > 0 Then

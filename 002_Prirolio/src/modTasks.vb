@@ -42,8 +42,7 @@ Module modTasks
         Dim tblName As String = dt.TableName
         Dim fldName As String = "IssMaId"
         ' dt.TableName is passed as the table to query, so dt must carry its database table name.
-        Dim NextpmaId As Integer = GetMaxValue(tblName, fldName, 10000)
-        Return CInt(NextpmaId)
+        Return GetMaxValue(tblName, fldName, 10000)
     End Function
 
     ''' <summary>

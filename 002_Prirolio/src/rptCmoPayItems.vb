@@ -50,8 +50,7 @@ Public Class rptCmoPayItems
             Me.lblPhaseTotal.DataBindings.Add("Text", dtCmoPayItems, "CmoPayTot", "{0:c2}")
             ' This replaces the designer summary. The subtotal restarts for each phase group and skips
             ' null CmoPayTot values.
-            Dim _phasesum As XRSummary = New XRSummary With {.Func = SummaryFunc.Sum, .Running = SummaryRunning.Group, .IgnoreNullValues = True, .FormatString = "{0:c2}"}
-            lblPhaseTotal.Summary = _phasesum
+            lblPhaseTotal.Summary = New XRSummary With {.Func = SummaryFunc.Sum, .Running = SummaryRunning.Group, .IgnoreNullValues = True, .FormatString = "{0:c2}"}
 
 
             'Details
@@ -73,8 +72,7 @@ Public Class rptCmoPayItems
 
             ' GrandTotal.
             Me.lblPrjTotal.DataBindings.Add("Text", dtCmoPayItems, "CmoPayTot", "{0:c2}")
-            Dim _suma As XRSummary = New XRSummary With {.Func = SummaryFunc.Sum, .Running = SummaryRunning.Group, .IgnoreNullValues = True, .FormatString = "{0:c2}"}
-            lblPrjTotal.Summary = _suma
+            lblPrjTotal.Summary = New XRSummary With {.Func = SummaryFunc.Sum, .Running = SummaryRunning.Group, .IgnoreNullValues = True, .FormatString = "{0:c2}"}
         End If
 
 

@@ -655,8 +655,7 @@ Namespace DevExpress.XtraGrid.Views.Base
         End Function
 
         Friend Function FieldType(fieldName As String) As Type
-            Dim pd = ListBindingHelper.GetListItemProperties(_list).Find(If(fieldName, ""), True)
-            Return pd?.PropertyType
+            Return ListBindingHelper.GetListItemProperties(_list).Find(If(fieldName, ""), True)?.PropertyType
         End Function
         Friend Function IsHostAt(screenPoint As Point) As Boolean
             Return _host IsNot Nothing AndAlso _host.Visible AndAlso _host.RectangleToScreen(_host.ClientRectangle).Contains(screenPoint)
@@ -1489,8 +1488,7 @@ Namespace DevExpress.XtraGrid.Views.Base
 
         Private Sub Dgv_CurrentCellChanged(sender As Object, e As EventArgs)
             If _sync OrElse _dgv.CurrentCell Is Nothing Then Return
-            Dim col = ColumnOf(_dgv.CurrentCell.ColumnIndex)
-            _focusedColumn = col
+            _focusedColumn = ColumnOf(_dgv.CurrentCell.ColumnIndex)
             Dim h = HandleOf(_dgv.CurrentCell.RowIndex)
             _inGrid += 1
             Try

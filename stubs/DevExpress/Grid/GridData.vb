@@ -20,8 +20,7 @@ Namespace DevExpress.XtraGrid
             If item Is Nothing OrElse String.IsNullOrEmpty(fieldName) Then Return Nothing
             Dim row = RowOf(item)
             If row IsNot Nothing Then Return If(row.Table.Columns.Contains(fieldName) AndAlso row.HasVersion(DataRowVersion.Default), row(fieldName), Nothing)
-            Dim pd = TypeDescriptor.GetProperties(item).Find(fieldName, True)
-            Return pd?.GetValue(item)
+            Return TypeDescriptor.GetProperties(item).Find(fieldName, True)?.GetValue(item)
         End Function
         Friend Sub SetField(item As Object, fieldName As String, value As Object)
             If item Is Nothing OrElse String.IsNullOrEmpty(fieldName) Then Return

@@ -310,7 +310,7 @@ Namespace DevExpress.XtraReports.UI
             Dim ds = CallByName(component, "DataSource", CallType.Get)
             Dim dm = TryCast(TypeDescriptor.GetProperties(component).Find("DataMember", False)?.GetValue(component), String)
             Dim rows = GetRows(ds, dm, New Ctx)
-            Dim t = TryCast(If(TryCast(rows.FirstOrDefault(), DataRow)?.Table, Nothing), DataTable)
+            Dim t = TryCast(rows.FirstOrDefault(), DataRow)?.Table
             If t Is Nothing Then Return lines
             lines.Add(t.Columns.Cast(Of DataColumn).Select(Function(col, i) New Cell With {.X = i * 100, .Text = col.Caption, .Bold = True}).ToList())
             For Each r As DataRow In rows
