@@ -102,7 +102,7 @@ Public Class BillingTimeReportsTests
     End Sub
 
     Private Function NewBillingProject() As Integer
-        Return Track("prjma", "PrjMaId", Exec("INSERT INTO prjma (PrjMaDe, PrjTyId, PrjStPhId, PrjMaRetDef, PrjMaContPrice, AlvariaCrBy) VALUES (@p0, 1, 1, 10, 1000, 1)", name))
+        Return Track("prjma", "PrjMaId", Exec("INSERT INTO prjma (PrjMaDe, PrjTyId, PrjStPhId, PrjMaRetDef, PrjMaContPrice, AlvariaCrBy) VALUES (@p0, 1, 1, 10, 1000, @p1)", name, TestUser))
     End Function
 
     Private Sub CloseDocument(c As Control)

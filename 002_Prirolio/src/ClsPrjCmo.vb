@@ -132,8 +132,8 @@ Public Class ClsPrjCmo
         End If
         SetupPrjFolders()
         Select Case costModelType
-            Case 1 'Project
-            Case 2 'Change order
+            Case prjType.Projects
+            Case prjType.ChangeOrders
                 WoId = newWoId
                 clsWo = New clsWorkOrders(WoId)
                 filePathChangeOrder = prjDirectory & defFolderChangeOrder & "\"
@@ -1015,7 +1015,7 @@ Public Class ClsPrjCmo
         ' This local hides the class field. The field targetMarkup is set only in LoadCostModel.
         Dim targetMarkup As Decimal
         Select Case costModelType
-            Case 1 'Project
+            Case prjType.Projects
                 ' The base estimate is the CorMaId 0 rows. InstallUnit = labor unit + equipment
                 ' unit, for example 12.50 + 7.50 = 20.00.
                 sqlCmoPayMa = "SELECT p.*, (p.CmoPayCostDetailLabUp + p.CmoPayCostDetailEqpUp) AS InstallUnit FROM cmopayma p WHERE CorMaId=0 AND PrjMaId=" & prj
@@ -1029,7 +1029,7 @@ Public Class ClsPrjCmo
 
                 targetMarkup = If(DR_PrjInfo("PrjMaTarget") Is DBNull.Value, 0, DR_PrjInfo("PrjMaTarget"))
                 DefaultCmoValues(DT_CmoPayMa, DT_CmoCosMa, DT_CmoResMa, curProject, ShiftHours, targetMarkup, 0, 1, 1)
-            Case 2 'Change order
+            Case prjType.ChangeOrders
                 ' Change order rows are selected by CorMaId alone.
                 sqlCmoPayMa = "Select *, (CmoPayCostDetailLabUp + CmoPayCostDetailEqpUp) AS InstallUnit FROM cmopayma WHERE CorMaId=" & WoId
                 sqlCmoCosMa = "Select * FROM cmocosma WHERE CorMaId=" & WoId

@@ -41,8 +41,8 @@ Public Class frmContacts
             loc.formType = "Replace"
             loc.DialogFilter = "[CmoResLiTy]=100"
             loc.ShowDialog()
-            ' 1 is DialogResult.OK; any other close leaves the resource library unchanged.
-            If loc.DialogResult = 1 Then
+            ' Any other close leaves the resource library unchanged.
+            If loc.DialogResult = DialogResult.OK Then
                 Dim drSelectResource As DataRow
                 If ValidateGridRow(loc.dgvSelectResources, "Create Resource", True) Then
                     drSelectResource = loc.dgvSelectResources.GetFocusedDataRow

@@ -20,9 +20,9 @@ Partial Public Class frmPrjCmo
             XtraMessageBox.Show("Please Select a valid row And Try again.")
             Exit Sub
         End If
-        ' Rejects this row handle value and the auto-filter row before any row data is read. The
+        ' Rejects the new-item row and the auto-filter row before any row data is read. The
         ' same two checks guard the sync and copy actions.
-        If n = -2147483647 OrElse n = DevExpress.XtraGrid.GridControl.InvalidRowHandle Then
+        If n = DevExpress.XtraGrid.GridControl.NewItemRowHandle OrElse n = DevExpress.XtraGrid.GridControl.InvalidRowHandle Then
             XtraMessageBox.Show("Please Select a valid row And Try again.")
         ElseIf gv.IsFilterRow(n) Then
             XtraMessageBox.Show("Please Select a valid row And Try again.")
@@ -211,7 +211,7 @@ Partial Public Class frmPrjCmo
 
         If gv.Name = "dgvCmoCosMa" Then
             Dim n As Integer = gv.FocusedRowHandle
-            If n = -2147483647 Then
+            If n = DevExpress.XtraGrid.GridControl.NewItemRowHandle Then
                 XtraMessageBox.Show("Please Select a valid row And Try again.")
             ElseIf gv.IsFilterRow(n) Then
                 XtraMessageBox.Show("Please Select a valid row And Try again.")
@@ -230,7 +230,7 @@ Partial Public Class frmPrjCmo
 
         If gv.Name = "dgvCmoCosMa" Then
             Dim n As Integer = gv.FocusedRowHandle
-            If n = -2147483647 OrElse n = DevExpress.XtraGrid.GridControl.InvalidRowHandle Then
+            If n = DevExpress.XtraGrid.GridControl.NewItemRowHandle OrElse n = DevExpress.XtraGrid.GridControl.InvalidRowHandle Then
                 XtraMessageBox.Show("Please Select a valid row And Try again.")
             ElseIf gv.IsFilterRow(n) Then
                 XtraMessageBox.Show("Please Select a valid row And Try again.")

@@ -280,7 +280,7 @@ Partial Public Class frmPrjCmo
         Dim focusedRowHandle As Integer
 
         focusedRowHandle = gvm.FocusedRowHandle
-        If focusedRowHandle = -2147483647 Then
+        If focusedRowHandle = DevExpress.XtraGrid.GridControl.NewItemRowHandle Then
             XtraMessageBox.Show("Please select a valid row and try again.")
             Exit Sub
         ElseIf gvm.IsFilterRow(focusedRowHandle) Then
@@ -348,7 +348,7 @@ Partial Public Class frmPrjCmo
         Dim focusedRowHandle As Integer
 
         focusedRowHandle = gvm.FocusedRowHandle
-        If focusedRowHandle = -2147483647 Then
+        If focusedRowHandle = DevExpress.XtraGrid.GridControl.NewItemRowHandle Then
             XtraMessageBox.Show("Please select a valid row and try again.")
             Exit Sub
         ElseIf gvm.IsFilterRow(focusedRowHandle) Then
@@ -375,7 +375,7 @@ Partial Public Class frmPrjCmo
         Dim focusedRowHandle As Integer
 
         focusedRowHandle = gvm.FocusedRowHandle
-        If focusedRowHandle = -2147483647 Then
+        If focusedRowHandle = DevExpress.XtraGrid.GridControl.NewItemRowHandle Then
             XtraMessageBox.Show("Please select a valid row and try again.")
             Exit Sub
         ElseIf gvm.IsFilterRow(focusedRowHandle) Then
@@ -446,7 +446,7 @@ Partial Public Class frmPrjCmo
 
         Dim focusedRowHandle As Integer
         focusedRowHandle = gvm.FocusedRowHandle
-        If focusedRowHandle = -2147483647 Then
+        If focusedRowHandle = DevExpress.XtraGrid.GridControl.NewItemRowHandle Then
             StopWaitForm()
             XtraMessageBox.Show("Please select a valid row and try again.")
             Exit Sub

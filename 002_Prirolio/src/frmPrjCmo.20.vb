@@ -361,8 +361,8 @@ Partial Public Class frmPrjCmo
         frmPayItem = New frmEditPayItem
         With frmPayItem
             .TopLevel = False
-            ' Border style 0 is None, so the editor shows without a frame inside the main form.
-            .FormBorderStyle = 0
+            ' The editor shows without a frame inside the main form.
+            .FormBorderStyle = FormBorderStyle.None
             .MdiParent = mainForm
             .PayItemId = iPayItem
             .ChangeOrderId = clsCostModel.WoId

@@ -180,7 +180,7 @@ Partial Public Class frmPrjCmo
         CommitCellChanges(dgv)
         Dim iRow = dgv.FocusedRowHandle
         '
-        If iRow = -2147483647 Then
+        If iRow = DevExpress.XtraGrid.GridControl.NewItemRowHandle Then
             XtraMessageBox.Show("Please Select a valid row And Try again.")
             Exit Sub
         End If

@@ -88,7 +88,7 @@ Public Class frmTasks
 
     End Sub
     Private Sub SetupIssMaStatus()
-        modPrirolio.SetupEntity(7, dtTasksStatus, taTasksStatus, rilPrjIssMaStatus, "")
+        modPrirolio.SetupEntity(EntityTypes.IssMaStatus, dtTasksStatus, taTasksStatus, rilPrjIssMaStatus, "")
     End Sub
     ''' <summary>
     ''' The status parameter must be set before the refill, since the fill runs with whatever value
