@@ -198,6 +198,7 @@ Namespace DevExpress.XtraGrid
                 Dim i = tabs.SelectedIndex
                 Dim selected = If(i >= 0 AndAlso i < tabs.TabPages.Count, tabs.TabPages(i), Nothing)
                 If tabs.ContainsFocus Then tabs.Tag = True   ' (Mono shows no page emptied with the focus in it, once refilled, unless selected anew)
+                If pages.Count = 0 AndAlso tabs.ContainsFocus Then master.Focus()   ' (Mono's empty tab control fails when the focus leaves it)
                 tabs.TabPages.Clear()
                 tabs.TabPages.AddRange(pages.ToArray())
                 If pages.Count > 0 AndAlso tabs.Tag IsNot Nothing Then tabs.SelectedIndex = -1 : tabs.Tag = Nothing
