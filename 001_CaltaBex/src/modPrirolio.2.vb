@@ -726,7 +726,6 @@ Public Module modPrirolio
         Dim Sb As System.Text.StringBuilder
         Dim col As DataColumn
         Dim c As Integer
-        Dim connectionString As String
 
         If CreateUpdateStatement Then
             Sb = New System.Text.StringBuilder()
@@ -742,34 +741,30 @@ Public Module modPrirolio
             Next
             Sb.Append(" WHERE " & pk(0).ColumnName & "=?old" & pk(0).ColumnName)
 
-            connectionString = csPrirolio
-            Using connection2 As New MySqlConnection(connectionString)
-                connection2.Open()
-                Dim IDCommand As MySqlCommand = New MySqlCommand("", connection)
-                For Each col In DT.Columns
-                    IDCommand.Parameters.Add(New MySqlParameter() With {.ParameterName = "?" & col.ColumnName, .SourceColumn = col.ColumnName})
-                Next
+            Dim IDCommand As MySqlCommand = New MySqlCommand("", connection)
+            For Each col In DT.Columns
+                IDCommand.Parameters.Add(New MySqlParameter() With {.ParameterName = "?" & col.ColumnName, .SourceColumn = col.ColumnName})
+            Next
 
-                Dim par As New MySqlParameter
-                par.ParameterName = "?old" & pk(0).ColumnName
-                par.DbType = DbType.Int32
-                par.Value = 11
-                par.SourceColumn = pk(0).ColumnName
-                IDCommand.Parameters.Add(par)
+            Dim par As New MySqlParameter
+            par.ParameterName = "?old" & pk(0).ColumnName
+            par.DbType = DbType.Int32
+            par.Value = 11
+            par.SourceColumn = pk(0).ColumnName
+            IDCommand.Parameters.Add(par)
 
-                For Each ColumnName As String In keyColumns
-                    If ColumnName = pk(0).ColumnName Then Continue For
-                    Sb.Append(" AND " & ColumnName & "=?old" & ColumnName)
-                    IDCommand.Parameters.Add(New MySqlParameter() With {.ParameterName = "?old" & ColumnName, .MySqlDbType = MySqlDbType.Int32, .SourceColumn = ColumnName, .SourceVersion = DataRowVersion.Original})
-                Next
-                Dim UpdateStatement As String = Sb.ToString
+            For Each ColumnName As String In keyColumns
+                If ColumnName = pk(0).ColumnName Then Continue For
+                Sb.Append(" AND " & ColumnName & "=?old" & ColumnName)
+                IDCommand.Parameters.Add(New MySqlParameter() With {.ParameterName = "?old" & ColumnName, .MySqlDbType = MySqlDbType.Int32, .SourceColumn = ColumnName, .SourceVersion = DataRowVersion.Original})
+            Next
+            Dim UpdateStatement As String = Sb.ToString
 
-                IDCommand.CommandText = UpdateStatement
-                IDCommand.CommandTimeout = 1920
-                Dim builder As MySqlCommandBuilder = New MySqlCommandBuilder(TA)
-                par.SourceVersion = DataRowVersion.Original
-                TA.UpdateCommand = IDCommand
-            End Using
+            IDCommand.CommandText = UpdateStatement
+            IDCommand.CommandTimeout = 1920
+            Dim builder As MySqlCommandBuilder = New MySqlCommandBuilder(TA)
+            par.SourceVersion = DataRowVersion.Original
+            TA.UpdateCommand = IDCommand
         End If
     End Sub
     Public Function NzInt(value As Object) As Integer
