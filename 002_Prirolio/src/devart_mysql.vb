@@ -11,9 +11,9 @@ Module devart_mysql
         Using cn = New MySqlConnection(csPrirolio)
             cn.Open()
             ' The schema and adapter are built only on the first call. Later calls reuse TA and
-            ' its original command, so sql is ignored.
+            ' its original command on this connection, so sql is ignored.
             If DT.Columns.Count = 0 Then
-                Dim cmd = New MySqlCommand(sql, New MySqlConnection(csPrirolio))
+                Dim cmd = New MySqlCommand(sql, cn)
                 TA = New MySqlDataAdapter(cmd)
                 ' OverwriteChanges makes generated updates match on key only, so the last write
                 ' wins.
@@ -24,10 +24,12 @@ Module devart_mysql
                 TA.FillSchema(DT, SchemaType.Source)
                 If LoadData Then TA.Fill(DT)
             Else
-                TA.SelectCommand.Connection = New MySqlConnection(csPrirolio)
+                TA.SelectCommand.Connection = cn
                 If LoadData Then TA.Fill(DT)
 
             End If
+            ' cn is disposed at End Using: later updates go through a connection of the adapter's own.
+            TA.SelectCommand.Connection = New MySqlConnection(csPrirolio)
         End Using
 
 
