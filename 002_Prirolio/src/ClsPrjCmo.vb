@@ -1308,9 +1308,6 @@ Public Class ClsPrjCmo
         ' AfterCost is read after the refill, so it is the value the database calculation wrote.
         ' Example: 100,000 before and 103,500 after shows $3,500.00.
         FillCostModelTables(ClearData)
-        If costModelType = prjType.ChangeOrders Then
-            FillDatatable(DT_prjma, TA_prjma, False)
-        End If
         Dim AfterCost As Decimal = DR_PrjInfo("PrjMaTotCost") 'Project costs after Execute
         Dim CostAdjustment As Decimal = AfterCost - BeforeCost
         If ShowCostAdjustment Then
@@ -1654,9 +1651,6 @@ Public Class ClsPrjCmo
             SubmitException("Update - Project", ex, ChangeItem & " have been updated by others, New changes will be uploaded.", curPrjNuDesc)
             DT_prjma.Clear()
             FillProject()
-            If costModelType = prjType.ChangeOrders Then
-                FillDatatable(DT_prjma, TA_prjma, False)
-            End If
             DR_PrjInfo = DT_prjma.Rows.Find(curProject)
             If clsProjectSoftCost IsNot Nothing Then
                 clsProjectSoftCost.drProject = DR_PrjInfo
@@ -1729,9 +1723,6 @@ Public Class ClsPrjCmo
         ' Fuel is recalculated in the database, and the tables are refilled so PrjMaTotCost
         ' reflects it. SetBeforeCalcCost must run first for the difference to mean anything.
         FillCostModelTables(False)
-        If costModelType = prjType.ChangeOrders Then
-            FillDatatable(DT_prjma, TA_prjma, False)
-        End If
 
         If ShowDifference = True Then
             SetAfterCalcCost(ShowDifference)
@@ -1797,7 +1788,7 @@ Public Class ClsPrjCmo
         FillDatatable(DT_CmoResMa, TA_CmoResMa, False)
     End Sub
     ''' <summary>
-    ''' For change orders this refills the work-order table, not DT_prjma.
+    ''' For change orders this refills the work-order table too.
     ''' </summary>
     Public Sub FillProject()
         Select Case costModelType
@@ -1805,6 +1796,7 @@ Public Class ClsPrjCmo
                 FillDatatable(DT_prjma, TA_prjma, False)
             Case prjType.ChangeOrders
                 FillDatatable(clsWo.dt_Wo, clsWo.ta_Wo, False)
+                FillDatatable(DT_prjma, TA_prjma, False)
         End Select
     End Sub
     ''' <summary>
