@@ -306,8 +306,7 @@ Partial Public Class frmPrjCmo
 
 
         ' The lock is read from the grandparent pay item, two relations up from the resource row.
-        Dim payLockValue As Object = dr.GetParentRow("cmocosma_cmoresma").GetParentRow("cmopayma_cmocosma").Item(colCmoPayUpLock.FieldName)
-        Dim PayItemLocked As Integer = If(IsDBNull(payLockValue), 0, Convert.ToInt32(payLockValue))
+        Dim PayItemLocked As Integer = NzInt(dr.GetParentRow("cmocosma_cmoresma").GetParentRow("cmopayma_cmocosma").Item(colCmoPayUpLock.FieldName))
 
         ' A locked pay item stops the save and the recalculation. The edited cell value stays in
         ' the row.

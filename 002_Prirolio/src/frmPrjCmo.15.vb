@@ -89,8 +89,7 @@ Partial Public Class frmPrjCmo
         End If
         ' A locked row sets Valid to False but does not exit. The column checks below still run,
         ' and a later case can replace this ErrorText.
-        Dim currentLockValue As Object = view.GetFocusedRowCellValue(colCmoPayUpLock)
-        Dim currentLock As Integer = If(IsDBNull(currentLockValue), 0, Convert.ToInt32(currentLockValue))
+        Dim currentLock As Integer = NzInt(view.GetFocusedRowCellValue(colCmoPayUpLock))
         If currentLock = 1 Then
             e.ErrorText = "Pay Item Is Locked, unlock And Try again."
             e.Valid = False

@@ -177,7 +177,7 @@ Partial Public Class frmPrjCmo
         ' Every cost item is expected to have a parent pay item through "cmopayma_cmocosma". The
         ' lock value is read using the pay grid column's field name.
         Dim drParent As DataRow = drCmoCosMa.GetParentRow("cmopayma_cmocosma")
-        Dim payLockUp As Integer = If(IsDBNull(drParent(colCmoPayUpLock.FieldName)), 0, Convert.ToInt32(drParent(colCmoPayUpLock.FieldName)))
+        Dim payLockUp As Integer = NzInt(drParent(colCmoPayUpLock.FieldName))
 
 
         'active editor's column corresponds to the focused cell
