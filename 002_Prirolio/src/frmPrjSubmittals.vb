@@ -258,9 +258,7 @@ Public Class frmPrjSubmittals
         ' Example: project 2301, number part 1_50 and description "Door Hardware" give
         ' 2301_1_50_Door_Hardware.pdf.
         filesubma = filesubma.Replace(" ", "_")
-        For Each badChar As Char In System.IO.Path.GetInvalidFileNameChars()
-            filesubma = filesubma.Replace(badChar, "_"c)
-        Next
+        filesubma = frmProposals.CleanFilePart(filesubma)
 
         'Set Report Logo, Project Logo and Project Info (Labels and Values)
         'Project Number are now assigned in the report designer (via definition)

@@ -567,7 +567,7 @@ Partial Public Class frmProposals
     ''' Null or blank input gives "". Each character invalid in a file name becomes "_", so a value
     ''' like "A/B" becomes "A_B".
     ''' </summary>
-    Private Function CleanFilePart(value As String) As String
+    Friend Shared Function CleanFilePart(value As String) As String
         If String.IsNullOrWhiteSpace(value) Then Return ""
         For Each c In IO.Path.GetInvalidFileNameChars()
             value = value.Replace(c, "_"c)

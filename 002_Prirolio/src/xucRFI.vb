@@ -149,9 +149,7 @@ Public Class xucRFI
         fileName = prjId & "_" & drRfi("RfimaNu") & "_" & drRfi("RfimaNu") & "_" & drRfi("RfimaSj") & ".pdf"
         ' Spaces and characters that file names do not allow are replaced with underscores.
         fileName = fileName.Replace(" ", "_")
-        For Each c As Char In System.IO.Path.GetInvalidFileNameChars()
-            fileName = fileName.Replace(c, "_"c)
-        Next
+        fileName = frmProposals.CleanFilePart(fileName)
 
         '#### Bring in System and Project Header Packet
         rptMangRfi.rptAlvariaSysHdr.ReportSource = GetPrirolioHeaderReport()

@@ -299,9 +299,7 @@ Public Class xucSubmittals
         ' P100_3_10_Door_Hardware.pdf.
         Submittal = PrjMaId + "_" + SubmittalId + "_" & dr_subma("SubMaDe") & ".pdf"
         Submittal = Submittal.Replace(" ", "_")
-        For Each c As Char In IO.Path.GetInvalidFileNameChars()
-            Submittal = Submittal.Replace(c, "_"c)
-        Next
+        Submittal = frmProposals.CleanFilePart(Submittal)
 
         rpt.rptAlvariaSysHdr.ReportSource = GetPrirolioHeaderReport()
         rpt.rptPrjHdr.ReportSource = PrjHdrReport(PrjMaId)
