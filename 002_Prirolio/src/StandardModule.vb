@@ -602,12 +602,12 @@ Module StandardModule
 
     <System.Runtime.CompilerServices.Extension()> _
     Public Function FirstDayOfLastMonth(ByVal sourceDate As DateTime) As Date
-        Return New DateTime((Today.Year), Today.Month, 1).AddMonths(-1)
+        Return New DateTime((sourceDate.Year), sourceDate.Month, 1).AddMonths(-1)
     End Function
 
     <System.Runtime.CompilerServices.Extension()> _
     Public Function LastDayOfLastMonth(ByVal sourceDate As DateTime) As Date
-        Return New DateTime((Today.Year), Today.Month, 1).AddDays(-1)
+        Return New DateTime((sourceDate.Year), sourceDate.Month, 1).AddDays(-1)
     End Function
 #End Region
 
