@@ -253,8 +253,8 @@ Module modMicrosoftGraphEmail
             ' Get authorization code via browser
             Dim authCode = Await GetAuthorizationCodeAsync(authUrl)
 
-            ' Nothing is returned on cancel, on a state mismatch, on an error redirect, or when an
-            ' exception occurs while waiting.
+            ' Nothing is returned on cancel, on a state mismatch, on an error redirect, when no
+            ' redirect comes within five minutes, or when an exception occurs while waiting.
             If String.IsNullOrEmpty(authCode) Then
                 Return False ' User cancelled
             End If
@@ -293,8 +293,10 @@ Module modMicrosoftGraphEmail
             XtraMessageBox.Show("A browser window will open for Microsoft authentication." & vbCrLf & _
                 "Please sign in and grant permissions.", "Sign In", MessageBoxButtons.OK, MessageBoxIcon.Information)
             
-            ' Wait for callback
-            Dim context = Await listener.GetContextAsync()
+            ' Wait for callback. With no redirect within five minutes, the sign-in ends as cancelled.
+            Dim contextTask = listener.GetContextAsync()
+            If Await Task.WhenAny(contextTask, Task.Delay(TimeSpan.FromMinutes(5))) IsNot contextTask Then Return Nothing
+            Dim context = Await contextTask
             Dim request = context.Request
             Dim response = context.Response
             
@@ -337,9 +339,9 @@ Module modMicrosoftGraphEmail
             XtraMessageBox.Show("Error during authentication: " & ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Return Nothing
         Finally
-            ' Only one callback request is served. The finally block also runs after the Return
-            ' above, so the port is released as soon as that request is answered. If Start failed,
-            ' there is nothing to stop.
+            ' Only one callback request is served. The finally block also runs after the Returns
+            ' above, so the port is released as soon as that request is answered or the wait ends.
+            ' If Start failed, there is nothing to stop.
             If listener IsNot Nothing AndAlso listener.IsListening Then
                 listener.Stop()
                 listener.Close()
