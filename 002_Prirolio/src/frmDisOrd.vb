@@ -117,8 +117,8 @@ Public Class frmDisOrd
         End With
     End Sub
     ''' <summary>
-    ''' Creates one flat button per status row, with the trimmed description as its text and the
-    ''' status id in Tag. The button matching defOrderStatus is highlighted and kept in lastBtn.
+    ''' Creates one flat button per status row in the body panel, with the trimmed description as
+    ''' its text and the status id in Tag. The button matching defOrderStatus is highlighted and kept in lastBtn.
     ''' </summary>
     Private Sub statusButtons(statusTable As DataTable, defaultButton As Int32)
         Dim btnCnt As Int32 = 0
@@ -137,13 +137,14 @@ Public Class frmDisOrd
                 lastBtn = btn
             End If
             AddHandler btn.Click, AddressOf ClickButton
+            pnlBody.Controls.Add(btn)
         Next
     End Sub
     ''' <summary>
     ''' Needs lastBtn set by statusButtons. Only the highlight and defOrderStatus change here; the
     ''' grids are not reloaded.
     ''' </summary>
-    Sub ClickButton(sender As Object, e As EventArgs) Handles MyBase.Click
+    Sub ClickButton(sender As Object, e As EventArgs)
         lastBtn.BackColor = btnPrjStBackColor
         Dim btn As Button = sender
         btn.BackColor = System.Drawing.Color.LightSteelBlue
