@@ -172,9 +172,8 @@ WHERE qi.QuoteRequestId  = " & CurrentQuoteRequestID
     '==============================================================================
     Private Sub dgvQuoteItems_CellValueChanged(sender As Object, e As DevExpress.XtraGrid.Views.Base.CellValueChangedEventArgs) Handles dgvQuoteItems.CellValueChanged
         Dim view As DevExpress.XtraGrid.Views.Grid.GridView = CType(sender, DevExpress.XtraGrid.Views.Grid.GridView)
-        ' This is read for every edited column, and a DBNull Quantity makes Convert.ToDecimal
-        ' throw.
-        Dim qty As Decimal = Convert.ToDecimal(view.GetRowCellValue(e.RowHandle, "Quantity"))
+        ' This is read for every edited column; a DBNull Quantity counts as 0.
+        Dim qty As Decimal = If(IsDBNull(view.GetRowCellValue(e.RowHandle, "Quantity")), 0D, Convert.ToDecimal(view.GetRowCellValue(e.RowHandle, "Quantity")))
         ' Writing through the DataRow rather than the view does not raise CellValueChanged again.
         ' Editing one price therefore sets its partner once, without a loop.
         Dim drRow As DataRow = view.GetDataRow(e.RowHandle)
@@ -187,11 +186,12 @@ WHERE qi.QuoteRequestId  = " & CurrentQuoteRequestID
                 drRow.Item("QuoteTotal") = Math.Round(pt, 8)
             Case "QuoteTotal"
                 Dim pt As Decimal = CDec(e.Value)
-                ' A zero Quantity throws a DivideByZeroException here, because Decimal division
-                ' does not return infinity. Example: total 100 over quantity 3 gives a unit of
-                ' 33.33333333.
-                Dim pu As Decimal = Math.Round((pt / qty), 8)
-                drRow.Item("QuoteUnit") = Math.Round(pu, 8)
+                ' A zero Quantity gives no unit, so QuoteUnit is left as it is. Example: total 100
+                ' over quantity 3 gives a unit of 33.33333333.
+                If qty <> 0D Then
+                    Dim pu As Decimal = Math.Round((pt / qty), 8)
+                    drRow.Item("QuoteUnit") = Math.Round(pu, 8)
+                End If
         End Select
     End Sub
     '==============================================================================
