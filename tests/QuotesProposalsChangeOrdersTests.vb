@@ -555,6 +555,16 @@ Public Class QuotesProposalsChangeOrdersTests
         End Try
     End Sub
 
+    ' The "Approved" link of the status bar, which lists the approved change orders.
+    Private Shared Sub ShowApproved(uc As xucWorkOrders)
+        ProgramSession.Ui(Sub()
+                              Dim node = uc.nbcStatus.Nodes.Cast(Of TreeNode)().SelectMany(Function(g) g.Nodes.Cast(Of TreeNode)()).
+                                  First(Function(n) CStr(CType(n.Tag, DevExpress.XtraNavBar.NavBarItemLink).Item.Tag) = "30")
+                              GetType(TreeView).GetMethod("OnNodeMouseClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).
+                                  Invoke(uc.nbcStatus, {New TreeNodeMouseClickEventArgs(node, MouseButtons.Left, 1, 0, 0)})
+                          End Sub)
+    End Sub
+
     <Fact>
     Public Sub CreateInvoice_OnAnApprovedChangeOrderWritesTheProjectsInvoice()
         Dim prj = NewBiddingProject("Change order invoice")
@@ -562,13 +572,7 @@ Public Class QuotesProposalsChangeOrdersTests
         Exec("UPDATE corma SET CorMaStId = 30, CorMaDaApp = NOW() WHERE CorMaId = @p0", co)
         Dim uc = OpenChangeOrders(prj)
         Try
-            ' The "Approved" link of the status bar lists it.
-            ProgramSession.Ui(Sub()
-                                  Dim node = uc.nbcStatus.Nodes.Cast(Of TreeNode)().SelectMany(Function(g) g.Nodes.Cast(Of TreeNode)()).
-                                      First(Function(n) CStr(CType(n.Tag, DevExpress.XtraNavBar.NavBarItemLink).Item.Tag) = "30")
-                                  GetType(TreeView).GetMethod("OnNodeMouseClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).
-                                      Invoke(uc.nbcStatus, {New TreeNodeMouseClickEventArgs(node, MouseButtons.Left, 1, 0, 0)})
-                              End Sub)
+            ShowApproved(uc)
             FocusChangeOrder(uc, co)
             ClickLater(uc.btnWOInvoice)
             Dim dates = ProgramSession.Find(Of diaDateTime)()
@@ -584,6 +588,34 @@ Public Class QuotesProposalsChangeOrdersTests
             Close(invoice.FindForm())
         Finally
             Close(uc.FindForm())
+        End Try
+    End Sub
+
+    ' Change Orders of all projects: after Directory was used on one project's change order, Create Invoice on
+    ' another project's approved change order writes the invoice of that order's project.
+    <Fact>
+    Public Sub CreateInvoice_InChangeOrdersOfAllProjects_WritesTheFocusedOrdersProjectsInvoice()
+        Dim prj = NewBiddingProject("Change order invoice")
+        Dim other = NewBiddingProject("Change order folder")
+        Dim co = NewChangeOrder(prj, "Approved gate", 300)
+        Dim seen = NewChangeOrder(other, "Approved wall", 200)
+        Exec("UPDATE corma SET CorMaStId = 30, CorMaDaApp = NOW() WHERE CorMaId IN (@p0, @p1)", co, seen)
+        ProgramSession.Ui(Sub() ProgramSession.Main.btnWorkOrders.PerformClick())
+        Dim all = ProgramSession.Find(Of xucWorkOrders)()
+        Try
+            ShowApproved(all)
+            FocusChangeOrder(all, seen)
+            ProgramSession.Answers.Enqueue(DialogResult.No)   ' its folder is not there: not made
+            Opened(Sub() all.btnCOFolder.PerformClick())
+            FocusChangeOrder(all, co)
+            ClickLater(all.btnWOInvoice)
+            Dim dates = ProgramSession.Find(Of diaDateTime)()
+            ProgramSession.Ui(Sub() dates.btnOk.PerformClick())
+            Done()
+            Assert.Equal({prj}, Rows("SELECT PrjMaId FROM arima WHERE AriMaDesc = 'Approved gate' AND PrjMaId IN (@p0, @p1)", prj, other).Select(Function(r) CInt(r(0))))
+            Close(ProgramSession.Find(Of xucInvoice)(5).FindForm())
+        Finally
+            Close(all.FindForm())
         End Try
     End Sub
 

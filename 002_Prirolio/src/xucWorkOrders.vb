@@ -161,7 +161,8 @@ Public Class xucWorkOrders
 
     ''' <summary>
     ''' Invoicing is allowed only for status 30, which the message below calls approved. drPrjInfo
-    ''' is fetched only when it is not already set.
+    ''' is fetched when it is not already set, and in Operations always from the focused order's
+    ''' project, since Add or Open Folder may have left another project's row in it.
     ''' </summary>
     Private Sub btnWOInvoice_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnWOInvoice.ItemClick
         Dim dgv As GridView = woInfo.dgvWorkOrders
@@ -177,7 +178,7 @@ Public Class xucWorkOrders
                     Dim coValidation = New MySqlCommand(sqlValidation, conValidation)
                     LoadDataTableCmdPar(taValidation, daValidation, coValidation, False)
                 End Using
-                If IsNothing(drPrjInfo) Then
+                If IsNothing(drPrjInfo) OrElse formType = "Operations" Then
                     drPrjInfo = GetProjectDataRow(prjId)
                 End If
                 Dim invId = CreateInvoice(drPrjInfo, workOrder)
