@@ -388,6 +388,33 @@ Public Class CostModelTests
         ProgramSession.Ui(Sub() fuel.btnSaveAndClose.PerformClick())
     End Sub
 
+    ' Resource Pricing lists a material once per rate and vendor: a new rate typed on one row reaches only the uses
+    ' that row lists, not the other vendor's at the same rate, nor those the row below it lists at the new rate.
+    <Fact>
+    Public Sub ResourcePricing_NewRateOnOneRow_LeavesTheOtherRowsUses()
+        Dim material = NewLibraryResource(300, 0, 4)
+        Dim prj = NewProject()
+        Dim pay = NewPayItem(prj, 1, 0)
+        Dim uses = {(4D, 1), (4D, 2), (5D, 1)}.Select(Function(u)
+                                                          Dim r = NewResource(NewTask(pay, 10), 300, 0, 10, u.Item1, material)
+                                                          Exec("UPDATE cmoresma SET VendorId = @p1 WHERE CmoResMaId = @p0", r, u.Item2)
+                                                          Return r
+                                                      End Function).ToArray()
+        Dim cm = Open(prj)
+
+        Dialog(Of diaResourceRates)(Sub(d)
+                                        Dim v = d.dgvResourceRates
+                                        For h = 0 To v.RowCount - 1
+                                            If CDec(v.GetRowCellValue(h, "CurrentRate")) = 4D AndAlso CInt(v.GetRowCellValue(h, "Vendor")) = 1 Then v.SetRowCellValue(h, "NewRate", 5)
+                                            If CDec(v.GetRowCellValue(h, "CurrentRate")) = 5D Then v.SetRowCellValue(h, "NewRate", 6)
+                                        Next
+                                        d.btnSaveAndClose.PerformClick()
+                                    End Sub)
+        Click(cm.btnMaterials)
+
+        Assert.Equal({5D, 4D, 6D}, uses.Select(Function(r) Math.Round(CDec(Row("SELECT CmoResRate FROM cmoresma WHERE CmoResMaId = @p0", r)(0)), 4)))
+    End Sub
+
     ' Move on one of a pay item's two work tasks, the pay items not kept, the other pay item picked in the dialog: the
     ' task goes to it, and the pay item it left stays with its other task.
     <Fact>

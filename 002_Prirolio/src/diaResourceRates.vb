@@ -42,8 +42,8 @@ Public Class diaResourceRates
     ''' <summary>
     ''' NewRate and CurrentRate both start from the same stored rate. Only NewRate is editable, so
     ''' CurrentRate keeps the loaded value for the history's old value. Rows are grouped per
-    ''' resource, rate and vendor, and TimesUsed counts the cmoresma rows in each group. NewNote
-    ''' always starts empty.
+    ''' resource, rate and vendor, and TimesUsed counts the cmoresma rows in each group, which
+    ''' CmoResMaIds lists for the update. NewNote always starts empty.
     ''' </summary>
     Private Sub LoadResourceRateData()
         ' Query to get current resource rates for the project
@@ -55,6 +55,7 @@ Public Class diaResourceRates
                                      "pr.CmoResRate 'CurrentRate'," &
                                      "rl.CmoResLiBr," &
                                      "COUNT(*) 'TimesUsed'," &
+                                     "GROUP_CONCAT(pr.CmoResMaId) 'CmoResMaIds'," &
                                      "'' AS NewNote " &
                      "FROM cmoresma pr JOIN cmoresli rl ON rl.CmoResLiUi = pr.CmoResLiId JOIN cmoresty rt ON rt.CmoResTyId = rl.CmoResLiTy " &
                      "WHERE rl.CmoResLiTy LIKE @ResourceType AND pr.PrjMaId = @PrjMaId " &
@@ -102,6 +103,9 @@ Public Class diaResourceRates
                 .Caption = "Resource Id"
                 .Visible = False
             End With
+        End If
+        If dgvResourceRates.Columns("CmoResMaIds") IsNot Nothing Then
+            dgvResourceRates.Columns("CmoResMaIds").Visible = False
         End If
         If dgvResourceRates.Columns("CmoResLiDe") IsNot Nothing Then
             With dgvResourceRates.Columns("CmoResLiDe")
@@ -176,10 +180,10 @@ Public Class diaResourceRates
             EventNewValue = NewRate.ToString("c4")
             EventOldValue = CurrentRate.ToString("c4")
             Try
-                UpdateCmoResRate(ResLibId, ProjectId, EstimateId, NewRate, CurrentRate, note)
+                UpdateCmoResRate(ResLibId, ProjectId, EstimateId, NewRate, CurrentRate, note, row("CmoResMaIds"))
                 Dim dr As DataRow = CType(row, DataRow)
                 If Not Equals(dr("Vendor"), dr("Vendor", DataRowVersion.Original)) Then
-                    UpdateVendor(ResLibId, NewRate, dr("Vendor", DataRowVersion.Original), dr("Vendor"))
+                    UpdateVendor(ResLibId, NewRate, dr("Vendor", DataRowVersion.Original), dr("Vendor"), dr("CmoResMaIds"))
                 End If
                 AddEventHistory("Data Update", $"{description} Rate Update", "Resource", ResLibId, ProjectId, "", "", False)
             Catch ex As Exception
@@ -188,15 +192,16 @@ Public Class diaResourceRates
             End Try
         Next
     End Sub
-    Private Sub UpdateVendor(ResLibId As Integer, Rate As Decimal, OldVendor As Object, NewVendor As Object)
+    Private Sub UpdateVendor(ResLibId As Integer, Rate As Decimal, OldVendor As Object, NewVendor As Object, CmoResMaIds As String)
         Using conn As New MySqlConnection(csPrirolio)
-            Using cmd As New MySqlCommand("UPDATE cmoresma SET VendorId = @VendorId WHERE PrjMaId = @PrjMaId AND CorMaId = @CorMaId AND CmoResLiId = @CmoResLiId AND CmoResRate = @CmoResRate AND VendorId <=> @OldVendorId", conn)
+            Using cmd As New MySqlCommand("UPDATE cmoresma SET VendorId = @VendorId WHERE PrjMaId = @PrjMaId AND CorMaId = @CorMaId AND CmoResLiId = @CmoResLiId AND CmoResRate = @CmoResRate AND VendorId <=> @OldVendorId AND FIND_IN_SET(CmoResMaId, @CmoResMaIds)", conn)
                 cmd.Parameters.AddWithValue("@VendorId", NewVendor)
                 cmd.Parameters.AddWithValue("@PrjMaId", ProjectId)
                 cmd.Parameters.AddWithValue("@CorMaId", EstimateId)
                 cmd.Parameters.AddWithValue("@CmoResLiId", ResLibId)
                 cmd.Parameters.AddWithValue("@CmoResRate", Rate)
                 cmd.Parameters.AddWithValue("@OldVendorId", OldVendor)
+                cmd.Parameters.AddWithValue("@CmoResMaIds", CmoResMaIds)
                 conn.Open()
                 cmd.ExecuteNonQuery()
             End Using
