@@ -147,12 +147,12 @@ Partial Public Class frmPrjCmo
             If _dr_cos!CmoPaySt = 1 Then
                 ' A missing total is set to 0 and flagged. A zero total is flagged as well.
                 If IsDBNull(_dr_cos!CmoCosTot) Then _dr_cos!CmoCosTot = 0 : alert = True Else If _dr_cos!CmoCosTot = 0 Then alert = True
-                If HideAssignedCostAccounts Then If IsDBNull(_dr_cos!CmoCosAccId) Then alert = True Else alert = False
+                If HideAssignedCostAccounts AndAlso IsDBNull(_dr_cos!CmoCosAccId) Then alert = True
                 ' A cost item without resources is judged on its own total only.
                 If _dr_cos.GetChildRows("cmocosma_cmoresma").Count = 0 Then : Continue For : End If
                 For Each _dr As DataRow In _dr_cos.GetChildRows("cmocosma_cmoresma")
                     If IsDBNull(_dr!CmoResTotal) Then _dr!CmoResTotal = 0 : alert = True Else If _dr!CmoResTotal = 0 Then alert = True
-                    If HideAssignedCostAccounts Then If IsDBNull(_dr!CmoCosAccId) Then alert = True Else alert = False
+                    If HideAssignedCostAccounts AndAlso IsDBNull(_dr!CmoCosAccId) Then alert = True
                 Next
             End If
         Next
@@ -161,7 +161,7 @@ Partial Public Class frmPrjCmo
         ' All resources are checked regardless of their status.
         For Each _dr As DataRow In dr_cos.GetChildRows("cmocosma_cmoresma")
             If _dr!CmoResTotal = 0 Then alert = True
-            If HideAssignedCostAccounts Then If IsDBNull(_dr!CmoCosAccId) Then alert = True Else alert = False
+            If HideAssignedCostAccounts AndAlso IsDBNull(_dr!CmoCosAccId) Then alert = True
         Next
     End Sub
     Private Sub dgvCmoCosMa_RowStyle(ByVal sender As Object, ByVal e As DevExpress.XtraGrid.Views.Grid.RowStyleEventArgs) Handles dgvCmoCosMa.RowStyle
