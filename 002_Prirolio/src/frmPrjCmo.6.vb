@@ -235,7 +235,7 @@ Partial Public Class frmPrjCmo
             drNewRow("CmoCosMaQ1") = qty
 
 
-            Dim um As String = row("UM")
+            Dim um As String = row("UM").ToString
 
             ' A UM longer than 4 characters makes the user pick one from the UM library, once for
             ' each such row. Cancelling stores LS.
