@@ -223,7 +223,7 @@ Public Class OutsideHostsTests
     End Sub
 
     ' The takeoff import screen lists the items of PlanSwift's open job (folders walked, zero
-    ' quantities left out) as pay items or as work items.
+    ' quantities left out) as pay items or as work items; Uncheck Selected unticks them.
     <Theory>
     <InlineData("Pay Item", "CmoPayDe", "CmoPayQt", "CmoPayUm")>
     <InlineData("Work Item", "CmoCosMaDe", "CmoCosMaQ1", "CmoCosMaQ1Um")>
@@ -248,6 +248,8 @@ Public Class OutsideHostsTests
             Assert.Empty(NewMessages(before))
             Dim rows = ProgramSession.Ui(Function() dia.dtPlanswiftImport.Rows.Cast(Of DataRow)().Select(Function(r) $"{r(nameColumn)} {r(qtyColumn)} {r(umColumn)}").ToList())
             Assert.Equal({"Curb and gutter 120 LF", "Paving 2500 SF"}, rows)
+            ProgramSession.Ui(Sub() dia.UncheckSelectedToolStripMenuItem.PerformClick())
+            Assert.Equal({False, False}, ProgramSession.Ui(Function() dia.dtPlanswiftImport.Rows.Cast(Of DataRow)().Select(Function(r) CBool(r("Import"))).ToArray()))
         Finally
             ProgramSession.Ui(Sub() dia?.Close())
         End Try

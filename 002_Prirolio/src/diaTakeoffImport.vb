@@ -327,7 +327,7 @@ Public Class diaTakeoffImport
     Private Sub CheckSelected(ByVal status As Boolean)
         For Each row In dtPlanswiftImport.Rows
             row.Item("Import") = status
-            row.Update()
+            row.EndEdit()
         Next
     End Sub
 
