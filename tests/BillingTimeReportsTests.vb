@@ -207,6 +207,31 @@ Public Class BillingTimeReportsTests
         IO.Directory.Delete(outbox, True)
     End Sub
 
+    ' AIA form of a draft invoice billing 600.00 of a pay item at 10 %, after an earlier invoice billed 400.00 of it: line 5a
+    ' (retainage on work completed to date, column D+E) holds the 40.00 retained before too, so 5a + 5b is line 5's total.
+    <Fact>
+    Public Sub Invoice_AiaForm_RetainageOnCompletedWorkIncludesEarlierInvoices()
+        Dim project = NewBillingProject()
+        Dim payItem = NewPayItem(project)
+        Dim earlier = Exec("INSERT INTO arima (PrjMaId, AriMaStatus, AriMaDesc, AriMaDate, AriMaDateBegin, AriMaDateThru, AriMaRetPer) " &
+                           "VALUES (@p0, 2, @p1, '2026-10-31', '2026-10-01', '2026-10-31', 10)", project, name)
+        Exec("INSERT INTO ariitems (AriMaId, CmoPayId, PrjMaId, AriItemQty, AriItemTot) VALUES (@p0, @p1, @p2, 4, 400)", earlier, payItem, project)
+        Dim invoiceId = Exec("INSERT INTO arima (PrjMaId, AriMaStatus, AriMaDesc, AriMaDate, AriMaDateBegin, AriMaDateThru, AriMaRetPer) " &
+                             "VALUES (@p0, 1, @p1, '2026-11-30', '2026-11-01', '2026-11-30', 10)", project, name)
+        Dim list As xucInvoices = Nothing
+        Dim invoice = OpenFromList(invoiceId, list)
+        Post(Sub() invoice.btnBillRemaining.PerformClick())
+        WaitFor(Function() Rows("SELECT 1 FROM ariitems WHERE AriMaId = @p0 AND AriItemTot = 600", invoiceId).Length > 0, "the open 600.00 is not billed")
+        ClickItem(invoice.btnRptAIA)
+        Dim preview = Shown(Of DevExpress.XtraPrinting.Preview.PrintPreviewRibbonFormEx)()
+        Dim lines = ProgramSession.Ui(Function() preview.Controls.OfType(Of TextBox)().Single().Lines)
+        ProgramSession.Ui(Sub() preview.Close())
+        Assert.Contains(100D.ToString("c2"), lines.Single(Function(l) l.Contains("TOTAL IN COLUMN I OF CONTINUATION SHEET")))
+        Assert.Contains(100D.ToString("c2"), lines.Single(Function(l) l.Contains("% OF COMPLETED WORK")))
+        CloseDocument(invoice)
+        CloseDocument(list)
+    End Sub
+
     ' Home → My Timesheets → New Timesheet proposes the day after the user's latest sheet (here a Tuesday's, so the
     ' date is confirmed in its box whatever today is) and writes a draft sheet; Enter Time on it, clicked, books the time on
     ' it; Submit Timesheet, clicked with its entry row focused, sends it and its entry (20).

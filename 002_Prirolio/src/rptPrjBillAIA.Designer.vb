@@ -308,7 +308,7 @@ Partial Class rptPrjBillAIA
         '
         XrLabel35.Borders = DevExpress.XtraPrinting.BorderSide.All
         XrLabel35.CanGrow = False
-        XrLabel35.ExpressionBindings.AddRange(New DevExpress.XtraReports.UI.ExpressionBinding() {New DevExpress.XtraReports.UI.ExpressionBinding("BeforePrint", "Text", "[AriMaRetTot]-[AriMaRetTotStoredMat]")})
+        XrLabel35.ExpressionBindings.AddRange(New DevExpress.XtraReports.UI.ExpressionBinding() {New DevExpress.XtraReports.UI.ExpressionBinding("BeforePrint", "Text", "[AriMaRetTot]+[AriMaPrevRetTot]-[AriMaRetTotStoredMat]")})
         XrLabel35.LocationFloat = New DevExpress.Utils.PointFloat(289.2156!, 365.8649!)
         XrLabel35.Multiline = True
         XrLabel35.Name = "XrLabel35"
