@@ -127,7 +127,7 @@ Partial Public Class frmMaster
                     curUserPw = My.Settings.alvariaPassword
 
                     Dim strFillUser As String
-                    strFillUser = "Select * FROM User WHERE UserId =@UserId AND UserPw=@UserPw"
+                    strFillUser = "Select * FROM User WHERE UserStatus =100 AND UserId =@UserId AND UserPw=@UserPw"
                     Using dcUser As New MySqlConnection(csPrirolioSystem)
                         dcUser.Open()
                         Dim cmdUser As New MySqlCommand(strFillUser, dcUser)
