@@ -53,10 +53,10 @@ Module modAdmin
                 cmd.Parameters.Add("@EventType", MySqlDbType.VarChar).Value = EventType
                 cmd.Parameters.Add("@ObjectName", MySqlDbType.VarChar).Value = ObjectName
                 cmd.Parameters.Add("@ObjectId", MySqlDbType.Int32).Value = ObjectId
-                cmd.Parameters.Add("@OldValue", MySqlDbType.Decimal).Value = OldValue
-                cmd.Parameters.Add("@NewValue", MySqlDbType.Decimal).Value = NewValue
+                cmd.Parameters.Add("@OldValue", MySqlDbType.VarChar).Value = EventOldValue
+                cmd.Parameters.Add("@NewValue", MySqlDbType.VarChar).Value = EventNewValue
                 cmd.Parameters.Add("@SessionId", MySqlDbType.Int32).Value = sessionId
-                cmd.Parameters.Add("@EventNote", MySqlDbType.Int32).Value = strEventNote
+                cmd.Parameters.Add("@EventNote", MySqlDbType.VarChar).Value = strEventNote
                 ' A missing Project is stored as NULL in ProjectId.
                 cmd.Parameters.Add("@ProjectId", MySqlDbType.Int32).Value = If(Project, DBNull.Value)
                 cmd.ExecuteNonQuery()
