@@ -389,7 +389,8 @@ Public Class CostModelTests
     End Sub
 
     ' Resource Pricing lists a material once per rate and vendor: a new rate typed on one row reaches only the uses
-    ' that row lists, not the other vendor's at the same rate, nor those the row below it lists at the new rate.
+    ' that row lists, not the other vendor's at the same rate, nor those the row below it lists at the new rate; with
+    ' no new note typed, a use keeps its note.
     <Fact>
     Public Sub ResourcePricing_NewRateOnOneRow_LeavesTheOtherRowsUses()
         Dim material = NewLibraryResource(300, 0, 4)
@@ -400,6 +401,7 @@ Public Class CostModelTests
                                                           Exec("UPDATE cmoresma SET VendorId = @p1 WHERE CmoResMaId = @p0", r, u.Item2)
                                                           Return r
                                                       End Function).ToArray()
+        Exec("UPDATE cmoresma SET CmoResMaNotes = 'Quoted by phone' WHERE CmoResMaId = @p0", uses(1))
         Dim cm = Open(prj)
 
         Dialog(Of diaResourceRates)(Sub(d)
@@ -413,6 +415,7 @@ Public Class CostModelTests
         Click(cm.btnMaterials)
 
         Assert.Equal({5D, 4D, 6D}, uses.Select(Function(r) Math.Round(CDec(Row("SELECT CmoResRate FROM cmoresma WHERE CmoResMaId = @p0", r)(0)), 4)))
+        Assert.Equal("Quoted by phone", Row("SELECT CmoResMaNotes FROM cmoresma WHERE CmoResMaId = @p0", uses(1))(0))
     End Sub
 
     ' Move on one of a pay item's two work tasks, the pay items not kept, the other pay item picked in the dialog: the

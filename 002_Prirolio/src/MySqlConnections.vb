@@ -487,13 +487,13 @@ Module MySqlConnections
     End Function
     ''' <summary>
     ''' Only the rows listed in cmoResMaIds (comma-separated CmoResMaId values) are updated, and
-    ''' only if their rate still equals oldRate. Returns the number of rows changed: 0 means the
-    ''' rate was changed elsewhere or no row matched.
+    ''' only if their rate still equals oldRate. An empty Note keeps the note they have. Returns the
+    ''' number of rows changed: 0 means the rate was changed elsewhere or no row matched.
     ''' </summary>
     Public Function UpdateCmoResRate(cmoResLiId As Integer, prjMaId As Integer, corMaId As Integer, cmoResRate As Decimal, oldRate As Decimal, Note As String, cmoResMaIds As String) As Integer
         Using dc As New MySqlConnection(csPrirolio)
             dc.Open()
-            Using cmd As New MySqlCommand("UPDATE cmoresma SET CmoResRate=@CmoResRate,CmoResMaNotes=@CmoResMaNotes WHERE CmoResLiId=@CmoResLiId AND PrjMaId=@PrjMaId AND CorMaId=@CorMaId AND CmoResRate=@OldRate AND FIND_IN_SET(CmoResMaId, @CmoResMaIds)", dc)
+            Using cmd As New MySqlCommand("UPDATE cmoresma SET CmoResRate=@CmoResRate,CmoResMaNotes=IF(@CmoResMaNotes='',CmoResMaNotes,@CmoResMaNotes) WHERE CmoResLiId=@CmoResLiId AND PrjMaId=@PrjMaId AND CorMaId=@CorMaId AND CmoResRate=@OldRate AND FIND_IN_SET(CmoResMaId, @CmoResMaIds)", dc)
                 cmd.Parameters.AddWithValue("@CmoResRate", cmoResRate)
                 cmd.Parameters.AddWithValue("@OldRate", oldRate)
                 cmd.Parameters.AddWithValue("@CmoResLiId", cmoResLiId)
