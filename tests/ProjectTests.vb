@@ -205,6 +205,63 @@ Public Class ProjectTests
         End Try
     End Sub
 
+    ' Save and Close with the status cleared says why and leaves the dialog open with what was typed (its wait form
+    ' taken down); with a status picked again it saves.
+    <Fact>
+    Public Sub Edit_SaveAndCloseWithoutAStatusKeepsTheDialogOpen()
+        Dim id = NewProject("P3c status " & Guid.NewGuid().ToString("N").Substring(0, 8))
+        Dim dlg As frmEditProject = Nothing
+        Try
+            Dim f = OpenProjects()
+            FocusProject(f, id)
+            ClickLater(f.btnEditProject)
+            dlg = CType(FindForm(Function(x) TypeOf x Is frmEditProject), frmEditProject)
+            Dim edit = ProgramSession.Find(Of xucProjectEdit)()
+            ProgramSession.Messages.Clear()
+            ProgramSession.Ui(Sub()
+                                  edit.txtZip.EditValue = "84102"
+                                  edit.gluProjectStatus.EditValue = Nothing
+                              End Sub)
+            ProgramSession.Ui(Sub() dlg.btnSaveAndClose.PerformClick())
+            ProgramSession.Pump(500)
+            Assert.Contains("Project Status cannot be empty.", ProgramSession.Messages)
+            Assert.True(ProgramSession.Ui(Function() dlg.Visible), "the dialog closed")
+            Assert.False(ProgramSession.Ui(Function() Application.OpenForms.OfType(Of alvariaWaitForm)().Any(Function(w) w.Visible)), "the wait form stayed")
+            ProgramSession.Ui(Sub() edit.gluProjectStatus.EditValue = 1)
+            ProgramSession.Ui(Sub() dlg.btnSaveAndClose.PerformClick())
+            ProgramSession.Pump(500)
+            Assert.Equal("84102", CStr(Scalar("SELECT PrjMaLocZip FROM prjma WHERE PrjMaId=@p0", id)))
+        Finally
+            If dlg IsNot Nothing Then ProgramSession.Ui(Sub() If dlg.Visible Then dlg.Close())
+            DropProject(id)
+        End Try
+    End Sub
+
+    ' Save of a new project with the status cleared says why, takes its wait form down and keeps what was typed.
+    <Fact>
+    Public Sub Create_SaveWithoutAStatusTakesTheWaitFormDown()
+        Dim name = "P2c new " & Guid.NewGuid().ToString("N").Substring(0, 8)
+        Dim f = OpenProjects()
+        ClickLater(f.btnPrjAddNew)
+        Dim dlg = CType(FindForm(Function(x) TypeOf x Is frmEditProject), frmEditProject)
+        Try
+            Dim edit = ProgramSession.Find(Of xucProjectEdit)()
+            ProgramSession.Messages.Clear()
+            ProgramSession.Ui(Sub()
+                                  edit.txtProjectName.EditValue = name
+                                  edit.gluProjectStatus.EditValue = Nothing
+                              End Sub)
+            ProgramSession.Ui(Sub() dlg.btnSave.PerformClick())
+            ProgramSession.Pump(500)
+            Assert.Contains("Project Status cannot be empty.", ProgramSession.Messages)
+            Assert.False(ProgramSession.Ui(Function() Application.OpenForms.OfType(Of alvariaWaitForm)().Any(Function(w) w.Visible)), "the wait form stayed")
+            Assert.Equal(name, ProgramSession.Ui(Function() CStr(edit.txtProjectName.EditValue)))
+            Assert.Null(Scalar("SELECT PrjMaId FROM prjma WHERE PrjMaDe=@p0", name))
+        Finally
+            ProgramSession.Ui(Sub() dlg.btnCancel.PerformClick())
+        End Try
+    End Sub
+
     ' The project dialog's Project Settings tab, clicked open; the grid and row of the test's setting 9913 (asserted
     ' listed, as a ticked check box).
     Private Shared Function TickedSetting(dlg As frmEditProject) As (Grid As DataGridView, Row As Integer)
@@ -461,6 +518,37 @@ Public Class ProjectTests
         Finally
             Scalar("DELETE FROM prjbidres_items WHERE PrjMaId=@p0; DELETE FROM prjbidres WHERE PrjMaId=@p0; DELETE FROM cmopayma WHERE PrjMaId=@p0", id)
             Scalar("DELETE FROM addcoma WHERE AddCoNu IN (@p0, @p1)", cos(0), cos(1))
+            DropProject(id)
+        End Try
+    End Sub
+
+    ' Prices pasted for fewer items than listed stay on screen unsaved; Calculate totals them as it saves them.
+    <Fact>
+    Public Sub BidResults_CalculateTotalsThePricesPasted()
+        Dim id = NewProject("P9c bids " & Guid.NewGuid().ToString("N").Substring(0, 8))
+        Dim company = "P9c Acme " & Guid.NewGuid().ToString("N").Substring(0, 6)
+        Exec("INSERT INTO cmopayma (PrjMaId, CorMaId, CmoPayDe, CmoPayQt) VALUES (@p0, 0, 'Asphalt', 10), (@p0, 0, 'Curb', 3)", id)
+        Dim co = Exec("INSERT INTO addcoma (AddCoNm) VALUES (@p0)", company)
+        Try
+            Dim f = OpenProjects()
+            FocusProject(f, id)
+            ClickItem(f.btnPrjBidResults)
+            Dim bids = ProgramSession.Find(Of xucPrjBids)()
+            Dim acme = EnterBidder(bids, company)
+            WaitFor("the bidder's items", Function() acme.dgvPrjBidResItems.RowCount = 2)
+            ProgramSession.Ui(Sub() Clipboard.SetText("15"))   ' one price copied for two items
+            ClickItem(acme.btnPasteFromExcel)
+            ClickItem(acme.btnCalcBidResults)
+            Dim priced = CStr(Scalar("SELECT ROUND(SUM(PrjBidRes_Items_Bid * CmoPayQt), 2) FROM prjbidres_items WHERE PrjMaId=@p0", id))
+            Assert.Contains(priced, {"150.00", "45.00"})   ' 15 on the item listed first
+            Assert.Equal(priced, CStr(Scalar("SELECT ROUND(PrjBidResBid_Ext_Total, 2) FROM prjbidres WHERE PrjMaId=@p0", id)))
+            ProgramSession.Ui(Sub()
+                                  acme.Close()
+                                  bids.FindForm().Close()
+                              End Sub)
+        Finally
+            Scalar("DELETE FROM prjbidres_items WHERE PrjMaId=@p0; DELETE FROM prjbidres WHERE PrjMaId=@p0; DELETE FROM cmopayma WHERE PrjMaId=@p0", id)
+            Scalar("DELETE FROM addcoma WHERE AddCoNu=@p0", co)
             DropProject(id)
         End Try
     End Sub

@@ -133,7 +133,7 @@ Public Class frmEditProject
 
     Private Sub btnAddProposals_ItemClick(sender As Object, e As ItemClickEventArgs) Handles btnAddProposals.ItemClick
         If editProject.existingProject = False Then
-            SaveProject()
+            If Not SaveProject() Then Exit Sub
         End If
         AddPrjBidders(p_Project, dtProposals, taProposals, 0)
     End Sub
@@ -214,7 +214,7 @@ Public Class frmEditProject
             ' Pending cell edits are posted first so the save sees them.
             PostGridChanges(dgvProjectSettings)
             PostGridChanges(dgvProposalsEditProject)
-            SaveProject()
+            If Not SaveProject() Then Exit Sub
             Me.DialogResult = DialogResult.OK
             Me.Close()
         End If
@@ -227,7 +227,7 @@ Public Class frmEditProject
         If String.IsNullOrEmpty(value) Then
             XtraMessageBox.Show("Project Name is required.", "Validation Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Else
-            SaveProject()
+            If Not SaveProject() Then Exit Sub
             ' Rebinding shows values set during the save, such as the new PrjMaId.
             editProject.BindProjectDataRow(editProject.drProject)
         End If
@@ -235,7 +235,7 @@ Public Class frmEditProject
 
     End Sub
 
-    Private Sub SaveProject()
+    Private Function SaveProject() As Boolean
         StartWaitForm("Saving Project...", "Loading...")
 
         If Not existingProject = True Then
@@ -243,7 +243,8 @@ Public Class frmEditProject
             Dim requiredValid As Boolean = True
             editProject.UpdateDataRow(requiredValid)
             If Not requiredValid Then
-                Exit Sub
+                StopWaitForm()
+                Return False
             End If
 
             ' Here PrjMaId is already in the row, so the row is inserted with that id. It is then
@@ -331,14 +332,16 @@ Public Class frmEditProject
                 UpdateDatatable(editProject.dtNewProject, editProject.taNewProject, "")
 
             Else
-                Exit Sub
+                StopWaitForm()
+                Return False
             End If
 
         End If
 
         RefreshProjects(False)
         StopWaitForm()
-    End Sub
+        Return True
+    End Function
 
     Private Sub RibbonControl_Click(sender As Object, e As EventArgs) Handles RibbonControl.Click
 
@@ -393,7 +396,7 @@ Public Class frmEditProject
         If String.IsNullOrEmpty(value) Then
             XtraMessageBox.Show("Project Name is required.", "Validation Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Else
-            SaveProject()
+            If Not SaveProject() Then Exit Sub
             ' p_Project is a field, so it is still readable after Close.
             Me.Close()
             OpenCostModel(p_Project, 0, 0)
