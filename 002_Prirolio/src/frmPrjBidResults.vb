@@ -242,9 +242,9 @@ Public Class frmPrjBidResults
     Private Sub btnCalcBidResults_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnCalcBidResults.ItemClick
         CalcBidResultItems()
 
-        CalcBidResult()
-
         UpdateBidResultItems()
+
+        CalcBidResult()
     End Sub
     Private Sub RefreshBidItems()
         modPrirolio.FillDatatable(dt_prjbidres_items, ta_prjbidres_items, True)
