@@ -173,7 +173,8 @@ WHERE qi.QuoteRequestId  = " & CurrentQuoteRequestID
     Private Sub dgvQuoteItems_CellValueChanged(sender As Object, e As DevExpress.XtraGrid.Views.Base.CellValueChangedEventArgs) Handles dgvQuoteItems.CellValueChanged
         Dim view As DevExpress.XtraGrid.Views.Grid.GridView = CType(sender, DevExpress.XtraGrid.Views.Grid.GridView)
         ' This is read for every edited column; a DBNull Quantity counts as 0.
-        Dim qty As Decimal = If(IsDBNull(view.GetRowCellValue(e.RowHandle, "Quantity")), 0D, Convert.ToDecimal(view.GetRowCellValue(e.RowHandle, "Quantity")))
+        Dim qtyValue As Object = view.GetRowCellValue(e.RowHandle, "Quantity")
+        Dim qty As Decimal = If(IsDBNull(qtyValue), 0D, Convert.ToDecimal(qtyValue))
         ' Writing through the DataRow rather than the view does not raise CellValueChanged again.
         ' Editing one price therefore sets its partner once, without a loop.
         Dim drRow As DataRow = view.GetDataRow(e.RowHandle)
