@@ -118,7 +118,8 @@ Public Class frmDisOrd
     End Sub
     ''' <summary>
     ''' Creates one flat button per status row in the body panel, with the trimmed description as
-    ''' its text and the status id in Tag. The button matching defOrderStatus is highlighted and kept in lastBtn.
+    ''' its text and the status id in Tag. The button matching defOrderStatus is highlighted and
+    ''' kept in lastBtn.
     ''' </summary>
     Private Sub statusButtons(statusTable As DataTable, defaultButton As Int32)
         Dim btnCnt As Int32 = 0
