@@ -227,7 +227,7 @@ Partial Public Class frmPrjCmo
 
 
             ' Descriptions are cut to 255 characters.
-            Dim strDesc As String = row("Description")
+            Dim strDesc As String = row("Description").ToString
             If strDesc.Length > 255 Then
                 strDesc = strDesc.Substring(0, 255)
             End If
