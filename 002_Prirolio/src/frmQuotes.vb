@@ -180,13 +180,13 @@ WHERE qi.QuoteRequestId  = " & CurrentQuoteRequestID
         Dim drRow As DataRow = view.GetDataRow(e.RowHandle)
         Select Case e.Column.FieldName
             Case "QuoteUnit"
-                Dim pu As Decimal = CDec(e.Value)
+                Dim pu As Decimal = If(IsDBNull(e.Value), 0D, CDec(e.Value))
                 ' Example: quantity 12.5 at a unit of 4.20 gives a total of 52.5. Both sides are
                 ' rounded to 8 places, so unit times quantity may not give back the exact total.
                 Dim pt As Decimal = Math.Round((qty * pu), 8)
                 drRow.Item("QuoteTotal") = Math.Round(pt, 8)
             Case "QuoteTotal"
-                Dim pt As Decimal = CDec(e.Value)
+                Dim pt As Decimal = If(IsDBNull(e.Value), 0D, CDec(e.Value))
                 ' A zero Quantity gives no unit, so QuoteUnit is left as it is. Example: total 100
                 ' over quantity 3 gives a unit of 33.33333333.
                 If qty <> 0D Then
