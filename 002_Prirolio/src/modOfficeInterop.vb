@@ -161,8 +161,8 @@ Module modOfficeInterop
                         ' COM property access (dynamic, late-bound)
                         If account.AccountType = 3 Then
                             ' When several accounts match, the last one in the collection becomes
-                            ' the sender.
-                            msg.Sender = account
+                            ' the sending account.
+                            msg.SendUsingAccount = account
                         End If
                     Next
 

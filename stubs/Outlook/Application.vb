@@ -22,7 +22,7 @@ Public Class MailItem
     Public Property [To] As String = ""
     Public Property Subject As String = ""
     Public Property HTMLBody As String = ""
-    Public Property Sender As Object
+    Public Property SendUsingAccount As Object
     Public ReadOnly Property Attachments As New Attachments
 
     Public Sub Display()
