@@ -79,8 +79,8 @@ Module modIxverentions
             Exit Sub
         End If
 
-        ' Any exception ends the import with no message. Rates set before it stay only in
-        ' dtResourceLibrary, because this method saves only when it adds a row.
+        ' Any exception ends the import with a message. The library is saved after the loop, so
+        ' rates set before it are kept.
         Try
             Do While i < rows.Length
                 itemsClipboard = rows(i).Split(Sep)
@@ -143,7 +143,10 @@ Module modIxverentions
             Loop
 
         Catch ex As Exception
+            XtraMessageBox.Show("Columns were not in the correct order or have data issues!", "Paste Error", MessageBoxButtons.OK, MessageBoxIcon.Warning)
         End Try
+
+        UpdateLibResources()
     End Sub
 
 
