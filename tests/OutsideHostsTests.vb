@@ -255,6 +255,30 @@ Public Class OutsideHostsTests
         End Try
     End Sub
 
+    ' A pay item whose takeoff rounding is left blank cannot be read: the import says so.
+    <Fact>
+    Public Sub TakeoffImport_ItemThatCannotBeRead_SaysSo()
+        Dim main = ProgramSession.Main
+        Dim xml = Path.Combine(TempFolder(), "planswift.xml")
+        File.WriteAllText(xml,
+            "<PlanSwift><Item Name=""987654"" Type=""Job""><Item Name=""Takeoff"" Type=""Folder"">" &
+            "<Item Name=""Curb and gutter"" Type=""Linear""><Property Name=""Qty"" Formula=""120.4"" Units=""LF"" /><Property Name=""Takeoff"" Formula=""[Length]"" />" &
+            "<Property Name=""Prirolio Type"" Formula=""Pay Item"" /><Property Name=""Prirolio Id"" Formula=""12"" /><Property Name=""Prirolio Takeoff Rounding"" Formula="""" /></Item>" &
+            "</Item></Item></PlanSwift>")
+        Environment.SetEnvironmentVariable("PRIROLIO_PLANSWIFT", xml)
+        Dim before = ProgramSession.Messages.Count
+        Dim dia As diaTakeoffImport = Nothing
+        Try
+            ProgramSession.Ui(Sub()
+                                  dia = New diaTakeoffImport With {.ImportFrom = "Planswift", .mainForm = main, .PrjId = 987654, .importType = "Pay Item"}
+                                  dia.Show()
+                              End Sub)
+            Assert.Contains(NewMessages(before), Function(m) m.StartsWith("Planswift could not load all takeoff items, "))
+        Finally
+            ProgramSession.Ui(Sub() dia?.Close())
+        End Try
+    End Sub
+
     ' PlanSwift not running: the import says so and lists nothing.
     <Fact>
     Public Sub TakeoffImport_PlanSwiftNotRunning_SaysSo()

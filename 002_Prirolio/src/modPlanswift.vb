@@ -309,8 +309,8 @@ Module modPlanswift
 
 
         Dim rowidx As Integer = 1
-        ' An exception from any item ends the loop without a message. Rows already added to dt
-        ' stay, and later items are not read.
+        ' An exception from any item ends the loop with a message. Rows already added to dt stay,
+        ' and later items are not read.
         Try
             For i = 0 To tlst.Count - 1
                 Dim pitm As IItem
@@ -332,7 +332,7 @@ Module modPlanswift
             Next
 
         Catch ex As Exception
-
+            XtraMessageBox.Show("Planswift could not load all takeoff items, " & ex.Message, "Planswift Import", MessageBoxButtons.OK, MessageBoxIcon.Warning)
         End Try
 
     End Sub
