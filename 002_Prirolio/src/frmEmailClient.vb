@@ -100,6 +100,7 @@ Public Class frmEmailClient
         ' Sent through the client SmtpSetup connected and authenticated when the form was created.
         Try
             CType(EmailClient, SmtpClient).Send(m)
+            send = True
         Catch ex As Exception
             XtraMessageBox.Show("Email could not be sent, please contact Administrator." & ex.ToString, "Email Send", MessageBoxButtons.OK, MessageBoxIcon.Warning)
             Exit Sub
@@ -210,10 +211,14 @@ Public Class frmEmailClient
             XtraMessageBox.Show("Email could not be sent, There are no recipients.", "Email Send", MessageBoxButtons.OK, MessageBoxIcon.Warning)
             Exit Sub
         End If
-        ' The form is hidden while the send blocks. Close and Dispose run whether or not SendEmail
-        ' succeeded.
+        ' The form is hidden while the send blocks. Close and Dispose run only when SendEmail sent the
+        ' message; after a failed send the form is shown again with what was composed.
         Me.Hide()
         SendEmail()
+        If Not send Then
+            Me.Show()
+            Exit Sub
+        End If
         Me.Close()
         Me.Dispose()
 
@@ -221,6 +226,7 @@ Public Class frmEmailClient
 
     Private Sub btnEmailSend_ItemClick(sender As Object, e As ItemClickEventArgs) Handles btnEmailSend.ItemClick
         SendMail()
+        If Not send Then Exit Sub
         dtEmailAttList.Clear()
         dtEmailAttList.Clear()
         dtEmailCc.Clear()
