@@ -159,6 +159,27 @@ Public Class ProjectManagementTests
         End Try
     End Sub
 
+    ' A project's Tasks (StandardModule.OpenProjectTasks, as the project list's Tasks opens them) open the project's
+    ' tasks window also while the project's management window is open, and the other way round.
+    <Fact>
+    Public Sub Tasks_ProjectTasksAndManagementWindow_OpenBesideEachOther()
+        Dim prj = NewProject()
+        Dim home = OpenProjectHome(prj, Function(h) h.tnpDashboard)
+        Dim f As frmTasks = Nothing
+        Try
+            f = ProgramSession.Ui(Function()
+                                      StandardModule.OpenProjectTasks(prj)
+                                      Return Application.OpenForms.OfType(Of frmTasks)().SingleOrDefault(Function(t) t.projectId = CStr(prj))
+                                  End Function)
+            Assert.NotNull(f)
+            Close(home)
+            home = OpenProjectHome(prj, Function(h) h.tnpDashboard)
+        Finally
+            If f IsNot Nothing Then Close(f)
+            Close(home)
+        End Try
+    End Sub
+
     ' Project Home > Contacts > Add Contact puts the picked contact on the project team, also after a company
     ' (a team row without a contact, as Add Company leaves it).
     <Fact>

@@ -1060,17 +1060,17 @@ Module StandardModule
 
             Dim docTitle As String = "Tasks - " & prjNu & " " & GetPrjDesc(prjNu, True)
 
-            ' Floating windows are searched before docked ones. The first one whose Tag matches
-            ' the project number is activated.
+            ' Floating windows are searched before docked ones. The first tasks window whose Tag
+            ' matches the project number is activated.
             For Each xDoc As BaseDocument In mainForm.tabbedView.FloatDocuments
-                If xDoc.Control.Tag = prjNu.ToString Then
+                If TypeOf xDoc.Control Is frmTasks AndAlso xDoc.Control.Tag = prjNu.ToString Then
                     mainForm.tabbedView.ActivateDocument(xDoc.Control)
                     Exit Sub
                 End If
             Next
 
             For Each xDoc As BaseDocument In mainForm.tabbedView.Documents
-                If xDoc.Control.Tag = prjNu.ToString Then
+                If TypeOf xDoc.Control Is frmTasks AndAlso xDoc.Control.Tag = prjNu.ToString Then
                     mainForm.tabbedView.ActivateDocument(xDoc.Control)
                     Exit Sub
                 End If
@@ -1097,14 +1097,14 @@ Module StandardModule
             Dim projectMgmtTitle As String = "PM - " & prjNu & " " & GetPrjDesc(prjNu, True)
 
             For Each xDoc As BaseDocument In mainForm.tabbedView.FloatDocuments
-                If xDoc.Control.Tag = prjNu.ToString Then
+                If TypeOf xDoc.Control Is frmProjectHome AndAlso xDoc.Control.Tag = prjNu.ToString Then
                     mainForm.tabbedView.ActivateDocument(xDoc.Control)
                     Exit Sub
                 End If
             Next
 
             For Each xDoc As BaseDocument In mainForm.tabbedView.Documents
-                If xDoc.Control.Tag = prjNu.ToString Then
+                If TypeOf xDoc.Control Is frmProjectHome AndAlso xDoc.Control.Tag = prjNu.ToString Then
                     mainForm.tabbedView.ActivateDocument(xDoc.Control)
                     Exit Sub
                 End If
