@@ -290,6 +290,7 @@ Public Class ProjectManagementTests
         Dim dir = Folders(prj)
         Dim file = IO.Path.Combine(IO.Path.GetTempPath(), tag.Replace(" ", "_") & ".pdf")
         IO.File.WriteAllBytes(file, {37, 80, 68, 70, 45})
+        Dim outbox = IO.Directory.CreateDirectory(IO.Path.Combine(IO.Path.GetTempPath(), "pm-outbox-" & Guid.NewGuid().ToString("N"))).FullName
         ProgramSession.Ui(Sub() main.btnSubmittals.PerformClick())
         Dim f = ProgramSession.Find(Of frmPrjSubmittals)()
         Try
@@ -309,13 +310,17 @@ Public Class ProjectManagementTests
             Close(ProgramSession.Ui(Function() Application.OpenForms.OfType(Of DevExpress.XtraPrinting.Preview.PrintPreviewRibbonFormEx)().Last()))
             Assert.IsType(Of DBNull)(DbFixture.Row("SELECT SubMaDaSen FROM subma WHERE SubMaDe = @p0", tag)!SubMaDaSen)
             ProgramSession.Answers.Enqueue(DialogResult.Yes) ' "No Vender has been selected, do you want to continue?"
+            Environment.SetEnvironmentVariable("PRIROLIO_OUTLOOK_OUTBOX", outbox)
             ProgramSession.Ui(Sub()
                                   f.dgvPrjSubmittals.FocusedRowHandle = f.dgvPrjSubmittals.LocateByValue("SubMaDe", tag)
                                   f.btnSend.PerformClick()
                               End Sub)
             Assert.Single(IO.Directory.GetFiles(IO.Path.Combine(dir, "Submittals"), prj & "_*.pdf"))
+            ' The mail names the row's project, also in this list of all projects' submittals.
+            Assert.Contains("for: " & tag, IO.File.ReadAllText(IO.Directory.GetFiles(outbox).Single()))
         Finally
             Close(f)
+            IO.Directory.Delete(outbox, True)
             IO.Directory.Delete(dir, True)
             IO.File.Delete(file)
         End Try

@@ -199,10 +199,11 @@ Public Class frmPrjSubmittals
         PreviewReport(Rpt)
     End Sub
     Public Sub RunSubmReport(action As Integer, dr_subma As DataRow)
-        ' This overwrites the form-level PrjMaId with the row's project. The folder, header, file
-        ' name and log use it from here on.
+        ' This overwrites the form-level PrjMaId with the row's project. The folder, description,
+        ' header, file name and log use it from here on.
         PrjMaId = dr_subma("PrjMaId")
         prjDirectory = GetPrjDirectory(GetProjectDataRow(PrjMaId))
+        prjDesc = GetPrjDesc(PrjMaId)
         'Check if recipient is selected, if not exit
         If IsDBNull(dr_subma("SubMaTo")) Then
             XtraMessageBox.Show("No Recipient is Selected for this Submittal.", "Preview Submittal Cover Sheet", MessageBoxButtons.OK)

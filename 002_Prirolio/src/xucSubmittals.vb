@@ -235,9 +235,11 @@ Public Class xucSubmittals
 
     Sub RunSubmReport(action As Integer, dr_subma As DataRow)
 
-        ' This overwrites the control's PrjMaId with the row's project. Later logs and new rows
-        ' use it.
+        ' This overwrites the control's PrjMaId, folder and description with the row's project.
+        ' Later logs and new rows use it.
         PrjMaId = dr_subma("PrjMaId")
+        prjDirectory = GetPrjDirectory(GetProjectDataRow(PrjMaId))
+        prjDesc = GetPrjDesc(PrjMaId)
 
         'Check for a Recipient
         If IsDBNull(dr_subma("SubMaTo")) Then
