@@ -281,6 +281,32 @@ Public Class QuotesProposalsChangeOrdersTests
         End Try
     End Sub
 
+    ' Send Email on a proposal gives its recipient an Outlook draft, also when the recipient's company has no
+    ' abbreviation.
+    <Fact>
+    Public Sub SendEmail_RecipientsCompanyWithoutAbbreviation_GetsAnOutlookDraft()
+        Dim prj = NewBiddingProject("Proposal e-mail")
+        Dim company = Track("addcoma", "AddCoNu", Exec("INSERT INTO addcoma (AddCoNm) VALUES ('No Abbreviation Co')"))
+        Dim recipient = Track("addcocn", "AddCoCnId", Exec("INSERT INTO addcocn (AddCoNu, AddCnFn, AddCnLn, AddCnEm, AddCnInAct) VALUES (@p0, 'Noa', 'Abb', 'noa.abb@example.com', 0)", company))
+        ProgramSession.Ui(Sub() ProgramSession.Main.btnRefreshSystemData.PerformClick())
+        Dim outbox = IO.Directory.CreateDirectory(IO.Path.Combine(IO.Path.GetTempPath(), "pr5-outbox-" & Guid.NewGuid().ToString("N"))).FullName
+        Environment.SetEnvironmentVariable("PRIROLIO_OUTLOOK_OUTBOX", outbox)
+        Dim f = OpenProposals(prj)
+        Try
+            AddProposal(f, recipient)
+            ProgramSession.Ui(Sub()
+                                  f.dgvProposals.FocusedRowHandle = 0
+                                  f.btnSendEmail.PerformClick()
+                              End Sub)
+            Dim drafts = IO.Directory.GetFiles(outbox)
+            Assert.True(drafts.Length = 1, String.Join(" | ", ProgramSession.Messages))
+            Assert.Contains("noa.abb@example.com", IO.File.ReadAllLines(drafts(0)).First())
+        Finally
+            Close(f)
+            IO.Directory.Delete(outbox, True)
+        End Try
+    End Sub
+
     <Fact>
     Public Sub SaveAndSubmit_SetsTheProjectToTheSubmitStatusAndCloses()
         Dim prj = NewBiddingProject("Proposal submit")

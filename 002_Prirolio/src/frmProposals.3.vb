@@ -513,7 +513,7 @@ Partial Public Class frmProposals
             Dim prjProRow = DT_PrjProCn.Rows.Find(drEmail!PrjProCnId)
             Dim addCoCnId As Integer = prjProRow!AddCoCnId
             Dim drCoCnInfo = dtAddCoCnInfo.Rows.Find(addCoCnId)
-            Dim strCoAbb As String = drCoCnInfo!AddCoAbb
+            Dim strCoAbb As String = drCoCnInfo!AddCoAbb.ToString
             Dim strCoNm As String = drCoCnInfo!AddCoNm
             Dim strCnNm As String = drCoCnInfo!addCnFnLn
             Dim strEmailSubject As String = prjProRow!prjProDe
