@@ -522,7 +522,8 @@ Public Class ProjectTests
         End Try
     End Sub
 
-    ' Prices pasted for fewer items than listed stay on screen unsaved; Calculate totals them as it saves them.
+    ' Prices pasted for fewer items than listed stay on screen unsaved; Calculate totals them as it saves them. A price
+    ' pasted after a blank cell is not put on the blank's item.
     <Fact>
     Public Sub BidResults_CalculateTotalsThePricesPasted()
         Dim id = NewProject("P9c bids " & Guid.NewGuid().ToString("N").Substring(0, 8))
@@ -542,6 +543,10 @@ Public Class ProjectTests
             Dim priced = CStr(Scalar("SELECT ROUND(SUM(PrjBidRes_Items_Bid * CmoPayQt), 2) FROM prjbidres_items WHERE PrjMaId=@p0", id))
             Assert.Contains(priced, {"150.00", "45.00"})   ' 15 on the item listed first
             Assert.Equal(priced, CStr(Scalar("SELECT ROUND(PrjBidResBid_Ext_Total, 2) FROM prjbidres WHERE PrjMaId=@p0", id)))
+            ProgramSession.Ui(Sub() Clipboard.SetText("15" & vbCrLf & vbCrLf & "25"))   ' the second item's cell blank
+            ClickItem(acme.btnPasteFromExcel)
+            ClickItem(acme.btnCalcBidResults)
+            Assert.Equal(priced, CStr(Scalar("SELECT ROUND(SUM(PrjBidRes_Items_Bid * CmoPayQt), 2) FROM prjbidres_items WHERE PrjMaId=@p0", id)))   ' 25 not on it
             ProgramSession.Ui(Sub()
                                   acme.Close()
                                   bids.FindForm().Close()

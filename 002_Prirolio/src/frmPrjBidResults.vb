@@ -72,9 +72,9 @@ Public Class frmPrjBidResults
     Private Sub PasteFromExcel()
 
         bidcrm.StartWaitForm("Updating Bid Results", "Loading...")
-        ' Splitting on both CR and LF with empty entries removed turns a CRLF pair into one break.
-        ' It also drops blank cells, so the Nth non-blank line always goes to the Nth row.
-        Dim newline() As Char = {vbCr, vbLf}
+        ' A CRLF pair is one break, and a blank cell stays an empty line, so the Nth line goes to
+        ' the Nth row.
+        Dim newline() As String = {vbCrLf, vbCr, vbLf}
         Dim separator() As Char = {vbTab}
         Dim dt As IDataObject = Clipboard.GetDataObject()
 
@@ -85,7 +85,7 @@ Public Class frmPrjBidResults
             Return
         End If
 
-        Dim dataLines As String() = strPasteString.Split(newline, StringSplitOptions.RemoveEmptyEntries)
+        Dim dataLines As String() = strPasteString.Split(newline, StringSplitOptions.None)
         If dataLines.Length = 0 Then
             bidcrm.StopWaitForm()
             XtraMessageBox.Show("There is no text to paste, please copy the Unit Price column and try again", "Paste Error", MessageBoxButtons.OK, MessageBoxIcon.Warning)
