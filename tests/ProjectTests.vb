@@ -185,10 +185,12 @@ Public Class ProjectTests
         End Try
     End Sub
 
-    ' "Edit Project" opens the focused project in the dialog; Save and Close writes the change.
+    ' "Edit Project" opens the focused project in the dialog; Save and Close writes the change. Pasting coordinates
+    ' while the clipboard holds none says so and keeps the project's coordinates.
     <Fact>
     Public Sub Edit_EditProjectSavesTheChangedFields()
         Dim id = NewProject("P3 edit " & Guid.NewGuid().ToString("N").Substring(0, 8))
+        Scalar("UPDATE prjma SET LocationCoordinates='40.7608,-111.8910' WHERE PrjMaId=@p0", id)
         Try
             Dim f = OpenProjects()
             FocusProject(f, id)
@@ -197,6 +199,11 @@ Public Class ProjectTests
             Dim edit = ProgramSession.Find(Of xucProjectEdit)()
             Assert.Equal(CStr(id), ProgramSession.Ui(Function() CStr(edit.txtProjectId.EditValue)))
             ProgramSession.Ui(Sub() edit.txtZip.EditValue = "84101")
+            ProgramSession.Messages.Clear()
+            ProgramSession.Ui(Sub() Clipboard.SetText("Salt Lake City"))
+            ClickItem(dlg.btnPasteCoordinates)
+            Assert.Contains("Clipboard does not contain valid coordinates (lat,lng).", ProgramSession.Messages)
+            Assert.Equal("40.7608,-111.8910", ProgramSession.Ui(Function() CStr(edit.txtLocationCoordinates.EditValue)))
             ProgramSession.Ui(Sub() dlg.btnSaveAndClose.PerformClick())
             ProgramSession.Pump(500)
             Assert.Equal("84101", CStr(Scalar("SELECT PrjMaLocZip FROM prjma WHERE PrjMaId=@p0", id)))
@@ -237,7 +244,8 @@ Public Class ProjectTests
         End Try
     End Sub
 
-    ' Save of a new project with the status cleared says why, takes its wait form down and keeps what was typed.
+    ' Save of a new project with the status cleared says why, takes its wait form down and keeps what was typed; the
+    ' Proposals tab, which saves too, then offers no bidders for the project not created.
     <Fact>
     Public Sub Create_SaveWithoutAStatusTakesTheWaitFormDown()
         Dim name = "P2c new " & Guid.NewGuid().ToString("N").Substring(0, 8)
@@ -257,7 +265,11 @@ Public Class ProjectTests
             Assert.False(ProgramSession.Ui(Function() Application.OpenForms.OfType(Of alvariaWaitForm)().Any(Function(w) w.Visible)), "the wait form stayed")
             Assert.Equal(name, ProgramSession.Ui(Function() CStr(edit.txtProjectName.EditValue)))
             Assert.Null(Scalar("SELECT PrjMaId FROM prjma WHERE PrjMaDe=@p0", name))
+            ClickTabPage(dlg.tpgProposals)
+            ProgramSession.Pump(500)
+            Assert.False(ProgramSession.Ui(Function() Application.OpenForms.OfType(Of diaSelectContacts)().Any(Function(w) w.Visible)), "bidders were offered")
         Finally
+            ProgramSession.Ui(Sub() Application.OpenForms.OfType(Of diaSelectContacts)().ToList().ForEach(Sub(w) w.Close()))
             ProgramSession.Ui(Sub() dlg.btnCancel.PerformClick())
         End Try
     End Sub
@@ -275,19 +287,23 @@ Public Class ProjectTests
     End Function
 
     ' "Edit Project" lists the project's settings on its Project Settings tab (the value rows the sync writes for
-    ' each project setting); a Boolean setting is a check box, and a click stores the other value for the project once
-    ' Save and Close posts the row. A new project's settings, reloaded after its first Save, show the same way.
+    ' each project setting); a Boolean setting is a check box (Default Um a list of the units), and a click stores the
+    ' other value for the project once Save and Close posts the row. A new project's settings, reloaded after its first
+    ' Save, show the same way.
     <Fact>
     Public Sub Edit_ProjectSettingsTabListsABooleanSettingAsACheckBox()
         Dim id = NewProject("P3b settings " & Guid.NewGuid().ToString("N").Substring(0, 8))
         Dim name = "P3b new " & Guid.NewGuid().ToString("N").Substring(0, 8)
         Scalar("INSERT INTO settings_project (SettingId, ID, SettingDataType, SettingModule, SettingValue) VALUES ('P3b Tax Exempt', 9913, 'Boolean', 'Project', '1')")
+        Scalar("INSERT INTO settings_project (SettingId, ID, SettingName, SettingDataType, SettingModule, SettingValue) VALUES ('P3b Default Um', 9914, 'Default Um', 'Text', 'Project', 'EA')")
         Try
             Dim f = OpenProjects()
             FocusProject(f, id)
             ClickLater(f.btnEditProject)
             Dim dlg = CType(FindForm(Function(x) TypeOf x Is frmEditProject), frmEditProject)
             Dim setting = TickedSetting(dlg)
+            Dim um = ProgramSession.Ui(Function() dlg.dgvProjectSettings.LocateByValue("SettingId", "9914"))
+            Assert.IsAssignableFrom(Of DataGridViewComboBoxCell)(ProgramSession.Ui(Function() CellOf(setting.Grid, um, "SettingValue")))
             ClickTick(setting.Grid, setting.Row, "SettingValue")
             ProgramSession.Ui(Sub() dlg.btnSaveAndClose.PerformClick())
             ProgramSession.Pump(500)
@@ -300,7 +316,7 @@ Public Class ProjectTests
             TickedSetting(dlg)
             ProgramSession.Ui(Sub() dlg.btnCancel.PerformClick())
         Finally
-            Scalar("DELETE FROM settings_project_values WHERE SettingId IN ('9913', 'P3b Tax Exempt'); DELETE FROM settings_project WHERE ID=9913")
+            Scalar("DELETE FROM settings_project_values WHERE SettingId IN ('9913', '9914', 'P3b Tax Exempt'); DELETE FROM settings_project WHERE ID IN (9913, 9914)")
             DropProject(id)
             Dim added = Scalar("SELECT PrjMaId FROM prjma WHERE PrjMaDe=@p0", name)
             If added IsNot Nothing Then

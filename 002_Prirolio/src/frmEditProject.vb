@@ -374,9 +374,9 @@ Public Class frmEditProject
 
     Private Sub XtraTabControl1_SelectedPageChanged(sender As Object, e As DevExpress.XtraTab.TabPageChangedEventArgs) Handles XtraTabControl1.SelectedPageChanged
 
-        ' Every tab change saves. After SaveProject, existingProject is still False only if the
-        ' save stopped on invalid required fields.
-        SaveProject()
+        ' Every tab change saves. A new project's save stopped on invalid required fields goes no
+        ' further, so no proposals are added to a project that was not created.
+        If Not SaveProject() AndAlso existingProject = False Then Exit Sub
         If existingProject = False Then
             If e.Page Is tpgProposals Then AddPrjBidders(p_Project, dtProposals, taProposals, 0)
         Else
@@ -410,8 +410,9 @@ Public Class frmEditProject
         If value = "" Then
             ' Message contains the error to display
             XtraMessageBox.Show(message)
+        Else
+            editProject.txtLocationCoordinates.EditValue = value
         End If
-        editProject.txtLocationCoordinates.EditValue = value
     End Sub
 
     Private Sub dgvProjectSettings_RowUpdated(sender As Object, e As RowObjectEventArgs) Handles dgvProjectSettings.RowUpdated
@@ -447,10 +448,10 @@ Public Class frmEditProject
 
         End Select
 
-        ' Otherwise branch by SettingId
-        Dim sid = view.GetRowCellValue(e.RowHandle, "SettingId")
+        ' Otherwise branch by the setting's name (the row's SettingId is the setting's numeric ID)
+        Dim sid = view.GetRowCellValue(e.RowHandle, "SettingName")
         Dim sidStr As String = If(sid Is Nothing, "", sid.ToString())
-        ' SettingId is compared as a string against these setting names.
+        ' SettingName is compared as a string against these setting names.
         Select Case sidStr
             Case "Default Um"
                 e.RepositoryItem = rilUm
