@@ -255,4 +255,27 @@ Public Class CostModelProcedureTests
         Next
         AssertValues(Row("SELECT * FROM cmopayma WHERE CmoPayId = @p0", pay("CmoPayId")), ("CmoPayQt", 30), ("CmoPayCostTot", 504), ("CmoPayCostLabHr", 10.8D))
     End Sub
+
+    ' A work task whose pay item is gone: opening the cost model (StandardModule.OpenCostModel) says it will clean the
+    ' project, the task goes, and the cost model opens.
+    <Fact>
+    Public Sub OpenCostModel_TaskWhosePayItemIsGone_CleansTheProjectAndOpens()
+        Dim prj = NewProject()
+        NewPayItem(prj, 1, 0)
+        Dim gonePay = NewPayItem(prj, 1, 0)
+        Dim orphan = NewTask(gonePay, 10)
+        Exec("DELETE FROM cmopayma WHERE CmoPayId = @p0", gonePay)
+        Dim shown = ProgramSession.Messages.Count
+
+        ProgramSession.Ui(Sub() Prirolio.OpenCostModel(prj))
+        ProgramSession.Pump()
+        Dim cm = ProgramSession.Ui(Function() Application.OpenForms.OfType(Of Prirolio.frmPrjCmo)().SingleOrDefault(Function(f) f.curProject = prj))
+        Try
+            Assert.Equal({"Error setting up cost model relations, Prirolio will clean project."}, ProgramSession.Messages.Skip(shown))
+            Assert.Equal(1, ProgramSession.Ui(Function() cm.dgvCmoPayMa.RowCount))
+            Assert.Empty(Rows("SELECT * FROM cmocosma WHERE CmoCosMaId = @p0", orphan))
+        Finally
+            If cm IsNot Nothing Then ProgramSession.Ui(Sub() cm.Close())
+        End Try
+    End Sub
 End Class

@@ -1061,11 +1061,23 @@ Public Class ClsPrjCmo
         ' Relations with constraints fail to build when a loaded child row points at a parent that
         ' isn't loaded. CleanPayItems runs and the setup is tried once more. A second failure
         ' passes out of the constructor.
+        Dim relationCount As Integer = DS_Prj.Relations.Count
         Try
             SetupCostModelRelations()
         Catch ex As Exception
             XtraMessageBox.Show("Error setting up cost model relations, Prirolio will clean project.", "Cost Model", MessageBoxButtons.OK, MessageBoxIcon.Error)
             CleanPayItems(curProject)
+            ' The relations the failed setup added (the failing one too) and their constraints come off,
+            ' and the tasks and resources CleanPayItems cleaned are read again, or the retry meets the
+            ' same names and the same orphan rows.
+            Do While DS_Prj.Relations.Count > relationCount
+                Dim rel As DataRelation = DS_Prj.Relations(DS_Prj.Relations.Count - 1)
+                Dim fk As ForeignKeyConstraint = rel.ChildKeyConstraint
+                DS_Prj.Relations.Remove(rel)
+                If fk IsNot Nothing Then rel.ChildTable.Constraints.Remove(fk)
+            Loop
+            FillDatatable(DT_CmoCosMa, TA_CmoCosMa, True)
+            FillDatatable(DT_CmoResMa, TA_CmoResMa, True)
             SetupCostModelRelations()
         End Try
         LoadPrjCostAcc(prj)
