@@ -289,12 +289,20 @@ Public Class clsProjectSoftCost
                     Dim SoftCostBasisTotal As Decimal = 0
                     '------------------------------------------------------------------------------------------------
                     If drPayItem("CmoPayCostSource") = 1 Then
-                        PayItemSoftCostLab = clsCostModel.DT_CmoCosMa.Compute("SUM(SoftCostLab)", "CmoPayId=" & PayItemId & " AND CmoPaySt<>3")
-                        PayItemSoftCostEqp = clsCostModel.DT_CmoCosMa.Compute("SUM(SoftCostEqp)", "CmoPayId=" & PayItemId & " AND CmoPaySt<>3")
-                        PayItemSoftCostMat = clsCostModel.DT_CmoCosMa.Compute("SUM(SoftCostMat)", "CmoPayId=" & PayItemId & " AND CmoPaySt<>3")
-                        PayItemSoftCostSub = clsCostModel.DT_CmoCosMa.Compute("SUM(SoftCostSub)", "CmoPayId=" & PayItemId & " AND CmoPaySt<>3")
-                        PayItemSoftCostOth = clsCostModel.DT_CmoCosMa.Compute("SUM(SoftCostOth)", "CmoPayId=" & PayItemId & " AND CmoPaySt<>3")
-                        PayItemSoftCostAmount = clsCostModel.DT_CmoCosMa.Compute("SUM(SoftCostAmount)", "CmoPayId=" & PayItemId & " AND CmoPaySt<>3")
+                        PayTotalSoftCostLab = clsCostModel.DT_CmoCosMa.Compute("SUM(SoftCostLab)", "CmoPayId=" & PayItemId & " AND CmoPaySt<>3")
+                        PayTotalSoftCostEqp = clsCostModel.DT_CmoCosMa.Compute("SUM(SoftCostEqp)", "CmoPayId=" & PayItemId & " AND CmoPaySt<>3")
+                        PayTotalSoftCostMat = clsCostModel.DT_CmoCosMa.Compute("SUM(SoftCostMat)", "CmoPayId=" & PayItemId & " AND CmoPaySt<>3")
+                        PayTotalSoftCostSub = clsCostModel.DT_CmoCosMa.Compute("SUM(SoftCostSub)", "CmoPayId=" & PayItemId & " AND CmoPaySt<>3")
+                        PayTotalSoftCostOth = clsCostModel.DT_CmoCosMa.Compute("SUM(SoftCostOth)", "CmoPayId=" & PayItemId & " AND CmoPaySt<>3")
+                        TotalSoftCostAmount = clsCostModel.DT_CmoCosMa.Compute("SUM(SoftCostAmount)", "CmoPayId=" & PayItemId & " AND CmoPaySt<>3")
+                        ' The tasks' soft-cost columns hold every markup together, so this markup's item row
+                        ' gets its own value on its bases of the same active tasks' costs.
+                        Dim SoftCostValue As Decimal = drSoftCostMarkup("ProjectSoftCostValue") / 100
+                        PayItemSoftCostLab = If(drSoftCostMarkup("ProjectSoftCostCalcBasisLabor"), clsCostModel.DT_CmoCosMa.Compute("SUM(CmoPayCostLab)", "CmoPayId=" & PayItemId & " AND CmoPaySt<>3") * SoftCostValue, 0)
+                        PayItemSoftCostEqp = If(drSoftCostMarkup("ProjectSoftCostCalcBasisEquip"), clsCostModel.DT_CmoCosMa.Compute("SUM(CmoPayCostEqp)", "CmoPayId=" & PayItemId & " AND CmoPaySt<>3") * SoftCostValue, 0)
+                        PayItemSoftCostMat = If(drSoftCostMarkup("ProjectSoftCostCalcBasisMaterial"), clsCostModel.DT_CmoCosMa.Compute("SUM(CmoPayCostMat)", "CmoPayId=" & PayItemId & " AND CmoPaySt<>3") * SoftCostValue, 0)
+                        PayItemSoftCostSub = If(drSoftCostMarkup("ProjectSoftCostCalcBasisSubcontract"), clsCostModel.DT_CmoCosMa.Compute("SUM(CmoPayCostSub)", "CmoPayId=" & PayItemId & " AND CmoPaySt<>3") * SoftCostValue, 0)
+                        PayItemSoftCostOth = If(drSoftCostMarkup("ProjectSoftCostCalcBasisOther"), clsCostModel.DT_CmoCosMa.Compute("SUM(CmoPayCostOth)", "CmoPayId=" & PayItemId & " AND CmoPaySt<>3") * SoftCostValue, 0)
                     Else
                         'SUM SOFT COST AMOUNT FROM SOFT COST MARKUP LINKED TO LABOR COSTS
                         Dim SoftCostValue As Decimal = drSoftCostMarkup("ProjectSoftCostValue") / 100
@@ -357,14 +365,12 @@ Public Class clsProjectSoftCost
                 End If
             Next
         End If
-        If drPayItem("CmoPayCostSource") <> 1 Then
-            PayItemSoftCostLab = PayTotalSoftCostLab
-            PayItemSoftCostEqp = PayTotalSoftCostEqp
-            PayItemSoftCostMat = PayTotalSoftCostMat
-            PayItemSoftCostSub = PayTotalSoftCostSub
-            PayItemSoftCostOth = PayTotalSoftCostOth
-            PayItemSoftCostAmount = TotalSoftCostAmount
-        End If
+        PayItemSoftCostLab = PayTotalSoftCostLab
+        PayItemSoftCostEqp = PayTotalSoftCostEqp
+        PayItemSoftCostMat = PayTotalSoftCostMat
+        PayItemSoftCostSub = PayTotalSoftCostSub
+        PayItemSoftCostOth = PayTotalSoftCostOth
+        PayItemSoftCostAmount = TotalSoftCostAmount
         drPayItem("SoftCostLab") = Math.Round(PayItemSoftCostLab, 8)
         drPayItem("SoftCostEqp") = Math.Round(PayItemSoftCostEqp, 8)
         drPayItem("SoftCostMat") = Math.Round(PayItemSoftCostMat, 8)
