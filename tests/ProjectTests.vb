@@ -436,7 +436,8 @@ Public Class ProjectTests
         End Try
     End Sub
 
-    ' "Map Link" on a project with coordinates opens the map at them.
+    ' "Map Link" on a project with coordinates opens the map at them, also after a paste of coordinates from a
+    ' clipboard that holds none.
     <Fact>
     Public Sub Links_MapOfProjectWithCoordinatesOpensAtThem()
         Dim id = NewProject("P8 coordinates " & Guid.NewGuid().ToString("N").Substring(0, 8))
@@ -445,6 +446,8 @@ Public Class ProjectTests
         Try
             Dim f = OpenProjects()
             FocusProject(f, id)
+            ProgramSession.Ui(Sub() Clipboard.SetText("Salt Lake City"))
+            ClickItem(f.btnPasteCoordinates)
             ClickItem(f.btnMapLink)
             Assert.Equal({"https://www.google.com/maps?q=40.7608%2C-111.8910"}, WaitLines(log))
         Finally

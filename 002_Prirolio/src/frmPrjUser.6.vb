@@ -125,9 +125,9 @@ Partial Public Class frmPrjUser
         If ValidateGridRow(dgv, e.Item.Caption, True) Then
             NewCoordinates = PasteCoordinatesFromClipboard(ErrorMessage)
             RowChange = dgv.GetFocusedDataRow
-            ' The result is stored even when it is empty. An empty string marks a failed paste,
-            ' which clears the saved coordinates and shows ErrorMessage.
-            RowChange("LocationCoordinates") = NewCoordinates
+            ' An empty string marks a failed paste, which keeps the saved coordinates and shows
+            ' ErrorMessage.
+            If NewCoordinates <> "" Then RowChange("LocationCoordinates") = NewCoordinates
             If NewCoordinates = "" Then XtraMessageBox.Show(ErrorMessage)
             UpdateProjects()
         End If
