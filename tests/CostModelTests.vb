@@ -601,6 +601,46 @@ Public Class CostModelTests
         AssertValues(Row("SELECT * FROM cmoresma WHERE CmoResMaId = @p0", res), ("CmoResRate", 26), ("CmoResTotal", 2600))
     End Sub
 
+    ' An awarded quote line stored without a phase and for no quantity: the price typed on it reaches the resource
+    ' without a phase only, the total typed on it is the vendor's total, the vendor un-awarded gives the library rate back;
+    ' the cost grid paints a suppressed task whose resource has no total yet. No error shows.
+    <Fact>
+    Public Sub ResourceQuote_LineWithoutPhase_TypedAndUnawarded()
+        Dim material = NewLibraryResource(300, 0, 25)
+        Dim prj = NewProject()
+        Dim pay = NewPayItem(prj, 1, 0)
+        Dim task = NewTask(pay, 100)
+        Dim res = NewResource(task, 300, 0, 100, 25, material)
+        Dim phased = NewResource(task, 300, 0, 10, 25, material)
+        Exec("UPDATE cmoresma SET PrjPhId = @p1 WHERE CmoResMaId = @p0", phased, Exec("INSERT INTO prjph (PrjMaId, PrjPhDe, PrjPhSort) VALUES (@p0, 'North', 20)", prj))
+        Dim idle = NewTask(pay, 10)
+        Exec("UPDATE cmocosma SET CmoPaySt = 3 WHERE CmoCosMaId = @p0", idle)
+        NewResource(idle, 300, 0, 10, 25, material)
+        Dim rfq = Exec("INSERT INTO rfqma (PrjMaId, CorMaId, RfqEntityId, RfqMaDe) VALUES (@p0, 0, 3, 'Earthwork')", prj)
+        Dim vendor = Exec("INSERT INTO rfqmacn (PrjMaId, CorMaId, RfqMaId, AddCoCnId, RfqMaCnStatus, RfqQteTot, RfqQteAward) VALUES (@p0, 0, @p1, 1, 77, 0, 1)", prj, rfq)
+        Exec("INSERT INTO qtema_res (RfqCnId, RfqMaId, PrjMaId, CorMaId, AddCoCnId, CmoResLiId, QteMaUp, QteMaQty, QteMaTot, QteAward, QteItemType) " &
+             "VALUES (@p0, @p1, @p2, 0, 1, @p3, 25, 0, 0, 1, 3)", vendor, rfq, prj, material)
+        Dim shown = ProgramSession.Messages.Count
+        Dim cm = Open(prj, firstPayItem:=False)
+        ClickCell(cm.dgvCmoCosMa, ProgramSession.Ui(Function() cm.dgvCmoCosMa.LocateByValue("CmoCosMaId", idle)), "CmoCosMaDe")
+        Click(cm.btnCalcProject)
+        ProgramSession.Ui(Sub() ProgramSession.Main.RibbonControl1.SelectedPage = cm.rpgQuotes)
+        ProgramSession.Pump()
+        ClickCell(cm.dgvRfqMa, ProgramSession.Ui(Function() cm.dgvRfqMa.LocateByValue("RfqMaId", rfq)), "RfqMaDe")
+        ClickCell(cm.dgvRfqMaCn, ProgramSession.Ui(Function() cm.dgvRfqMaCn.LocateByValue("RfqMaCnId", vendor)), "RfqQteTot")
+        ShowDetailTab(cm.dgvQteMa)
+        TypeCell(cm.dgvQteMa, 0, "QteMaUp", "26")
+        TypeCell(cm.dgvQteMa, 0, "QteMaTot", "500")
+        AssertValues(Row("SELECT * FROM rfqmacn WHERE RfqMaCnId = @p0", vendor), ("RfqQteTot", 500))
+        AssertValues(Row("SELECT * FROM cmoresma WHERE CmoResMaId = @p0", res), ("CmoResRate", 26), ("CmoResTotal", 2600))
+        AssertValues(Row("SELECT * FROM cmoresma WHERE CmoResMaId = @p0", phased), ("CmoResRate", 25))
+        ClickCell(cm.dgvRfqMaCn, ProgramSession.Ui(Function() cm.dgvRfqMaCn.LocateByValue("RfqMaCnId", vendor)), "RfqQteTot")
+        ProgramSession.Ui(Sub() cm.btnUnAwardQuotes.PerformClick())
+        ProgramSession.Pump()
+        AssertValues(Row("SELECT * FROM cmoresma WHERE CmoResMaId = @p0", res), ("CmoResRate", 25), ("CmoResTotal", 2500), ("QteAward", 0))
+        Assert.All(ProgramSession.Messages.Skip(shown), Sub(m) Assert.StartsWith("Project cost was adjusted by", m))
+    End Sub
+
     ' Assign Cost Codes on the clicked pay item: the code clicked in the project's cost codes goes to the pay item,
     ' its task and its resource.
     <Fact>

@@ -160,7 +160,7 @@ Partial Public Class frmPrjCmo
     Private Sub DetailRowAudit_Cos(ByVal dr_cos As DataRow, ByRef alert As Boolean)
         ' All resources are checked regardless of their status.
         For Each _dr As DataRow In dr_cos.GetChildRows("cmocosma_cmoresma")
-            If _dr!CmoResTotal = 0 Then alert = True
+            If IsDBNull(_dr!CmoResTotal) OrElse _dr!CmoResTotal = 0 Then alert = True
             If HideAssignedCostAccounts AndAlso IsDBNull(_dr!CmoCosAccId) Then alert = True
         Next
     End Sub
@@ -262,6 +262,7 @@ Partial Public Class frmPrjCmo
                             If IsDBNull(_dr_res!PrjPhId) Then
                                 UpdateQuotedResources(_dr, _dr_res)
                             Else
+                                If IsDBNull(_dr!PrjPhId) Then Continue For
                                 If _dr!PrjPhId = _dr_res!PrjPhId Then UpdateQuotedResources(_dr, _dr_res)
                             End If
                         Next
@@ -312,7 +313,7 @@ Partial Public Class frmPrjCmo
             Dim csQteUp As Decimal = _dr!QteMaUp
             ' Every resource with this library id is reset, whatever its phase.
             For Each _dr_res In clsCostModel.DT_CmoResMa.Rows
-                Dim bill_code As Integer = _dr!PrjPhId : Dim dr_cos As DataRow = _dr_res.GetParentRow("cmocosma_cmoresma")
+                Dim bill_code As Integer = If(IsDBNull(_dr!PrjPhId), 0, _dr!PrjPhId) : Dim dr_cos As DataRow = _dr_res.GetParentRow("cmocosma_cmoresma")
                 If (_dr_res!CmoResLiId = csResLiId) Then
                     Dim cm_res_qty As Decimal : cm_res_qty = _dr_res!CmoResQty
 
@@ -335,7 +336,7 @@ Partial Public Class frmPrjCmo
     Public Sub UpdateQuotedResources(ByVal dr_qte As DataRow, ByVal dr_resource As DataRow)
         Dim csResLiId As Integer = dr_qte!CmoResLiId
         Dim csQteUp As Decimal = dr_qte!QteMaUp
-        Dim csPrjPhId As Integer = dr_qte!PrjPhId
+        Dim csPrjPhId As Integer = If(IsDBNull(dr_qte!PrjPhId), 0, dr_qte!PrjPhId)
         Dim dr_cos As DataRow = dr_resource.GetParentRow("cmocosma_cmoresma")
         If dr_resource!CmoResLiId = csResLiId Then
             Dim cm_res_qty As Decimal : cm_res_qty = dr_resource!CmoResQty
@@ -366,6 +367,7 @@ Partial Public Class frmPrjCmo
                         If IsDBNull(_dr_res!PrjPhId) Then
                             UpdateQuotedResources(csCodeRow, _dr_res)
                         Else
+                            If IsDBNull(csCodeRow!PrjPhId) Then Continue For
                             If csCodeRow!PrjPhId = _dr_res!PrjPhId Then UpdateQuotedResources(csCodeRow, _dr_res)
                         End If
                     Next
@@ -387,8 +389,9 @@ Partial Public Class frmPrjCmo
                 Dim csQteTot As Decimal
                 csQteTot = e.Value
                 ' Reverse of the price edit: unit price = total / quantity, kept as text with 8
-                ' decimals, so 100 / 3 gives 33.33333333. QteMaQty must be non-zero here.
-                Dim qte_up As Decimal = 0 : qte_up = csQteTot / csQteQty : csCodeRow!QteMaUp = qte_up.ToString("n8")
+                ' decimals, so 100 / 3 gives 33.33333333. A zero QteMaQty gives no unit price, so
+                ' QteMaUp is left as it is.
+                Dim qte_up As Decimal = 0 : If csQteQty <> 0 Then qte_up = csQteTot / csQteQty : csCodeRow!QteMaUp = qte_up.ToString("n8")
                 Dim csRfqCnTot As Decimal : csRfqCnTot = clsCostModel.dtPrjResourceQuotes.Compute("Sum(QteMaTot)", "RfqCnId=" & csRfqCnId)
                 Dim qte_row As DataRow : qte_row = csCodeRow.GetParentRow("rfqmacn_qtema")
                 qte_row!RfqQteTot = csRfqCnTot
